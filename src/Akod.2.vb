@@ -1,0 +1,34 @@
+Imports System.IO, System.Drawing.Drawing2D, System.Drawing.Printing, Microsoft.VisualBasic
+Imports Microsoft.Reporting.WinForms
+
+Partial Public Class Akod
+    Inherits System.Windows.Forms.Form
+
+#Region "Declarations"
+    Private SYDI6cplIFQ As System.ComponentModel.IContainer
+    Private ReadOnly x7hIHkibHrH, uemIHyL4pDB, i9vIHfnFtPZ, a00IH4m7Gmj As New ClssQyery
+    Public AkodFiltr As String = ""
+    Public typidx As Integer = -1
+    Public PricEgarAkod As Double = 0, VatTaxAkod As Double = 0
+#End Region
+
+    Public Sub New()
+        aP1ImJKeQ6p()
+    End Sub
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            ' Skipped when called from the finalizer or when no container was ever created.
+            If disposing AndAlso SYDI6cplIFQ IsNot Nothing Then
+                SYDI6cplIFQ.Dispose()
+            End If
+        Finally
+            ' Runs in Finally so the base form is still disposed even when disposing the component
+            ' container throws.
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+End Class

@@ -1,0 +1,188 @@
+Partial Public Class Akod
+    Inherits Form
+
+    Dim tIRIHaq7OGT As String
+
+    Private Sub JiaIjiTMdEr(ByVal sender As Object, ByVal e As EventArgs) Handles BNew.Click
+        Try
+            ' Any exception in this handler stops the remaining steps and leaves the proposed
+            ' contract number at 1.
+            Dim AkodNo As String = x7hIHkibHrH.TxtFn(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(186858) + CType(KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.ByEIJ2G4YE5, String) + AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(326094), False)
+            VUCabYMAiYT.AddNew()
+            AkdTypCB.SelectedIndex = 0
+            of2IHX49CoM = BNew.Name
+            Add_New.Text = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(134290)
+            tIRIHaq7OGT = ""
+            AkdNoTx.Focus()
+            kVBIm7ya1wy(False, True)
+            ' The proposed number keeps the last number's text and replaces only the part
+            ' YnWIJPn8P91 picks out with that part plus one.
+            AkdNoTx.Text = Replace(AkodNo, KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.YnWIJPn8P91(AkodNo), KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.l0OITBmKRam(KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.YnWIJPn8P91(AkodNo), 0) + 1)
+            ' When eY9I7cJPe3x is set, the property and owner come from the public fields the
+            ' caller filled; otherwise the property picker opens instead.
+            If KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.eY9I7cJPe3x Then
+                AqarIDTx.Text = KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.l0OITBmKRam(AqarIdAkod, 0)
+                TypTx.Text = TypAkod
+                AqarNoTx.Text = AqarNoAkod
+                AqarNamATx.Text = AqarNamAkod
+                AqarIdMultiTx.Text = AqarIdMultiAkod : MultiTx.Text = MultiAkod
+                MalkIDTx.Text = KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.l0OITBmKRam(MalkIdAkod, 0)
+                MalkNoTx.Text = MalkNoAkod : MalkNamATx.Text = MalkNamAkod
+                ' Net rent is the stored total minus its VAT, e.g. 115 and 15 give 100.00. VAT and
+                ' total are assigned after the net rent, so they override whatever the net-rent
+                ' handler derives from it.
+                EgarNoTaxTx.Text = FormatNumber(PricEgarAkod - VatTaxAkod, 2) : VatTaxTx.Text = FormatNumber(VatTaxAkod, 2) : MonteTx.Text = FormatNumber(PricEgarAkod, 2)
+            Else : AqarBros.PerformClick()
+            End If
+        Catch Ex As Exception : AkdNoTx.Text = CType(1, String)
+        End Try
+    End Sub
+
+    Private Sub SDFIjggkwlq(ByVal sender As Object, ByVal e As EventArgs) Handles BEdt.Click
+        ' Edit remembers the current number, while New clears it to an empty string.
+        tIRIHaq7OGT = AkdNoTx.Text
+        of2IHX49CoM = BEdt.Name
+        Add_New.Text = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(134414)
+        kVBIm7ya1wy(False, True)
+    End Sub
+
+    Private Sub HdbIjDlbNbG(ByVal sender As Object, ByVal e As EventArgs) Handles MonteTx.TextChanged
+        Try
+            ' When saving is off, the total is only reformatted and net rent is re-derived as
+            ' total minus VAT. Reassigning the same formatted text raises no further TextChanged,
+            ' which ends the recursion.
+            If Not BSav.Enabled Then
+                MonteTx.Text = FormatNumber(KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QOmIT2SrgwF(MonteTx.Text), 2)
+                EgarNoTaxTx.Text = FormatNumber(KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QOmIT2SrgwF(MonteTx.Text) - KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QOmIT2SrgwF(VatTaxTx.Text), 2)
+            End If
+        Catch Ex As Exception
+        End Try
+    End Sub
+
+    Private Sub yGJIj9fcrTB(ByVal sender As Object, ByVal e As EventArgs) Handles MonteTx.Validated
+        On Error Resume Next
+        MonteTx.Text = FormatNumber(KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QOmIT2SrgwF(MonteTx.Text), 2)
+    End Sub
+
+    Private Sub YAEIjMJjXZ7(ByVal sender As Object, ByVal e As EventArgs) Handles EgarNoTaxTx.TextChanged
+        Try
+            If Not BSav.Enabled Then
+                EgarNoTaxTx.Text = FormatNumber(KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QOmIT2SrgwF(EgarNoTaxTx.Text), 2)
+            Else
+                ' VAT is net times the rate over 100, e.g. net 1000 at a rate of 15 gives 150.00
+                ' and a total of 1150.00. Empty or non-numeric text throws, and the catch leaves
+                ' VAT and total unchanged.
+                VatTaxTx.Text = FormatNumber(KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QOmIT2SrgwF(CType(EgarNoTaxTx.Text, Double) * (KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.WsFI7Auq0Ld / 100)), 2)
+                ' Setting VAT above already recomputed the total through its own handler; this
+                ' sets it again from the same two values.
+                MonteTx.Text = FormatNumber(KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QOmIT2SrgwF(EgarNoTaxTx.Text) + KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QOmIT2SrgwF(VatTaxTx.Text), 2)
+            End If
+        Catch Ex As Exception
+        End Try
+    End Sub
+
+    Private Sub qhDIjcpXpkX(ByVal sender As Object, ByVal e As EventArgs) Handles EgarNoTaxTx.Validated
+        ' A value that cannot be parsed makes the assignment fail, so the field keeps its typed
+        ' text.
+        On Error Resume Next
+        EgarNoTaxTx.Text = FormatNumber(KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QOmIT2SrgwF(EgarNoTaxTx.Text), 2)
+    End Sub
+
+    Private Sub ox5Ijd1nCPL(ByVal sender As Object, ByVal e As EventArgs) Handles VatTaxTx.TextChanged
+        Try
+            If Not BSav.Enabled Then
+                VatTaxTx.Text = FormatNumber(KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QOmIT2SrgwF(VatTaxTx.Text), 2)
+            Else
+                MonteTx.Text = FormatNumber(KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QOmIT2SrgwF(EgarNoTaxTx.Text) + KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QOmIT2SrgwF(VatTaxTx.Text), 2)
+            End If
+        Catch Ex As Exception
+        End Try
+    End Sub
+
+    Private Sub imQIjV1rPXH(ByVal sender As Object, ByVal e As EventArgs) Handles VatTaxTx.Validated
+        On Error Resume Next
+        VatTaxTx.Text = FormatNumber(KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QOmIT2SrgwF(VatTaxTx.Text), 2)
+    End Sub
+
+    Private Sub KYPIjuMOP3h(ByVal sender As Object, ByVal e As EventArgs) Handles BPirod.Click
+        Try
+            BPirod.BackColor = SystemColors.ControlDarkDark
+            Og6FPueg1S0.Show(BPirod, 28, 24)
+        Catch Ex As Exception : MsgBox(Ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Restores the colour that was darkened when the period menu opened.
+    ''' </summary>
+    Private Sub StbIjSOEfKk(ByVal sender As Object, ByVal e As ToolStripDropDownClosedEventArgs)
+        BPirod.BackColor = KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.CraIJERtZBY
+    End Sub
+
+    Private Sub LkJIjopcE2f(ByVal sender As Object, ByVal e As ToolStripDropDownClosedEventArgs)
+        AqarBros.BackColor = KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.CraIJERtZBY
+    End Sub
+
+    Private Sub JZCIjpER9O3(ByVal sender As Object, ByVal e As EventArgs) Handles AqarBros.Click
+        Try
+            AqarBros.BackColor = SystemColors.ControlDarkDark
+            p0UazKF7O67.Show(AqarBros, 28, 24)
+        Catch Ex As Exception : MsgBox(Ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' periodType is the index into PirodTypCB: 0 days, 1 weeks, 2 months, 3 years.
+    ''' </summary>
+    Private Sub urLIjUejTd9(ByVal periodType As Integer, ByVal periodCount As Integer)
+        PirodRqmTx.Value = periodCount : PirodTypCB.SelectedIndex = periodType
+    End Sub
+
+    Private Sub BaAIj31nZGD(ByVal sender As Object, ByVal e As EventArgs) Handles DY1.Click
+        urLIjUejTd9(0, 1)
+    End Sub
+
+    Private Sub BZvIjW6ELKV(ByVal sender As Object, ByVal e As EventArgs) Handles DY2.Click
+        urLIjUejTd9(0, 2)
+    End Sub
+
+    Private Sub Gf6IjB7OrA8(ByVal sender As Object, ByVal e As EventArgs) Handles DY3.Click
+        urLIjUejTd9(0, 3)
+    End Sub
+
+    Private Sub kQ3Ij21Nski(ByVal sender As Object, ByVal e As EventArgs) Handles WEK1.Click
+        urLIjUejTd9(1, 1)
+    End Sub
+
+    Private Sub OWlIjTHOp7N(ByVal sender As Object, ByVal e As EventArgs) Handles WEK2.Click
+        urLIjUejTd9(1, 2)
+    End Sub
+
+    Private Sub J9EIjJdeSOp(ByVal sender As Object, ByVal e As EventArgs) Handles WEK3.Click
+        urLIjUejTd9(1, 3)
+    End Sub
+
+    Private Sub eOOIj7Tp9lW(ByVal sender As Object, ByVal e As EventArgs) Handles MO1.Click
+        urLIjUejTd9(2, 1)
+    End Sub
+
+    Private Sub YTHIj87jhIt(ByVal sender As Object, ByVal e As EventArgs) Handles MO2.Click
+        urLIjUejTd9(2, 2)
+    End Sub
+
+    Private Sub Va4Ijtqxx6q(ByVal sender As Object, ByVal e As EventArgs) Handles MO3.Click
+        urLIjUejTd9(2, 3)
+    End Sub
+
+    Private Sub XUaIjm1UhBO(ByVal sender As Object, ByVal e As EventArgs) Handles MO4.Click
+        urLIjUejTd9(2, 4)
+    End Sub
+
+    Private Sub FXjIjj3oHcv(ByVal sender As Object, ByVal e As EventArgs) Handles MO6.Click
+        urLIjUejTd9(2, 6)
+    End Sub
+
+    Private Sub J5eIj62fFqs(ByVal sender As Object, ByVal e As EventArgs) Handles YER1.Click
+        urLIjUejTd9(3, 1)
+    End Sub
+End Class

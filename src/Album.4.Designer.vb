@@ -1,0 +1,4 @@
+Partial Class Album
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,49 @@
+Partial Class Amaer
+    Inherits System.Windows.Forms.Form
+
+    Private WithEvents Tol_Btn As BindingNavigator
+    Private WithEvents Tnql As BindingNavigator
+    Friend WithEvents AqarIDTx As TextBox
+    Friend WithEvents MalkIDTx As TextBox
+    Friend WithEvents AqarStatCB As ComboBox
+    Friend WithEvents TableLayoutPanel1 As TableLayoutPanel
+    Friend WithEvents VatTaxTx As TextBox
+    Friend WithEvents EgarPricTx As TextBox
+    Friend WithEvents SomPricTx As TextBox
+    Friend WithEvents TaxEgarLb As Label
+    Friend WithEvents EgarNoTaxTx As TextBox
+    Friend WithEvents Panel3 As Panel
+    Friend WithEvents WaghhCB As ComboBox
+    Friend WithEvents CarStopCB As ComboBox
+    Friend WithEvents AqarAgeTx As TextBox
+    Friend WithEvents DatDP As DateTimePicker
+    Friend WithEvents SakNoTx As TextBox
+    Friend WithEvents MalkNew As Button
+    Friend WithEvents MalkBros As Button
+    Friend WithEvents TashtebTypCB As ComboBox
+    Friend WithEvents MalkNoTx As Label
+    Friend WithEvents MalkNamATx As Label
+    Friend WithEvents CountryCb As ComboBox
+    Friend WithEvents CityCb As ComboBox
+    Friend WithEvents DatTx As TextBox
+    Friend WithEvents AdresATx As TextBox
+    Friend WithEvents AqarNamATx As TextBox
+    Friend WithEvents AqarNoTx As TextBox
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents ShaqaAddTx As NumericUpDown
+    Friend WithEvents RomAddTx As NumericUpDown
+    Friend WithEvents MahlAddTx As NumericUpDown
+    Friend WithEvents GnobTolTx As TextBox
+    Friend WithEvents TakeefCB As CheckBox
+    Friend WithEvents ShrqTolTx As TextBox
+    Friend WithEvents MasadCB As CheckBox
+    Friend WithEvents ShmalTolTx As TextBox
+    Friend WithEvents TawbkAddTx As NumericUpDown
+    Friend WithEvents GrbTolTx As TextBox
+    Friend WithEvents MesahTx As TextBox
+    Friend WithEvents Panel2 As Panel
+    Friend WithEvents NotsTx As TextBox
+    Friend WithEvents LoctionTx As TextBox
+    Friend WithEvents BLoction As Button
+    Friend WithEvents BLoction1 As Button
+End Class

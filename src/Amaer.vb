@@ -1,0 +1,59 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class Amaer
+    Inherits System.Windows.Forms.Form
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents AqareDS As ZenmeRixDataSet
+    Friend WithEvents FormBS As System.Windows.Forms.BindingSource
+    Friend WithEvents OleDbSelectCommand1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbDeleteCommand1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents FormTA As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents CountriesBS As System.Windows.Forms.BindingSource
+    Friend WithEvents CitiesBS As System.Windows.Forms.BindingSource
+    Friend WithEvents CountriesTA As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents OleDbDeleteCommand3 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand3 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbSelectCommand3 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand3 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents CitiesTA As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents OleDbCommand2 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbCommand3 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents AqarGhrdTX As System.Windows.Forms.TextBox
+    Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents AkdNoTx As System.Windows.Forms.LinkLabel
+    Friend WithEvents AqdEgar As System.Windows.Forms.Button
+    Friend WithEvents RaqmTx As System.Windows.Forms.Label
+    Friend WithEvents MoagrahCB As System.Windows.Forms.CheckBox
+    Friend WithEvents ToolStripLabel2 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents TSDViowRow As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents TSMAll As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSM1000 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSM500 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSM100 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSM50 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSM25 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSM10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSM5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSM1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViowRowLbl As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BReport As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents RB_Mstagry As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RB_Mosafat As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+
+    ''' <summary>
+    ''' Dim at class level makes this field Private, and a String field starts as Nothing until it
+    ''' is assigned.
+    ''' </summary>
+    Dim SSAlss As String
+    ''' <summary>
+    ''' All three fields share the String type from the single As clause, are Private, and start as
+    ''' Nothing.
+    ''' </summary>
+    Dim SCAqarID, SCMalkID, AdrsTwn As String
+
+End Class

@@ -1,0 +1,536 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Cities
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim Label4 As System.Windows.Forms.Label
+        Dim Label2 As System.Windows.Forms.Label
+        Dim Label11 As System.Windows.Forms.Label
+        Dim DataGridViewCellStyle7 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle8 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Cities))
+        Me.BrosNam = New System.Windows.Forms.TextBox()
+        Me.TableLayoutPanel2 = New System.Windows.Forms.TableLayoutPanel()
+        Me.Panel2 = New System.Windows.Forms.Panel()
+        Me.CountryCb = New System.Windows.Forms.ComboBox()
+        Me.FormBS = New System.Windows.Forms.BindingSource(Me.components)
+        Me.ZenmeRixDS = New ZenmeRix.ZenmeRixDataSet()
+        Me.ParentFormBS = New System.Windows.Forms.BindingSource(Me.components)
+        Me.LstBx = New System.Windows.Forms.DataGridView()
+        Me.ID = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.AName = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.CKey = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.TolBtn = New System.Windows.Forms.BindingNavigator(Me.components)
+        Me.BNew = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.BSav = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.BEdt = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator()
+        Me.BDelt = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator4 = New System.Windows.Forms.ToolStripSeparator()
+        Me.BExt = New System.Windows.Forms.ToolStripButton()
+        Me.LstBx_Cont = New System.Windows.Forms.Label()
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.CKeyTx = New System.Windows.Forms.TextBox()
+        Me.CountryTx = New System.Windows.Forms.TextBox()
+        Me.IDTx = New System.Windows.Forms.TextBox()
+        Me.SQlTxt = New System.Windows.Forms.TextBox()
+        Me.TblNam = New System.Windows.Forms.TextBox()
+        Me.Labl = New System.Windows.Forms.Label()
+        Me.OleDbSelectCommand1 = New System.Data.OleDb.OleDbCommand()
+        Me.OleDbInsertCommand1 = New System.Data.OleDb.OleDbCommand()
+        Me.OleDbUpdateCommand1 = New System.Data.OleDb.OleDbCommand()
+        Me.OleDbDeleteCommand1 = New System.Data.OleDb.OleDbCommand()
+        Me.FormTA = New System.Data.OleDb.OleDbDataAdapter()
+        Me.ParentFormTA = New System.Data.OleDb.OleDbDataAdapter()
+        Me.OleDbCommand1 = New System.Data.OleDb.OleDbCommand()
+        Me.OleDbCommand2 = New System.Data.OleDb.OleDbCommand()
+        Me.OleDbCommand3 = New System.Data.OleDb.OleDbCommand()
+        Me.OleDbCommand4 = New System.Data.OleDb.OleDbCommand()
+        Label4 = New System.Windows.Forms.Label()
+        Label2 = New System.Windows.Forms.Label()
+        Label11 = New System.Windows.Forms.Label()
+        Me.TableLayoutPanel2.SuspendLayout()
+        Me.Panel2.SuspendLayout()
+        CType(Me.FormBS, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ZenmeRixDS, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ParentFormBS, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LstBx, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TolBtn, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TolBtn.SuspendLayout()
+        Me.Panel1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'Label4
+        '
+        Label4.AutoSize = True
+        Label4.Location = New System.Drawing.Point(358, 9)
+        Label4.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Label4.Name = "Label4"
+        Label4.Size = New System.Drawing.Size(88, 19)
+        Label4.TabIndex = 119
+        Label4.Text = "المحافظة :"
+        '
+        'Label2
+        '
+        Label2.AutoSize = True
+        Label2.Location = New System.Drawing.Point(75, 9)
+        Label2.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Label2.Name = "Label2"
+        Label2.Size = New System.Drawing.Size(96, 19)
+        Label2.TabIndex = 121
+        Label2.Text = "اسم المحافظة :"
+        '
+        'Label11
+        '
+        Label11.AutoSize = True
+        Label11.Location = New System.Drawing.Point(355, 8)
+        Label11.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Label11.Name = "Label11"
+        Label11.Size = New System.Drawing.Size(49, 19)
+        Label11.TabIndex = 118
+        Label11.Text = "الدولة :"
+        '
+        'BrosNam
+        '
+        Me.BrosNam.Enabled = False
+        Me.BrosNam.Location = New System.Drawing.Point(485, -10)
+        Me.BrosNam.Margin = New System.Windows.Forms.Padding(4)
+        Me.BrosNam.Name = "BrosNam"
+        Me.BrosNam.ReadOnly = True
+        Me.BrosNam.Size = New System.Drawing.Size(27, 26)
+        Me.BrosNam.TabIndex = 2
+        '
+        'TableLayoutPanel2
+        '
+        Me.TableLayoutPanel2.CellBorderStyle = System.Windows.Forms.TableLayoutPanelCellBorderStyle.[Single]
+        Me.TableLayoutPanel2.ColumnCount = 1
+        Me.TableLayoutPanel2.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
+        Me.TableLayoutPanel2.Controls.Add(Me.Panel2, 0, 2)
+        Me.TableLayoutPanel2.Controls.Add(Me.LstBx, 0, 3)
+        Me.TableLayoutPanel2.Controls.Add(Me.TolBtn, 0, 0)
+        Me.TableLayoutPanel2.Controls.Add(Me.LstBx_Cont, 0, 4)
+        Me.TableLayoutPanel2.Controls.Add(Me.Panel1, 0, 1)
+        Me.TableLayoutPanel2.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.TableLayoutPanel2.Location = New System.Drawing.Point(0, 0)
+        Me.TableLayoutPanel2.Margin = New System.Windows.Forms.Padding(4)
+        Me.TableLayoutPanel2.Name = "TableLayoutPanel2"
+        Me.TableLayoutPanel2.RowCount = 5
+        Me.TableLayoutPanel2.RowStyles.Add(New System.Windows.Forms.RowStyle())
+        Me.TableLayoutPanel2.RowStyles.Add(New System.Windows.Forms.RowStyle())
+        Me.TableLayoutPanel2.RowStyles.Add(New System.Windows.Forms.RowStyle())
+        Me.TableLayoutPanel2.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
+        Me.TableLayoutPanel2.RowStyles.Add(New System.Windows.Forms.RowStyle())
+        Me.TableLayoutPanel2.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 28.0!))
+        Me.TableLayoutPanel2.Size = New System.Drawing.Size(458, 461)
+        Me.TableLayoutPanel2.TabIndex = 2
+        '
+        'Panel2
+        '
+        Me.Panel2.AutoScroll = True
+        Me.Panel2.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Panel2.Controls.Add(Label11)
+        Me.Panel2.Controls.Add(Me.CountryCb)
+        Me.Panel2.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Panel2.Location = New System.Drawing.Point(5, 91)
+        Me.Panel2.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel2.Name = "Panel2"
+        Me.Panel2.Size = New System.Drawing.Size(448, 37)
+        Me.Panel2.TabIndex = 26
+        '
+        'CountryCb
+        '
+        Me.CountryCb.BackColor = RowColor
+        Me.CountryCb.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.FormBS, "CCode", True))
+        Me.CountryCb.DataSource = Me.ParentFormBS
+        Me.CountryCb.DisplayMember = "AName"
+        Me.CountryCb.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.CountryCb.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.CountryCb.FormattingEnabled = True
+        Me.CountryCb.Location = New System.Drawing.Point(2, 5)
+        Me.CountryCb.Margin = New System.Windows.Forms.Padding(4)
+        Me.CountryCb.Name = "CountryCb"
+        Me.CountryCb.Size = New System.Drawing.Size(345, 26)
+        Me.CountryCb.TabIndex = 117
+        Me.CountryCb.ValueMember = "ID"
+        '
+        'FormBS
+        '
+        Me.FormBS.DataMember = "Cities"
+        Me.FormBS.DataSource = Me.ZenmeRixDS
+        '
+        'ZenmeRixDS
+        '
+        Me.ZenmeRixDS.DataSetName = "ZenmeRixDataSet"
+        Me.ZenmeRixDS.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'ParentFormBS
+        '
+        Me.ParentFormBS.DataMember = "Countries"
+        Me.ParentFormBS.DataSource = Me.ZenmeRixDS
+        '
+        'LstBx
+        '
+        Me.LstBx.AllowUserToAddRows = False
+        Me.LstBx.AllowUserToDeleteRows = False
+        Me.LstBx.AutoGenerateColumns = False
+        Me.LstBx.BackgroundColor = System.Drawing.Color.White
+        Me.LstBx.BorderStyle = System.Windows.Forms.BorderStyle.None
+        DataGridViewCellStyle7.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        DataGridViewCellStyle7.BackColor = System.Drawing.SystemColors.Control
+        DataGridViewCellStyle7.Font = New System.Drawing.Font("XB Zar", 10.0!)
+        DataGridViewCellStyle7.ForeColor = System.Drawing.SystemColors.WindowText
+        DataGridViewCellStyle7.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle7.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle7.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.LstBx.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle7
+        Me.LstBx.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.LstBx.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.ID, Me.AName, Me.CKey})
+        Me.LstBx.DataSource = Me.FormBS
+        Me.LstBx.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.LstBx.Location = New System.Drawing.Point(5, 137)
+        Me.LstBx.Margin = New System.Windows.Forms.Padding(4)
+        Me.LstBx.Name = "LstBx"
+        Me.LstBx.ReadOnly = True
+        Me.LstBx.RowHeadersVisible = False
+        DataGridViewCellStyle8.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
+        Me.LstBx.RowsDefaultCellStyle = DataGridViewCellStyle8
+        Me.LstBx.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.LstBx.Size = New System.Drawing.Size(448, 293)
+        Me.LstBx.TabIndex = 25
+        '
+        'ID
+        '
+        Me.ID.DataPropertyName = "ID"
+        Me.ID.HeaderText = "ID"
+        Me.ID.MinimumWidth = 2
+        Me.ID.Name = "ID"
+        Me.ID.ReadOnly = True
+        Me.ID.Resizable = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.ID.Visible = False
+        Me.ID.Width = 2
+        '
+        'AName
+        '
+        Me.AName.DataPropertyName = "AName"
+        Me.AName.HeaderText = "اسم المدينة"
+        Me.AName.Name = "AName"
+        Me.AName.ReadOnly = True
+        Me.AName.Width = 250
+        '
+        'CKey
+        '
+        Me.CKey.DataPropertyName = "CKey"
+        Me.CKey.HeaderText = "رمز المدينة"
+        Me.CKey.Name = "CKey"
+        Me.CKey.ReadOnly = True
+        Me.CKey.Width = 140
+        '
+        'TolBtn
+        '
+        Me.TolBtn.AddNewItem = Nothing
+        Me.TolBtn.AutoSize = False
+        Me.TolBtn.BackColor = TolBtnCol
+        Me.TolBtn.CountItem = Nothing
+        Me.TolBtn.DeleteItem = Nothing
+        Me.TolBtn.Font = New System.Drawing.Font("XB Zar", 10.0!, System.Drawing.FontStyle.Bold)
+        Me.TolBtn.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
+        Me.TolBtn.ImageScalingSize = New System.Drawing.Size(10, 10)
+        Me.TolBtn.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BNew, Me.ToolStripSeparator1, Me.BSav, Me.ToolStripSeparator2, Me.BEdt, Me.ToolStripSeparator3, Me.BDelt, Me.ToolStripSeparator4, Me.BExt})
+        Me.TolBtn.Location = New System.Drawing.Point(1, 1)
+        Me.TolBtn.MoveFirstItem = Nothing
+        Me.TolBtn.MoveLastItem = Nothing
+        Me.TolBtn.MoveNextItem = Nothing
+        Me.TolBtn.MovePreviousItem = Nothing
+        Me.TolBtn.Name = "TolBtn"
+        Me.TolBtn.PositionItem = Nothing
+        Me.TolBtn.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
+        Me.TolBtn.Size = New System.Drawing.Size(456, 39)
+        Me.TolBtn.TabIndex = 24
+        Me.TolBtn.TabStop = True
+        Me.TolBtn.Text = "BindingNavigator2"
+        '
+        'BNew
+        '
+        Me.BNew.ForeColor = TolFrmCol
+        Me.BNew.Image = CType(resources.GetObject("BNew.Image"), System.Drawing.Image)
+        Me.BNew.Name = "BNew"
+        Me.BNew.RightToLeftAutoMirrorImage = True
+        Me.BNew.Size = New System.Drawing.Size(78, 36)
+        Me.BNew.Text = "مدينة جديدة"
+        '
+        'ToolStripSeparator1
+        '
+        Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
+        Me.ToolStripSeparator1.Size = New System.Drawing.Size(6, 39)
+        '
+        'BSav
+        '
+        Me.BSav.ForeColor = TolFrmCol
+        Me.BSav.Image = CType(resources.GetObject("BSav.Image"), System.Drawing.Image)
+        Me.BSav.Name = "BSav"
+        Me.BSav.Size = New System.Drawing.Size(76, 36)
+        Me.BSav.Text = "تسجيل ( F5 )"
+        '
+        'ToolStripSeparator2
+        '
+        Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
+        Me.ToolStripSeparator2.Size = New System.Drawing.Size(6, 39)
+        '
+        'BEdt
+        '
+        Me.BEdt.ForeColor = TolFrmCol
+        Me.BEdt.Image = CType(resources.GetObject("BEdt.Image"), System.Drawing.Image)
+        Me.BEdt.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.BEdt.Name = "BEdt"
+        Me.BEdt.Size = New System.Drawing.Size(85, 36)
+        Me.BEdt.Text = "تعديل ( F3 )"
+        '
+        'ToolStripSeparator3
+        '
+        Me.ToolStripSeparator3.Name = "ToolStripSeparator3"
+        Me.ToolStripSeparator3.Size = New System.Drawing.Size(6, 39)
+        '
+        'BDelt
+        '
+        Me.BDelt.ForeColor = TolFrmCol
+        Me.BDelt.Image = CType(resources.GetObject("BDelt.Image"), System.Drawing.Image)
+        Me.BDelt.Name = "BDelt"
+        Me.BDelt.RightToLeftAutoMirrorImage = True
+        Me.BDelt.Size = New System.Drawing.Size(79, 36)
+        Me.BDelt.Text = "حذف (F8)"
+        '
+        'ToolStripSeparator4
+        '
+        Me.ToolStripSeparator4.Name = "ToolStripSeparator4"
+        Me.ToolStripSeparator4.Size = New System.Drawing.Size(6, 39)
+        '
+        'BExt
+        '
+        Me.BExt.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.BExt.ForeColor = TolFrmCol
+        Me.BExt.Image = CType(resources.GetObject("BExt.Image"), System.Drawing.Image)
+        Me.BExt.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.BExt.Name = "BExt"
+        Me.BExt.Size = New System.Drawing.Size(87, 36)
+        Me.BExt.Text = "إغلاق (Esc)"
+        '
+        'LstBx_Cont
+        '
+        Me.LstBx_Cont.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.LstBx_Cont.Font = New System.Drawing.Font("XB Zar", 8.0!, System.Drawing.FontStyle.Bold)
+        Me.LstBx_Cont.Location = New System.Drawing.Point(5, 435)
+        Me.LstBx_Cont.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.LstBx_Cont.Name = "LstBx_Cont"
+        Me.LstBx_Cont.Size = New System.Drawing.Size(448, 25)
+        Me.LstBx_Cont.TabIndex = 0
+        Me.LstBx_Cont.Text = "عدد التسجيلات :"
+        Me.LstBx_Cont.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Panel1
+        '
+        Me.Panel1.AutoScroll = True
+        Me.Panel1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Panel1.Controls.Add(Me.CKeyTx)
+        Me.Panel1.Controls.Add(Label2)
+        Me.Panel1.Controls.Add(Me.CountryTx)
+        Me.Panel1.Controls.Add(Label4)
+        Me.Panel1.Controls.Add(Me.IDTx)
+        Me.Panel1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Panel1.Location = New System.Drawing.Point(5, 45)
+        Me.Panel1.Margin = New System.Windows.Forms.Padding(4)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(448, 37)
+        Me.Panel1.TabIndex = 3
+        Me.Panel1.Visible = False
+        '
+        'CKeyTx
+        '
+        Me.CKeyTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FormBS, "CKey", True))
+        Me.CKeyTx.Location = New System.Drawing.Point(2, 5)
+        Me.CKeyTx.Margin = New System.Windows.Forms.Padding(4)
+        Me.CKeyTx.Name = "CKeyTx"
+        Me.CKeyTx.Size = New System.Drawing.Size(75, 26)
+        Me.CKeyTx.TabIndex = 122
+        '
+        'CountryTx
+        '
+        Me.CountryTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FormBS, "AName", True))
+        Me.CountryTx.Location = New System.Drawing.Point(171, 5)
+        Me.CountryTx.Margin = New System.Windows.Forms.Padding(4)
+        Me.CountryTx.Name = "CountryTx"
+        Me.CountryTx.Size = New System.Drawing.Size(176, 26)
+        Me.CountryTx.TabIndex = 120
+        '
+        'IDTx
+        '
+        Me.IDTx.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.IDTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FormBS, "ID", True))
+        Me.IDTx.Font = New System.Drawing.Font("XB Zar", 6.0!)
+        Me.IDTx.Location = New System.Drawing.Point(8, 12)
+        Me.IDTx.Margin = New System.Windows.Forms.Padding(4)
+        Me.IDTx.Name = "IDTx"
+        Me.IDTx.Size = New System.Drawing.Size(17, 10)
+        Me.IDTx.TabIndex = 125
+        '
+        'SQlTxt
+        '
+        Me.SQlTxt.Enabled = False
+        Me.SQlTxt.Location = New System.Drawing.Point(485, -10)
+        Me.SQlTxt.Margin = New System.Windows.Forms.Padding(4)
+        Me.SQlTxt.Name = "SQlTxt"
+        Me.SQlTxt.ReadOnly = True
+        Me.SQlTxt.Size = New System.Drawing.Size(27, 26)
+        Me.SQlTxt.TabIndex = 3
+        '
+        'TblNam
+        '
+        Me.TblNam.Enabled = False
+        Me.TblNam.Location = New System.Drawing.Point(485, -10)
+        Me.TblNam.Margin = New System.Windows.Forms.Padding(4)
+        Me.TblNam.Name = "TblNam"
+        Me.TblNam.ReadOnly = True
+        Me.TblNam.Size = New System.Drawing.Size(27, 26)
+        Me.TblNam.TabIndex = 4
+        '
+        'Labl
+        '
+        Me.Labl.AutoSize = True
+        Me.Labl.Font = New System.Drawing.Font("XB Zar", 9.0!)
+        Me.Labl.ForeColor = System.Drawing.Color.Blue
+        Me.Labl.Location = New System.Drawing.Point(224, -4)
+        Me.Labl.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Labl.Name = "Labl"
+        Me.Labl.Size = New System.Drawing.Size(67, 14)
+        Me.Labl.TabIndex = 7
+        Me.Labl.Text = "Employees"
+        Me.Labl.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        '
+        'OleDbSelectCommand1
+        '
+        '
+        'OleDbInsertCommand1
+        '
+        '
+        'OleDbUpdateCommand1
+        '
+        '
+        'OleDbDeleteCommand1
+        '
+        '
+        'FormTA
+        '
+        Me.FormTA.DeleteCommand = Me.OleDbDeleteCommand1
+        Me.FormTA.InsertCommand = Me.OleDbInsertCommand1
+        Me.FormTA.SelectCommand = Me.OleDbSelectCommand1
+        Me.FormTA.UpdateCommand = Me.OleDbUpdateCommand1
+        '
+        'ParentFormTA
+        '
+        Me.ParentFormTA.DeleteCommand = Me.OleDbCommand1
+        Me.ParentFormTA.InsertCommand = Me.OleDbCommand2
+        Me.ParentFormTA.SelectCommand = Me.OleDbCommand3
+        Me.ParentFormTA.UpdateCommand = Me.OleDbCommand4
+        '
+        'Cities
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 18.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.White
+        Me.ClientSize = New System.Drawing.Size(458, 461)
+        Me.Controls.Add(Me.TableLayoutPanel2)
+        Me.Controls.Add(Me.TblNam)
+        Me.Controls.Add(Me.SQlTxt)
+        Me.Controls.Add(Me.BrosNam)
+        Me.Controls.Add(Me.Labl)
+        Me.Font = New System.Drawing.Font("XB Zar", 10.0!)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
+        Me.KeyPreview = True
+        Me.Margin = New System.Windows.Forms.Padding(4)
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "Cities"
+        Me.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.RightToLeftLayout = True
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.Tag = ""
+        Me.Text = "المدن"
+        Me.TableLayoutPanel2.ResumeLayout(False)
+        Me.Panel2.ResumeLayout(False)
+        Me.Panel2.PerformLayout()
+        CType(Me.FormBS, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ZenmeRixDS, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ParentFormBS, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LstBx, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TolBtn, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TolBtn.ResumeLayout(False)
+        Me.TolBtn.PerformLayout()
+        Me.Panel1.ResumeLayout(False)
+        Me.Panel1.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+    Friend WithEvents TableLayoutPanel2 As TableLayoutPanel
+    Friend WithEvents LstBx_Cont As Label
+    Friend WithEvents SQlTxt As TextBox
+    Friend WithEvents TblNam As TextBox
+    Friend WithEvents BrosNam As TextBox
+    Friend WithEvents Labl As Label
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents CKeyTx As TextBox
+    Friend WithEvents CountryTx As TextBox
+    Friend WithEvents TolBtn As BindingNavigator
+    Friend WithEvents BNew As ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As ToolStripSeparator
+    Friend WithEvents BSav As ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As ToolStripSeparator
+    Friend WithEvents BEdt As ToolStripButton
+    Friend WithEvents ToolStripSeparator3 As ToolStripSeparator
+    Friend WithEvents BDelt As ToolStripButton
+    Friend WithEvents ToolStripSeparator4 As ToolStripSeparator
+    Friend WithEvents BExt As ToolStripButton
+    Friend WithEvents ZenmeRixDS As ZenmeRixDataSet
+    Friend WithEvents FormBS As BindingSource
+    Friend WithEvents OleDbSelectCommand1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbDeleteCommand1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents FormTA As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents IDTx As TextBox
+    Friend WithEvents LstBx As DataGridView
+    Friend WithEvents Panel2 As Panel
+    Friend WithEvents ParentFormBS As BindingSource
+    Friend WithEvents ParentFormTA As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents OleDbCommand1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbCommand2 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbCommand3 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbCommand4 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents CountryCb As ComboBox
+    Friend WithEvents ID As DataGridViewTextBoxColumn
+    Friend WithEvents AName As DataGridViewTextBoxColumn
+    Friend WithEvents CKey As DataGridViewTextBoxColumn
+End Class

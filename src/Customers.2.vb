@@ -1,0 +1,236 @@
+Partial Public Class Customers
+    Inherits Form
+
+    Private ReadOnly ReuN As ClssQyery
+    Dim PrvAmelNo$
+    Dim UpdateQ$
+    Dim Ver$
+
+
+    Private Sub Roles(e As Boolean, n As Boolean)
+        Try
+            If RoleCol.Contains("Customers") = False Then Close()
+            If RoleCol.Contains("Add") = True Then BNew.Enabled = e
+            If RoleCol.Contains("Edit") = True Then BEdt.Enabled = e
+            If RoleCol.Contains("Delt") = True Then BDelt.Enabled = e
+            If RoleCol.Contains("Srch") = True Then BFind.Enabled = e : Tnql.Enabled = e
+            If RoleCol.Contains("Prnt") = True Then BPrnt.Enabled = e
+            BImag.Enabled = e
+
+            BSav.Enabled = n
+            BankNamCB.Enabled = n
+            PayWayCB.Enabled = n
+
+            BankAccNoTx.ReadOnly = e
+            ComisionTx.ReadOnly = e
+            AmelNoTx.ReadOnly = e
+            AmelNamATx.ReadOnly = e
+            IqamaNoTx.ReadOnly = e
+            NationCb.Enabled = n
+            AdresTx.ReadOnly = e
+            DatDP.Enabled = n
+            MasdrhaTx.ReadOnly = e
+            CountryCb.Enabled = n
+            CityCb.Enabled = n
+            BankNew.Enabled = n
+            HomTelTx.ReadOnly = e
+            MobilTx.ReadOnly = e
+            JobTx.ReadOnly = e
+            WorkTelTx.ReadOnly = e
+            EmilTx.ReadOnly = e
+            FaxNoTx.ReadOnly = e
+            URLTx.ReadOnly = e
+            BoxTx.ReadOnly = e
+            PBoxTx.ReadOnly = e
+            ImpMalk.Enabled = n
+
+            Add_New.Text = ""
+            DatDP.ShowCheckBox = n
+            DatTx.Visible = e
+
+            TypFld.Enabled = e
+            TypSerch.Enabled = e
+            SerchTx.ReadOnly = n
+            KafilNoTx.ReadOnly = e
+            KafilNamATx.ReadOnly = e
+            KafilNationalIDCb.Enabled = n
+            KafilAdresATx.ReadOnly = e
+            NotsTx.ReadOnly = e
+            KafilMobilTx.ReadOnly = e
+            KafilDatDP.Enabled = n
+            IDCopy.Enabled = n
+            KafilDatDP.ShowCheckBox = n
+            KafilDatTx.Visible = e
+            IDTypTx.Enabled = n
+            AmelTypTx.Enabled = n
+            KafilMasdrTx.ReadOnly = e
+
+            If BSav.Enabled = True Then BExt.Text = "الغاء" Else BExt.Text = "خروج"
+            Dim x As Integer = CityCb.SelectedValue
+            If e = True Then ImgFn().Filter = "" Else ImgFn().Filter = "SELECT ID, Photo FROM MainTable WHERE ( Customer = " & NumFn(CountryCb.SelectedValue, 0) & ")"
+            CityCb.SelectedValue = x
+        Catch ex As Exception
+            MsgBox(ex.Message, vbInformation + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
+        End Try
+    End Sub
+
+    Private Sub FillGrid()
+        AqarDS.Customers.Rows.Clear()
+        CusLanguTA.SelectCommand.Connection = myCon
+        CusLanguTA.SelectCommand.CommandText = "SELECT ID from Customers where CusLangu = " & LangFn("Customers") & " and CountryID =" & lgID & idamil & " order by AmelNo"
+        CusLanguTA.Fill(AqarDS.Customers)
+    End Sub
+
+    Private Sub Customers_Load(sender As Object, e As EventArgs)
+        Try
+            CountriesTA.SelectCommand.Connection = myCon
+            CitiesTA.SelectCommand.Connection = myCon
+            CitiesTA.SelectCommand.CommandText = "SELECT ID, City, CountryID FROM Cities"
+            CountriesTA.SelectCommand.CommandText = "SELECT ID, Country FROM Countries"
+
+            AqarDS.Bank.Rows.Clear()
+            BnkTA.SelectCommand.Connection = myCon
+            BnkTA.SelectCommand.CommandText = "SELECT ID, Bank  FROM BankTable "
+            BnkTA.Fill(AqarDS.Bank)
+
+            CountriesTA.Fill(AqarDS.Countries)
+            CitiesTA.Fill(AqarDS.Cities)
+
+            ViowRowLbl.Text = MaxRecord("Customers")
+            FillGrid()
+
+            BNew.Enabled = False
+            BEdt.Enabled = False
+            BDelt.Enabled = False
+            BFind.Enabled = False
+            Tnql.Enabled = False
+            BPrnt.Enabled = False
+            Roles(True, False)
+
+            CusBindS.Position = CusBindS.Count
+            If CusBindS.Count = 0 Then BNew.PerformClick()
+        Catch ex As Exception
+            MsgBox(ex.Message, vbInformation + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
+        End Try
+    End Sub
+
+    Private Sub BNew_Click(sender As Object, e As EventArgs) Handles BNew.Click
+        Try
+            Dim x As String = ReuN.TxtFn("select Max(AmelNo * 1) from Customers where CusLangu = " & lgID & " order by AmelNo", False)
+            CusBindS.AddNew()
+            KafilDatDP.Checked = False
+            DatDP.Checked = False
+            Add_New.Text = "اضافة"
+            PrvAmelNo = ""
+            AmelNamATx.Focus()
+            Roles(False, True)
+            AmelNoTx.Text = Replace(x, NumPart(x), CStr(NumFn(NumPart(x), 0) + 1))
+        Catch ex As Exception
+            AmelNoTx.Text = 1
+        End Try
+    End Sub
+
+    Private Sub BEdt_Click(sender As Object, e As EventArgs) Handles BEdt.Click
+        Try
+            PrvAmelNo = AmelNoTx.Text
+            Roles(False, True)
+            Add_New.Text = "تعديل"
+
+            If IsDate(DatTx.Text) = True Then DatDP.Checked = True Else DatDP.Checked = False
+            If IsDate(KafilDatTx.Text) = True Then KafilDatDP.Checked = True Else KafilDatDP.Checked = False
+        Catch ex As Exception
+            MsgBox(ex.Message, vbInformation + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
+        End Try
+    End Sub
+
+    Private Function SqlTxt(s As String) As String
+        Return Replace(s, "'", "''")
+    End Function
+
+    Private Sub BSav_Click(sender As Object, e As EventArgs) Handles BSav.Click
+        Try
+            Ver = "تمت بنجاح"
+            If DatDP.Checked = True Then DatTx.Text = DatDP.Value.ToString(DatFormat) Else DatTx.Text = ""
+            If KafilDatDP.Checked = True Then KafilDatTx.Text = KafilDatDP.Value.ToString(DatFormat) Else KafilDatTx.Text = ""
+
+            If AmelNoTx.Text.Length < 1 Then MsgNotify("رقم العميل فارغ", False, False, My.Resources.Alert, Color.Blue) : AmelNoTx.Focus() : Exit Sub
+            If AmelNamATx.Text.Length < 3 Then MsgNotify("أسم العميل غير مكتمل", False, False, My.Resources.Alert, Color.Blue) : AmelNamATx.Focus() : Exit Sub
+
+            If AmelNoTx.Text <> PrvAmelNo Then
+                If ReuN.IntFn("SELECT Count(ID) FROM Customers WHERE AmelNo = '" & SqlTxt(AmelNoTx.Text) & "' and CusLangu = " & lgID, False) >= 1 Then
+                    MsgNotify("رقم العميل مدخل من قبل", False, False, My.Resources.Alert, Color.Blue)
+                    Exit Sub
+                End If
+            End If
+            If NumFn(AmelIDTx.Text, 0) < 1 Then
+                Ver = ReuN.RunDml("INSERT INTO Customers (CusLangu, CountryID, AmelNo) VALUES ( " & NumFn(lgID, 0) & ", " & NumFn(MasterID, 0) & ", '" & SqlTxt(AmelNoTx.Text) & "')", False)
+                If Ver <> "تمت بنجاح" Then Exit Sub
+                AmelIDTx.Text = ReuN.IntFn("SELECT ID FROM Customers WHERE CusLangu = " & lgID & " and AmelNo = '" & SqlTxt(AmelNoTx.Text) & "'", False)
+            End If
+
+            UpdateQ = "UPDATE Customers SET CusLangu = " & NumFn(lgID, 0) &
+                        ", CountryID = " & NumFn(MasterID, 0) &
+                        ", AmelNo = '" & SqlTxt(AmelNoTx.Text) &
+                        "', AmelNamA = '" & SqlTxt(AmelNamATx.Text) &
+                        "', Nat = " & NumFn(NationCb.SelectedValue, 0) &
+                        ", IqamaNo = '" & SqlTxt(IqamaNoTx.Text) &
+                        "', IqamaDat = " & DatSQL(DatTx.Text, "yyyy/MM/dd") &
+                        ", IqamaDatTxt = '" & SqlTxt(DatTx.Text) &
+                        "', IqamaTyp = '" & SqlTxt(AmelTypTx.Text) &
+                        "', IqamaSource = '" & SqlTxt(IDTypTx.Text) &
+                        "', IqamaMasdr = '" & SqlTxt(MasdrhaTx.Text) &
+                        "', IDCopy = " & NumFn(IDCopy.Value, 0) &
+                        ", IqamaJob = '" & SqlTxt(JobTx.Text) &
+                        "', PhoneWork = '" & SqlTxt(WorkTelTx.Text) &
+                        "', PhoneHome = '" & SqlTxt(HomTelTx.Text) &
+                        "', Mobile = '" & SqlTxt(MobilTx.Text) &
+                        "', FaxNo = '" & SqlTxt(FaxNoTx.Text) &
+                        "', Adres = '" & SqlTxt(AdresTx.Text) &
+                        "', Box = '" & SqlTxt(BoxTx.Text) &
+                        "', PostCode = '" & SqlTxt(PBoxTx.Text) &
+                        "', Cou = " & NumFn(CountryCb.SelectedValue, 0) &
+                        ", Cits = " & NumFn(CityCb.SelectedValue, 0) &
+                        ", email = '" & SqlTxt(EmilTx.Text) &
+                        "', WebSite = '" & SqlTxt(URLTx.Text) &
+                        "', KafilNam = '" & SqlTxt(KafilNamATx.Text) &
+                        "', KafilNat = " & NumFn(KafilNationalIDCb.SelectedValue, 0) &
+                        ", KafilIqamaNo = '" & SqlTxt(KafilNoTx.Text) &
+                        "', KafilIqamaDat = " & DatSQL(KafilDatTx.Text, "yyyy/MM/dd") &
+                        ", KafilIqamaDatTxt = '" & SqlTxt(KafilDatTx.Text) &
+                        "', KafilMasdrAlnsb = '" & SqlTxt(KafilMasdrTx.Text) &
+                        "', KafilAdres = '" & SqlTxt(KafilAdresATx.Text) &
+                        "', KafilTel = '" & SqlTxt(KafilMobilTx.Text) &
+                        "', Notes = '" & SqlTxt(NotsTx.Text) &
+                        "', BankNam = '" & SqlTxt(BankNamCB.Text) &
+                        "', BankAccNo = '" & SqlTxt(BankAccNoTx.Text) &
+                        "', PayWayTable = '" & SqlTxt(PayWayCB.Text) &
+                        "', Commision = " & DecFn(ComisionTx.Text) &
+                        " Where ID = " & NumFn(AmelIDTx.Text, 0)
+
+            Ver = ReuN.RunDml(UpdateQ, False)
+            If Ver = "تمت بنجاح" Then
+                Roles(True, False)
+                CusBindS.EndEdit()
+            Else
+                MsgBox(Ver, vbInformation + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message, vbInformation + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
+        End Try
+    End Sub
+
+    Private Sub BExt_Click(sender As Object, e As EventArgs) Handles BExt.Click
+        Try
+            If BExt.Text = "الغاء" Then
+                Roles(True, False)
+                CusBindS.CancelEdit()
+                If CusBindS.Count = 0 Then Close()
+            Else
+                Close()
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message, vbInformation + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
+        End Try
+    End Sub
+
+End Class

@@ -1,0 +1,62 @@
+'========================================
+Public Class DofatBros
+    '=======================
+    Private Sub OK_Button_Click(sender As Object, e As EventArgs) Handles OK_Button.Click, DataGridView1.CellDoubleClick
+        ' TblID is bound to the current row's ID, so it is empty when no row is current, such as
+        ' when the filter matches nothing.
+        If TblID.Text = "" Then
+            SHOWMSG("دەستەبەرکردن", False, False, My.Resources.INFO_24, Color.Black)
+            Exit Sub
+        End If
+        Me.DialogResult = DialogResult.OK
+        glb.LastSlctID = CInt(TblID.Text)
+        Me.Close()
+    End Sub
+    '========================================
+    Private Sub Cancel_Button_Click(sender As Object, e As EventArgs) Handles Cancel_Button.Click
+        Me.DialogResult = DialogResult.Cancel
+        Me.Close()
+    End Sub
+    '========================================
+    Private Sub Serch_Tx_TextChanged(sender As Object, e As EventArgs) Handles Serch_Tx.TextChanged
+        ' Doubling single quotes keeps a typed apostrophe from ending the string literal inside
+        ' the filter expression.
+        DofatTbleBS.Filter = "Monte like '%" & Serch_Tx.Text.Replace("'", "''") & "%'"
+        LstBx_Cont.Text = "Listt" & DofatTbleBS.Count
+    End Sub
+    '========================================
+    Private Sub DofatBros_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+        On Error Resume Next
+        Select Case e.KeyCode
+            Case Keys.Enter
+                ' KeyPreview is on, so Enter from the search box or grid arrives here and goes
+                ' through the same empty-ID check.
+                OK_Button.PerformClick()
+            Case Keys.Escape
+                Me.Close()
+        End Select
+    End Sub
+    '========================================
+    Private Sub DofatBros_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        Serch_Tx.Focus()
+        OK_Button.BackColor = LogoColor1
+        Cancel_Button.BackColor = LogoColor1
+        OK_Button.ForeColor = LogoColor3
+        Cancel_Button.ForeColor = LogoColor3
+
+    End Sub
+    '========================================
+    Private Sub DofatBros_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Try
+            ' Fill adds to rows already held, so the table is cleared first.
+            ZenmeRixDS.DofatTble.Rows.Clear()
+            DofatTbleTA.SelectCommand.Connection = Conn
+            DofatTbleTA.Fill(ZenmeRixDS.DofatTble)
+            LstBx_Cont.Text = "Listt" & DofatTbleBS.Count
+        Catch ex As System.Exception
+            MsgBox(ex.Message, vbInformation + vbMsgBoxRight, MainAqar.Text)
+        End Try
+
+    End Sub
+    '========================================
+End Class

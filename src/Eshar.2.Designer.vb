@@ -1,0 +1,51 @@
+Partial Class Eshar
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TolBtn As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BNew As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BSav As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BEdt As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BDelt As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BFind As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BPrnt As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BExt As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tnql As System.Windows.Forms.BindingNavigator
+    Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents Add_New As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents MovFrst As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Movprv As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MovNxt As System.Windows.Forms.ToolStripButton
+    Friend WithEvents MovLast As System.Windows.Forms.ToolStripButton
+    Friend WithEvents EsharBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents EsharNoTx As TextBox
+    Friend WithEvents DatDP As DateTimePicker
+    Friend WithEvents DatTx As TextBox
+    Friend WithEvents AmelIDTx As TextBox
+    Friend WithEvents AqarIDTx As TextBox
+    Friend WithEvents MalkIDTx As TextBox
+    Friend WithEvents EsharIDTx As TextBox
+    Friend WithEvents ModoaTx As TextBox
+    Friend WithEvents AkdNoTx As TextBox
+    Friend WithEvents TypTx As TextBox
+    Friend WithEvents AmelNoTX As TextBox
+    Friend WithEvents AmelNamATX As TextBox
+    Friend WithEvents ZenmeRixDataSet1 As ZenmeRixDataSet
+    Friend WithEvents MalkNamATX As TextBox
+    Friend WithEvents MalkNoTX As TextBox
+    Friend WithEvents AqarNamATX As TextBox
+    Friend WithEvents AqarNoTX As TextBox
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents Panel3 As Panel
+    Friend WithEvents ToolStripTextBox1 As ToolStripTextBox
+    Friend WithEvents OleDbCommand1 As OleDb.OleDbCommand
+    Friend WithEvents OleDbCommand2 As OleDb.OleDbCommand
+    Friend WithEvents OleDbCommand3 As OleDb.OleDbCommand
+End Class

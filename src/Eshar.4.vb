@@ -1,0 +1,307 @@
+Imports KZ1Vm1fChfdj8egJV0
+Imports Ik9euk1VLTFsdKqwSJ
+
+Partial Public Class Eshar
+    Inherits Form
+
+
+#Region "Property"
+
+    Private ReadOnly DSIIK8Hc2rC As ClssQyery
+    Private zm3IK6RtM8k As String
+    Private hdaIKEQQemk As String
+#End Region
+
+
+#Region "BottomsIII"
+
+    ''' <summary>
+    ''' Exit event
+    ''' </summary>
+    Private Sub BExt_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BExt.Click
+        Try
+            ' The button's caption decides its role: with the cancel caption it drops the pending
+            ' edit and only closes the form if no rows remain, otherwise it just closes.
+            If BExt.Text = "الـغـاء" Then
+                YIAayY7HJLq.CancelEdit()
+                GolIq6njc4e(True, False)
+                If YIAayY7HJLq.Count = 0 Then
+                    Me.Close()
+                End If
+            Else
+                Me.Close()
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Delete Event
+    ''' </summary>
+    Private Sub BDelt_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BDelt.Click
+        Try
+            ' The result is preset to the error text so the comparison below has a value even if
+            ' the delete is never run.
+            hdaIKEQQemk = "خطأ فى البيانات"
+            iQKITu1UCm4("هل تريد مسح " + EsharNoTx.Text + " ؟", False, True, Dajg8cXjqtAQHnbFNw.HjUIIH8t4R, Color.Red)
+            If MainAqar.DialogMsg.DialogResult = DialogResult.OK Then
+                ' Val turns non-numeric text into 0 and stops at the first non-digit, so an empty
+                ' ID field targets ID=0 and "12abc" targets ID=12.
+                hdaIKEQQemk = DSIIK8Hc2rC.RunDml("Delete from Eshar where ID=" & CLng(Val(EsharIDTx.Text)), False)
+            Else
+                ' Declining the prompt leaves the binding source and the stored result untouched.
+                Exit Sub
+            End If
+
+            ' The current row is removed from the binding only when the result still equals the
+            ' preset text; any other text is shown to the user instead.
+            If hdaIKEQQemk = "خطأ فى البيانات" Then
+                YIAayY7HJLq.RemoveCurrent()
+                If YIAayY7HJLq.Count = 0 Then
+                    ' Deleting the last row switches the screen to new-record mode.
+                    BNew.PerformClick()
+                End If
+            Else
+                MsgBox(hdaIKEQQemk, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text)
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Searching
+    ''' </summary>
+    Private Sub BFind_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BFind.Click
+        Try
+            If BFind.Text = "بحــث" Then
+                ztyITUjaglW("Eshar", "الاسم", YIAayY7HJLq, "No", "Name", "ID", True, True, False)
+            Else
+                ' With the other caption this clears the filter so every loaded row is shown
+                ' again.
+                YIAayY7HJLq.Filter = ""
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Printing
+    ''' </summary>
+    Private Sub BPrnt_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BPrnt.Click
+        Try
+            ' The same format string builds both the DateDay value and the year argument, so the
+            ' report covers only today's records.
+            MainAqar.FrmRepV.QTuFsJ7iCM6.SelectCommand.CommandText = "SELECT Eshare_view.* FROM Eshare_view Where DateDay = '" & Now.ToString(UnHIJ0oCD5G) & "' and السنه = " & mXqITtGKXhl(Now, UnHIJ0oCD5G) & "" & ByEIJ2G4YE5
+            zm3IK6RtM8k = "Where ID=" & CLng(Val(EsharIDTx.Text))
+            gZEITpKuKO2(EsharTypCb.Text, EsharNoTx.Text, "Eshar", "Eshar_ID", zm3IK6RtM8k, MainAqar.FrmRepV.uRFabLZUbe3.Eshar, "Eshare(L)", False, "", Nothing)
+        Catch ex As Exception
+            dEQIT5RDK3l(ex.Message)
+        End Try
+    End Sub
+
+
+#End Region
+
+
+
+#Region "Bottom154Bros"
+
+    ''' <summary>
+    ''' Every category handler passes the same table name and differs only in the title, so all of
+    ''' them query Eshar.
+    ''' </summary>
+    Private Sub BrosFun(ByVal tableName As String, ByVal title As String, ByVal extra As String)
+        Try
+            Yh6ITS3cTP9("select to restore  " + tableName + " Database     ID = " & ByEIJ2G4YE5, "", "")
+            If MainAqar.CustBros.DialogResult = DialogResult.OK Then
+                ' More than one matching row shows the count and asks a second confirmation; zero
+                ' or one row loads without asking.
+                If DSIIK8Hc2rC.IntFn("select count(ID) from " & gg7IJJ25XRh & "" & tableName & " where ID=" & ByEIJ2G4YE5, False) > 1 Then
+                    iQKITu1UCm4("عدد السجلات = " & DSIIK8Hc2rC.intgr & "    الـبــروز = " & MainAqar.CustBros.BrosNam.Text, False, False, Dajg8cXjqtAQHnbFNw.xYrIRNQSbN, Color.Blue)
+                    Yh6ITS3cTP9("select  insert on Database     ID = " & gg7IJJ25XRh & "" & tableName & " where ID=" & ByEIJ2G4YE5, title, extra)
+                    If MainAqar.CustBros.DialogResult = DialogResult.OK Then
+                        s3iIqnjIf1J()
+                    End If
+                Else
+                    gg7IJJ25XRh = DSIIK8Hc2rC.IntFn("select count(ID) from " & gg7IJJ25XRh & "" & tableName & " where ID=" & ByEIJ2G4YE5, False)
+                    s3iIqnjIf1J()
+                End If
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' brows all
+    ''' </summary>
+    Private Sub Amar_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Amar.Click
+        BrosFun("Eshar", "الايـشـار", "")
+    End Sub
+
+    Private Sub Shaqaq_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Shaqaq.Click
+        BrosFun("Eshar", "الشقق", "")
+    End Sub
+
+    Private Sub Grf_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Grf.Click
+        BrosFun("Eshar", "الغرف", "")
+    End Sub
+
+
+    Private Sub Mahal_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Mahal.Click
+        BrosFun("Eshar", "المحلات", "")
+    End Sub
+
+
+    Private Sub MardLst_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MardLst.Click
+        BrosFun("Eshar", "المرضي", "")
+    End Sub
+
+    Private Sub VillLst_Click(ByVal sender As Object, ByVal e As EventArgs) Handles VillLst.Click
+        BrosFun("Eshar", "الفلل", "")
+    End Sub
+
+    Private Sub EstrahaLst_Click(ByVal sender As Object, ByVal e As EventArgs) Handles EstrahaLst.Click
+        BrosFun("Eshar", "الاستراحات", "")
+    End Sub
+
+    Private Sub MazraLst_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MazraLst.Click
+        BrosFun("Eshar", "المزارع", "")
+    End Sub
+
+    Private Sub AradyLst_Click(ByVal sender As Object, ByVal e As EventArgs) Handles AradyLst.Click
+        BrosFun("Eshar", "الاراضى", "")
+    End Sub
+    Private Sub WrshLst_Click(ByVal sender As Object, ByVal e As EventArgs) Handles WrshLst.Click
+        BrosFun("Eshar", "الورش", "")
+    End Sub
+    Private Sub MostodaLst_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MostodaLst.Click
+        BrosFun("Eshar", "المستودعات", "")
+    End Sub
+
+
+#End Region
+
+
+#Region "Form_Control"
+
+    Private Sub Eshar_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+        ' Errors from any triggered button are ignored so a failing shortcut never interrupts
+        ' typing.
+        On Error Resume Next
+        Select Case e.KeyCode
+            Case Keys.Enter
+                ' Enter is swallowed and replaced by Tab so it moves focus instead of activating a
+                ' default button.
+                e.SuppressKeyPress = True
+                SendKeys.Send("{tab}")
+            Case Keys.F2
+                BNew.PerformClick()
+            Case Keys.F3
+                BEdt.PerformClick()
+            Case Keys.F5
+                BSav.PerformClick()
+            Case Keys.F7
+                BFind.PerformClick()
+            Case Keys.F8
+                BDelt.PerformClick()
+            Case Keys.F11
+                BPrnt.PerformClick()
+            Case Keys.Escape
+                BExt.PerformClick()
+            ' Arrow mapping is mirrored: Left goes to the next record, Right to the previous, Up
+            ' to the last and Down to the first.
+            Case Keys.Left
+                MovNxt.PerformClick()
+            Case Keys.Up
+                MovLast.PerformClick()
+            Case Keys.Right
+                Movprv.PerformClick()
+            Case Keys.Down
+                MovFrst.PerformClick()
+        End Select
+
+
+    End Sub
+
+    Private Sub Mrakez_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Mrakez.Click
+        BrosFun("Eshar", "المراكز المحليه", "")
+    End Sub
+#End Region
+
+#Region "Boterm"
+
+
+    Private Sub Botn_Bros1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Botn_Bros1.Click
+        Try
+            ' The button stays darkened while its menu is open; BrosMenu_Closed restores the
+            ' normal color.
+            Botn_Bros1.BackColor = SystemColors.ControlDarkDark
+            Og6FPueg1S0.Show(Botn_Bros1, 28, 24)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text)
+        End Try
+    End Sub
+
+    Private Sub BrosMenu_Closed(ByVal sender As Object, ByVal e As ToolStripDropDownClosedEventArgs)
+        Botn_Bros1.BackColor = CraIJERtZBY
+    End Sub
+
+    ''' <summary>
+    ''' A count of 0 means all rows, which is what TSMAll passes.
+    ''' </summary>
+    Private Sub LoadRows(ByVal count As Integer)
+        Try
+            ' The chosen count is saved before the wait form runs the load.
+            aP4IJMm0OkN.WriteString("IMovPan", "Eshar", CStr(l0OITBmKRam(CStr(count), 0)))
+            Using frm As New WaitForm(AddressOf UCGIqHQNZQi)
+                ' ShowDialog blocks until the load finishes, so the label and the position below
+                ' see the new rows.
+                frm.ShowDialog(Me)
+            End Using
+            ViowRowLbl.Text = dx2IJZkj7j5("Eshar")
+            ' Positions on the last loaded row.
+            YIAayY7HJLq.MoveLast()
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text)
+        End Try
+    End Sub
+
+    Private Sub TSM1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TSM1.Click
+        LoadRows(1)
+    End Sub
+    Private Sub TSM5_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TSM5.Click
+        LoadRows(5)
+    End Sub
+    Private Sub TSM10_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TSM10.Click
+        LoadRows(10)
+    End Sub
+
+    Private Sub TSM25_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TSM25.Click
+        LoadRows(25)
+    End Sub
+    Private Sub TSM50_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TSM50.Click
+        LoadRows(50)
+    End Sub
+
+    Private Sub TSM100_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TSM100.Click
+        LoadRows(100)
+    End Sub
+    Private Sub TSM500_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TSM500.Click
+        LoadRows(500)
+    End Sub
+    Private Sub TSM1000_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TSM1000.Click
+        LoadRows(1000)
+    End Sub
+    Private Sub TSMAll_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TSMAll.Click
+        LoadRows(0)
+    End Sub
+
+
+
+#End Region
+
+End Class

@@ -1,0 +1,324 @@
+Partial Public Class Mahal
+    Inherits System.Windows.Forms.Form
+
+    Private Sub BPrnt_Click(sender As Object, e As EventArgs) Handles BPrnt.Click
+        Try
+            AlbumAqarID = TxtNum(AqarIDTx.Text, 0)
+            AlbumTyp = "Mahal"
+            AlbumMalkID = TxtNum(MalkIDTx.Text, 0)
+            Dim FormAmaer As New AlbumAll
+            FormAmaer.ShowDialog()
+
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
+        End Try
+
+    End Sub
+
+    Private Sub SomPricTx_Validated(sender As Object, e As EventArgs) Handles SomPricTx.Validated
+        ' Any error leaves the text as typed.
+        On Error Resume Next
+
+        SomPricTx.Text = FormatNumber(Num(SomPricTx.Text), 2)
+    End Sub
+
+    Private Sub BAmaer_Click(sender As Object, e As EventArgs) Handles MalkNew.Click
+        Try
+            Dim FormAmaer As New Amaer
+            FormAmaer.ShowDialog()
+            ' The owner list is refilled after the owner screen closes, so a newly added owner can
+            ' be picked.
+            AmaerTbl.Fill(DataSt.Amaer)
+
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
+        End Try
+
+
+    End Sub
+
+    Private Sub SomPricTx_TextChanged(sender As Object, e As EventArgs) Handles SomPricTx.TextChanged
+        Try
+            If BSav.Enabled = False Then
+                SomPricTx.Text = FormatNumber(Num(SomPricTx.Text), 2)
+            End If
+
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub BLoction_Click(sender As Object, e As EventArgs) Handles BLoction.Click
+        SenderAdrs(LoctionTx)
+    End Sub
+
+    Private Sub BLoction1_Click(sender As Object, e As EventArgs) Handles BLoction1.Click
+        FullAdrs(AdresATx, CityCb, CountryCb)
+    End Sub
+
+    Private Sub CountryCb_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles CountryCb.SelectionChangeCommitted
+        Try
+
+            ' The image picker lists only files whose names contain the selected country value.
+            OpnFil1.Filter = "الملفات الصورية|*" & CountryCb.SelectedValue & "*صورة العلم *"
+
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
+        End Try
+    End Sub
+
+    Private Sub RefMahal()
+
+        DataSt.Mahal.Rows.Clear()
+        Mahaltbl.SelectCommand.Connection = Connecting
+        ' idmhl is appended raw after the AqarID test. It must be empty or begin with a further
+        ' condition, such as " AND ...".
+        Mahaltbl.SelectCommand.CommandText = "SELECT * FROM " & TblNam("Mahal") & " WHERE AqarID = " & CStr(PropID) & idmhl
+        Mahaltbl.Fill(DataSt.Mahal)
+
+    End Sub
+
+    Private Sub Mahal_Load(sender As Object, e As EventArgs)
+        Try
+            DataSt.Amaer.Rows.Clear()
+            AmaerTbl.SelectCommand.Connection = Connecting
+            NatonTbl.SelectCommand.Connection = Connecting
+            CityTbl.SelectCommand.Connection = Connecting
+            AmaerTbl.SelectCommand.CommandText = "SELECT * FROM Amaer Where Del =  False ORDER BY ListNo"
+            CityTbl.SelectCommand.CommandText = "SELECT * FROM City ORDER BY GENNAM"
+            NatonTbl.SelectCommand.CommandText = "SELECT * FROM Naton ORDER BY ListNo"
+            gencyCbTbl.SelectCommand.Connection = Connecting
+            gencyCbTbl.SelectCommand.CommandText = "SELECT * FROM gencyCb Order By LNGMTBID"
+
+            NatonTbl.Fill(DataSt.Countries)
+            CityTbl.Fill(DataSt.Cities)
+            AmaerTbl.Fill(DataSt.Amaer)
+
+            BNew.Enabled = False
+            BEdt.Enabled = False
+            BDelt.Enabled = False
+            BFind.Enabled = False
+            Tnql.Enabled = False
+            BPrnt.Enabled = False
+
+            ViowRowLbl.Text = RowsCnt("Mahal")
+            Call RefMahal()
+
+            BtnsEptyFld(True, False)
+            If MoagrahCB.Checked = True Then
+                FldsEptyAkod(True)
+            Else
+                FldsEptyAkod(False)
+            End If
+            ' An empty shop list starts a new record at once. Otherwise the position is set to
+            ' Count, which selects the last row.
+            If BndDatSor.Count = 0 Then
+                BNew.PerformClick()
+            Else
+                BndDatSor.Position = BndDatSor.Count
+            End If
+            TaxEgarLb.Text = "(سعر الإيجار يشمل ضريبة " & CStr(TaxVat) & "٪)"
+            ' The rent includes tax, so the net shown on load is rent minus VAT.
+            EgarNoTaxTx.Text = FormatNumber(Num(EgarPricTx.Text) - Num(VatTaxTx.Text), 2)
+
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
+        End Try
+
+    End Sub
+
+    Private Sub AqarIDTx_TextChanged(sender As Object, e As EventArgs) Handles AmaerIDTx.TextChanged
+        ' Photos are filtered by the owner id. Non-numeric text falls back to 0.
+        PropImg.Filter = "AmaerId = " & CStr(TxtNum(AmaerIDTx.Text, 0))
+    End Sub
+
+    Private Sub MasadCB_CheckedChanged(sender As Object, e As EventArgs) Handles MasadCB.CheckedChanged
+
+        Try
+            If MasadCB.Checked = True Then MasadCB.Text = "مدفوع" Else MasadCB.Text = "غير مدفوع"
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
+        End Try
+
+    End Sub
+
+    Private Sub EgarPricTx_TextChanged(sender As Object, e As EventArgs) Handles EgarPricTx.TextChanged
+        Try
+            ' While browsing (BSav disabled), the amounts are only reformatted to two decimals.
+            ' Recalculation happens only while a record is being edited.
+            If BSav.Enabled = False Then
+                EgarPricTx.Text = FormatNumber(Num(EgarPricTx.Text), 2)
+                EgarNoTaxTx.Text = FormatNumber(Num(EgarPricTx.Text) - Num(VatTaxTx.Text), 2)
+            End If
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub EgarPricTx_Validated(sender As Object, e As EventArgs) Handles EgarPricTx.Validated
+        On Error Resume Next
+
+        EgarPricTx.Text = FormatNumber(Num(EgarPricTx.Text), 2)
+    End Sub
+
+    Private Sub EgarNoTaxTx_TextChanged(sender As Object, e As EventArgs) Handles EgarNoTaxTx.TextChanged
+        Try
+            If BSav.Enabled = False Then
+                EgarNoTaxTx.Text = FormatNumber(Num(EgarNoTaxTx.Text), 2)
+            Else
+                ' While editing, the net amount drives the other two: VAT is net times TaxVat
+                ' percent, and the rent is net plus VAT. For example, with a net of 1000 and
+                ' TaxVat 15, VAT becomes 150.00 and rent 1150.00.
+                VatTaxTx.Text = FormatNumber(Num(CStr(CDbl(EgarNoTaxTx.Text) * (TaxVat / 100))), 2)
+                ' Setting the rent here does not loop back, because the rent handler only acts
+                ' while BSav is disabled.
+                EgarPricTx.Text = FormatNumber(Num(EgarNoTaxTx.Text) + Num(VatTaxTx.Text), 2)
+            End If
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub EgarNoTaxTx_Validated(sender As Object, e As EventArgs) Handles EgarNoTaxTx.Validated
+        On Error Resume Next
+
+        EgarNoTaxTx.Text = FormatNumber(Num(EgarNoTaxTx.Text), 2)
+    End Sub
+
+    Private Sub VatTaxTx_TextChanged(sender As Object, e As EventArgs) Handles VatTaxTx.TextChanged
+        Try
+            If BSav.Enabled = False Then
+                VatTaxTx.Text = FormatNumber(Num(VatTaxTx.Text), 2)
+            Else
+                ' Editing VAT directly keeps the net as it is and moves only the rent.
+                EgarPricTx.Text = FormatNumber(Num(EgarNoTaxTx.Text) + Num(VatTaxTx.Text), 2)
+            End If
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub VatTaxTx_Validated(sender As Object, e As EventArgs) Handles VatTaxTx.Validated
+        On Error Resume Next
+
+        VatTaxTx.Text = FormatNumber(Num(VatTaxTx.Text), 2)
+
+    End Sub
+
+    Private Sub FldsEptyAkod(e As Boolean)
+        On Error Resume Next
+        Dim AqdTx, MltTx As String
+
+        ' The captions depend on both the shop type and whether a lease is tied. Any other type
+        ' leaves both captions blank.
+        Select Case AqarStatCB.Text
+            Case "داخلي"
+                If e Then AqdTx = "تسجيل ايجار و سداد وشراء" : MltTx = "تسجيل السداد و الشراء لإيجار" _
+                Else AqdTx = "تسجيل ايجار خارجي" : MltTx = "تسجيل سداد و شراء لايجار داخلي"
+            Case "خارجي"
+                If e Then AqdTx = "تسجيل ايجار جديد لمالك جديد" : MltTx = "تسجيل سداد و شراء لايجار لمالك جديد" _
+                Else AqdTx = "سداد و شراء لإيجار خارجي" : MltTx = "تسجيل سداد و شراء لمالك جديد"
+            Case "مؤسسة تعليمية"
+                If e Then AqdTx = "تسجيل عقد ايجار و سداد و شراء لمجنى تعليمي جديد" : MltTx = "تسجيل سداد و شراء لمجنى تعليمي جديد" _
+                Else AqdTx = "تسجيل ايجار لمجنى تعليمي جديد" : MltTx = "تسجيل سداد و شراء لمجنى تعليمي جديد"
+
+        End Select
+
+        AqdEgar.Text = AqdTx
+        MoagrahCB.Text = MltTx
+
+        ' A tied lease sets the number to 1 and colours the box green. No lease clears the number
+        ' and colours it coral.
+        If e Then
+            RaqmTx.Text = "1"
+            MoagrahCB.BackColor = Color.PaleGreen
+        Else
+            RaqmTx.Text = ""
+            MoagrahCB.BackColor = Color.LightCoral
+        End If
+
+
+    End Sub
+
+    Private Sub AqdEgar_Click(sender As Object, e As EventArgs) Handles AqdEgar.Click
+
+        Try
+
+            Dim FormAkod As New Akod
+            FormAkod.AkodFiltr = "Akod.AkodNo = " & AkdNoTx.Text & ""
+
+            ' Shop, owner and amount details are prefilled only when no lease is tied yet.
+            ' Otherwise the screen opens filtered on the shown lease number.
+            If MoagrahCB.Checked = False Then
+                FormAkod.typidx = TSender(AqdEgar)
+                AqdYarbat = True
+                FormAkod.AqarIdAkod = TxtNum(AqarIDTx.Text, 0)
+                FormAkod.TypAkod = "Mahal"
+                FormAkod.AqarNoAkod = AqarNoTx.Text
+                FormAkod.AqarNamAkod = AmarNamTx.Text & " - عمارة " & NshatMahalCB.Text & " - " & AqarNoTx.Text
+                FormAkod.AqarIdMultiAkod = FormAkod.TypAkod & CStr(FormAkod.AqarIdAkod) & " - التسلسل: "
+                FormAkod.MalkIdAkod = TxtNum(MalkIDTx.Text, 0)
+                FormAkod.MalkNoAkod = MalkNoTx.Text
+                FormAkod.MalkNamAkod = MalkNamATx.Text
+                FormAkod.MultiAkod = 1
+                FormAkod.VatTaxAkod = Num(VatTaxTx.Text)
+                FormAkod.PricEgarAkod = Num(EgarPricTx.Text)
+
+            End If
+
+            FormAkod.ShowDialog()
+
+            Dim idAkd As String
+
+            ' The lease state comes from a fresh query after the contract screen closes, not from
+            ' that screen's result. A lease tied to this property and shop marks the shop leased
+            ' and shows the lease number. Otherwise the tie is cleared.
+            idAkd = Qry.TxtFn("AND Akod.property_id = " & CStr(PropID) & " AND Akod.AqarID = " & CStr(TxtNum(AqarIDTx.Text, 0)) & "", False)
+
+            If Trim(idAkd).Length > 0 Then
+                MoagrahCB.Checked = True
+                FldsEptyAkod(True)
+                AkdNoTx.Text = idAkd
+            Else
+                MoagrahCB.Checked = False
+                FldsEptyAkod(False)
+                AkdNoTx.Text = ""
+            End If
+
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
+        End Try
+
+    End Sub
+
+    Private Sub AkdNoTx_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles AkdNoTx.LinkClicked
+        ' The lease screen opens only when a lease number is shown.
+        If AkdNoTx.Text.Length > 0 Then AqdEgar.PerformClick()
+    End Sub
+
+    Private Sub ViowPdf(e As Integer)
+        Try
+            ' The chosen report number is stored under Reports/Mahal before the list reloads. The
+            ' menu items pass 1 or 5.
+            Sitng.WriteString("Reports", "Mahal", CStr(TxtNum(CStr(e), 0)))
+            ' The reload runs behind a modal wait form owned by this form. After that, the row
+            ' count is refreshed and the last row is selected.
+            Using WaitForm As New WaitForm(AddressOf RefMahal)
+                WaitForm.ShowDialog(Me)
+            End Using
+            ViowRowLbl.Text = RowsCnt("Mahal")
+            BndDatSor.MoveLast()
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
+        End Try
+    End Sub
+
+    Private Sub TSM1_Click(sender As Object, e As EventArgs) Handles TSM1.Click
+        Call ViowPdf(1)
+    End Sub
+
+    Private Sub TSM5_Click(sender As Object, e As EventArgs) Handles TSM5.Click
+        Call ViowPdf(5)
+    End Sub
+
+End Class

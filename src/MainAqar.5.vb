@@ -1,0 +1,182 @@
+Imports System.Drawing.Imaging
+Imports System.Management
+Imports System.Security.Cryptography
+Imports System.Text
+Imports ExcelDataReader
+
+Partial Public Class MainAqar
+    Inherits System.Windows.Forms.Form
+
+    Private VVv1kJplhvm As ClssQyery
+    Private q5o1k8aaNAG As String
+    Private BFN1kjP0fQw As String
+    Private dhv1kYLfmUG As String
+
+    Private JJL1kq7DF1w As Boolean
+    Private cXU1keaIBSg As String
+    Private PMU1kLN8rwO As String
+
+    Private nJx1kOQLlMY As String
+    Private dFC1kRxFfVc As Integer
+    Private ix01kGCGL8f As Integer
+    Private Qjg1kQDD5FI As Integer
+
+    Private Sub cBf1AlGwCQu()
+        Try
+            nJx1kOQLlMY = ""
+            JJL1kq7DF1w = False
+            Dim Kdt11 As New DataTable
+            Dim Kad11 As New OleDb.OleDbDataAdapter
+
+            cXU1keaIBSg = a7a1AauISIF(BFN1kjP0fQw)
+            ' Counters restart at zero for every run.
+            ix01kGCGL8f = 0 : Qjg1kQDD5FI = 0 : dFC1kRxFfVc = 0
+
+            Dim My_mesg, str2mesg As String
+            str2mesg = MGSet.GetString("My_mesg") ' My_mesg 
+            Kad11.SelectCommand = New OleDb.OleDbCommand(cXU1keaIBSg, QFJIJGnBoBR)
+            Kad11.Fill(Kdt11)
+
+            Dim ID_Love, Love_Fld As String : ID_Love = "" : Love_Fld = ""
+            For Each Kar111 As DataRow In Kdt11.Rows
+                dFC1kRxFfVc += 1
+                ' Each row starts from the raw template, so values filled in for the previous
+                ' tenant never carry over.
+                My_mesg = str2mesg
+                ' Set before the length check, so progress shows the current row even when it is
+                ' skipped.
+                PMU1kLN8rwO = "TO:" & Kar111("Tel").ToString & " ID:" & Kar111("ID").ToString()
+                ' Numbers of 7 characters or fewer are not sent and count as failures, so sent
+                ' plus failed always equals the row count.
+                If Kar111("Tel").ToString.Length > 7 Then
+                    My_mesg = Replace(My_mesg, "|Mlk|", Kar111("Ms1").ToString)  ' Mlak
+                    My_mesg = Replace(My_mesg, "|IDM|", Kar111("ID").ToString)  ' id
+                    My_mesg = Replace(My_mesg, "|Mdn|", Kar111("Mo").ToString)  ' Mdn
+                    My_mesg = Replace(My_mesg, "|Amt|", FormatNumber(Kar111("Rit").ToString, 0))  ' Amt
+                    My_mesg = Replace(My_mesg, "|Dat|", Kar111("Dat").ToString)  ' Dat
+                    My_mesg = Replace(My_mesg, "|Slc|", Kar111("Slc").ToString)  ' slc
+                    If dhv1kYLfmUG = "sms" Then
+                        Love_Fld = "Sms1" : ID_Love = mAtITc6j47E(Kar111("Tel").ToString, My_mesg)
+                    ElseIf dhv1kYLfmUG = "mailsp" Then
+                        Love_Fld = "Ms1" : ID_Love = OotITddF49m(Kar111("Tel").ToString, My_mesg)
+                    End If
+                    ' The result is compared to the exact text "Sucess", spelling included; any
+                    ' other return value counts as a failure.
+                    If ID_Love = "Sucess" Then
+                        ix01kGCGL8f += 1
+                        ' Increments the column named by Love_Fld from the value read at query
+                        ' time and stamps DatSend with the row's Dat.
+                        q5o1k8aaNAG = VVv1kJplhvm.RunDml("update Mlk set " & Love_Fld & "=" & Kar111(Love_Fld).ToString & "+1,DatSend='" & Kar111("Dat").ToString & "' Where ID=" & Kar111("ID").ToString & "", False)
+                    Else
+                        Qjg1kQDD5FI += 1
+                    End If
+                Else
+                    Qjg1kQDD5FI += 1
+                End If
+            Next
+            ' Also set in the Catch, so the timer handler always sees the run end, with or without
+            ' an error.
+            JJL1kq7DF1w = True
+
+        Catch ex As Exception : JJL1kq7DF1w = True : nJx1kOQLlMY = ex.Message
+        End Try
+    End Sub
+    Private Function W011A4mCiH5(ByVal e As String) As Integer
+        ' Any failure returns 0, so a displayed 0 can also mean the query failed.
+        Try : Return VVv1kJplhvm.IntFn("Qury.mlksudan where Point=" & ByEIJ2G4YE5 & e & zS21AyyTFlJ("", S22I7k9JFWL), False)
+        Catch ex As Exception : Return 0
+        End Try
+    End Function
+    Private Function a7a1AauISIF(ByVal e As String) As String
+        ' Only rows with Red=1 and Dat in the server's current year, in ascending ID order; e is
+        ' appended right after the Point value.
+        Try : Return "declare @Dat as date set @Dat=getdate() Select ID,Ms1,Mo,Alk,Tel,FORMAT (Rit, '0,00') as 'Rit',convert(varchar,Dat,101) as Dat ,Red,DatSend,Sms1,Ms1,Slc From Mlk where Red=1 and year(Dat)=year(@Dat) and Point=" & ByEIJ2G4YE5 & e & zS21AyyTFlJ("", S22I7k9JFWL) & " Order By ID ASC"
+        Catch ex As Exception : Return ""
+        End Try
+    End Function
+    Private Sub ERH1AXNje7B(ByVal e As Object, ByVal n As System.EventArgs)
+        Try
+            ' The query text is tested in order and the first name found picks the label.
+            If cXU1keaIBSg.Contains("Sms1") Then
+                SendReslt.Text = "SMS:" & dFC1kRxFfVc & " Cost: " & g171AfxxNty("")
+            ElseIf cXU1keaIBSg.Contains("Ms1") Then
+                SendReslt.Text = "MLS:" & dFC1kRxFfVc & " Cost: " & g171AfxxNty("")
+            ElseIf cXU1keaIBSg.Contains("Alk") Then
+                SendReslt.Text = "TEL:" & dFC1kRxFfVc & " Cost: " & W011A4mCiH5("")
+            ElseIf cXU1keaIBSg.Contains("MasafLk") Then
+                SendReslt.Text = "Msf:" & dFC1kRxFfVc & " Cost: " & W011A4mCiH5("")
+            End If
+            SendSucesTx.Text = ix01kGCGL8f : SendErrTx.Text = Qjg1kQDD5FI : TxtMsg.Text = PMU1kLN8rwO
+            ' After the run ends, the success count shown is reread from the table instead of
+            ' taken from the in-memory counter, and the timer stops.
+            If JJL1kq7DF1w Then
+                If cXU1keaIBSg.Contains("Sms1") Then
+                    SendSucesTx.Text = g171AfxxNty("Sms1") : SendReslt.Text = "SMS:" & SendSucesTx.Text & " Cost: " & g171AfxxNty("")
+                ElseIf cXU1keaIBSg.Contains("Ms1") Then
+                    SendSucesTx.Text = g171AfxxNty("Ms1") : SendReslt.Text = "MLS:" & SendSucesTx.Text & " Cost: " & g171AfxxNty("")
+                ElseIf cXU1keaIBSg.Contains("Alk") Then
+                    SendSucesTx.Text = W011A4mCiH5("Alk") : SendReslt.Text = "TEL:" & SendSucesTx.Text & " Cost: " & W011A4mCiH5("")
+                ElseIf cXU1keaIBSg.Contains("MasafLk") Then
+                    SendSucesTx.Text = W011A4mCiH5("MasafLk") : SendReslt.Text = "Msf:" & SendSucesTx.Text & " Cost: " & W011A4mCiH5("")
+                End If
+                ' Replaces the progress text only when an exception message was recorded.
+                If nJx1kOQLlMY.Length > 2 Then TxtMsg.Text = nJx1kOQLlMY
+                WaitSend.Visible = False : Me.WaitClock.Enabled = False
+            End If
+        Catch ex As Exception : Me.WaitClock.Enabled = False : Beep()
+        End Try
+    End Sub
+    Private Sub zwB1AiY2Ked(ByVal e As Object, ByVal n As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles ProgStop.LinkClicked
+        Try : Me.PnlViwe.Visible = True : Me.PnlSend.Visible = False
+        Catch ex As Exception : Beep()
+        End Try
+    End Sub
+    Private Sub Gv91AgL9bDk(ByVal e As Object, ByVal n As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles SendErrTx.LinkClicked
+        Try
+            If cXU1keaIBSg.Contains("Sms1") Then
+                dNII7yZiPGZ = "ببيانات غير صحيحة  " : raDI7fhNbiU = Tmp1ArSO8fr("") : KlIITVdJQbA(New DofatTahsel)
+            ElseIf cXU1keaIBSg.Contains("Ms1") Then
+                dNII7yZiPGZ = "ببيانات غير صحيحة  " : raDI7fhNbiU = Tmp1ArSO8fr("") : KlIITVdJQbA(New DofatTahsel)
+            ElseIf cXU1keaIBSg.Contains("Alk") Then
+                dNII7yZiPGZ = "TEL:ا" : raDI7fhNbiU = a7a1AauISIF("") : KlIITVdJQbA(New Mstagreen)
+            ElseIf cXU1keaIBSg.Contains("MasafLk") Then
+                dNII7yZiPGZ = "TEL:ا" : raDI7fhNbiU = a7a1AauISIF("") : KlIITVdJQbA(New Mstagreen)
+            End If
+        Catch ex As Exception : Beep()
+        End Try
+    End Sub
+    ''' <summary>
+    ''' Separate Ifs, unlike the failure handler: each name found in the query text opens its own
+    ''' list.
+    ''' </summary>
+    Private Sub A8j1ADKwQR9(ByVal e As Object, ByVal n As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles SendSucesTx.LinkClicked
+        Try
+            If cXU1keaIBSg.Contains("Sms1") Then
+                dNII7yZiPGZ = "تم ارسال رسالة الجوال" : raDI7fhNbiU = Tmp1ArSO8fr("Sms1") : KlIITVdJQbA(New DofatTahsel)
+            End If
+            If cXU1keaIBSg.Contains("Ms1") Then
+                dNII7yZiPGZ = "تم ارسال رسالة الايميل" : raDI7fhNbiU = Tmp1ArSO8fr("Ms1") : KlIITVdJQbA(New DofatTahsel)
+            End If
+            If cXU1keaIBSg.Contains("Alk") Then
+                dNII7yZiPGZ = "تم اتصال الجوال" : raDI7fhNbiU = a7a1AauISIF("Alk") : KlIITVdJQbA(New Mstagreen)
+            End If
+            If cXU1keaIBSg.Contains("MasafLk") Then
+                dNII7yZiPGZ = "تم اتصال المطوري" : raDI7fhNbiU = a7a1AauISIF("MasafLk") : KlIITVdJQbA(New Mstagreen)
+            End If
+        Catch ex As Exception : Beep()
+        End Try
+    End Sub
+    Private Sub iGT1A9gX8La(ByVal e As Object, ByVal n As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Clos2.LinkClicked
+        Me.PnlEsharShow.Visible = False
+    End Sub
+    Private Sub iVs1AMl14u0(ByVal e As Object, ByVal n As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles TitlDof.LinkClicked
+        Try
+            Dim My_mes As String = "دفع الإيجار عن شهر "
+            ' Shifted by YqxI7v1txvR days, so the month in the title can differ from the current
+            ' one.
+            Dim str_dat As Date = Now : str_dat = str_dat.AddDays(YqxI7v1txvR)
+            dNII7yZiPGZ = My_mes & str_dat.ToString(UnHIJ0oCD5G) : raDI7fhNbiU = Tmp1ArSO8fr("") : KlIITVdJQbA(New DofatTahsel)
+        Catch ex As Exception : Beep()
+        End Try
+    End Sub
+End Class

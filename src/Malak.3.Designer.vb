@@ -1,0 +1,49 @@
+Partial Class Malak
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents JobCashOleCommand1 As OleDb.OleDbCommand
+    Friend WithEvents JobCashOleCommand2 As OleDb.OleDbCommand
+    Friend WithEvents JobCashAdapter As OleDb.OleDbDataAdapter
+    Friend WithEvents Panel4 As Panel
+    Friend WithEvents Panel2 As Panel
+    Friend WithEvents ButDiale4 As Button
+    Friend WithEvents ButDiale2 As Button
+    Friend WithEvents ButDiale3 As Button
+    Friend WithEvents ButDiale1 As Button
+    Friend WithEvents MobilTx As TextBox
+    Friend WithEvents FaxNoTx As TextBox
+    Friend WithEvents NotsTx As TextBox
+    Friend WithEvents JobTx As TextBox
+    Friend WithEvents EmilTx As TextBox
+    Friend WithEvents HomTelTx As TextBox
+    Friend WithEvents WorkTelTx As TextBox
+    Friend WithEvents URLTx As TextBox
+    Friend WithEvents Panel3 As Panel
+    Friend WithEvents Label3 As Label
+    Friend WithEvents CityCb As ComboBox
+    Friend WithEvents CountryCb As ComboBox
+    Friend WithEvents BoxTx As TextBox
+    Friend WithEvents DatTx As TextBox
+    Friend WithEvents MalkNoTx As TextBox
+    Friend WithEvents MalkNamATx As TextBox
+    Friend WithEvents DatDP As DateTimePicker
+    Friend WithEvents PBoxTx As TextBox
+    Friend WithEvents AdresTx As TextBox
+    Friend WithEvents Panel5 As Panel
+    Friend WithEvents TypFld As ComboBox
+    Friend WithEvents TableLayoutPanel1 As TableLayoutPanel
+    Friend WithEvents SerchTx As TextBox
+    Friend WithEvents TypSerch As CheckBox
+    Friend WithEvents NationCb As ComboBox
+    Friend WithEvents FBs As BindingSource
+    Friend WithEvents FRec As Label
+    Friend WithEvents IqamaNoTx As TextBox
+    Friend WithEvents TabControl1 As TabControl
+    Friend WithEvents TabPage1 As TabPage
+    Friend WithEvents TabPage2 As TabPage
+    Friend WithEvents BankAccNoTx As TextBox
+    Friend WithEvents PayWayCB As ComboBox
+    Friend WithEvents BankNamCB As ComboBox
+    Friend WithEvents Cs2Bs As BindingSource
+    Friend WithEvents Cs2OleCommand6 As OleDb.OleDbCommand
+End Class

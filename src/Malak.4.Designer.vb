@@ -1,0 +1,2 @@
+Partial Class Malak
+End Class

@@ -1,0 +1,164 @@
+Partial Public Class Mard
+    Inherits System.Windows.Forms.Form
+
+    Private ReadOnly WaeIZ3YO1lB As ClssQyery
+    Private oAwIZWWrwXm As String
+    Private OAPIZBxU9HS As String
+    Private nNuIZ2ckD1y As String
+    Private oh8IZJfAqUu As String
+
+    Private Function SqlStr(ByVal s As String) As String
+        Return Replace(s, "'", "''")
+    End Function
+
+    Private Sub BSav_Click(ByVal e As System.Object, ByVal n As System.EventArgs) Handles BSav.Click
+        Try
+            nNuIZ2ckD1y = LangAuto("yes_msg")
+
+            If ModGeneralFN.Nz(MrakezIDTx.Text, 0) = 0 Then
+                MsgEvent(LangAuto("message_MrakezID_Is_0_Cls"), False, False, MsgTitles.QuestionTitle(), Color.Blue)
+                MalkBros.PerformClick()
+                Return
+            End If
+
+            If Trim(AqarNoTx.Text).Length < 1 Then
+                MsgEvent(LangAuto("message_EgarNo_Is_Null_Cls"), False, False, MsgTitles.QuestionTitle(), Color.Blue)
+                AqarNoTx.Focus()
+                Return
+
+            End If
+
+            If AqarNoTx.Text <> oAwIZWWrwXm Then
+                If Not WaeIZ3YO1lB.IntFn("select EgarID from EG_Egazat " + "where MrakezID=" + CStr(Nz(MrakezIDTx.Text, 0)) + "  and  EgarNo='" + SqlStr(AqarNoTx.Text) + "' AND Year=" + CStr(WorkYear), False) < 1 Then
+                    MsgEvent(LangAuto("There is a similar case"), False, False, MsgTitles.QuestionTitle(), Color.Blue)
+                    Return
+                End If
+            End If
+
+            If Nz(AqarIDTx.Text, 0) < 1 Then
+                nNuIZ2ckD1y = WaeIZ3YO1lB.RunDml("insert into EG_Egazat(MrakezID,Year,EgarNo) Values(" + CStr(Nz(MrakezIDTx.Text, 0)) + "," + CStr(Nz(CStr(WorkYear), 0)) + ",'" + SqlStr(AqarNoTx.Text) + "')", False)
+                If nNuIZ2ckD1y <> LangAuto("yes_msg") Then Return
+                AqarIDTx.Text = CStr(WaeIZ3YO1lB.IntFn("select EgarID from EG_Egazat " + "where MrakezID=" + CStr(Nz(MrakezIDTx.Text, 0)) + " AND Year=" + CStr(WorkYear) + "  and  EgarNo='" + SqlStr(AqarNoTx.Text) + "'", False))
+            End If
+
+            OAPIZBxU9HS = "Update EG_Egazat  set " _
+            + " MrakezID=" + CStr(Nz(MrakezIDTx.Text, 0)) _
+            + " ,Year=" + CStr(Nz(CStr(WorkYear), 0)) _
+            + " ,UserID=" + CStr(Nz(CStr(UserID), 0)) _
+            + " ,EgarNo='" + SqlStr(AqarNoTx.Text) _
+            + "',NoeEgar='" + SqlStr(NshatMardCB.Text) _
+            + "',HalEgar='" + SqlStr(AqarStatCB.Text) _
+            + "',AghsatCnt='" + SqlStr(WaghhCB.Text) _
+            + "',NoeTashtep='" + SqlStr(TashtebTypCB.Text) _
+            + "',Takeefe=" + CStr(BoolToBit(TakeefCB.Checked)) _
+            + ",Ghimah=" + CStr(NumVal(MesahTx.Text)) _
+            + ",MsharahPrice=" + CStr(NumVal(SomPricTx.Text)) _
+            + ",ArdPrice=" + CStr(NumVal(EgarPricTx.Text)) _
+            + ",VatTaxes=" + CStr(NumVal(VatTaxTx.Text)) _
+            + ",Mizanyet=" + CStr(Nz(CStr(RomAddTx.Value), 0)) _
+            + ",Mebnyet=" + CStr(Nz(CStr(MdakhlAddTx.Value), 0)) _
+            + ",ProfitNonReen=" + CStr(Nz(CStr(HamamatTx.Value), 0)) _
+            + "  ,MStnd='" + SqlStr(KahrbaadadTx.Text) + "',Notes='" + SqlStr(NotsTx.Text) _
+    + "'  where EgarID=" & CStr(CLng(AqarIDTx.Text))
+
+
+            If oh8IZJfAqUu <> AmarNamTx.Text + LangAuto("CaptionTitM1") + NshatMardCB.Text + LangAuto("CaptionTitM2") + AqarNoTx.Text And oh8IZJfAqUu.Length > 2 Then
+                OAPIZBxU9HS += LangAuto("CaptionTitM3") + SqlStr(AmarNamTx.Text) + LangAuto("CaptionTitM1") + SqlStr(NshatMardCB.Text) + LangAuto("CaptionTitM2") + SqlStr(AqarNoTx.Text) + LangAuto("CaptionTitM4") + SqlStr(oh8IZJfAqUu) _
+            + LangAuto("CaptionTitM5") + _
+            LangAuto("CaptionTitM3") + SqlStr(AmarNamTx.Text) + LangAuto("CaptionTitM1") + SqlStr(NshatMardCB.Text) + LangAuto("CaptionTitM2") + SqlStr(AqarNoTx.Text) + LangAuto("CaptionTitM4") + SqlStr(oh8IZJfAqUu) + _
+            LangAuto("CaptionTitM6") + _
+            LangAuto("CaptionTitM3") + SqlStr(AmarNamTx.Text) + LangAuto("CaptionTitM1") + SqlStr(NshatMardCB.Text) + LangAuto("CaptionTitM2") + SqlStr(AqarNoTx.Text) + LangAuto("CaptionTitM4") + SqlStr(oh8IZJfAqUu) + _
+            LangAuto("CaptionTitM7") + _
+            LangAuto("CaptionTitM3") + SqlStr(AmarNamTx.Text) + LangAuto("CaptionTitM1") + SqlStr(NshatMardCB.Text) + LangAuto("CaptionTitM2") + SqlStr(AqarNoTx.Text) + LangAuto("CaptionTitM4") + SqlStr(oh8IZJfAqUu) + _
+            LangAuto("CaptionTitM8") + _
+            LangAuto("CaptionTitM3") + SqlStr(AmarNamTx.Text) + LangAuto("CaptionTitM1") + SqlStr(NshatMardCB.Text) + LangAuto("CaptionTitM2") + SqlStr(AqarNoTx.Text) + LangAuto("CaptionTitM4") + SqlStr(oh8IZJfAqUu) + _
+            LangAuto("CaptionTitM9")
+
+            End If
+            nNuIZ2ckD1y = WaeIZ3YO1lB.RunDml(OAPIZBxU9HS, False)
+
+            If nNuIZ2ckD1y = LangAuto("yes_msg") Then
+                SetViewMode(True, False)
+                AqarBS.EndEdit()
+            Else
+                MsgBox(nNuIZ2ckD1y, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
+        End Try
+    End Sub
+    Private Sub BFind_Click(ByVal e As System.Object, ByVal n As System.EventArgs) Handles BFind.Click
+        Try
+            If BFind.Text = LangAuto("find") Then
+                Call FExcel("select TopOfRamz  from masolat where EktsarE=" + CStr(WorkYear), LangAuto("What_do_you_want"), LangAuto("enter_the_name_of_the_product_you_want_to_find"))
+                If CustBros.DialogResult = DialogResult.OK Then
+                    Dim index As Integer = AqarBS.Find(SaCN.IntlisenseWord, FindValue)
+                    AqarBS.Position = index
+                End If
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
+        End Try
+    End Sub
+
+    Private Sub FormatPrices(ByVal e As System.Object, ByVal n As System.EventArgs)
+        On Error Resume Next
+        SomPricTx.Text = FormatNumber(NumVal(SomPricTx.Text), 2)
+        EgarPricTx.Text = FormatNumber(NumVal(EgarPricTx.Text), 2)
+        VatTaxTx.Text = FormatNumber(NumVal(VatTaxTx.Text), 2)
+        EgarNoTaxTx.Text = FormatNumber(NumVal(EgarNoTaxTx.Text), 2)
+
+        If MoagrahCB.Checked Then
+            ShowLeaseFields(True)
+        Else
+            ShowLeaseFields(False)
+        End If
+
+    End Sub
+    Private Sub Control_KeyPress(ByVal e As Object, ByVal n As System.Windows.Forms.KeyPressEventArgs)
+        On Error Resume Next
+        Select Case ActiveControl.Name
+
+            Case BNayb.Name
+                SendKeyMove(n, "")
+            Case BSom3.Name, BSav.Name, BUnDo.Name, BNMaksT.Name, EzhharTx.Name
+                SendKeyMove(n, LangAuto("Enter"))
+        End Select
+    End Sub
+    Private Sub BDelt_Click(ByVal e As System.Object, ByVal n As System.EventArgs) Handles BDelt.Click
+        Try
+            nNuIZ2ckD1y = LangAuto("yes_msg")
+            MsgEvent(LangAuto("Mlkeits") + AmarNamTx.Text + LangAuto("CaptionTitM1") + NshatMardCB.Text + LangAuto("CaptionTitM2") + AqarNoTx.Text, False, True, MsgTitles.DeleteTitle(), Color.Red)
+            If DialogMsg.DialogResult = DialogResult.OK Then
+                OAPIZBxU9HS = "Update EG_Egazat  set Takeefe=0" _
+                + " ,Ghimah='0'"
+
+
+                OAPIZBxU9HS += " where EgarID=" + CStr(CLng(AqarIDTx.Text)) + ""
+                OAPIZBxU9HS += " Insert into EG_EgStatus(EgarID,EgtyaziID,kYear" _
+      + " ,sTime,HessaEdafy,Raseed,UpDays,Notes,InputDate) " _
+      + "  Values (" + CStr(CLng(AqarIDTx.Text)) + "," + CStr(WorkYear) + "," + CStr(UserID) + "," + CStr(CLng(Nz(AqarIDTx.Text, 0))) + ",'" + CStr(Now) + "','" + SqlStr(Text) + "','" + SqlStr(AmarNamTx.Text) + LangAuto("CaptionTitM10") + SqlStr(NshatMardCB.Text) + LangAuto("afea_mardD") _
+        + "','" + SqlStr(AqarNoTx.Text) + LangAuto("CaptionTitM11") + SqlStr(EgarPricTx.Text) + LangAuto("lm_ard_text") _
+    + "')"
+
+
+                nNuIZ2ckD1y = WaeIZ3YO1lB.RunDml(OAPIZBxU9HS, False)
+            Else
+                Return
+            End If
+
+            If nNuIZ2ckD1y = LangAuto("yes_msg") Then
+                AqarBS.RemoveCurrent()
+                If AqarBS.Count = 0 Then
+                    BNew.PerformClick()
+                End If
+            Else
+                MsgBox(nNuIZ2ckD1y, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
+            End If
+
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
+        End Try
+    End Sub
+
+End Class

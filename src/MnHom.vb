@@ -1,0 +1,123 @@
+''' <summary>
+''' Toolbar whose buttons open the office screens, most as modal dialogs.
+''' </summary>
+Public Class MnHom
+
+    ''' <summary>
+    ''' ShowDialog blocks this handler until the dialog closes.
+    ''' </summary>
+    Private Sub RB_Malak_Click(sender As Object, e As EventArgs) Handles RB_Malak.Click
+        Dim frm As New Malak
+        frm.ShowDialog()
+    End Sub
+    Private Sub RB_SandKabd_Click(sender As Object, e As EventArgs) Handles RB_SandKabd.Click
+        Dim frm As New SandK
+        frm.ShowDialog()
+    End Sub
+    Private Sub RB_SandSarf_Click(sender As Object, e As EventArgs) Handles RB_SandSarf.Click
+        ' SandS here is the form's default instance. If that instance is already showing, it is
+        ' brought to the front; otherwise a new modal instance opens, separate from the default
+        ' one.
+        If SandS.Visible = True Then
+            SandS.Activate()
+        Else
+            Dim frm As New SandS
+            frm.ShowDialog()
+        End If
+    End Sub
+    Private Sub RB_Mstagren_Click(sender As Object, e As EventArgs) Handles RB_Mstagren.Click
+        Dim frm As New Customers
+        frm.ShowDialog()
+    End Sub
+    Private Sub RB_Eshare_Click(sender As Object, e As EventArgs) Handles RB_Eshare.Click
+        Dim frm As New Eshar
+        frm.ShowDialog()
+    End Sub
+    Private Sub RB_EgaratOkhra_Click(sender As Object, e As EventArgs) Handles RB_EgaratOkhra.Click
+        Dim frm As New Motakhrat
+        frm.ShowDialog()
+    End Sub
+    Private Sub RB_GhatSarf_Click(sender As Object, e As EventArgs) Handles RB_GhatSarf.Click
+        Dim frm As New Syana
+        frm.ShowDialog()
+    End Sub
+
+    Private Sub RB_KhadmatOkhra_Click(sender As Object, e As EventArgs) Handles RB_KhadmatOkhra.Click
+        Dim frm As New ServcFil
+        frm.ShowDialog()
+    End Sub
+    Private Sub RB_AqaratRrent_Click(sender As Object, e As EventArgs) Handles RB_AqaratRrent.Click
+        ' Glob.Type is assigned before the new AqarOfer is created and passed to Glob.OpInTab. The
+        ' three listing buttons differ only in this value ("Ag", "Ber", "Int").
+        Glob.Type = "Ag"
+        Call Glob.OpInTab(New AqarOfer)
+    End Sub
+    Private Sub RB_AqaratSales_Click(sender As Object, e As EventArgs) Handles RB_AqaratSales.Click
+        Glob.Type = "Ber"
+        Call Glob.OpInTab(New AqarOfer)
+    End Sub
+    Private Sub RB_Aqaratinvist_Click(sender As Object, e As EventArgs) Handles RB_Aqaratinvist.Click
+        Glob.Type = "Int"
+        Call Glob.OpInTab(New AqarOfer)
+    End Sub
+
+    Private Sub RB_TsgelTalbat_Click(sender As Object, e As EventArgs) Handles RB_TsgelTalbat.Click
+        Dim frm As New ReqAqar
+        frm.ShowDialog()
+    End Sub
+    Private Sub RB_Mokhatat_Click(sender As Object, e As EventArgs) Handles RB_Mokhatat.Click
+        Dim frm As New Mkhatat
+        frm.ShowDialog()
+    End Sub
+
+    Private Sub MnHom_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Glob.TempText = ""
+
+        ' A button stays enabled only when Glob.UseFor contains its key, written exactly as shown.
+        ' The three listing buttons and Button1 have no check here, so they are always enabled.
+        If Not Glob.UseFor.Contains("Malak") Then
+            RB_Malak.Enabled = False
+        End If
+        If Not Glob.UseFor.Contains("Customers") Then
+            RB_Mstagren.Enabled = False
+        End If
+        If Not Glob.UseFor.Contains("SandK") Then
+            RB_SandKabd.Enabled = False
+        End If
+        If Not Glob.UseFor.Contains("Sandr") Then
+            RB_SandSarf.Enabled = False
+        End If
+        If Not Glob.UseFor.Contains("ReqAqar") Then
+            RB_TsgelTalbat.Enabled = False
+        End If
+        If Not Glob.UseFor.Contains("OhOk") Then
+            RB_KhadmatOkhra.Enabled = False
+        End If
+        If Not Glob.UseFor.Contains("Eshar") Then
+            RB_Eshare.Enabled = False
+        End If
+        If Not Glob.UseFor.Contains("EOkh") Then
+            RB_EgaratOkhra.Enabled = False
+        End If
+        If Not Glob.UseFor.Contains("Syana") Then
+            RB_GhatSarf.Enabled = False
+        End If
+        If Not Glob.UseFor.Contains("Mkhatat") Then
+            RB_Mokhatat.Enabled = False
+        End If
+        If Not Glob.UseFor.Contains("Akod") Then
+            RB_Akd.Enabled = False
+        End If
+    End Sub
+
+    Private Sub RB_Akd_Click(sender As Object, e As EventArgs) Handles RB_Akd.Click
+        Dim frm As New Akod
+        frm.ShowDialog()
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Dim frm As New Mydany
+        frm.ShowDialog()
+    End Sub
+
+End Class

@@ -1,0 +1,50 @@
+Partial Class MnThsel
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents TLAHom As TableLayoutPanel
+    Friend WithEvents Spl2 As Panel
+    Friend WithEvents Panl3 As Panel
+    Friend WithEvents Panl1 As Panel
+    Friend WithEvents TableLayoutPanel2 As TableLayoutPanel
+    Friend WithEvents Label2 As Label
+    Friend WithEvents Label3 As Label
+    Friend WithEvents DfatTo As DateTimePicker
+    Friend WithEvents TableLayoutPanel1 As TableLayoutPanel
+    Friend WithEvents GBoxDofat As GroupBox
+    Friend WithEvents StartDofa As RadioButton
+    Friend WithEvents EndDofa As RadioButton
+    Friend WithEvents Lab1 As Label
+    Friend WithEvents DfatMn As DateTimePicker
+    Friend WithEvents RB_ArdDofat As Button
+    Friend WithEvents RB_BahsDofat As Button
+    Friend WithEvents RB_PrentDofat As Button
+    Friend WithEvents TableLayoutPanel4 As TableLayoutPanel
+    Friend WithEvents KashfHMn As DateTimePicker
+    Friend WithEvents Label6 As Label
+    Friend WithEvents Label7 As Label
+    Friend WithEvents KashfHTo As DateTimePicker
+    Friend WithEvents TableLayoutPanel3 As TableLayoutPanel
+    Friend WithEvents Label5 As Label
+    Friend WithEvents GBoxKashfHsab As GroupBox
+    Friend WithEvents RB_KH_Malak As RadioButton
+    Friend WithEvents RB_KH_Mstagren As RadioButton
+    Friend WithEvents Label4 As Label
+    Friend WithEvents RB_ArdKashfHsab As Button
+    Friend WithEvents RB_PrentKashfHsab As Button
+    Friend WithEvents TablAqar As TableLayoutPanel
+    Friend WithEvents CBAqarID As ComboBox
+    Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents ZenmeRixDataSet As ZenmeRixDataSet
+    Friend WithEvents OleDbCommand1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbCommand2 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents Label8 As Label
+    Friend WithEvents Panel2 As Panel
+    Friend WithEvents TableLayoutPanel6 As TableLayoutPanel
+    Friend WithEvents Label9 As Label
+    Friend WithEvents RB_ArdMostagry As Button
+    Friend WithEvents RB_PrintMostagry As Button
+    Friend WithEvents Panel4 As Panel
+    Friend WithEvents Panel5 As Panel
+    Friend WithEvents RB_AqwdMlgah As Button
+    Friend WithEvents Panel6 As Panel
+End Class

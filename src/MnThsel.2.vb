@@ -1,0 +1,62 @@
+Partial Public Class MnThsel
+    Inherits System.Windows.Forms.UserControl
+
+    Dim RepTyp As String
+    Dim RepStType As String
+    Dim RepEtType As String
+
+    Private Sub KJE11UBfkqn(e As Object, n As EventArgs) Handles RB_BahsDofat.Click
+        Try
+            Dim A As String = ""
+            Dim MalkT As String = ""
+            Dim AmelT As String = ""
+            Dim AqarTp As String = ""
+            If TahselSerch.ShowDialog() = DialogResult.OK Then
+
+                ' The date filter is added only when the date box is checked; StartDofa picks the
+                ' installment start-date column, otherwise the end-date column.
+                If TahselSerch.DatCB.Checked = True Then
+                    If TahselSerch.StartDofa.Checked = True Then
+                        A = ReportQuery.DofatTecket & Main.DateFilter(ReportQuery.DofatTecketSt, TahselSerch.DatMen, TahselSerch.DatTo, False)
+                    Else
+                        A = ReportQuery.DofatTecket & Main.DateFilter(ReportQuery.DofatTecketEt, TahselSerch.DatMen, TahselSerch.DatTo, False)
+                    End If
+                End If
+                If TahselSerch.AqarTypCb.Text <> ReportQuery.Aq311 Then
+                    ' Single quotes are doubled so the type text can sit inside a quoted literal
+                    ' in the query.
+                    AqarTp = ReportQuery.Aq312 & TahselSerch.TypTx.Text.Replace("'", "''")
+                End If
+                ' The owner filter is added only for a numeric ID; an empty or non-numeric box
+                ' leaves owners unfiltered.
+                If IsNumeric(TahselSerch.MalkIDTx.Text) Then
+                    MalkT = ReportQuery.Mal213 & TahselSerch.MalkIDTx.Text
+                End If
+                If IsNumeric(TahselSerch.AmelIDTx.Text) Then
+                    AmelT = ReportQuery.Aml132 & TahselSerch.AmelIDTx.Text
+                End If
+                Main.Qur = A & AqarTp & MalkT & AmelT
+                Main.Hlh = ReportQuery.Dtdt & String.Format(ReportQuery.DateAndTimeCodeSt & Main.DateFormatSave & ReportQuery.AndaaData & Main.DateFormatSave & ReportQuery.DateAndTimeCodeEt, TahselSerch.DatMen.Value, TahselSerch.DatTo.Value)
+                RepTyp = ReportQuery.Dtdt
+                RepStType = TahselSerch.DatMen.Value.ToString(Main.DateFormatSave)
+                RepEtType = TahselSerch.DatTo.Value.ToString(Main.DateFormatSave)
+                Main.fhtr = ""
+                ' Qur must be assembled before this line, since C1 embeds it.
+                Main.C1 = ReportQuery.fZr & Main.ResUserFullName & ReportQuery.fZrQur & Main.Qur
+                Main.AllReport(New DofatTahsel)
+                Main.C11 = ReportQuery.DofatC11
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message, vbInformation + vbMsgBoxRight, MainAqar.Text)
+        End Try
+
+    End Sub
+    ''' <summary>
+    ''' Both option buttons raise CheckedChanged on a switch, so the list may reload twice.
+    ''' </summary>
+    Private Sub yYI113aaD5A(e As Object, n As EventArgs) Handles RB_KH_Malak.CheckedChanged, RB_KH_Mstagren.CheckedChanged
+        BrowseFile()
+    End Sub
+
+
+End Class

@@ -1,0 +1,213 @@
+Imports Microsoft.Reporting.WinForms
+Imports Microsoft.VisualBasic.FileIO
+Imports System.ComponentModel
+Imports vb = Microsoft.VisualBasic
+
+
+Partial Class Mostodat
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents AqdEgar As Button
+    Friend WithEvents RaqmTx As Label
+    Friend WithEvents MoagrahCB As CheckBox
+    Friend WithEvents ToolStripLabel2 As ToolStripLabel
+    Friend WithEvents TSDViowRow As ToolStripDropDownButton
+    Friend WithEvents TSMAll As ToolStripMenuItem
+    Friend WithEvents TSM1000 As ToolStripMenuItem
+    Friend WithEvents TSM500 As ToolStripMenuItem
+    Friend WithEvents TSM100 As ToolStripMenuItem
+    Friend WithEvents TSM50 As ToolStripMenuItem
+    Friend WithEvents TSM25 As ToolStripMenuItem
+    Friend WithEvents TSM10 As ToolStripMenuItem
+    Friend WithEvents TSM5 As ToolStripMenuItem
+    Friend WithEvents TSM1 As ToolStripMenuItem
+    Friend WithEvents ViowRowLbl As ToolStripLabel
+    Friend WithEvents ToolStripSeparator9 As ToolStripSeparator
+    Friend WithEvents BReport As ToolStripDropDownButton
+    Friend WithEvents RB_Mstagry As ToolStripMenuItem
+    Friend WithEvents RB_Mosafat As ToolStripMenuItem
+
+#Region "Enabling order"
+    ''' <summary>
+    ''' edt True is browse mode, with actions on and fields read-only. Dsabl True enables saving and
+    ''' the pickers, and add mode calls this with False, True.
+    ''' </summary>
+    Private Sub EnableTools(ByVal edt As Boolean, Optional ByVal Dsabl As Boolean = False)
+        Try
+            ' Close does not stop this method; the remaining lines still run.
+            If Not UsrAuth.Contains(ST50) Then Me.Close()
+            ' Buttons the user has no right to are left untouched. Load turns them off first, so
+            ' they stay off.
+            If UsrAuth.Contains(ST27) Then BNew.Enabled = edt
+            If UsrAuth.Contains(ST28) Then BEdt.Enabled = edt
+            If UsrAuth.Contains(ST29) Then BDelt.Enabled = edt
+            If UsrAuth.Contains(ST30) Then
+                BFind.Enabled = edt
+                Tnql.Enabled = edt
+            End If
+            If UsrAuth.Contains(ST31) Then BPrnt.Enabled = edt
+            BSav.Enabled = Dsabl
+            BReport.Enabled = edt
+            MalkNew.Enabled = Dsabl
+            MalkBros.Enabled = Dsabl
+            SakNoTx.ReadOnly = edt
+            DatDP.Enabled = Dsabl
+            AqarAgeTx.ReadOnly = edt
+            WaghhCB.Enabled = Dsabl
+            TashtebTypCB.Enabled = Dsabl
+            SomPricTx.ReadOnly = edt
+            HamamatAddTx.Enabled = Dsabl
+            RomAddTx.Enabled = Dsabl
+            LoctionTx.ReadOnly = edt
+            TakeefCB.Enabled = Dsabl
+            AqarStatCB.Enabled = Dsabl
+            EgarNoTaxTx.ReadOnly = edt
+            ShmalTolTx.ReadOnly = edt
+            GnobTolTx.ReadOnly = edt
+            ShrqTolTx.ReadOnly = edt
+            GrbTolTx.ReadOnly = edt
+            MesahTx.ReadOnly = edt
+            AqarNoTx.ReadOnly = edt
+            AqarNamATx.ReadOnly = edt
+            AdresATx.ReadOnly = edt
+            CountryCb.Enabled = Dsabl
+            CityCb.Enabled = Dsabl
+            LoctionTx.ReadOnly = edt
+            NotsTx.ReadOnly = edt
+            AqarGhrdTX.ReadOnly = edt
+            EgarNoTaxTx.ReadOnly = edt
+            AqdEgar.Enabled = edt
+            Add_New.Text = ""
+            DatDP.ShowCheckBox = Dsabl
+            DatTx.Visible = edt
+            If BSav.Enabled = True Then
+                BExt.Text = FndRJA
+            Else
+                BExt.Text = ExtFrma
+            End If
+            ' Changing SrcFile.Filter can drop the city selection, so it is kept here and put back
+            ' at the end.
+            Dim x As Integer = CityCb.SelectedValue
+            If edt = True Then
+                ' Browse mode lists every city so each stored record shows its own. Edit mode
+                ' lists only the chosen country's cities, using 0 when no country is chosen.
+                SrcFile.Filter = ""
+            Else
+                SrcFile.Filter = FilFsX & ValOr(CountryCb.SelectedValue, 0) & thFilter
+            End If
+            CityCb.SelectedValue = x
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
+        End Try
+    End Sub
+
+#End Region
+
+#Region "Method"
+
+    Private Sub FillingGrid()
+        ' Rows are cleared first so the grid holds only the rows this query returns.
+        DSPayements.Mostodat.Rows.Clear()
+        MostodatTableAdapter.SelectCommand.Connection = SqlCon
+        MostodatTableAdapter.SelectCommand.CommandText = sldwy & CCodec(TypAqar) & valAND & tawly & CurrentNo & idmost
+        Me.MostodatTableAdapter.Fill(Me.DSPayements.Mostodat)
+    End Sub
+
+#End Region
+
+#Region "Form"
+    Private Sub Mostodat_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            Me.CountriesTableAdapter.SelectCommand.Connection = SqlCon
+            Me.CitiesTableAdapter.SelectCommand.Connection = SqlCon
+            Me.CitiesTableAdapter.SelectCommand.CommandText = chackW28
+            Me.CountriesTableAdapter.SelectCommand.CommandText = chackW29
+            Me.CountriesTableAdapter.Fill(Me.DSPayements.Countries)
+            Me.CitiesTableAdapter.Fill(Me.DSPayements.Cities)
+            ' Every action starts off so that EnableTools only turns on the ones the user holds.
+            BNew.Enabled = False : BEdt.Enabled = False : BDelt.Enabled = False : BFind.Enabled = False : Tnql.Enabled = False
+            BPrnt.Enabled = False
+            ViowRowLbl.Text = TabName(thiaql17)
+            FillingGrid()
+            EnableTools(True)
+            If MoagrahCB.Checked = True Then
+                TaxMoagrah(True)
+            Else
+                TaxMoagrah(False)
+            End If
+            ' An empty table opens straight into adding the first record.
+            If PayementsBindingSource.Count = 0 Then
+                BNew.PerformClick()
+            Else
+                ' Setting the position to Count lands on the last record.
+                PayementsBindingSource.Position = PayementsBindingSource.Count
+            End If
+            TaxEgarLb.Text = MohtawatTxt & AgogTax & thmgof
+            ' Rent without tax is rent minus VAT. For example, 1150 and 150 give 1000, shown with
+            ' two decimals.
+            EgarNoTaxTx.Text = FormatNumber(CNmbr(EgarPricTx.Text) - CNmbr(VatTaxTx.Text), 2)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
+        End Try
+    End Sub
+
+#End Region
+
+#Region "Control events"
+
+    ' ║ Add_NEW ║
+    Private Sub Add_New_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BNew.Click
+        Try
+            ' The last number is read before AddNew adds a blank row.
+            Dim No1 As String = DataFn.TxtFn(thiaql17 & CurrentNo & idmost, False)
+            PayementsBindingSource.AddNew()
+            AqarStatCB.Text = Oqod
+            DatDP.Checked = False
+            tmp1 = ""
+            Add_New.Text = AddedNewTbs
+            tmp2 = ""
+            AqarNamATx.Focus()
+            EnableTools(False, True)
+            ' The new number keeps the text of the last stored number and puts its numeric part
+            ' plus one in place of every occurrence of that part. For example, if NumPart gives
+            ' 41, it becomes 42.
+            AqarNoTx.Text = Replace(No1, NumPart(No1), ValOr(NumPart(No1), 0) + 1)
+        Catch ex As Exception
+            ' Any failure above falls back to number 1. Steps that ran before the failing one stay
+            ' done.
+            AqarNoTx.Text = 1
+        End Try
+
+    End Sub
+
+    ' ║ Malk Bros ║
+    Private Sub Mulk_Bros_Click(sender As Object, e As EventArgs) Handles MalkBros.Click
+        Try
+            BrosFndr(MalkBros.Name & CurrentNo, SakNoTx.Name, MalkNoTx.Name)
+            ' Owner fields change only on OK; a cancelled search leaves them as they were.
+            If CustBros.DialogResult = Windows.Forms.DialogResult.OK Then
+                Me.MalkIDTx.Text = BrosId
+                Me.MalkNoTx.Text = CustBros.BrosNo.Text
+                Me.MalkNamATx.Text = CustBros.BrosNam.Text
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
+        End Try
+    End Sub
+    'Moagrah Checked
+    Private Sub MoagrahCB_CheckedChanged(sender As Object, e As EventArgs) Handles MoagrahCB.CheckedChanged
+        Try
+            ' Tax fields follow the checkbox here, as they do at load.
+            If MoagrahCB.Checked = True Then
+                TaxMoagrah(True)
+            Else
+                TaxMoagrah(False)
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
+        End Try
+    End Sub
+
+#End Region
+
+End Class

@@ -1,0 +1,42 @@
+Imports System.Data.OleDb
+
+Public Class MostodatDGV
+
+    Private Sub MostodatDGV_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Try
+            ' Fill adds to existing rows, so clearing first makes a reload show only what the
+            ' query returns.
+            Me.AqareDS.Mostodat.Rows.Clear()
+            Me.FormTA.SelectCommand.Connection = ConnectDB
+            Me.FormTA.SelectCommand.CommandText = FormSQLselect
+
+            Me.FormTA.Fill(Me.AqareDS.Mostodat)
+
+            ArodDGV.ColumnHeadersDefaultCellStyle.Font = New System.Drawing.Font("Arial Unicode MS", 12.0!)
+        Catch ex As Exception
+            MsgBox(ex.Message, vbOKOnly + vbInformation + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
+        End Try
+
+    End Sub
+
+    Private Sub ArodDGV_ColumnHeaderMouseClick(sender As Object, e As DataGridViewCellEventArgs) Handles ArodDGV.CellContentClick
+        Try
+            ' Indexes 1 and 2 are the number and name link columns in the grid's column order, so
+            ' reordering the columns changes which clicks open the detail window.
+            If e.ColumnIndex = 1 Or e.ColumnIndex = 2 Then
+                Dim x = New Mostodat() With {.idmost = "~" & RKM3GAR3KD(CStr(ArodDGV("AqarID", e.RowIndex).Value), 0)}
+
+                x.ShowDialog()
+            End If
+        Catch ex As Exception
+
+        End Try
+
+
+    End Sub
+
+    Private Sub Handle_ArodDGV_Sorted(ByVal sender As Object, ByVal e As EventArgs) Handles ArodDGV.Sorted
+        ' For example, "MostNam Descending"; an unsorted order leaves a trailing space.
+        OrdBy = ArodDGV.SortedColumn.DataPropertyName + " " + Replace(ArodDGV.SortOrder.ToString, "None", "")
+    End Sub
+End Class

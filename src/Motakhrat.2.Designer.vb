@@ -1,0 +1,49 @@
+Partial Class Motakhrat
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TolBtn As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BNew As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BSav As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BEdt As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BDelt As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BFind As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BPrnt As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BExt As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tnql As System.Windows.Forms.BindingNavigator
+    Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents Add_New As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents MovFrst As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Movprv As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MovNxt As System.Windows.Forms.ToolStripButton
+    Friend WithEvents MovLast As System.Windows.Forms.ToolStripButton
+    Friend WithEvents RebBS As System.Windows.Forms.BindingSource
+    Friend WithEvents SandNoTx As System.Windows.Forms.TextBox
+    Friend WithEvents DatDP As System.Windows.Forms.DateTimePicker
+    Friend WithEvents DatTx As System.Windows.Forms.TextBox
+    Friend WithEvents MountTx As System.Windows.Forms.TextBox
+    Friend WithEvents MoqablTx As System.Windows.Forms.TextBox
+    Friend WithEvents AmelNoTX As System.Windows.Forms.TextBox
+    Friend WithEvents AmelNamATX As System.Windows.Forms.TextBox
+    Friend WithEvents ZenmeRixDataSet As ZenmeRix.ZenmeRixDataSet
+    Friend WithEvents MalkNamATX As System.Windows.Forms.TextBox
+    Friend WithEvents MalkNoTX As System.Windows.Forms.TextBox
+    Friend WithEvents AqarNamATX As System.Windows.Forms.TextBox
+    Friend WithEvents AqarNoTX As System.Windows.Forms.TextBox
+    Friend WithEvents MontTX As System.Windows.Forms.TextBox
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents ToolStripTextBox1 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents InsertCommand As System.Data.OleDb.OleDbCommand
+    Friend WithEvents UpdateCommand As System.Data.OleDb.OleDbCommand
+    Friend WithEvents DeleteCommand As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbSelectCommand6 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbDataAdapter4 As System.Data.OleDb.OleDbDataAdapter
+End Class

@@ -1,0 +1,140 @@
+Partial Public Class Mrakez
+    Inherits System.Windows.Forms.Form
+
+    Private ReadOnly Qyery As ClssQyery
+    Dim BackUpBindListNewOrNot, BackUpValueNewOrNot As String
+
+
+    ''' <summary>
+    ''' Callers pass opposite flags: (True, False) to browse, (False, True) to edit. Text boxes
+    ''' follow the first through ReadOnly; lists and pickers follow the second through Enabled.
+    ''' </summary>
+    Private Sub GobtnsEgr(ByVal FNewOrSrch As Boolean, ByVal FSav As Boolean)
+        Try
+            ' A user without the Close permission for this form has it closed at once.
+            If Not iSql.Access.Contains(Language.EOnum(EFormsNme.Mrakez, EBtnsNme.Close)) Then Close()
+            If iSql.Access.Contains(Language.EOnum(EFormsNme.Mrakez, EBtnsNme.AddNew)) Then BNew.Enabled = FNewOrSrch
+            If iSql.Access.Contains(Language.EOnum(EFormsNme.Mrakez, EBtnsNme.Modify)) Then BEdt.Enabled = FNewOrSrch
+            If iSql.Access.Contains(Language.EOnum(EFormsNme.Mrakez, EBtnsNme.Delete)) Then BDelt.Enabled = FNewOrSrch
+            If iSql.Access.Contains(Language.EOnum(EFormsNme.Mrakez, EBtnsNme.Search)) Then
+                BFind.Enabled = FNewOrSrch
+                Tnql.Enabled = FNewOrSrch
+            End If
+            If iSql.Access.Contains(Language.EOnum(EFormsNme.Mrakez, EBtnsNme.Print)) Then BPrnt.Enabled = FNewOrSrch
+            BSav.Enabled = FSav
+            BReport.Enabled = FNewOrSrch
+            MalkNew.Enabled = FSav
+            MalkBros.Enabled = FSav
+            SakNoTx.ReadOnly = FNewOrSrch
+            DatDP.Enabled = FSav
+            AqarAgeTx.ReadOnly = FNewOrSrch
+            LoctionTx.ReadOnly = FNewOrSrch
+            WaghhCB.Enabled = FSav : TashtebTypCB.Enabled = FSav : CarStopCB.Enabled = FSav
+            SomPricTx.ReadOnly = FNewOrSrch
+            MardAddTx.Enabled = FSav : MoolAddTx.Enabled = FSav : TawbkAddTx.Enabled = FSav
+            MasadCB.Enabled = FSav : TakeefCB.Enabled = FSav
+            AqarStatCB.Enabled = FSav
+            EgarNoTaxTx.ReadOnly = FNewOrSrch
+            ShmalTolTx.ReadOnly = FNewOrSrch : GnobTolTx.ReadOnly = FNewOrSrch : ShrqTolTx.ReadOnly = FNewOrSrch : GrbTolTx.ReadOnly = FNewOrSrch
+            MesahTx.ReadOnly = FNewOrSrch
+            AqarNoTx.ReadOnly = FNewOrSrch
+            AqarNamATx.ReadOnly = FNewOrSrch : AdresATx.ReadOnly = FNewOrSrch
+            CountryCb.Enabled = FSav : CityCb.Enabled = FSav
+            LoctionTx.ReadOnly = FNewOrSrch
+            NotsTx.ReadOnly = FNewOrSrch
+            AqarGhrdTX.ReadOnly = FNewOrSrch
+            EgarNoTaxTx.ReadOnly = FNewOrSrch
+            AqdEgar.Enabled = FNewOrSrch
+            Add_New.Text = ""
+            DatDP.ShowCheckBox = FSav
+
+            DatTx.Visible = FNewOrSrch
+
+            ' The exit button reads Save while saving is allowed, Exit otherwise.
+            If BSav.Enabled Then BExt.Text = Language.EOnum(ESwtchTxt.Sav) Else BExt.Text = Language.EOnum(ESwtchTxt.XT)
+            ' The city selection is saved here and put back after the filter line, so the selected
+            ' city stays the same.
+            Dim intCIty As Integer = CInt(CityCb.SelectedValue)
+
+            ' The image filter is empty while browsing and built from the selected country while
+            ' editing.
+            If FNewOrSrch Then ImgDialog().Filter = "" Else ImgDialog().Filter = Language.EOnum(EImgFil.jpg) & iSql.CntrPoNme(CStr(CountryCb.SelectedValue), 0) & Language.EOnum(EImgFil.Png)
+            CityCb.SelectedValue = intCIty
+
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
+        End Try
+    End Sub
+    Private Sub SrcMrakez()
+        Dim SQLFndMRkz As String
+
+        ' Old rows are cleared so that reloading does not add duplicates.
+        AqarDataSet().Mrakez.Rows.Clear()
+
+        MrakezAdapter().SelectCommand.Connection = iSql.DTB_Consng
+
+        SQLFndMRkz = Language.EOnum(ETable.Mrakez) & iSql.GetTable(Language.EOnum(EStados.Mrakez)) & Language.EOnum(EHaderSlct.WhereSakn) & iSql.IdCompany & idmrkz
+        MrakezAdapter().SelectCommand.CommandText = SQLFndMRkz
+        MrakezAdapter().Fill(AqarDataSet().Mrakez)
+
+    End Sub
+    Private Sub LDeMrakez(sender As Object, e As EventArgs)
+        Try
+            CountriesAdapter().SelectCommand.Connection = iSql.DTB_Consng
+            CitiesAdapter().SelectCommand.Connection = iSql.DTB_Consng
+            CitiesAdapter().SelectCommand.CommandText = Language.EOnum(EStados.Cities2)
+            CountriesAdapter().SelectCommand.CommandText = Language.EOnum(EStados.CountriesAll)
+            CountriesAdapter().Fill(AqarDataSet().Countries)
+            CitiesAdapter().Fill(AqarDataSet().Cities)
+            ' All action buttons start disabled; GobtnsEgr only changes the ones the user has
+            ' permission for, so the others stay off.
+            BNew.Enabled = False : BEdt.Enabled = False
+            BDelt.Enabled = False : BFind.Enabled = False
+            Tnql.Enabled = False : BPrnt.Enabled = False
+
+            ViowRowLbl.Text = iSql.ValueBuilte(Language.EOnum(EStados.Mrakez))
+            SrcMrakez()
+            GobtnsEgr(True, False)
+            If MoagrahCB.Checked Then VwMoagrh2(True) Else VwMoagrh2(False)
+
+            ' With no properties yet the form goes straight into a new entry. Otherwise Count is
+            ' one past the end, and BindingSource keeps the position at the last row.
+            If GetbindsurcMrakez().Count = 0 Then BNew.PerformClick() Else GetbindsurcMrakez().Position = GetbindsurcMrakez().Count
+            TaxEgarLb.Text = Language.EOnum(EHeaderText.EawdEgr) & iSql.TaxEgarNo & Language.EOnum(EHeaderText.PrYab)
+            ' Rent before VAT is price minus VAT, to two decimals: 1150 and 150 show as 1,000.00.
+            EgarNoTaxTx.Text = FormatNumber(iSql.ToDbl(EgarPricTx.Text) - iSql.ToDbl(VatTaxTx.Text), 2)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
+        End Try
+    End Sub
+    Private Sub LnwMrakez(ByVal sender As Object, e As EventArgs) Handles BNew.Click
+        Try
+            ' The highest existing number is read before AddNew.
+            Dim XSaknNum As String = Qyery.TxtFn(Language.EOnum(EHeaderSlct.MaxNum) & iSql.IdCompany & Language.EOnum(EHeaderSlct.Mrakez), False)
+            GetbindsurcMrakez().AddNew()
+            AqarStatCB.Text = Language.EOnum(EAqarStts.Mtstj)
+            DatDP.Checked = False
+            ' Empty backups mark the current row as a new entry.
+            BackUpValueNewOrNot = ""
+            Add_New.Text = Language.EOnum(ESwtchTxt.NewList)
+            BackUpBindListNewOrNot = ""
+            AqarNamATx.Focus()
+            GobtnsEgr(False, True)
+            ' The number part of the highest existing number, after CntrPoNme and plus one,
+            ' replaces every match of that part in the text.
+            AqarNoTx.Text = Replace(XSaknNum, iSql.NumPart(XSaknNum), iSql.CntrPoNme(iSql.NumPart(XSaknNum), 0) + 1, 1, -1, CompareMethod.Binary)
+        Catch ex As Exception
+            ' Any error while numbering silently sets the number to 1.
+            AqarNoTx.Text = 1
+        End Try
+    End Sub
+    Private Sub ChkMrakez(ByVal sender As Object, e As EventArgs) Handles MoagrahCB.CheckedChanged
+        Try
+            ' This repeats the check in LDeMrakez so the view follows the box after load as well.
+            If MoagrahCB.Checked Then VwMoagrh2(True) Else VwMoagrh2(False)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
+        End Try
+    End Sub
+
+End Class

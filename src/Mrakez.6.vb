@@ -1,0 +1,143 @@
+Imports ZenmeRix.KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj
+Imports ExcelDataReader
+Imports ZenmeRix.AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ
+Imports System.ComponentModel
+
+Partial Public Class Mrakez
+    Inherits Form
+
+    ''' <summary>
+    ''' Opens the contract dialog, then re-reads this unit's contract number through
+    ''' W3fINAhfywX.TxtFn so that MoagrahCB, AkdNoTx and KRhIbFqspoP reflect whatever the dialog
+    ''' saved or removed.
+    ''' </summary>
+    Private Sub AqdEgar_Click(sender As Object, e As EventArgs) Handles AqdEgar.Click
+        Try
+
+            Dim AkodFrm As New Akod With {.AkodFiltr = lJk1KNiAJ1f(186814) + AkdNoTx.Text + lJk1KNiAJ1f(133862)}
+
+            ' Unit and owner fields are prefilled only for a unit without a contract. Otherwise
+            ' the dialog gets only AkodFiltr, built from the current AkdNoTx.
+            If MoagrahCB.Checked = False Then
+                AkodFrm.typidx = IMJIJbGpLRK(AqdEgar)
+                eY9I7cJPe3x = True
+                AkodFrm.AqarIdAkod = l0OITBmKRam(AqarIDTx.Text, 0)
+                AkodFrm.TypAkod = lJk1KNiAJ1f(2830)
+                AkodFrm.AqarNoAkod = AqarNoTx.Text
+                AkodFrm.AqarNamAkod = AqarNamATx.Text
+                AkodFrm.AqarIdMultiAkod = AkodFrm.TypAkod & AkodFrm.AqarIdAkod & lJk1KNiAJ1f(130114)
+
+                AkodFrm.MalkIdAkod = l0OITBmKRam(MalkIDTx.Text, 0)
+                AkodFrm.MalkNoAkod = MalkNoTx.Text
+                AkodFrm.MalkNamAkod = MalkNamATx.Text
+                AkodFrm.MultiAkod = 1
+                AkodFrm.VatTaxAkod = QOmIT2SrgwF(VatTaxTx.Text)
+                AkodFrm.PricEgarAkod = QOmIT2SrgwF(EgarPricTx.Text)
+            End If
+
+            ' The dialog is modal, so the re-read below runs only after it closes.
+            AkodFrm.ShowDialog()
+
+            Dim RVar As String = ""
+            RVar = W3fINAhfywX.TxtFn(lJk1KNiAJ1f(186858) & ByEIJ2G4YE5 & lJk1KNiAJ1f(255894) & l0OITBmKRam(AqarIDTx.Text, 0) & lJk1KNiAJ1f(187014), False)
+
+            ' A blank or whitespace-only result counts as no contract. AkdNoTx is then cleared and
+            ' MoagrahCB unchecked.
+            If Trim(RVar).Length > 0 Then
+                MoagrahCB.Checked = True
+                KRhIbFqspoP(True)
+                AkdNoTx.Text = RVar
+            Else
+                MoagrahCB.Checked = False
+                KRhIbFqspoP(False)
+                AkdNoTx.Text = ""
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
+        End Try
+    End Sub
+
+    Private Sub AkdNoTx_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles AkdNoTx.LinkClicked
+        ' An empty AkdNoTx means there is nothing to open. Otherwise this reuses the AqdEgar
+        ' handler.
+        If AkdNoTx.Text.Length > 0 Then
+            AqdEgar.PerformClick()
+        End If
+    End Sub
+
+    Private Sub SetViewLimit(s As Integer)
+        Try
+            ' The limit is stored before the wait form runs YewIZtsDk0f. The label and the move to
+            ' the last row follow that run.
+            aP4IJMm0OkN.WriteString(lJk1KNiAJ1f(171472), lJk1KNiAJ1f(2830), CStr(l0OITBmKRam(CStr(s), 0)))
+            Using waitDlg As New WaitForm(AddressOf YewIZtsDk0f)
+                waitDlg.ShowDialog(Me)
+            End Using
+            ViowRowLbl.Text = dx2IJZkj7j5(lJk1KNiAJ1f(2830))
+            YIAayY7HJLq().MoveLast()
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
+        End Try
+    End Sub
+
+    Private Sub TSM1_Click(sender As Object, e As EventArgs) Handles TSM1.Click
+        SetViewLimit(1)
+    End Sub
+
+    Private Sub TSM5_Click(sender As Object, e As EventArgs) Handles TSM5.Click
+        SetViewLimit(5)
+    End Sub
+
+    Private Sub TSM10_Click(sender As Object, e As EventArgs) Handles TSM10.Click
+        SetViewLimit(10)
+    End Sub
+
+    Private Sub TSM25_Click(sender As Object, e As EventArgs) Handles TSM25.Click
+        SetViewLimit(25)
+    End Sub
+
+    Private Sub TSM50_Click(sender As Object, e As EventArgs) Handles TSM50.Click
+        SetViewLimit(50)
+    End Sub
+
+    Private Sub TSM100_Click(sender As Object, e As EventArgs) Handles TSM100.Click
+        SetViewLimit(100)
+    End Sub
+
+    Private Sub TSM500_Click(sender As Object, e As EventArgs) Handles TSM500.Click
+        SetViewLimit(500)
+    End Sub
+
+    Private Sub TSM1000_Click(sender As Object, e As EventArgs) Handles TSM1000.Click
+        SetViewLimit(1000)
+    End Sub
+
+    Private Sub TSMAll_Click(sender As Object, e As EventArgs) Handles TSMAll.Click
+        ' The All entry passes 0 as the limit.
+        SetViewLimit(0)
+    End Sub
+
+    Private Sub RB_Mstagry_Click(sender As Object, e As EventArgs) Handles RB_Mstagry.Click
+        uowIJsNMxR9(lJk1KNiAJ1f(162538), lJk1KNiAJ1f(2830))
+    End Sub
+
+    Private Sub RB_Mosafat_Click(sender As Object, e As EventArgs) Handles RB_Mosafat.Click
+        Try
+            ' The adapter's SELECT text is replaced before printing, with the current time
+            ' formatted by UnHIJ0oCD5G.
+            FrmRepV.QTuFsJ7iCM6().SelectCommand.CommandText = lJk1KNiAJ1f(140308) & Now.ToString(UnHIJ0oCD5G) & lJk1KNiAJ1f(140366) & mXqITtGKXhl(Now, UnHIJ0oCD5G) & lJk1KNiAJ1f(255958) & ByEIJ2G4YE5
+            Dim RepWhere As String = lJk1KNiAJ1f(256096) & ByEIJ2G4YE5
+            gZEITpKuKO2(lJk1KNiAJ1f(257814), CStr(0), lJk1KNiAJ1f(2830), lJk1KNiAJ1f(257846), RepWhere, FrmRepV.uRFabLZUbe3().Mrakez, lJk1KNiAJ1f(141010), True, "", Nothing)
+        Catch ex As Exception
+            dEQIT5RDK3l(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub AqarStatCB_SelectedIndexChanged(sender As Object, e As EventArgs) Handles AqarStatCB.SelectedIndexChanged
+        ' This runs only while BSav is enabled, so a status change outside editing leaves the
+        ' fields as they are.
+        If BSav.Enabled = True Then
+            KRhIbFqspoP(MoagrahCB.Checked)
+        End If
+    End Sub
+End Class

@@ -1,0 +1,52 @@
+Partial Class OptionSys
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Cancel_Button As Button
+    Friend WithEvents TableLayoutPanel2 As TableLayoutPanel
+    Friend WithEvents Panel2 As Panel
+    Friend WithEvents Label2 As Label
+    Friend WithEvents TabControl1 As TabControl
+    Friend WithEvents TabPage1 As TabPage
+    Friend WithEvents TabPage2 As TabPage
+    Friend WithEvents ComNamAlb As Label
+    Friend WithEvents ComNamATx As TextBox
+    Friend WithEvents MobilTx As TextBox
+    Friend WithEvents BoxTx As TextBox
+    Friend WithEvents PBoxTx As TextBox
+    Friend WithEvents AdresTx As TextBox
+    Friend WithEvents GroupBox1 As GroupBox
+    Friend WithEvents delet_header As Button
+    Friend WithEvents uplod_header As Button
+    Friend WithEvents header_img As PictureBox
+    Friend WithEvents ZenmeRixDataSet As ZenmeRixDataSet
+    Friend WithEvents ZenmeRixCodes_Database_TestDataSetBindingSource As BindingSource
+    Friend WithEvents GroupBox2 As GroupBox
+    Friend WithEvents Tel1Tx As TextBox
+    Friend WithEvents GroupBox4 As GroupBox
+    Friend WithEvents BuckpCB As CheckBox
+    Friend WithEvents GroupBox3 As GroupBox
+    Friend WithEvents DataComCB As CheckBox
+    Friend WithEvents DofatCB As CheckBox
+    Friend WithEvents AkodEndCB As CheckBox
+    Friend WithEvents BrosCopy As Button
+    Friend WithEvents PatchBukbTx As TextBox
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents Panel3 As Panel
+    Friend WithEvents BrosSound As Button
+    Friend WithEvents PatchSound As TextBox
+    Friend WithEvents SoundCB As CheckBox
+    Friend WithEvents Panel5 As Panel
+    Friend WithEvents RadioButton2 As RadioButton
+    Friend WithEvents HigryRB As RadioButton
+    Friend WithEvents DatFormatCB As ComboBox
+    Friend WithEvents TabPage3 As TabPage
+    Friend WithEvents GroupBox7 As GroupBox
+    Friend WithEvents Label22 As Label
+    Friend WithEvents PrintReportCB As ComboBox
+    Friend WithEvents GroupBox6 As GroupBox
+    Friend WithEvents Label19 As Label
+    Friend WithEvents PrintSandCB As ComboBox
+    Friend WithEvents SandRolerCB As CheckBox
+    Friend WithEvents GroupBox5 As GroupBox
+    Friend WithEvents Label14 As Label
+End Class

@@ -1,0 +1,51 @@
+Partial Class OptionSys
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PrintAkodCB As ComboBox
+    Friend WithEvents AkodRolerCB As CheckBox
+    Friend WithEvents PrintDocument1 As Printing.PrintDocument
+    Friend WithEvents ButPrinterAkod As Button
+    Friend WithEvents ButPrinterReports As Button
+    Friend WithEvents ButPrinterSand As Button
+    Friend WithEvents MalkSandCB As CheckBox
+    Friend WithEvents PirodCopy As NumericUpDown
+    Friend WithEvents DofatInt As NumericUpDown
+    Friend WithEvents AkodEndInt As NumericUpDown
+    Friend WithEvents AskClose As CheckBox
+    Friend WithEvents Panel6 As Panel
+    Friend WithEvents OleDbCommand8 As OleDb.OleDbCommand
+    Friend WithEvents OleDbCommand3 As OleDb.OleDbCommand
+    Friend WithEvents OleDbCommand4 As OleDb.OleDbCommand
+    Friend WithEvents OleDbCommand1 As OleDb.OleDbCommand
+    Friend WithEvents OleDbCommand2 As OleDb.OleDbCommand
+    Friend WithEvents OleDbDataAdapter1 As OleDb.OleDbDataAdapter
+    Friend WithEvents IDTx As TextBox
+    Friend WithEvents Response_no As CheckBox
+    Friend WithEvents MobilLabel As Label
+    Friend WithEvents BoxLabel1 As Label
+    Friend WithEvents AdresLabel As Label
+    Friend WithEvents PBoxLabel As Label
+    Friend WithEvents HomTelLabel As Label
+    Friend WithEvents GroupBox8 As GroupBox
+    Friend WithEvents delet_footer As Button
+    Friend WithEvents uplod_footer As Button
+    Friend WithEvents footer_img As PictureBox
+    Friend WithEvents path_album As TextBox
+    Friend WithEvents bros_album As Button
+    Friend WithEvents UpdateAppCB As CheckBox
+    Friend WithEvents Label3 As Label
+    Friend WithEvents EsalNoteTx As TextBox
+    Friend WithEvents GroupBox9 As GroupBox
+    Friend WithEvents Label4 As Label
+    Friend WithEvents EsalTitlTx As TextBox
+    Friend WithEvents TaxTx As NumericUpDown
+    Friend WithEvents QR_Img As PictureBox
+    Friend WithEvents QR_Tx As TextBox
+    Friend WithEvents Label17 As Label
+    Friend WithEvents ButSavClos As Button
+    Friend WithEvents Comssion As CheckBox
+    Friend WithEvents Label23 As Label
+    Friend WithEvents CodD As TextBox
+    Friend WithEvents Label24 As Label
+    Friend WithEvents NumM As NumericUpDown
+End Class

@@ -1,0 +1,218 @@
+Partial Public Class OptionSys
+    Inherits System.Windows.Forms.Form
+
+    'Declare a String variable to hold the error message.
+    Dim MsgError As String
+
+#Region "QR Code"
+    Private Sub createQRCode(e As Object, n As EventArgs) Handles ComNamATx.TextChanged, QR_Tx.TextChanged
+        Try
+
+
+            Dim qrtext As String = ""
+            Dim comtext As String = ""
+            Dim qr2text As String = ""
+
+            ' Only when both fields have text are the two labelled parts split by a line break.
+            ' Otherwise the single non-empty part is used alone.
+            If Trim(ComNamATx.Text).Length > 0 And Trim(QR_Tx.Text).Length > 0 Then
+                qrtext = ComNamAlb.Text & Trim(ComNamATx.Text) & vbCrLf & QR_lb.Text & Trim(QR_Tx.Text)
+            Else
+                If Trim(ComNamATx.Text).Length > 0 Then
+                    comtext = ComNamAlb.Text & Trim(ComNamATx.Text)
+                End If
+
+                If Trim(QR_Tx.Text).Length > 0 Then
+                    qr2text = QR_lb.Text & Trim(QR_Tx.Text)
+                End If
+                qrtext = comtext & qr2text
+            End If
+
+
+            ' With both fields blank the old image is cleared instead of encoding an empty string.
+            If Trim(qrtext).Length > 0 Then
+                Dim qrGenerator As New QRCoder.QRCodeGenerator()
+                ' Level Q lets a scanner recover about a quarter of damaged codewords, so the code
+                ' still reads when partly smudged or printed small.
+                Dim qrCodeData As QRCoder.QRCodeData = qrGenerator.CreateQrCode(qrtext, QRCoder.QRCodeGenerator.ECCLevel.Q)
+                Dim qrcode As QRCoder.QRCode = New QRCoder.QRCode(qrCodeData)
+                ' Each module is drawn 20 pixels wide, so a 21-module code is 420 px across before
+                ' the quiet zone is added.
+                Dim qrImage As Bitmap = qrcode.GetGraphic(20)
+                QR_Img.Image = qrImage
+            Else
+                QR_Img.Image = Nothing
+            End If
+
+        Catch ex As Exception
+            ' This runs on every keystroke, so a failure is shown as a message and the form stays
+            ' usable.
+            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
+        End Try
+    End Sub
+
+#End Region
+
+
+#Region "Save Settings"
+    Private Sub ButSavClos_Click(e As Object, n As EventArgs) Handles ButSavClos.Click
+
+        ' Any other value here at the end shows that message and keeps the window open instead of
+        ' closing it.
+        MsgError = "No Error"
+        Me.DialogResult = DialogResult.OK
+
+        ' هنا تم وضع التحويل للقيم المطلوبة ضبطها لتمريرها الى المودول العام لكي لا يؤثر على الاداء
+        MySettings.Comp = CodD.Text
+        ' Values are converted once here and put in the shared settings, so other code does not
+        ' re-read the controls.
+        MySettings.Ramz = Convert.ToInt32(NumM.Value)
+        MySettings.SandPrice = Convert.ToDouble(SecWaTx.Value)
+        MySettings.Tax = Convert.ToDouble(TaxTx.Value)
+        MySettings.Dofat = Convert.ToInt32(DofatInt.Value)
+        MySettings.Akod = Convert.ToInt32(AkodEndInt.Value)
+        ' select currency 1 as letter or sympol
+        MySettings.Currency1 = Currency1.Text
+        ' select currency 2 as letter or sympol
+        MySettings.Currency2 = Currency2.Text
+        ' this for print akod or sand
+        MySettings.SubPrint = CInt(MySubCb.Checked)
+
+        'Print Akod
+        If PrintAkodCB.Text <> Ln(212006) Then
+            MySettings.iniFile.WriteString(Ln(211080), Ln(212046), PrintAkodCB.Text)
+        Else
+            MySettings.iniFile.WriteString(Ln(211080), Ln(212046), "")
+        End If
+        'print Sand
+        If PrintSandCB.Text <> Ln(212006) Then
+            MySettings.iniFile.WriteString(Ln(211126), Ln(212046), PrintSandCB.Text)
+        Else
+            MySettings.iniFile.WriteString(Ln(211126), Ln(212046), "")
+        End If
+        'print report
+        If PrintReportCB.Text <> Ln(212006) Then
+            MySettings.iniFile.WriteString(Ln(141010), Ln(212046), PrintReportCB.Text)
+        Else
+            MySettings.iniFile.WriteString(Ln(141010), Ln(212046), "")
+        End If
+
+        'print roler for akod and sand: Akod conisl Sand Conisl
+        MySettings.iniFile.WriteBoolean(Ln(211080), Ln(211106), AkodRolerCB.Checked)
+        MySettings.iniFile.WriteBoolean(Ln(211126), Ln(211152), SandRolerCB.Checked)
+
+        'save the currencies
+        MySettings.iniFile.WriteString(Ln(141166), Ln(208288), MySettings.Currency2)
+        MySettings.iniFile.WriteString(Ln(141166), Ln(208380), MySettings.Currency1)
+
+        'this settings for style print
+        MySettings.iniFile.WriteInteger(Ln(141166), Ln(212920), MySettings.SubPrint)
+        MySettings.iniFile.WriteBoolean(Ln(141166), Ln(211172), AkodEndCB.Checked)
+        MySettings.iniFile.WriteInteger(Ln(141166), Ln(212940), MySettings.Akod)
+        MySettings.iniFile.WriteBoolean(Ln(141166), Ln(211200), DofatCB.Checked)
+        MySettings.iniFile.WriteInteger(Ln(141166), Ln(207488), MySettings.Dofat)
+        'this show data comiso when print sand
+        MySettings.iniFile.WriteBoolean(Ln(141166), Ln(211224), DataComCB.Checked)
+        MySettings.iniFile.WriteBoolean(Ln(141166), Ln(211250), MalkSandCB.Checked)
+        ' The key carries the current language number, so each language keeps its own Hijri
+        ' choice.
+        MySettings.iniFile.WriteBoolean(Ln(141166), Ln(212958) & CStr(MySettings.NumLang), HigryRB.Checked)
+        MySettings.iniFile.WriteString(Ln(141166), Ln(211278), DatFormatCB.Text)
+        MySettings.iniFile.WriteBoolean(Ln(141166), Ln(211302), BuckpCB.Checked)
+        MySettings.iniFile.WriteString(Ln(141166), Ln(208788), CStr(PirodCopy.Value))
+        MySettings.iniFile.WriteString(Ln(211324), Ln(197562), PatchBukbTx.Text)
+
+        'these settings for save in sand table
+        MySettings.iniFile.WriteString(Ln(141166), Ln(207706) & CStr(MySettings.NumLang), CStr(TaxTx.Value))
+        MySettings.iniFile.WriteBoolean(Ln(141166), Ln(211368), SoundCB.Checked)
+        MySettings.iniFile.WriteString(Ln(141166), Ln(208042), PatchSound.Text)
+        MySettings.iniFile.WriteBoolean(Ln(141166), Ln(141198), AskClose.Checked)
+
+        MySettings.iniFile.WriteBoolean(Ln(141166), Ln(211392), Response_no.Checked)
+        MySettings.iniFile.WriteBoolean(Ln(141166), Ln(211416), UpdateAppCB.Checked)
+
+
+        'this settings for sand note and title
+        MySettings.iniFile.WriteString(Ln(211126), Ln(211438), EsalTitlTx.Text)
+        'add album
+        MySettings.AddAlbum = path_album.Text
+        MySettings.iniFile.WriteString(Ln(2502), Ln(211344), MySettings.AddAlbum)
+
+        MySettings.iniFile.WriteString(Ln(211126), Ln(211484), EsalNoteTx.Text)
+        MySettings.iniFile.WriteBoolean(Ln(141166), Ln(208140), Comssion.Checked)
+        MySettings.iniFile.WriteString(Ln(212980), Ln(213000), CStr(MySettings.SandPrice))
+        MySettings.iniFile.WriteString(Ln(141166), Ln(195118), MySettings.Comp)
+        MySettings.iniFile.WriteInteger(Ln(141166), Ln(195140), MySettings.Ramz)
+        MySettings.iniFile.WriteBoolean(Ln(141166), Ln(206852), QR_Sa.Checked)
+        ' SelectedIndex is -1 when no currency is chosen, and that value is stored as it is.
+        MySettings.iniFile.WriteInteger(Ln(141166), Ln(208714), CurCbox.SelectedIndex)
+
+        'Save data changed by user
+        Using myLoadForm = New WaitForm(AddressOf myRegFormat)
+            ' ShowDialog blocks until the wait form finishes, so the registry writes below run
+            ' only after it.
+            myLoadForm.ShowDialog(Me)
+        End Using
+
+        Dim nsetdatef As String = Ln(191364)
+        Dim nsetdatem As String = Ln(213014)
+
+        ' When Hijri is not chosen, the Gregorian pair of date formats replaces the Hijri
+        ' defaults.
+        If HigryRB.Checked = False Then
+            nsetdatef = Ln(128898)
+            nsetdatem = Ln(213028)
+        End If
+
+        ' These registry values set the system date format. The display format follows the combo
+        ' box text.
+        My.Computer.Registry.SetValue(Ln(213050), Ln(213144), Ln(210752))
+        My.Computer.Registry.SetValue(Ln(213050), Ln(213164), nsetdatef)
+        My.Computer.Registry.SetValue(Ln(213194), Ln(213302), nsetdatem)
+        My.Computer.Registry.SetValue(Ln(213050), Ln(213322), DatFormatCB.Text)
+        MySettings.DatB = DatFormatCB.Text
+        If MsgError <> "No Error" Then
+            MsgBox(MsgError, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
+        Else
+            Me.Close()
+        End If
+
+    End Sub
+#End Region
+
+
+#Region "Tab Key To Change Focus"
+
+    Private Sub EnterAsTab_KeyDown(e As Object, n As KeyEventArgs)
+        On Error Resume Next
+        Select Case n.KeyCode
+            Case Keys.Enter
+                ' Enter moves focus like Tab on every control except the one named here.
+                ' SuppressKeyPress keeps Enter from reaching the control itself.
+                If Me.ActiveControl.Name <> Ln(207284) Then
+                    n.SuppressKeyPress = True
+                    SendKeys.Send(Ln(132770))
+                End If
+        End Select
+    End Sub
+
+    Private Sub CodD_MouseHover(e As Object, n As EventArgs) Handles CodD.MouseHover
+        On Error Resume Next
+        Me.ToolTip1.SetToolTip(CodD, Ln(210752))
+    End Sub
+
+    Private Sub NumM_MouseUp(e As Object, n As MouseEventArgs) Handles NumM.MouseUp
+        On Error Resume Next
+        Me.ToolTip1.SetToolTip(NumM, Ln(213346))
+    End Sub
+
+#End Region
+
+    Private Sub EmptyHandler1(e As Object, n As EventArgs)
+
+    End Sub
+
+    Private Sub EmptyHandler2(e As Object, n As EventArgs)
+
+    End Sub
+End Class

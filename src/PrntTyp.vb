@@ -1,0 +1,49 @@
+Public Class PrntTyp
+    Public Sub New()
+        MyBase.New
+        InitializeComponent()
+    End Sub
+
+    Public Sub New(ByVal methodName As String, ByVal size As Size, ByVal location As Point, ByVal formStartPosition As FormStartPosition)
+        MyBase.New
+        InitializeComponent()
+        Frm_MethodName = methodName
+        Frm_Size = size
+        Frm_Location = location
+        Frm_StartPosition = formStartPosition
+    End Sub
+
+    ''' <summary>
+    ''' Returns OK rather than Yes; callers must check for DialogResult.OK.
+    ''' </summary>
+    Private Sub Ok_Button_Click(sender As Object, e As EventArgs) Handles OK_Button.Click
+        Me.DialogResult = Windows.Forms.DialogResult.OK
+        Me.Close()
+    End Sub
+
+    Private Sub NO_Button_Click(sender As Object, e As EventArgs) Handles NO_Button.Click
+        Me.DialogResult = Windows.Forms.DialogResult.No
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Esc also returns Ignore, because this is the form's CancelButton.
+    ''' </summary>
+    Private Sub Cancel_Button_Click(sender As Object, e As EventArgs) Handles Cancel_Button.Click
+        Me.DialogResult = Windows.Forms.DialogResult.Ignore
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Reapplies the theme so the buttons use the colours current when shown, not those read at
+    ''' construction.
+    ''' </summary>
+    Private Sub PrntTyp_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
+        OK_Button.BackColor = My_Color
+        NO_Button.BackColor = My_Color
+        Cancel_Button.BackColor = My_Color
+        OK_Button.ForeColor = LabelForColor
+        NO_Button.ForeColor = LabelForColor
+        Cancel_Button.ForeColor = LabelForColor
+    End Sub
+End Class

@@ -1,0 +1,181 @@
+Imports System.Data.SqlClient
+Imports System.Management
+Imports System.Security.Cryptography
+Imports QRCoder
+Partial Public Class ReqAqar
+    Inherits System.Windows.Forms.Form
+
+    Private ReadOnly Qury As ClssQyery
+    ''' <summary>
+    ''' Nw is True for browsing and False while adding or editing; Dm is its opposite. A button
+    ''' changes only if the user holds its permission code, so buttons without one keep the state
+    ''' set before the call.
+    ''' </summary>
+    Private Sub FormOpt(ByVal Nw As Boolean, ByVal Dm As Boolean)
+        Try
+            ' Close does not leave this method, so the remaining lines still run for a user
+            ' without this code.
+            If UserPrmsn.Contains("229554") = False Then Me.Close()
+            If UserPrmsn.Contains("229582") = True Then BNew.Enabled = Nw
+            If UserPrmsn.Contains("229608") = True Then BEdt.Enabled = Nw
+            If UserPrmsn.Contains("229634") = True Then BDelt.Enabled = Nw
+            If UserPrmsn.Contains("229660") = True Then
+                BFind.Enabled = Nw
+                Tnql.Enabled = Nw
+            End If
+            If UserPrmsn.Contains("229690") = True Then BPrnt.Enabled = Nw
+            BSav.Enabled = Dm
+            OrderNoTx.ReadOnly = Nw
+            NamArTx.ReadOnly = Nw
+            NationCb.Enabled = Dm
+            DatDP.Enabled = Dm
+            MobilTx.ReadOnly = Nw
+            EmilTx.ReadOnly = Nw
+            CountryCb.Enabled = Dm
+            CityCb.Enabled = Dm
+            AqarTypCb.Enabled = Dm
+            WaghhCB.Enabled = Dm
+            AqarStatCB.Enabled = Dm
+            AqarGhrdTx.ReadOnly = Nw
+            EgarPricTx.ReadOnly = Nw
+            RomAddTx.Enabled = Dm
+            MesahTx.ReadOnly = Nw
+            WsfTx.ReadOnly = Nw
+            Add_New.Text = ""
+            DatTx.Visible = Nw
+            TypFld.Enabled = Nw
+            TypSerch.Enabled = Nw
+            SerchTx.ReadOnly = Dm
+            ' The exit button's caption depends on whether a record is being entered.
+            If BSav.Enabled = True Then
+                BExt.Text = "خروج"
+            Else
+                BExt.Text = "عودة"
+            End If
+            ' The city selection is read here and set again at the end. An empty selection reads
+            ' as 0.
+            Dim SelectedCityId As Integer = CType(CityCb.SelectedValue, Integer)
+            If Nw Then
+                ImgOpnDlg.Filter = ""
+            Else
+                ImgOpnDlg.Filter = "ملفات الصور|*" & CStr(ToNum(CStr(CountryCb.SelectedValue), 0)) & ""
+            End If
+            CityCb.SelectedValue = SelectedCityId
+
+        Catch ex As Exception
+            MsgBox(ex.Message, vbInformation + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
+        End Try
+
+    End Sub
+    ''' <summary>
+    ''' Maps each listed property type in TypTx to one of three categories. Any other text leaves
+    ''' AqarTypCb unchanged.
+    ''' </summary>
+    Private Sub FunctAqarTyp()
+        On Error Resume Next
+        If TypTx.Text = "منزل" Then
+            AqarTypCb.Text = "سكني"
+        ElseIf TypTx.Text = "شقة" Then
+            AqarTypCb.Text = "سكني"
+        ElseIf TypTx.Text = "عمارة" Then
+            AqarTypCb.Text = "سكني"
+        ElseIf TypTx.Text = "ملحق" Then
+            AqarTypCb.Text = "سكني"
+        ElseIf TypTx.Text = "كامل" Then
+            AqarTypCb.Text = "سكني"
+        ElseIf TypTx.Text = "استراحة" Then
+            AqarTypCb.Text = "سكني"
+        ElseIf TypTx.Text = "فيلا" Then
+            AqarTypCb.Text = "سكني"
+        ElseIf TypTx.Text = "مؤجر" Then
+            AqarTypCb.Text = "سكني"
+        ElseIf TypTx.Text = "محل" Then
+            AqarTypCb.Text = "تجاري"
+        ElseIf TypTx.Text = "عقار" Then
+            AqarTypCb.Text = "تجاري"
+        ElseIf TypTx.Text = "مكتب" Then
+            AqarTypCb.Text = "تجاري"
+        ElseIf TypTx.Text = "مستودع" Then
+            AqarTypCb.Text = "تجاري"
+        ElseIf TypTx.Text = "معرض" Then
+            AqarTypCb.Text = "تجاري"
+        ElseIf TypTx.Text = "سوق" Then
+            AqarTypCb.Text = "تجاري"
+        ElseIf TypTx.Text = "أرض" Then
+            AqarTypCb.Text = "أرض"
+        End If
+    End Sub
+    Private Sub ShowHide()
+        ' The table is cleared first so rows deleted since the last fill do not stay in the list.
+        ATHnwDS1.ReqAqar.Rows.Clear()
+        ATHrQygReq.SelectCommand.Connection = ConOne
+        ' Only requests of the current branch are loaded. The ViewRowsSql text goes straight after
+        ' SELECT.
+        ATHrQygReq.SelectCommand.CommandText = "SELECT " & ViewRowsSql("Br") & " ReqAqr.NumId, ReqAqr.NationId, ATHr2pNatn.Natiar, ReqAqr.OrderNo, ReqAqr.OrderDate, ReqAqr.ContAR, ReqAqr.Mobile, ReqAqr.Email, ReqAqr.ContCount, ReqAqr.ContCity," &
+            " ReqAqr.ContTyp, ReqAqr.ContStat, ReqAqr.T," &
+            " ReqAqr.Price, ReqAqr.Rmad, ReqAqr.RmadObject, ReqAqr.Mesah, ReqAqr.Wsf, ReqAqr.NtYear, ReqAqr.Msrum FROM  ReqAqr LEFT OUTER JOIN" &
+            " ATHr2pNatn ON ReqAqr.NationId = ATHr2pNatn.Nid where ReqAqr.Br = " & BranchNo
+        ATHrQygReq.Fill(ATHnwDS1.ReqAqar)
+
+    End Sub
+    Private Sub ReqAqar_Load(sender As Object, e As EventArgs)
+        Try
+            ATHrQygNat.SelectCommand.Connection = ConOne
+            ATHrQygCit.SelectCommand.Connection = ConOne
+            ATHrQygCit.SelectCommand.CommandText = "SELECT CityRemrk, GId, CountId, CityArName FROM ATHr2pCity"
+            ATHrQygNat.SelectCommand.CommandText = "SELECT Nid, Natiar FROM  ATHr2pNatn"
+            ' All actions start disabled, so FormOpt turns on only those the user is permitted.
+            BNew.Enabled = False
+            BEdt.Enabled = False
+            BDelt.Enabled = False
+            BFind.Enabled = False
+            Tnql.Enabled = False
+            BPrnt.Enabled = False
+
+            ViowRowLbl.Text = ViewRowsTxt("Br")
+
+            ShowHide()
+
+            ATHrQygNat.Fill(ATHnwDS1.Countries)
+            ATHrQygCit.Fill(ATHnwDS1.Cities)
+            FormOpt(True, False)
+            FunctAqarTyp()
+            ' With no request in this branch, the form opens straight into a new record.
+            If ReqAqrBS.Count = 0 Then BNew.PerformClick()
+        Catch EX As Exception
+            MsgBox(EX.Message, vbInformation + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
+        End Try
+    End Sub
+    Private Sub BNew_Click(sender As Object, e As EventArgs) Handles BNew.Click
+        Try
+            ' This takes the highest order number already used in this branch.
+            Dim NewNum As String = Qury.TxtFn("SELECT OrderNo from ReqAqr where Br = " & BranchNo & " order by OrderNo " & "DESC", False)
+            ReqAqrBS.AddNew()
+            DatDP.Checked = False
+            Add_New.Text = "إضافة سجل جديد"
+            ' An empty EditOrderNo marks an added record. BEdt_Click stores the number shown
+            ' before editing.
+            EditOrderNo = ""
+            NamArTx.Focus()
+            FormOpt(False, True)
+            ' Only the numeric part is incremented and the surrounding text is kept. For example,
+            ' if NumPart yields 41 from A41, the new number is A42.
+            OrderNoTx.Text = Replace(NewNum, NumPart(NewNum), CStr(ToNum(NumPart(NewNum), 0) + 1))
+        Catch ex As Exception
+            ' Any failure while deriving the number starts it at 1.
+            OrderNoTx.Text = 1
+        End Try
+    End Sub
+
+    Private EditOrderNo As String
+    Private Sub BEdt_Click(sender As Object, e As EventArgs) Handles BEdt.Click
+        Try
+            EditOrderNo = OrderNoTx.Text
+            FormOpt(False, True)
+            Add_New.Text = "تعديل بيانات"
+        Catch ex As Exception
+            MsgBox(ex.Message, vbInformation + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
+        End Try
+    End Sub
+
+End Class

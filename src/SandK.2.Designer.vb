@@ -1,0 +1,49 @@
+Partial Class SandK
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TolBtn As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BNew As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BSav As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BEdt As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BDelt As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BFind As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BPrnt As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BExt As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tnql As System.Windows.Forms.BindingNavigator
+    Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents Add_New As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents MovFrst As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Movprv As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MovNxt As System.Windows.Forms.ToolStripButton
+    Friend WithEvents MovLast As System.Windows.Forms.ToolStripButton
+    Friend WithEvents SandBS As System.Windows.Forms.BindingSource
+    Friend WithEvents SandNoTx As System.Windows.Forms.TextBox
+    Friend WithEvents DatDP As System.Windows.Forms.DateTimePicker
+    Friend WithEvents DatTx As System.Windows.Forms.TextBox
+    Friend WithEvents SheqNoTx As System.Windows.Forms.TextBox
+    Friend WithEvents SheqDatDP As System.Windows.Forms.DateTimePicker
+    Friend WithEvents SheqDatTx As System.Windows.Forms.TextBox
+    Friend WithEvents MoqablTx As System.Windows.Forms.TextBox
+    Friend WithEvents AkdNoTx As System.Windows.Forms.TextBox
+    Friend WithEvents DofatNoTx As System.Windows.Forms.TextBox
+    Friend WithEvents AmelNoTX As System.Windows.Forms.TextBox
+    Friend WithEvents AmelNamATX As System.Windows.Forms.TextBox
+    Friend WithEvents T9S As ZenmeRixDataSet
+    Friend WithEvents MalkNamATX As System.Windows.Forms.TextBox
+    Friend WithEvents MalkNoTX As System.Windows.Forms.TextBox
+    Friend WithEvents AqarNamATX As System.Windows.Forms.TextBox
+    Friend WithEvents AqarNoTX As System.Windows.Forms.TextBox
+    Friend WithEvents NamTx As System.Windows.Forms.TextBox
+    Friend WithEvents MontTX As System.Windows.Forms.TextBox
+    Friend WithEvents Botn_Bros2 As System.Windows.Forms.Button
+    Friend WithEvents Botn_Bros3 As System.Windows.Forms.Button
+    Friend WithEvents Botn_Bros4 As System.Windows.Forms.Button
+End Class

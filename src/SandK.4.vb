@@ -1,0 +1,220 @@
+Partial Public Class SandK
+    Inherits System.Windows.Forms.Form
+
+    Private ReadOnly pPX1g6I9pkk As ClssQyery
+    Private RYh1gq2rcXk As String
+    Private yhJ1geOByUM As Double
+    Private rwe1gRvPmZl As String
+    Private qJP1gQyNMZZ As Double
+    Private AXS1g5smVaN As Double
+    Private rP71gCH6Bbj As Integer
+    Private Sub FillBrosMulti()
+        Try
+            ' Every field and total is reset even when the dialog is cancelled, so a cancel leaves
+            ' zero amounts.
+            AkdNoTx.Text = ""
+            DofatIDTx.Text = ""
+            DofatNoTx.Text = ""
+            AmelIDTx.Text = ""
+            AmelNoTX.Text = ""
+            AmelNamATX.Text = ""
+            MalkIDTx.Text = ""
+            MalkNoTX.Text = ""
+            MalkNamATX.Text = ""
+            AqarIDTx.Text = 0
+            AqarIDTx.Text = ""
+            AqarNoTX.Text = ""
+            AqarNamATX.Text = ""
+            NamTx.Text = ""
+            TypTx.Text = ""
+            MoqablTx.Text = ""
+            EgarNoTaxTx.Text = 0
+            qJP1gQyNMZZ = 0
+            AXS1g5smVaN = 0
+            rP71gCH6Bbj = 0
+            If My.Forms.BrosMulti.DialogResult = System.Windows.Forms.DialogResult.OK Then
+                ' A selection string of one character or less is treated as nothing chosen.
+                If My.Forms.BrosMulti.BrosIdMultiPub.Length > 1 Then
+                    Dim cntr As Integer = 0
+                    Dim Rw As String = ""
+                    Dim BrArr As String() = My.Forms.BrosMulti.BrosIdMultiPub.Split(","c)
+                    For Each Rw In BrArr
+                        ' Empty entries from trailing or doubled commas are skipped.
+                        If Rw.Length > 0 Then
+                            ' Only records with EgarTyp 3 are filled in. Any other id, including
+                            ' one that fails to parse and becomes 0, is counted in rP71gCH6Bbj and
+                            ' reported as unpaid.
+                            If Not pPX1g6I9pkk.IntFn("Select count(BrosId) from dbo.TblBros
+                            Where Id = " & ToInt(Replace(Rw, My.Forms.BrosMulti.TypBrosPub, ""), 0) & "
+                            and EgarTyp = 3", False) < 1 Then
+                                pPX1g6I9pkk.RunQuery("Select * From dbo.TblBros
+                                  Where Id = " & ToInt(Replace(Rw, My.Forms.BrosMulti.TypBrosPub, ""), 0) & "", False)
+                                ' Fill Bros Info
+                                Dim BrosRw As DataRow
+                                BrosRw = pPX1g6I9pkk.Tbl.Rows.Item(0)
+
+                                Dim Cn As String = ""
+                                Dim Cn2 As String = ""
+                                ' Only the first accepted record sets the tenant, owner and
+                                ' property fields. Later records add "-" separators and set
+                                ' AqarIDTx to 0, which marks that several properties are combined.
+                                If cntr > 0 Then
+                                    Cn = "-"
+                                    Cn2 = "_"
+                                    AqarIDTx.Text = 0
+                                ElseIf cntr = 0 Then
+                                    AmelIDTx.Text = BrosRw("AmelId").ToString
+                                    AmelNoTX.Text = BrosRw("AmelNo").ToString
+                                    AmelNamATX.Text = BrosRw("AmelNamA").ToString
+
+                                    NamTx.Text = AmelNamATX.Text
+                                    MalkIDTx.Text = BrosRw("MalkId").ToString
+                                    MalkNoTX.Text = BrosRw("MalkNo").ToString
+                                    MalkNamATX.Text = BrosRw("MalkNamA").ToString
+
+                                    DofatIDTx.Text = 0
+                                    AqarIDTx.Text = BrosRw("AqarId").ToString
+                                    TypTx.Text = My.Forms.BrosMulti.TypBrosPub
+                                    AqarNoTX.Text = My.Forms.BrosMulti.AqarNoBrosPub
+                                    AqarNamATX.Text = My.Forms.BrosMulti.AqarNamBrosPub
+                                End If
+                                AkdNoTx.Text &= Cn & BrosRw("AqdNo").ToString
+                                AqarIdMultiTx.Text &= TypTx.Text & BrosRw("AqarId").ToString & "_"
+                                DofatIDMultiTx.Text &= "/" & BrosRw("EgarId").ToString & "_"
+                                DofatNoTx.Text &= Cn & BrosRw("EgarNo").ToString
+
+                                qJP1gQyNMZZ += ToDbl(BrosRw("EgarVat").ToString)
+                                AXS1g5smVaN += ToDbl(BrosRw("MountEgarNoVat").ToString)
+                                cntr += 1
+                            Else
+                                rP71gCH6Bbj += 1
+                            End If
+                        End If
+                    Next
+                    MoqablTx.Text = "اخلاء " & DofatNoTx.Text & " بالايجار الي المستأجر " & AqarNamATX.Text & " بمقابل عقد ايجار رقم " & AkdNoTx.Text
+                End If
+            End If
+            ' The amount without VAT is the summed MountEgarNoVat minus the summed EgarVat. For
+            ' example, 1150 and 150 give 1000 before formatting to two decimals.
+            EgarNoTaxTx.Text = FormatNumber(AXS1g5smVaN - qJP1gQyNMZZ, 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
+            VatTaxTx.Text = FormatNumber(qJP1gQyNMZZ, 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
+            MountTx.Text = FormatNumber(AXS1g5smVaN, 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
+            yhJ1geOByUM = MountTx.Text
+            ' This message is shown only when at least one record was left out.
+            If rP71gCH6Bbj > 0 Then mcP.clsMessageBox("يوجد عدد " & rP71gCH6Bbj & " متبرع تم استبعادة من المتبرعين لعدم دفع كمبيالة الايجار ", False, False, My.Resources.MsgInfo, Color.Blue)
+
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, My.Forms.MainAqar.Text)
+        End Try
+    End Sub
+    Private Sub SndKabdTblAdpFill()
+
+        ' The table is cleared first because Fill adds to the rows already there.
+        Snd_Kabd.Snd_Kabd.Rows.Clear()
+        SndKabdTblAdp.SelectCommand.Connection = SqlCon
+        SndKabdTblAdp.SelectCommand.CommandText = "Select * From dbo.TblKabd AS B
+         Where B.Typ=4 and B." & FldNam("CmpId") & " = " & CmpIDPub & idsnd & " Order By Id"
+        SndKabdTblAdp.Fill(Snd_Kabd.Snd_Kabd)
+    End Sub
+    Private Sub SandK_Load(e As Object, n As EventArgs)
+        Try
+            OfoloatMenu.Renderer = New ToolStripProfessionalRenderer(New ControlDarkCls)
+            BrosDataMenu.Renderer = New ToolStripProfessionalRenderer(New ControlDarkCls)
+            Snd_Kabd.Bank.Rows.Clear()
+            BankCashTblAdp.SelectCommand.Connection = SqlCon
+            BankCashTblAdp.SelectCommand.CommandText = "Select * From dbo.TblBank Order By Id"
+            BankCashTblAdp.Fill(Snd_Kabd.Bank)
+            BNew.Enabled = False
+            BEdt.Enabled = False
+            BDelt.Enabled = False
+            BFind.Enabled = False
+            Tnql.Enabled = False
+            BPrnt.Enabled = False
+            If PayWayCB.Text = "نقدا" Then
+                PayWayCBFn(False)
+            Else
+                PayWayCBFn(True)
+            End If
+            ViowRowLbl.Text = ViowRowFn("Id")
+            SndKabdTblAdpFill()
+            BindingNavigation(True, False)
+            If snd_kabdBind.Count = 0 Then
+                BNew.PerformClick()
+            Else
+                ' A position past the end is clamped to the last row. Because the fill is ordered
+                ' by Id, that row is the highest voucher.
+                snd_kabdBind.Position = snd_kabdBind.Count
+            End If
+            TaxLb.Text = "نسبة الضريبة : " & VatPercentPub & " % "
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, My.Forms.MainAqar.Text)
+        End Try
+    End Sub
+    Private Sub BNew_Click(e As Object, n As EventArgs) Handles BNew.Click
+        Try
+            ' The maximum is read before AddNew, so the blank row being added cannot affect it.
+            Dim Rw As String = pPX1g6I9pkk.TxtFn("Select isNUll(Max(Id),0) as SandNo From dbo.TblKabd  Where CmpId= " & CmpIDPub &
+                                     " and typ =4", False)
+            snd_kabdBind.AddNew()
+            Add_New.Text = "اضافة عقد "
+
+            rwe1gRvPmZl = ""
+            DatDP.Value = Today
+            RYh1gq2rcXk = ""
+
+            AkdNoTx.Focus()
+
+            PayWayCB.SelectedIndex = 0
+            BindingNavigation(False, True)
+            ' Only the numeric part of the highest Id is incremented. For example, "17" becomes
+            ' "18", and 0 from an empty table becomes "1".
+            SandNoTx.Text = Replace(Rw, NumPart(Rw), CStr(ToInt(NumPart(Rw), 0) + 1))
+            Botn_Bros2.Focus()
+
+            EgarNoTaxTx.Text = 0
+        Catch ex As Exception
+            ' Any failure while preparing the new voucher falls back to number 1 and shows no
+            ' message.
+            SandNoTx.Text = "1"
+        End Try
+    End Sub
+    Private Sub UpdateFindButton(e As Object, n As EventArgs)
+        Try
+            ' An empty filter means all vouchers are listed, so the button offers the last one.
+            ' Errors here are ignored.
+            If snd_kabdBind.Filter = "" Then
+                BFind.Text = "عرض اخر سند"
+                BFind.BackColor = LastSandClr
+            Else
+                BFind.Text = "عرض السند"
+                BFind.BackColor = SandClr
+            End If
+        Catch
+        End Try
+    End Sub
+
+#Region "Functions & Sub"
+    Private Sub BEdt_Click(e As Object, n As EventArgs) Handles BEdt.Click
+        Try
+            ' These values are held before the boxes become editable, so the number, amount and
+            ' payment ids from before the edit stay available.
+            RYh1gq2rcXk = SandNoTx.Text
+            yhJ1geOByUM = MountTx.Text
+            rwe1gRvPmZl = DofatIDMultiTx.Text
+            BindingNavigation(False, True)
+
+            Add_New.Text = " تعديل عقد "
+            ' The date picker is checked only when the stored text is a valid date.
+            If IsDate(DatTx.Text) Then
+                DatDP.Checked = True
+            Else
+                DatDP.Checked = False
+            End If
+            If IsDate(SheqDatTx.Text) Then SheqDatDP.Checked = True Else SheqDatDP.Checked = False
+
+        Catch Ex As Exception
+            MsgBox(Ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, My.Forms.MainAqar.Text)
+        End Try
+    End Sub
+#End Region
+End Class

@@ -1,0 +1,50 @@
+Partial Class ServcFil
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TolBtn As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BNew As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BSav As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BEdt As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BDelt As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BFind As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BPrnt As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BExt As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tnql As System.Windows.Forms.BindingNavigator
+    Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents Add_New As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents MovFrst As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Movprv As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MovNxt As System.Windows.Forms.ToolStripButton
+    Friend WithEvents MovLast As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ServcBS As System.Windows.Forms.BindingSource
+    Friend WithEvents KhadmaIDTx As System.Windows.Forms.TextBox
+    Friend WithEvents DatDP As System.Windows.Forms.DateTimePicker
+    Friend WithEvents DatTx As System.Windows.Forms.TextBox
+    Friend WithEvents AmelIDTx As System.Windows.Forms.TextBox
+    Friend WithEvents AqarIDTx As System.Windows.Forms.TextBox
+    Friend WithEvents MalkIDTx As System.Windows.Forms.TextBox
+    Friend WithEvents MountTx As System.Windows.Forms.TextBox
+    Friend WithEvents ByanTx As System.Windows.Forms.TextBox
+    Friend WithEvents TypTx As System.Windows.Forms.TextBox
+    Friend WithEvents AmelNoTX As System.Windows.Forms.TextBox
+    Friend WithEvents AmelNamATX As System.Windows.Forms.TextBox
+    Friend WithEvents ZenmeRixDataSet As ZenmeRixDataSet
+    Friend WithEvents MalkNamATX As System.Windows.Forms.TextBox
+    Friend WithEvents MalkNoTX As System.Windows.Forms.TextBox
+    Friend WithEvents AqarNamATX As System.Windows.Forms.TextBox
+    Friend WithEvents AqarNoTX As System.Windows.Forms.TextBox
+    Friend WithEvents MontTX As System.Windows.Forms.TextBox
+    Friend WithEvents AmelBros As System.Windows.Forms.Button
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents ToolStripTextBox1 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents OleDbCommand1 As System.Data.OleDb.OleDbCommand
+End Class
