@@ -17,13 +17,13 @@ Partial Class Akod
     Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents MovNxt As System.Windows.Forms.ToolStripButton
     Friend WithEvents MovLast As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ZenmeRixDataSet1 As ZenmeRix.ZenmeRixDataSet
+    Friend WithEvents ZenmeRixDataSet As ZenmeRix.ZenmeRixDataSet
     Friend WithEvents ToolStripTextBox1 As System.Windows.Forms.ToolStripTextBox
-    Friend WithEvents AkodBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents OleDbSelectCommand1 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbInsertCommand1 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbUpdateCommand1 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbDeleteCommand1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents AkodTableBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents SelectCommand As System.Data.OleDb.OleDbCommand
+    Friend WithEvents InsertCommand As System.Data.OleDb.OleDbCommand
+    Friend WithEvents UpdateCommand As System.Data.OleDb.OleDbCommand
+    Friend WithEvents DeleteCommand As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbDataAdapter1 As System.Data.OleDb.OleDbDataAdapter
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents AkdNoTx As System.Windows.Forms.TextBox

@@ -13,7 +13,7 @@ Partial Public Class Akod
 #End Region
 
     Public Sub New()
-        aP1ImJKeQ6p()
+        InitializeComponent()
     End Sub
 
     'Form overrides dispose to clean up the component list.
@@ -21,8 +21,8 @@ Partial Public Class Akod
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         Try
             ' Skipped when called from the finalizer or when no container was ever created.
-            If disposing AndAlso SYDI6cplIFQ IsNot Nothing Then
-                SYDI6cplIFQ.Dispose()
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
             End If
         Finally
             ' Runs in Finally so the base form is still disposed even when disposing the component

@@ -23,16 +23,16 @@ Partial Public Class Akod
     Private Sub SetComponents(ByVal IsReadOnly As Boolean, ByVal FuturEnabled As Boolean)
         Try
 
-            If Not Perm.Contains(iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(214128)) Then
+            If Not SettForm.SignAqar.Contains(iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(214128)) Then
                 Me.Close()
             End If
-            If Perm.Contains(iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(230354)) Then
+            If SettForm.SignAqar.Contains(iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(230354)) Then
                 Me.BReNew.Enabled = IsReadOnly
             End If
-            If Perm.Contains(iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(230400)) Then
+            If SettForm.SignAqar.Contains(iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(230400)) Then
                 Me.ButAkdEnd.Enabled = IsReadOnly
             End If
-            If Perm.Contains(iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(230378)) Then
+            If SettForm.SignAqar.Contains(iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(230378)) Then
                 Me.BPrnt.Enabled = IsReadOnly
             End If
             Me.BNew.Enabled = IsReadOnly
@@ -70,7 +70,7 @@ Partial Public Class Akod
                 Me.a5AIHWoiyiQ = ToDbl(Me.MonteTx.Text)
                 Me.jxvIHBnOKTG = ToDbl(Me.VatTaxTx.Text)
                 Me.EgarNoTaxL.Text = iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(316642) + Me.EgarNoTaxTx.Text
-                Me.VatTaxL.Text = iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(139948) & VAT_PER & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(316666) & Me.jxvIHBnOKTG
+                Me.VatTaxL.Text = iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(139948) & VatPercent & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(316666) & Me.jxvIHBnOKTG
                 Me.MonteL.Text = iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(316678) & Me.a5AIHWoiyiQ
                 Me.EgarNoTaxTx.Text = 0
                 Me.VatTaxTx.Text = 0
@@ -82,7 +82,7 @@ Partial Public Class Akod
                 Me.a5AIHWoiyiQ = 0
                 Me.jxvIHBnOKTG = 0
                 Me.EgarNoTaxL.Text = iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(314122)
-                Me.VatTaxL.Text = iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(139948) & VAT_PER & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(139982)
+                Me.VatTaxL.Text = iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(139948) & VatPercent & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(139982)
                 Me.MonteL.Text = iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(136622)
             End If
 
@@ -107,24 +107,24 @@ Partial Public Class Akod
             Me.QXsIHrW13Zn = ""
             Dim PayCount As Integer = Me.x7hIHkibHrH.IntFn(iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(316732) & Me.DofatIDTx.Text, False)
             For i As Double = 0 To Me.UR3IHSVj1OA - 1
-                Dim pc As String = CStr(i + 1 + dozf(CStr(PayCount), 0))
+                Dim pc As String = CStr(i + 1 + ToInt(CStr(PayCount), 0))
                 Dim pDST As Date = DateAdd(Me.A0TIH9qf89F, Me.NVgIHdDp1fI * i, Me.qREIHD04OjC.Value)
-                Dim DateStr As String = pDST.ToString(DatFrm)
+                Dim DateStr As String = pDST.ToString(DateFmt)
                 If Me.zsJIHMnHekU = iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(139262) Then
                     pDST = DateAdd(Me.A0TIH9qf89F, Me.NVgIHdDp1fI * (i + 1), Me.qREIHD04OjC.Value)
                     pDST = pDST.AddDays(-1)
-                    DateEnd = pDST.ToString(DatFrm)
+                    DateEnd = pDST.ToString(DateFmt)
                 End If
-                Me.QXsIHrW13Zn &= iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(316836) & dozf(Me.DofatIDTx.Text, 0) & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130114) _
-                    & dozf(pc, 0) & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130114) & DateSql(DateStr, iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(142192)) & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130114) _
-                    & DateSql(DateEnd, iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(142192)) & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130120) & DateStr & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130128) _
+                Me.QXsIHrW13Zn &= iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(316836) & ToInt(Me.DofatIDTx.Text, 0) & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130114) _
+                    & ToInt(pc, 0) & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130114) & FormatDate(DateStr, iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(142192)) & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130114) _
+                    & FormatDate(DateEnd, iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(142192)) & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130120) & DateStr & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130128) _
                     & DateEnd & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(134918) & ToDbl(CStr(Me.SZQIHp7Dq1F)) & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130114) _
                     & ToDbl(CStr(Me.lJdIH3BGaIV)) & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(317054)
             Next
-            If Me.zsJIHMnHekU = iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(139262) Then DateEnd = Me.End_egarDP.Value.ToString(DatFrm)
+            If Me.zsJIHMnHekU = iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(139262) Then DateEnd = Me.End_egarDP.Value.ToString(DateFmt)
             If Me.AqarIdMultiTx.Text.Length > 1 Then
                 For Each Aq As String In AqarIdMultiTx.Text.Split(","c)
-                    Me.QXsIHrW13Zn &= iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(317064) & TypTx.Text & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(317086) & AkdNoTx.Text & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(317116) & dozf(Replace(Aq, TypTx.Text, ""), 0)
+                    Me.QXsIHrW13Zn &= iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(317064) & TypTx.Text & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(317086) & AkdNoTx.Text & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(317116) & ToInt(Replace(Aq, TypTx.Text, ""), 0)
                 Next
             End If
             Me.FlcIHlbNtPv = Me.x7hIHkibHrH.RunDml(Me.QXsIHrW13Zn, False)
@@ -133,11 +133,11 @@ Partial Public Class Akod
             Me.QXsIHrW13Zn = iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(317274) _
                 & ToDbl(CStr(((Me.eP3IHoMGX9S - Me.SZQIHp7Dq1F) * Me.UR3IHSVj1OA) + Me.SZQIHp7Dq1F)) & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(317338) _
                 & ToDbl(CStr(((Me.Mv3IHUfJuGf - Me.lJdIH3BGaIV) * Me.UR3IHSVj1OA) + Me.lJdIH3BGaIV)) & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(317364) _
-                & DateSql(DateEnd, iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(142192)) & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(317388) & DateEnd & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(142364) _
+                & FormatDate(DateEnd, iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(142192)) & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(317388) & DateEnd & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(142364) _
                 & CStr(LastID)
             If Me.x7hIHkibHrH.RunDml(Me.QXsIHrW13Zn, False) <> iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130146) Then Exit Sub
 
-            btmam = True
+            NewRunning = True
         Catch ex As Exception
             Me.FlcIHlbNtPv = ex.Message
         End Try

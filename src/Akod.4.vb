@@ -1,7 +1,7 @@
 Partial Public Class Akod
     Inherits System.Windows.Forms.Form
 
-    Private ReadOnly cls As ClssQyery
+    Private ReadOnly cls As New ClssQyery
     Dim SelectQ As String
     Dim Result As String
     Dim AkodNo, AkodMode As String
@@ -21,120 +21,121 @@ Partial Public Class Akod
     Dim VatTax As Double
     Dim OldEgar As Double
     Dim OldVat As Double
+    Dim NewRunning, MultiUpdate As Boolean
 
     Private Sub Insertako(e As String, n As Integer)
         Try
             NewRunning = False
             AkodVal = AkdTypCB.Text
-            AkodDate = New DateTimePicker
-            If Val(AqarIDTx.Text, 0) = 0 And Val(MultiTx.Text, 0) < 1 Then
-                UserMSGBox(Res.GetString(317418), False, False, MyCOLOR.Error, Color.Blue)
+            qREIHD04OjC = New DateTimePicker
+            If ToInt(AqarIDTx.Text, 0) = 0 And ToInt(MultiTx.Text, 0) < 1 Then
+                ShowMessage(Res.GetString(317418), False, False, My.Resources.MsgError, Color.Blue)
                 AqarBros.PerformClick()
                 Exit Sub
-            ElseIf Val(MalkIDTx.Text, 0) = 0 Then
-                UserMSGBox(Res.GetString(184064), False, False, MyCOLOR.Error, Color.Blue)
+            ElseIf ToInt(MalkIDTx.Text, 0) = 0 Then
+                ShowMessage(Res.GetString(184064), False, False, My.Resources.MsgError, Color.Blue)
                 Exit Sub
-            ElseIf Val(AmelIDTx.Text, 0) = 0 Then
-                UserMSGBox(Res.GetString(317454), False, False, MyCOLOR.Error, Color.Blue)
+            ElseIf ToInt(AmelIDTx.Text, 0) = 0 Then
+                ShowMessage(Res.GetString(317454), False, False, My.Resources.MsgError, Color.Blue)
                 AmelBros.PerformClick()
                 Exit Sub
             ElseIf Trim(AkdNoTx.Text).Length < 1 Then
-                UserMSGBox(Res.GetString(317500), False, False, MyCOLOR.Error, Color.Blue)
+                ShowMessage(Res.GetString(317500), False, False, My.Resources.MsgError, Color.Blue)
                 AkdNoTx.Focus()
                 Exit Sub
-            ElseIf AkdNoTx.Text <> AkodNo Then
+            ElseIf AkdNoTx.Text <> tIRIHaq7OGT Then
                 SelectQ = Res.GetString(317542)
-                If Val(cls.RunQuery(SelectQ, False).Compute(Res.GetString(281082), Res.GetString(317706) & AkdNoTx.Text & Res.GetString(169704) & CompanyID).ToString, 0) >= 1 Then
-                    UserMSGBox(Res.GetString(317724), False, False, MyCOLOR.Error, Color.Blue)
+                If ToInt(cls.RunQuery(SelectQ, False).Compute(Res.GetString(281082), Res.GetString(317706) & AkdNoTx.Text & Res.GetString(169704) & WorkYear).ToString, 0) >= 1 Then
+                    ShowMessage(Res.GetString(317724), False, False, My.Resources.MsgError, Color.Blue)
                     Exit Sub
                 End If
             End If
-            If DblVal(MonteTx.Text) = 0 Then
-                UserMSGBox(Res.GetString(317782), False, False, MyCOLOR.Error, Color.Blue)
+            If ToDbl(MonteTx.Text) = 0 Then
+                ShowMessage(Res.GetString(317782), False, False, My.Resources.MsgError, Color.Blue)
                 EgarNoTaxTx.Focus()
                 Exit Sub
             ElseIf AkdTypCB.SelectedIndex = 0 Then
                 If DateDiff(Res.GetString(139178), Start_egarDP.Value, End_egarDP.Value) < 1 Then
-                    UserMSGBox(Res.GetString(317834), False, False, MyCOLOR.Error, Color.Blue)
+                    ShowMessage(Res.GetString(317834), False, False, My.Resources.MsgError, Color.Blue)
                     End_egarDP.Focus()
                     Exit Sub
-                ElseIf Val(PirodRqmTx.Value, 0) < 1 Or PirodTypCB.Text = "" Then
-                    UserMSGBox(Res.GetString(317946), False, False, MyCOLOR.Error, Color.Blue)
+                ElseIf ToInt(PirodRqmTx.Value, 0) < 1 Or PirodTypCB.Text = "" Then
+                    ShowMessage(Res.GetString(317946), False, False, My.Resources.MsgError, Color.Blue)
                     BPirod.PerformClick()
                     Exit Sub
                 End If
-                DatTx.Text = DatDb.Value.ToString(DateFormat)
-                Start_egarTx.Text = Start_egarDP.Value.ToString(DateFormat)
-                End_egarTx.Text = End_egarDP.Value.ToString(DateFormat)
+                DatTx.Text = DatDb.Value.ToString(DateFmt)
+                Start_egarTx.Text = Start_egarDP.Value.ToString(DateFmt)
+                End_egarTx.Text = End_egarDP.Value.ToString(DateFmt)
             Else
-                DatTx.Text = DatDb.Value.ToString(DateFormat)
-                Start_egarTx.Text = DatDb.Value.ToString(DateFormat)
-                End_egarTx.Text = DatDb.Value.ToString(DateFormat)
+                DatTx.Text = DatDb.Value.ToString(DateFmt)
+                Start_egarTx.Text = DatDb.Value.ToString(DateFmt)
+                End_egarTx.Text = DatDb.Value.ToString(DateFmt)
             End If
-            If Val(DofatIDTx.Text, 0) < 1 Then
-                If cls.RunDml(Res.GetString(317994) & Val(CompanyID, 0) & Res.GetString(130120) & AkdNoTx.Text & Res.GetString(130138), False) = Res.GetString(130146) Then
-                    DofatIDTx.Text = cls.IntFn(Res.GetString(318088) & CompanyID & Res.GetString(318186) & AkdNoTx.Text & Res.GetString(133862), False)
+            If ToInt(DofatIDTx.Text, 0) < 1 Then
+                If cls.RunDml(Res.GetString(317994) & ToInt(WorkYear, 0) & Res.GetString(130120) & AkdNoTx.Text & Res.GetString(130138), False) = Res.GetString(130146) Then
+                    DofatIDTx.Text = cls.IntFn(Res.GetString(318088) & WorkYear & Res.GetString(318186) & AkdNoTx.Text & Res.GetString(133862), False)
                 Else
                     Exit Sub
                 End If
             End If
-            CountT = DblVal(MonteTx.Text) + OldEgar
-            Taxt = DblVal(VatTaxTx.Text) + OldVat
-            SelectQ = Res.GetString(318214) & Val(AqarIDTx.Text, 0) & Res.GetString(318270) & Val(MalkIDTx.Text, 0) & Res.GetString(318296) & Val(AmelIDTx.Text, 0) & Res.GetString(134510) & Val(CompanyID, 0) & Res.GetString(134540) & Val(UserID, 0) & Res.GetString(318322) & DblVal(CountT) & Res.GetString(184818) & DblVal(Taxt) & Res.GetString(318352) & AkdTypCB.Text & Res.GetString(318380) & AkdNoTx.Text & Res.GetString(150494) & AqarNoTx.Text & Res.GetString(150524) & AqarNamATx.Text & Res.GetString(318408) & D2S(Start_egarTx.Text, Res.GetString(142192)) & Res.GetString(318442) & Start_egarTx.Text & Res.GetString(318480) & D2S(End_egarTx.Text, Res.GetString(142192)) & Res.GetString(318510) & End_egarTx.Text & Res.GetString(318544) & AqarIdMultiTx.Text & Res.GetString(318584) & Val(MultiTx.Text, 0) & Res.GetString(318612) & PirodTypCB.Text & Res.GetString(134628) & TypTx.Text & Res.GetString(318644) & Val(PirodRqmTx.Value, 0) & Res.GetString(318676) & NotsTx.Text & Res.GetString(150638) & D2S(DatTx.Text, Res.GetString(142192)) & Res.GetString(150660) & DatTx.Text & Res.GetString(318702) & PyWyTx.Text & Res.GetString(318728) & aqrTypTx.Text & Res.GetString(318758) & TaminTx.Text & Res.GetString(318786) & KhdmatTx.Text & Res.GetString(318816) & Rqm7Tx.Text & Res.GetString(318842) & DofatIDTx.Text
-            SelectQ = SelectQ & Res.GetString(186156) & CompanyID & Res.GetString(130114) & UserID & Res.GetString(130114) & Val(DofatIDTx.Text, 0) & Res.GetString(130120) & Now & Res.GetString(130128) & Me.Text & Res.GetString(130128) & AkdNoTx.Text & Res.GetString(129074) & AmelIDTx.Text & Res.GetString(129074) & AqarNamATx.Text & Res.GetString(129074) & CStr(Taxt) & Res.GetString(129074) & Start_egarTx.Text & Res.GetString(129074) & End_egarTx.Text & Res.GetString(129074) & PirodRqmTx.Value & Res.GetString(129074) & PirodState & Res.GetString(129074) & NotsTx.Text & Res.GetString(130128) & Add_New.Text & Res.GetString(130138)
+            CountT = ToDbl(MonteTx.Text) + a5AIHWoiyiQ
+            Taxt = ToDbl(VatTaxTx.Text) + jxvIHBnOKTG
+            SelectQ = Res.GetString(318214) & ToInt(AqarIDTx.Text, 0) & Res.GetString(318270) & ToInt(MalkIDTx.Text, 0) & Res.GetString(318296) & ToInt(AmelIDTx.Text, 0) & Res.GetString(134510) & ToInt(WorkYear, 0) & Res.GetString(134540) & ToInt(DataModule.LoginUserNo, 0) & Res.GetString(318322) & ToDbl(CountT) & Res.GetString(184818) & ToDbl(Taxt) & Res.GetString(318352) & AkdTypCB.Text & Res.GetString(318380) & AkdNoTx.Text & Res.GetString(150494) & AqarNoTx.Text & Res.GetString(150524) & AqarNamATx.Text & Res.GetString(318408) & FormatDate(Start_egarTx.Text, Res.GetString(142192)) & Res.GetString(318442) & Start_egarTx.Text & Res.GetString(318480) & FormatDate(End_egarTx.Text, Res.GetString(142192)) & Res.GetString(318510) & End_egarTx.Text & Res.GetString(318544) & AqarIdMultiTx.Text & Res.GetString(318584) & ToInt(MultiTx.Text, 0) & Res.GetString(318612) & PirodTypCB.Text & Res.GetString(134628) & TypTx.Text & Res.GetString(318644) & ToInt(PirodRqmTx.Value, 0) & Res.GetString(318676) & NotsTx.Text & Res.GetString(150638) & FormatDate(DatTx.Text, Res.GetString(142192)) & Res.GetString(150660) & DatTx.Text & Res.GetString(318702) & PyWyTx.Text & Res.GetString(318728) & aqrTypTx.Text & Res.GetString(318758) & TaminTx.Text & Res.GetString(318786) & KhdmatTx.Text & Res.GetString(318816) & Rqm7Tx.Text & Res.GetString(318842) & DofatIDTx.Text
+            SelectQ = SelectQ & Res.GetString(186156) & WorkYear & Res.GetString(130114) & DataModule.LoginUserNo & Res.GetString(130114) & ToInt(DofatIDTx.Text, 0) & Res.GetString(130120) & Now & Res.GetString(130128) & Me.Text & Res.GetString(130128) & AkdNoTx.Text & Res.GetString(129074) & AmelIDTx.Text & Res.GetString(129074) & AqarNamATx.Text & Res.GetString(129074) & CStr(Taxt) & Res.GetString(129074) & Start_egarTx.Text & Res.GetString(129074) & End_egarTx.Text & Res.GetString(129074) & PirodRqmTx.Value & Res.GetString(129074) & zsJIHMnHekU & Res.GetString(129074) & NotsTx.Text & Res.GetString(130128) & Add_New.Text & Res.GetString(130138)
             If AqarIdMultiTx.Text.Length > 1 And AkdTypCB.SelectedIndex > 0 Then
-                For Each p In AqarIdMultiTx.Text.Split(",")
-                    SelectQ = SelectQ & Res.GetString(317064) & TypTx.Text & Res.GetString(317086) & AkdNoTx.Text & Res.GetString(317116) & Val(Replace(p, TypTx.Text, ""), 0)
+                For Each p As String In AqarIdMultiTx.Text.Split(",")
+                    SelectQ = SelectQ & Res.GetString(317064) & TypTx.Text & Res.GetString(317086) & AkdNoTx.Text & Res.GetString(317116) & ToInt(Replace(p, TypTx.Text, ""), 0)
                 Next
             End If
             Result = cls.RunDml(SelectQ, False)
-            If AkodMode = BEdt.Name Or AkdTypCB.SelectedIndex > 0 Then
+            If of2IHX49CoM = BEdt.Name Or AkdTypCB.SelectedIndex > 0 Then
                 If Result = Res.GetString(130146) Then
-                    Refreshak(True, False)
-                    CloseCurrent()
+                    SetComponents(True, False)
+                    AkodTableBindingSource.EndEdit()
                 Else
                     MsgBox(Result, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
                 End If
                 Exit Sub
-            ElseIf AkodMode = BNew.Name Then
-                AkodDate.Value = Start_egarDP.Value
-            ElseIf AkodMode = BReNew.Name Then
+            ElseIf of2IHX49CoM = BNew.Name Then
+                qREIHD04OjC.Value = Start_egarDP.Value
+            ElseIf of2IHX49CoM = BReNew.Name Then
                 If Me.EndEgar.Value > End_egarDP.Value Then
-                    UserMSGBox(Res.GetString(318880), False, False, MyCOLOR.Error, Color.Blue)
+                    ShowMessage(Res.GetString(318880), False, False, My.Resources.MsgError, Color.Blue)
                     End_egarDP.Focus()
                     Exit Sub
                 Else
-                    AkodDate.Value = Me.EndEgar.Value.AddDays(1)
+                    qREIHD04OjC.Value = Me.EndEgar.Value.AddDays(1)
                 End If
             End If
             If AkdTypCB.SelectedIndex = 0 Then
-                PirodState = PirodTypCB.Text
-                StartPart = DatePart(Res.GetString(139178), AkodDate.Value)
+                zsJIHMnHekU = PirodTypCB.Text
+                StartPart = DatePart(Res.GetString(139178), qREIHD04OjC.Value)
                 EndPart = DatePart(Res.GetString(139178), End_egarDP.Value)
                 If StartPart > EndPart Then
-                    Moantmokarara = DateDiff(e, AkodDate.Value, End_egarDP.Value) \ n
+                    UR3IHSVj1OA = DateDiff(e, qREIHD04OjC.Value, End_egarDP.Value) \ n
                 Else
-                    Moantmokarara = DateDiff(e, AkodDate.Value, End_egarDP.Value) \ n + 1
+                    UR3IHSVj1OA = DateDiff(e, qREIHD04OjC.Value, End_egarDP.Value) \ n + 1
                 End If
-                EgarTaxMokarar = MonteTx.Text / Moantmokarara
-                Egar = Fix(EgarTaxMokarar)
-                VatTaxMokarar = VatTaxTx.Text / Moantmokarara
-                VatTax = Fix(VatTaxMokarar)
-                PirodT = e
-                PirodNo = n
-                Using wf As New WaitForm(AddressOf RunInsertPirod)
+                eP3IHoMGX9S = MonteTx.Text / UR3IHSVj1OA
+                SZQIHp7Dq1F = Fix(eP3IHoMGX9S)
+                Mv3IHUfJuGf = VatTaxTx.Text / UR3IHSVj1OA
+                lJdIH3BGaIV = Fix(Mv3IHUfJuGf)
+                A0TIH9qf89F = e
+                NVgIHdDp1fI = n
+                Using wf As New WaitForm(AddressOf AddToPayCls)
                     wf.ShowDialog(Me)
                 End Using
                 If NewRunning Then
-                    EgarNoTaxTx.Text = FormatNumber(DblVal(CountT) - DblVal(Taxt), 2)
+                    EgarNoTaxTx.Text = FormatNumber(ToDbl(CountT) - ToDbl(Taxt), 2)
                     VatTaxTx.Text = FormatNumber(Taxt, 2)
                     MonteTx.Text = FormatNumber(CountT, 2)
                     EndEgar.Value = End_egarDP.Value
                     MultiUpdate = False
-                    Refreshak(True, False)
-                    CloseCurrent()
+                    SetComponents(True, False)
+                    AkodTableBindingSource.EndEdit()
                 Else
-                    MsgBox(Result, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
+                    MsgBox(FlcIHlbNtPv, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
                 End If
             End If
         Catch ex As Exception
@@ -143,9 +144,9 @@ Partial Public Class Akod
     End Sub
 
     Private Sub RefreshTransact()
-        AqarDataSet.Dofat.Rows.Clear()
-        DofatAdapter.SelectCommand.Connection = NewArabDB
-        DofatAdapter.SelectCommand.CommandText = Res.GetString(169264) & AndEditing(Res.GetString(2624)) & Res.GetString(318988) & CompanyID & AkodFiltr
-        DofatAdapter.Fill(AqarDataSet.Dofat)
+        ZenmeRixDataSet.Dofat.Rows.Clear()
+        OleDbDataAdapter1.SelectCommand.Connection = Conn
+        OleDbDataAdapter1.SelectCommand.CommandText = Res.GetString(169264) & PrintSelect(Res.GetString(2624)) & Res.GetString(318988) & WorkYear & AkodFiltr
+        OleDbDataAdapter1.Fill(ZenmeRixDataSet.Dofat)
     End Sub
 End Class

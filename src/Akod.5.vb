@@ -1,28 +1,28 @@
 Partial Public Class Akod
     Inherits Form
 
-    Private Sub Akod_Shown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Akod_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
 
 
         Try
 
-            PrintStrip.Renderer = New ToolStripProfessionalRenderer(New ControlDarkCls())
-            ToolStrip_Lock.Renderer = New ToolStripProfessionalRenderer(New ControlDarkCls())
-            obj_strip.Renderer = New ToolStripProfessionalRenderer(New ControlDarkCls())
+            ContextMenuStrip1.Renderer = New ToolStripProfessionalRenderer(New ControlDarkCls())
+            ContextMenuStrip2.Renderer = New ToolStripProfessionalRenderer(New ControlDarkCls())
+            ContextMenuStrip3.Renderer = New ToolStripProfessionalRenderer(New ControlDarkCls())
 
-            Main.Block_Openning_Form = False
+            MainAqar.Block_Openning_Form = False
             ' These act on a chosen contract, so they stay off until a record is selected.
             BDofat.Enabled = False
             BEdt.Enabled = False
             Tnql.Enabled = False
             BPrnt.Enabled = False
 
-            ViowRowLbl.Text = Main.TranslateText("Górw Statik")
+            ViowRowLbl.Text = PrintValue(Kyem.GetItem(2624))
 
-            DesignGrid()
-            GridLayout(True, False)
+            RefreshTransact()
+            SetComponents(True, False)
 
-            If AkodBindingSource.Count = 0 Then
+            If AkodTableBindingSource.Count = 0 Then
 
 
                 BNew.PerformClick()
@@ -33,14 +33,14 @@ Partial Public Class Akod
 
                 ' Count is one past the last index; the binding source clamps it, so this selects
                 ' the last contract.
-                AkodBindingSource.Position = AkodBindingSource.Count
+                AkodTableBindingSource.Position = AkodTableBindingSource.Count
 
             End If
 
             ' Reformats the current amount to two decimals.
-            MonteTx.Text = FormatNumber(Main.NumbC(MonteTx.Text), 2, , , )
+            MonteTx.Text = FormatNumber(ToDbl(MonteTx.Text), 2, , , )
 
-            VatTaxL.Text = "ManAtelvRate" & Main.VAT & "ManTlvRate"
+            VatTaxL.Text = "ManAtelvRate" & VatPercent & "ManTlvRate"
 
             AkodFiltr = ""
 

@@ -1,10 +1,10 @@
 Partial Public Class Akod
     Inherits System.Windows.Forms.Form
 
-    Private ReadOnly QryGen As ClssQyery
-    Private ReadOnly QryAmel As ClssQyery
-    Private ReadOnly QryAqar As ClssQyery
-    Private ReadOnly QryMalk As ClssQyery
+    Private ReadOnly QryGen As New ClssQyery
+    Private ReadOnly QryAmel As New ClssQyery
+    Private ReadOnly QryAqar As New ClssQyery
+    Private ReadOnly QryMalk As New ClssQyery
 
     Sub PrntAkd(intgr As Integer)
         Try
@@ -35,7 +35,7 @@ Partial Public Class Akod
 
             '========================================== 
             'بيانات المالك
-            tblMalk = QryMalk.RunQuery(StrRes.StrTbl.GetStr(319448) & AppMod.CnvrApp.ValInt(MalkIDTx.Text, 0), False)
+            tblMalk = QryMalk.RunQuery(StrRes.StrTbl.GetStr(319448) & ToInt(MalkIDTx.Text, 0), False)
             If tblMalk.Rows.Count >= 1 Then
                 DrMalk = tblMalk.Rows(0)
                 MalkNam = DrMalk(StrRes.StrTbl.GetStr(26002)).ToString
@@ -49,7 +49,7 @@ Partial Public Class Akod
             End If
             '=============================================================
 
-            tblAmil = QryAmel.RunQuery(StrRes.StrTbl.GetStr(285670) & AppMod.CnvrApp.ValInt(AmelIDTx.Text, 0), False)
+            tblAmil = QryAmel.RunQuery(StrRes.StrTbl.GetStr(285670) & ToInt(AmelIDTx.Text, 0), False)
             If tblAmil.Rows.Count >= 1 Then
                 Dr = tblAmil.Rows(0)
                 AmelNam = Dr(StrRes.StrTbl.GetStr(26002)).ToString
@@ -69,9 +69,9 @@ Partial Public Class Akod
             AmelNamA = AmelNamATx.Text
 
             If intgr > 0 Then
-                Dim Eajra As Double = AppMod.CnvrApp.ValDbl(QryGen.TxtFn(StrRes.StrTbl.GetStr(319628) & AppMod.CnvrApp.ValInt(AmelIDTx.Text, 0), False))
-                If Eajra > 0 And AppMod.CnvrApp.ValDbl(MonteTx.Text) <> 0 Then
-                    ElectricityTamnin = FormatNumber(((Eajra / 100) * AppMod.CnvrApp.ValDbl(MonteTx.Text)), 2)
+                Dim Eajra As Double = ToDbl(QryGen.TxtFn(StrRes.StrTbl.GetStr(319628) & ToInt(AmelIDTx.Text, 0), False))
+                If Eajra > 0 And ToDbl(MonteTx.Text) <> 0 Then
+                    ElectricityTamnin = FormatNumber(((Eajra / 100) * ToDbl(MonteTx.Text)), 2)
                 Else
                     ElectricityTamnin = 0
                 End If
@@ -109,7 +109,7 @@ Partial Public Class Akod
                         & StrRes.StrTbl.GetStr(320462) & AqarIDTx.Text, False)
             End Select
 
-            Mostahkloct = QryGen.TxtFn(StrRes.StrTbl.GetStr(320894) & TypTx.Text & StrRes.StrTbl.GetStr(320946) & AppMod.CnvrApp.ValInt(AqarIDTx.Text, 0), False)
+            Mostahkloct = QryGen.TxtFn(StrRes.StrTbl.GetStr(320894) & TypTx.Text & StrRes.StrTbl.GetStr(320946) & ToInt(AqarIDTx.Text, 0), False)
             If TblRep.Rows.Count >= 1 Then
                 DrAqar = TblRep.Rows(0)
                 AqarSpec = DrAqar(StrRes.StrTbl.GetStr(8010)).ToString
@@ -117,7 +117,7 @@ Partial Public Class Akod
                 Price = DrAqar(StrRes.StrTbl.GetStr(320980)).ToString
                 TamninName = DrAqar(StrRes.StrTbl.GetStr(8210)).ToString
                 Rqm7 = DrAqar(StrRes.StrTbl.GetStr(8224)).ToString
-                MrafqeenNo = AppMod.CnvrApp.ValInt(MrafqeenAddTx.Text, 0) + 1
+                MrafqeenNo = ToInt(MrafqeenAddTx.Text, 0) + 1
                 AqarNotes = DrAqar(StrRes.StrTbl.GetStr(8236)).ToString
                 mostahkBank = DrAqar(StrRes.StrTbl.GetStr(320990)).ToString
                 KhdmatName = DrAqar(StrRes.StrTbl.GetStr(321008)).ToString
@@ -129,16 +129,16 @@ Partial Public Class Akod
             AqarNo = AqarNoTx.Text
             Start_egar = Start_egarTx.Text
             End_egar = End_egarTx.Text
-            Montelka = FormatNumber(AppMod.CnvrApp.ValDbl(MonteTx.Text), 0) + StrRes.StrTbl.GetStr(130172) + AppMod.CnvrApp.CurrencyName
-            Egar_date = Tafkeet.TafkeetCls.NumToWords(AppMod.CnvrApp.ValDbl(MonteTx.Text))
+            Montelka = FormatNumber(ToDbl(MonteTx.Text), 0) + StrRes.StrTbl.GetStr(130172) + Currency1
+            Egar_date = wQfLa4c0Ec0Lf2Fd8H.NumberWords.ToWords(ToDbl(MonteTx.Text))
             PyWy = PyWyTx.Text
             aqartype = aqrTypTx.Text
             mostahkTamin = TaminTx.Text
             Khdmat = KhdmatTx.Text
             Tamninam = Rqm7Tx.Text
 
-            FrmRepV.AkodRepAdapter.SelectCommand.CommandText = StrRes.StrTbl.GetStr(321024) & DatDb.Value.ToString(AppMod.CnvrApp.DateFmt) _
-                & StrRes.StrTbl.GetStr(140366) & AppMod.CnvrApp.FormatDate(Now, AppMod.CnvrApp.DateFmt) & StrRes.StrTbl.GetStr(140392) & AkdNo _
+            FrmRepV.HeadrTA.SelectCommand.CommandText = StrRes.StrTbl.GetStr(321024) & DatDb.Value.ToString(DateFmt) _
+                & StrRes.StrTbl.GetStr(140366) & FormatDate(Now, DateFmt) & StrRes.StrTbl.GetStr(140392) & AkdNo _
                 & StrRes.StrTbl.GetStr(140420) & MalkNam & StrRes.StrTbl.GetStr(140450) & AmelNam _
                 & StrRes.StrTbl.GetStr(140480) & AqarNam & StrRes.StrTbl.GetStr(140510) & MalkNamA & StrRes.StrTbl.GetStr(140540) & AmelNamA _
                 & StrRes.StrTbl.GetStr(140568) & AmelAddress & StrRes.StrTbl.GetStr(140598) & Montelka & StrRes.StrTbl.GetStr(140628) & AmeliatTamin _
@@ -155,20 +155,20 @@ Partial Public Class Akod
                 & StrRes.StrTbl.GetStr(321964) & AmelNation & StrRes.StrTbl.GetStr(321996) & PyWy & StrRes.StrTbl.GetStr(322028) & aqartype _
                 & StrRes.StrTbl.GetStr(322060) & mostahkTamin & StrRes.StrTbl.GetStr(322092) & Khdmat & StrRes.StrTbl.GetStr(322124) & Tamninam _
                 & StrRes.StrTbl.GetStr(322156) & MalkAddress & StrRes.StrTbl.GetStr(322188) & TelMAlk & StrRes.StrTbl.GetStr(322220) & MalkIDCardTypName _
-                & StrRes.StrTbl.GetStr(322252) & MalkRgstr & StrRes.StrTbl.GetStr(322284) & AmelNotes & StrRes.StrTbl.GetStr(322316) & AppMod.CnvrApp.CurUserID
+                & StrRes.StrTbl.GetStr(322252) & MalkRgstr & StrRes.StrTbl.GetStr(322284) & AmelNotes & StrRes.StrTbl.GetStr(322316) & DataModule.LoginUserNo
 
-            FrmRepV.DofatRepAdapter.SelectCommand.CommandText = StrRes.StrTbl.GetStr(322400) & AppMod.CnvrApp.CurUserID _
+            FrmRepV.ReportTA.SelectCommand.CommandText = StrRes.StrTbl.GetStr(322400) & DataModule.LoginUserNo _
                 & StrRes.StrTbl.GetStr(322486) & TypTx.Text & StrRes.StrTbl.GetStr(322512) & AkdTypCB.Text & StrRes.StrTbl.GetStr(133862)
 
             Select Case intgr
                 Case 0
-                    AppMod.CnvrApp.ShowReport(StrRes.StrTbl.GetStr(174494), AkdNoTx.Text, StrRes.StrTbl.GetStr(2638), StrRes.StrTbl.GetStr(322548), StrRes.StrTbl.GetStr(140808) & DofatIDTx.Text, FrmRepV.RepDataSet.DofatTble, StrRes.StrTbl.GetStr(211080), False, "", Nothing)
+                    ShowReport(StrRes.StrTbl.GetStr(174494), AkdNoTx.Text, StrRes.StrTbl.GetStr(2638), StrRes.StrTbl.GetStr(322548), StrRes.StrTbl.GetStr(140808) & DofatIDTx.Text, FrmRepV.AqareDS.DofatTble, StrRes.StrTbl.GetStr(211080), False, "", Nothing)
                 Case 1
                     Dim sWhere As String = StrRes.StrTbl.GetStr(128898)
                     If AkdTypCB.SelectedIndex > 0 Then sWhere = StrRes.StrTbl.GetStr(322578)
-                    AppMod.CnvrApp.ShowReport(StrRes.StrTbl.GetStr(174494), AkdNoTx.Text, StrRes.StrTbl.GetStr(2638), StrRes.StrTbl.GetStr(322584) & sWhere & StrRes.StrTbl.GetStr(280652), StrRes.StrTbl.GetStr(140808) & DofatIDTx.Text, FrmRepV.RepDataSet.DofatTble, StrRes.StrTbl.GetStr(211080), False, "", Nothing)
+                    ShowReport(StrRes.StrTbl.GetStr(174494), AkdNoTx.Text, StrRes.StrTbl.GetStr(2638), StrRes.StrTbl.GetStr(322584) & sWhere & StrRes.StrTbl.GetStr(280652), StrRes.StrTbl.GetStr(140808) & DofatIDTx.Text, FrmRepV.AqareDS.DofatTble, StrRes.StrTbl.GetStr(211080), False, "", Nothing)
                 Case 2
-                    AppMod.CnvrApp.ShowReport(StrRes.StrTbl.GetStr(174494), AkdNoTx.Text, StrRes.StrTbl.GetStr(2638), StrRes.StrTbl.GetStr(322604), StrRes.StrTbl.GetStr(140808) & DofatIDTx.Text, FrmRepV.RepDataSet.DofatTble, StrRes.StrTbl.GetStr(211080), False, "", Nothing)
+                    ShowReport(StrRes.StrTbl.GetStr(174494), AkdNoTx.Text, StrRes.StrTbl.GetStr(2638), StrRes.StrTbl.GetStr(322604), StrRes.StrTbl.GetStr(140808) & DofatIDTx.Text, FrmRepV.AqareDS.DofatTble, StrRes.StrTbl.GetStr(211080), False, "", Nothing)
             End Select
 
         Catch ex As Exception

@@ -2,11 +2,13 @@ Partial Public Class Akod
     Inherits System.Windows.Forms.Form
 
     Dim Error_Text As String
-    Private ReadOnly clsqry As ClssQyery
+    ' The multi-line notes box keeps Enter for a new line; the contract views' query end and the companions' list query.
+    Dim CtrlTxt As String = "NotsTx", QryEnd As String = "", VEXTexts As String = "'", DofatEgraat As String = "SELECT * FROM Customers"
+    Private ReadOnly clsqry As New ClssQyery
 
 #Region "Key"
 
-    Private Sub Form_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub Form_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         On Error Resume Next
         Select Case e.KeyCode
             Case Keys.Enter
@@ -39,9 +41,9 @@ Partial Public Class Akod
 #Region "Filter"
     Private Sub Filter(Itm As String)
         Try
-            Bindgrid("SELECT distinct " & Itm & " FROM vw_dofat myview " & QryEnd, "بحث", "اختيار")
+            ShowBrowse("SELECT distinct " & Itm & " FROM vw_dofat myview " & QryEnd, "بحث", "اختيار")
             If CustBros.DialogResult = DialogResult.OK Then
-                MainBindingSource.Filter = " " & Itm & " like '" & Values
+                AkodTableBindingSource.Filter = " " & Itm & " like '" & SelectedCustId
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
@@ -96,9 +98,9 @@ Partial Public Class Akod
         CustBros_new.ShowDialog()
     End Sub
     'TEXT CHANGED
-    Private Sub DofatMebClspName_TextChanged(sender As Object, e As EventArgs)
+    Private Sub DofatMebClspName_TextChanged(sender As Object, e As EventArgs) Handles AkodTableBindingSource.ListChanged
         Try
-            If MainBindingSource.Filter = "" Then
+            If AkodTableBindingSource.Filter = "" Then
                 BFltr.Visible = False
             Else
                 BFltr.Visible = True
@@ -108,18 +110,18 @@ Partial Public Class Akod
         End Try
     End Sub
     Private Sub Export_Click(sender As Object, e As EventArgs) Handles BFltr.Click
-        MainBindingSource.Filter = ""
+        AkodTableBindingSource.Filter = ""
     End Sub
 
 #End Region
     Private Sub BBck_Click(sender As Object, e As EventArgs) Handles BExt.Click
 
         Try
-            If BExt.Text = BndHide Then
+            If BExt.Text = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(132728) Then
 
-                MainBindingSource.CancelEdit()
-                Export(True, False)
-                If (MainBindingSource.Count = 0) Then
+                AkodTableBindingSource.CancelEdit()
+                SetComponents(True, False)
+                If (AkodTableBindingSource.Count = 0) Then
                     Me.Close()
                 End If
             Else
@@ -135,9 +137,9 @@ Partial Public Class Akod
     Private Sub BExcel_Click(sender As Object, e As EventArgs) Handles AkdNoLst.Click
 
         Try
-            Bindgrid("SELECT myview.rent_id, myview.Akd_sqft, myview.Mb3_sqft FROM vw_wodat myview   where rent_id = " & QryEnd, "رقم العقد", "تصدير الى اكسيل")
+            ShowBrowse("SELECT myview.rent_id, myview.Akd_sqft, myview.Mb3_sqft FROM vw_wodat myview   where rent_id = " & QryEnd, "رقم العقد", "تصدير الى اكسيل")
             If CustBros.DialogResult = DialogResult.OK Then
-                MainBindingSource.Filter = "rent_id = " & Values
+                AkodTableBindingSource.Filter = "rent_id = " & SelectedCustId
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
@@ -160,19 +162,20 @@ Partial Public Class Akod
         Try
             Dim type As String = ""
 
-            If PirodTypCB.Text = "سنه" Then
-                type = "بعد سنه"
-            ElseIf PirodTypCB.Text = "شهور" Then
-                type = "بعد شهر"
-            ElseIf PirodTypCB.Text = "ايام" Then
-                type = "بعد يوم"
-            ElseIf PirodTypCB.Text = "دقيقه" Then
-                type = "بعد دقيقة"
+            ' PirodTypCB: 0 days, 1 weeks, 2 months, 3 years; a year counts as 12 months.
+            If PirodTypCB.SelectedIndex = 3 Then
+                type = "yyyy"
+            ElseIf PirodTypCB.SelectedIndex = 2 Then
+                type = "m"
+            ElseIf PirodTypCB.SelectedIndex = 0 Then
+                type = "d"
+            ElseIf PirodTypCB.SelectedIndex = 1 Then
+                type = "ww"
             End If
-            If type = "بعد دقيقة" Then
-                AddMonth("بعد يوم", 12 * PirodRqmTx.Value)
+            If type = "yyyy" Then
+                Insertako("m", 12 * PirodRqmTx.Value)
             Else
-                AddMonth(type, PirodRqmTx.Value)
+                Insertako(type, PirodRqmTx.Value)
             End If
 
         Catch ex As Exception
@@ -182,14 +185,14 @@ Partial Public Class Akod
 
 #End Region
 
-    Private Sub Number_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub Number_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
 
         On Error Resume Next
         Select Case Me.ActiveControl.Name
             Case "AkdNoTx"
-                NumbersOnly_TX(e, "")
+                DigitsOnly(e, "")
             Case "AqarKdmRkmTx", "MonteTx"
-                NumbersOnly_TX(e, ".")
+                DigitsOnly(e, ".")
         End Select
 
     End Sub
@@ -214,48 +217,48 @@ Partial Public Class Akod
 
     Private Sub MrafqeenSelct_Click(sender As Object, e As EventArgs) Handles MrafqSelct.Click
         Try
-            Error_Text = Nthing
-            Mrafqeen.MainDataAdapter.SelectCommand.CommandText = DofatEgraat & FaqraList("vw_dofat.form_master_name", "=")
+            Error_Text = "Record(s) Updated"
+            Mrafqeen.FormTA.SelectCommand.CommandText = DofatEgraat & FaqraList("vw_dofat.form_master_name", "=")
             Mrafqeen.Text = "اختيار منطقه"
             If Mrafqeen.ShowDialog = Windows.Forms.DialogResult.OK Then
                 MrafqeenTx.Text = MrafqeenTx.Text + Mrafqeen.MrafqeenTx.Text
-                MrafqeenAddTx.Text = StrToInt(MrafqeenAddTx.Text, 0) + StrToInt(Mrafqeen.MrafqeenAddTx.Text, 0)
+                MrafqeenAddTx.Text = ToInt(MrafqeenAddTx.Text, 0) + ToInt(Mrafqeen.MrafqeenAddTx.Text, 0)
                 MrafqeenTypTx.Text = MrafqeenTypTx.Text + Mrafqeen.MrafqeenTypTx.Text
                 Error_Text = clsqry.RunDml("INSERT INTO form_line (form_master, lines_date, lines,  admin_master_rakm, lissences_type) VALUES( " _
-                                           & MrafqeenTx.Text & ",'" & MrafqeenTypTx.Text & "', " & StrToInt(MrafqeenAddTx.Text, 0) & ",'" & TypTx.Text & "','" & AqarIDTx.Text, False)
+                                           & MrafqeenTx.Text & ",'" & MrafqeenTypTx.Text & "', " & ToInt(MrafqeenAddTx.Text, 0) & ",'" & TypTx.Text & "','" & AqarIDTx.Text & "')", False)
             End If
         Catch ex As Exception
             Error_Text = ex.Message
         Finally
-            If Error_Text <> Nthing Then
+            If Error_Text <> "Record(s) Updated" Then
                 MsgBox(Error_Text, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
             End If
         End Try
     End Sub
     Private Sub AddAkrarIrada(sender As Object, e As EventArgs) Handles MrafqViw.Click
         Try
-            Error_Text = Nthing
+            Error_Text = "Record(s) Updated"
             Dim aa As String
             If FaqraList("vw_dofat.AkrarIradaSup", "") = "" Then
                 aa = " where AkrarIradaSup = '"
             Else
                 aa = FaqraList("vw_dofat.AkrarIradaSup", "")
             End If
-            Mrafqeen.MainDataAdapter.SelectCommand.CommandText = DofatEgraat & aa
+            Mrafqeen.FormTA.SelectCommand.CommandText = DofatEgraat & aa
 
             Mrafqeen.Text = "اختيار منطقه" & AmelNamATx.Text
             Mrafqeen.MrafqeenTypTx.Text = MrafqeenTypTx.Text
             If Mrafqeen.ShowDialog = Windows.Forms.DialogResult.OK Then
                 MrafqeenTx.Text = Mrafqeen.MrafqeenTx.Text
-                MrafqeenAddTx.Text = StrToInt(Mrafqeen.MrafqeenAddTx.Text, 0)
+                MrafqeenAddTx.Text = ToInt(Mrafqeen.MrafqeenAddTx.Text, 0)
                 MrafqeenTypTx.Text = Mrafqeen.MrafqeenTypTx.Text
                 Error_Text = clsqry.RunDml("INSERT INTO form_line (form_master, lines_date, lines,  admin_master_rakm, lissences_type) VALUES( " _
-                                           & MrafqeenTx.Text & ",'" & MrafqeenTypTx.Text & "', " & StrToInt(MrafqeenAddTx.Text, 0) & ",'" & TypTx.Text & "','" & AqarIDTx.Text, False)
+                                           & MrafqeenTx.Text & ",'" & MrafqeenTypTx.Text & "', " & ToInt(MrafqeenAddTx.Text, 0) & ",'" & TypTx.Text & "','" & AqarIDTx.Text & "')", False)
             End If
         Catch ex As Exception
             Error_Text = ex.Message
         Finally
-            If Error_Text <> Nthing Then
+            If Error_Text <> "Record(s) Updated" Then
                 MsgBox(Error_Text, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
             End If
         End Try
@@ -269,7 +272,7 @@ Partial Public Class Akod
 
     Private Sub BMrafqeen_Click(sender As Object, e As EventArgs) Handles MrafqeenAddTx.TextChanged
         On Error Resume Next
-        BMrafqeen.Text = "اضافه " & StrToInt(MrafqeenAddTx.Text, 0)
+        BMrafqeen.Text = "اضافه " & ToInt(MrafqeenAddTx.Text, 0)
     End Sub
 #End Region
 

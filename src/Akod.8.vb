@@ -1,7 +1,7 @@
 Partial Public Class Akod
     Inherits Form
 
-    Private ReadOnly Qry As ClssQyery
+    Private ReadOnly Qry As New ClssQyery
 
     ''' <summary>
     ''' Opens the unit browser for property type e with caption n, then copies the chosen unit, its
@@ -12,21 +12,21 @@ Partial Public Class Akod
             Dim Typ As String = ""
             Select Case e
                 Case Kyem.GetItem(272), Kyem.GetItem(2516), Kyem.GetItem(2674), Kyem.GetItem(2830), Kyem.GetItem(2730), Kyem.GetItem(2788), Kyem.GetItem(3018), Kyem.GetItem(3034)
-                    Typ = Kyem.GetItem(326142) & e & Kyem.GetItem(326414) & PubFn.CompId
+                    Typ = Kyem.GetItem(326142) & e & Kyem.GetItem(326414) & WorkYear
                 Case Kyem.GetItem(2914), Kyem.GetItem(2880)
-                    Typ = Kyem.GetItem(151592) & e & Kyem.GetItem(151610) & e & Kyem.GetItem(326478) & e & Kyem.GetItem(151746) & e & Kyem.GetItem(326570) & e & Kyem.GetItem(151746) & e & Kyem.GetItem(326664) & e & Kyem.GetItem(151938) & e & Kyem.GetItem(151980) & e & Kyem.GetItem(326858) & e & Kyem.GetItem(152014) & PubFn.CompId
+                    Typ = Kyem.GetItem(151592) & e & Kyem.GetItem(151610) & e & Kyem.GetItem(326478) & e & Kyem.GetItem(151746) & e & Kyem.GetItem(326570) & e & Kyem.GetItem(151746) & e & Kyem.GetItem(326664) & e & Kyem.GetItem(151938) & e & Kyem.GetItem(151980) & e & Kyem.GetItem(326858) & e & Kyem.GetItem(152014) & WorkYear
                 Case Kyem.GetItem(2690)
-                    Typ = Kyem.GetItem(151592) & e & Kyem.GetItem(151610) & e & Kyem.GetItem(326478) & e & Kyem.GetItem(152038) & e & Kyem.GetItem(151778) & e & Kyem.GetItem(326478) & e & Kyem.GetItem(152038) & e & Kyem.GetItem(326664) & e & Kyem.GetItem(151938) & e & Kyem.GetItem(151980) & e & Kyem.GetItem(326858) & e & Kyem.GetItem(152014) & PubFn.CompId
+                    Typ = Kyem.GetItem(151592) & e & Kyem.GetItem(151610) & e & Kyem.GetItem(326478) & e & Kyem.GetItem(152038) & e & Kyem.GetItem(151778) & e & Kyem.GetItem(326478) & e & Kyem.GetItem(152038) & e & Kyem.GetItem(326664) & e & Kyem.GetItem(151938) & e & Kyem.GetItem(151980) & e & Kyem.GetItem(326858) & e & Kyem.GetItem(152014) & WorkYear
                 Case Kyem.GetItem(2718)
-                    Typ = Kyem.GetItem(151592) & e & Kyem.GetItem(151610) & e & Kyem.GetItem(326892) & e & Kyem.GetItem(152178) & e & Kyem.GetItem(326986) & e & Kyem.GetItem(152178) & e & Kyem.GetItem(327084) & e & Kyem.GetItem(152296) & e & Kyem.GetItem(152322) & e & Kyem.GetItem(152388) & e & Kyem.GetItem(152432) & e & Kyem.GetItem(326858) & e & Kyem.GetItem(152014) & PubFn.CompId
+                    Typ = Kyem.GetItem(151592) & e & Kyem.GetItem(151610) & e & Kyem.GetItem(326892) & e & Kyem.GetItem(152178) & e & Kyem.GetItem(326986) & e & Kyem.GetItem(152178) & e & Kyem.GetItem(327084) & e & Kyem.GetItem(152296) & e & Kyem.GetItem(152322) & e & Kyem.GetItem(152388) & e & Kyem.GetItem(152432) & e & Kyem.GetItem(326858) & e & Kyem.GetItem(152014) & WorkYear
             End Select
-            PubFn.OpenBrosMulti(Typ, e, n)
+            ShowBrowseMulti(Typ, e, n)
             ' Fields are filled only when the dialog returns OK. On cancel, the previously picked
             ' unit, owner and rent stay as they were.
             If BrosMulti.DialogResult = DialogResult.OK Then
                 ' When more than one unit is selected, the single-unit id is set to 0 and the
                 ' chosen ids are kept only in AqarIdMultiTx.
-                If PubFn.NumVal(BrosMulti.MultiPub, 0) > 1 Then
+                If ToInt(BrosMulti.MultiPub, 0) > 1 Then
                     AqarIDTx.Text = CStr(0)
                 Else
                     AqarIDTx.Text = BrosMulti.BrosIdPub
@@ -39,7 +39,7 @@ Partial Public Class Akod
                 MalkIDTx.Text = BrosMulti.MalkIdBrosPub
                 ' NumVal turns a blank or non-numeric owner id into 0, so the owner lookups below
                 ' always get a number appended.
-                Dim MalkId As String = CStr(PubFn.NumVal(MalkIDTx.Text, 0))
+                Dim MalkId As String = CStr(ToInt(MalkIDTx.Text, 0))
                 MalkNoTx.Text = Qry.TxtFn(Kyem.GetItem(327178) & MalkId, False)
                 MalkNamATx.Text = Qry.TxtFn(Kyem.GetItem(327272) & MalkId, False)
                 ' Net rent is the gross rent minus VAT, both from the browse dialog. Gross 1150
@@ -86,14 +86,14 @@ Partial Public Class Akod
             ' The button stays darkened while the strip is open. AddBrosStrip_Closed restores the
             ' normal colour.
             Butadd.BackColor = System.Drawing.SystemColors.ControlDarkDark
-            AddBrosStrip.Show(Butadd, 28, 24)
+            ContextMenuStrip3.Show(Butadd, 28, 24)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
     End Sub
 
-    Private Sub AddBrosStrip_Closed(e As Object, n As ToolStripDropDownClosedEventArgs)
-        Butadd.BackColor = PubFn.ButColor
+    Private Sub AddBrosStrip_Closed(e As Object, n As ToolStripDropDownClosedEventArgs) Handles ContextMenuStrip3.Closed
+        Butadd.BackColor = HeaderColor
     End Sub
 
     Private Sub VacCalc(e As String, n As Integer)
@@ -153,7 +153,7 @@ Partial Public Class Akod
         End If
     End Sub
 
-    Private Sub AkdTypCB_SelectedValueChanged(e As Object, n As EventArgs)
+    Private Sub AkdTypCB_SelectedValueChanged(e As Object, n As EventArgs) Handles AkdTypCB.SelectedValueChanged
         ' A negative typidx leaves the current selection alone. Setting SelectedIndex also raises
         ' SelectedIndexChanged, which updates the groups.
         If typidx >= 0 Then
@@ -175,11 +175,11 @@ Partial Public Class Akod
 
     Private Sub AmelBros_Click(e As Object, n As EventArgs) Handles AmelBros.Click
         Try
-            PubFn.OpenCustBros(Kyem.GetItem(154756) & PubFn.CompId, Kyem.GetItem(154964), Kyem.GetItem(154984))
+            ShowBrowse(Kyem.GetItem(154756) & WorkYear, Kyem.GetItem(154964), Kyem.GetItem(154984))
             If CustBros.DialogResult = DialogResult.OK Then
                 ' The id comes from PubFn.SelBrosId, while the number and name are read from the
                 ' dialog's own controls.
-                AmelIDTx.Text = PubFn.SelBrosId
+                AmelIDTx.Text = SelectedCustId
                 AmelNoTx.Text = CustBros.BrosNo.Text
                 AmelNamATx.Text = CustBros.BrosNam.Text
             End If
@@ -201,13 +201,13 @@ Partial Public Class Akod
         Try
             ' The batch count goes into the ini file before WaitForm runs AkdNew. The label below
             ' is then refreshed from the same key.
-            PubFn.IniFile.WriteString(Kyem.GetItem(171472), Kyem.GetItem(2624), CStr(PubFn.NumVal(CStr(e), 0)))
-            Using wait As New WaitForm(AddressOf AkdNew)
+            AppIni.WriteString(Kyem.GetItem(171472), Kyem.GetItem(2624), CStr(ToInt(CStr(e), 0)))
+            Using wait As New WaitForm(AddressOf RefreshTransact)
                 wait.ShowDialog(Me)
             End Using
-            ViowRowLbl.Text = PubFn.ReadIni(Kyem.GetItem(2624))
+            ViowRowLbl.Text = PrintValue(Kyem.GetItem(2624))
             ' Ends on the last row of the list after the batch has run.
-            AkdLstBs2.MoveLast()
+            AkodTableBindingSource.MoveLast()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try

@@ -7,24 +7,24 @@ Partial Public Class Akod
 
 
     Private Sub TSM100_Click(sender As Object, e As EventArgs) Handles TSM100.Click
-        MyQry(100)
+        AkdNewFm(100)
 
 
     End Sub
 
     Private Sub TSM500_Click(sender As Object, e As EventArgs) Handles TSM500.Click
-        MyQry(500)
+        AkdNewFm(500)
 
     End Sub
 
     Private Sub TSM1000_Click(sender As Object, e As EventArgs) Handles TSM1000.Click
-        MyQry(1000)
+        AkdNewFm(1000)
 
     End Sub
 
     Private Sub TSMAll_Click(sender As Object, e As EventArgs) Handles TSMAll.Click
         ' The All item passes 0 rather than a row count.
-        MyQry(0)
+        AkdNewFm(0)
 
     End Sub
 
@@ -47,7 +47,7 @@ Partial Public Class Akod
             ' The id joins a prefix from MyReader with the tenant number as an integer. ShowDialog
             ' blocks this window until the record closes.
             Dim _MyReport = New Customers With {
-                .idamil = MyReader.Getreq(327428) & CStr(AmelIDTx.Text.To_Int(0))
+                .idamil = MyReader.Getreq(327428) & CStr(ToInt(AmelIDTx.Text, 0))
             }
             _MyReport.ShowDialog()
         Catch ex As Exception
@@ -60,7 +60,7 @@ Partial Public Class Akod
     Private Sub MalkNoTx_Click(sender As Object, e As EventArgs) Handles MalkNoTx.Click
         Try
             Dim _MyReport = New Malak With {
-               .idmalk = MyReader.Getreq(327458) & CStr(MalkIDTx.Text.To_Int(0))
+               .idmalk = MyReader.Getreq(327458) & CStr(ToInt(MalkIDTx.Text, 0))
            }
             _MyReport.ShowDialog()
 
@@ -69,5 +69,72 @@ Partial Public Class Akod
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Puts the contract in the renewal mode that SetComponents and Insertako prepare: the new
+    ''' term runs from the day after EndEgar, n intervals on (n = 0 leaves the end to the user).
+    ''' </summary>
+    Private Sub Renew(interval As String, n As Integer)
+        tIRIHaq7OGT = AkdNoTx.Text
+        of2IHX49CoM = BReNew.Name
+        Add_New.Text = BReNew.Text
+        SetComponents(False, True)
+        If n > 0 Then End_egarDP.Value = DateAdd(interval, n, EndEgar.Value)
+    End Sub
+
+    Private Sub LstM_Click(sender As Object, e As EventArgs) Handles LstM.Click
+        Renew("m", 1)
+    End Sub
+
+    Private Sub Lst6M_Click(sender As Object, e As EventArgs) Handles Lst6M.Click
+        Renew("m", 6)
+    End Sub
+
+    Private Sub LstY_Click(sender As Object, e As EventArgs) Handles LstY.Click, Lst2Y.Click, Lst3Y.Click, Lst4Y.Click, Lst5Y.Click
+        Renew("yyyy", Array.IndexOf({LstY, Lst2Y, Lst3Y, Lst4Y, Lst5Y}, sender) + 1)
+    End Sub
+
+    Private Sub LstCustom_Click(sender As Object, e As EventArgs) Handles LstCustom.Click
+        Renew("m", 0)
+        End_egarDP.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' Ends the contract as the program records a cancelled one (Mstagreen): Canced and CanceldDate
+    ''' on its Dofat row, its unpaid instalments after today dropped, its property or properties freed.
+    ''' </summary>
+    Private Sub ButAkdEnd_Click(sender As Object, e As EventArgs) Handles ButAkdEnd.Click
+        Try
+            If ToInt(DofatIDTx.Text, 0) < 1 Then Exit Sub
+            ShowMessage(ButAkdEnd.Text & " " & AkdNoTx.Text, True, False, My.Resources.MsgInfo, Color.Red)
+            If DialogMsg.DialogResult <> DialogResult.OK Then Exit Sub
+            Dim ids As New List(Of Integer)
+            If ToInt(MultiTx.Text, 0) > 1 Then
+                For Each p As String In AqarIdMultiTx.Text.Split(","c)
+                    If ToInt(Replace(p, TypTx.Text, ""), 0) > 0 Then ids.Add(ToInt(Replace(p, TypTx.Text, ""), 0))
+                Next
+            Else
+                ids.Add(ToInt(AqarIDTx.Text, 0))
+            End If
+            Dim steps As New List(Of String) From {"UPDATE Dofat SET Canced = -1, CanceldDate = ? WHERE DofatID = ?",
+                "DELETE FROM DofatTahsel WHERE DofatID = ? AND DatMn > ? AND (Msdd IS NULL OR Msdd = 0)"}
+            For Each id As Integer In ids
+                steps.Add("UPDATE [" & TypTx.Text & "] SET Moagrah = 0, AkdNo = '' WHERE AqarID = " & id)
+            Next
+            Dim answer As String = ""
+            For i As Integer = 0 To steps.Count - 1
+                x7hIHkibHrH.Cmd.Parameters.Clear()
+                If i = 0 Then x7hIHkibHrH.Cmd.Parameters.AddWithValue("?", Now.Date) : x7hIHkibHrH.Cmd.Parameters.AddWithValue("?", ToInt(DofatIDTx.Text, 0))
+                If i = 1 Then x7hIHkibHrH.Cmd.Parameters.AddWithValue("?", ToInt(DofatIDTx.Text, 0)) : x7hIHkibHrH.Cmd.Parameters.AddWithValue("?", Now.Date)
+                answer = x7hIHkibHrH.RunDml(steps(i), False)
+                x7hIHkibHrH.Cmd.Parameters.Clear()
+                If answer <> "Record(s) Updated" Then Exit For
+            Next
+            If answer <> "Record(s) Updated" Then MsgBox(answer, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
+            RefreshTransact()
+            SetComponents(True, False)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
+        End Try
+    End Sub
 
 End Class

@@ -733,7 +733,7 @@ Partial Class Akod
         '
         'AkodTableBindingSource
         '
-        Me.AkodTableBindingSource.DataMember = ""
+        Me.AkodTableBindingSource.DataMember = "Dofat"
         Me.AkodTableBindingSource.DataSource = Me.ZenmeRixDataSet
         Me.AkodTableBindingSource.Sort = ""
         '
@@ -1083,7 +1083,7 @@ Partial Class Akod
         '
         'PirodRqmTx
         '
-        Me.PirodRqmTx.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.AkodTableBindingSource, "", True))
+        Me.PirodRqmTx.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.AkodTableBindingSource, "PirodRqm", True))
         Me.PirodRqmTx.Location = New System.Drawing.Point(152, 26)
         Me.PirodRqmTx.Margin = New System.Windows.Forms.Padding(4, 2, 4, 2)
         Me.PirodRqmTx.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
@@ -1109,11 +1109,11 @@ Partial Class Akod
         '
         'PirodTypCB
         '
-        Me.PirodTypCB.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "", True))
+        Me.PirodTypCB.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "PirodTyp", True))
         Me.PirodTypCB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.PirodTypCB.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.PirodTypCB.FormattingEnabled = True
-        Me.PirodTypCB.Items.AddRange(New Object() {"", "", "", ""})
+        Me.PirodTypCB.Items.AddRange(New Object() {"ايام", "اسابيع", "شهور", "سنه"})
         Me.PirodTypCB.Location = New System.Drawing.Point(8, 26)
         Me.PirodTypCB.Margin = New System.Windows.Forms.Padding(4, 2, 4, 2)
         Me.PirodTypCB.Name = "PirodTypCB"
@@ -1143,7 +1143,7 @@ Partial Class Akod
         '
         Me.Start_egarTx.BackColor = System.Drawing.Color.White
         Me.Start_egarTx.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.Start_egarTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "", True))
+        Me.Start_egarTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "StartEgarTx", True))
         Me.Start_egarTx.Font = New System.Drawing.Font("", 10.0!)
         Me.Start_egarTx.Location = New System.Drawing.Point(65, 31)
         Me.Start_egarTx.Name = "Start_egarTx"
@@ -1155,7 +1155,7 @@ Partial Class Akod
         '
         Me.End_egarTx.BackColor = System.Drawing.Color.White
         Me.End_egarTx.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.End_egarTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "", True))
+        Me.End_egarTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "EndEgarTx", True))
         Me.End_egarTx.Font = New System.Drawing.Font("", 10.0!)
         Me.End_egarTx.Location = New System.Drawing.Point(65, 60)
         Me.End_egarTx.Name = "End_egarTx"
@@ -1223,7 +1223,7 @@ Partial Class Akod
         'KhdmatTx
         '
         Me.KhdmatTx.BackColor = System.Drawing.Color.White
-        Me.KhdmatTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "", True))
+        Me.KhdmatTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "Khdmat", True))
         Me.KhdmatTx.Location = New System.Drawing.Point(2, 73)
         Me.KhdmatTx.Margin = New System.Windows.Forms.Padding(4, 2, 4, 2)
         Me.KhdmatTx.MaxLength = 30
@@ -1235,7 +1235,7 @@ Partial Class Akod
         'TaminTx
         '
         Me.TaminTx.BackColor = System.Drawing.Color.White
-        Me.TaminTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "", True))
+        Me.TaminTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "Tamin", True))
         Me.TaminTx.Location = New System.Drawing.Point(2, 45)
         Me.TaminTx.Margin = New System.Windows.Forms.Padding(4, 2, 4, 2)
         Me.TaminTx.MaxLength = 30
@@ -1247,7 +1247,7 @@ Partial Class Akod
         'aqrTypTx
         '
         Me.aqrTypTx.BackColor = System.Drawing.Color.White
-        Me.aqrTypTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "", True))
+        Me.aqrTypTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "aqrTyp", True))
         Me.aqrTypTx.Location = New System.Drawing.Point(198, 45)
         Me.aqrTypTx.Margin = New System.Windows.Forms.Padding(4, 2, 4, 2)
         Me.aqrTypTx.MaxLength = 30
@@ -1259,7 +1259,7 @@ Partial Class Akod
         'Rqm7Tx
         '
         Me.Rqm7Tx.BackColor = System.Drawing.Color.White
-        Me.Rqm7Tx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "", True))
+        Me.Rqm7Tx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "Rqm7", True))
         Me.Rqm7Tx.Location = New System.Drawing.Point(198, 73)
         Me.Rqm7Tx.Margin = New System.Windows.Forms.Padding(4, 2, 4, 2)
         Me.Rqm7Tx.MaxLength = 30
@@ -1271,7 +1271,7 @@ Partial Class Akod
         'PyWyTx
         '
         Me.PyWyTx.BackColor = System.Drawing.Color.White
-        Me.PyWyTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "", True))
+        Me.PyWyTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "PyWy", True))
         Me.PyWyTx.Location = New System.Drawing.Point(2, 17)
         Me.PyWyTx.Margin = New System.Windows.Forms.Padding(4, 2, 4, 2)
         Me.PyWyTx.MaxLength = 30
@@ -1283,7 +1283,7 @@ Partial Class Akod
         'AqarIdMultiTx
         '
         Me.AqarIdMultiTx.BackColor = System.Drawing.Color.White
-        Me.AqarIdMultiTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "", True))
+        Me.AqarIdMultiTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "AqarIdMulti", True))
         Me.AqarIdMultiTx.Font = New System.Drawing.Font("Times New Roman", 5.0!)
         Me.AqarIdMultiTx.ForeColor = System.Drawing.Color.White
         Me.AqarIdMultiTx.Location = New System.Drawing.Point(885, 252)
@@ -1295,7 +1295,7 @@ Partial Class Akod
         'AqarIDTx
         '
         Me.AqarIDTx.BackColor = System.Drawing.Color.White
-        Me.AqarIDTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "", True))
+        Me.AqarIDTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "AqarID", True))
         Me.AqarIDTx.Font = New System.Drawing.Font("Times New Roman", 5.0!)
         Me.AqarIDTx.ForeColor = System.Drawing.Color.White
         Me.AqarIDTx.Location = New System.Drawing.Point(885, 252)
@@ -1308,7 +1308,7 @@ Partial Class Akod
         '
         Me.NotsTx.AcceptsReturn = True
         Me.NotsTx.BackColor = System.Drawing.Color.White
-        Me.NotsTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "", True))
+        Me.NotsTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "Nots", True))
         Me.NotsTx.Location = New System.Drawing.Point(416, 230)
         Me.NotsTx.Margin = New System.Windows.Forms.Padding(1)
         Me.NotsTx.Multiline = True
@@ -1321,7 +1321,7 @@ Partial Class Akod
         'AkdNoTx
         '
         Me.AkdNoTx.BackColor = System.Drawing.Color.FromArgb(192, 255, 192)
-        Me.AkdNoTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "", True))
+        Me.AkdNoTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "AkdNo", True))
         Me.AkdNoTx.ForeColor = System.Drawing.Color.Red
         Me.AkdNoTx.Location = New System.Drawing.Point(9, 14)
         Me.AkdNoTx.Margin = New System.Windows.Forms.Padding(4, 2, 4, 2)
@@ -1366,7 +1366,7 @@ Partial Class Akod
         'AkdTypCB
         '
         Me.AkdTypCB.BackColor = System.Drawing.Color.SkyBlue
-        Me.AkdTypCB.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "", True))
+        Me.AkdTypCB.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "AkdTyp", True))
         Me.AkdTypCB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.AkdTypCB.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.AkdTypCB.FormattingEnabled = True
@@ -1392,7 +1392,7 @@ Partial Class Akod
         'DatDb
         '
         Me.DatDb.CustomFormat = ""
-        Me.DatDb.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.AkodTableBindingSource, "", True))
+        Me.DatDb.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.AkodTableBindingSource, "Dat", True))
         Me.DatDb.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.DatDb.Location = New System.Drawing.Point(6, 16)
         Me.DatDb.Name = "DatDb"
@@ -1403,7 +1403,7 @@ Partial Class Akod
         'AqarNoTx
         '
         Me.AqarNoTx.BackColor = System.Drawing.Color.White
-        Me.AqarNoTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "", True))
+        Me.AqarNoTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "AqarNo", True))
         Me.AqarNoTx.Font = New System.Drawing.Font("Times New Roman", 10.0!)
         Me.AqarNoTx.ForeColor = System.Drawing.Color.Blue
         Me.AqarNoTx.Location = New System.Drawing.Point(453, 46)
@@ -1418,7 +1418,7 @@ Partial Class Akod
         'AqarNamATx
         '
         Me.AqarNamATx.BackColor = System.Drawing.Color.White
-        Me.AqarNamATx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "", True))
+        Me.AqarNamATx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "AqarNamA", True))
         Me.AqarNamATx.Location = New System.Drawing.Point(29, 46)
         Me.AqarNamATx.Margin = New System.Windows.Forms.Padding(5, 3, 5, 3)
         Me.AqarNamATx.MaxLength = 60
@@ -1430,7 +1430,7 @@ Partial Class Akod
         'AmelNamATx
         '
         Me.AmelNamATx.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.AmelNamATx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "", True))
+        Me.AmelNamATx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "AmelNamA", True))
         Me.AmelNamATx.Location = New System.Drawing.Point(54, 107)
         Me.AmelNamATx.Margin = New System.Windows.Forms.Padding(5, 0, 5, 0)
         Me.AmelNamATx.Name = "AmelNamATx"
@@ -1473,7 +1473,7 @@ Partial Class Akod
         'VatTaxTx
         '
         Me.VatTaxTx.BackColor = System.Drawing.Color.FromArgb(255, 192, 192)
-        Me.VatTaxTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "", True))
+        Me.VatTaxTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "VatTax", True))
         Me.VatTaxTx.Dock = System.Windows.Forms.DockStyle.Fill
         Me.VatTaxTx.Location = New System.Drawing.Point(254, 31)
         Me.VatTaxTx.Margin = New System.Windows.Forms.Padding(1)
@@ -1498,7 +1498,7 @@ Partial Class Akod
         'MonteTx
         '
         Me.MonteTx.BackColor = System.Drawing.Color.SkyBlue
-        Me.MonteTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "", True))
+        Me.MonteTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "PricEgar", True))
         Me.MonteTx.Dock = System.Windows.Forms.DockStyle.Fill
         Me.MonteTx.Location = New System.Drawing.Point(1, 31)
         Me.MonteTx.Margin = New System.Windows.Forms.Padding(1)
@@ -1513,7 +1513,7 @@ Partial Class Akod
         '
         Me.AmelNoTx.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.AmelNoTx.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.AmelNoTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "", True))
+        Me.AmelNoTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "AmelNo", True))
         Me.AmelNoTx.ForeColor = System.Drawing.Color.Blue
         Me.AmelNoTx.Location = New System.Drawing.Point(453, 107)
         Me.AmelNoTx.Margin = New System.Windows.Forms.Padding(5, 0, 5, 0)
@@ -1525,7 +1525,7 @@ Partial Class Akod
         'MalkNamATx
         '
         Me.MalkNamATx.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.MalkNamATx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "", True))
+        Me.MalkNamATx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "MalkNamA", True))
         Me.MalkNamATx.Location = New System.Drawing.Point(4, 75)
         Me.MalkNamATx.Margin = New System.Windows.Forms.Padding(5, 0, 5, 0)
         Me.MalkNamATx.Name = "MalkNamATx"
@@ -1537,7 +1537,7 @@ Partial Class Akod
         '
         Me.MalkNoTx.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.MalkNoTx.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.MalkNoTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "", True))
+        Me.MalkNoTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "MalkNo", True))
         Me.MalkNoTx.ForeColor = System.Drawing.Color.Blue
         Me.MalkNoTx.Location = New System.Drawing.Point(453, 75)
         Me.MalkNoTx.Margin = New System.Windows.Forms.Padding(5, 0, 5, 0)
@@ -1591,7 +1591,7 @@ Partial Class Akod
         'TypTx
         '
         Me.TypTx.BackColor = System.Drawing.Color.White
-        Me.TypTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "", True))
+        Me.TypTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "Typ", True))
         Me.TypTx.Font = New System.Drawing.Font("Times New Roman", 5.0!)
         Me.TypTx.ForeColor = System.Drawing.Color.White
         Me.TypTx.Location = New System.Drawing.Point(885, 252)
@@ -1618,7 +1618,7 @@ Partial Class Akod
         'MrafqeenAddTx
         '
         Me.MrafqeenAddTx.BackColor = System.Drawing.Color.White
-        Me.MrafqeenAddTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "", True))
+        Me.MrafqeenAddTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "MrafqeenAdd", True))
         Me.MrafqeenAddTx.Font = New System.Drawing.Font("Times New Roman", 5.0!)
         Me.MrafqeenAddTx.ForeColor = System.Drawing.Color.White
         Me.MrafqeenAddTx.Location = New System.Drawing.Point(885, 252)
@@ -1645,7 +1645,7 @@ Partial Class Akod
         'MultiTx
         '
         Me.MultiTx.BackColor = System.Drawing.Color.White
-        Me.MultiTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "", True))
+        Me.MultiTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "Multi", True))
         Me.MultiTx.Font = New System.Drawing.Font("Times New Roman", 5.0!)
         Me.MultiTx.ForeColor = System.Drawing.Color.White
         Me.MultiTx.Location = New System.Drawing.Point(885, 252)
@@ -1657,7 +1657,7 @@ Partial Class Akod
         'MrafqeenTx
         '
         Me.MrafqeenTx.BackColor = System.Drawing.Color.White
-        Me.MrafqeenTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "", True))
+        Me.MrafqeenTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "Mrafqeen", True))
         Me.MrafqeenTx.Font = New System.Drawing.Font("Times New Roman", 5.0!)
         Me.MrafqeenTx.ForeColor = System.Drawing.Color.White
         Me.MrafqeenTx.Location = New System.Drawing.Point(885, 252)
@@ -1669,7 +1669,7 @@ Partial Class Akod
         'MrafqeenTypTx
         '
         Me.MrafqeenTypTx.BackColor = System.Drawing.Color.White
-        Me.MrafqeenTypTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "", True))
+        Me.MrafqeenTypTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "MrafqeenTyp", True))
         Me.MrafqeenTypTx.Font = New System.Drawing.Font("Times New Roman", 5.0!)
         Me.MrafqeenTypTx.ForeColor = System.Drawing.Color.White
         Me.MrafqeenTypTx.Location = New System.Drawing.Point(885, 252)
@@ -1681,7 +1681,7 @@ Partial Class Akod
         'AmelIDTx
         '
         Me.AmelIDTx.BackColor = System.Drawing.Color.White
-        Me.AmelIDTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "", True))
+        Me.AmelIDTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "AmelID", True))
         Me.AmelIDTx.Font = New System.Drawing.Font("Times New Roman", 5.0!)
         Me.AmelIDTx.ForeColor = System.Drawing.Color.White
         Me.AmelIDTx.Location = New System.Drawing.Point(885, 252)
@@ -1693,7 +1693,7 @@ Partial Class Akod
         'DofatIDTx
         '
         Me.DofatIDTx.BackColor = System.Drawing.Color.White
-        Me.DofatIDTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "", True))
+        Me.DofatIDTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "DofatID", True))
         Me.DofatIDTx.Font = New System.Drawing.Font("Times New Roman", 5.0!)
         Me.DofatIDTx.ForeColor = System.Drawing.Color.White
         Me.DofatIDTx.Location = New System.Drawing.Point(885, 252)
@@ -1705,7 +1705,7 @@ Partial Class Akod
         'MalkIDTx
         '
         Me.MalkIDTx.BackColor = System.Drawing.Color.White
-        Me.MalkIDTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "", True))
+        Me.MalkIDTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AkodTableBindingSource, "MalkID", True))
         Me.MalkIDTx.Font = New System.Drawing.Font("Times New Roman", 5.0!)
         Me.MalkIDTx.ForeColor = System.Drawing.Color.White
         Me.MalkIDTx.Location = New System.Drawing.Point(885, 252)

@@ -17,8 +17,8 @@ Partial Public Class Akod
     Friend WithEvents DofatBS As System.Windows.Forms.BindingSource
     Friend WithEvents DofatTA As System.Data.OleDb.OleDbDataAdapter
     Friend WithEvents CMmore As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents CMAqare As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents CMadd As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ContextMenuStrip2 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ContextMenuStrip3 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents TM4y As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TM5y As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TM3m As System.Windows.Forms.ToolStripMenuItem
@@ -31,13 +31,9 @@ Partial Public Class Akod
     Friend WithEvents KhdmatTx As System.Windows.Forms.TextBox
     Friend WithEvents TaminTx As System.Windows.Forms.TextBox
 
-    ''' <summary>
-    ''' ReadOnly fields can be assigned only at declaration or in a constructor of this class; none
-    ''' is assigned here, so each one is Nothing unless a constructor sets it.
-    ''' </summary>
-    Private ReadOnly AqarRsDr As ClssQyery
-    Private ReadOnly MlakRsDr As ClssQyery
-    Private ReadOnly TableRsDr As ClssQyery
+    Private ReadOnly AqarRsDr As New ClssQyery
+    Private ReadOnly MlakRsDr As New ClssQyery
+    Private ReadOnly TableRsDr As New ClssQyery
 
     ''' <summary>
     ''' A class-level Dim declares a Private field, so these are visible only inside this class.
@@ -45,7 +41,7 @@ Partial Public Class Akod
     Dim DGsqlQurey As String
     Dim DGsqlWhere As String
     Dim DGsqlOrder As String
-    Private ReadOnly DofatRsDr As ClssQyery
+    Private ReadOnly DofatRsDr As New ClssQyery
     Dim CustOmSql As String
     Dim CustOmOrdrBy As String
     ''' <summary>
@@ -90,8 +86,4 @@ Partial Public Class Akod
     ''' All three names on this line are typed Integer and start at 0.
     ''' </summary>
     Public MultiAkod, MalkIdAkod, AqarIdAkod As Integer
-    ''' <summary>
-    ''' Both names on this line are typed Double and start at 0.
-    ''' </summary>
-    Public VatTaxAkod As Double
 End Class

@@ -7,26 +7,27 @@ Partial Public Class Akod
         Try
             ' Any exception in this handler stops the remaining steps and leaves the proposed
             ' contract number at 1.
-            Dim AkodNo As String = x7hIHkibHrH.TxtFn(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(186858) + CType(KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.ByEIJ2G4YE5, String) + AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(326094), False)
-            VUCabYMAiYT.AddNew()
+            Dim AkodNo As String = x7hIHkibHrH.TxtFn(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(186858) + CType(WorkYear, String) + AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(326094), False)
+            AkodTableBindingSource.AddNew()
             AkdTypCB.SelectedIndex = 0
             of2IHX49CoM = BNew.Name
             Add_New.Text = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(134290)
             tIRIHaq7OGT = ""
             AkdNoTx.Focus()
-            kVBIm7ya1wy(False, True)
+            SetComponents(False, True)
             ' The proposed number keeps the last number's text and replaces only the part
             ' YnWIJPn8P91 picks out with that part plus one.
-            AkdNoTx.Text = Replace(AkodNo, KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.YnWIJPn8P91(AkodNo), KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.l0OITBmKRam(KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.YnWIJPn8P91(AkodNo), 0) + 1)
+            AkdNoTx.Text = Replace(AkodNo, ExtractNumber(AkodNo), ToInt(ExtractNumber(AkodNo), 0) + 1)
             ' When eY9I7cJPe3x is set, the property and owner come from the public fields the
             ' caller filled; otherwise the property picker opens instead.
-            If KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.eY9I7cJPe3x Then
-                AqarIDTx.Text = KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.l0OITBmKRam(AqarIdAkod, 0)
+            If PresetAkod Then
+                PresetAkod = False
+                AqarIDTx.Text = ToInt(AqarIdAkod, 0)
                 TypTx.Text = TypAkod
                 AqarNoTx.Text = AqarNoAkod
                 AqarNamATx.Text = AqarNamAkod
                 AqarIdMultiTx.Text = AqarIdMultiAkod : MultiTx.Text = MultiAkod
-                MalkIDTx.Text = KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.l0OITBmKRam(MalkIdAkod, 0)
+                MalkIDTx.Text = ToInt(MalkIdAkod, 0)
                 MalkNoTx.Text = MalkNoAkod : MalkNamATx.Text = MalkNamAkod
                 ' Net rent is the stored total minus its VAT, e.g. 115 and 15 give 100.00. VAT and
                 ' total are assigned after the net rent, so they override whatever the net-rent
@@ -43,7 +44,7 @@ Partial Public Class Akod
         tIRIHaq7OGT = AkdNoTx.Text
         of2IHX49CoM = BEdt.Name
         Add_New.Text = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(134414)
-        kVBIm7ya1wy(False, True)
+        SetComponents(False, True)
     End Sub
 
     Private Sub HdbIjDlbNbG(ByVal sender As Object, ByVal e As EventArgs) Handles MonteTx.TextChanged
@@ -52,8 +53,8 @@ Partial Public Class Akod
             ' total minus VAT. Reassigning the same formatted text raises no further TextChanged,
             ' which ends the recursion.
             If Not BSav.Enabled Then
-                MonteTx.Text = FormatNumber(KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QOmIT2SrgwF(MonteTx.Text), 2)
-                EgarNoTaxTx.Text = FormatNumber(KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QOmIT2SrgwF(MonteTx.Text) - KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QOmIT2SrgwF(VatTaxTx.Text), 2)
+                MonteTx.Text = FormatNumber(ToDbl(MonteTx.Text), 2)
+                EgarNoTaxTx.Text = FormatNumber(ToDbl(MonteTx.Text) - ToDbl(VatTaxTx.Text), 2)
             End If
         Catch Ex As Exception
         End Try
@@ -61,21 +62,21 @@ Partial Public Class Akod
 
     Private Sub yGJIj9fcrTB(ByVal sender As Object, ByVal e As EventArgs) Handles MonteTx.Validated
         On Error Resume Next
-        MonteTx.Text = FormatNumber(KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QOmIT2SrgwF(MonteTx.Text), 2)
+        MonteTx.Text = FormatNumber(ToDbl(MonteTx.Text), 2)
     End Sub
 
     Private Sub YAEIjMJjXZ7(ByVal sender As Object, ByVal e As EventArgs) Handles EgarNoTaxTx.TextChanged
         Try
             If Not BSav.Enabled Then
-                EgarNoTaxTx.Text = FormatNumber(KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QOmIT2SrgwF(EgarNoTaxTx.Text), 2)
+                EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text), 2)
             Else
                 ' VAT is net times the rate over 100, e.g. net 1000 at a rate of 15 gives 150.00
                 ' and a total of 1150.00. Empty or non-numeric text throws, and the catch leaves
                 ' VAT and total unchanged.
-                VatTaxTx.Text = FormatNumber(KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QOmIT2SrgwF(CType(EgarNoTaxTx.Text, Double) * (KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.WsFI7Auq0Ld / 100)), 2)
+                VatTaxTx.Text = FormatNumber(ToDbl(CType(EgarNoTaxTx.Text, Double) * (VatPercent / 100)), 2)
                 ' Setting VAT above already recomputed the total through its own handler; this
                 ' sets it again from the same two values.
-                MonteTx.Text = FormatNumber(KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QOmIT2SrgwF(EgarNoTaxTx.Text) + KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QOmIT2SrgwF(VatTaxTx.Text), 2)
+                MonteTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text) + ToDbl(VatTaxTx.Text), 2)
             End If
         Catch Ex As Exception
         End Try
@@ -85,15 +86,15 @@ Partial Public Class Akod
         ' A value that cannot be parsed makes the assignment fail, so the field keeps its typed
         ' text.
         On Error Resume Next
-        EgarNoTaxTx.Text = FormatNumber(KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QOmIT2SrgwF(EgarNoTaxTx.Text), 2)
+        EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text), 2)
     End Sub
 
     Private Sub ox5Ijd1nCPL(ByVal sender As Object, ByVal e As EventArgs) Handles VatTaxTx.TextChanged
         Try
             If Not BSav.Enabled Then
-                VatTaxTx.Text = FormatNumber(KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QOmIT2SrgwF(VatTaxTx.Text), 2)
+                VatTaxTx.Text = FormatNumber(ToDbl(VatTaxTx.Text), 2)
             Else
-                MonteTx.Text = FormatNumber(KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QOmIT2SrgwF(EgarNoTaxTx.Text) + KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QOmIT2SrgwF(VatTaxTx.Text), 2)
+                MonteTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text) + ToDbl(VatTaxTx.Text), 2)
             End If
         Catch Ex As Exception
         End Try
@@ -101,13 +102,13 @@ Partial Public Class Akod
 
     Private Sub imQIjV1rPXH(ByVal sender As Object, ByVal e As EventArgs) Handles VatTaxTx.Validated
         On Error Resume Next
-        VatTaxTx.Text = FormatNumber(KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QOmIT2SrgwF(VatTaxTx.Text), 2)
+        VatTaxTx.Text = FormatNumber(ToDbl(VatTaxTx.Text), 2)
     End Sub
 
     Private Sub KYPIjuMOP3h(ByVal sender As Object, ByVal e As EventArgs) Handles BPirod.Click
         Try
             BPirod.BackColor = SystemColors.ControlDarkDark
-            Og6FPueg1S0.Show(BPirod, 28, 24)
+            ContextMenuStrip1.Show(BPirod, 28, 24)
         Catch Ex As Exception : MsgBox(Ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text)
         End Try
     End Sub
@@ -115,18 +116,18 @@ Partial Public Class Akod
     ''' <summary>
     ''' Restores the colour that was darkened when the period menu opened.
     ''' </summary>
-    Private Sub StbIjSOEfKk(ByVal sender As Object, ByVal e As ToolStripDropDownClosedEventArgs)
-        BPirod.BackColor = KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.CraIJERtZBY
+    Private Sub StbIjSOEfKk(ByVal sender As Object, ByVal e As ToolStripDropDownClosedEventArgs) Handles ContextMenuStrip1.Closed
+        BPirod.BackColor = HeaderColor
     End Sub
 
-    Private Sub LkJIjopcE2f(ByVal sender As Object, ByVal e As ToolStripDropDownClosedEventArgs)
-        AqarBros.BackColor = KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.CraIJERtZBY
+    Private Sub LkJIjopcE2f(ByVal sender As Object, ByVal e As ToolStripDropDownClosedEventArgs) Handles ContextMenuStrip2.Closed
+        AqarBros.BackColor = HeaderColor
     End Sub
 
     Private Sub JZCIjpER9O3(ByVal sender As Object, ByVal e As EventArgs) Handles AqarBros.Click
         Try
             AqarBros.BackColor = SystemColors.ControlDarkDark
-            p0UazKF7O67.Show(AqarBros, 28, 24)
+            ContextMenuStrip2.Show(AqarBros, 28, 24)
         Catch Ex As Exception : MsgBox(Ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text)
         End Try
     End Sub

@@ -186,7 +186,7 @@ Partial Class Album
         '
         'ImageBS
         '
-        Me.ImageBS.DataMember = "Image"
+        Me.ImageBS.DataMember = "Album"
         Me.ImageBS.DataSource = Me.ZenmeRixDataSet
         '
         'ZenmeRixDataSet

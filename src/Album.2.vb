@@ -6,7 +6,7 @@ Imports System.IO
 Partial Public Class Album
     Inherits System.Windows.Forms.Form
 
-    Private ReadOnly QueryCLK As ClssQyery
+    Private ReadOnly QueryCLK As New ClssQyery
     Dim Strlin As String, Rslt As String, IDImg As Integer
     Dim CurImgPath As String, SavePath As String
     Dim ChngerQhro As Image, PicPatch As String
@@ -18,14 +18,14 @@ Partial Public Class Album
     Private Sub PicFileTx_TextChanged(sender As Object, e As EventArgs) Handles PicFileTx.TextChanged
         On Error Resume Next
         If Tnql.Enabled = True Then
-            SavePath = BasDir & StrBank.GetStr(134396) & BndMngr().Current(StrBank.GetStr(4828)) & BndMngr().Current(StrBank.GetStr(4758)) & StrBank.GetStr(134402) & BndMngr().Current(StrBank.GetStr(4838)) & StrBank.GetStr(392302)
+            SavePath = AlbumAll.AlbumFilesLink & StrBank.GetStr(134396) & ImageBS.Current(StrBank.GetStr(4828)) & ImageBS.Current(StrBank.GetStr(4758)) & StrBank.GetStr(134402) & ImageBS.Current(StrBank.GetStr(4838)) & StrBank.GetStr(392302)
         Else
             SavePath = PicFileTx.Text
         End If
         PicturViw.Image = Image.FromFile(SavePath)
         ' ChngerQhro holds a second reference to the image just shown.
         ChngerQhro = PicturViw.Image
-        NewQries()
+        InitPicTools() : InitZoom()
     End Sub
 
     Private Sub Zoom150_Click(sender As Object, e As EventArgs) Handles Zoom150.Click
@@ -102,11 +102,11 @@ Partial Public Class Album
     End Sub
 
     Private Sub PanPic_CheckedChanged(sender As Object, e As EventArgs) Handles PanPic.CheckedChanged
-        If PanPic.Checked = True Then PanImg.BackColor = ActivColor Else PanImg.BackColor = NormColor
+        If PanPic.Checked = True Then PanImg.BackColor = WinBCol Else PanImg.BackColor = NavBCol
     End Sub
 
     Private Sub SelectPic_CheckedChanged(sender As Object, e As EventArgs) Handles SelectPic.CheckedChanged
-        If SelectPic.Checked = True Then SelectImg.BackColor = ActivColor Else SelectImg.BackColor = NormColor
+        If SelectPic.Checked = True Then SelectImg.BackColor = WinBCol Else SelectImg.BackColor = NavBCol
     End Sub
 
     Private Sub ResetImg_Click(sender As Object, e As EventArgs) Handles ResetImg.Click
@@ -119,17 +119,17 @@ Partial Public Class Album
 
     Private Sub BNew_Click(sender As Object, e As EventArgs) Handles BNew.Click
         Try
-            BndMngr().AddNew()
+            ImageBS.AddNew()
             Add_New.Text = "Add New"
-            MalkIDTx.Text = MalkNo
+            MalkIDTx.Text = MalkID
             ' Zero marks a new picture, so at save any nonzero number differs from IDImg and gets
             ' the duplicate check.
             IDImg = 0
 
             ' The next number is the query result for this property and item plus one, e.g. 7
             ' gives 8.
-            ImgNoTx.Text = QueryCLK.IntFn(StrBank.GetStr(134302) & CnvrtItg32L(AqarNo, 0) & StrBank.GetStr(133838) & ItemSerial & StrBank.GetStr(133862), False) + 1
-            RelatvPicImg(False, True)
+            ImgNoTx.Text = QueryCLK.IntFn(StrBank.GetStr(134302) & ToInt(ItemID, 0) & StrBank.GetStr(133838) & TypID & StrBank.GetStr(133862), False) + 1
+            ControlAtBtn(False, True)
             LoadPic.PerformClick()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
@@ -149,7 +149,7 @@ Partial Public Class Album
             ' Keeps the file being edited so the save can tell whether another file was picked.
             CurImgPath = SavePath
             PicPatch = SavePath
-            IDImg = CnvrtItg32L(ImgNoTx.Text, 0)
+            IDImg = ToInt(ImgNoTx.Text, 0)
             Add_New.Text = "Edit"
             If PicPatch.ToUpper.EndsWith(StrBank.GetStr(392350)) Or PicPatch.ToUpper.EndsWith(StrBank.GetStr(392362)) Or PicPatch.ToUpper.EndsWith(StrBank.GetStr(392374)) Or PicPatch.ToUpper.EndsWith(StrBank.GetStr(392386)) Then
                 ' Image.FromFile keeps its file locked while the image lives, so the old image is
@@ -160,7 +160,7 @@ Partial Public Class Album
                 PicturViw.Image = System.Drawing.Image.FromStream(fs)
                 fs.Close()
             End If
-            RelatvPicImg(False, True)
+            ControlAtBtn(False, True)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
@@ -171,20 +171,20 @@ Partial Public Class Album
             Rslt = StrBank.GetStr(130146)
             ' A blank or non-numeric number converts to 0 and is refused. Rslt still holds the
             ' success text, so Finally shows no second message.
-            If CnvrtItg32L(ImgNoTx.Text, 0) = 0 Then ShowMsg(StrBank.GetStr(392398), False, False, My.Resources.Warning16, Color.Blue) : ImgNoTx.Focus() : Exit Sub
+            If ToInt(ImgNoTx.Text, 0) = 0 Then ShowMessage(StrBank.GetStr(392398), False, False, My.Resources.Warning16, Color.Blue) : ImgNoTx.Focus() : Exit Sub
             ' A path under 3 characters counts as no picture chosen.
-            If Len(SavePath) < 3 Then ShowMsg(StrBank.GetStr(135020), False, False, My.Resources.Warning16, Color.Blue) : LoadPic.PerformClick() : Exit Sub
+            If Len(SavePath) < 3 Then ShowMessage(StrBank.GetStr(135020), False, False, My.Resources.Warning16, Color.Blue) : LoadPic.PerformClick() : Exit Sub
             ' Only when the number changed: if that number is already taken, the next number is
             ' used instead.
-            If Not CnvrtItg32L(ImgNoTx.Text, 0) = IDImg Then If Not QueryCLK.IntFn(StrBank.GetStr(135078) & CnvrtItg32L(AqarNo, 0) & StrBank.GetStr(133838) & ItemSerial & StrBank.GetStr(135172) & CnvrtItg32L(ImgNoTx.Text, 0), False) < 1 Then ImgNoTx.Text = QueryCLK.IntFn(StrBank.GetStr(134302) & CnvrtItg32L(AqarNo, 0) & StrBank.GetStr(133838) & ItemSerial & StrBank.GetStr(133862), False) + 1
+            If Not ToInt(ImgNoTx.Text, 0) = IDImg Then If Not QueryCLK.IntFn(StrBank.GetStr(135078) & ToInt(ItemID, 0) & StrBank.GetStr(133838) & TypID & StrBank.GetStr(135172) & ToInt(ImgNoTx.Text, 0), False) < 1 Then ImgNoTx.Text = QueryCLK.IntFn(StrBank.GetStr(134302) & ToInt(ItemID, 0) & StrBank.GetStr(133838) & TypID & StrBank.GetStr(133862), False) + 1
             ' The target name includes the image number, so a renumbered picture gets a new file.
-            Dim SecPath As String = BasDir & StrBank.GetStr(134396) & ItemSerial & AqarNo & StrBank.GetStr(134402) & ImgNoTx.Text & StrBank.GetStr(392302)
+            Dim SecPath As String = AlbumAll.AlbumFilesLink & StrBank.GetStr(134396) & TypID & ItemID & StrBank.GetStr(134402) & ImgNoTx.Text & StrBank.GetStr(392302)
             If Add_New.Text = "Edit" Then
                 ' Single quotes in the path are doubled to keep it inside the SQL string literal.
-                Strlin = StrBank.GetStr(134428) & CnvrtItg32L(MalkIDTx.Text, 0) & StrBank.GetStr(134484) & CnvrtItg32L(AqarIDTx.Text, 0) _
-                          & StrBank.GetStr(134510) & CnvrtItg32L(Period, 0) & StrBank.GetStr(134540) & CnvrtItg32L(MonyNo, 0) _
-                          & StrBank.GetStr(392442) & SecPath.Replace("'", "''") & StrBank.GetStr(134628) & ItemSerial _
-                          & StrBank.GetStr(134652) & CnvrtItg32L(ImgNoTx.Text, 0) & StrBank.GetStr(134684) & CnvrtItg32L(ItemIDTx.Text, 0)
+                Strlin = StrBank.GetStr(134428) & ToInt(MalkIDTx.Text, 0) & StrBank.GetStr(134484) & ToInt(AqarIDTx.Text, 0) _
+                          & StrBank.GetStr(134510) & ToInt(AlbumAll.SernumTBL, 0) & StrBank.GetStr(134540) & ToInt(AlbumAll.SubSernum, 0) _
+                          & StrBank.GetStr(392442) & SecPath.Replace("'", "''") & StrBank.GetStr(134628) & TypID _
+                          & StrBank.GetStr(134652) & ToInt(ImgNoTx.Text, 0) & StrBank.GetStr(134684) & ToInt(ItemIDTx.Text, 0)
 
                 Rslt = QueryCLK.RunDml(Strlin, False)
                 ' Stops before any file is deleted or copied when the update fails; Finally
@@ -193,19 +193,19 @@ Partial Public Class Album
                 ' The old file is removed only when a different source file was chosen.
                 If Not CurImgPath = SavePath Then System.IO.File.Delete(CurImgPath)
             Else
-                Strlin = StrBank.GetStr(392472) & CnvrtItg32L(MalkNo, 0) & StrBank.GetStr(130114) & CnvrtItg32L(AqarNo, 0) _
-                          & StrBank.GetStr(130114) & CnvrtItg32L(Period, 0) & StrBank.GetStr(130114) & CnvrtItg32L(MonyNo, 0) _
-                          & StrBank.GetStr(130120) & SecPath.Replace("'", "''") & StrBank.GetStr(130128) & ItemSerial _
-                          & StrBank.GetStr(134918) & CnvrtItg32L(ImgNoTx.Text, 0) & StrBank.GetStr(134926)
+                Strlin = StrBank.GetStr(392472) & ToInt(MalkID, 0) & StrBank.GetStr(130114) & ToInt(ItemID, 0) _
+                          & StrBank.GetStr(130114) & ToInt(AlbumAll.SernumTBL, 0) & StrBank.GetStr(130114) & ToInt(AlbumAll.SubSernum, 0) _
+                          & StrBank.GetStr(130120) & SecPath.Replace("'", "''") & StrBank.GetStr(130128) & TypID _
+                          & StrBank.GetStr(134918) & ToInt(ImgNoTx.Text, 0) & StrBank.GetStr(134926)
                 Rslt = QueryCLK.RunDml(Strlin, False)
                 If Not Rslt = StrBank.GetStr(130146) Then Exit Sub
                 ' Reads back the new row's id by property, item and image number.
-                ItemIDTx.Text = QueryCLK.IntFn(StrBank.GetStr(135206) & CnvrtItg32L(AqarNo, 0) & StrBank.GetStr(133838) & ItemSerial & StrBank.GetStr(135172) & CnvrtItg32L(ImgNoTx.Text, 0), False)
+                ItemIDTx.Text = QueryCLK.IntFn(StrBank.GetStr(135206) & ToInt(ItemID, 0) & StrBank.GetStr(133838) & TypID & StrBank.GetStr(135172) & ToInt(ImgNoTx.Text, 0), False)
             End If
             ' When the source is unchanged the file is already in place, so no copy is made.
             If Not CurImgPath = SavePath Then FileCopy(SavePath, SecPath)
             Relatv()
-            RelatvPicImg(True, False)
+            ControlAtBtn(True, False)
         Catch ex As Exception
             ' Any exception replaces the success text, so Finally shows exactly one message.
             Rslt = ex.Message
@@ -218,9 +218,9 @@ Partial Public Class Album
         Try
             ' Cancels the pending edit, and the window closes only if no record remains.
             If BExt.Text = StrBank.GetStr(132728) Then
-                BndMngr().CancelEdit()
-                RelatvPicImg(True, False)
-                If BndMngr().Count = 0 Then Close()
+                ImageBS.CancelEdit()
+                ControlAtBtn(True, False)
+                If ImageBS.Count = 0 Then Close()
             Else
                 Close()
             End If

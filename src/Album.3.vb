@@ -3,12 +3,12 @@ Imports System.IO
 Partial Public Class Album
     Inherits System.Windows.Forms.Form
 
-    Private ReadOnly Query As ClssQyery
+    Private ReadOnly Query As New ClssQyery
     Private ResultMessage As String
     Private DeletedPath As String
     Private CurrentPicturePath As String
 
-    Private Sub Album_KeyDown(e As Object, n As KeyEventArgs)
+    Private Sub Album_KeyDown(e As Object, n As KeyEventArgs) Handles MyBase.KeyDown
         ' Errors raised by a clicked button are ignored here, so a key press never throws out of
         ' the handler.
         On Error Resume Next
@@ -39,8 +39,8 @@ Partial Public Class Album
         Try
             ' Starts as the success text, so Finally stays silent if the user cancels.
             ResultMessage = StringStore.StringTable.Read(130146)
-            Dialogs.MessageBoxes.ShowMessage(StringStore.StringTable.Read(392654), False, True, Icons.IconStore.WarningIcon(), Color.Red)
-            If My.Forms.DialogMsg.DialogResult = System.Windows.Forms.DialogResult.OK Then
+            ShowMessage(StringStore.StringTable.Read(392654), False, True, My.Resources.Warning16, Color.Red)
+            If DialogMsg.DialogResult = System.Windows.Forms.DialogResult.OK Then
                 DeletedPath = CurrentPicturePath
                 ' Single quotes are doubled so the item and type text stay inside their quoted
                 ' literals.
@@ -60,10 +60,10 @@ Partial Public Class Album
                         PicturViw.Image = System.Drawing.Image.FromStream(pictureStream)
                         pictureStream.Close()
                     End If
-                    AlbumBinding().RemoveCurrent()
+                    ImageBS.RemoveCurrent()
                     Relatv()
                     ' An empty album falls back to the new-entry state.
-                    If AlbumBinding().Count = 0 Then
+                    If ImageBS.Count = 0 Then
                         BNew.PerformClick()
                     End If
                     ' The file is deleted only after the record delete has reported success.
@@ -73,7 +73,7 @@ Partial Public Class Album
         Catch ex As Exception
             ResultMessage = ex.Message
         Finally
-            If ResultMessage <> StringStore.StringTable.Read(130146) Then MsgBox(ResultMessage, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, My.Forms.MainAqar.Text)
+            If ResultMessage <> StringStore.StringTable.Read(130146) Then MsgBox(ResultMessage, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text)
         End Try
 
     End Sub

@@ -45,18 +45,18 @@ Partial Class Album
     Friend WithEvents ListViewImg As ListView
     Friend WithEvents PicturViw As PictureBox
     Friend WithEvents OpenFileImg As OpenFileDialog
-    Friend WithEvents AlbumBS As BindingSource
-    Friend WithEvents OleDbSelectCommand1 As OleDb.OleDbCommand
-    Friend WithEvents OleDbInsertCommand1 As OleDb.OleDbCommand
-    Friend WithEvents OleDbUpdateCommand1 As OleDb.OleDbCommand
-    Friend WithEvents OleDbDeleteCommand1 As OleDb.OleDbCommand
-    Friend WithEvents AlbumTA As OleDb.OleDbDataAdapter
+    Friend WithEvents ImageBS As BindingSource
+    Friend WithEvents SlctCmd As OleDb.OleDbCommand
+    Friend WithEvents InsrCmd As OleDb.OleDbCommand
+    Friend WithEvents UpdtCmd As OleDb.OleDbCommand
+    Friend WithEvents DltCmd As OleDb.OleDbCommand
+    Friend WithEvents ImageTA As OleDb.OleDbDataAdapter
     Friend WithEvents Panel2 As Panel
     Friend WithEvents Panel1 As Panel
     Friend WithEvents Panel3 As Panel
     Friend WithEvents PicFileTx As TextBox
     Friend WithEvents ItemIDTx As TextBox
-    Friend WithEvents PicturViwMenu As ContextMenuStrip
+    Friend WithEvents CntMnuImgList As ContextMenuStrip
     Friend WithEvents CopyPic As ToolStripMenuItem
     Friend WithEvents LoadPic As ToolStripMenuItem
     Friend WithEvents PanPic As ToolStripMenuItem
@@ -70,7 +70,7 @@ Partial Class Album
     Friend WithEvents Zoom75 As ToolStripMenuItem
     Friend WithEvents Zoom50 As ToolStripMenuItem
     Friend WithEvents Zoom25 As ToolStripMenuItem
-    Friend WithEvents PrintImag As System.Drawing.Printing.PrintDocument
+    Friend WithEvents PrintImgDocm As System.Drawing.Printing.PrintDocument
     Friend WithEvents Zoom250 As ToolStripMenuItem
     Friend WithEvents Zoom500 As ToolStripMenuItem
     Friend WithEvents Zoom400 As ToolStripMenuItem
@@ -119,5 +119,5 @@ Partial Class Album
     Friend WithEvents ToolStripSeparator8 As ToolStripSeparator
     Friend WithEvents MovNxt As ToolStripButton
     Friend WithEvents MovLast As ToolStripButton
-    Friend WithEvents AqareDS As ZenmeRixDataSet
+    Friend WithEvents ZenmeRixDataSet As ZenmeRixDataSet
 End Class

@@ -17,21 +17,21 @@ Partial Public Class Album
     Private ImgSel As String
     ''' <summary>
     ''' VF is the browse state and VT the edit state. New, Edit, Delete and Print change only when
-    ''' request.InstrMenu holds the matching entry; otherwise they keep their current state. Save
+    ''' SettForm.SignAqar holds the matching entry; otherwise they keep their current state. Save
     ''' and Tnql always follow the flags.
     ''' </summary>
     Private Sub ControlAtBtn(ByVal VF As Boolean, ByVal VT As Boolean)
         Try
-            If request.InstrMenu.Contains(tools2.decryp(133702)) Then
+            If SettForm.SignAqar.Contains(tools2.decryp(133702)) Then
                 BNew.Enabled = VF
             End If
-            If request.InstrMenu.Contains(tools2.decryp(133724)) Then
+            If SettForm.SignAqar.Contains(tools2.decryp(133724)) Then
                 BEdt.Enabled = VF
             End If
-            If request.InstrMenu.Contains(tools2.decryp(133746)) Then
+            If SettForm.SignAqar.Contains(tools2.decryp(133746)) Then
                 BDelt.Enabled = VF
             End If
-            If request.InstrMenu.Contains(tools2.decryp(230094)) Then
+            If SettForm.SignAqar.Contains(tools2.decryp(230094)) Then
                 BPrnt.Enabled = VT
             End If
 
@@ -103,17 +103,17 @@ Partial Public Class Album
         Dim dt As New DataTable
         ' The table is cleared first so that refilling on a later call does not duplicate rows in
         ' the binding.
-        AqareDS.Album.Rows.Clear()
+        ZenmeRixDataSet.Album.Rows.Clear()
 
-        AlbumAdapter.SelectCommand.Connection = request.cnAqr
-        AlbumAdapter.SelectCommand.CommandText = tools2.decryp(133768) & request.IDAvtr & tools2.decryp(133838) & request.idTyp & tools2.decryp(133862)
-        ' dt drives the thumbnails, while the dataset table feeds BindingCntx. Both are filled by
+        ImageTA.SelectCommand.Connection = Conn
+        ImageTA.SelectCommand.CommandText = tools2.decryp(133768) & ItemID & tools2.decryp(133838) & TypID & tools2.decryp(133862)
+        ' dt drives the thumbnails, while the dataset table feeds ImageBS. Both are filled by
         ' the same query.
-        AlbumAdapter.Fill(dt)
-        AlbumAdapter.Fill(AqareDS.Album)
+        ImageTA.Fill(dt)
+        ImageTA.Fill(ZenmeRixDataSet.Album)
 
         For Each row As DataRow In dt.Rows
-            Dim ImgU As String = request.uplad & tools2.decryp(134396) & row(tools2.decryp(4828)).ToString & row(tools2.decryp(4758)).ToString & tools2.decryp(134402) & row(tools2.decryp(4838)).ToString & tools2.decryp(392302)
+            Dim ImgU As String = AlbumAll.AlbumFilesLink & tools2.decryp(134396) & row(tools2.decryp(4828)).ToString & row(tools2.decryp(4758)).ToString & tools2.decryp(134402) & row(tools2.decryp(4838)).ToString & tools2.decryp(392302)
             ' The image key is the same column value used as ImageKey below and searched in
             ' ItemSelectionChanged, so all three must use the same column.
             LstImge.Images.Add(row(tools2.decryp(4726)).ToString, New Bitmap(ImgU))
@@ -126,12 +126,12 @@ Partial Public Class Album
 
     End Sub
 
-    Private Sub Album_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Album_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Relatv()
             ControlAtBtn(True, False)
             ' With no stored photos, the form starts a new record straight away.
-            If BindingCntx.Count = 0 Then
+            If ImageBS.Count = 0 Then
                 BNew.PerformClick()
             End If
         Catch ex As Exception
@@ -142,8 +142,8 @@ Partial Public Class Album
     Private Sub ListViewImg_ItemSelectionChanged(sender As Object, e As ListViewItemSelectionChangedEventArgs) Handles ListViewImg.ItemSelectionChanged
         ' This event fires for deselection as well as selection, so the position may move to the
         ' item being deselected before moving to the new one.
-        Dim idx As Integer = BindingCntx.Find(tools2.decryp(4726), e.Item.ImageKey)
-        BindingCntx.Position = idx
+        Dim idx As Integer = ImageBS.Find(tools2.decryp(4726), e.Item.ImageKey)
+        ImageBS.Position = idx
     End Sub
 
     Private Sub ZoomOut_Click(sender As Object, e As EventArgs)
@@ -419,11 +419,11 @@ Partial Public Class Album
 
     Private Sub PrintPic_Click(sender As Object, e As EventArgs) Handles PrintPic.Click
         If DrawingInProgress Then
-            printdoc.Print()
+            PrintImgDocm.Print()
         End If
     End Sub
 
-    Private Sub PrintDocuments_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocuments_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintImgDocm.PrintPage
         Dim sourceImage As Bitmap = CType(PicturViw.Image, Bitmap)
         Dim c As Bitmap = GetSelectedPortion(sourceImage, SelectedPortion.X, SelectedPortion.Y, SelectedPortion.Width, SelectedPortion.Height)
 

@@ -109,7 +109,7 @@ Partial Class AlbumAll
         '
         Me.DGV.AllowUserToAddRows = False
         Me.DGV.AllowUserToDeleteRows = False
-        DataGridViewCellStyle1.BackColor = PanelColor
+        DataGridViewCellStyle1.BackColor = WinBCol
         Me.DGV.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle1
         Me.DGV.AutoGenerateColumns = False
         Me.DGV.AutoSizeRowsMode = System.Windows.Forms.DataGridViewAutoSizeRowsMode.DisplayedCells
@@ -162,7 +162,7 @@ Partial Class AlbumAll
         '
         'Pnl_edt
         '
-        Me.Pnl_edt.BackColor = PanelColor
+        Me.Pnl_edt.BackColor = WinBCol
         Me.Pnl_edt.Controls.Add(Me.PicFileTx)
         Me.Pnl_edt.Controls.Add(Me.Bros)
         Me.Pnl_edt.Controls.Add(Me.Label2)
@@ -194,10 +194,10 @@ Partial Class AlbumAll
         '
         'Bros
         '
-        Me.Bros.BackColor = BarColor
+        Me.Bros.BackColor = NavBCol
         Me.Bros.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Bros.Font = New System.Drawing.Font("Tahoma", 10.0!, System.Drawing.FontStyle.Bold)
-        Me.Bros.ForeColor = BarForeColor
+        Me.Bros.ForeColor = NavFCol
         Me.Bros.Image = My.Resources.Bros
         Me.Bros.Location = New System.Drawing.Point(4, 37)
         Me.Bros.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
@@ -319,7 +319,7 @@ Partial Class AlbumAll
         '
         Me.TolBtn.AddNewItem = Nothing
         Me.TolBtn.AutoSize = False
-        Me.TolBtn.BackColor = BarColor
+        Me.TolBtn.BackColor = NavBCol
         Me.TolBtn.CountItem = Nothing
         Me.TolBtn.DeleteItem = Nothing
         Me.TolBtn.Font = New System.Drawing.Font("Tahoma", 10.0!, System.Drawing.FontStyle.Bold)
@@ -341,7 +341,7 @@ Partial Class AlbumAll
         '
         'BNew
         '
-        Me.BNew.ForeColor = BarForeColor
+        Me.BNew.ForeColor = NavFCol
         Me.BNew.Image = CType(resources.GetObject("BNew.Image"), System.Drawing.Image)
         Me.BNew.Name = "BNew"
         Me.BNew.RightToLeftAutoMirrorImage = True
@@ -355,7 +355,7 @@ Partial Class AlbumAll
         '
         'BSav
         '
-        Me.BSav.ForeColor = BarForeColor
+        Me.BSav.ForeColor = NavFCol
         Me.BSav.Image = CType(resources.GetObject("BSav.Image"), System.Drawing.Image)
         Me.BSav.Name = "BSav"
         Me.BSav.Size = New System.Drawing.Size(76, 48)
@@ -368,7 +368,7 @@ Partial Class AlbumAll
         '
         'BEdt
         '
-        Me.BEdt.ForeColor = BarForeColor
+        Me.BEdt.ForeColor = NavFCol
         Me.BEdt.Image = CType(resources.GetObject("BEdt.Image"), System.Drawing.Image)
         Me.BEdt.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.BEdt.Name = "BEdt"
@@ -382,7 +382,7 @@ Partial Class AlbumAll
         '
         'BDelt
         '
-        Me.BDelt.ForeColor = BarForeColor
+        Me.BDelt.ForeColor = NavFCol
         Me.BDelt.Image = CType(resources.GetObject("BDelt.Image"), System.Drawing.Image)
         Me.BDelt.Name = "BDelt"
         Me.BDelt.RightToLeftAutoMirrorImage = True
@@ -397,7 +397,7 @@ Partial Class AlbumAll
         'BExt
         '
         Me.BExt.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
-        Me.BExt.ForeColor = BarForeColor
+        Me.BExt.ForeColor = NavFCol
         Me.BExt.Image = CType(resources.GetObject("BExt.Image"), System.Drawing.Image)
         Me.BExt.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.BExt.Name = "BExt"

@@ -2,6 +2,20 @@ Public Class AlbumAll
     Private ReadOnly Query As New ClssQyery
     Private Result, SavePath As String
     Private Piccount_Bak As Integer
+    ''' <summary>
+    ''' The item's serial numbers kept with each file (both albums); a caller may set them first.
+    ''' </summary>
+    Public Shared SernumTBL, SubSernum As Integer
+    ''' <summary>
+    ''' The album folder the options name (ini Path/AlbumPath), made when first used.
+    ''' </summary>
+    Friend Shared ReadOnly Property AlbumFilesLink As String
+        Get
+            Dim folder As String = AppIni.GetString("Path", "AlbumPath", My.Application.Info.DirectoryPath & "\Album\")
+            IO.Directory.CreateDirectory(folder)
+            Return folder.TrimEnd("\"c)
+        End Get
+    End Property
     Sub New()
         InitializeComponent()
         SavePath = "" : Piccount_Bak = 0 : Set_Pnl_Bt_Dg((True), (False))
@@ -10,9 +24,9 @@ Public Class AlbumAll
         Try
             ' Without the matching permission code, a button keeps whatever Enabled state it
             ' already has.
-            If EncPws.Contains("0000") Then BNew.Enabled = Dg_En
-            If EncPws.Contains("0001") Then BEdt.Enabled = Dg_En
-            If EncPws.Contains("0002") Then BDelt.Enabled = Dg_En
+            If SettForm.SignAqar.Contains("0000") Then BNew.Enabled = Dg_En
+            If SettForm.SignAqar.Contains("0001") Then BEdt.Enabled = Dg_En
+            If SettForm.SignAqar.Contains("0002") Then BDelt.Enabled = Dg_En
 
             BSav.Enabled = Pnl_En_Bt_Vs : Pnl_edt.Visible = Pnl_En_Bt_Vs : DGV.Enabled = Dg_En
             ' BExt's text doubles as the mode flag. BExt_Click compares it with the cancel text
@@ -30,7 +44,7 @@ Public Class AlbumAll
     Private Sub AlbumALL_ExtList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             ZenmeRixDS.Album.Rows.Clear()
-            FormTA.SelectCommand.Connection = MainConnection
+            FormTA.SelectCommand.Connection = Conn
             ' OleDb parameters are positional, so the order of AddWithValue must match the "?"
             ' marks.
             FormTA.SelectCommand.CommandText = "Select * From Album where (ItemID = ? and TypID = ?)"
@@ -76,7 +90,7 @@ Public Class AlbumAll
         Try
             ' AddNew must come first so the bound boxes write into the new row.
             FormBS.AddNew() : Add_New.Text = "جـــديد"
-            MalkIDTx.Text = UserID : Piccount_Bak = 0 : SavePath = ""
+            MalkIDTx.Text = MalkID : Piccount_Bak = 0 : SavePath = ""
             ' The new serial is one past the highest for this item and type, so a maximum of 3
             ' gives 4.
             PiccountTx.Text = Query.IntFn("Select max(Piccount) From Album" & " where (ItemID = " & ToInt(ItemID, 0) & " and TypID = " & SqlText(TypID) & ")", False) + 1
@@ -94,14 +108,14 @@ Public Class AlbumAll
             Dim AlbumLink As String = AlbumFilesLink & "\" & TypID & ItemID & "_Pic_" & ToInt(PiccountTx.Text, 0) & Mid(PicFileTx.Text, PicFileTx.Text.LastIndexOf(".") + 1)
             If Add_New.Text = "تعديل" Then
                 Result = Query.RunDml("Update Album set MalkID = " & ToInt(MalkIDTx.Text, 0) & ",ItemID = " & ToInt(ItemID, 0) & ",SernumTx = " & ToInt(SernumTBL, 0) & ",SubSernum = " & ToInt(SubSernum, 0) & ",NamFile = '" & NamFileTx.Text.Replace("'", "''") & "',PicFile = " & SqlText(AlbumLink) & ",TypID = " & SqlText(TypID) & ",Piccount = " & ToInt(PiccountTx.Text, 0) & " where ItemID = " & ToInt(ItemIDTx.Text, 0), False)
-                ' A non-empty Result is read as an error message and shown by BSav_Click.
-                If Result <> "" Then Exit Sub
+                ' Any Result but "Record(s) Updated" is read as an error message and shown by BSav_Click.
+                If Result <> "Record(s) Updated" Then Exit Sub
                 ' The old picture is removed only after the update succeeded and only when another
                 ' file was picked.
                 If SavePath <> PicFileTx.Text Then IO.File.Delete(SavePath)
             Else
-                Result = Query.RunDml("Insert Into Album (MalkID,ItemID,SernumTx,SubSernum,NamFile,PicFile,TypID,Piccount) Values (" & ToInt(UserID, 0) & "," & ToInt(ItemID, 0) & "," & ToInt(SernumTBL, 0) & "," & ToInt(SubSernum, 0) & ",'" & NamFileTx.Text.Replace("'", "''") & "'," & SqlText(AlbumLink) & "," & SqlText(TypID) & "," & ToInt(PiccountTx.Text, 0) & ")", False)
-                If Result <> "" Then Exit Sub
+                Result = Query.RunDml("Insert Into Album (MalkID,ItemID,SernumTx,SubSernum,NamFile,PicFile,TypID,Piccount) Values (" & ToInt(MalkID, 0) & "," & ToInt(ItemID, 0) & "," & ToInt(SernumTBL, 0) & "," & ToInt(SubSernum, 0) & ",'" & NamFileTx.Text.Replace("'", "''") & "'," & SqlText(AlbumLink) & "," & SqlText(TypID) & "," & ToInt(PiccountTx.Text, 0) & ")", False)
+                If Result <> "Record(s) Updated" Then Exit Sub
             End If
             ' When the path is unchanged on edit, no copy is made. A new entry has an empty
             ' SavePath, so its file is always copied, overwriting any file of the same name.
@@ -111,10 +125,10 @@ Public Class AlbumAll
     End Sub
     Private Sub BSav_Click(sender As Object, e As EventArgs) Handles BSav.Click
         Try
-            ' Result is cleared first because the worker only sets it on failure.
-            Result = "" : If ToInt(PiccountTx.Text, 0) = 0 Then InfM_Div("لا يوجد تكويد سلسل للملف ", False, False, My.Resources.Info_Bt, Color.Blue) : PiccountTx.Focus() : Exit Sub
-            If NamFileTx.Text.Length < 3 Then InfM_Div("أدخل أسم الملف", False, False, My.Resources.Info_Bt, Color.Blue) : NamFileTx.Focus() : Exit Sub
-            If PicFileTx.Text.Length < 3 Then InfM_Div("أضف موقع الملف في الجهاز" & vbCrLf & "للمتابعة", False, False, My.Resources.Info_Bt, Color.Blue) : Bros.PerformClick() : Exit Sub
+            ' Result is cleared first, so a worker that fails before RunDml leaves no success.
+            Result = "" : If ToInt(PiccountTx.Text, 0) = 0 Then ShowMessage("لا يوجد تكويد سلسل للملف ", False, False, My.Resources.Info_Bt, Color.Blue) : PiccountTx.Focus() : Exit Sub
+            If NamFileTx.Text.Length < 3 Then ShowMessage("أدخل أسم الملف", False, False, My.Resources.Info_Bt, Color.Blue) : NamFileTx.Focus() : Exit Sub
+            If PicFileTx.Text.Length < 3 Then ShowMessage("أضف موقع الملف في الجهاز" & vbCrLf & "للمتابعة", False, False, My.Resources.Info_Bt, Color.Blue) : Bros.PerformClick() : Exit Sub
             ' Only a serial changed from the one kept at edit start (0 for a new entry) is
             ' checked. If it is already used, the next free one is taken: with serials 1, 2 and 3,
             ' typing 2 saves as 4.
@@ -125,7 +139,7 @@ Public Class AlbumAll
             End If
             ' Save_Child catches its own exceptions, so failures come back only through Result.
             Using Wt As New WaitForm(AddressOf Save_Child) : Wt.ShowDialog(Me) : End Using
-            If Result = "" Then
+            If Result = "Record(s) Updated" Then
                 ItemIDTx.Text = Query.IntFn("Select ItemID From Album" & " where (ItemID = " & ToInt(ItemID, 0) & " and TypID = " & SqlText(TypID) & ") and Piccount = " & ToInt(PiccountTx.Text, 0), False)
                 ' Fill reuses the select command and parameters set in Load.
                 ZenmeRixDS.Album.Rows.Clear() : FormTA.Fill(ZenmeRixDS.Album)
@@ -149,7 +163,7 @@ Public Class AlbumAll
     Private Sub Delete_Child()
         Try
             Result = Query.RunDml("Delete From Album Where (ItemID = " & ToInt(ItemIDTx.Text, 0) & " and TypID = " & SqlText(TypTx.Text) & ")", False)
-            If Result <> "" Then Exit Sub
+            If Result <> "Record(s) Updated" Then Exit Sub
             ' The file is deleted only once the database delete has succeeded.
             IO.File.Delete(PicFileTx.Text)
         Catch ex As Exception : Result = ex.Message
@@ -157,10 +171,10 @@ Public Class AlbumAll
     End Sub
     Private Sub BDelt_Click(sender As Object, e As EventArgs) Handles BDelt.Click
         Try
-            Result = "" : InfM_Div("هل تريد حذف الملف" & vbCrLf & "موافق / إلغاء", False, True, My.Resources.Delete_Bt, Color.Red)
+            Result = "" : ShowMessage("هل تريد حذف الملف" & vbCrLf & "موافق / إلغاء", False, True, My.Resources.Delete_Bt, Color.Red)
             If DialogMsg.DialogResult = DialogResult.OK Then
                 Using Wt As New WaitForm(AddressOf Delete_Child) : Wt.ShowDialog(Me) : End Using
-                If Result = "" Then
+                If Result = "Record(s) Updated" Then
                     FormBS.RemoveCurrent()
                     LstBx_Cont.Text = "عدد السجلات = " & FormBS.Count : If FormBS.Count = 0 Then BNew.PerformClick()
                 Else
@@ -197,7 +211,7 @@ Public Class AlbumAll
             ' KeyPreview lets the form see key presses first, so the filter applies only while
             ' PiccountTx has focus.
             Select Case Me.ActiveControl.Name
-                Case "PiccountTx" : NumOnly(e, "")
+                Case "PiccountTx" : DigitsOnly(e, "")
             End Select
         Catch ex As Exception
         End Try

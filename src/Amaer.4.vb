@@ -8,11 +8,11 @@ Partial Public Class Amaer
 
     Private Sub MalkBros_Click(sender As Object, e As EventArgs) Handles MalkBros.Click
         Try
-            KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.Yh6ITS3cTP9(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(154512) & CStr(KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.ByEIJ2G4YE5), AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(154712), AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(154730))
+            ShowBrowse(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(154512) & CStr(WorkYear), AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(154712), AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(154730))
             ' Owner fields change only when the dialog closed with OK; any other result leaves
             ' them as they were.
             If CustBros.DialogResult = DialogResult.OK Then
-                MalkIDTx.Text = CStr(KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.gg7IJJ25XRh)
+                MalkIDTx.Text = CStr(SelectedCustId)
                 MalkNoTx.Text = CustBros.BrosNo.Text
                 MalkNamATx.Text = CustBros.BrosNam.Text
             End If
@@ -24,9 +24,9 @@ Partial Public Class Amaer
     Private Sub BEdt_Click(sender As Object, e As EventArgs) Handles BEdt.Click
         Try
             ' The number and name as they stood before editing are kept in these fields.
-            QcrImWd4G1E = AqarNoTx.Text
-            vEEIm2eg7Mp = AqarNamATx.Text
-            lyPI8xQ0rkP(False, True)
+            Aqar = AqarNoTx.Text
+            OldAqarNam = AqarNamATx.Text
+            SetEditMode(False, True)
             Add_New.Text = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(134414)
             AqdEgar.Enabled = False
             ' With MoagrahCB ticked, the owner cannot be changed during the edit.
@@ -72,11 +72,11 @@ Partial Public Class Amaer
             ' The exit button's caption tells the two modes apart: while it matches this text,
             ' exit cancels the edit; otherwise it closes the form.
             If BExt.Text = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(132728) Then
-                YIAayY7HJLq().CancelEdit()
-                lyPI8xQ0rkP(True, False)
+                Mst_BindingSource.CancelEdit()
+                SetEditMode(True, False)
                 ' After the cancel, an empty list leaves no record to show, so the form closes
                 ' instead of returning to browse mode.
-                If YIAayY7HJLq().Count = 0 Then Close()
+                If Mst_BindingSource.Count = 0 Then Close()
             Else
                 Close()
             End If
@@ -85,7 +85,7 @@ Partial Public Class Amaer
         End Try
     End Sub
 
-    Private Sub FormKeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub FormKeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         ' Errors raised while running a shortcut are skipped, so one failing shortcut never stops
         ' key handling.
         On Error Resume Next

@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Partial Public Class Amaer
     Inherits Form
 
-    ReadOnly Row As ClssQyery
+    ReadOnly Row As New ClssQyery
     Dim Aqar As String
     Dim Sql As String
     Dim OldAqarNam As String
@@ -13,71 +13,71 @@ Partial Public Class Amaer
             Dim AqarCod As String = ""
             Msg = K.Read(130146)
 
-            ClssProg.SEPSelect = False
+            StateFlag = False
             If DatDP.Checked Then
-                DatTx.Text = DatDP.Value.ToString(ClssProg.DTFor)
+                DatTx.Text = DatDP.Value.ToString(DateFmt)
             Else
                 DatTx.Text = ""
             End If
             If Trim(AqarNoTx.Text).Length < 1 Then
-                ClssProg.ShowMsg(K.Read(184020), False, False, ReadImage, Color.Blue)
+                ShowMessage(K.Read(184020), False, False, My.Resources.MsgInfo, Color.Blue)
                 AqarNoTx.Focus()
                 Exit Sub
             End If
-            If ClssProg.ToInt(MalkIDTx.Text, 0) = 0 Then
-                ClssProg.ShowMsg(K.Read(184064), False, False, ReadImage, Color.Blue)
+            If ToInt(MalkIDTx.Text, 0) = 0 Then
+                ShowMessage(K.Read(184064), False, False, My.Resources.MsgInfo, Color.Blue)
                 MalkBros.PerformClick()
                 Exit Sub
             End If
 
             If AqarNamATx.Text.Length < 4 Then
-                ClssProg.ShowMsg(K.Read(184110), False, False, ReadImage, Color.Blue)
+                ShowMessage(K.Read(184110), False, False, My.Resources.MsgInfo, Color.Blue)
                 AqarNamATx.Focus()
                 Exit Sub
             End If
             If AqarNoTx.Text <> Aqar Then
-                If Not Row.IntFn("Select Top 1 [AqarID] From [Aqar] where [AqarNo]='" & SqlTxt(AqarNoTx.Text) & "' And [SakKerok]=" & ClssProg.SakKerokID, False) < 1 Then
-                    ClssProg.ShowMsg(K.Read(184250), False, False, ReadImage, Color.Blue)
+                If Not Row.IntFn("Select Top 1 [AqarID] From [Aqar] where [AqarNo]='" & SqlTxt(AqarNoTx.Text) & "' And [SakKerok]=" & WorkYear, False) < 1 Then
+                    ShowMessage(K.Read(184250), False, False, My.Resources.MsgInfo, Color.Blue)
                     Exit Sub
                 End If
             End If
             AqarCod = AqarIDTx.Text
-            If ClssProg.ToInt(AqarIDTx.Text, 0) < 1 Then
-                Msg = Row.RunDml("Exec COA_NEWAQAR  " & ClssProg.ToInt(ClssProg.SakKerokID, 0) & "," & ClssProg.ToInt(MalkIDTx.Text, 0) & ",'" & SqlTxt(AqarNoTx.Text) & "'", False)
+            If ToInt(AqarIDTx.Text, 0) < 1 Then
+                Msg = Row.RunDml("Exec COA_NEWAQAR  " & ToInt(WorkYear, 0) & "," & ToInt(MalkIDTx.Text, 0) & ",'" & SqlTxt(AqarNoTx.Text) & "'", False)
                 If Msg <> K.Read(130146) Then
                     Exit Sub
                 Else
-                    AqarIDTx.Text = Row.IntFn("Select AqarID From Aqar Where  SakKerok=" & ClssProg.SakKerokID & " And AqarNo='" & SqlTxt(AqarNoTx.Text) & "'", False)
+                    AqarIDTx.Text = Row.IntFn("Select AqarID From Aqar Where  SakKerok=" & WorkYear & " And AqarNo='" & SqlTxt(AqarNoTx.Text) & "'", False)
                 End If
             End If
-            Sql = "Exec COA_Updata_Aqar " & ClssProg.ToInt(MalkIDTx.Text, 0) & "," & ClssProg.ToInt(ClssProg.SakKerokID, 0) & "," & ClssProg.ToInt(ClssProg.BranchID, 0) & ",'" & SqlTxt(AqarNoTx.Text) & "','" & SqlTxt(AqarNamATx.Text) & "','" & SqlTxt(SakNoTx.Text) & "'," & ClssProg.ConvDate(DatTx.Text, "B") & ",'" & DatTx.Text & "'"
-            Sql = Sql & ",N'" & SqlTxt(AqarStatCB.Text) & "',N'" & SqlTxt(WaghhCB.Text) & "'," & ClssProg.ToDec(SomPricTx.Text) & "," & ClssProg.ToDec(EgarPricTx.Text) & "," & ClssProg.ToDec(VatTaxTx.Text) & "," & ClssProg.ToDec(ShmalTolTx.Text) & "," & ClssProg.ToDec(GnobTolTx.Text) & "," & ClssProg.ToDec(ShrqTolTx.Text) & "," & ClssProg.ToDec(GrbTolTx.Text) & "," & ClssProg.ToDec(MesahTx.Text)
-            Sql = Sql & ",N'" & SqlTxt(NotsTx.Text) & "',N'" & SqlTxt(AdresATx.Text) & "','',''," & ClssProg.ToInt(CountryCb.SelectedValue, 0) & "," & ClssProg.ToInt(CityCb.SelectedValue, 0) & ",N'" & SqlTxt(AqarAgeTx.Text) & "',N'" & SqlTxt(LoctionTx.Text) & "',N'" & SqlTxt(CarStopCB.Text) & "',N'" & SqlTxt(TashtebTypCB.Text) & "'," & ClssProg.BoolToBit(MasadCB.Checked) & "," & ClssProg.BoolToBit(TakeefCB.Checked) & "," & ClssProg.ToInt(ShaqaAddTx.Text, 0) & "," & ClssProg.ToInt(RomAddTx.Text, 0) & "," & ClssProg.ToInt(MahlAddTx.Text, 0) & "," & ClssProg.ToInt(TawbkAddTx.Text, 0) & ",N'" & SqlTxt(AqarGhrdTX.Text) & "'," & ClssProg.ToInt(AqarIDTx.Text, 0)
+            Sql = "Exec COA_Updata_Aqar " & ToInt(MalkIDTx.Text, 0) & "," & ToInt(WorkYear, 0) & "," & ToInt(BranchId, 0) & ",'" & SqlTxt(AqarNoTx.Text) & "','" & SqlTxt(AqarNamATx.Text) & "','" & SqlTxt(SakNoTx.Text) & "'," & FormatDate(DatTx.Text, "B") & ",'" & DatTx.Text & "'"
+            Sql = Sql & ",N'" & SqlTxt(AqarStatCB.Text) & "',N'" & SqlTxt(WaghhCB.Text) & "'," & ToDbl(SomPricTx.Text) & "," & ToDbl(EgarPricTx.Text) & "," & ToDbl(VatTaxTx.Text) & "," & ToDbl(ShmalTolTx.Text) & "," & ToDbl(GnobTolTx.Text) & "," & ToDbl(ShrqTolTx.Text) & "," & ToDbl(GrbTolTx.Text) & "," & ToDbl(MesahTx.Text)
+            Sql = Sql & ",N'" & SqlTxt(NotsTx.Text) & "',N'" & SqlTxt(AdresATx.Text) & "','',''," & ToInt(CountryCb.SelectedValue, 0) & "," & ToInt(CityCb.SelectedValue, 0) & ",N'" & SqlTxt(AqarAgeTx.Text) & "',N'" & SqlTxt(LoctionTx.Text) & "',N'" & SqlTxt(CarStopCB.Text) & "',N'" & SqlTxt(TashtebTypCB.Text) & "'," & BoolToInt(MasadCB.Checked) & "," & BoolToInt(TakeefCB.Checked) & "," & ToInt(ShaqaAddTx.Text, 0) & "," & ToInt(RomAddTx.Text, 0) & "," & ToInt(MahlAddTx.Text, 0) & "," & ToInt(TawbkAddTx.Text, 0) & ",N'" & SqlTxt(AqarGhrdTX.Text) & "'," & ToInt(AqarIDTx.Text, 0)
             If OldAqarNam <> AqarNamATx.Text And OldAqarNam.Length > 2 Then Sql &= ";Exec COA_SET_Som_Aqar N'" & SqlTxt(OldAqarNam) & "',N'" & SqlTxt(AqarNamATx.Text) & "';Exec COA_SET_MalK_Aqar N'" & SqlTxt(OldAqarNam) & "',N'" & SqlTxt(AqarNamATx.Text) & "';Exec COA_SET_Aqar_Aqar N'" & SqlTxt(OldAqarNam) & "',N'" & SqlTxt(AqarNamATx.Text) & "';Exec COA_SET_Shk_Aqar N'" & SqlTxt(OldAqarNam) & "',N'" & SqlTxt(AqarNamATx.Text) & "';Exec COA_SET_Waheb N'" & SqlTxt(OldAqarNam) & "',N'" & SqlTxt(AqarNamATx.Text) & "'"
 
 
-            If ClssProg.ToInt(AqarCod, 0) < 1 And (ClssProg.ToInt(ShaqaAddTx.Value, 0) > 0 Or ClssProg.ToInt(RomAddTx.Value, 0) > 0 Or ClssProg.ToInt(MahlAddTx.Value, 0) > 0) Then
+            If ToInt(AqarCod, 0) < 1 And (ToInt(ShaqaAddTx.Value, 0) > 0 Or ToInt(RomAddTx.Value, 0) > 0 Or ToInt(MahlAddTx.Value, 0) > 0) Then
                 AqarCod = "DECLARE @SDate AS Date=GETDATE();"
-                If ClssProg.ToInt(ShaqaAddTx.Value, 0) > 0 Then AqarCod &= vbCrLf & "--" & ClssProg.ToInt(ShaqaAddTx.Value, 0) & "  شقة"
-                If ClssProg.ToInt(RomAddTx.Value, 0) > 0 Then AqarCod &= vbCrLf & "--" & ClssProg.ToInt(RomAddTx.Value, 0) & "  روم"
-                If ClssProg.ToInt(MahlAddTx.Value, 0) > 0 Then AqarCod &= vbCrLf & "--" & ClssProg.ToInt(MahlAddTx.Value, 0) & "  محل"
+                If ToInt(ShaqaAddTx.Value, 0) > 0 Then AqarCod &= vbCrLf & "--" & ToInt(ShaqaAddTx.Value, 0) & "  شقة"
+                If ToInt(RomAddTx.Value, 0) > 0 Then AqarCod &= vbCrLf & "--" & ToInt(RomAddTx.Value, 0) & "  روم"
+                If ToInt(MahlAddTx.Value, 0) > 0 Then AqarCod &= vbCrLf & "--" & ToInt(MahlAddTx.Value, 0) & "  محل"
 
-                ClssProg.ShowMsg(AqarCod, False, True, ReadImage, Color.Blue)
+                ShowMessage(AqarCod, False, True, My.Resources.MsgInfo, Color.Blue)
                 If My.Forms.DialogMsg.DialogResult = DialogResult.OK Then
-                    If ClssProg.ToInt(ShaqaAddTx.Value, 0) > 0 Then
-                        For I = 1 To ClssProg.ToInt(ShaqaAddTx.Value, 0)
-                            Sql &= vbCrLf & ";EXEC	Coa_NewShkNO   " & ClssProg.ToInt(AqarIDTx.Text, 0) & "," & ClssProg.ToInt(ClssProg.SakKerokID, 0) & "," & ClssProg.ToInt(ClssProg.BranchID, 0) & "	,'" & I & "',N'شقة ',N'" & SqlTxt(AqarStatCB.Text) & "',N'" & SqlTxt(WaghhCB.Text) & "',N'" & SqlTxt(TashtebTypCB.Text) & "',0," & ClssProg.BoolToBit(TakeefCB.Checked) & "" & vbCrLf
+                    If ToInt(ShaqaAddTx.Value, 0) > 0 Then
+                        For I = 1 To ToInt(ShaqaAddTx.Value, 0)
+                            Sql &= vbCrLf & ";EXEC	Coa_NewShkNO   " & ToInt(AqarIDTx.Text, 0) & "," & ToInt(WorkYear, 0) & "," & ToInt(BranchId, 0) & "	,'" & I & "',N'شقة ',N'" & SqlTxt(AqarStatCB.Text) & "',N'" & SqlTxt(WaghhCB.Text) & "',N'" & SqlTxt(TashtebTypCB.Text) & "',0," & BoolToInt(TakeefCB.Checked) & "" & vbCrLf
                         Next
                     End If
-                    If ClssProg.ToInt(RomAddTx.Value, 0) > 0 Then
-                        For I = 1 To ClssProg.ToInt(RomAddTx.Value, 0)
-                            Sql &= vbCrLf & ";EXEC	Coa_NewShkNO   " & ClssProg.ToInt(AqarIDTx.Text, 0) & "," & ClssProg.ToInt(ClssProg.SakKerokID, 0) & "," & ClssProg.ToInt(ClssProg.BranchID, 0) & "	,'" & I & "',N'روم ',N'" & SqlTxt(AqarStatCB.Text) & "',N'" & SqlTxt(WaghhCB.Text) & "',N'" & SqlTxt(TashtebTypCB.Text) & "',0," & ClssProg.BoolToBit(TakeefCB.Checked) & "" & vbCrLf
+                    If ToInt(RomAddTx.Value, 0) > 0 Then
+                        For I = 1 To ToInt(RomAddTx.Value, 0)
+                            Sql &= vbCrLf & ";EXEC	Coa_NewShkNO   " & ToInt(AqarIDTx.Text, 0) & "," & ToInt(WorkYear, 0) & "," & ToInt(BranchId, 0) & "	,'" & I & "',N'روم ',N'" & SqlTxt(AqarStatCB.Text) & "',N'" & SqlTxt(WaghhCB.Text) & "',N'" & SqlTxt(TashtebTypCB.Text) & "',0," & BoolToInt(TakeefCB.Checked) & "" & vbCrLf
                         Next
                     End If
-                    If ClssProg.ToInt(MahlAddTx.Value, 0) > 0 Then
-                        For I = 1 To ClssProg.ToInt(MahlAddTx.Value, 0)
+                    If ToInt(MahlAddTx.Value, 0) > 0 Then
+                        For I = 1 To ToInt(MahlAddTx.Value, 0)
                             Sql &= vbCrLf &
-                            ";EXEC	Coa_NewShkNO   " & ClssProg.ToInt(AqarIDTx.Text, 0) & "," & ClssProg.ToInt(ClssProg.SakKerokID, 0) & "," & ClssProg.ToInt(ClssProg.BranchID, 0) & "	,'" & I & "',N'محل ',N'" & SqlTxt(AqarStatCB.Text) & "',N'" & SqlTxt(WaghhCB.Text) & "',N'" & SqlTxt(TashtebTypCB.Text) & "',0," & ClssProg.BoolToBit(TakeefCB.Checked) & "" & vbCrLf
+                            ";EXEC	Coa_NewShkNO   " & ToInt(AqarIDTx.Text, 0) & "," & ToInt(WorkYear, 0) & "," & ToInt(BranchId, 0) & "	,'" & I & "',N'محل ',N'" & SqlTxt(AqarStatCB.Text) & "',N'" & SqlTxt(WaghhCB.Text) & "',N'" & SqlTxt(TashtebTypCB.Text) & "',0," & BoolToInt(TakeefCB.Checked) & "" & vbCrLf
                         Next
                     End If
                 End If
@@ -86,8 +86,8 @@ Partial Public Class Amaer
             Msg = Row.RunDml(Sql, False)
             If Msg = K.Read(130146) Then
 
-                MainView(True, False)
-                Me.AqarBindingSource.EndEdit()
+                SetEditMode(True, False)
+                Mst_BindingSource.EndEdit()
 
             Else
                 MsgBox(Msg, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, My.Forms.MainAqar.Text)

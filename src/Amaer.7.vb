@@ -1,7 +1,7 @@
 Partial Public Class Amaer
     Inherits System.Windows.Forms.Form
 
-    ReadOnly Qry As ClssQyery
+    ReadOnly Qry As New ClssQyery
     Private Sub SetAqdState(ByVal hasAqd As Boolean)
         Dim w As String
         Dim s As String
@@ -52,29 +52,29 @@ Partial Public Class Amaer
             ' Only an unchecked MoagrahCB gets prefilled property, owner, tax and price fields, so
             ' a new contract starts from this record. A checked one opens through AkodFiltr alone.
             If MoagrahCB.Checked = False Then
-                Aqar.typidx = TypIDX(AqdEgar)
+                Aqar.typidx = CalendarIndex(AqdEgar)
 
-                AmqcGbl.DisEnb = True
+                PresetAkod = True
 
-                Aqar.AqarIdAkod = IDGTXT(AqarIDTx.Text, 0)
+                Aqar.AqarIdAkod = ToInt(AqarIDTx.Text, 0)
                 Aqar.TypAkod = GetStr(2516)
                 Aqar.AqarNoAkod = AqarNoTx.Text
                 Aqar.AqarNamAkod = AqarNamATx.Text
                 ' The multi key is type, then property ID, then a fixed suffix, in that order.
                 Aqar.AqarIdMultiAkod = Aqar.TypAkod & Aqar.AqarIdAkod & GetStr(130114)
 
-                Aqar.MalkIdAkod = IDGTXT(MalkIDTx.Text, 0)
+                Aqar.MalkIdAkod = ToInt(MalkIDTx.Text, 0)
                 Aqar.MalkNoAkod = MalkNoTx.Text
                 Aqar.MalkNamAkod = MalkNamATx.Text
                 Aqar.MultiAkod = 1
 
-                Aqar.VatTaxAkod = DBLVDM(VatTaxTx.Text)
-                Aqar.PricEgarAkod = DBLVDM(EgarPricTx.Text)
+                Aqar.VatTaxAkod = ToDbl(VatTaxTx.Text)
+                Aqar.PricEgarAkod = ToDbl(EgarPricTx.Text)
             End If
             Aqar.ShowDialog()
             ' The contract number is queried again after the dialog closes, however it closed, so
             ' the checkbox, captions and AkdNoTx match what was saved.
-            Dim FNo = Qry.TxtFn(GetStr(186858) & AmqcGbl.ByEID & GetStr(311858) & IDGTXT(AqarIDTx.Text, 0) & GetStr(187014), False)
+            Dim FNo = Qry.TxtFn(GetStr(186858) & WorkYear & GetStr(311858) & ToInt(AqarIDTx.Text, 0) & GetStr(187014), False)
             If Trim(FNo).Length > 0 Then
                 MoagrahCB.Checked = True
                 SetAqdState(True)
@@ -86,7 +86,7 @@ Partial Public Class Amaer
             End If
 
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, ErpSetting.MainAqar.Text)
+            MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text)
         End Try
     End Sub
     Private Sub AkdNoTx_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles AkdNoTx.LinkClicked
@@ -101,15 +101,15 @@ Partial Public Class Amaer
         Try
             ' The count is saved before the wait form reloads, so the reload reads the new value.
             ' TSMAll passes 0.
-            AmqcGbl.AqarIni.WriteString(GetStr(171472), GetStr(2516), IDGTXT(rowsCount, 0))
-            Using frmWait As New WaitForm(AddressOf AnswarWait)
+            AppIni.WriteString(GetStr(171472), GetStr(2516), ToInt(rowsCount, 0))
+            Using frmWait As New WaitForm(AddressOf FillByToolStripButton_Click1)
                 frmWait.ShowDialog(Me)
             End Using
             ' The label and the move to the last row come after the reload.
-            ViowRowLbl.Text = DBSTR(GetStr(2516))
-            GetSQLBindingSource().MoveLast()
+            ViowRowLbl.Text = PrintValue(GetStr(2516))
+            Mst_BindingSource.MoveLast()
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, ErpSetting.MainAqar.Text)
+            MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text)
         End Try
     End Sub
     Private Sub TSM1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TSM1.Click
@@ -145,19 +145,19 @@ Partial Public Class Amaer
     End Sub
 
     Private Sub RB_Mstagry_Click(ByVal sender As Object, ByVal e As EventArgs) Handles RB_Mstagry.Click
-        RowBas(GetStr(147422), GetStr(2516))
+        PrintCustomerBills(GetStr(147422), GetStr(2516))
     End Sub
 
     Private Sub RB_Mosafat_Click(ByVal sender As Object, ByVal e As EventArgs) Handles RB_Mosafat.Click
         Try
             ' The adapter command is set before ReportAmr runs, so the report uses it.
-            ErpSetting.FrmRepV.RepAdapter().SelectCommand.CommandText = GetStr(140308) & Now.ToString(AmqcGbl.UnHID) & GetStr(140366) & DatDIFF(Now, AmqcGbl.UnHID) & GetStr(311920) & AmqcGbl.ByEID
-            Dim FlterTx As String = GetStr(312056) & AmqcGbl.ByEID
+            FrmRepV.CompanyAdapter.SelectCommand.CommandText = GetStr(140308) & Now.ToString(DateFmt) & GetStr(140366) & ToHijri(Now, DateFmt) & GetStr(311920) & WorkYear
+            Dim FlterTx As String = GetStr(312056) & WorkYear
 
-            ReportAmr(GetStr(313796), 0, GetStr(2516), GetStr(313828), FlterTx, ErpSetting.FrmRepV.RepDataSet().Amaer, GetStr(141010), True, "", Nothing)
+            ShowReport(GetStr(313796), 0, GetStr(2516), GetStr(313828), FlterTx, FrmRepV.ReportDataSet.Amaer, GetStr(141010), True, "", Nothing)
 
         Catch ex As Exception
-            AmqcGbl.ErrorMsEE(ex.Message)
+            ShowReportError(ex.Message)
         End Try
     End Sub
 

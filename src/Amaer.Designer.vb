@@ -862,12 +862,12 @@ Partial Class Amaer
         '
         'Mst_BindingSource1
         '
-        Me.Mst_BindingSource1.DataMember = "Mst"
+        Me.Mst_BindingSource1.DataMember = "Cities"
         Me.Mst_BindingSource1.DataSource = Me.ZenmeRixDataSet
         '
         'Tnql_BindingSource
         '
-        Me.Tnql_BindingSource.DataMember = "Tnql"
+        Me.Tnql_BindingSource.DataMember = "Countries"
         Me.Tnql_BindingSource.DataSource = Me.ZenmeRixDataSet
         '
         'Mst_TableAdapter

@@ -6,22 +6,23 @@ Partial Public Class Amaer
     Private components As System.ComponentModel.IContainer
 
     Friend WithEvents AqareDS As ZenmeRixDataSet
-    Friend WithEvents FormBS As System.Windows.Forms.BindingSource
-    Friend WithEvents OleDbSelectCommand1 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbInsertCommand1 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbUpdateCommand1 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbDeleteCommand1 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents FormTA As System.Data.OleDb.OleDbDataAdapter
-    Friend WithEvents CountriesBS As System.Windows.Forms.BindingSource
-    Friend WithEvents CitiesBS As System.Windows.Forms.BindingSource
-    Friend WithEvents CountriesTA As System.Data.OleDb.OleDbDataAdapter
-    Friend WithEvents OleDbDeleteCommand3 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbInsertCommand3 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbSelectCommand3 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbUpdateCommand3 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents CitiesTA As System.Data.OleDb.OleDbDataAdapter
-    Friend WithEvents OleDbCommand2 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbCommand3 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents Mst_BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents SelctEgarCMD As System.Data.OleDb.OleDbCommand
+    Friend WithEvents InsertEgarCMD As System.Data.OleDb.OleDbCommand
+    Friend WithEvents UpdateEgarCMD As System.Data.OleDb.OleDbCommand
+    Friend WithEvents DltEgarCMD As System.Data.OleDb.OleDbCommand
+    Friend WithEvents Mst_TableAdapter As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents Tnql_BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Mst_BindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents Tnql_TableAdapter As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents DeleteMalk As System.Data.OleDb.OleDbCommand
+    Friend WithEvents InsertMalk As System.Data.OleDb.OleDbCommand
+    Friend WithEvents SelctMalk As System.Data.OleDb.OleDbCommand
+    Friend WithEvents UpdateMalk As System.Data.OleDb.OleDbCommand
+    Friend WithEvents MostagryTableAdapter As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents SelctCarCMD As System.Data.OleDb.OleDbCommand
+    Friend WithEvents InsertCarCMD As System.Data.OleDb.OleDbCommand
+    Friend WithEvents UpdateCarCMD, DeletCarCMD As System.Data.OleDb.OleDbCommand
     Friend WithEvents AqarGhrdTX As System.Windows.Forms.TextBox
     Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents AkdNoTx As System.Windows.Forms.LinkLabel

@@ -4,8 +4,8 @@ Public Class AmaerDGV
         Try
 
             AqareDS.Amaer.Rows.Clear()
-            FormTA.SelectCommand.Connection = Con
-            FormTA.SelectCommand.CommandText = FormSel
+            FormTA.SelectCommand.Connection = Conn
+            FormTA.SelectCommand.CommandText = RepSql
             FormTA.Fill(AqareDS.Amaer)
             ArodDGV.ColumnHeadersDefaultCellStyle.Font = New Font("Arial", 12)
         Catch ex As Exception
@@ -20,7 +20,7 @@ Public Class AmaerDGV
             ' order, so reordering columns changes which clicks open the detail window.
             If (e.ColumnIndex = 1 Or e.ColumnIndex = 2) Then
                 Dim f As New Amaer
-                f.idamr = "fByevf" & getid(CStr(ArodDGV("AqarID", e.RowIndex).Value), 0)
+                f.idamr = " AND AqarID=" & ToInt(CStr(ArodDGV("AqarID", e.RowIndex).Value), 0)
                 f.ShowDialog()
             End If
         Catch ex As Exception
@@ -30,7 +30,7 @@ Public Class AmaerDGV
 
     Private Sub ArodDGV_Sorted(ByVal sender As Object, ByVal e As System.EventArgs) Handles ArodDGV.Sorted
         ' Stores e.g. "Mesah Descending"; a None order leaves just the column name and a space.
-        RbyItr = ArodDGV.SortedColumn.DataPropertyName & " " &
+        RepSubSql = ArodDGV.SortedColumn.DataPropertyName & " " &
                         Replace(ArodDGV.SortOrder.ToString(), "None", "")
 
     End Sub

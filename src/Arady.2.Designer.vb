@@ -24,7 +24,7 @@ Partial Class Arady
     Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents MovNxt As System.Windows.Forms.ToolStripButton
     Friend WithEvents MovLast As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ZenmeRixDataSet1 As ZenmeRixDataSet
+    Friend WithEvents ZenmeRixDataSet As ZenmeRixDataSet
     Friend WithEvents ToolStripTextBox1 As System.Windows.Forms.ToolStripTextBox
     Friend WithEvents AradyBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents KhrabaCB As System.Windows.Forms.CheckBox

@@ -10,7 +10,7 @@ Partial Public Class Arady
     Public idardy As String = ""
 
     Public Sub New()
-        r0M7QTxRsl()
+        InitializeComponent()
     End Sub
 
     'Form overrides dispose to clean up the component list.
@@ -18,8 +18,8 @@ Partial Public Class Arady
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         Try
             ' Skipped when called from the finalizer.
-            If disposing AndAlso tig8jlIYBF IsNot Nothing Then
-                tig8jlIYBF.Dispose()
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
             End If
         Finally
             ' In Finally so the base form still releases its resources if component disposal

@@ -8,28 +8,29 @@ Partial Public Class Arady
     ''' A is view mode and B is edit mode; callers pass opposite values. The form closes without
     ''' permission 1848, and each gated button is left untouched when its permission is missing.
     ''' </summary>
+    Private ReadOnly ImgOpnDlg As New OpenFileDialog
     Private Sub VlusDs(ByVal A As Boolean, ByVal B As Boolean)
         Try
-            If Not SecList.Contains("1848") Then
+            If Not SettForm.SignAqar.Contains("1848") Then
                 Me.Close()
             End If
-            If SecList.Contains("1849") Then
+            If SettForm.SignAqar.Contains("1849") Then
                 BNew.Enabled = A
             End If
-            If SecList.Contains("1850") Then
+            If SettForm.SignAqar.Contains("1850") Then
                 BEdt.Enabled = A
             End If
 
-            If SecList.Contains("1851") Then
+            If SettForm.SignAqar.Contains("1851") Then
                 BDelt.Enabled = A
             End If
 
-            If SecList.Contains("1852") Then
+            If SettForm.SignAqar.Contains("1852") Then
                 BFind.Enabled = A
                 Tnql.Enabled = A
             End If
 
-            If SecList.Contains("1853") Then
+            If SettForm.SignAqar.Contains("1853") Then
                 BPrnt.Enabled = A
             End If
 
@@ -86,7 +87,7 @@ Partial Public Class Arady
             If A Then
                 ImgOpnDlg.Filter = ""
             Else
-                ImgOpnDlg.Filter = "ملفات عريضة الصور (JPEG) | *" & CStr(ValNum(CStr(CountryCb.SelectedValue), 0)) & """"
+                ImgOpnDlg.Filter = "ملفات عريضة الصور (JPEG) | *" & CStr(ToInt(CStr(CountryCb.SelectedValue), 0)) & """"
             End If
 
             CityCb.SelectedValue = SelCit
@@ -99,20 +100,20 @@ Partial Public Class Arady
     Private Sub BNew_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BNew.Click
         Try
             ' Read the current code from the database before AddNew clears the bound fields.
-            Dim M = MD.TxtFn("Select dbo.B_AqarCod(" & commomCod & ") return_value", False)
-            BS.AddNew()
+            Dim M = Qry.TxtFn("Select dbo.B_AqarCod(" & WorkYear & ") return_value", False)
+            AradyBindingSource.AddNew()
             AqarStatCB.Text = "شاغر"
             DatDP.Checked = Nothing
-            ReNum = ""
+            TstRqm = ""
             Add_New.Text = ""
-            iDno = ""
+            AqarNoArb = ""
             AqarNamATx.Focus()
             ' Switch to edit mode before the new code is filled in.
             VlusDs(False, True)
 
             ' Only the part returned by AqrNoFn is replaced by its value plus one. For example,
             ' "12" becomes "13".
-            AqarNoTx.Text = Replace(M, AqrNoFn(M), CStr(ValNum(AqrNoFn(M), 0) + 1))
+            AqarNoTx.Text = Replace(M, ExtractNumber(M), CStr(ToInt(ExtractNumber(M), 0) + 1))
 
         Catch
             ' Any failure, including an empty result, starts the code at 1.
@@ -124,10 +125,10 @@ Partial Public Class Arady
         Try
             ' The owner fields change only when the lookup closes with OK. A cancelled lookup
             ' keeps the current owner.
-            Od1("Select Namae,Taktnb,Adrssa,HufzCod,Codno as [كود]  From Moalkas Where AqarNo=" & commomCod,
+            ShowBrowse("Select Namae,Taktnb,Adrssa,HufzCod,Codno as [كود]  From Moalkas Where AqarNo=" & WorkYear,
                     "", "Moalkas")
             If CustBros.DialogResult = Windows.Forms.DialogResult.OK Then
-                MalkIDTx.Text = moalkasID
+                MalkIDTx.Text = SelectedCustId
                 MalkNoTx.Text = CustBros.BrosNo.Text
                 MalkNamATx.Text = CustBros.BrosNam.Text
             End If
@@ -139,8 +140,8 @@ Partial Public Class Arady
     Private Sub btnEdit_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BEdt.Click
         Try
             ' Keep the code and name as they were before editing.
-            iDno = AqarNoTx.Text
-            ReNum = AqarNamATx.Text
+            AqarNoArb = AqarNoTx.Text
+            TstRqm = AqarNamATx.Text
             VlusDs(False, True)
 
             Add_New.Text = ""
@@ -177,10 +178,10 @@ Partial Public Class Arady
     Private Sub BExt_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BExt.Click
         Try
             If BExt.Text = "إلغاء" Then
-                BS.CancelEdit()
+                AradyBindingSource.CancelEdit()
                 VlusDs(True, Nothing)
                 ' If the cancel leaves no records, there is nothing left to show.
-                If BS.Count = 0 Then Close()
+                If AradyBindingSource.Count = 0 Then Close()
             Else
                 Close()
             End If
@@ -189,7 +190,7 @@ Partial Public Class Arady
         End Try
     End Sub
 
-    Private Sub Arady_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+    Private Sub Arady_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
         ' Errors from any shortcut are ignored so a key press never raises a message.
         On Error Resume Next
         Select Case e.KeyCode

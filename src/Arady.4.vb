@@ -7,7 +7,7 @@ Imports System.Math
 Partial Public Class Arady
     Inherits System.Windows.Forms.Form
 
-    Private ReadOnly QueryCl As ClssQyery
+    Private ReadOnly QueryCl As New ClssQyery
     Private AqarNoArb As String
     Private ChekQry As String
     Private RunQerRslt As String
@@ -17,29 +17,29 @@ Partial Public Class Arady
         Try
             RunQerRslt = "1"
             If DatDP.Checked Then
-                DatTx.Text = DatDP.Value.ToString(kDtSt)
+                DatTx.Text = DatDP.Value.ToString(DateFmt)
             Else
                 DatTx.Text = ""
             End If
-            If Trim(AqarNoTx.Text).Length < 1 Then NotifEr("1", False, False, My.Resources.flash.Error, Color.Blue) : AqarNoTx.Focus() : Exit Sub
-            If Val(MalkIDTx.Text) = 0 Then NotifEr("2", False, False, My.Resources.flash.Error, Color.Blue) : MalkBros.PerformClick() : Exit Sub
-            If AqarNamATx.Text.Length < 4 Then NotifEr("3", False, False, My.Resources.flash.Error, Color.Blue) : AqarNamATx.Focus() : Exit Sub
+            If Trim(AqarNoTx.Text).Length < 1 Then ShowMessage("1", False, False, My.Resources.flash.Error, Color.Blue) : AqarNoTx.Focus() : Exit Sub
+            If Val(MalkIDTx.Text) = 0 Then ShowMessage("2", False, False, My.Resources.flash.Error, Color.Blue) : MalkBros.PerformClick() : Exit Sub
+            If AqarNamATx.Text.Length < 4 Then ShowMessage("3", False, False, My.Resources.flash.Error, Color.Blue) : AqarNamATx.Focus() : Exit Sub
             If AqarNoTx.Text <> AqarNoArb Then
 
-                If QueryCl.IntFn("Select Count(Aqar_Serial) From Aqar Where Aqar_Serial=" & AqarNoTx.Text & " And Natlyat_ID=" & NtlytID, False) >= 1 Then
-                    NotifEr("4", False, False, My.Resources.flash.Error, Color.Blue) : Exit Sub
+                If QueryCl.IntFn("Select Count(Aqar_Serial) From Aqar Where Aqar_Serial=" & AqarNoTx.Text & " And Natlyat_ID=" & WorkYear, False) >= 1 Then
+                    ShowMessage("4", False, False, My.Resources.flash.Error, Color.Blue) : Exit Sub
                 End If
             End If
 
             If Val(AqarIDTx.Text) < 1 Then
-                RunQerRslt = QueryCl.RunDml("Insert Into Qradat (Af_Natlyat_ID,Af_Malk,Af_Aqar_No) Values(" & Val(NtlytID) & "," & Val(MalkIDTx.Text) & ",'" & AqarNoTx.Text & "')", False)
-                If RunQerRslt <> "1" Then Exit Sub
-                AqarIDTx.Text = QueryCl.IntFn("SELECT SCOPE_IDENTITY() FROM [Qradat] WHERE Af_Natlyat_ID=" & NtlytID & " AND Af_Aqar_No='" & AqarNoTx.Text & "'", False)
+                RunQerRslt = QueryCl.RunDml("Insert Into Qradat (Af_Natlyat_ID,Af_Malk,Af_Aqar_No) Values(" & Val(WorkYear) & "," & Val(MalkIDTx.Text) & ",'" & AqarNoTx.Text & "')", False)
+                If RunQerRslt <> "Record(s) Updated" Then Exit Sub
+                AqarIDTx.Text = QueryCl.IntFn("SELECT SCOPE_IDENTITY() FROM [Qradat] WHERE Af_Natlyat_ID=" & WorkYear & " AND Af_Aqar_No='" & AqarNoTx.Text & "'", False)
             End If
-            ChekQry = "Update Aqar Set Malk_ID=" & Val(MalkIDTx.Text) & ",Natlyat_ID=" & Val(NtlytID) & ",User_ID=" & Val(UsrID) & ",Aqar_Serial=" & AqarNoTx.Text & ",Aqar_Name=N'" & AqarNamATx.Text & "',Sak_No=N'" & SakNoTx.Text & "',EgarDateH=N'" &
-                DatConv(DatTx.Text, "yyyy/MM/dd") & "',EgarDate=N'" & DatTx.Text & "',Aqar_Stat=N'" & AqarStatCB.Text & "',Rkhst_Bna=N'" & RkhstBnaCB.Text & "',Waghh=N'" & WaghhCB.Text & "',Som_Pric=" &
-                RvrsNm(SomPricTx.Text) & ",Egar_Pric=" & RvrsNm(EgarPricTx.Text) & ",Vat_Taxe=" & RvrsNm(VatTaxTx.Text) & ",Shmal_Tol=" & RvrsNm(ShmalTolTx.Text) & ",Gnob_Tol=" & RvrsNm(GnobTolTx.Text) & ",Shrq_Tol=" & RvrsNm(ShrqTolTx.Text) & ",Grb_Tol=" & RvrsNm(GrbTolTx.Text) & ",Mesah=" & RvrsNm(MesahTx.Text) & ",MrafqeOkhra=N'" &
-                MrafqeOkhraTx.Text & "',Khrabat=" & NumStr(KhrabaCB.Checked) & ",ElMaa=" & NumStr(MaaCB.Checked) & ",Asfilat=" & NumStr(AsfltCB.Checked) & ",Tasrif=" & NumStr(TasrifCB.Checked) & ",Location=N'" & LoctionTx.Text & "',Nots=N'" & NotsTx.Text & "',Adres=N'" & AdresATx.Text & "',Country_ID=" &
+            ChekQry = "Update Aqar Set Malk_ID=" & Val(MalkIDTx.Text) & ",Natlyat_ID=" & Val(WorkYear) & ",User_ID=" & Val(DataModule.LoginUserNo) & ",Aqar_Serial=" & AqarNoTx.Text & ",Aqar_Name=N'" & AqarNamATx.Text & "',Sak_No=N'" & SakNoTx.Text & "',EgarDateH=N'" &
+                FormatDate(DatTx.Text, "yyyy/MM/dd") & "',EgarDate=N'" & DatTx.Text & "',Aqar_Stat=N'" & AqarStatCB.Text & "',Rkhst_Bna=N'" & RkhstBnaCB.Text & "',Waghh=N'" & WaghhCB.Text & "',Som_Pric=" &
+                ToDbl(SomPricTx.Text) & ",Egar_Pric=" & ToDbl(EgarPricTx.Text) & ",Vat_Taxe=" & ToDbl(VatTaxTx.Text) & ",Shmal_Tol=" & ToDbl(ShmalTolTx.Text) & ",Gnob_Tol=" & ToDbl(GnobTolTx.Text) & ",Shrq_Tol=" & ToDbl(ShrqTolTx.Text) & ",Grb_Tol=" & ToDbl(GrbTolTx.Text) & ",Mesah=" & ToDbl(MesahTx.Text) & ",MrafqeOkhra=N'" &
+                MrafqeOkhraTx.Text & "',Khrabat=" & BoolToInt(KhrabaCB.Checked) & ",ElMaa=" & BoolToInt(MaaCB.Checked) & ",Asfilat=" & BoolToInt(AsfltCB.Checked) & ",Tasrif=" & BoolToInt(TasrifCB.Checked) & ",Location=N'" & LoctionTx.Text & "',Nots=N'" & NotsTx.Text & "',Adres=N'" & AdresATx.Text & "',Country_ID=" &
                 Val(CountryCb.SelectedValue) & ",City_ID=" & Val(CityCb.SelectedValue) & " Where Aqar_ID=" & AqarIDTx.Text
             If TstRqm <> AqarNamATx.Text And TstRqm.Length > 2 Then
                 ChekQry &= " Update [SbkaDtil] SET Aqar_Name=N'" & AqarNamATx.Text & "' WHERE Aqar_Name=N'" & TstRqm _
@@ -50,9 +50,9 @@ Partial Public Class Arady
 
             End If
             RunQerRslt = QueryCl.RunDml(ChekQry, False)
-            If RunQerRslt = "1" Then
-                NrmlCust(True, False)
-                AraBind.EndEdit()
+            If RunQerRslt = "Record(s) Updated" Then
+                VlusDs(True, False)
+                AradyBindingSource.EndEdit()
             Else : MsgBox(RunQerRslt, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
             End If
         Catch ex As Exception : MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
@@ -61,11 +61,11 @@ Partial Public Class Arady
 
     Private Sub BFind_Click(ByVal e As Object, ByVal n As System.EventArgs) Handles BFind.Click
         Try
-            If BFind.Text = "Find" Then
-                DoShearch("Select Aqar_Serial,Aqar_Name from Aqar where Natlyat_ID=" & NtlytID, "Aqar_Serial", "Aqar_Name")
+            If BFind.Text = "بحث (Ctrl+F)" Then
+                ShowBrowse("Select Aqar_Serial,Aqar_Name from Aqar where Natlyat_ID=" & WorkYear, "Aqar_Serial", "Aqar_Name")
                 If CustBros.DialogResult = DialogResult.OK Then
-                    Dim GoPosaDt As Integer = AraBind.Find("Aqar_Serial", gSelVlID)
-                    AraBind.Position = GoPosaDt
+                    Dim GoPosaDt As Integer = AradyBindingSource.Find("Aqar_Serial", SelectedCustId)
+                    AradyBindingSource.Position = GoPosaDt
                 End If
 
             End If
@@ -73,36 +73,36 @@ Partial Public Class Arady
         End Try
     End Sub
 
-    Private Sub NumbrOnlyTx(e As Object, n As EventArgs)
+    Private Sub NumbrOnlyTx(e As Object, n As EventArgs) Handles AradyBindingSource.PositionChanged
         On Error Resume Next
         'FormatNumber(number, NumDigitsAfterDecimal, IncludeLeadingDigit, UseParensForNegativeNumbers, GroupDigits)
-        SomPricTx.Text = FormatNumber(RvrsNm(SomPricTx.Text), 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
-        EgarPricTx.Text = FormatNumber(RvrsNm(EgarPricTx.Text), 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
-        VatTaxTx.Text = FormatNumber(RvrsNm(VatTaxTx.Text), 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
-        EgarNoTaxTx.Text = FormatNumber(RvrsNm(EgarNoTaxTx.Text), 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
-        If MoagrahCB.Checked Then AquarEnbl(True) Else AquarEnbl(False)
+        SomPricTx.Text = FormatNumber(ToDbl(SomPricTx.Text), 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
+        EgarPricTx.Text = FormatNumber(ToDbl(EgarPricTx.Text), 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
+        VatTaxTx.Text = FormatNumber(ToDbl(VatTaxTx.Text), 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
+        EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text), 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
+        If MoagrahCB.Checked Then SetAqdCaption(True) Else SetAqdCaption(False)
     End Sub
 
-    Private Sub ClrTxt(e As Object, n As KeyPressEventArgs)
+    Private Sub ClrTxt(e As Object, n As KeyPressEventArgs) Handles Me.KeyPress
         On Error Resume Next
         Select Case Me.ActiveControl.Name
             Case "AqarNoTx", "MesahTx"
-                NumOnly(n, "")
+                DigitsOnly(n, "")
             Case "SomPricTx", "EgarPricTx", "VatTaxTx", "EgarNoTaxTx", "ShmalTolTx", "GnobTolTx", "ShrqTolTx", "GrbTolTx"
-                NumOnly(n, ".")
+                DigitsOnly(n, ".")
         End Select
     End Sub
 
     Private Sub BDelt_Click(ByVal e As Object, ByVal n As System.EventArgs) Handles BDelt.Click
         Try
             RunQerRslt = "1"
-            NotifEr("8" & AqarNamATx.Text, False, True, My.Resources.flash.DialogDlt, Color.Red)
+            ShowMessage("8" & AqarNamATx.Text, False, True, My.Resources.flash.DialogDlt, Color.Red)
             If DialogMsg.DialogResult = DialogResult.OK Then
-                ChekQry = "Delete from Aqar Where Aqar_ID=" & AqarIDTx.Text & " Delete from Qradat Where Af_ID=" & AqarIDTx.Text & " Insert Into FaradyatLog(F_AqarNatlystID,F_User,F_AqarID,F_Dat,F_Log,F_AqarSerial,F_AqarName,F_Price) Values(" & NtlytID & "," & UsrID & "," & Val(AqarIDTx.Text) & ",'" & Now & "','" & Text & "','" & AqarNoTx.Text & "',N'" & AqarNamATx.Text & "',N'" & EgarPricTx.Text & "')"
+                ChekQry = "Delete from Aqar Where Aqar_ID=" & AqarIDTx.Text & " Delete from Qradat Where Af_ID=" & AqarIDTx.Text & " Insert Into FaradyatLog(F_AqarNatlystID,F_User,F_AqarID,F_Dat,F_Log,F_AqarSerial,F_AqarName,F_Price) Values(" & WorkYear & "," & DataModule.LoginUserNo & "," & Val(AqarIDTx.Text) & ",'" & Now & "','" & Text & "','" & AqarNoTx.Text & "',N'" & AqarNamATx.Text & "',N'" & EgarPricTx.Text & "')"
                 RunQerRslt = QueryCl.RunDml(ChekQry, False)
-                If RunQerRslt = "1" Then
-                    AraBind.RemoveCurrent()
-                    If AraBind.Count = 0 Then BNew.PerformClick()
+                If RunQerRslt = "Record(s) Updated" Then
+                    AradyBindingSource.RemoveCurrent()
+                    If AradyBindingSource.Count = 0 Then BNew.PerformClick()
                 Else
                     MsgBox(RunQerRslt, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
                 End If

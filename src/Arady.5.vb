@@ -1,14 +1,14 @@
 Partial Public Class Arady
     Inherits Form
 
-    Private ReadOnly QueryHelper As ClssQyery
+    Private ReadOnly QueryHelper As New ClssQyery
 
 
     Private Sub BPrnt_Click(e As Object, n As EventArgs) Handles BPrnt.Click
         Try
-            Common.aradyId = Common.NumVal(AqarIDTx.Text, 0)
-            Common.RptHeadLine = StrTable.GetStr(272)
-            Common.reportAradyAqar = Common.NumVal(MalkIDTx.Text, 0)
+            ItemID = ToInt(AqarIDTx.Text, 0)
+            TypID = StrTable.GetStr(272)
+            MalkID = ToInt(MalkIDTx.Text, 0)
             Dim f As New AlbumAll
             f.ShowDialog()
         Catch ex As Exception
@@ -19,7 +19,7 @@ Partial Public Class Arady
     Private Sub SomPricTx_Validated(e As Object, n As EventArgs) Handles SomPricTx.Validated
         On Error Resume Next
 
-        SomPricTx.Text = FormatNumber(Common.DblVal(SomPricTx.Text), 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
+        SomPricTx.Text = FormatNumber(ToDbl(SomPricTx.Text), 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
     End Sub
 
 
@@ -35,7 +35,7 @@ Partial Public Class Arady
     Private Sub SomPricTx_TextChanged(e As Object, n As EventArgs) Handles SomPricTx.TextChanged
         Try
             If BSav.Enabled = False Then
-                SomPricTx.Text = FormatNumber(Common.DblVal(SomPricTx.Text), 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
+                SomPricTx.Text = FormatNumber(ToDbl(SomPricTx.Text), 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
             End If
         Catch ex As Exception
         End Try
@@ -44,11 +44,11 @@ Partial Public Class Arady
 
 
     Private Sub BLoction_Click(e As Object, n As EventArgs) Handles BLoction.Click
-        Common.gpsLocation(LoctionTx)
+        SelectMapLocation(LoctionTx)
     End Sub
 
     Private Sub BLoction1_Click(e As Object, n As EventArgs) Handles BLoction1.Click
-        Common.AddressLction(AdresATx, CityCb, CountryCb)
+        OpenMap(AdresATx, CityCb, CountryCb)
     End Sub
 
     Private Sub CountryCb_SelectionChangeCommitted(e As Object, n As EventArgs) Handles CountryCb.SelectionChangeCommitted
@@ -56,11 +56,11 @@ Partial Public Class Arady
             Dim CounT As New Countries
             If CountryCb.SelectedValue = -1 Then
                 CounT.ShowDialog()
-                AradyDBDataSet.Countries.Rows.Clear()
-                CountriesTableAdapter.Fill(Me.AradyDBDataSet.Countries)
-                CountryCb.SelectedValue = CounT.LstBx(StrTable.GetStr(9600), CounT.CountriesBindingSource.Position).Value
+                ZenmeRixDataSet.Countries.Rows.Clear()
+                OleDbDataAdapter2.Fill(ZenmeRixDataSet.Countries)
+                CountryCb.SelectedValue = CounT.LstBx(StrTable.GetStr(9600), CounT.FormBS.Position).Value
             End If
-            HitamatPath.Filter = StrTable.GetStr(179192) & CountryCb.SelectedValue & StrTable.GetStr(181456)
+            CityBindingSource.Filter = StrTable.GetStr(179192) & CountryCb.SelectedValue & StrTable.GetStr(181456)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
@@ -70,11 +70,11 @@ Partial Public Class Arady
         Try
             Dim Cit As New Cities
             If CityCb.SelectedValue = -1 Then
-                Cit.CitiesBindingSource.Filter = StrTable.GetStr(181492) & CountryCb.SelectedValue
+                Cit.FormBS.Filter = StrTable.GetStr(181492) & CountryCb.SelectedValue
                 Cit.ShowDialog()
-                AradyDBDataSet.Cities.Rows.Clear()
-                CitiesTableAdapter.Fill(Me.AradyDBDataSet.Cities)
-                CityCb.SelectedValue = Cit.LstBx(StrTable.GetStr(9600), Cit.CitiesBindingSource.Position).Value
+                ZenmeRixDataSet.Cities.Rows.Clear()
+                OleDbDataAdapter3.Fill(ZenmeRixDataSet.Cities)
+                CityCb.SelectedValue = Cit.LstBx(StrTable.GetStr(9600), Cit.FormBS.Position).Value
             End If
         Catch ex As Exception
         End Try
@@ -116,24 +116,24 @@ Partial Public Class Arady
         End Try
     End Sub
     Private Sub LoadAradyData()
-        AradyDBDataSet.Arady.Rows.Clear()
-        AradyTableAdapter.SelectCommand.Connection = Common.Conn
-        AradyTableAdapter.SelectCommand.CommandText = StrTable.GetStr(169264) & Common.QryFields(StrTable.GetStr(272)) & StrTable.GetStr(186326) & Common.CompanyId & idardy
-        AradyTableAdapter.Fill(Me.AradyDBDataSet.Arady)
+        ZenmeRixDataSet.Arady.Rows.Clear()
+        OleDbDataAdapter1.SelectCommand.Connection = Conn
+        OleDbDataAdapter1.SelectCommand.CommandText = StrTable.GetStr(169264) & TopRowsSql(StrTable.GetStr(272)) & StrTable.GetStr(186326) & WorkYear & idardy
+        OleDbDataAdapter1.Fill(ZenmeRixDataSet.Arady)
     End Sub
-    Private Sub Arady_Load(e As Object, n As EventArgs)
+    Private Sub Arady_Load(e As Object, n As EventArgs) Handles MyBase.Load
         Try
-            Me.CountriesTableAdapter.SelectCommand.Connection = Common.Conn
-            Me.CitiesTableAdapter.SelectCommand.Connection = Common.Conn
-            Me.CitiesTableAdapter.SelectCommand.CommandText = StrTable.GetStr(181600)
-            Me.CountriesTableAdapter.SelectCommand.CommandText = StrTable.GetStr(181868)
-            Me.CountriesTableAdapter.Fill(Me.AradyDBDataSet.Countries)
-            Me.CitiesTableAdapter.Fill(Me.AradyDBDataSet.Cities)
+            OleDbDataAdapter2.SelectCommand.Connection = Conn
+            OleDbDataAdapter3.SelectCommand.Connection = Conn
+            OleDbDataAdapter3.SelectCommand.CommandText = StrTable.GetStr(181600)
+            OleDbDataAdapter2.SelectCommand.CommandText = StrTable.GetStr(181868)
+            OleDbDataAdapter2.Fill(ZenmeRixDataSet.Countries)
+            OleDbDataAdapter3.Fill(ZenmeRixDataSet.Cities)
             BNew.Enabled = False : BEdt.Enabled = False : BDelt.Enabled = False : BFind.Enabled = False : Tnql.Enabled = False : BPrnt.Enabled = False
-            ViowRowLbl.Text = Common.ViewRowText(StrTable.GetStr(272))
+            ViowRowLbl.Text = PrintValue(StrTable.GetStr(272))
 
             LoadAradyData()
-            bindgDatGarid(True, False)
+            VlusDs(True, False)
             If MoagrahCB.Checked Then : SetAqdCaption(True) : Else : SetAqdCaption(False)
             End If
 
@@ -143,8 +143,8 @@ Partial Public Class Arady
                 AradyBindingSource.Position = AradyBindingSource.Count
             End If
 
-            TaxEgarLb.Text = StrTable.GetStr(186578) & Common.VatRate & StrTable.GetStr(186598)
-            EgarNoTaxTx.Text = FormatNumber(Common.DblVal(EgarPricTx.Text) - Common.DblVal(VatTaxTx.Text), 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
+            TaxEgarLb.Text = StrTable.GetStr(186578) & VatPercent & StrTable.GetStr(186598)
+            EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarPricTx.Text) - ToDbl(VatTaxTx.Text), 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
@@ -155,8 +155,8 @@ Partial Public Class Arady
     Private Sub EgarPricTx_TextChanged(e As Object, n As EventArgs) Handles EgarPricTx.TextChanged
         Try
             If BSav.Enabled = False Then
-                EgarPricTx.Text = FormatNumber(Common.DblVal(EgarPricTx.Text), 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
-                EgarNoTaxTx.Text = FormatNumber(Common.DblVal(EgarPricTx.Text) - Common.DblVal(VatTaxTx.Text), 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
+                EgarPricTx.Text = FormatNumber(ToDbl(EgarPricTx.Text), 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
+                EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarPricTx.Text) - ToDbl(VatTaxTx.Text), 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
             End If
         Catch ex As Exception
         End Try
@@ -164,7 +164,7 @@ Partial Public Class Arady
 
     Private Sub EgarPricTx_Validated(e As Object, n As EventArgs) Handles EgarPricTx.Validated
         On Error Resume Next
-        EgarPricTx.Text = FormatNumber(Common.DblVal(EgarPricTx.Text), 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
+        EgarPricTx.Text = FormatNumber(ToDbl(EgarPricTx.Text), 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
 
 
     End Sub
@@ -172,10 +172,10 @@ Partial Public Class Arady
     Private Sub EgarNoTaxTx_TextChanged(e As Object, n As EventArgs) Handles EgarNoTaxTx.TextChanged
         Try
             If BSav.Enabled = False Then
-                EgarNoTaxTx.Text = FormatNumber(Common.DblVal(EgarNoTaxTx.Text), 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
+                EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text), 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
             Else
-                VatTaxTx.Text = FormatNumber(Common.DblVal(EgarNoTaxTx.Text * (Common.VatRate / 100)), 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
-                EgarPricTx.Text = FormatNumber(Common.DblVal(EgarNoTaxTx.Text) + Common.DblVal(VatTaxTx.Text), 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
+                VatTaxTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text * (VatPercent / 100)), 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
+                EgarPricTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text) + ToDbl(VatTaxTx.Text), 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
             End If
         Catch ex As Exception
         End Try
@@ -183,16 +183,16 @@ Partial Public Class Arady
 
     Private Sub EgarNoTaxTx_Validated(e As Object, n As EventArgs) Handles EgarNoTaxTx.Validated
         On Error Resume Next
-        EgarNoTaxTx.Text = FormatNumber(Common.DblVal(EgarNoTaxTx.Text), 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
+        EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text), 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
 
     End Sub
 
     Private Sub VatTaxTx_TextChanged(e As Object, n As EventArgs) Handles VatTaxTx.TextChanged
         Try
             If BSav.Enabled = False Then
-                VatTaxTx.Text = FormatNumber(Common.DblVal(VatTaxTx.Text), 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
+                VatTaxTx.Text = FormatNumber(ToDbl(VatTaxTx.Text), 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
             Else
-                EgarPricTx.Text = FormatNumber(Common.DblVal(EgarNoTaxTx.Text) + Common.DblVal(VatTaxTx.Text), 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
+                EgarPricTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text) + ToDbl(VatTaxTx.Text), 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
             End If
         Catch ex As Exception
         End Try
@@ -200,7 +200,7 @@ Partial Public Class Arady
 
     Private Sub VatTaxTx_Validated(e As Object, n As EventArgs) Handles VatTaxTx.Validated
         On Error Resume Next
-        VatTaxTx.Text = FormatNumber(Common.DblVal(VatTaxTx.Text), 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
+        VatTaxTx.Text = FormatNumber(ToDbl(VatTaxTx.Text), 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
 
     End Sub
     Private Sub SetAqdCaption(ByVal typAqdHm As Boolean)
@@ -237,22 +237,22 @@ Partial Public Class Arady
         Try
             Dim frmAkod As New Akod With {.AkodFiltr = StrTable.GetStr(186814) & AkdNoTx.Text & StrTable.GetStr(133862)}
             If MoagrahCB.Checked = False Then
-                frmAkod.typidx = Common.TypeIndex(AqdEgar)
-                frmAkod.typidx = Common.TypeIndex(AqdEgar)
-                Common.AkodFromAqar = True
-                frmAkod.AqarIdAkod = Common.NumVal(AqarIDTx.Text, 0)
+                frmAkod.typidx = CalendarIndex(AqdEgar)
+                frmAkod.typidx = CalendarIndex(AqdEgar)
+                PresetAkod = True
+                frmAkod.AqarIdAkod = ToInt(AqarIDTx.Text, 0)
                 frmAkod.TypAkod = StrTable.GetStr(272)
                 frmAkod.AqarNoAkod = AqarNoTx.Text
                 frmAkod.AqarNamAkod = AqarNamATx.Text : frmAkod.AqarIdMultiAkod = frmAkod.TypAkod & frmAkod.AqarIdAkod & StrTable.GetStr(130114)
-                frmAkod.MalkIdAkod = Common.NumVal(MalkIDTx.Text, 0)
+                frmAkod.MalkIdAkod = ToInt(MalkIDTx.Text, 0)
                 frmAkod.MalkNoAkod = MalkNoTx.Text
                 frmAkod.MalkNamAkod = MalkNamATx.Text
                 frmAkod.MultiAkod = 1
-                frmAkod.VatTaxAkod = Common.DblVal(VatTaxTx.Text)
-                frmAkod.PricEgarAkod = Common.DblVal(EgarPricTx.Text)
+                frmAkod.VatTaxAkod = ToDbl(VatTaxTx.Text)
+                frmAkod.PricEgarAkod = ToDbl(EgarPricTx.Text)
             End If
             frmAkod.ShowDialog()
-            Dim txth As String = QueryHelper.TxtFn(StrTable.GetStr(186858) & Common.CompanyId & StrTable.GetStr(186952) & Common.NumVal(AqarIDTx.Text, 0) & StrTable.GetStr(187014), False)
+            Dim txth As String = QueryHelper.TxtFn(StrTable.GetStr(186858) & WorkYear & StrTable.GetStr(186952) & ToInt(AqarIDTx.Text, 0) & StrTable.GetStr(187014), False)
             If Trim(txth).Length > 0 Then
                 MoagrahCB.Checked = True : SetAqdCaption(True) : AkdNoTx.Text = txth
             Else

@@ -16,16 +16,16 @@ Partial Public Class Arady
 
             ' The choice is written before the reload, so it stays saved even if the reload
             ' throws.
-            Sql1.IniFile.WriteString(SqlString(171472), SqlString(272), CStr(Sql1.CLengthz(CStr(x), 0)))
+            AppIni.WriteString(SqlString(171472), SqlString(272), CStr(ToInt(CStr(x), 0)))
 
             ' FillData runs while this modal dialog is shown, and the record count below is read
             ' only after it closes.
-            Using frm2 = New WaitForm(AddressOf FillData)
+            Using frm2 = New WaitForm(AddressOf LoadAradyData)
                 frm2.ShowDialog(Me)
             End Using
-            ViowRowLbl.Text = Sql1.RecordCount(SqlString(272))
+            ViowRowLbl.Text = PrintValue(SqlString(272))
 
-            MoveLst().MoveLast()
+            AradyBindingSource.MoveLast()
         Catch ex As Exception
             MsgBox(ex.Message, vbInformation + vbMsgBoxRight, MainAqar.Text)
         End Try
@@ -70,20 +70,20 @@ Partial Public Class Arady
 
     Private Sub RB_Mstagry_Click(sender As Object, e As EventArgs) Handles RB_Mstagry.Click
 
-        Sql1.CheckASwitch(SqlString(176804), SqlString(272))
+        PrintCustomerBills(SqlString(176804), SqlString(272))
     End Sub
 
     Private Sub RB_Mosafat_Click(sender As Object, e As EventArgs) Handles RB_Mosafat.Click
         Try
-            MainAqar.FrmRepV.RModelGet().SelectCommand.CommandText = SqlString(140308) + Now.ToString(strAr_MCY) + SqlString(140366) + Sql1.NoStr1(Now, strAr_MCY) + SqlString(187024) + CStr(WalidSer)
+            FrmRepV.CompanyAdapter.SelectCommand.CommandText = SqlString(140308) + Now.ToString(DateFmt) + SqlString(140366) + ToHijri(Now, DateFmt) + SqlString(187024) + CStr(WorkYear)
 
-            Dim MSTAGR As String = SqlString(187160) + CStr(Mstagr_TLRBM)
+            Dim MSTAGR As String = SqlString(187160) + CStr(WorkYear)
 
-            Sql1.TheZeroReportViewerRefresh(SqlString(187788), CStr(0), SqlString(272), SqlString(187820), MSTAGR, MainAqar.FrmRepV.frmrwCl().Arady,
+            ShowReport(SqlString(187788), CStr(0), SqlString(272), SqlString(187820), MSTAGR, FrmRepV.ReportDataSet.Arady,
                                             SqlString(141010), True, "", Nothing)
 
         Catch ex As Exception
-            Sql1.S30AfereSmsg(ex.Message)
+            ShowReportError(ex.Message)
         End Try
     End Sub
 
@@ -91,7 +91,7 @@ Partial Public Class Arady
         ' Runs only while the save button is enabled, so status changes made outside editing leave
         ' the dependent fields alone.
         If (BSav.Enabled) Then
-            MoaHndProp(MoagrahCB.Checked)
+            SetAqdCaption(MoagrahCB.Checked)
 
         End If
     End Sub

@@ -894,12 +894,12 @@ Partial Class Arady
         '
         'CityBindingSource
         '
-        Me.CityBindingSource.DataMember = "ImgStrTbl"
+        Me.CityBindingSource.DataMember = "Cities"
         Me.CityBindingSource.DataSource = Me.ZenmeRixDataSet
         '
         'CountryBindingSource
         '
-        Me.CountryBindingSource.DataMember = "Country_StrTbl"
+        Me.CountryBindingSource.DataMember = "Countries"
         Me.CountryBindingSource.DataSource = Me.ZenmeRixDataSet
         '
         'OleDbDataAdapter1

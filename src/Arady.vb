@@ -7,12 +7,12 @@ Partial Public Class Arady
 
     Friend WithEvents AqareDS As ZenmeRixDataSet
     Friend WithEvents FormBS As BindingSource
-    Friend WithEvents CountriesBS As BindingSource
-    Friend WithEvents CitiesBS As BindingSource
+    Friend WithEvents CountryBindingSource As BindingSource
+    Friend WithEvents CityBindingSource As BindingSource
     Friend WithEvents FormTA As OleDb.OleDbDataAdapter
-    Friend WithEvents OleDbSelectCommand4 As OleDb.OleDbCommand
-    Friend WithEvents OleDbInsertCommand4 As OleDb.OleDbCommand
-    Friend WithEvents OleDbUpdateCommand4 As OleDb.OleDbCommand
+    Friend WithEvents OleDbSelectCommand3 As OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand3 As OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand3 As OleDb.OleDbCommand
     Friend WithEvents OleDbDeleteCommand3 As OleDb.OleDbCommand
     Friend WithEvents CountriesTA As OleDb.OleDbDataAdapter
     Friend WithEvents OleDbSelectCommand5 As OleDb.OleDbCommand
@@ -51,7 +51,7 @@ Partial Public Class Arady
     ''' ReadOnly, so it can be assigned only here or in a constructor, and one instance serves the
     ''' form for its whole lifetime.
     ''' </summary>
-    Private ReadOnly Qry As ClssQyery
+    Private ReadOnly Qry As New ClssQyery
     ''' <summary>
     ''' These are shared across members and stay Nothing until something assigns them. Any member
     ''' reading one must handle that case.

@@ -3,8 +3,8 @@ Public Class AradyDGV
         Try
             ' Cleared first so Fill does not add to rows already loaded.
             AqareDS.Arady.Rows.Clear()
-            FormTA.SelectCommand.Connection = Global_AqarElec.Const_Connection
-            FormTA.SelectCommand.CommandText = Global_AqarElec.SERCH_ARADY
+            FormTA.SelectCommand.Connection = Conn
+            FormTA.SelectCommand.CommandText = RepSql
             FormTA.Fill(AqareDS.Arady)
             ArodDGV.ColumnHeadersDefaultCellStyle.Font = New Font("Diwani Simple Outline", 12)
         Catch ex As Exception
@@ -18,7 +18,7 @@ Public Class AradyDGV
             If e.ColumnIndex = 1 Or e.ColumnIndex = 2 Then
                 Dim FACT As Arady
                 FACT = New Arady
-                FACT.idardy = "where idardy = " & SearchIDAllLsaqatAradhy(CStr(ArodDGV("idardy", e.RowIndex).Value), 0)
+                FACT.idardy = "where idardy = " & ToInt(CStr(ArodDGV("idardy", e.RowIndex).Value), 0)
                 FACT.ShowDialog()
             End If
         Catch ex As Exception
@@ -27,6 +27,6 @@ Public Class AradyDGV
 
     Private Sub ArodDGV_Sorted(sender As Object, e As EventArgs) Handles ArodDGV.Sorted
         ' Stores e.g. "msaha Ascending"; with no sort order, a trailing space remains.
-        Global_AqarElec.propreityArad = ArodDGV.SortedColumn.DataPropertyName & " " & Replace(ArodDGV.SortOrder.ToString, "None", "")
+        RepSubSql = ArodDGV.SortedColumn.DataPropertyName & " " & Replace(ArodDGV.SortOrder.ToString, "None", "")
     End Sub
 End Class

@@ -124,7 +124,7 @@ Public Class BackGrond
                 Exit Sub
             Else
                 ' Load reads this path back when kindview is set_backgrond.
-                MainAqar.setting.WriteString("BackGrond", "imgpath", pFileNames(pCurrentImage))
+                AppIni.WriteString("BackGrond", "imgpath", pFileNames(pCurrentImage))
                 setcheckedItem(set_backgrond)
             End If
 
@@ -158,7 +158,7 @@ Public Class BackGrond
             getet.Checked = True
             ' The item's Name is stored as the mode, and Load matches these exact strings, so
             ' renaming an item stops that mode from being restored.
-            MainAqar.setting.WriteString("BackGrond", "kindview", getet.Name)
+            AppIni.WriteString("BackGrond", "kindview", getet.Name)
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
@@ -210,7 +210,7 @@ Public Class BackGrond
 
         Try
             ' A missing setting falls back to the logo.
-            Dim setting_img As String = MainAqar.setting.GetString("BackGrond", "kindview", "defalt_backgrond")
+            Dim setting_img As String = AppIni.GetString("BackGrond", "kindview", "defalt_backgrond")
 
             Select Case setting_img
                 Case "defalt_backgrond"
@@ -220,7 +220,7 @@ Public Class BackGrond
                 Case "set_backgrond"
                     ' If this file can't be loaded, the message box below is shown and no mode is
                     ' checked.
-                    BackGrondImg.Image = Bitmap.FromFile(MainAqar.setting.GetString("BackGrond", "imgpath", ""))
+                    BackGrondImg.Image = Bitmap.FromFile(AppIni.GetString("BackGrond", "imgpath", ""))
                     setcheckedItem(set_backgrond)
             End Select
 

@@ -113,7 +113,7 @@ Partial Class Bank
         'Tnql
         '
         Me.Tnql.AddNewItem = Nothing
-        Me.Tnql.BackColor = FrmBackClr
+        Me.Tnql.BackColor = NavBCol
         Me.Tnql.BindingSource = Me.FormBS
         Me.Tnql.CountItem = Me.ToolStripLabel1
         Me.Tnql.CountItemFormat = "من {0}"
@@ -148,7 +148,7 @@ Partial Class Bank
         'ToolStripLabel1
         '
         Me.ToolStripLabel1.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ToolStripLabel1.ForeColor = FrmForeClr
+        Me.ToolStripLabel1.ForeColor = NavFCol
         Me.ToolStripLabel1.Name = "ToolStripLabel1"
         Me.ToolStripLabel1.Size = New System.Drawing.Size(49, 22)
         Me.ToolStripLabel1.Text = "من {0}"
@@ -160,7 +160,7 @@ Partial Class Bank
         Me.Add_New.AutoSize = False
         Me.Add_New.Enabled = False
         Me.Add_New.Font = New System.Drawing.Font("Tahoma", 10.0!, System.Drawing.FontStyle.Bold)
-        Me.Add_New.ForeColor = FrmForeClr
+        Me.Add_New.ForeColor = NavFCol
         Me.Add_New.Name = "Add_New"
         Me.Add_New.Size = New System.Drawing.Size(50, 22)
         '
@@ -190,10 +190,10 @@ Partial Class Bank
         'ToolStripTextBox1
         '
         Me.ToolStripTextBox1.AccessibleName = "Position"
-        Me.ToolStripTextBox1.BackColor = FrmBackClr
+        Me.ToolStripTextBox1.BackColor = NavBCol
         Me.ToolStripTextBox1.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.ToolStripTextBox1.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold)
-        Me.ToolStripTextBox1.ForeColor = FrmForeClr
+        Me.ToolStripTextBox1.ForeColor = NavFCol
         Me.ToolStripTextBox1.Name = "ToolStripTextBox1"
         Me.ToolStripTextBox1.Size = New System.Drawing.Size(133, 25)
         Me.ToolStripTextBox1.Text = "0"
@@ -227,7 +227,7 @@ Partial Class Bank
         '
         Me.TolBtn.AddNewItem = Nothing
         Me.TolBtn.AutoSize = False
-        Me.TolBtn.BackColor = FrmBackClr
+        Me.TolBtn.BackColor = NavBCol
         Me.TolBtn.CountItem = Nothing
         Me.TolBtn.DeleteItem = Nothing
         Me.TolBtn.Font = New System.Drawing.Font("Tahoma", 10.0!, System.Drawing.FontStyle.Bold)
@@ -249,7 +249,7 @@ Partial Class Bank
         '
         'BNew
         '
-        Me.BNew.ForeColor = FrmForeClr
+        Me.BNew.ForeColor = NavFCol
         Me.BNew.Image = CType(resources.GetObject("BNew.Image"), System.Drawing.Image)
         Me.BNew.Name = "BNew"
         Me.BNew.RightToLeftAutoMirrorImage = True
@@ -263,7 +263,7 @@ Partial Class Bank
         '
         'BSav
         '
-        Me.BSav.ForeColor = FrmForeClr
+        Me.BSav.ForeColor = NavFCol
         Me.BSav.Image = CType(resources.GetObject("BSav.Image"), System.Drawing.Image)
         Me.BSav.Name = "BSav"
         Me.BSav.Size = New System.Drawing.Size(60, 25)
@@ -276,7 +276,7 @@ Partial Class Bank
         '
         'BEdt
         '
-        Me.BEdt.ForeColor = FrmForeClr
+        Me.BEdt.ForeColor = NavFCol
         Me.BEdt.Image = CType(resources.GetObject("BEdt.Image"), System.Drawing.Image)
         Me.BEdt.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.BEdt.Name = "BEdt"
@@ -290,7 +290,7 @@ Partial Class Bank
         '
         'BDelt
         '
-        Me.BDelt.ForeColor = FrmForeClr
+        Me.BDelt.ForeColor = NavFCol
         Me.BDelt.Image = CType(resources.GetObject("BDelt.Image"), System.Drawing.Image)
         Me.BDelt.Name = "BDelt"
         Me.BDelt.RightToLeftAutoMirrorImage = True
@@ -305,7 +305,7 @@ Partial Class Bank
         'BExt
         '
         Me.BExt.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
-        Me.BExt.ForeColor = FrmForeClr
+        Me.BExt.ForeColor = NavFCol
         Me.BExt.Image = CType(resources.GetObject("BExt.Image"), System.Drawing.Image)
         Me.BExt.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.BExt.Name = "BExt"

@@ -55,7 +55,7 @@ Public Class Bank
             ' Clearing first keeps a reload from duplicating rows.
             ZenmeRixDS.Bank.Rows.Clear()
 
-            FormTA.SelectCommand.Connection = BAseConCn
+            FormTA.SelectCommand.Connection = Conn
             FormTA.SelectCommand.CommandText = "SELECT bank.Sec_Key, bank.Description FROM bank"
             FormTA.Fill(ZenmeRixDS.Bank)
 
@@ -88,7 +88,7 @@ Public Class Bank
         Try
             Result = ""
             If Len(ANameTx.Text) < 3 Then
-                MyMsgBox("0", False, False, My.Resources.Resources.Error, Color.Blue)
+                ShowMessage("0", False, False, My.Resources.Resources.Error, Color.Blue)
                 ANameTx.Focus()
                 Return
             End If
@@ -105,9 +105,9 @@ Public Class Bank
                     & " where Sec_Key=" & secKey.ToString(Globalization.CultureInfo.InvariantCulture)
 
                 Result = ClRun.RunDml(SqlDml, False)
-                ' An empty result means the statement succeeded; any other text is the error to
+                ' "Record(s) Updated" means the statement succeeded; any other text is the error to
                 ' show.
-                If Result <> "" Then
+                If Result <> "Record(s) Updated" Then
                     MsgBox(Result, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text)
                     Return
                 End If
@@ -120,7 +120,7 @@ Public Class Bank
                 SqlDml = "insert into bank(Description) values('" & ANameTx.Text.Replace("'", "''") & "')"
 
                 Result = ClRun.RunDml(SqlDml, False)
-                If Result = "" Then
+                If Result = "Record(s) Updated" Then
                     FrmStateSet()
                     FormBS.EndEdit()
                 Else
@@ -160,11 +160,11 @@ Public Class Bank
     Private Sub BDelt_Click(sender As Object, e As EventArgs) Handles BDelt.Click
         Try
             Result = ""
-            MyMsgBox("حذف " & ANameTx.Text & " موافق او إلغاء", False, True, My.Resources.Resources.Wrn, Color.Red)
+            ShowMessage("حذف " & ANameTx.Text & " موافق او إلغاء", False, True, My.Resources.Resources.Wrn, Color.Red)
             If DialogMsg.DialogResult = DialogResult.OK Then
                 Dim secKey As Long = Long.Parse(IDTx.Text, Globalization.NumberStyles.Integer, Globalization.CultureInfo.InvariantCulture)
                 Result = ClRun.RunDml("DELETE  FROM Bank WHERE Sec_Key=" & secKey.ToString(Globalization.CultureInfo.InvariantCulture), False)
-                If Result = "" Then
+                If Result = "Record(s) Updated" Then
                     ' The row is removed from the list only after the database delete succeeds, so
                     ' the two stay in step.
                     FormBS.RemoveCurrent()

@@ -13,13 +13,13 @@ Public Class Branch
 
     Private Sub SetButtonsType(ByVal VBtn As Boolean, ByVal SBtn As Boolean)
         Try
-            If Not CatchForm.Permactions.Contains("BackClose") Then
+            If Not SettForm.SignAqar.Contains("BackClose") Then
                 Me.Close()
             End If
-            If CatchForm.Permactions.Contains("New") Then BNew.Enabled = VBtn
-            If CatchForm.Permactions.Contains("Edit") Then BEdt.Enabled = VBtn
-            If CatchForm.Permactions.Contains("Delete") Then BDelt.Enabled = VBtn
-            If CatchForm.Permactions.Contains("Find") Then
+            If SettForm.SignAqar.Contains("New") Then BNew.Enabled = VBtn
+            If SettForm.SignAqar.Contains("Edit") Then BEdt.Enabled = VBtn
+            If SettForm.SignAqar.Contains("Delete") Then BDelt.Enabled = VBtn
+            If SettForm.SignAqar.Contains("Find") Then
                 BFind.Enabled = VBtn
                 Tnql.Enabled = VBtn
             End If
@@ -49,7 +49,7 @@ Public Class Branch
     Private Sub FormF_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             AqareDS.Branch.Rows.Clear()
-            FormTA.SelectCommand.Connection = gConnection
+            FormTA.SelectCommand.Connection = Conn
             FormTA.SelectCommand.CommandText = "SELECT * FROM Branch Where EditFlg = 0 Order by Brnch_No ASC"
             BNew.Enabled = False
             BEdt.Enabled = False
@@ -90,7 +90,7 @@ Public Class Branch
 
     Private Sub BEdt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BEdt.Click
         Try
-            WorkStatu = ValDouble(BrnchNoTx.Text, 0)
+            WorkStatu = ToInt(BrnchNoTx.Text, 0)
             SetButtonsType(0, 1)
             Add_New.Text = "تعديل"
         Catch ex As Exception
@@ -100,51 +100,51 @@ Public Class Branch
 
     Private Sub BSav_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BSav.Click
         Try
-            errTxt = "Done"
-            If ValDouble(BrnchNoTx.Text, 0) = 0 Then
+            errTxt = "Record(s) Updated"
+            If ToInt(BrnchNoTx.Text, 0) = 0 Then
 
-                MessageBoxx("برجاء التأكد من ادخال الكود", False, False, My.Resources.Resources.iconError, Color.Blue)
+                ShowMessage("برجاء التأكد من ادخال الكود", False, False, My.Resources.Resources.iconError, Color.Blue)
                 BrnchNoTx.Focus()
                 Exit Sub
             End If
             If Len(Trim(NamARTX.Text)) < 4 Then
-                MessageBoxx("برجاء التأكد من ادخال اسم رئيس الفرع", False, False, My.Resources.Resources.iconError, Color.Blue)
+                ShowMessage("برجاء التأكد من ادخال اسم رئيس الفرع", False, False, My.Resources.Resources.iconError, Color.Blue)
                 NamARTX.Focus()
                 Exit Sub
             End If
-            If ValDouble(BrnchNoTx.Text, 0) <> WorkStatu Then
-                If FormDo.IntFn("Select Count(*) as Total from Branch Where EditFlg=0 and Brnch_No=" & ValDouble(BrnchNoTx.Text, 0), False) >= 1 Then
-                    MessageBoxx("تم اضافة هذا الكود من قبل برجاء ادخال كود غير موجود ", False, False, My.Resources.Resources.iconError, Color.Blue)
+            If ToInt(BrnchNoTx.Text, 0) <> WorkStatu Then
+                If FormDo.IntFn("Select Count(*) as Total from Branch Where EditFlg=0 and Brnch_No=" & ToInt(BrnchNoTx.Text, 0), False) >= 1 Then
+                    ShowMessage("تم اضافة هذا الكود من قبل برجاء ادخال كود غير موجود ", False, False, My.Resources.Resources.iconError, Color.Blue)
                     BrnchNoTx.Text = FormDo.IntFn("SELECT Max(Brnch_No) As Total FROM Branch", False) + 1
                 End If
             End If
 
             If Add_New.Text = "تعديل" Then
-                SavSQL = "Update Branch Set Brnch_No=" & ValDouble(BrnchNoTx.Text, 0) & ",Emp_Dat=" & ChangeTxt(DatTx.Text, "System.DateTime") & ",DatTx='" & SqlTxt(DatTx.Text) & "',Brnch_BosNam='" & SqlTxt(NamARTX.Text) & "',Emp_Nam='" & SqlTxt(PersonATX.Text) & "',Brnch_Phon='" & SqlTxt(PhoneTx.Text) & "',Brnch_Fax='" & SqlTxt(FaxTx.Text) & "',Brnch_Adres='" & SqlTxt(AdressATx.Text) & "' Where Branch_ID=" & ValDouble(IDTx.Text, 0)
+                SavSQL = "Update Branch Set Brnch_No=" & ToInt(BrnchNoTx.Text, 0) & ",Emp_Dat=" & FormatDate(DatTx.Text) & ",DatTx='" & SqlTxt(DatTx.Text) & "',Brnch_BosNam='" & SqlTxt(NamARTX.Text) & "',Emp_Nam='" & SqlTxt(PersonATX.Text) & "',Brnch_Phon='" & SqlTxt(PhoneTx.Text) & "',Brnch_Fax='" & SqlTxt(FaxTx.Text) & "',Brnch_Adres='" & SqlTxt(AdressATx.Text) & "' Where Branch_ID=" & ToInt(IDTx.Text, 0)
                 errTxt = FormDo.RunDml(SavSQL, False)
-                If IDTx.Text = GlbBrnchID Then
+                If IDTx.Text = BranchId Then
                     MainAqar.BrnchTx.Text = NamARTX.Text
                 End If
-                If errTxt <> "Done" Then Exit Sub
+                If errTxt <> "Record(s) Updated" Then Exit Sub
             Else
 
-                SavSQL = "Insert Into Branch(Brnch_BosNam,Brnch_No,Emp_Dat,DatTx,Emp_Nam,Brnch_Phon,Brnch_Fax,Brnch_Adres) Values('" & SqlTxt(NamARTX.Text) & "'," & ValDouble(BrnchNoTx.Text, 0) & "," & ChangeTxt(DatTx.Text, "System.DateTime") & ",'" & SqlTxt(DatTx.Text) & "','" & SqlTxt(PersonATX.Text) & "','" & SqlTxt(PhoneTx.Text) & "','" & SqlTxt(FaxTx.Text) & "','" & SqlTxt(AdressATx.Text) & "')"
+                SavSQL = "Insert Into Branch(Brnch_BosNam,Brnch_No,Emp_Dat,DatTx,Emp_Nam,Brnch_Phon,Brnch_Fax,Brnch_Adres) Values('" & SqlTxt(NamARTX.Text) & "'," & ToInt(BrnchNoTx.Text, 0) & "," & FormatDate(DatTx.Text) & ",'" & SqlTxt(DatTx.Text) & "','" & SqlTxt(PersonATX.Text) & "','" & SqlTxt(PhoneTx.Text) & "','" & SqlTxt(FaxTx.Text) & "','" & SqlTxt(AdressATx.Text) & "')"
                 errTxt = FormDo.RunDml(SavSQL, False)
-                If errTxt <> "Done" Then Exit Sub
-                IDTx.Text = FormDo.IntFn("Select Max(Branch_ID) as Total from Branch Where Brnch_No=" & ValDouble(BrnchNoTx.Text, 0), False)
+                If errTxt <> "Record(s) Updated" Then Exit Sub
+                IDTx.Text = FormDo.IntFn("Select Max(Branch_ID) as Total from Branch Where Brnch_No=" & ToInt(BrnchNoTx.Text, 0), False)
                 HisSQL = FormDo.TxtFn("Select * from Branch Where Merg=1", False)
 
                 HisSQL = HisSQL + "'" & IDTx.Text & ","
                 errTxt = FormDo.RunDml("Update Hop_Rd set HopDo='" & SqlTxt(HisSQL) & "' Where HopTabl='Branch'", False)
 
-                If errTxt <> "Done" Then Exit Sub
+                If errTxt <> "Record(s) Updated" Then Exit Sub
             End If
             SetButtonsType(1, 0)
             FormBS.EndEdit()
         Catch ex As Exception
             errTxt = ex.Message
         Finally
-            If errTxt <> "Done" Then
+            If errTxt <> "Record(s) Updated" Then
                 MsgBox(errTxt, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
             End If
         End Try
@@ -168,18 +168,18 @@ Public Class Branch
 
     Private Sub BDelt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BDelt.Click
         Try
-            errTxt = "Done"
+            errTxt = "Record(s) Updated"
 
-            MessageBoxx("هل تريد حذف هذا المستند " & Chr(13) & "برجاء التأكد لأنه سيتم فقد جميع البيانات المرتبطة به", False, True, My.Resources.Resources.iconAskDelete, Color.Red)
+            ShowMessage("هل تريد حذف هذا المستند " & Chr(13) & "برجاء التأكد لأنه سيتم فقد جميع البيانات المرتبطة به", False, True, My.Resources.Resources.iconAskDelete, Color.Red)
             If DialogMsg.DialogResult = Windows.Forms.DialogResult.OK Then
                 HisSQL = FormDo.TxtFn("Select * from Branch Where Merg=1", False)
                 Dim HisSQL_New As String = Replace(HisSQL, "'" & IDTx.Text & ",", "", 1, -1, CompareMethod.Binary)
                 errTxt = FormDo.RunDml("Update Hop_Rd set HopDo='" & SqlTxt(HisSQL_New) & "' Where HopTabl='Branch'", False)
 
-                If errTxt <> "Done" Then Exit Sub
+                If errTxt <> "Record(s) Updated" Then Exit Sub
 
-                errTxt = FormDo.RunDml("Update Branch Set EditFlg=2 Where Branch_ID=" & ValDouble(IDTx.Text, 0), False)
-                If errTxt <> "Done" Then Exit Sub
+                errTxt = FormDo.RunDml("Update Branch Set EditFlg=2 Where Branch_ID=" & ToInt(IDTx.Text, 0), False)
+                If errTxt <> "Record(s) Updated" Then Exit Sub
                 FormBS.RemoveCurrent()
                 If FormBS.Count = 0 Then
                     BNew.PerformClick()
@@ -189,16 +189,16 @@ Public Class Branch
         Catch ex As Exception
             errTxt = ex.Message
         Finally
-            If errTxt <> "Done" Then MsgBox(errTxt, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
+            If errTxt <> "Record(s) Updated" Then MsgBox(errTxt, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
     End Sub
 
     Private Sub BFind_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BFind.Click
 
         Try
-            CustAdd("SELECT Brnch_No,Brnch_BosNam,Emp_Nam,Branch_ID FROM Branch Where EditFlg <> 2 Order By Brnch_No ASC ", "مكونات الفرع", "[Branch_ID]")
+            ShowBrowse("SELECT Brnch_No,Brnch_BosNam,Emp_Nam,Branch_ID FROM Branch Where EditFlg <> 2 Order By Brnch_No ASC ", "[Branch_ID]", "مكونات الفرع")
             If CustBros.DialogResult = Windows.Forms.DialogResult.OK Then
-                Dim CurrentRow As Integer = FormBS.Find("Branch_ID", FindBrnchID)
+                Dim CurrentRow As Integer = FormBS.Find("Branch_ID", SelectedCustId)
 
                 FormBS.Position = CurrentRow
             End If
@@ -243,9 +243,9 @@ Public Class Branch
 
         Select Case Me.ActiveControl.Name
             Case "BrnchNoTx"
-                EnglChars(e, "")
+                DigitsOnly(e, "")
             Case "PhoneTx", "FaxTx"
-                EnglChars(e, ",")
+                DigitsOnly(e, ",")
         End Select
     End Sub
 

@@ -34,10 +34,10 @@ Public Class BrosMulti
                         ' Every ticked unit must share one MalkID. Zero means no owner is fixed
                         ' yet, so the first ticked row sets it, and a row with a different owner
                         ' stops the confirm with the dialog still open.
-                        If MalkIdBrosPub = StrToInt(BrosDGV.Item("MalkID", RowIndx).Value.ToString, 0) Or MalkIdBrosPub = 0 Then
-                            MalkIdBrosPub = StrToInt(BrosDGV.Item("MalkID", RowIndx).Value.ToString, 0)
+                        If MalkIdBrosPub = ToInt(BrosDGV.Item("MalkID", RowIndx).Value.ToString, 0) Or MalkIdBrosPub = 0 Then
+                            MalkIdBrosPub = ToInt(BrosDGV.Item("MalkID", RowIndx).Value.ToString, 0)
                         Else
-                            Call MDayt_Message("لا يمكن اختيار بروسة لأكثر من عقار", False, False, Global.ZenmeRix.My.Resources.Resources.Warning, Color.Black)
+                            Call ShowMessage("لا يمكن اختيار بروسة لأكثر من عقار", False, False, Global.ZenmeRix.My.Resources.Resources.Warning, Color.Black)
                             Exit Sub
                         End If
                         Dim AqarNoX As String = ""
@@ -48,16 +48,16 @@ Public Class BrosMulti
                             AqarNoX = "عقار رقم"
                             AqarNamX = " - "
                         End If
-                        BrosIdPub = StrToInt(BrosDGV.Item("BrosID", RowIndx).Value.ToString, 0)
-                        BrosIdPubToForm = BrosIdPub
+                        BrosIdPub = ToInt(BrosDGV.Item("BrosID", RowIndx).Value.ToString, 0)
+                        SelectedCustId = BrosIdPub
                         ' The ID list keeps a trailing separator: with prefix "B" and IDs 5 and 9
                         ' it reads "B5 - B9 - ".
                         BrosIdMultiPub += TypBrosPub & BrosIdPub & " - "
                         AqarNoBrosPub += AqarNoX & BrosDGV.Item("BrosNo", RowIndx).Value.ToString
                         AqarNamBrosPub += AqarNoX & BrosDGV.Item("BrosNam", RowIndx).Value.ToString
                         ' Rent and VAT add up across ticked units: rents 1000 and 1500 give 2500.
-                        PricEgarPub += StrToDbl(BrosDGV.Item("EgarPric", RowIndx).Value.ToString)
-                        VatTaxPub += StrToDbl(BrosDGV.Item("VatTax", RowIndx).Value.ToString)
+                        PricEgarPub += ToDbl(BrosDGV.Item("EgarPric", RowIndx).Value.ToString)
+                        VatTaxPub += ToDbl(BrosDGV.Item("VatTax", RowIndx).Value.ToString)
                         MultiPub += 1
 
                     End If
@@ -67,7 +67,7 @@ Public Class BrosMulti
             Next
             ' With nothing ticked the dialog stays open and returns nothing.
             If MultiPub < 1 Then
-                Call MDayt_Message("لا يوجد بروسة محدد", False, False, Global.ZenmeRix.My.Resources.Resources.Warning, Color.Black)
+                Call ShowMessage("لا يوجد بروسة محدد", False, False, Global.ZenmeRix.My.Resources.Resources.Warning, Color.Black)
                 Exit Sub
             Else
 
@@ -104,10 +104,10 @@ Public Class BrosMulti
 
     Private Sub BrosMulti_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         Serch_Tx.Focus()
-        OK_Button.BackColor = Cancel_ButtonBackColorPub
-        Cancel_Button.BackColor = Cancel_ButtonBackColorPub
-        OK_Button.ForeColor = Cancel_ButtonForeColorPub
-        Cancel_Button.ForeColor = Cancel_ButtonForeColorPub
+        OK_Button.BackColor = NavBCol
+        Cancel_Button.BackColor = NavBCol
+        OK_Button.ForeColor = NavFCol
+        Cancel_Button.ForeColor = NavFCol
     End Sub
 
     Private Sub TypSerch_CheckedChanged(sender As Object, e As EventArgs) Handles TypSerch.CheckedChanged

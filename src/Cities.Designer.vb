@@ -161,7 +161,7 @@ Partial Class Cities
         '
         'CountryCb
         '
-        Me.CountryCb.BackColor = RowColor
+        Me.CountryCb.BackColor = WinBCol
         Me.CountryCb.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.FormBS, "CCode", True))
         Me.CountryCb.DataSource = Me.ParentFormBS
         Me.CountryCb.DisplayMember = "AName"
@@ -251,7 +251,7 @@ Partial Class Cities
         '
         Me.TolBtn.AddNewItem = Nothing
         Me.TolBtn.AutoSize = False
-        Me.TolBtn.BackColor = TolBtnCol
+        Me.TolBtn.BackColor = NavBCol
         Me.TolBtn.CountItem = Nothing
         Me.TolBtn.DeleteItem = Nothing
         Me.TolBtn.Font = New System.Drawing.Font("XB Zar", 10.0!, System.Drawing.FontStyle.Bold)
@@ -273,7 +273,7 @@ Partial Class Cities
         '
         'BNew
         '
-        Me.BNew.ForeColor = TolFrmCol
+        Me.BNew.ForeColor = NavFCol
         Me.BNew.Image = CType(resources.GetObject("BNew.Image"), System.Drawing.Image)
         Me.BNew.Name = "BNew"
         Me.BNew.RightToLeftAutoMirrorImage = True
@@ -287,7 +287,7 @@ Partial Class Cities
         '
         'BSav
         '
-        Me.BSav.ForeColor = TolFrmCol
+        Me.BSav.ForeColor = NavFCol
         Me.BSav.Image = CType(resources.GetObject("BSav.Image"), System.Drawing.Image)
         Me.BSav.Name = "BSav"
         Me.BSav.Size = New System.Drawing.Size(76, 36)
@@ -300,7 +300,7 @@ Partial Class Cities
         '
         'BEdt
         '
-        Me.BEdt.ForeColor = TolFrmCol
+        Me.BEdt.ForeColor = NavFCol
         Me.BEdt.Image = CType(resources.GetObject("BEdt.Image"), System.Drawing.Image)
         Me.BEdt.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.BEdt.Name = "BEdt"
@@ -314,7 +314,7 @@ Partial Class Cities
         '
         'BDelt
         '
-        Me.BDelt.ForeColor = TolFrmCol
+        Me.BDelt.ForeColor = NavFCol
         Me.BDelt.Image = CType(resources.GetObject("BDelt.Image"), System.Drawing.Image)
         Me.BDelt.Name = "BDelt"
         Me.BDelt.RightToLeftAutoMirrorImage = True
@@ -329,7 +329,7 @@ Partial Class Cities
         'BExt
         '
         Me.BExt.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
-        Me.BExt.ForeColor = TolFrmCol
+        Me.BExt.ForeColor = NavFCol
         Me.BExt.Image = CType(resources.GetObject("BExt.Image"), System.Drawing.Image)
         Me.BExt.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.BExt.Name = "BExt"

@@ -3,7 +3,7 @@ Imports System.Data.OleDb
 Public Class Cities
 
     ''' <summary>
-    ''' RunDml reports success by returning "T"; any other string is the error text shown to the
+    ''' RunDml reports success by returning "Record(s) Updated"; any other string is the error text shown to the
     ''' user.
     ''' </summary>
     Private ReadOnly Qr As New ClssQyery
@@ -15,10 +15,10 @@ Public Class Cities
     ''' </summary>
     Private Sub set_Visibless(ByVal v1 As Boolean, ByVal v2 As Boolean)
         Try
-            If AllPermissions.Contains("View") = False Then Close()
-            If AllPermissions.Contains("Add") = True Then BNew.Enabled = v1
-            If AllPermissions.Contains("Edit") = True Then BEdt.Enabled = v1
-            If AllPermissions.Contains("Delete") = True Then BDelt.Enabled = v1
+            If SettForm.SignAqar.Contains("View") = False Then Close()
+            If SettForm.SignAqar.Contains("Add") = True Then BNew.Enabled = v1
+            If SettForm.SignAqar.Contains("Edit") = True Then BEdt.Enabled = v1
+            If SettForm.SignAqar.Contains("Delete") = True Then BDelt.Enabled = v1
 
             BSav.Enabled = v2 'هحكم فى الاضافة والسكيوريتى كمان
             CountryTx.ReadOnly = v1
@@ -64,12 +64,12 @@ Public Class Cities
         Try
             ' Clearing first keeps a reopened form from holding duplicate rows.
             ZenmeRixDS.Cities.Rows.Clear()
-            FormTA.SelectCommand.Connection = DBCon
+            FormTA.SelectCommand.Connection = Conn
             FormTA.SelectCommand.CommandText = "SELECT * FROM Cities ORDER BY CKey"
             FormTA.Fill(ZenmeRixDS.Cities)
 
             ZenmeRixDS.Countries.Rows.Clear()
-            ParentFormTA.SelectCommand.Connection = DBCon
+            ParentFormTA.SelectCommand.Connection = Conn
             ParentFormTA.SelectCommand.CommandText = "SELECT * FROM Countries ORDER BY CKey"
             ParentFormTA.Fill(ZenmeRixDS.Countries)
 
@@ -110,12 +110,12 @@ Public Class Cities
     Private Sub BSav_Click(sender As Object, e As EventArgs) Handles BSav.Click
         Try
 
-            Rslt2 = "T"
+            Rslt2 = "Record(s) Updated"
             Dim DmlQuery As String
 
             ' Names of fewer than 3 characters are rejected, e.g. "ab".
             If Len(CountryTx.Text) < 3 Then
-                DMessages.ShowMsg("يجب ادخال اكثر من 2 )حرفين(", 0, 0, My.Resources.Information, Color.Blue)
+                ShowMessage("يجب ادخال اكثر من 2 )حرفين(", 0, 0, My.Resources.Information, Color.Blue)
                 CountryTx.Focus()
                 Exit Sub
             End If
@@ -127,11 +127,13 @@ Public Class Cities
                 ' Long.Parse throw, which the Catch below reports.
                 DmlQuery = "UPDATE Cities SET CCode = " & CountryCb.SelectedValue & ", AName = '" & CountryTx.Text.Replace("'", "''") & "', CKey = '" & CKeyTx.Text.Replace("'", "''") & "' WHERE ID = " & Long.Parse(IDTx.Text.Trim())
                 Rslt2 = Qr.RunDml(DmlQuery, False)
-                If Rslt2 <> "T" Then Exit Sub
+                If Rslt2 <> "Record(s) Updated" Then Exit Sub
+                set_Visibless(1, 0)
+                FormBS.EndEdit()
             Else
                 DmlQuery = "INSERT INTO Cities (CCode, AName, CKey) VALUES ( " & CountryCb.SelectedValue & ", '" & CountryTx.Text.Replace("'", "''") & "', '" & CKeyTx.Text.Replace("'", "''") & "')"
                 Rslt2 = Qr.RunDml(DmlQuery, False)
-                If Rslt2 = "T" Then
+                If Rslt2 = "Record(s) Updated" Then
                     set_Visibless(1, 0)
                     ' The new row is committed locally only after the database insert succeeds.
                     FormBS.EndEdit()
@@ -168,12 +170,12 @@ Public Class Cities
     Private Sub BDelt_Click(sender As Object, e As EventArgs) Handles BDelt.Click
         Try
 
-            Rslt2 = "T"
+            Rslt2 = "Record(s) Updated"
             ' Grid rows are read by FormBS.Position, so grid order must follow the binding order.
-            DMessages.ShowMsg("هل أنت متأكد من حتمية حذف مدينة ( " & LstBx.Item("AName", FormBS.Position).Value & " ) ؟", 0, 1, My.Resources.Recycl_Bin, Color.Red)
+            ShowMessage("هل أنت متأكد من حتمية حذف مدينة ( " & LstBx.Item("AName", FormBS.Position).Value & " ) ؟", 0, 1, My.Resources.Recycl_Bin, Color.Red)
             If DialogMsg.DialogResult = DialogResult.OK Then
                 Rslt2 = Qr.RunDml("DELETE FROM Cities WHERE ID = " & LstBx.Item("ID", FormBS.Position).Value, False)
-                If Rslt2 = "T" Then
+                If Rslt2 = "Record(s) Updated" Then
                     FormBS.RemoveCurrent()
                 Else
                     MsgBox(Rslt2, vbInformation + vbMsgBoxRight, MainAqar.Text)
@@ -205,7 +207,7 @@ Public Class Cities
         FormBS.Filter = "CCode = " & CountryCb.SelectedValue
         ' A country with no cities gets a blank row; AddNew clears the combo, so the value is
         ' restored next.
-        If DMessages.Nz(FormBS.Count, 0) = 0 Then FormBS.AddNew()
+        If ToInt(FormBS.Count, 0) = 0 Then FormBS.AddNew()
         CountryCb.SelectedValue = LastRec
         LstBx_Cont.Text = "عدد التسجيلات : " & FormBS.Count 'in case there is filtering
     End Sub

@@ -218,7 +218,7 @@ Partial Class Countries
         '
         Me.TolBtn.AddNewItem = Nothing
         Me.TolBtn.AutoSize = False
-        Me.TolBtn.BackColor = clrGrdMInnt
+        Me.TolBtn.BackColor = NavBCol
         Me.TolBtn.CountItem = Nothing
         Me.TolBtn.DeleteItem = Nothing
         Me.TolBtn.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
@@ -240,7 +240,7 @@ Partial Class Countries
         '
         'BNew
         '
-        Me.BNew.ForeColor = FrClr
+        Me.BNew.ForeColor = NavFCol
         Me.BNew.Image = My.Resources.Resources.[New]
         Me.BNew.Name = "BNew"
         Me.BNew.RightToLeftAutoMirrorImage = True
@@ -254,7 +254,7 @@ Partial Class Countries
         '
         'BSav
         '
-        Me.BSav.ForeColor = FrClr
+        Me.BSav.ForeColor = NavFCol
         Me.BSav.Image = My.Resources.Resources.OK
         Me.BSav.Name = "BSav"
         Me.BSav.Size = New System.Drawing.Size(76, 36)
@@ -267,7 +267,7 @@ Partial Class Countries
         '
         'BEdt
         '
-        Me.BEdt.ForeColor = FrClr
+        Me.BEdt.ForeColor = NavFCol
         Me.BEdt.Image = My.Resources.Resources.Edit
         Me.BEdt.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.BEdt.Name = "BEdt"
@@ -281,7 +281,7 @@ Partial Class Countries
         '
         'BDelt
         '
-        Me.BDelt.ForeColor = FrClr
+        Me.BDelt.ForeColor = NavFCol
         Me.BDelt.Image = My.Resources.Resources.Delt
         Me.BDelt.Name = "BDelt"
         Me.BDelt.RightToLeftAutoMirrorImage = True
@@ -296,7 +296,7 @@ Partial Class Countries
         'BExt
         '
         Me.BExt.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
-        Me.BExt.ForeColor = FrClr
+        Me.BExt.ForeColor = NavFCol
         Me.BExt.Image = My.Resources.Resources.Exts
         Me.BExt.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.BExt.Name = "BExt"

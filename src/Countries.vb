@@ -8,14 +8,14 @@ Public Class Countries
     ''' </summary>
     Private Sub FormStatus(ByVal Status As Boolean, ByVal Status1 As Boolean)
         Try
-            If ADM.Roles.Contains("CoN") Then
+            If SettForm.SignAqar.Contains("CoN") Then
             Else
                 Close()
             End If
 
-            If ADM.Roles.Contains("CoI") Then BNew.Enabled = Status
-            If ADM.Roles.Contains("CoU") Then BEdt.Enabled = Status
-            If ADM.Roles.Contains("CoD") Then BDelt.Enabled = Status
+            If SettForm.SignAqar.Contains("CoI") Then BNew.Enabled = Status
+            If SettForm.SignAqar.Contains("CoU") Then BEdt.Enabled = Status
+            If SettForm.SignAqar.Contains("CoD") Then BDelt.Enabled = Status
 
             BSav.Enabled = Status1
             CountryTx.ReadOnly = Status
@@ -106,11 +106,11 @@ Public Class Countries
     End Sub
     Private Sub BtnSav(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BSav.Click
         Try
-            sRslt = "لم يتم الحفظ."
+            sRslt = "Record(s) Updated"
             ' Any RunDml result other than this text stops the save and is shown by the Finally
             ' block.
             If Len(CountryTx.Text) = 0 Then
-                MyDialogMessg("يجب ادخال البلد", False, False, My.Resources.Resources.Info, Color.Blue)
+                ShowMessage("يجب ادخال البلد", False, False, My.Resources.Resources.Info, Color.Blue)
                 CountryTx.Focus()
                 Exit Sub
             End If
@@ -122,13 +122,13 @@ Public Class Countries
                 ' of running the update.
                 SqlQury = "UPDATE Countries SET Country= '" & CountryTx.Text.Replace("'", "''") & "' ,CKey= '" & CKeyTx.Text.Replace("'", "''") & "' ,Nation= '" & NationTx.Text.Replace("'", "''") & "' WHERE ID = " & Long.Parse(IDTx.Text, Globalization.CultureInfo.InvariantCulture).ToString(Globalization.CultureInfo.InvariantCulture)
                 sRslt = Clss_Query.RunDml(SqlQury, False)
-                If sRslt <> "لم يتم الحفظ." Then Exit Sub
+                If sRslt <> "Record(s) Updated" Then Exit Sub
 
             Else
                 SqlQury = "INSERT INTO Countries  (Country, CKey, Nation)" _
                                & " VALUES('" & CountryTx.Text.Replace("'", "''") & "', '" & CKeyTx.Text.Replace("'", "''") & "', '" & NationTx.Text.Replace("'", "''") & "')"
                 sRslt = Clss_Query.RunDml(SqlQury, False)
-                If sRslt <> "لم يتم الحفظ." Then Exit Sub
+                If sRslt <> "Record(s) Updated" Then Exit Sub
             End If
 
             FormStatus(True, False)
@@ -138,7 +138,7 @@ Public Class Countries
         Catch ex As Exception
             sRslt = ex.Message
         Finally
-            If sRslt <> "لم يتم الحفظ." Then MsgBox(sRslt, vbInformation + vbMsgBoxRight, MainAqar.Text)
+            If sRslt <> "Record(s) Updated" Then MsgBox(sRslt, vbInformation + vbMsgBoxRight, MainAqar.Text)
         End Try
     End Sub
     Private Sub ExitButton(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
@@ -161,20 +161,20 @@ Public Class Countries
     End Sub
     Private Sub BtnRemov(ByVal sender As System.Object, ByVal e As EventArgs) Handles BDelt.Click
         Try
-            sRslt = "لم يتم الحفظ."
-            MyDialogMessg("سوف يتم الحذف. هل تريد الاستمرار؟" & vbNewLine & LstBx("Country", Me.FormBS.Position).Value & " ؟", False, True, My.Resources.Resources.Warning, Color.Red)
+            sRslt = "Record(s) Updated"
+            ShowMessage("سوف يتم الحذف. هل تريد الاستمرار؟" & vbNewLine & LstBx("Country", Me.FormBS.Position).Value & " ؟", False, True, My.Resources.Resources.Warning, Color.Red)
             If DialogMsg.DialogResult = Windows.Forms.DialogResult.OK Then
                 ' Grid row index is taken as the BindingSource position, and that holds while the
                 ' grid is bound to FormBS.
                 Dim SqlQury As String = "DELETE FROM Countries WHERE ID = " & LstBx("ID", Me.FormBS.Position).Value
                 sRslt = Clss_Query.RunDml(SqlQury, False)
-                If sRslt <> "لم يتم الحفظ." Then Exit Sub
+                If sRslt <> "Record(s) Updated" Then Exit Sub
                 Me.FormBS.RemoveCurrent()
             End If
         Catch ex As Exception
             sRslt = ex.Message
         Finally
-            If sRslt <> "لم يتم الحفظ." Then MsgBox(sRslt, vbInformation + vbMsgBoxRight, MainAqar.Text)
+            If sRslt <> "Record(s) Updated" Then MsgBox(sRslt, vbInformation + vbMsgBoxRight, MainAqar.Text)
         End Try
     End Sub
     Private Sub BtnEdt(ByVal sender As System.Object, ByVal e As EventArgs) Handles BEdt.Click

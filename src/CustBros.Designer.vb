@@ -68,12 +68,12 @@ Partial Class CustBros
         '
         'Cancel_Button
         '
-        Me.Cancel_Button.BackColor = Gr_BtnBackClr
+        Me.Cancel_Button.BackColor = NavBCol
         Me.Cancel_Button.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.Cancel_Button.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Cancel_Button.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Cancel_Button.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
-        Me.Cancel_Button.ForeColor = Gr_BtnForeClr
+        Me.Cancel_Button.ForeColor = NavFCol
         Me.Cancel_Button.Image = Global.ZenmeRix.My.Resources.Resources.Eject_20
         Me.Cancel_Button.Location = New System.Drawing.Point(127, 3)
         Me.Cancel_Button.Name = "Cancel_Button"
@@ -85,11 +85,11 @@ Partial Class CustBros
         '
         'OK_Button
         '
-        Me.OK_Button.BackColor = Gr_BtnBackClr
+        Me.OK_Button.BackColor = NavBCol
         Me.OK_Button.Dock = System.Windows.Forms.DockStyle.Fill
         Me.OK_Button.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.OK_Button.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
-        Me.OK_Button.ForeColor = Gr_BtnForeClr
+        Me.OK_Button.ForeColor = NavFCol
         Me.OK_Button.Image = Global.ZenmeRix.My.Resources.Resources.selectAll
         Me.OK_Button.Location = New System.Drawing.Point(258, 3)
         Me.OK_Button.Name = "OK_Button"
@@ -115,7 +115,7 @@ Partial Class CustBros
         'BrosDataBS
         '
         Me.BrosDataBS.AllowNew = False
-        Me.BrosDataBS.DataMember = "BrosData"
+        Me.BrosDataBS.DataMember = "Bros"
         Me.BrosDataBS.DataSource = Me.AEDataSet
         Me.BrosDataBS.Sort = "Type"
         '
@@ -198,7 +198,7 @@ Partial Class CustBros
         '
         'BٍSort
         '
-        Me.BٍSort.BackColor = Gr_BtnBackClr
+        Me.BٍSort.BackColor = NavBCol
         Me.BٍSort.Cursor = System.Windows.Forms.Cursors.Hand
         Me.BٍSort.Dock = System.Windows.Forms.DockStyle.Fill
         Me.BٍSort.FlatAppearance.BorderColor = System.Drawing.Color.White

@@ -3,9 +3,9 @@ Public Class CustBros
         ' BrosNam is bound to the current row's Type, so it is empty when the filter leaves no
         ' rows.
         If BrosNam.Text = "" Then
-            GLobj.SFTMsg("No Brother !", False, False, Global.ZenmeRix.My.Resources.Resources.Warning, Color.Black)
+            ShowMessage("No Brother !", False, False, Global.ZenmeRix.My.Resources.Resources.Warning, Color.Black)
         Else
-            Gi_BrosRowID = LstBx.SelectedValue
+            SelectedCustId = LstBx.SelectedValue
             Me.DialogResult = System.Windows.Forms.DialogResult.OK
             Me.Close()
         End If
@@ -36,7 +36,7 @@ Public Class CustBros
         On Error Resume Next
         Select Case e.KeyCode
             Case Keys.Enter
-                Gi_BrosRowID = LstBx.SelectedValue
+                SelectedCustId = LstBx.SelectedValue
                 ' Going through OK keeps the empty-list check.
                 OK_Button.PerformClick()
             Case Keys.Escape
@@ -54,14 +54,14 @@ Public Class CustBros
 
     Private Sub CustBros_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
         Serch_Tx.Focus()
-        OK_Button.BackColor = Gr_BtnBackClr
-        Cancel_Button.BackColor = Gr_BtnBackClr
-        OK_Button.ForeColor = Gr_BtnForeClr
-        Cancel_Button.ForeColor = Gr_BtnForeClr
+        OK_Button.BackColor = NavBCol
+        Cancel_Button.BackColor = NavBCol
+        OK_Button.ForeColor = NavFCol
+        Cancel_Button.ForeColor = NavFCol
     End Sub
 
     Private Sub LstBx_SelectedIndexChanged(sender As Object, e As EventArgs) Handles LstBx.SelectedIndexChanged
-        Gi_BrosRowID = LstBx.SelectedValue
+        SelectedCustId = LstBx.SelectedValue
     End Sub
 
     Private Sub BٍSort_Click(sender As Object, e As EventArgs) Handles BٍSort.Click

@@ -28,14 +28,14 @@ Partial Class Customers
     Friend WithEvents ToolStripTextBox1 As System.Windows.Forms.ToolStripTextBox
     Friend WithEvents CustomersBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents AmelIDTx As System.Windows.Forms.TextBox
-    Friend WithEvents OleDbSelectCommand1 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbInsertCommand1 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbUpdateCommand1 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbDeleteCommand1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents Customers_IDS_TableAdapter1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents Tab_Customers_Images_TableAdapter1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents Tab_Arab_CountriesTableAdapter1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents Customers_Images_Cities_TableAdapter1 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbDataAdapter1 As System.Data.OleDb.OleDbDataAdapter
     Friend WithEvents BindingSource2 As System.Windows.Forms.BindingSource
     Friend WithEvents BindingSource3 As System.Windows.Forms.BindingSource
-    Friend WithEvents OleDbSelectCommand2 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents Tab_Loka_Amlak_UnitsTableAdapter1 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbInsertCommand2 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbUpdateCommand2 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbDeleteCommand2 As System.Data.OleDb.OleDbCommand

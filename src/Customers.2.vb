@@ -1,7 +1,7 @@
 Partial Public Class Customers
     Inherits Form
 
-    Private ReadOnly ReuN As ClssQyery
+    Private ReadOnly ReuN As New ClssQyery
     Dim PrvAmelNo$
     Dim UpdateQ$
     Dim Ver$
@@ -9,12 +9,12 @@ Partial Public Class Customers
 
     Private Sub Roles(e As Boolean, n As Boolean)
         Try
-            If RoleCol.Contains("Customers") = False Then Close()
-            If RoleCol.Contains("Add") = True Then BNew.Enabled = e
-            If RoleCol.Contains("Edit") = True Then BEdt.Enabled = e
-            If RoleCol.Contains("Delt") = True Then BDelt.Enabled = e
-            If RoleCol.Contains("Srch") = True Then BFind.Enabled = e : Tnql.Enabled = e
-            If RoleCol.Contains("Prnt") = True Then BPrnt.Enabled = e
+            If SettForm.SignAqar.Contains("Customers") = False Then Close()
+            If SettForm.SignAqar.Contains("Add") = True Then BNew.Enabled = e
+            If SettForm.SignAqar.Contains("Edit") = True Then BEdt.Enabled = e
+            If SettForm.SignAqar.Contains("Delt") = True Then BDelt.Enabled = e
+            If SettForm.SignAqar.Contains("Srch") = True Then BFind.Enabled = e : Tnql.Enabled = e
+            If SettForm.SignAqar.Contains("Prnt") = True Then BPrnt.Enabled = e
             BImag.Enabled = e
 
             BSav.Enabled = n
@@ -67,7 +67,7 @@ Partial Public Class Customers
 
             If BSav.Enabled = True Then BExt.Text = "الغاء" Else BExt.Text = "خروج"
             Dim x As Integer = CityCb.SelectedValue
-            If e = True Then ImgFn().Filter = "" Else ImgFn().Filter = "SELECT ID, Photo FROM MainTable WHERE ( Customer = " & NumFn(CountryCb.SelectedValue, 0) & ")"
+            If e = True Then Customers_Images_Cities_DataSet1BindingSource.Filter = "" Else Customers_Images_Cities_DataSet1BindingSource.Filter = "CountryID = " & ToInt(CountryCb.SelectedValue, 0)
             CityCb.SelectedValue = x
         Catch ex As Exception
             MsgBox(ex.Message, vbInformation + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
@@ -75,28 +75,28 @@ Partial Public Class Customers
     End Sub
 
     Private Sub FillGrid()
-        AqarDS.Customers.Rows.Clear()
-        CusLanguTA.SelectCommand.Connection = myCon
-        CusLanguTA.SelectCommand.CommandText = "SELECT ID from Customers where CusLangu = " & LangFn("Customers") & " and CountryID =" & lgID & idamil & " order by AmelNo"
-        CusLanguTA.Fill(AqarDS.Customers)
+        ZenmeRixDataSet.Customers.Rows.Clear()
+        OleDbDataAdapter1.SelectCommand.Connection = Conn
+        OleDbDataAdapter1.SelectCommand.CommandText = "SELECT ID from Customers where CusLangu = " & BranchId & " and CountryID =" & BranchId & idamil & " order by AmelNo"
+        OleDbDataAdapter1.Fill(ZenmeRixDataSet.Customers)
     End Sub
 
-    Private Sub Customers_Load(sender As Object, e As EventArgs)
+    Private Sub Customers_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            CountriesTA.SelectCommand.Connection = myCon
-            CitiesTA.SelectCommand.Connection = myCon
-            CitiesTA.SelectCommand.CommandText = "SELECT ID, City, CountryID FROM Cities"
-            CountriesTA.SelectCommand.CommandText = "SELECT ID, Country FROM Countries"
+            Tab_Abo_Amel_KafelTableAdapter1.SelectCommand.Connection = Conn
+            OleDbDataAdapter3.SelectCommand.Connection = Conn
+            OleDbDataAdapter3.SelectCommand.CommandText = "SELECT ID, City, CountryID FROM Cities"
+            Tab_Abo_Amel_KafelTableAdapter1.SelectCommand.CommandText = "SELECT ID, Country FROM Countries"
 
-            AqarDS.Bank.Rows.Clear()
-            BnkTA.SelectCommand.Connection = myCon
-            BnkTA.SelectCommand.CommandText = "SELECT ID, Bank  FROM BankTable "
-            BnkTA.Fill(AqarDS.Bank)
+            ZenmeRixDataSet.Bank.Rows.Clear()
+            OleDbDataAdapter2.SelectCommand.Connection = Conn
+            OleDbDataAdapter2.SelectCommand.CommandText = "SELECT ID, Bank  FROM BankTable "
+            OleDbDataAdapter2.Fill(ZenmeRixDataSet.Bank)
 
-            CountriesTA.Fill(AqarDS.Countries)
-            CitiesTA.Fill(AqarDS.Cities)
+            Tab_Abo_Amel_KafelTableAdapter1.Fill(ZenmeRixDataSet.Countries)
+            OleDbDataAdapter3.Fill(ZenmeRixDataSet.Cities)
 
-            ViowRowLbl.Text = MaxRecord("Customers")
+            ViowRowLbl.Text = PrintValue("Customers1")
             FillGrid()
 
             BNew.Enabled = False
@@ -107,8 +107,8 @@ Partial Public Class Customers
             BPrnt.Enabled = False
             Roles(True, False)
 
-            CusBindS.Position = CusBindS.Count
-            If CusBindS.Count = 0 Then BNew.PerformClick()
+            CustomersBindingSource.Position = CustomersBindingSource.Count
+            If CustomersBindingSource.Count = 0 Then BNew.PerformClick()
         Catch ex As Exception
             MsgBox(ex.Message, vbInformation + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
@@ -116,15 +116,15 @@ Partial Public Class Customers
 
     Private Sub BNew_Click(sender As Object, e As EventArgs) Handles BNew.Click
         Try
-            Dim x As String = ReuN.TxtFn("select Max(AmelNo * 1) from Customers where CusLangu = " & lgID & " order by AmelNo", False)
-            CusBindS.AddNew()
+            Dim x As String = ReuN.TxtFn("select Max(AmelNo * 1) from Customers where CusLangu = " & BranchId & " order by AmelNo", False)
+            CustomersBindingSource.AddNew()
             KafilDatDP.Checked = False
             DatDP.Checked = False
             Add_New.Text = "اضافة"
             PrvAmelNo = ""
             AmelNamATx.Focus()
             Roles(False, True)
-            AmelNoTx.Text = Replace(x, NumPart(x), CStr(NumFn(NumPart(x), 0) + 1))
+            AmelNoTx.Text = Replace(x, ExtractNumber(x), CStr(ToInt(ExtractNumber(x), 0) + 1))
         Catch ex As Exception
             AmelNoTx.Text = 1
         End Try
@@ -149,37 +149,37 @@ Partial Public Class Customers
 
     Private Sub BSav_Click(sender As Object, e As EventArgs) Handles BSav.Click
         Try
-            Ver = "تمت بنجاح"
-            If DatDP.Checked = True Then DatTx.Text = DatDP.Value.ToString(DatFormat) Else DatTx.Text = ""
-            If KafilDatDP.Checked = True Then KafilDatTx.Text = KafilDatDP.Value.ToString(DatFormat) Else KafilDatTx.Text = ""
+            Ver = "Record(s) Updated"
+            If DatDP.Checked = True Then DatTx.Text = DatDP.Value.ToString(DateFmt) Else DatTx.Text = ""
+            If KafilDatDP.Checked = True Then KafilDatTx.Text = KafilDatDP.Value.ToString(DateFmt) Else KafilDatTx.Text = ""
 
-            If AmelNoTx.Text.Length < 1 Then MsgNotify("رقم العميل فارغ", False, False, My.Resources.Alert, Color.Blue) : AmelNoTx.Focus() : Exit Sub
-            If AmelNamATx.Text.Length < 3 Then MsgNotify("أسم العميل غير مكتمل", False, False, My.Resources.Alert, Color.Blue) : AmelNamATx.Focus() : Exit Sub
+            If AmelNoTx.Text.Length < 1 Then ShowMessage("رقم العميل فارغ", False, False, My.Resources.Alert, Color.Blue) : AmelNoTx.Focus() : Exit Sub
+            If AmelNamATx.Text.Length < 3 Then ShowMessage("أسم العميل غير مكتمل", False, False, My.Resources.Alert, Color.Blue) : AmelNamATx.Focus() : Exit Sub
 
             If AmelNoTx.Text <> PrvAmelNo Then
-                If ReuN.IntFn("SELECT Count(ID) FROM Customers WHERE AmelNo = '" & SqlTxt(AmelNoTx.Text) & "' and CusLangu = " & lgID, False) >= 1 Then
-                    MsgNotify("رقم العميل مدخل من قبل", False, False, My.Resources.Alert, Color.Blue)
+                If ReuN.IntFn("SELECT Count(ID) FROM Customers WHERE AmelNo = '" & SqlTxt(AmelNoTx.Text) & "' and CusLangu = " & BranchId, False) >= 1 Then
+                    ShowMessage("رقم العميل مدخل من قبل", False, False, My.Resources.Alert, Color.Blue)
                     Exit Sub
                 End If
             End If
-            If NumFn(AmelIDTx.Text, 0) < 1 Then
-                Ver = ReuN.RunDml("INSERT INTO Customers (CusLangu, CountryID, AmelNo) VALUES ( " & NumFn(lgID, 0) & ", " & NumFn(MasterID, 0) & ", '" & SqlTxt(AmelNoTx.Text) & "')", False)
-                If Ver <> "تمت بنجاح" Then Exit Sub
-                AmelIDTx.Text = ReuN.IntFn("SELECT ID FROM Customers WHERE CusLangu = " & lgID & " and AmelNo = '" & SqlTxt(AmelNoTx.Text) & "'", False)
+            If ToInt(AmelIDTx.Text, 0) < 1 Then
+                Ver = ReuN.RunDml("INSERT INTO Customers (CusLangu, CountryID, AmelNo) VALUES ( " & ToInt(BranchId, 0) & ", " & ToInt(BranchId, 0) & ", '" & SqlTxt(AmelNoTx.Text) & "')", False)
+                If Ver <> "Record(s) Updated" Then Exit Sub
+                AmelIDTx.Text = ReuN.IntFn("SELECT ID FROM Customers WHERE CusLangu = " & BranchId & " and AmelNo = '" & SqlTxt(AmelNoTx.Text) & "'", False)
             End If
 
-            UpdateQ = "UPDATE Customers SET CusLangu = " & NumFn(lgID, 0) &
-                        ", CountryID = " & NumFn(MasterID, 0) &
+            UpdateQ = "UPDATE Customers SET CusLangu = " & ToInt(BranchId, 0) &
+                        ", CountryID = " & ToInt(BranchId, 0) &
                         ", AmelNo = '" & SqlTxt(AmelNoTx.Text) &
                         "', AmelNamA = '" & SqlTxt(AmelNamATx.Text) &
-                        "', Nat = " & NumFn(NationCb.SelectedValue, 0) &
+                        "', Nat = " & ToInt(NationCb.SelectedValue, 0) &
                         ", IqamaNo = '" & SqlTxt(IqamaNoTx.Text) &
-                        "', IqamaDat = " & DatSQL(DatTx.Text, "yyyy/MM/dd") &
+                        "', IqamaDat = " & FormatDate(DatTx.Text, "yyyy/MM/dd") &
                         ", IqamaDatTxt = '" & SqlTxt(DatTx.Text) &
                         "', IqamaTyp = '" & SqlTxt(AmelTypTx.Text) &
                         "', IqamaSource = '" & SqlTxt(IDTypTx.Text) &
                         "', IqamaMasdr = '" & SqlTxt(MasdrhaTx.Text) &
-                        "', IDCopy = " & NumFn(IDCopy.Value, 0) &
+                        "', IDCopy = " & ToInt(IDCopy.Value, 0) &
                         ", IqamaJob = '" & SqlTxt(JobTx.Text) &
                         "', PhoneWork = '" & SqlTxt(WorkTelTx.Text) &
                         "', PhoneHome = '" & SqlTxt(HomTelTx.Text) &
@@ -188,14 +188,14 @@ Partial Public Class Customers
                         "', Adres = '" & SqlTxt(AdresTx.Text) &
                         "', Box = '" & SqlTxt(BoxTx.Text) &
                         "', PostCode = '" & SqlTxt(PBoxTx.Text) &
-                        "', Cou = " & NumFn(CountryCb.SelectedValue, 0) &
-                        ", Cits = " & NumFn(CityCb.SelectedValue, 0) &
+                        "', Cou = " & ToInt(CountryCb.SelectedValue, 0) &
+                        ", Cits = " & ToInt(CityCb.SelectedValue, 0) &
                         ", email = '" & SqlTxt(EmilTx.Text) &
                         "', WebSite = '" & SqlTxt(URLTx.Text) &
                         "', KafilNam = '" & SqlTxt(KafilNamATx.Text) &
-                        "', KafilNat = " & NumFn(KafilNationalIDCb.SelectedValue, 0) &
+                        "', KafilNat = " & ToInt(KafilNationalIDCb.SelectedValue, 0) &
                         ", KafilIqamaNo = '" & SqlTxt(KafilNoTx.Text) &
-                        "', KafilIqamaDat = " & DatSQL(KafilDatTx.Text, "yyyy/MM/dd") &
+                        "', KafilIqamaDat = " & FormatDate(KafilDatTx.Text, "yyyy/MM/dd") &
                         ", KafilIqamaDatTxt = '" & SqlTxt(KafilDatTx.Text) &
                         "', KafilMasdrAlnsb = '" & SqlTxt(KafilMasdrTx.Text) &
                         "', KafilAdres = '" & SqlTxt(KafilAdresATx.Text) &
@@ -204,13 +204,13 @@ Partial Public Class Customers
                         "', BankNam = '" & SqlTxt(BankNamCB.Text) &
                         "', BankAccNo = '" & SqlTxt(BankAccNoTx.Text) &
                         "', PayWayTable = '" & SqlTxt(PayWayCB.Text) &
-                        "', Commision = " & DecFn(ComisionTx.Text) &
-                        " Where ID = " & NumFn(AmelIDTx.Text, 0)
+                        "', Commision = " & ToDbl(ComisionTx.Text) &
+                        " Where ID = " & ToInt(AmelIDTx.Text, 0)
 
             Ver = ReuN.RunDml(UpdateQ, False)
-            If Ver = "تمت بنجاح" Then
+            If Ver = "Record(s) Updated" Then
                 Roles(True, False)
-                CusBindS.EndEdit()
+                CustomersBindingSource.EndEdit()
             Else
                 MsgBox(Ver, vbInformation + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
             End If
@@ -223,8 +223,8 @@ Partial Public Class Customers
         Try
             If BExt.Text = "الغاء" Then
                 Roles(True, False)
-                CusBindS.CancelEdit()
-                If CusBindS.Count = 0 Then Close()
+                CustomersBindingSource.CancelEdit()
+                If CustomersBindingSource.Count = 0 Then Close()
             Else
                 Close()
             End If

@@ -1,7 +1,7 @@
 Partial Public Class Customers
     Inherits Form
 
-    Private ReadOnly ReEIzuPvOna As ClssQyery
+    Private ReadOnly ReEIzuPvOna As New ClssQyery
     ''' <summary>
     ''' Holds the column name used by the search filter. It is Nothing until a field is picked in
     ''' TypFld.
@@ -75,27 +75,27 @@ Partial Public Class Customers
             ' Empty search text clears the filter, but the lines below assign a new filter in the
             ' same pass.
             If SerchTx.Text = ("") Then
-                CustomersBS.Filter = ""
+                CustomersBindingSource.Filter = ""
             End If
             If zLMIzUoxQpo = "CstName" Then
-                CustomersBS.Filter = "NAME_AL_0_1" & "like '" & SerchTx.Text
+                CustomersBindingSource.Filter = "NAME_AL_0_1" & "like '" & SerchTx.Text
                 Exit Sub
             End If
             If TypSerch.Checked = True Then
-                CustomersBS.Filter = zLMIzUoxQpo & "= '" & SerchTx.Text & "'"
+                CustomersBindingSource.Filter = zLMIzUoxQpo & "= '" & SerchTx.Text & "'"
             Else
-                CustomersBS.Filter = zLMIzUoxQpo & "Like '%" & SerchTx.Text & "'"
+                CustomersBindingSource.Filter = zLMIzUoxQpo & "Like '%" & SerchTx.Text & "'"
             End If
             ' The result count is shown only while there is search text.
             If SerchTx.Text = ("") Then
                 FRec.Text = ""
             Else
-                FRec.Text = "نتيجة البحث : " & CustomersBS.Count
+                FRec.Text = "نتيجة البحث : " & CustomersBindingSource.Count
             End If
         Catch ex As Exception
             ' Any filter expression the binding source rejects lands here and clears the filter,
             ' so the grid shows every row instead of showing an error.
-            CustomersBS.Filter = ""
+            CustomersBindingSource.Filter = ""
         End Try
     End Sub
     Private Sub NationCb_SelectionChangeCommitted(ByVal sender As Object,
@@ -110,11 +110,11 @@ Partial Public Class Customers
             s.ShowDialog()
             ' The table is cleared and refilled so that a country added in the dialog is in the
             ' list before it is selected.
-            DataSetQuery.Countries.Rows.Clear()
-            CountriesTableAdapter.Fill(DataSetQuery.Countries)
+            ZenmeRixDataSet.Countries.Rows.Clear()
+            Tab_Abo_Amel_KafelTableAdapter1.Fill(ZenmeRixDataSet.Countries)
             ' Selects whichever row was current in the dialog when it closed, even if the dialog
             ' was cancelled.
-            NationCb.SelectedValue = s.LstBx.Item("CID", s.CustomersBS.Position).Value
+            NationCb.SelectedValue = s.LstBx.Item("ID", s.FormBS.Position).Value
         Catch ex As Exception
             MsgBox(ex.Message, vbMsgBoxRight + vbInformation, MainAqar.Text)
         End Try
@@ -127,9 +127,9 @@ Partial Public Class Customers
                 Exit Sub
             End If
             s.ShowDialog()
-            DataSetQuery.Countries.Rows.Clear()
-            CountriesTableAdapter.Fill(DataSetQuery.Countries)
-            KafilNationalIDCb.SelectedValue = s.LstBx.Item("CID", s.CustomersBS.Position).Value
+            ZenmeRixDataSet.Countries.Rows.Clear()
+            Tab_Abo_Amel_KafelTableAdapter1.Fill(ZenmeRixDataSet.Countries)
+            KafilNationalIDCb.SelectedValue = s.LstBx.Item("ID", s.FormBS.Position).Value
         Catch ex As Exception
             MsgBox(ex.Message, vbMsgBoxRight + vbInformation, MainAqar.Text)
         End Try
@@ -138,17 +138,17 @@ Partial Public Class Customers
         Try
             Dim s As New Bank
             s.ShowDialog()
-            DataSetQuery.Bank.Rows.Clear()
-            BankTableAdapter.Fill(DataSetQuery.Bank)
+            ZenmeRixDataSet.Bank.Rows.Clear()
+            OleDbDataAdapter2.Fill(ZenmeRixDataSet.Bank)
         Catch ex As Exception
             MsgBox(ex.Message, vbMsgBoxRight + vbInformation, MainAqar.Text)
         End Try
     End Sub
     Private Sub ImpMalk_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ImpMalk.Click
         Try
-            ViologoFrm.ShowBrowser("SELECT CustNo, CustName FROM Customers1 WHERE BranchID = " & ViologoFrm.BranchID, "CustNo", "CustName")
+            ShowBrowse("SELECT CustNo, CustName FROM Customers1 WHERE BranchID = " & BranchId, "CustNo", "CustName")
             If CustBros.DialogResult = DialogResult.OK Then
-                ReEIzuPvOna.RunQuery("SELECT * FROM Customers1 WHERE CustNo= " & ViologoFrm.SelectedID, False)
+                ReEIzuPvOna.RunQuery("SELECT * FROM Customers1 WHERE CustNo= " & SelectedCustId, False)
                 ' If the query returns no rows, Rows(0) throws, and the Catch below shows that
                 ' error in a message box.
                 With ReEIzuPvOna.Tbl.Rows(0)
@@ -180,8 +180,8 @@ Partial Public Class Customers
         Try
             ' Both shared values are set before the album dialog opens. ShowDialog blocks until
             ' the album closes.
-            ViologoFrm.AlbIDSwt = ViologoFrm.AfMbmbrk(AmelIDTx.Text, 0)
-            ViologoFrm.rbSwtch = "Customers1"
+            ItemID = ToInt(AmelIDTx.Text, 0)
+            TypID = "Customers1"
             Dim PhotoAlbum As New AlbumAll
             PhotoAlbum.ShowDialog()
         Catch ex As Exception
@@ -191,31 +191,31 @@ Partial Public Class Customers
     Private Sub ButDiale4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButDiale4.Click
         ' Mobile numbers pass True with empty Teltx0/Teltx1 values. Landline and fax numbers pass
         ' False with those two values.
-        CallaterForm.CallDfD(MobilTx.Text, True, "", "")
+        DialNumber.Dial(MobilTx.Text, True, "", "")
     End Sub
     Private Sub ButDiale5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButDiale5.Click
-        CallaterForm.CallDfD(KafilMobilTx.Text, True, "", "")
+        DialNumber.Dial(KafilMobilTx.Text, True, "", "")
     End Sub
     Private Sub ButDiale1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButDiale1.Click
-        CallaterForm.CallDfD(HomTelTx.Text, False, Teltx0.Text, Teltx1.Text)
+        DialNumber.Dial(HomTelTx.Text, False, Teltx0.Text, Teltx1.Text)
     End Sub
     Private Sub ButDiale2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButDiale2.Click
-        CallaterForm.CallDfD(WorkTelTx.Text, False, Teltx0.Text, Teltx1.Text)
+        DialNumber.Dial(WorkTelTx.Text, False, Teltx0.Text, Teltx1.Text)
     End Sub
     Private Sub ButDiale3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButDiale3.Click
-        CallaterForm.CallDfD(FaxNoTx.Text, False, Teltx0.Text, Teltx1.Text)
+        DialNumber.Dial(FaxNoTx.Text, False, Teltx0.Text, Teltx1.Text)
     End Sub
     Private Sub InputRows(ByVal RowAdd As Integer)
         Try
             ' The count is stored under "Views"/"Customers1" before WaitForm runs the loader.
             ' TSMAll passes 0 here.
-            ViologoFrm.RecSetup.WriteString("Views", "Customers1", CStr(ViologoFrm.AfMbmbrk(CStr(RowAdd), 0)))
-            Using LoadingForm As New WaitForm(AddressOf WwCdfRetnLov)
+            AppIni.WriteString("Printing", "Customers1", CStr(ToInt(CStr(RowAdd), 0)))
+            Using LoadingForm As New WaitForm(AddressOf FillGrid)
                 LoadingForm.ShowDialog(Me)
             End Using
-            ViowRowLbl.Text = ViologoFrm.rFigGEsKnhd("Customers1")
+            ViowRowLbl.Text = PrintValue("Customers1")
             ' After a reload, the binding source moves to its last row.
-            CustomersBS.MoveLast()
+            CustomersBindingSource.MoveLast()
         Catch ex As Exception
             MsgBox(ex.Message, vbMsgBoxRight + vbInformation, MainAqar.Text)
         End Try

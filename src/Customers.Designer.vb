@@ -884,12 +884,12 @@ Partial Class Customers
         '
         'Customers_Images_Cities_DataSet1BindingSource
         '
-        Me.Customers_Images_Cities_DataSet1BindingSource.DataMember = "Tab_Customers_Images"
+        Me.Customers_Images_Cities_DataSet1BindingSource.DataMember = "Cities"
         Me.Customers_Images_Cities_DataSet1BindingSource.DataSource = Me.ZenmeRixDataSet
         '
         'TabArab_Countris_ByCodeksBindingSource
         '
-        Me.TabArab_Countris_ByCodeksBindingSource.DataMember = "Tab_Arab_Countries"
+        Me.TabArab_Countris_ByCodeksBindingSource.DataMember = "Countries"
         Me.TabArab_Countris_ByCodeksBindingSource.DataSource = Me.ZenmeRixDataSet
         '
         'OleDbDataAdapter2
@@ -978,7 +978,7 @@ Partial Class Customers
         '
         'TabArab_Countris_ByCodeksBindingSource1
         '
-        Me.TabArab_Countris_ByCodeksBindingSource1.DataMember = "Tab_Arab_Countries"
+        Me.TabArab_Countris_ByCodeksBindingSource1.DataMember = "Countries"
         Me.TabArab_Countris_ByCodeksBindingSource1.DataSource = Me.ZenmeRixDataSet
         '
         'MasdrhaTx
@@ -1409,7 +1409,7 @@ Partial Class Customers
         '
         'Tab_Abo_Amel_KafelBindingSource
         '
-        Me.Tab_Abo_Amel_KafelBindingSource.DataMember = "Tab_Arab_Countries"
+        Me.Tab_Abo_Amel_KafelBindingSource.DataMember = "Countries"
         Me.Tab_Abo_Amel_KafelBindingSource.DataSource = Me.ZenmeRixDataSet
         '
         'KafilDatDP
@@ -1502,7 +1502,7 @@ Partial Class Customers
         '
         'Tab_Money_CompanyBindingSource
         '
-        Me.Tab_Money_CompanyBindingSource.DataMember = "Tab_Money_Company"
+        Me.Tab_Money_CompanyBindingSource.DataMember = "Bank"
         Me.Tab_Money_CompanyBindingSource.DataSource = Me.ZenmeRixDataSet
         '
         'BankAccNoTx

@@ -20,21 +20,21 @@ Partial Public Class Customers
     ''' or Delete command for each changed row according to that row's RowState.
     ''' </summary>
     Friend WithEvents FormTA As System.Data.OleDb.OleDbDataAdapter
-    Friend WithEvents CountriesBS As System.Windows.Forms.BindingSource
-    Friend WithEvents CitiesBS As System.Windows.Forms.BindingSource
-    Friend WithEvents CitiesTA As System.Data.OleDb.OleDbDataAdapter
-    Friend WithEvents OleDbSelectCommand3 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbInsertCommand3 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbUpdateCommand3 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbDeleteCommand3 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents CountriesTA As System.Data.OleDb.OleDbDataAdapter
-    Friend WithEvents NationBS As System.Windows.Forms.BindingSource
-    Friend WithEvents KNationBS As System.Windows.Forms.BindingSource
-    Friend WithEvents BankBS As System.Windows.Forms.BindingSource
-    Friend WithEvents OleDbSelectCommand4 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbInsertCommand4 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbUpdateCommand4 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbDeleteCommand4 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents TabArab_Countris_ByCodeksBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Customers_Images_Cities_DataSet1BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents OleDbDataAdapter3 As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents Tab_Loks_TableAdapter As System.Data.OleDb.OleDbCommand
+    Friend WithEvents Customers_Images_Cities_TableAdapter As System.Data.OleDb.OleDbCommand
+    Friend WithEvents Tab_Loka_Amlak_Units_TableAdapter As System.Data.OleDb.OleDbCommand
+    Friend WithEvents Cities_ByCodeksTableAdapter As System.Data.OleDb.OleDbCommand
+    Friend WithEvents Tab_Abo_Amel_KafelTableAdapter1 As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents TabArab_Countris_ByCodeksBindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents Tab_Abo_Amel_KafelBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Tab_Money_CompanyBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Cities_ByCodeksTableAdapter1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents Tab_Abo_Amel_Kafel_TableAdapter1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents Tab_Money_Company_TableAdapter1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents Tab_Loks_TableAdapter1 As System.Data.OleDb.OleDbCommand
     Friend WithEvents BankTA As System.Data.OleDb.OleDbDataAdapter
 
     ''' <summary>

@@ -102,11 +102,11 @@ Partial Class DialNumber
         '
         'ButDial
         '
-        Me.ButDial.BackColor = Gref.ColorDown
+        Me.ButDial.BackColor = NavBCol
         Me.ButDial.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.ButDial.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.ButDial.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Bold)
-        Me.ButDial.ForeColor = Gref.ColorBT
+        Me.ButDial.ForeColor = NavFCol
         Me.ButDial.Image = Global.ZenmeRix.My.Resources.Resources.DialNumber
         Me.ButDial.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.ButDial.Location = New System.Drawing.Point(0, 93)

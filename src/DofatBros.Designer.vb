@@ -77,12 +77,12 @@ Partial Class DofatBros
         '
         'Cancel_Button
         '
-        Me.Cancel_Button.BackColor = LogoColor1
+        Me.Cancel_Button.BackColor = NavBCol
         Me.Cancel_Button.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.Cancel_Button.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Cancel_Button.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Cancel_Button.Font = New System.Drawing.Font("Tahoma", 10.0!, System.Drawing.FontStyle.Bold)
-        Me.Cancel_Button.ForeColor = LogoColor3
+        Me.Cancel_Button.ForeColor = NavFCol
         Me.Cancel_Button.Image = Global.ZenmeRix.My.Resources.Resources.AgreeCancel_24
         Me.Cancel_Button.Location = New System.Drawing.Point(140, 3)
         Me.Cancel_Button.Name = "Cancel_Button"
@@ -94,11 +94,11 @@ Partial Class DofatBros
         '
         'OK_Button
         '
-        Me.OK_Button.BackColor = LogoColor1
+        Me.OK_Button.BackColor = NavBCol
         Me.OK_Button.Dock = System.Windows.Forms.DockStyle.Fill
         Me.OK_Button.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.OK_Button.Font = New System.Drawing.Font("Tahoma", 10.0!, System.Drawing.FontStyle.Bold)
-        Me.OK_Button.ForeColor = LogoColor3
+        Me.OK_Button.ForeColor = NavFCol
         Me.OK_Button.Image = Global.ZenmeRix.My.Resources.Resources.Agree_24
         Me.OK_Button.Location = New System.Drawing.Point(265, 3)
         Me.OK_Button.Name = "OK_Button"

@@ -5,11 +5,11 @@ Public Class DofatBros
         ' TblID is bound to the current row's ID, so it is empty when no row is current, such as
         ' when the filter matches nothing.
         If TblID.Text = "" Then
-            SHOWMSG("دەستەبەرکردن", False, False, My.Resources.INFO_24, Color.Black)
+            ShowMessage("دەستەبەرکردن", False, False, My.Resources.INFO_24, Color.Black)
             Exit Sub
         End If
         Me.DialogResult = DialogResult.OK
-        glb.LastSlctID = CInt(TblID.Text)
+        SelectedCustId = CInt(TblID.Text)
         Me.Close()
     End Sub
     '========================================
@@ -39,10 +39,10 @@ Public Class DofatBros
     '========================================
     Private Sub DofatBros_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         Serch_Tx.Focus()
-        OK_Button.BackColor = LogoColor1
-        Cancel_Button.BackColor = LogoColor1
-        OK_Button.ForeColor = LogoColor3
-        Cancel_Button.ForeColor = LogoColor3
+        OK_Button.BackColor = NavBCol
+        Cancel_Button.BackColor = NavBCol
+        OK_Button.ForeColor = NavFCol
+        Cancel_Button.ForeColor = NavFCol
 
     End Sub
     '========================================

@@ -24,7 +24,7 @@ Partial Class Eshar
     Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents MovNxt As System.Windows.Forms.ToolStripButton
     Friend WithEvents MovLast As System.Windows.Forms.ToolStripButton
-    Friend WithEvents EsharBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents EshaBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents EsharNoTx As TextBox
     Friend WithEvents DatDP As DateTimePicker
     Friend WithEvents DatTx As TextBox
@@ -37,7 +37,7 @@ Partial Class Eshar
     Friend WithEvents TypTx As TextBox
     Friend WithEvents AmelNoTX As TextBox
     Friend WithEvents AmelNamATX As TextBox
-    Friend WithEvents ZenmeRixDataSet1 As ZenmeRixDataSet
+    Friend WithEvents ZenmeRixDataSet As ZenmeRixDataSet
     Friend WithEvents MalkNamATX As TextBox
     Friend WithEvents MalkNoTX As TextBox
     Friend WithEvents AqarNamATX As TextBox

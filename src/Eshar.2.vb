@@ -15,25 +15,25 @@ Partial Public Class Eshar
         Try
             ' Me.Close does not leave this method, so the statements below still run after a close
             ' is requested.
-            If (Not UserData.Tabel_Section.Contains("51")) Then
+            If (Not SettForm.SignAqar.Contains("51")) Then
                 Me.Close()
             End If
             ' A button whose code the user lacks is never touched here and keeps its previous
             ' Enabled state.
-            If (UserData.Tabel_Section.Contains("52")) Then
+            If (SettForm.SignAqar.Contains("52")) Then
                 BNew.Enabled = viewState
             End If
-            If (UserData.Tabel_Section.Contains("53")) Then
+            If (SettForm.SignAqar.Contains("53")) Then
                 BEdt.Enabled = viewState
             End If
-            If (UserData.Tabel_Section.Contains("54")) Then
+            If (SettForm.SignAqar.Contains("54")) Then
                 BDelt.Enabled = viewState
             End If
-            If (UserData.Tabel_Section.Contains("55")) Then
+            If (SettForm.SignAqar.Contains("55")) Then
                 Me.BFind.Enabled = viewState
                 Me.Tnql.Enabled = viewState
             End If
-            If (UserData.Tabel_Section.Contains("56")) Then
+            If (SettForm.SignAqar.Contains("56")) Then
                 BPrnt.Enabled = viewState
             End If
             ' These follow editState whatever the user's permissions are.

@@ -1,7 +1,7 @@
 Partial Public Class Eshar
     Inherits System.Windows.Forms.Form
 
-    Private ReadOnly SqlStr As ClssQyery
+    Private ReadOnly SqlStr As New ClssQyery
     Private H_Rep As String
     Private EsharVal As Double
     Private myPrice As Double
@@ -16,8 +16,8 @@ Partial Public Class Eshar
         Try
 
             If CustBros.DialogResult = Windows.Forms.DialogResult.OK Then
-                If SqlStr.IntFn("select count(*)   from  AqarEsharView  Where EsharNo=" & BrosVal, False) = 1 Then
-                    SqlStr.RunQuery("select * from AqarEsharView   Where EsharNo=" & BrosVal, False)
+                If SqlStr.IntFn("select count(*)   from  AqarEsharView  Where EsharNo=" & SelectedCustId, False) = 1 Then
+                    SqlStr.RunQuery("select * from AqarEsharView   Where EsharNo=" & SelectedCustId, False)
                     AkdNoTx.Text = SqlStr.Tbl.Rows(0).Item("Ekd_No").ToString
                     AmelIDTx.Text = SqlStr.Tbl.Rows(0).Item("Amel").ToString
                     AmelNoTX.Text = SqlStr.Tbl.Rows(0).Item("Amel_No").ToString
@@ -40,17 +40,17 @@ Partial Public Class Eshar
         Try
             If CustBros.DialogResult = Windows.Forms.DialogResult.OK Then
                 If EsharTypCb.Text = "" Then
-                    ShowMsgInf("عفوا يجب اختيار نوع الاشعار اولا ", False, False, GetMsgFrm(), Color.Blue)
+                    ShowMessage("عفوا يجب اختيار نوع الاشعار اولا ", False, False, My.Resources.MsgInfo, Color.Blue)
                     EsharTypCb.Focus()
                     Exit Sub
                 End If
-                If SqlStr.IntFn("select count(*)   from  AqarEsharView  Where (EsharNo=" & BrosVal & ")", False) < 1 Then
-                    ShowMsgInf("عفوا رقم العقار غير موجود ", False, False, GetMsgFrm(), Color.Black)
+                If SqlStr.IntFn("select count(*)   from  AqarEsharView  Where (EsharNo=" & SelectedCustId & ")", False) < 1 Then
+                    ShowMessage("عفوا رقم العقار غير موجود ", False, False, My.Resources.MsgInfo, Color.Black)
                     If DialogMsg.DialogResult = Windows.Forms.DialogResult.OK Then IsrtDataDB()
                     Exit Sub
                 End If
 
-                SqlStr.RunQuery("select * from AqarEsharView Where (EsharNo=" & BrosVal & ")", False)
+                SqlStr.RunQuery("select * from AqarEsharView Where (EsharNo=" & SelectedCustId & ")", False)
 
 
                 myPrice = SqlStr.Tbl.Rows(0).Item("Aqar_Earn").ToString
@@ -71,7 +71,7 @@ Partial Public Class Eshar
 
 
                 If EsharTypCb.Text = "خصم" Then
-                    ModoaTx.Text = "خصم شهري لعقار رقم " & myPrice & " بمبلغ " & FormatNumber(EsharVal, 2) & " " & Ge7aThmni48(HAlp(EsharVal, 0)) & " قيمة مقابل شقة رقم " & AqarNamATX.Text & " وعقد ايجار رقم " & SqlStr.Tbl.Rows(0).Item("Ekd_Ref").ToString & " عن " & SqlStr.Tbl.Rows(0).Item("Ekd_period").ToString & " " & " فاتورة رقم (" & AkdNoTx.Text & ")"
+                    ModoaTx.Text = "خصم شهري لعقار رقم " & myPrice & " بمبلغ " & FormatNumber(EsharVal, 2) & " " & wQfLa4c0Ec0Lf2Fd8H.NumberWords.ToWords(ToInt(EsharVal, 0)) & " قيمة مقابل شقة رقم " & AqarNamATX.Text & " وعقد ايجار رقم " & SqlStr.Tbl.Rows(0).Item("Ekd_Ref").ToString & " عن " & SqlStr.Tbl.Rows(0).Item("Ekd_period").ToString & " " & " فاتورة رقم (" & AkdNoTx.Text & ")"
                 ElseIf EsharTypCb.Text = "زيادة" Then
                     ModoaTx.Text = "زيادة ..............."
                 ElseIf EsharTypCb.Text = "تغير تكاليف" Then
@@ -87,24 +87,32 @@ Partial Public Class Eshar
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Row limit of the list: the last n notices that the rows menu saved under key, or all of them.
+    ''' </summary>
+    Private Function WhrFn(key As String) As String
+        Dim n As Integer = ToInt(PrintValue(key), 0)
+        Return If(n > 0, "ID IN (SELECT TOP " & n & " ID FROM AqarEsharView ORDER BY ID DESC)", "1=1")
+    End Function
+
     Private Sub GetData()
 
-        DSetBindingSource.Eshar.Rows.Clear()
-        DadpBindingSource.SelectCommand.Connection = myCnn
-        DadpBindingSource.SelectCommand.CommandText = "select *  from AqarEsharView where " & WhrFn("Eshar") & " And FraID=" & FraID
-        DadpBindingSource.Fill(DSetBindingSource.Eshar)
+        ZenmeRixDataSet.Eshar.Rows.Clear()
+        OleDbDataAdapter1.SelectCommand.Connection = Conn
+        OleDbDataAdapter1.SelectCommand.CommandText = "select *  from AqarEsharView where " & WhrFn("Eshar") & " And FraID=" & BranchId
+        OleDbDataAdapter1.Fill(ZenmeRixDataSet.Eshar)
     End Sub
 
-    Private Sub Eshar_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Eshar_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Try
 
-            BarTool.Renderer = New ToolStripProfessionalRenderer(New ControlDarkCls)
+            TolBtn.Renderer = New ToolStripProfessionalRenderer(New ControlDarkCls)
             BNew.Enabled = False : BEdt.Enabled = False : BDelt.Enabled = False : BFind.Enabled = False : Tnql.Enabled = False : BPrnt.Enabled = False
-            ViowRowLbl.Text = RowLblFn("Eshar")
+            ViowRowLbl.Text = PrintValue("Eshar")
             GetData()
-            EndButn(True, False)
-            If EsharBS.Count = 0 Then BNew.PerformClick()
+            SetControlsState(True, False)
+            If EshaBindingSource.Count = 0 Then BNew.PerformClick()
 
         Catch ex As Exception
             MsgBox(ex.Message, vbInformation + vbMsgBoxRight, MainAqar.Text)
@@ -115,9 +123,9 @@ Partial Public Class Eshar
         Try
 
             Dim sxCust As String
-            sxCust = SqlStr.TxtFn("select max(EsharNo) from AqarEsharView where (FraID=" & FraID & ")", False)
+            sxCust = SqlStr.TxtFn("select max(EsharNo) from AqarEsharView where (FraID=" & BranchId & ")", False)
 
-            EsharBS.AddNew()
+            EshaBindingSource.AddNew()
             DatDP.Value = Today
             EsharTypCb.Text = "خصم"
 
@@ -125,22 +133,22 @@ Partial Public Class Eshar
             H_Rep = ""
             EsharNoTx.Focus()
 
-            EndButn(False, True)
-            EsharNoTx.Text = Replace(sxCust, GetNum(sxCust), HAlp(GetNum(sxCust), 0) + 1, 1, -1, vbBinaryCompare)
+            SetControlsState(False, True)
+            EsharNoTx.Text = Replace(sxCust, ExtractNumber(sxCust), ToInt(ExtractNumber(sxCust), 0) + 1, 1, -1, vbBinaryCompare)
 
         Catch ex As Exception
             EsharNoTx.Text = 1
         End Try
     End Sub
-    Private Sub Btn_Find_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Btn_Find_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BFind.VisibleChanged, EshaBindingSource.ListChanged
 
         Try
-            If EsharBS.Filter = "" Then
+            If EshaBindingSource.Filter = "" Then
                 BFind.Text = "بحث"
-                BFind.BackColor = NormClr
+                BFind.BackColor = HeaderColor
             Else
                 BFind.Text = "تجاهل"
-                BFind.BackColor = ActvClr
+                BFind.BackColor = SystemColors.ControlDarkDark
             End If
         Catch : End Try
     End Sub
@@ -148,7 +156,7 @@ Partial Public Class Eshar
     Private Sub BEdt_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BEdt.Click
         Try
             H_Rep = EsharNoTx.Text
-            EndButn(False, True)
+            SetControlsState(False, True)
             Add_New.Text = "MO"
             If IsDate(DatTx.Text) Then
                 DatDP.Checked = True
@@ -165,58 +173,58 @@ Partial Public Class Eshar
     Private Sub BSav_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BSav.Click
         Try
             PRoveNam = "SaveCust"
-            DatTx.Text = DatDP.Value.ToString(ConstShKl)
+            DatTx.Text = DatDP.Value.ToString(DateFmt)
 
             If EsharNoTx.Text.Length < 1 Then
-                ShowMsgInf("عفوا يجب ادخال رقم الاشعار اولا ", False, False, GetMsgFrm(), Color.Blue)
+                ShowMessage("عفوا يجب ادخال رقم الاشعار اولا ", False, False, My.Resources.MsgInfo, Color.Blue)
                 EsharNoTx.Focus()
                 Exit Sub
             End If
 
             If EsharTypCb.Text = "" Then
-                ShowMsgInf("عفوا يجب تحديد نوع الاشعار اولا ", False, False, GetMsgFrm(), Color.Blue)
+                ShowMessage("عفوا يجب تحديد نوع الاشعار اولا ", False, False, My.Resources.MsgInfo, Color.Blue)
                 Botn_Bros1.PerformClick()
                 Exit Sub
             End If
 
-            If HAlp(AmelIDTx.Text, 0) = 0 Then
-                ShowMsgInf("عفوا يجب تحديد العميل اولا ", False, False, GetMsgFrm(), Color.Blue)
+            If ToInt(AmelIDTx.Text, 0) = 0 Then
+                ShowMessage("عفوا يجب تحديد العميل اولا ", False, False, My.Resources.MsgInfo, Color.Blue)
                 EsharNoTx.Focus()
                 Exit Sub
             End If
 
             If EsharNoTx.Text <> H_Rep Then
-                If SqlStr.IntFn("select count(*)   from  AqarEsharView  Where (EsharNo=N'" & SqlTx(EsharNoTx.Text) & "') And FraID=" & FraID, False) >= 1 Then
-                    ShowMsgInf("عفوا رقم الاشعار موجود مسبقا ", False, False, GetMsgFrm(), Color.Blue)
+                If SqlStr.IntFn("select count(*)   from  AqarEsharView  Where (EsharNo=N'" & SqlTx(EsharNoTx.Text) & "') And FraID=" & BranchId, False) >= 1 Then
+                    ShowMessage("عفوا رقم الاشعار موجود مسبقا ", False, False, My.Resources.MsgInfo, Color.Blue)
                     Exit Sub
                 End If
             End If
 
-            If HAlp(EsharIDTx.Text, 0) < 1 Then
-                PRoveNam = SqlStr.RunDml("insert into AqarEsharView (FraID,YearID,EsharNo) Values (" & HAlp(FraID, 0) & "," & HAlp(YearID, 0) & ",N'" & SqlTx(EsharNoTx.Text) & "')", False)
-                If PRoveNam <> "SaveCust" Then Exit Sub
-                EsharIDTx.Text = SqlStr.IntFn("select max(ID) from AqarEsharView where FraID=" & FraID & " And EsharNo=N'" & SqlTx(EsharNoTx.Text) & "'", False)
+            If ToInt(EsharIDTx.Text, 0) < 1 Then
+                PRoveNam = SqlStr.RunDml("insert into AqarEsharView (FraID,YearID,EsharNo) Values (" & ToInt(BranchId, 0) & "," & ToInt(WorkYear, 0) & ",N'" & SqlTx(EsharNoTx.Text) & "')", False)
+                If PRoveNam <> "Record(s) Updated" Then Exit Sub
+                EsharIDTx.Text = SqlStr.IntFn("select max(ID) from AqarEsharView where FraID=" & BranchId & " And EsharNo=N'" & SqlTx(EsharNoTx.Text) & "'", False)
             End If
 
-            SqlTxt = "update AqarEsharView set FraID=" & FraID & _
-                     ",YearID=" & YearID & _
+            SqlTxt = "update AqarEsharView set FraID=" & BranchId & _
+                     ",YearID=" & WorkYear & _
                      ",EsharNo=N'" & SqlTx(EsharNoTx.Text) & _
                      "',EsharTyp=N'" & SqlTx(EsharTypCb.Text) & _
-                     "',Dat=N'" & DatFn(DatTx.Text, "yyyy/MM/dd") & _
+                     "',Dat=N'" & Format(CDate(DatTx.Text), "yyyy/MM/dd") & _
                      "',Date=N'" & DatTx.Text & _
-                     "',Amel=" & HAlp(AmelIDTx.Text, 0) & _
-                     ",Aqar=" & HAlp(AqarIDTx.Text, 0) & _
+                     "',Amel=" & ToInt(AmelIDTx.Text, 0) & _
+                     ",Aqar=" & ToInt(AqarIDTx.Text, 0) & _
                      ",AqarNo=N'" & SqlTx(AqarNoTX.Text) & _
                      "',AqarNam=N'" & SqlTx(AqarNamATX.Text) & _
-                     "',Malk=" & HAlp(MalkIDTx.Text, 0) & _
+                     "',Malk=" & ToInt(MalkIDTx.Text, 0) & _
                      ",ModdaTx=N'" & SqlTx(ModoaTx.Text) & _
                      "',Ekd_NO=N'" & SqlTx(AkdNoTx.Text) & _
                      "',Ekd_Typ=N'" & SqlTx(TypTx.Text) & _
-                     "' Where ID=" & HAlp(EsharIDTx.Text, 0)
+                     "' Where ID=" & ToInt(EsharIDTx.Text, 0)
             PRoveNam = SqlStr.RunDml(SqlTxt, False)
-            If PRoveNam = "SaveCust" Then
-                EndButn(True, False)
-                EsharBS.EndEdit()
+            If PRoveNam = "Record(s) Updated" Then
+                SetControlsState(True, False)
+                EshaBindingSource.EndEdit()
             Else
                 MsgBox(PRoveNam, vbInformation + vbMsgBoxRight, MainAqar.Text)
             End If

@@ -7,7 +7,7 @@ Partial Public Class Eshar
 
 #Region "Property"
 
-    Private ReadOnly DSIIK8Hc2rC As ClssQyery
+    Private ReadOnly DSIIK8Hc2rC As New ClssQyery
     Private zm3IK6RtM8k As String
     Private hdaIKEQQemk As String
 #End Region
@@ -22,10 +22,10 @@ Partial Public Class Eshar
         Try
             ' The button's caption decides its role: with the cancel caption it drops the pending
             ' edit and only closes the form if no rows remain, otherwise it just closes.
-            If BExt.Text = "الـغـاء" Then
-                YIAayY7HJLq.CancelEdit()
-                GolIq6njc4e(True, False)
-                If YIAayY7HJLq.Count = 0 Then
+            If BExt.Text = "إلغاء" Then
+                EshaBindingSource.CancelEdit()
+                SetControlsState(True, False)
+                If EshaBindingSource.Count = 0 Then
                     Me.Close()
                 End If
             Else
@@ -44,8 +44,8 @@ Partial Public Class Eshar
             ' The result is preset to the error text so the comparison below has a value even if
             ' the delete is never run.
             hdaIKEQQemk = "خطأ فى البيانات"
-            iQKITu1UCm4("هل تريد مسح " + EsharNoTx.Text + " ؟", False, True, Dajg8cXjqtAQHnbFNw.HjUIIH8t4R, Color.Red)
-            If MainAqar.DialogMsg.DialogResult = DialogResult.OK Then
+            ShowMessage("هل تريد مسح " + EsharNoTx.Text + " ؟", False, True, My.Resources.MsgError, Color.Red)
+            If DialogMsg.DialogResult = DialogResult.OK Then
                 ' Val turns non-numeric text into 0 and stops at the first non-digit, so an empty
                 ' ID field targets ID=0 and "12abc" targets ID=12.
                 hdaIKEQQemk = DSIIK8Hc2rC.RunDml("Delete from Eshar where ID=" & CLng(Val(EsharIDTx.Text)), False)
@@ -56,9 +56,9 @@ Partial Public Class Eshar
 
             ' The current row is removed from the binding only when the result still equals the
             ' preset text; any other text is shown to the user instead.
-            If hdaIKEQQemk = "خطأ فى البيانات" Then
-                YIAayY7HJLq.RemoveCurrent()
-                If YIAayY7HJLq.Count = 0 Then
+            If hdaIKEQQemk = "Record(s) Updated" Then
+                EshaBindingSource.RemoveCurrent()
+                If EshaBindingSource.Count = 0 Then
                     ' Deleting the last row switches the screen to new-record mode.
                     BNew.PerformClick()
                 End If
@@ -75,12 +75,12 @@ Partial Public Class Eshar
     ''' </summary>
     Private Sub BFind_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BFind.Click
         Try
-            If BFind.Text = "بحــث" Then
-                ztyITUjaglW("Eshar", "الاسم", YIAayY7HJLq, "No", "Name", "ID", True, True, False)
+            If BFind.Text <> "تجاهل" Then
+                SearchFilterSource("Eshar", "الاسم", EshaBindingSource, "No", "Name", "ID", True, True, False)
             Else
                 ' With the other caption this clears the filter so every loaded row is shown
                 ' again.
-                YIAayY7HJLq.Filter = ""
+                EshaBindingSource.Filter = ""
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text)
@@ -94,11 +94,11 @@ Partial Public Class Eshar
         Try
             ' The same format string builds both the DateDay value and the year argument, so the
             ' report covers only today's records.
-            MainAqar.FrmRepV.QTuFsJ7iCM6.SelectCommand.CommandText = "SELECT Eshare_view.* FROM Eshare_view Where DateDay = '" & Now.ToString(UnHIJ0oCD5G) & "' and السنه = " & mXqITtGKXhl(Now, UnHIJ0oCD5G) & "" & ByEIJ2G4YE5
+            FrmRepV.ReportTA.SelectCommand.CommandText = "SELECT Eshare_view.* FROM Eshare_view Where DateDay = '" & Now.ToString(DateFmt) & "' and السنه = " & ToHijri(Now, DateFmt) & "" & WorkYear
             zm3IK6RtM8k = "Where ID=" & CLng(Val(EsharIDTx.Text))
-            gZEITpKuKO2(EsharTypCb.Text, EsharNoTx.Text, "Eshar", "Eshar_ID", zm3IK6RtM8k, MainAqar.FrmRepV.uRFabLZUbe3.Eshar, "Eshare(L)", False, "", Nothing)
+            ShowReport(EsharTypCb.Text, EsharNoTx.Text, "Eshar", "Eshar_ID", zm3IK6RtM8k, FrmRepV.AqareDS.Eshar, "Eshare(L)", False, "", Nothing)
         Catch ex As Exception
-            dEQIT5RDK3l(ex.Message)
+            ShowReportError(ex.Message)
         End Try
     End Sub
 
@@ -115,19 +115,19 @@ Partial Public Class Eshar
     ''' </summary>
     Private Sub BrosFun(ByVal tableName As String, ByVal title As String, ByVal extra As String)
         Try
-            Yh6ITS3cTP9("select to restore  " + tableName + " Database     ID = " & ByEIJ2G4YE5, "", "")
-            If MainAqar.CustBros.DialogResult = DialogResult.OK Then
+            ShowBrowse("select to restore  " + tableName + " Database     ID = " & WorkYear, "", "")
+            If CustBros.DialogResult = DialogResult.OK Then
                 ' More than one matching row shows the count and asks a second confirmation; zero
                 ' or one row loads without asking.
-                If DSIIK8Hc2rC.IntFn("select count(ID) from " & gg7IJJ25XRh & "" & tableName & " where ID=" & ByEIJ2G4YE5, False) > 1 Then
-                    iQKITu1UCm4("عدد السجلات = " & DSIIK8Hc2rC.intgr & "    الـبــروز = " & MainAqar.CustBros.BrosNam.Text, False, False, Dajg8cXjqtAQHnbFNw.xYrIRNQSbN, Color.Blue)
-                    Yh6ITS3cTP9("select  insert on Database     ID = " & gg7IJJ25XRh & "" & tableName & " where ID=" & ByEIJ2G4YE5, title, extra)
-                    If MainAqar.CustBros.DialogResult = DialogResult.OK Then
-                        s3iIqnjIf1J()
+                If DSIIK8Hc2rC.IntFn("select count(ID) from " & SelectedCustId & "" & tableName & " where ID=" & WorkYear, False) > 1 Then
+                    ShowMessage("عدد السجلات = " & DSIIK8Hc2rC.intgr & "    الـبــروز = " & CustBros.BrosNam.Text, False, False, My.Resources.MsgInfo, Color.Blue)
+                    ShowBrowse("select  insert on Database     ID = " & SelectedCustId & "" & tableName & " where ID=" & WorkYear, title, extra)
+                    If CustBros.DialogResult = DialogResult.OK Then
+                        IsrtDataVal()
                     End If
                 Else
-                    gg7IJJ25XRh = DSIIK8Hc2rC.IntFn("select count(ID) from " & gg7IJJ25XRh & "" & tableName & " where ID=" & ByEIJ2G4YE5, False)
-                    s3iIqnjIf1J()
+                    SelectedCustId = DSIIK8Hc2rC.IntFn("select count(ID) from " & SelectedCustId & "" & tableName & " where ID=" & WorkYear, False)
+                    IsrtDataVal()
                 End If
             End If
         Catch ex As Exception
@@ -188,7 +188,7 @@ Partial Public Class Eshar
 
 #Region "Form_Control"
 
-    Private Sub Eshar_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub Eshar_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' Errors from any triggered button are ignored so a failing shortcut never interrupts
         ' typing.
         On Error Resume Next
@@ -240,14 +240,14 @@ Partial Public Class Eshar
             ' The button stays darkened while its menu is open; BrosMenu_Closed restores the
             ' normal color.
             Botn_Bros1.BackColor = SystemColors.ControlDarkDark
-            Og6FPueg1S0.Show(Botn_Bros1, 28, 24)
+            ContextMenuStrip1.Show(Botn_Bros1, 28, 24)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text)
         End Try
     End Sub
 
-    Private Sub BrosMenu_Closed(ByVal sender As Object, ByVal e As ToolStripDropDownClosedEventArgs)
-        Botn_Bros1.BackColor = CraIJERtZBY
+    Private Sub BrosMenu_Closed(ByVal sender As Object, ByVal e As ToolStripDropDownClosedEventArgs) Handles ContextMenuStrip1.Closed
+        Botn_Bros1.BackColor = HeaderColor
     End Sub
 
     ''' <summary>
@@ -256,15 +256,15 @@ Partial Public Class Eshar
     Private Sub LoadRows(ByVal count As Integer)
         Try
             ' The chosen count is saved before the wait form runs the load.
-            aP4IJMm0OkN.WriteString("IMovPan", "Eshar", CStr(l0OITBmKRam(CStr(count), 0)))
-            Using frm As New WaitForm(AddressOf UCGIqHQNZQi)
+            AppIni.WriteString("Printing", "Eshar", CStr(ToInt(CStr(count), 0)))
+            Using frm As New WaitForm(AddressOf GetData)
                 ' ShowDialog blocks until the load finishes, so the label and the position below
                 ' see the new rows.
                 frm.ShowDialog(Me)
             End Using
-            ViowRowLbl.Text = dx2IJZkj7j5("Eshar")
+            ViowRowLbl.Text = PrintValue("Eshar")
             ' Positions on the last loaded row.
-            YIAayY7HJLq.MoveLast()
+            EshaBindingSource.MoveLast()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text)
         End Try

@@ -757,7 +757,7 @@ Partial Class Eshar
         Me.EsharTypCb.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.EsharTypCb.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.EsharTypCb.FormattingEnabled = True
-        Me.EsharTypCb.Items.AddRange(New Object() {"عقار سكني", "عقار تجاري", "عقار زراعي", "أرض فلاحية"})
+        Me.EsharTypCb.Items.AddRange(New Object() {"خصم", "زيادة", "تغير تكاليف", "غير ذلك"})
         Me.EsharTypCb.Location = New System.Drawing.Point(105, 15)
         Me.EsharTypCb.Name = "EsharTypCb"
         Me.EsharTypCb.Size = New System.Drawing.Size(171, 33)

@@ -36,9 +36,9 @@ Partial Public Class Eshar
     Friend WithEvents OleDbInsertCommand1 As OleDb.OleDbCommand
     Friend WithEvents OleDbUpdateCommand1 As OleDb.OleDbCommand
     Friend WithEvents OleDbDeleteCommand1 As OleDb.OleDbCommand
-    Friend WithEvents FormTA As OleDb.OleDbDataAdapter
+    Friend WithEvents OleDbDataAdapter1 As OleDb.OleDbDataAdapter
     Friend WithEvents EsharTypCb As ComboBox
-    Friend WithEvents CMmore As ContextMenuStrip
+    Friend WithEvents ContextMenuStrip1 As ContextMenuStrip
     Friend WithEvents Amarlst As ToolStripMenuItem
     Friend WithEvents Amar As ToolStripMenuItem
     Friend WithEvents Shaqaq As ToolStripMenuItem

@@ -6,7 +6,7 @@ Public Class EsharDisc
             ' Cleared first so a repeated load does not add the rows again.
             AqareDS.Snd_Kabd.Rows.Clear()
 
-            FormTA.SelectCommand.Connection = Cnn
+            FormTA.SelectCommand.Connection = Conn
             FormTA.SelectCommand.CommandText = Sel_Snd
             FormTA.Fill(AqareDS.Snd_Kabd)
             SndCont.Text = CStr(NoCurrncy(AqareDS.Snd_Kabd.Compute("Count(ID)", "").ToString, 0))

@@ -3,21 +3,22 @@ Imports QRCoder
 Partial Public Class Estrha
     Inherits System.Windows.Forms.Form
 
+    Private ReadOnly ImgFileDlg As New OpenFileDialog
     Private Sub SetNavigator(ByVal edt As Boolean, ByVal sav As Boolean)
         Try
             ' Without permission "112" the form closes, though the rest of this method still runs.
-            If Not LFImexpFrm.FrmPrm.Contains("112") Then Me.Close()
+            If Not SettForm.SignAqar.Contains("112") Then Me.Close()
 
             ' Each guarded button changes only when its permission code is present; otherwise it
             ' keeps its current state.
-            If LFImexpFrm.FrmPrm.Contains("113") Then BNew.Enabled = edt
-            If LFImexpFrm.FrmPrm.Contains("114") Then BEdt.Enabled = edt
-            If LFImexpFrm.FrmPrm.Contains("115") Then BDelt.Enabled = edt
-            If LFImexpFrm.FrmPrm.Contains("116") Then
+            If SettForm.SignAqar.Contains("113") Then BNew.Enabled = edt
+            If SettForm.SignAqar.Contains("114") Then BEdt.Enabled = edt
+            If SettForm.SignAqar.Contains("115") Then BDelt.Enabled = edt
+            If SettForm.SignAqar.Contains("116") Then
                 BFind.Enabled = edt
                 Tnql.Enabled = edt
             End If
-            If LFImexpFrm.FrmPrm.Contains("117") Then BPrnt.Enabled = edt
+            If SettForm.SignAqar.Contains("117") Then BPrnt.Enabled = edt
 
             BSav.Enabled = sav
             BReport.Enabled = edt
@@ -86,7 +87,7 @@ Partial Public Class Estrha
             If edt Then
                 ImgFileDlg.Filter = ""
             Else
-                ImgFileDlg.Filter = "All Pic Files (*.jpg;*.bmp;*.png*) | *.jpg;*.bmp;*.png*" & LFImexpFrm.NumVal(CountryCb.SelectedValue, 0) & " (*.jpg;*.bmp;*.png*)| *.jpg;*.bmp;*.png*"
+                ImgFileDlg.Filter = "All Pic Files (*.jpg;*.bmp;*.png*) | *.jpg;*.bmp;*.png*" & ToInt(CountryCb.SelectedValue, 0) & " (*.jpg;*.bmp;*.png*)| *.jpg;*.bmp;*.png*"
             End If
             CityCb.SelectedValue = sf
         Catch ex As Exception
@@ -100,20 +101,20 @@ Partial Public Class Estrha
     Private Sub BNew_Click(sender As Object, e As EventArgs) Handles BNew.Click
         Try
 
-            Dim SqTx As String = DataFn.TxtFn("Select Top 1 Sr_No_1 From [" & LFImexpFrm.TarasTxt & "] Order by Sr_No_1 desc", False)
+            Dim SqTx As String = Qry.TxtFn("Select Top 1 Sr_No_1 From [" & LFImexpFrm.TarasTxt & "] Order by Sr_No_1 desc", False)
 
-            TarasBindS.AddNew()
+            KismAqarTblBindingSource.AddNew()
             AqarStatCB.Text = ("تــم الغــاء")
             DatDP.Checked = False
-            ImgPathStr = ""
+            oldAqarName = ""
             Add_New.Text = ("اضافــة")
-            EditKeyStr = ""
+            oldAqarNo = ""
             AqarNamATx.Focus()
             SetNavigator(False, True)
             ' Every match of the numeric part of the last Sr_No_1 is replaced with that number
             ' plus 1, searching from position 1. For example, if NumPart gives "12" for "R12", the
             ' new number is "R13".
-            AqarNoTx.Text = Replace(SqTx, LFImexpFrm.NumPart(SqTx), LFImexpFrm.NumVal(LFImexpFrm.NumPart(SqTx), 0) + 1, 1)
+            AqarNoTx.Text = Replace(SqTx, ExtractNumber(SqTx), ToInt(ExtractNumber(SqTx), 0) + 1, 1)
 
         Catch ex As Exception
             ' Any exception above sets the number to 1. Steps that ran before the failure, such as
@@ -128,9 +129,9 @@ Partial Public Class Estrha
         Try
             ' The grid is reloaded with the new checkbox state each time it is toggled.
             If MoagrahCB.Checked = True Then
-                AqampDataGrid1(True)
+                SetAkdState(True)
             Else
-                Me.AqampDataGrid1(False)
+                SetAkdState(False)
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)

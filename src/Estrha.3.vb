@@ -3,17 +3,17 @@ Imports ZenmeRix.KZ1Vm1fChfdj8egJV0
 Partial Public Class Estrha
     Inherits System.Windows.Forms.Form
 
-    Private ReadOnly query As ClssQyery
+    Private ReadOnly query As New ClssQyery
 
     Dim oldAqarNo$, sqlCmd$, saveResult$, oldAqarName$
 
 
     Private Sub MalkBros_Click(e As Object, n As EventArgs) Handles MalkBros.Click
         Try
-            Yh6ITS3cTP9("اختيار عميل رئيسي لايجار للكود  " & ByEIJ2G4YE5, "MalkBros_cntxtmnu23", "CustMalkItm")
+            ShowBrowse("اختيار عميل رئيسي لايجار للكود  " & WorkYear, "MalkBros_cntxtmnu23", "CustMalkItm")
             ' Owner fields change only when the picker is confirmed with OK.
             If My.Forms.CustBros.DialogResult = System.Windows.Forms.DialogResult.OK Then
-                MalkIDTx.Text = gg7IJJ25XRh
+                MalkIDTx.Text = SelectedCustId
                 MalkNoTx.Text = My.Forms.CustBros.BrosNo.Text
                 MalkNamATx.Text = My.Forms.CustBros.BrosNam.Text
 
@@ -29,7 +29,7 @@ Partial Public Class Estrha
             ' duplicate check and the rename.
             oldAqarNo = AqarNoTx.Text
             oldAqarName = AqarNamATx.Text
-            PSXIlxnffrn(False, True)
+            SetNavigator(False, True)
             Add_New.Text = "حفظ جديد"
             AqdEgar.Enabled = False
             ' When MoagrahCB is checked, the owner cannot be changed during an edit.
@@ -59,10 +59,10 @@ Partial Public Class Estrha
 
             ' The caption marks edit mode. Cancelling drops pending edits, and the form closes if
             ' no rows remain.
-            If BExt.Text = "الغاء" Then
-                YIAayY7HJLq().CancelEdit()
-                PSXIlxnffrn(True, False)
-                If YIAayY7HJLq().Count = 0 Then Close()
+            If BExt.Text = "ملغى" Then
+                KismAqarTblBindingSource.CancelEdit()
+                SetNavigator(True, False)
+                If KismAqarTblBindingSource.Count = 0 Then Close()
             Else
                 Close()
             End If
@@ -75,7 +75,7 @@ Partial Public Class Estrha
     ''' No Handles clause, so this runs only if attached elsewhere. On Error Resume Next ignores
     ''' failures from the triggered buttons.
     ''' </summary>
-    Private Sub Estrha_KeyDown(e As Object, n As KeyEventArgs)
+    Private Sub Estrha_KeyDown(e As Object, n As KeyEventArgs) Handles Me.KeyDown
         On Error Resume Next
         Select Case n.KeyCode
             Case Keys.Enter
@@ -122,22 +122,22 @@ Partial Public Class Estrha
             saveResult = "فشل الحفظ"
             ' The text box is refreshed from the picker before saving. An unchecked picker stores
             ' an empty Dat_txt.
-            If DatDP.Checked Then DatTx.Text = DatDP.Value.ToString(UnHIJ0oCD5G) Else DatTx.Text = ""
+            If DatDP.Checked Then DatTx.Text = DatDP.Value.ToString(DateFmt) Else DatTx.Text = ""
             If Trim(AqarNoTx.Text).Length < 1 Then
-                iQKITu1UCm4("لم يتم ادخال كود للعقار عند كتابة الكود يتم الحفظ", False, False, Ik9euk1VLTFsdKqwSJ.Dajg8cXjqtAQHnbFNw.xYrIRNQSbN(), Color.Blue)
+                ShowMessage("لم يتم ادخال كود للعقار عند كتابة الكود يتم الحفظ", False, False, My.Resources.MsgInfo, Color.Blue)
                 AqarNoTx.Focus()
                 Exit Sub
             End If
             ' A missing or non-numeric owner id reads as 0. It reopens the owner picker instead of
             ' saving.
-            If l0OITBmKRam(MalkIDTx.Text, 0) = 0 Then
-                iQKITu1UCm4("لم يتم اختيار مالك العقار التأجير  لهذا العقار", False, False, Ik9euk1VLTFsdKqwSJ.Dajg8cXjqtAQHnbFNw.xYrIRNQSbN(), Color.Blue)
+            If ToInt(MalkIDTx.Text, 0) = 0 Then
+                ShowMessage("لم يتم اختيار مالك العقار التأجير  لهذا العقار", False, False, My.Resources.MsgInfo, Color.Blue)
                 MalkBros.PerformClick()
                 Exit Sub
             End If
             ' Names shorter than 4 characters are rejected.
             If AqarNamATx.Text.Length < 4 Then
-                iQKITu1UCm4("لم يتم ادخال اسم للعقار", False, False, Ik9euk1VLTFsdKqwSJ.Dajg8cXjqtAQHnbFNw.xYrIRNQSbN(), Color.Blue)
+                ShowMessage("لم يتم ادخال اسم للعقار", False, False, My.Resources.MsgInfo, Color.Blue)
                 AqarNamATx.Focus()
                 Exit Sub
             End If
@@ -145,32 +145,32 @@ Partial Public Class Estrha
             ' BEdt_Click, so re-saving a record does not match itself. Codes need only be unique
             ' within the same Type_id.
             If AqarNoTx.Text <> oldAqarNo Then
-                If Not (query.IntFn("select Aqar_ID from Aqar where Aqar_No='" & SqlText(AqarNoTx.Text) & "' and  Type_id=" & ByEIJ2G4YE5, False) < 1) Then
-                    iQKITu1UCm4("يوجد عقار اخر له نفس هذا الكود", False, False, Ik9euk1VLTFsdKqwSJ.Dajg8cXjqtAQHnbFNw.xYrIRNQSbN(), Color.Blue)
+                If Not (query.IntFn("select Aqar_ID from Aqar where Aqar_No='" & SqlText(AqarNoTx.Text) & "' and  Type_id=" & WorkYear, False) < 1) Then
+                    ShowMessage("يوجد عقار اخر له نفس هذا الكود", False, False, My.Resources.MsgInfo, Color.Blue)
                     Exit Sub
                 End If
             End If
-            If l0OITBmKRam(AqarIDTx.Text, 0) < 1 Then
-                saveResult = query.RunDml("Insert into  Estrha( Type_Id,Estrha_Id, Malk,Malk_No  , Aqar,Aqar_No )  Values (" & l0OITBmKRam(ByEIJ2G4YE5, 0) & _
-                "," & l0OITBmKRam(MalkIDTx.Text, 0) & ",'" & SqlText(AqarNoTx.Text) & "')", False)
-                If saveResult <> "فشل الحفظ" Then Exit Sub
+            If ToInt(AqarIDTx.Text, 0) < 1 Then
+                saveResult = query.RunDml("Insert into  Estrha( Type_Id,Estrha_Id, Malk,Malk_No  , Aqar,Aqar_No )  Values (" & ToInt(WorkYear, 0) & _
+                "," & ToInt(MalkIDTx.Text, 0) & ",'" & SqlText(AqarNoTx.Text) & "')", False)
+                If saveResult <> "Record(s) Updated" Then Exit Sub
 
                 ' Reads back the new Estrha_Id by type and code, so the update below can target
                 ' the row just inserted.
-                AqarIDTx.Text = query.IntFn("select max(Estrha_Id) from Estrha where Type_Id=" & ByEIJ2G4YE5 & " and Aqar_No='" & SqlText(AqarNoTx.Text) & "'", False)
+                AqarIDTx.Text = query.IntFn("select max(Estrha_Id) from Estrha where Type_Id=" & WorkYear & " and Aqar_No='" & SqlText(AqarNoTx.Text) & "'", False)
             End If
             ' Every field is written here, for new and existing rows alike; the insert above only
             ' creates the row.
-            sqlCmd = "update Estrha set Type_Id=" & l0OITBmKRam(MalkIDTx.Text, 0) & ",Estrha_Id=" & l0OITBmKRam(ByEIJ2G4YE5, 0) & ", " & _
-            "Malk=" & l0OITBmKRam(wUAIJBIUTeF, 0) & ", " & _
-            "Malk_No='" & SqlText(AqarNoTx.Text) & "', Aqar='" & SqlText(AqarNamATx.Text) & "', Sakn='" & SqlText(SakNoTx.Text) & "', Estrha_Dat=" & jQlIT8Nv3nr(DatTx.Text, "yyyy/MM/dd") & ",Dat_txt='" & SqlText(DatTx.Text) & "'," & _
+            sqlCmd = "update Estrha set Type_Id=" & ToInt(MalkIDTx.Text, 0) & ",Estrha_Id=" & ToInt(WorkYear, 0) & ", " & _
+            "Malk=" & ToInt(BranchId, 0) & ", " & _
+            "Malk_No='" & SqlText(AqarNoTx.Text) & "', Aqar='" & SqlText(AqarNamATx.Text) & "', Sakn='" & SqlText(SakNoTx.Text) & "', Estrha_Dat=" & FormatDate(DatTx.Text, "yyyy/MM/dd") & ",Dat_txt='" & SqlText(DatTx.Text) & "'," & _
             "Aqar_Stat='" & SqlText(AqarStatCB.Text) & "',Waghh='" & SqlText(WaghhCB.Text) & "',Tashteb_Typ='" & SqlText(TashtebTypCB.Text) & "',Aqar_Age='" & SqlText(AqarAgeTx.Text) & "'," & _
-            "Som_Pric='" & QOmIT2SrgwF(SomPricTx.Text) & "',Egar_Pric='" & QOmIT2SrgwF(EgarPricTx.Text) & "',Vat_Tax='" & QOmIT2SrgwF(VatTaxTx.Text) & "',Shmal_Tol='" & QOmIT2SrgwF(ShmalTolTx.Text) & "'," & _
-            "Gnob_Tol='" & QOmIT2SrgwF(GnobTolTx.Text) & "',Shrq_Tol='" & QOmIT2SrgwF(ShrqTolTx.Text) & "',Grb_Tol='" & QOmIT2SrgwF(GrbTolTx.Text) & "',Mesah='" & QOmIT2SrgwF(MesahTx.Text) & "'," & _
-            "Nom_Add=" & l0OITBmKRam(NomAddTx.Text, 0) & ",Mdakhl_Add=" & l0OITBmKRam(MdakhlAddTx.Text, 0) & ",Matabkh_Add=" & l0OITBmKRam(MatabkhAddTx.Text, 0) & ",Hamamat_Add=" & l0OITBmKRam(HamamatAddTx.Text, 0) & "," & _
-            "Estrha_Typ='" & SqlText(EstrhaTypCB.Text) & "',Brkat_Sbaha='" & FoIITTUOLEv(BrkatSbahaCB.Checked) & "',Tasreh='" & FoIITTUOLEv(TasrehCB.Checked) & "',Mlab='" & FoIITTUOLEv(MlabCB.Checked) & "',Hadiqa='" & FoIITTUOLEv(HadiqaCB.Checked) & "'," & _
+            "Som_Pric='" & ToDbl(SomPricTx.Text) & "',Egar_Pric='" & ToDbl(EgarPricTx.Text) & "',Vat_Tax='" & ToDbl(VatTaxTx.Text) & "',Shmal_Tol='" & ToDbl(ShmalTolTx.Text) & "'," & _
+            "Gnob_Tol='" & ToDbl(GnobTolTx.Text) & "',Shrq_Tol='" & ToDbl(ShrqTolTx.Text) & "',Grb_Tol='" & ToDbl(GrbTolTx.Text) & "',Mesah='" & ToDbl(MesahTx.Text) & "'," & _
+            "Nom_Add=" & ToInt(NomAddTx.Text, 0) & ",Mdakhl_Add=" & ToInt(MdakhlAddTx.Text, 0) & ",Matabkh_Add=" & ToInt(MatabkhAddTx.Text, 0) & ",Hamamat_Add=" & ToInt(HamamatAddTx.Text, 0) & "," & _
+            "Estrha_Typ='" & SqlText(EstrhaTypCB.Text) & "',Brkat_Sbaha='" & BoolToInt(BrkatSbahaCB.Checked) & "',Tasreh='" & BoolToInt(TasrehCB.Checked) & "',Mlab='" & BoolToInt(MlabCB.Checked) & "',Hadiqa='" & BoolToInt(HadiqaCB.Checked) & "'," & _
             "Eqamah='" & SqlText(DeptmanTx.Text) & "',Eqamah_Des='" & SqlText(DeptWmanTx.Text) & "',Loction='" & SqlText(LoctionTx.Text) & "',Nots='" & SqlText(NotsTx.Text) & "',Adres='" & SqlText(AdresATx.Text) & "'," & _
-            "Country_Id=" & l0OITBmKRam(CountryCb.SelectedValue, 0) & ",City_Id=" & l0OITBmKRam(CityCb.SelectedValue, 0) & ",Agar='" & SqlText(AqarGhrdTX.Text) & "' Where Estrha_Id=" & l0OITBmKRam(AqarIDTx.Text, 0)
+            "Country_Id=" & ToInt(CountryCb.SelectedValue, 0) & ",City_Id=" & ToInt(CityCb.SelectedValue, 0) & ",Agar='" & SqlText(AqarGhrdTX.Text) & "' Where Estrha_Id=" & ToInt(AqarIDTx.Text, 0)
             ' A rename is carried to the child tables, which link by name through Sakn. Old names
             ' of 2 characters or fewer are skipped, so a blank name does not rewrite rows whose
             ' Sakn is empty.
@@ -185,7 +185,7 @@ Partial Public Class Estrha
             End If
             saveResult = query.RunDml(sqlCmd, False)
 
-            If saveResult = "فشل الحفظ" Then PSXIlxnffrn(True, False) : YIAayY7HJLq().EndEdit() Else MsgBox(saveResult, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, My.Forms.MainAqar.Text)
+            If saveResult = "Record(s) Updated" Then SetNavigator(True, False) : KismAqarTblBindingSource.EndEdit() Else MsgBox(saveResult, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, My.Forms.MainAqar.Text)
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, My.Forms.MainAqar.Text)
@@ -196,12 +196,12 @@ Partial Public Class Estrha
         Try
 
 
-            If BFind.Text = "بحث" Then
-                Yh6ITS3cTP9("بحث عن عميل رئيسي حسب كود اسم العملية الجارية " & ByEIJ2G4YE5, "FindCustmer", "CustFindStrp")
+            If BFind.Text = "بحث (F)" Then
+                ShowBrowse("بحث عن عميل رئيسي حسب كود اسم العملية الجارية " & WorkYear, "FindCustmer", "CustFindStrp")
                 If My.Forms.CustBros.DialogResult = System.Windows.Forms.DialogResult.OK Then
                     ' Moves the binding to the first row whose Type_id matches the chosen client.
-                    Dim rowIndex As Integer = YIAayY7HJLq().Find("Type_id", gg7IJJ25XRh)
-                    YIAayY7HJLq().Position = rowIndex
+                    Dim rowIndex As Integer = KismAqarTblBindingSource.Find("Type_id", SelectedCustId)
+                    KismAqarTblBindingSource.Position = rowIndex
                 End If
             End If
         Catch ex As Exception

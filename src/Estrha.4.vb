@@ -4,39 +4,39 @@ Partial Public Class Estrha
     Private SqlTxt As String
     Private Result As String
 
-    Private Sub FormatAll(e As System.Object, n As System.EventArgs)
+    Private Sub FormatAll(e As System.Object, n As System.EventArgs) Handles KismAqarTblBindingSource.PositionChanged
         On Error Resume Next
-        SomPricTx.Text = FormatNumber(ToNum(SomPricTx.Text), 2)
-        EgarPricTx.Text = FormatNumber(ToNum(EgarPricTx.Text), 2)
-        VatTaxTx.Text = FormatNumber(ToNum(VatTaxTx.Text), 2)
-        EgarNoTaxTx.Text = FormatNumber(ToNum(EgarNoTaxTx.Text), 2)
+        SomPricTx.Text = FormatNumber(ToDbl(SomPricTx.Text), 2)
+        EgarPricTx.Text = FormatNumber(ToDbl(EgarPricTx.Text), 2)
+        VatTaxTx.Text = FormatNumber(ToDbl(VatTaxTx.Text), 2)
+        EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text), 2)
         If MoagrahCB.Checked Then
-            SetMoagrah(True)
+            SetAkdState(True)
         Else
-            SetMoagrah(False)
+            SetAkdState(False)
         End If
     End Sub
 
-    Private Sub Estrha_KeyPress(e As System.Object, n As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Estrha_KeyPress(e As System.Object, n As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         On Error Resume Next
         Select Case ActiveControl.Name
             Case "SomPricTx", "EgarPricTx"
-                KeyFilter(n, "")
+                DigitsOnly(n, "")
             Case "MoagrahCB", "HadiqaCB", "MlabCB", "BrkatSbahaCB", "MoktbCB", "nakliyaCB", "EmlakCB", "eslakatCB"
-                KeyFilter(n, Chr(13) + Chr(10))
+                DigitsOnly(n, Chr(13) + Chr(10))
         End Select
     End Sub
 
     Private Sub BDelt_Click(e As System.Object, n As System.EventArgs) Handles BDelt.Click
         Try
             Result = "ÊVrüh"
-            ShowMsg(My.Resources.Áa9 + AqarNamATx.Text, False, True, MsgIcons.DeleteIcon(), Color.Red)
+            ShowMessage(My.Resources.Áa9 + AqarNamATx.Text, False, True, My.Resources.MsgError, Color.Red)
             If My.Forms.DialogMsg.DialogResult = Windows.Forms.DialogResult.OK Then
-                SqlTxt = My.Resources.Efdm0 & Replace(AqarIDTx.Text, "'", "''") & My.Resources.Azm9Z & Replace(AqarIDTx.Text, "'", "''") & My.Resources.Bzm1W & UserID & My.Resources.Ahm8 & BranchID & My.Resources.Ahm8 & ValOf(AqarIDTx.Text, 0) & My.Resources.Lxm4 & Now() & My.Resources.Awm3 & Replace(Text, "'", "''") & My.Resources.Awm3 & Replace(AqarNoTx.Text, "'", "''") & My.Resources.Biqd6 & Replace(AqarNamATx.Text, "'", "''") & My.Resources.Biqd6 & Replace(EgarPricTx.Text, "'", "''") & My.Resources.Bkqd6
+                SqlTxt = My.Resources.Efdm0 & Replace(AqarIDTx.Text, "'", "''") & My.Resources.Azm9Z & Replace(AqarIDTx.Text, "'", "''") & My.Resources.Bzm1W & DataModule.LoginUserNo & My.Resources.Ahm8 & BranchID & My.Resources.Ahm8 & ToInt(AqarIDTx.Text, 0) & My.Resources.Lxm4 & Now() & My.Resources.Awm3 & Replace(Text, "'", "''") & My.Resources.Awm3 & Replace(AqarNoTx.Text, "'", "''") & My.Resources.Biqd6 & Replace(AqarNamATx.Text, "'", "''") & My.Resources.Biqd6 & Replace(EgarPricTx.Text, "'", "''") & My.Resources.Bkqd6
                 Result = Qry.RunDml(SqlTxt, False)
                 If Result = "ÊVrüh" Then
-                    BindSrc().RemoveCurrent()
-                    If BindSrc().Count = 0 Then BNew.PerformClick()
+                    KismAqarTblBindingSource.RemoveCurrent()
+                    If KismAqarTblBindingSource.Count = 0 Then BNew.PerformClick()
                 Else
                     MsgBox(Result, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, My.Forms.MainAqar.Text)
                 End If
@@ -48,9 +48,9 @@ Partial Public Class Estrha
 
     Private Sub BPrnt_Click(e As System.Object, n As System.EventArgs) Handles BPrnt.Click
         Try
-            AlbumAqarID = ValOf(AqarIDTx.Text, 0)
-            EstrhaNo = "2674"
-            AlbumMalkID = ValOf(MalkIDTx.Text, 0)
+            ItemID = ToInt(AqarIDTx.Text, 0)
+            TypID = "2674"
+            MalkID = ToInt(MalkIDTx.Text, 0)
             Dim frm As New AlbumAll()
             frm.ShowDialog()
 
@@ -61,7 +61,7 @@ Partial Public Class Estrha
 
     Private Sub SomPricTx_Validated(e As System.Object, n As System.EventArgs) Handles SomPricTx.Validated
         On Error Resume Next
-        SomPricTx.Text = FormatNumber(ToNum(SomPricTx.Text), 2)
+        SomPricTx.Text = FormatNumber(ToDbl(SomPricTx.Text), 2)
     End Sub
 
     Private Sub MalkNew_Click(e As System.Object, n As System.EventArgs) Handles MalkNew.Click
@@ -76,16 +76,16 @@ Partial Public Class Estrha
     Private Sub SomPricTx_TextChanged(e As System.Object, n As System.EventArgs) Handles SomPricTx.TextChanged
         Try
             If Not BSav.Enabled Then
-                SomPricTx.Text = FormatNumber(ToNum(SomPricTx.Text), 2)
+                SomPricTx.Text = FormatNumber(ToDbl(SomPricTx.Text), 2)
             End If
         Catch ex As Exception
         End Try
     End Sub
     Private Sub BLoction_Click(e As System.Object, n As System.EventArgs) Handles BLoction.Click
-        LastLoction(LoctionTx)
+        SelectMapLocation(LoctionTx)
     End Sub
     Private Sub BLoction1_Click(e As System.Object, n As System.EventArgs) Handles BLoction1.Click
-        RefLoction(AdresATx, CityCb, CountryCb)
+        OpenMap(AdresATx, CityCb, CountryCb)
     End Sub
 
     Private Sub CountryCb_SelectionChangeCommitted(e As System.Object, n As System.EventArgs) Handles CountryCb.SelectionChangeCommitted
@@ -93,11 +93,11 @@ Partial Public Class Estrha
             Dim tmp As New Countries
             If CountryCb.SelectedValue = -1 Then
                 tmp.ShowDialog()
-                Ds().Countries.Rows.Clear()
-                CountriesDa().Fill(Ds().Countries)
-                CountryCb.SelectedValue = tmp.LstBx.Item("ã", tmp.BindSrc().Position).Value
+                AqarElecDataSet.Countries.Rows.Clear()
+                MalkTableAdapter.Fill(AqarElecDataSet.Countries)
+                CountryCb.SelectedValue = tmp.LstBx.Item("ã", tmp.FormBS.Position).Value
             End If
-            CitiesBs().Filter = "ã=" & CountryCb.SelectedValue & "Ê"
+            BeldBindingSource.Filter = "ã=" & CountryCb.SelectedValue & "Ê"
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, My.Forms.MainAqar.Text)
         End Try
@@ -107,11 +107,11 @@ Partial Public Class Estrha
         Try
             Dim tmp As New Cities
             If CityCb.SelectedValue = -1 Then
-                tmp.BindSrc().Filter = "ã=" & CountryCb.SelectedValue
+                tmp.FormBS.Filter = "ã=" & CountryCb.SelectedValue
                 tmp.ShowDialog()
-                Ds().Cities.Rows.Clear()
-                CitiesDa().Fill(Ds().Cities)
-                CityCb.SelectedValue = tmp.LstBx.Item("ã", tmp.BindSrc().Position).Value
+                AqarElecDataSet.Cities.Rows.Clear()
+                HistoryEstrhatTableAdapter1.Fill(AqarElecDataSet.Cities)
+                CityCb.SelectedValue = tmp.LstBx.Item("ã", tmp.FormBS.Position).Value
             End If
         Catch ex As Exception
 
@@ -155,36 +155,36 @@ Partial Public Class Estrha
     End Sub
 
     Private Sub LoadEstrha()
-        Ds().Estrha.Rows.Clear()
-        EstrhaDa().SelectCommand.Connection = Conn
-        EstrhaDa().SelectCommand.CommandText = My.Resources.Afj7Z + FormWhere("2674") + My.Resources.Agj3F & UserID & idestra
-        EstrhaDa().Fill(Ds().Estrha)
+        AqarElecDataSet.Estrha.Rows.Clear()
+        EstrhatTableAdapter.SelectCommand.Connection = Conn
+        EstrhatTableAdapter.SelectCommand.CommandText = My.Resources.Afj7Z + TopRowsSql("2674") + My.Resources.Agj3F & DataModule.LoginUserNo & idestra
+        EstrhatTableAdapter.Fill(AqarElecDataSet.Estrha)
     End Sub
 
-    Private Sub Estrha_Load(e As System.Object, n As System.EventArgs)
+    Private Sub Estrha_Load(e As System.Object, n As System.EventArgs) Handles MyBase.Load
         Try
-            CountriesDa().SelectCommand.Connection = Conn
-            CitiesDa().SelectCommand.Connection = Conn
-            CitiesDa().SelectCommand.CommandText = My.Resources.Odp7mvwk
-            CountriesDa().SelectCommand.CommandText = My.Resources.Ofp9o
-            CountriesDa().Fill(Ds().Countries)
-            CitiesDa().Fill(Ds().Cities)
+            MalkTableAdapter.SelectCommand.Connection = Conn
+            HistoryEstrhatTableAdapter1.SelectCommand.Connection = Conn
+            HistoryEstrhatTableAdapter1.SelectCommand.CommandText = My.Resources.Odp7mvwk
+            MalkTableAdapter.SelectCommand.CommandText = My.Resources.Ofp9o
+            MalkTableAdapter.Fill(AqarElecDataSet.Countries)
+            HistoryEstrhatTableAdapter1.Fill(AqarElecDataSet.Cities)
             BNew.Enabled = False : BEdt.Enabled = False : BDelt.Enabled = False : BFind.Enabled = False : Tnql.Enabled = False : BPrnt.Enabled = False
-            ViowRowLbl.Text = ViewRowText("2674")
+            ViowRowLbl.Text = PrintValue("2674")
             LoadEstrha()
-            SetButtons(True, False)
+            SetNavigator(True, False)
             If MoagrahCB.Checked Then
-                SetMoagrah(True)
+                SetAkdState(True)
             Else
-                SetMoagrah(False)
+                SetAkdState(False)
             End If
-            If BindSrc().Count = 0 Then
+            If KismAqarTblBindingSource.Count = 0 Then
                 BNew.PerformClick()
             Else
-                BindSrc().Position = BindSrc().Count
+                KismAqarTblBindingSource.Position = KismAqarTblBindingSource.Count
             End If
-            TaxEgarLb.Text = My.Resources.Oeqd2gy9h & VatRate & My.Resources.Oily2tp
-            EgarNoTaxTx.Text = FormatNumber(ToNum(EgarPricTx.Text) - ToNum(VatTaxTx.Text), 2)
+            TaxEgarLb.Text = My.Resources.Oeqd2gy9h & VatPercent & My.Resources.Oily2tp
+            EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarPricTx.Text) - ToDbl(VatTaxTx.Text), 2)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, My.Forms.MainAqar.Text)
         End Try
@@ -193,8 +193,8 @@ Partial Public Class Estrha
     Private Sub EgarPricTx_TextChanged(e As System.Object, n As System.EventArgs) Handles EgarPricTx.TextChanged
         Try
             If Not BSav.Enabled Then
-                EgarPricTx.Text = FormatNumber(ToNum(EgarPricTx.Text), 2)
-                EgarNoTaxTx.Text = FormatNumber(ToNum(EgarPricTx.Text) - ToNum(VatTaxTx.Text), 2)
+                EgarPricTx.Text = FormatNumber(ToDbl(EgarPricTx.Text), 2)
+                EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarPricTx.Text) - ToDbl(VatTaxTx.Text), 2)
             End If
         Catch ex As Exception
         End Try
@@ -202,7 +202,7 @@ Partial Public Class Estrha
 
     Private Sub EgarPricTx_Validated(e As System.Object, n As System.EventArgs) Handles EgarPricTx.Validated
         On Error Resume Next
-        EgarPricTx.Text = FormatNumber(ToNum(EgarPricTx.Text), 2)
+        EgarPricTx.Text = FormatNumber(ToDbl(EgarPricTx.Text), 2)
 
     End Sub
 

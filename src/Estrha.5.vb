@@ -1,22 +1,22 @@
 Partial Public Class Estrha
     Inherits Form
 
-    Private ReadOnly n9sIamL4fLH As ClssQyery
+    Private ReadOnly n9sIamL4fLH As New ClssQyery
 
     Private Sub EgarNoTaxTx_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles EgarNoTaxTx.TextChanged
         Try
             ' Outside edit mode (save button disabled) the text is only reformatted to two
             ' decimals. VAT and total are recomputed only while editing.
             If Not BSav.Enabled Then
-                EgarNoTaxTx.Text = FormatNumber(ValidNum(EgarNoTaxTx.Text), 2)
+                EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text), 2)
             Else
                 ' Example: rent 1000 with VatTaxVal 15 gives VAT 150.00 and a total of 1,150.00.
                 ' CDbl throws on empty or non-numeric text, and the empty Catch then leaves both
                 ' fields unchanged.
-                VatTaxTx.Text = FormatNumber(ValidNum(CStr(CDbl(EgarNoTaxTx.Text) * (VatTaxVal / 100))), 2)
+                VatTaxTx.Text = FormatNumber(ToDbl(CStr(CDbl(EgarNoTaxTx.Text) * (VatPercent / 100))), 2)
                 ' Setting VatTaxTx above already raises its TextChanged, which sets this total
                 ' too. The same sum is repeated here.
-                EgarPricTx.Text = FormatNumber(ValidNum(EgarNoTaxTx.Text) + ValidNum(VatTaxTx.Text), 2)
+                EgarPricTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text) + ToDbl(VatTaxTx.Text), 2)
             End If
         Catch ex As Exception
 
@@ -25,16 +25,16 @@ Partial Public Class Estrha
 
     Private Sub EgarNoTaxTx_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles EgarNoTaxTx.Validated
         On Error Resume Next
-        EgarNoTaxTx.Text = FormatNumber(ValidNum(EgarNoTaxTx.Text), 2)
+        EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text), 2)
     End Sub
 
     Private Sub VatTaxTx_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles VatTaxTx.TextChanged
         Try
             ' Only the total follows a hand-edited VAT while editing. The rent is left as typed.
             If Not BSav.Enabled Then
-                VatTaxTx.Text = FormatNumber(ValidNum(VatTaxTx.Text), 2)
+                VatTaxTx.Text = FormatNumber(ToDbl(VatTaxTx.Text), 2)
             Else
-                EgarPricTx.Text = FormatNumber(ValidNum(EgarNoTaxTx.Text) + ValidNum(VatTaxTx.Text), 2)
+                EgarPricTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text) + ToDbl(VatTaxTx.Text), 2)
             End If
         Catch ex As Exception
 
@@ -44,7 +44,7 @@ Partial Public Class Estrha
 
     Private Sub VatTaxTx_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles VatTaxTx.Validated
         On Error Resume Next
-        VatTaxTx.Text = FormatNumber(ValidNum(VatTaxTx.Text), 2)
+        VatTaxTx.Text = FormatNumber(ToDbl(VatTaxTx.Text), 2)
     End Sub
 
     ''' <summary>
@@ -99,27 +99,27 @@ Partial Public Class Estrha
             ' property, its owner, the VAT and the total price. Otherwise it opens filtered by the
             ' shown contract number.
             If Not MoagrahCB.Checked Then
-                P1.typidx = IMJIJbGpLRK(AqdEgar)
-                bTENantHD = True
-                P1.AqarIdAkod = l0OITBmKRam(AqarIDTx.Text, 0)
+                P1.typidx = CalendarIndex(AqdEgar)
+                PresetAkod = True
+                P1.AqarIdAkod = ToInt(AqarIDTx.Text, 0)
                 P1.TypAkod = "AqarTb"
                 P1.AqarNoAkod = AqarNoTx.Text
                 P1.AqarNamAkod = AqarNamATx.Text
                 ' Multi-property key is type, id and a trailing bar, e.g. "AqarTb" and id 12 give
                 ' "AqarTb12|".
                 P1.AqarIdMultiAkod = P1.TypAkod & CStr(P1.AqarIdAkod) & "|"
-                P1.MalkIdAkod = l0OITBmKRam(MalkIDTx.Text, 0)
+                P1.MalkIdAkod = ToInt(MalkIDTx.Text, 0)
                 P1.MalkNoAkod = MalkNoTx.Text
                 P1.MalkNamAkod = MalkNamATx.Text
                 P1.MultiAkod = 1
-                P1.VatTaxAkod = (ValidNum(VatTaxTx.Text))
-                P1.PricEgarAkod = (ValidNum(EgarPricTx.Text))
+                P1.VatTaxAkod = (ToDbl(VatTaxTx.Text))
+                P1.PricEgarAkod = (ToDbl(EgarPricTx.Text))
             End If
             P1.ShowDialog()
             ' Re-read after the dialog closes, so the checkbox and labels follow whatever was
             ' saved or removed there. An empty result means no contract for this property at the
             ' current status.
-            Dim AkdNo As String = n9sIamL4fLH.TxtFn("SELECT Max(AkodNoCod) FROM AkodTb INNER JOIN EstrhaTb ON AkodTb.AkodNoCod =EstrhaTb.EstrhaNoCod where EstrhaTb.StatCod=" & CStr(ByEIJ2G4YE5) & " and EstrhaTb.AqarIDCod=" & CStr(l0OITBmKRam(AqarIDTx.Text, 0)) & "", False)
+            Dim AkdNo As String = n9sIamL4fLH.TxtFn("SELECT Max(AkodNoCod) FROM AkodTb INNER JOIN EstrhaTb ON AkodTb.AkodNoCod =EstrhaTb.EstrhaNoCod where EstrhaTb.StatCod=" & CStr(WorkYear) & " and EstrhaTb.AqarIDCod=" & CStr(ToInt(AqarIDTx.Text, 0)) & "", False)
 
             If Trim(AkdNo).Length > 0 Then
                 MoagrahCB.Checked = True
@@ -146,13 +146,13 @@ Partial Public Class Estrha
         Try
             ' The count is stored under section "Estrha", key "AqarTb" before the wait form runs.
             ' 0 is what the All item passes.
-            aP4IJMm0OkN.WriteString("Estrha", "AqarTb", CStr(l0OITBmKRam(CStr(rowCount), 0)))
-            Using wfrm As New WaitForm(AddressOf IMYIlVOYa5P)
+            AppIni.WriteString("Estrha", "AqarTb", CStr(ToInt(CStr(rowCount), 0)))
+            Using wfrm As New WaitForm(AddressOf LoadEstrha)
                 wfrm.ShowDialog(Me)
             End Using
-            ViowRowLbl.Text = dx2IJZkj7j5("AqarTb")
+            ViowRowLbl.Text = PrintValue("AqarTb")
             ' After reloading, the view moves to the last record.
-            YIAayY7HJLq().MoveLast()
+            KismAqarTblBindingSource.MoveLast()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information Or MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
@@ -194,18 +194,18 @@ Partial Public Class Estrha
     End Sub
 
     Private Sub RB_Mstagry_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RB_Mstagry.Click
-        uowIJsNMxR9("ikdibSsm", "AqarTb")
+        PrintCustomerBills("ikdibSsm", "AqarTb")
     End Sub
 
     Private Sub RB_Mosafat_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RB_Mosafat.Click
         Try
-            FrmRepV.QTuFsJ7iCM6.SelectCommand.CommandText = "select * FROM Rep_QryB WHERE  DaysQry0>=0 " & Now.ToString(UnHIJ0oCD5G) & "and ShowDate=" & mXqITtGKXhl(Now, UnHIJ0oCD5G) & " and StatCod=" & CStr(ByEIJ2G4YE5)
+            FrmRepV.CompanyAdapter.SelectCommand.CommandText = "select * FROM Rep_QryB WHERE  DaysQry0>=0 " & Now.ToString(DateFmt) & "and ShowDate=" & ToHijri(Now, DateFmt) & " and StatCod=" & CStr(WorkYear)
             ' Selects rows where any of the three day counts lies between 1 and 89.
-            Dim WhereQ As String = "((DaysQry0<90 AndAlso DaysQry0>0) OrElse (DaysQry30<90 AndAlso DaysQry30>0) OrElse (DaysQry60<90 AndAlso DaysQry60>0))" & CStr(gg7IJJ25XRh)
-            gZEITpKuKO2("((DaysQry0<90 AndAlso DaysQry0>0) OrElse (DaysQry30<90 AndAlso DaysQry30>0) OrElse (DaysQry60<90 AndAlso DaysQry60>0))", 0, "AqarTb", "ElecRepQryRep_ID", WhereQ, FrmRepV.uRFabLZUbe3.Estrha,
+            Dim WhereQ As String = "((DaysQry0<90 AndAlso DaysQry0>0) OrElse (DaysQry30<90 AndAlso DaysQry30>0) OrElse (DaysQry60<90 AndAlso DaysQry60>0))" & CStr(SelectedCustId)
+            ShowReport("((DaysQry0<90 AndAlso DaysQry0>0) OrElse (DaysQry30<90 AndAlso DaysQry30>0) OrElse (DaysQry60<90 AndAlso DaysQry60>0))", 0, "AqarTb", "ElecRepQryRep_ID", WhereQ, FrmRepV.ReportDataSet.Estrha,
             "تقرير الإنتهاء", True)
         Catch ex As Exception
-            dEQIT5RDK3l(ex.Message)
+            ShowReportError(ex.Message)
         End Try
 
     End Sub

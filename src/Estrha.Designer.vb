@@ -1061,12 +1061,12 @@ Partial Class Estrha
         '
         'BeldBindingSource
         '
-        Me.BeldBindingSource.DataMember = "Beld"
+        Me.BeldBindingSource.DataMember = "Cities"
         Me.BeldBindingSource.DataSource = Me.AqarElecDataSet
         '
         'DwlahBindingSource
         '
-        Me.DwlahBindingSource.DataMember = "Dwlah"
+        Me.DwlahBindingSource.DataMember = "Countries"
         Me.DwlahBindingSource.DataSource = Me.AqarElecDataSet
         '
         'AqarIDTx

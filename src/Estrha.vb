@@ -32,7 +32,7 @@ Partial Public Class Estrha
     ''' class. Until then it is Nothing, so any call on it before that throws
     ''' NullReferenceException.
     ''' </summary>
-    Private ReadOnly Qry As ClssQyery
+    Private ReadOnly Qry As New ClssQyery
     ''' <summary>
     ''' Class-level Dim fields are Private. These strings start as Nothing, not as an empty string.
     ''' </summary>

@@ -5,12 +5,12 @@ Public Class EstrhaDGV
             ' Fill adds to the existing rows, so clearing first stops a reload keeping rows the
             ' new query drops.
             AqareDS.Estrha.Rows.Clear()
-            Me.FormTA.SelectCommand.Connection = My.Forms.Main.strConnection
-            Me.FormTA.SelectCommand.CommandText = My.Forms.Main.sql
+            Me.FormTA.SelectCommand.Connection = Conn
+            Me.FormTA.SelectCommand.CommandText = RepSql
             Me.FormTA.Fill(Me.AqareDS.Estrha)
             ArodDGV.ColumnHeadersDefaultCellStyle.Font = New Font("Droid Arabic Kufi", 12, FontStyle.Regular)
         Catch ex As Exception
-            MsgBox(ex.Message, vbDefaultButton1 + vbInformation + vbMsgBoxRight, Main.MainAqar.Text)
+            MsgBox(ex.Message, vbDefaultButton1 + vbInformation + vbMsgBoxRight, MainAqar.Text)
         End Try
 
     End Sub
@@ -22,8 +22,8 @@ Public Class EstrhaDGV
                 Dim dlg As Estrha
                 dlg = New Estrha()
                 Dim id As Integer
-                id = Main.secure(ArodDGV.Item("AqarID", e.RowIndex).Value, 0)
-                dlg.idestra = "where(Estrha.AqarID=" & id
+                id = ToInt(ArodDGV.Item("AqarID", e.RowIndex).Value, 0)
+                dlg.idestra = " AND AqarID=" & id
                 dlg.ShowDialog()
             End If
 
@@ -33,7 +33,7 @@ Public Class EstrhaDGV
 
     Private Sub MostadmeshAmknaDGV_Sorted(sender As Object, e As EventArgs) Handles ArodDGV.Sorted
         ' Stores the sort, e.g. "Mesah Descending", for later queries.
-        Main.order = ArodDGV.SortedColumn.DataPropertyName & " " & Replace(ArodDGV.SortOrder.ToString, "SortOrder.", "")
+        RepSubSql = ArodDGV.SortedColumn.DataPropertyName & " " & Replace(ArodDGV.SortOrder.ToString, "SortOrder.", "")
     End Sub
 
 

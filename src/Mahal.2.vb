@@ -7,8 +7,9 @@ Imports ExcelDataReader
 Partial Public Class Mahal
     Inherits System.Windows.Forms.Form
 
-    Private ReadOnly Qry As ClssQyery
+    Private ReadOnly Qry As New ClssQyery
     Private AqarNoOldTx As String
+    Private ReadOnly OpenImg As New OpenFileDialog
     Private STMahl As String
     Private MuntqSrch As String
 
@@ -19,15 +20,15 @@ Partial Public Class Mahal
     Private Sub EnableForm(ByVal e As Boolean, ByVal n As Boolean) 'الكنترولز الخاصة بالفورم 
         Try
             ' Without privilege 117 the form closes whatever mode is requested.
-            If Not UserPrivs.Contains("117") Then Close()
-            If UserPrivs.Contains("118") Then BNew.Enabled = e
-            If UserPrivs.Contains("120") Then BEdt.Enabled = e
-            If UserPrivs.Contains("122") Then BDelt.Enabled = e
-            If UserPrivs.Contains("123") Then
+            If Not SettForm.SignAqar.Contains("117") Then Close()
+            If SettForm.SignAqar.Contains("118") Then BNew.Enabled = e
+            If SettForm.SignAqar.Contains("120") Then BEdt.Enabled = e
+            If SettForm.SignAqar.Contains("122") Then BDelt.Enabled = e
+            If SettForm.SignAqar.Contains("123") Then
                 BFind.Enabled = e
                 Tnql.Enabled = e
             End If
-            If UserPrivs.Contains("125") Then BPrnt.Enabled = e
+            If SettForm.SignAqar.Contains("125") Then BPrnt.Enabled = e
 
             BSav.Enabled = n
             BReport.Enabled = e
@@ -65,14 +66,14 @@ Partial Public Class Mahal
                 OpenImg.Filter = ""
             Else
                 OpenImg.Filter = "ملفات صور (*.jpg;*.jpeg;*.png)| *.jpg;*.jpeg;*.png|" &
-                    "All Files (*.*)|*.*" & Amaer(CStr(CountryCb.SelectedValue), 0) & "ID="
+                    "All Files (*.*)|*.*" & ToInt(CStr(CountryCb.SelectedValue), 0) & "ID="
             End If
             CityCb.SelectedValue = country
             ' Clearing and refilling the Mahal table would lose the typed activity text, so it is
             ' saved first and put back afterwards.
             STMahl = NshatMahalCB.Text
-            Data_Set.Mahal.Rows.Clear()
-            MdrbMahal.Fill(Data_Set.Mahal)
+            AqarElecDataSet1.Mahal.Rows.Clear()
+            OleDbDataAdapter11.Fill(AqarElecDataSet1.Mahal)
             NshatMahalCB.Text = STMahl
         Catch ex As Exception
         End Try
@@ -84,17 +85,17 @@ Partial Public Class Mahal
         Try
             ' Reads the highest unit number for this owner in the current domain. It runs before
             ' AddNew, which would clear the bound fields.
-            Dim str As String = Qry.TxtFn("Select Max(AqarNo) from D002Mahal where MalkID=" & Amaer(AmaerIDTx.Text, 0) & " and Domain='" & CuDomain & "'", False)
+            Dim str As String = Qry.TxtFn("Select Max(AqarNo) from D002Mahal where MalkID=" & ToInt(AmaerIDTx.Text, 0) & " and Domain='" & WorkYear & "'", False)
             ' Area, price and owner ID are captured here and written back after AddNew so the new
             ' unit starts with the same values.
-            Dim sompric As Double = TVal(EgarPricTx.Text)
-            Dim mesah As Double = TVal(MesahTx.Text)
-            Dim amaerid As Integer = Amaer(AmaerIDTx.Text, 0)
-            MuntqSrch = ""
-            MD.AddNew()
+            Dim sompric As Double = ToDbl(EgarPricTx.Text)
+            Dim mesah As Double = ToDbl(MesahTx.Text)
+            Dim amaerid As Integer = ToInt(AmaerIDTx.Text, 0)
+            CusNameNo = ""
+            MahalBindingSource.AddNew()
             AqarStatCB.Text = "متاح"
             Add_New.Text = "اضافة جديد"
-            AqarNoOldTx = ""
+            CusNo = ""
             AqarNoTx.Focus()
             EnableForm(False, True)
             MesahTx.Text = mesah
@@ -102,7 +103,7 @@ Partial Public Class Mahal
             AmaerIDTx.Text = amaerid
             ' NumPart's result is replaced by that number plus one. For example, if it yields "12"
             ' from "A12", the new number is "A13".
-            AqarNoTx.Text = Replace(str, NumPart(str), Amaer(NumPart(str), 0) + 1)
+            AqarNoTx.Text = Replace(str, ExtractNumber(str), ToInt(ExtractNumber(str), 0) + 1)
         Catch
             ' Any failure in the lookup or numbering starts the numbering at 1.
             AqarNoTx.Text = 1
@@ -113,9 +114,9 @@ Partial Public Class Mahal
     Private Sub MoagrahCB_CheckedChanged(ByVal e As Object, ByVal n As EventArgs) Handles MoagrahCB.CheckedChanged
         Try
             If MoagrahCB.Checked = True Then
-                AlyoKhyar(True)
+                FldsEptyAkod(True)
             ElseIf MoagrahCB.Checked = False Then
-                AlyoKhyar(False)
+                FldsEptyAkod(False)
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
@@ -123,9 +124,9 @@ Partial Public Class Mahal
     End Sub
     Private Sub MalkBros_Click(ByVal e As Object, ByVal n As EventArgs) Handles MalkBros.Click
         Try
-            FrmCust("CustOrigin=1 and Domain='" & CuDomain, "Cust_ID", "FullName")
+            ShowBrowse("CustOrigin=1 and Domain='" & WorkYear, "Cust_ID", "FullName")
             ' SelID is taken only when the picker was confirmed.
-            If CustBros.DialogResult = DialogResult.OK Then AmaerIDTx.Text = SelID
+            If CustBros.DialogResult = DialogResult.OK Then AmaerIDTx.Text = SelectedCustId
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
@@ -134,9 +135,9 @@ Partial Public Class Mahal
 
     Private Sub BEdt_Click(ByVal e As Object, ByVal n As EventArgs) Handles BEdt.Click
         Try
-            MuntqSrch = AmarNamTx.Text & "  في المحلة " & NshatMahalCB.Text & " رقم " & AqarNoTx.Text
+            CusNameNo = AmarNamTx.Text & "  في المحلة " & NshatMahalCB.Text & " رقم " & AqarNoTx.Text
             ' Keeps the number from before the edit. A new entry leaves this empty.
-            AqarNoOldTx = AqarNoTx.Text
+            CusNo = AqarNoTx.Text
             EnableForm(False, True)
             Add_New.Text = "تعديل"
             AqdEgar.Enabled = False
@@ -162,11 +163,11 @@ Partial Public Class Mahal
     Private Sub BExt_Click(ByVal e As Object, ByVal n As EventArgs) Handles BExt.Click
         Try
             If BExt.Text = "الغاء" Then
-                MD.CancelEdit()
+                MahalBindingSource.CancelEdit()
                 EnableForm(True, False)
                 ' If cancelling leaves no rows, for example after abandoning the only new entry,
                 ' the form closes.
-                If MD.Count = 0 Then
+                If MahalBindingSource.Count = 0 Then
                     Close()
                 End If
             Else
@@ -177,7 +178,7 @@ Partial Public Class Mahal
         End Try
     End Sub
 
-    Private Sub Mahal_KeyDown(ByVal e As Object, ByVal n As KeyEventArgs)
+    Private Sub Mahal_KeyDown(ByVal e As Object, ByVal n As KeyEventArgs) Handles Me.KeyDown
         On Error Resume Next
         Select Case n.KeyCode
             Case Keys.Enter

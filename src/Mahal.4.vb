@@ -3,9 +3,9 @@ Partial Public Class Mahal
 
     Private Sub BPrnt_Click(sender As Object, e As EventArgs) Handles BPrnt.Click
         Try
-            AlbumAqarID = TxtNum(AqarIDTx.Text, 0)
-            AlbumTyp = "Mahal"
-            AlbumMalkID = TxtNum(MalkIDTx.Text, 0)
+            ItemID = ToInt(AqarIDTx.Text, 0)
+            TypID = "Mahal"
+            MalkID = ToInt(MalkIDTx.Text, 0)
             Dim FormAmaer As New AlbumAll
             FormAmaer.ShowDialog()
 
@@ -19,7 +19,7 @@ Partial Public Class Mahal
         ' Any error leaves the text as typed.
         On Error Resume Next
 
-        SomPricTx.Text = FormatNumber(Num(SomPricTx.Text), 2)
+        SomPricTx.Text = FormatNumber(ToDbl(SomPricTx.Text), 2)
     End Sub
 
     Private Sub BAmaer_Click(sender As Object, e As EventArgs) Handles MalkNew.Click
@@ -28,7 +28,7 @@ Partial Public Class Mahal
             FormAmaer.ShowDialog()
             ' The owner list is refilled after the owner screen closes, so a newly added owner can
             ' be picked.
-            AmaerTbl.Fill(DataSt.Amaer)
+            OleDbDataAdapter14.Fill(AqarElecDataSet.Amaer)
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
@@ -40,7 +40,7 @@ Partial Public Class Mahal
     Private Sub SomPricTx_TextChanged(sender As Object, e As EventArgs) Handles SomPricTx.TextChanged
         Try
             If BSav.Enabled = False Then
-                SomPricTx.Text = FormatNumber(Num(SomPricTx.Text), 2)
+                SomPricTx.Text = FormatNumber(ToDbl(SomPricTx.Text), 2)
             End If
 
         Catch ex As Exception
@@ -49,18 +49,18 @@ Partial Public Class Mahal
     End Sub
 
     Private Sub BLoction_Click(sender As Object, e As EventArgs) Handles BLoction.Click
-        SenderAdrs(LoctionTx)
+        SelectMapLocation(LoctionTx)
     End Sub
 
     Private Sub BLoction1_Click(sender As Object, e As EventArgs) Handles BLoction1.Click
-        FullAdrs(AdresATx, CityCb, CountryCb)
+        OpenMap(AdresATx, CityCb, CountryCb)
     End Sub
 
     Private Sub CountryCb_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles CountryCb.SelectionChangeCommitted
         Try
 
             ' The image picker lists only files whose names contain the selected country value.
-            OpnFil1.Filter = "الملفات الصورية|*" & CountryCb.SelectedValue & "*صورة العلم *"
+            OpenImg.Filter = "الملفات الصورية|*" & CountryCb.SelectedValue & "*صورة العلم *"
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
@@ -69,30 +69,30 @@ Partial Public Class Mahal
 
     Private Sub RefMahal()
 
-        DataSt.Mahal.Rows.Clear()
-        Mahaltbl.SelectCommand.Connection = Connecting
+        AqarElecDataSet.Mahal.Rows.Clear()
+        OleDbDataAdapter11.SelectCommand.Connection = Conn
         ' idmhl is appended raw after the AqarID test. It must be empty or begin with a further
         ' condition, such as " AND ...".
-        Mahaltbl.SelectCommand.CommandText = "SELECT * FROM " & TblNam("Mahal") & " WHERE AqarID = " & CStr(PropID) & idmhl
-        Mahaltbl.Fill(DataSt.Mahal)
+        OleDbDataAdapter11.SelectCommand.CommandText = "SELECT * FROM " & TopRowsSql("Mahal") & " WHERE AqarID = " & CStr(DataModule.LoginUserNo) & idmhl
+        OleDbDataAdapter11.Fill(AqarElecDataSet.Mahal)
 
     End Sub
 
-    Private Sub Mahal_Load(sender As Object, e As EventArgs)
+    Private Sub Mahal_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            DataSt.Amaer.Rows.Clear()
-            AmaerTbl.SelectCommand.Connection = Connecting
-            NatonTbl.SelectCommand.Connection = Connecting
-            CityTbl.SelectCommand.Connection = Connecting
-            AmaerTbl.SelectCommand.CommandText = "SELECT * FROM Amaer Where Del =  False ORDER BY ListNo"
-            CityTbl.SelectCommand.CommandText = "SELECT * FROM City ORDER BY GENNAM"
-            NatonTbl.SelectCommand.CommandText = "SELECT * FROM Naton ORDER BY ListNo"
-            gencyCbTbl.SelectCommand.Connection = Connecting
-            gencyCbTbl.SelectCommand.CommandText = "SELECT * FROM gencyCb Order By LNGMTBID"
+            AqarElecDataSet.Amaer.Rows.Clear()
+            OleDbDataAdapter14.SelectCommand.Connection = Conn
+            OleDbDataAdapter7.SelectCommand.Connection = Conn
+            OleDbDataAdapter13.SelectCommand.Connection = Conn
+            OleDbDataAdapter14.SelectCommand.CommandText = "SELECT * FROM Amaer Where Del =  False ORDER BY ListNo"
+            OleDbDataAdapter13.SelectCommand.CommandText = "SELECT * FROM City ORDER BY GENNAM"
+            OleDbDataAdapter7.SelectCommand.CommandText = "SELECT * FROM Naton ORDER BY ListNo"
+            OleDbDataAdapter15.SelectCommand.Connection = Conn
+            OleDbDataAdapter15.SelectCommand.CommandText = "SELECT * FROM gencyCb Order By LNGMTBID"
 
-            NatonTbl.Fill(DataSt.Countries)
-            CityTbl.Fill(DataSt.Cities)
-            AmaerTbl.Fill(DataSt.Amaer)
+            OleDbDataAdapter7.Fill(AqarElecDataSet.Countries)
+            OleDbDataAdapter13.Fill(AqarElecDataSet.Cities)
+            OleDbDataAdapter14.Fill(AqarElecDataSet.Amaer)
 
             BNew.Enabled = False
             BEdt.Enabled = False
@@ -101,10 +101,10 @@ Partial Public Class Mahal
             Tnql.Enabled = False
             BPrnt.Enabled = False
 
-            ViowRowLbl.Text = RowsCnt("Mahal")
+            ViowRowLbl.Text = PrintValue("Mahal")
             Call RefMahal()
 
-            BtnsEptyFld(True, False)
+            EnableForm(True, False)
             If MoagrahCB.Checked = True Then
                 FldsEptyAkod(True)
             Else
@@ -112,14 +112,14 @@ Partial Public Class Mahal
             End If
             ' An empty shop list starts a new record at once. Otherwise the position is set to
             ' Count, which selects the last row.
-            If BndDatSor.Count = 0 Then
+            If MahalBindingSource.Count = 0 Then
                 BNew.PerformClick()
             Else
-                BndDatSor.Position = BndDatSor.Count
+                MahalBindingSource.Position = MahalBindingSource.Count
             End If
-            TaxEgarLb.Text = "(سعر الإيجار يشمل ضريبة " & CStr(TaxVat) & "٪)"
+            TaxEgarLb.Text = "(سعر الإيجار يشمل ضريبة " & CStr(VatPercent) & "٪)"
             ' The rent includes tax, so the net shown on load is rent minus VAT.
-            EgarNoTaxTx.Text = FormatNumber(Num(EgarPricTx.Text) - Num(VatTaxTx.Text), 2)
+            EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarPricTx.Text) - ToDbl(VatTaxTx.Text), 2)
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
@@ -129,7 +129,7 @@ Partial Public Class Mahal
 
     Private Sub AqarIDTx_TextChanged(sender As Object, e As EventArgs) Handles AmaerIDTx.TextChanged
         ' Photos are filtered by the owner id. Non-numeric text falls back to 0.
-        PropImg.Filter = "AmaerId = " & CStr(TxtNum(AmaerIDTx.Text, 0))
+        AqarBindingSource.Filter = "AmaerId = " & CStr(ToInt(AmaerIDTx.Text, 0))
     End Sub
 
     Private Sub MasadCB_CheckedChanged(sender As Object, e As EventArgs) Handles MasadCB.CheckedChanged
@@ -147,8 +147,8 @@ Partial Public Class Mahal
             ' While browsing (BSav disabled), the amounts are only reformatted to two decimals.
             ' Recalculation happens only while a record is being edited.
             If BSav.Enabled = False Then
-                EgarPricTx.Text = FormatNumber(Num(EgarPricTx.Text), 2)
-                EgarNoTaxTx.Text = FormatNumber(Num(EgarPricTx.Text) - Num(VatTaxTx.Text), 2)
+                EgarPricTx.Text = FormatNumber(ToDbl(EgarPricTx.Text), 2)
+                EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarPricTx.Text) - ToDbl(VatTaxTx.Text), 2)
             End If
         Catch ex As Exception
 
@@ -158,21 +158,21 @@ Partial Public Class Mahal
     Private Sub EgarPricTx_Validated(sender As Object, e As EventArgs) Handles EgarPricTx.Validated
         On Error Resume Next
 
-        EgarPricTx.Text = FormatNumber(Num(EgarPricTx.Text), 2)
+        EgarPricTx.Text = FormatNumber(ToDbl(EgarPricTx.Text), 2)
     End Sub
 
     Private Sub EgarNoTaxTx_TextChanged(sender As Object, e As EventArgs) Handles EgarNoTaxTx.TextChanged
         Try
             If BSav.Enabled = False Then
-                EgarNoTaxTx.Text = FormatNumber(Num(EgarNoTaxTx.Text), 2)
+                EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text), 2)
             Else
                 ' While editing, the net amount drives the other two: VAT is net times TaxVat
                 ' percent, and the rent is net plus VAT. For example, with a net of 1000 and
                 ' TaxVat 15, VAT becomes 150.00 and rent 1150.00.
-                VatTaxTx.Text = FormatNumber(Num(CStr(CDbl(EgarNoTaxTx.Text) * (TaxVat / 100))), 2)
+                VatTaxTx.Text = FormatNumber(ToDbl(CStr(CDbl(EgarNoTaxTx.Text) * (VatPercent / 100))), 2)
                 ' Setting the rent here does not loop back, because the rent handler only acts
                 ' while BSav is disabled.
-                EgarPricTx.Text = FormatNumber(Num(EgarNoTaxTx.Text) + Num(VatTaxTx.Text), 2)
+                EgarPricTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text) + ToDbl(VatTaxTx.Text), 2)
             End If
         Catch ex As Exception
 
@@ -182,16 +182,16 @@ Partial Public Class Mahal
     Private Sub EgarNoTaxTx_Validated(sender As Object, e As EventArgs) Handles EgarNoTaxTx.Validated
         On Error Resume Next
 
-        EgarNoTaxTx.Text = FormatNumber(Num(EgarNoTaxTx.Text), 2)
+        EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text), 2)
     End Sub
 
     Private Sub VatTaxTx_TextChanged(sender As Object, e As EventArgs) Handles VatTaxTx.TextChanged
         Try
             If BSav.Enabled = False Then
-                VatTaxTx.Text = FormatNumber(Num(VatTaxTx.Text), 2)
+                VatTaxTx.Text = FormatNumber(ToDbl(VatTaxTx.Text), 2)
             Else
                 ' Editing VAT directly keeps the net as it is and moves only the rent.
-                EgarPricTx.Text = FormatNumber(Num(EgarNoTaxTx.Text) + Num(VatTaxTx.Text), 2)
+                EgarPricTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text) + ToDbl(VatTaxTx.Text), 2)
             End If
         Catch ex As Exception
 
@@ -201,7 +201,7 @@ Partial Public Class Mahal
     Private Sub VatTaxTx_Validated(sender As Object, e As EventArgs) Handles VatTaxTx.Validated
         On Error Resume Next
 
-        VatTaxTx.Text = FormatNumber(Num(VatTaxTx.Text), 2)
+        VatTaxTx.Text = FormatNumber(ToDbl(VatTaxTx.Text), 2)
 
     End Sub
 
@@ -250,19 +250,19 @@ Partial Public Class Mahal
             ' Shop, owner and amount details are prefilled only when no lease is tied yet.
             ' Otherwise the screen opens filtered on the shown lease number.
             If MoagrahCB.Checked = False Then
-                FormAkod.typidx = TSender(AqdEgar)
-                AqdYarbat = True
-                FormAkod.AqarIdAkod = TxtNum(AqarIDTx.Text, 0)
+                FormAkod.typidx = CalendarIndex(AqdEgar)
+                PresetAkod = True
+                FormAkod.AqarIdAkod = ToInt(AqarIDTx.Text, 0)
                 FormAkod.TypAkod = "Mahal"
                 FormAkod.AqarNoAkod = AqarNoTx.Text
                 FormAkod.AqarNamAkod = AmarNamTx.Text & " - عمارة " & NshatMahalCB.Text & " - " & AqarNoTx.Text
                 FormAkod.AqarIdMultiAkod = FormAkod.TypAkod & CStr(FormAkod.AqarIdAkod) & " - التسلسل: "
-                FormAkod.MalkIdAkod = TxtNum(MalkIDTx.Text, 0)
+                FormAkod.MalkIdAkod = ToInt(MalkIDTx.Text, 0)
                 FormAkod.MalkNoAkod = MalkNoTx.Text
                 FormAkod.MalkNamAkod = MalkNamATx.Text
                 FormAkod.MultiAkod = 1
-                FormAkod.VatTaxAkod = Num(VatTaxTx.Text)
-                FormAkod.PricEgarAkod = Num(EgarPricTx.Text)
+                FormAkod.VatTaxAkod = ToDbl(VatTaxTx.Text)
+                FormAkod.PricEgarAkod = ToDbl(EgarPricTx.Text)
 
             End If
 
@@ -273,7 +273,7 @@ Partial Public Class Mahal
             ' The lease state comes from a fresh query after the contract screen closes, not from
             ' that screen's result. A lease tied to this property and shop marks the shop leased
             ' and shows the lease number. Otherwise the tie is cleared.
-            idAkd = Qry.TxtFn("AND Akod.property_id = " & CStr(PropID) & " AND Akod.AqarID = " & CStr(TxtNum(AqarIDTx.Text, 0)) & "", False)
+            idAkd = Qry.TxtFn("AND Akod.property_id = " & CStr(DataModule.LoginUserNo) & " AND Akod.AqarID = " & CStr(ToInt(AqarIDTx.Text, 0)) & "", False)
 
             If Trim(idAkd).Length > 0 Then
                 MoagrahCB.Checked = True
@@ -300,14 +300,14 @@ Partial Public Class Mahal
         Try
             ' The chosen report number is stored under Reports/Mahal before the list reloads. The
             ' menu items pass 1 or 5.
-            Sitng.WriteString("Reports", "Mahal", CStr(TxtNum(CStr(e), 0)))
+            AppIni.WriteString("Reports", "Mahal", CStr(ToInt(CStr(e), 0)))
             ' The reload runs behind a modal wait form owned by this form. After that, the row
             ' count is refreshed and the last row is selected.
             Using WaitForm As New WaitForm(AddressOf RefMahal)
                 WaitForm.ShowDialog(Me)
             End Using
-            ViowRowLbl.Text = RowsCnt("Mahal")
-            BndDatSor.MoveLast()
+            ViowRowLbl.Text = PrintValue("Mahal")
+            MahalBindingSource.MoveLast()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try

@@ -520,7 +520,7 @@ Partial Class Mahal
         'Label40
         '
         Label40.AutoSize = True
-        Label40.BackColor = Power_CyraLix94.Mycolor11
+        Label40.BackColor = Global.ZenmeRix.My.Resources.Resources.Bottom_BackClr
         Label40.Dock = System.Windows.Forms.DockStyle.Fill
         Label40.Location = New System.Drawing.Point(1, 1)
         Label40.Margin = New System.Windows.Forms.Padding(1)
@@ -533,7 +533,7 @@ Partial Class Mahal
         'Label41
         '
         Label41.AutoSize = True
-        Label41.BackColor = Power_CyraLix94.Mycolor11
+        Label41.BackColor = Global.ZenmeRix.My.Resources.Resources.Bottom_BackClr
         Label41.Dock = System.Windows.Forms.DockStyle.Fill
         Label41.Location = New System.Drawing.Point(246, 1)
         Label41.Margin = New System.Windows.Forms.Padding(1)
@@ -602,7 +602,7 @@ Partial Class Mahal
         '
         Me.Tol_Btn.AddNewItem = Nothing
         Me.Tol_Btn.AutoSize = False
-        Me.Tol_Btn.BackColor = Power_CyraLix94.Mycolor3
+        Me.Tol_Btn.BackColor = Global.ZenmeRix.My.Resources.Resources.Tol_Bottnav_BackClr
         Me.Tol_Btn.BindingSource = Me.MahalBindingSource
         Me.Tol_Btn.CountItem = Nothing
         Me.Tol_Btn.DeleteItem = Nothing
@@ -641,7 +641,7 @@ Partial Class Mahal
         'BNew
         '
         Me.BNew.Enabled = False
-        Me.BNew.ForeColor = Power_CyraLix94.Mycolor1
+        Me.BNew.ForeColor = Global.ZenmeRix.My.Resources.Resources.Tol_Tol_Btn_ForClr
         Me.BNew.Image = CType(resources.GetObject("BNew.Image"), System.Drawing.Image)
         Me.BNew.Name = "BNew"
         Me.BNew.RightToLeftAutoMirrorImage = True
@@ -651,7 +651,7 @@ Partial Class Mahal
         'BSav
         '
         Me.BSav.Enabled = False
-        Me.BSav.ForeColor = Power_CyraLix94.Mycolor1
+        Me.BSav.ForeColor = Global.ZenmeRix.My.Resources.Resources.Tol_Tol_Btn_ForClr
         Me.BSav.Image = CType(resources.GetObject("BSav.Image"), System.Drawing.Image)
         Me.BSav.Name = "BSav"
         Me.BSav.Size = New System.Drawing.Size(82, 49)
@@ -665,7 +665,7 @@ Partial Class Mahal
         'BEdt
         '
         Me.BEdt.Enabled = False
-        Me.BEdt.ForeColor = Power_CyraLix94.Mycolor1
+        Me.BEdt.ForeColor = Global.ZenmeRix.My.Resources.Resources.Tol_Tol_Btn_ForClr
         Me.BEdt.Image = CType(resources.GetObject("BEdt.Image"), System.Drawing.Image)
         Me.BEdt.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.BEdt.Name = "BEdt"
@@ -680,7 +680,7 @@ Partial Class Mahal
         'BDelt
         '
         Me.BDelt.Enabled = False
-        Me.BDelt.ForeColor = Power_CyraLix94.Mycolor1
+        Me.BDelt.ForeColor = Global.ZenmeRix.My.Resources.Resources.Tol_Tol_Btn_ForClr
         Me.BDelt.Image = CType(resources.GetObject("BDelt.Image"), System.Drawing.Image)
         Me.BDelt.Name = "BDelt"
         Me.BDelt.RightToLeftAutoMirrorImage = True
@@ -695,7 +695,7 @@ Partial Class Mahal
         'BFind
         '
         Me.BFind.Enabled = False
-        Me.BFind.ForeColor = Power_CyraLix94.Mycolor1
+        Me.BFind.ForeColor = Global.ZenmeRix.My.Resources.Resources.Tol_Tol_Btn_ForClr
         Me.BFind.Image = CType(resources.GetObject("BFind.Image"), System.Drawing.Image)
         Me.BFind.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.BFind.Name = "BFind"
@@ -710,7 +710,7 @@ Partial Class Mahal
         'BPrnt
         '
         Me.BPrnt.Enabled = False
-        Me.BPrnt.ForeColor = Power_CyraLix94.Mycolor1
+        Me.BPrnt.ForeColor = Global.ZenmeRix.My.Resources.Resources.Tol_Tol_Btn_ForClr
         Me.BPrnt.Image = CType(resources.GetObject("BPrnt.Image"), System.Drawing.Image)
         Me.BPrnt.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.BPrnt.Name = "BPrnt"
@@ -720,7 +720,7 @@ Partial Class Mahal
         'BExt
         '
         Me.BExt.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
-        Me.BExt.ForeColor = Power_CyraLix94.Mycolor1
+        Me.BExt.ForeColor = Global.ZenmeRix.My.Resources.Resources.Tol_Tol_Btn_ForClr
         Me.BExt.Image = CType(resources.GetObject("BExt.Image"), System.Drawing.Image)
         Me.BExt.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.BExt.Name = "BExt"
@@ -741,7 +741,7 @@ Partial Class Mahal
         'BReport
         '
         Me.BReport.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RB_Mstagry, Me.RB_Mosafat})
-        Me.BReport.ForeColor = Power_CyraLix94.Mycolor1
+        Me.BReport.ForeColor = Global.ZenmeRix.My.Resources.Resources.Tol_Tol_Btn_ForClr
         Me.BReport.Image = Global.ZenmeRix.My.Resources.Resources.Common_File_icon
         Me.BReport.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.BReport.Name = "BReport"
@@ -765,14 +765,14 @@ Partial Class Mahal
         Me.Add_New.AutoSize = False
         Me.Add_New.Enabled = False
         Me.Add_New.Font = New System.Drawing.Font("Tahoma", 10.0!, System.Drawing.FontStyle.Bold)
-        Me.Add_New.ForeColor = Power_CyraLix94.Mycolor1
+        Me.Add_New.ForeColor = Global.ZenmeRix.My.Resources.Resources.Tol_Tol_Btn_ForClr
         Me.Add_New.Name = "Add_New"
         Me.Add_New.Size = New System.Drawing.Size(100, 22)
         '
         'Tnql
         '
         Me.Tnql.AddNewItem = Nothing
-        Me.Tnql.BackColor = Power_CyraLix94.Mycolor3
+        Me.Tnql.BackColor = Global.ZenmeRix.My.Resources.Resources.Tol_Bottnav_BackClr
         Me.Tnql.BindingSource = Me.MahalBindingSource
         Me.Tnql.CountItem = Me.ToolStripLabel1
         Me.Tnql.CountItemFormat = "من {0}"
@@ -797,7 +797,7 @@ Partial Class Mahal
         'ToolStripLabel1
         '
         Me.ToolStripLabel1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ToolStripLabel1.ForeColor = Power_CyraLix94.Mycolor1
+        Me.ToolStripLabel1.ForeColor = Global.ZenmeRix.My.Resources.Resources.Tol_Tol_Btn_ForClr
         Me.ToolStripLabel1.Name = "ToolStripLabel1"
         Me.ToolStripLabel1.Size = New System.Drawing.Size(49, 22)
         Me.ToolStripLabel1.Text = "من {0}"
@@ -830,10 +830,10 @@ Partial Class Mahal
         'ToolStripTextBox1
         '
         Me.ToolStripTextBox1.AccessibleName = "Place"
-        Me.ToolStripTextBox1.BackColor = Power_CyraLix94.Mycolor3
+        Me.ToolStripTextBox1.BackColor = Global.ZenmeRix.My.Resources.Resources.Tol_Bottnav_BackClr
         Me.ToolStripTextBox1.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.ToolStripTextBox1.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold)
-        Me.ToolStripTextBox1.ForeColor = Power_CyraLix94.Mycolor1
+        Me.ToolStripTextBox1.ForeColor = Global.ZenmeRix.My.Resources.Resources.Tol_Tol_Btn_ForClr
         Me.ToolStripTextBox1.Name = "ToolStripTextBox1"
         Me.ToolStripTextBox1.Size = New System.Drawing.Size(115, 25)
         Me.ToolStripTextBox1.Text = " "
@@ -865,7 +865,7 @@ Partial Class Mahal
         '
         'ToolStripLabel2
         '
-        Me.ToolStripLabel2.ForeColor = Power_CyraLix94.Mycolor1
+        Me.ToolStripLabel2.ForeColor = Global.ZenmeRix.My.Resources.Resources.Tol_Tol_Btn_ForClr
         Me.ToolStripLabel2.Name = "ToolStripLabel2"
         Me.ToolStripLabel2.Size = New System.Drawing.Size(84, 22)
         Me.ToolStripLabel2.Text = "عدد السجلات :"
@@ -874,7 +874,7 @@ Partial Class Mahal
         '
         Me.TSDViowRow.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
         Me.TSDViowRow.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TSMAll, Me.TSM1000, Me.TSM500, Me.TSM100, Me.TSM50, Me.TSM25, Me.TSM10, Me.TSM5, Me.TSM1})
-        Me.TSDViowRow.ForeColor = Power_CyraLix94.Mycolor1
+        Me.TSDViowRow.ForeColor = Global.ZenmeRix.My.Resources.Resources.Tol_Tol_Btn_ForClr
         Me.TSDViowRow.Image = CType(resources.GetObject("TSDViowRow.Image"), System.Drawing.Image)
         Me.TSDViowRow.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.TSDViowRow.Name = "TSDViowRow"
@@ -938,19 +938,19 @@ Partial Class Mahal
         '
         'ViowRowLbl
         '
-        Me.ViowRowLbl.ForeColor = Power_CyraLix94.Mycolor1
+        Me.ViowRowLbl.ForeColor = Global.ZenmeRix.My.Resources.Resources.Tol_Tol_Btn_ForClr
         Me.ViowRowLbl.Name = "ViowRowLbl"
         Me.ViowRowLbl.Size = New System.Drawing.Size(16, 22)
         Me.ViowRowLbl.Text = " "
         '
         'AqarBindingSource
         '
-        Me.AqarBindingSource.DataMember = "Aqar"
+        Me.AqarBindingSource.DataMember = "Amaer"
         Me.AqarBindingSource.DataSource = Me.AqarElecDataSet
         '
         'TashtebTypCB
         '
-        Me.TashtebTypCB.BackColor = Power_CyraLix94.Mycolor11
+        Me.TashtebTypCB.BackColor = Global.ZenmeRix.My.Resources.Resources.Bottom_BackClr
         Me.TashtebTypCB.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MahalBindingSource, "TypTshtib", True))
         Me.TashtebTypCB.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.TashtebTypCB.FormattingEnabled = True
@@ -964,7 +964,7 @@ Partial Class Mahal
         '
         'NshatMahalCB
         '
-        Me.NshatMahalCB.BackColor = Power_CyraLix94.Mycolor11
+        Me.NshatMahalCB.BackColor = Global.ZenmeRix.My.Resources.Resources.Bottom_BackClr
         Me.NshatMahalCB.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MahalBindingSource, "NshatMahalR", True))
         Me.NshatMahalCB.DataSource = Me.NshatMahalBindingSource
         Me.NshatMahalCB.DisplayMember = "NshatMahalR"
@@ -990,7 +990,7 @@ Partial Class Mahal
         '
         'WaghhCB
         '
-        Me.WaghhCB.BackColor = Power_CyraLix94.Mycolor11
+        Me.WaghhCB.BackColor = Global.ZenmeRix.My.Resources.Resources.Bottom_BackClr
         Me.WaghhCB.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MahalBindingSource, "Waghah", True))
         Me.WaghhCB.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.WaghhCB.FormattingEnabled = True
@@ -1040,7 +1040,7 @@ Partial Class Mahal
         '
         'AqarStatCB
         '
-        Me.AqarStatCB.BackColor = Power_CyraLix94.Mycolor11
+        Me.AqarStatCB.BackColor = Global.ZenmeRix.My.Resources.Resources.Bottom_BackClr
         Me.AqarStatCB.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MahalBindingSource, "AqarStat", True))
         Me.AqarStatCB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.AqarStatCB.FlatStyle = System.Windows.Forms.FlatStyle.Popup
@@ -1089,7 +1089,7 @@ Partial Class Mahal
         '
         'EgarPricTx
         '
-        Me.EgarPricTx.BackColor = Power_CyraLix94.Mycolor11
+        Me.EgarPricTx.BackColor = Global.ZenmeRix.My.Resources.Resources.Bottom_BackClr
         Me.EgarPricTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MahalBindingSource, "Egar", True))
         Me.EgarPricTx.Dock = System.Windows.Forms.DockStyle.Fill
         Me.EgarPricTx.Location = New System.Drawing.Point(1, 53)
@@ -1104,7 +1104,7 @@ Partial Class Mahal
         'TaxEgarLb
         '
         Me.TaxEgarLb.AutoSize = True
-        Me.TaxEgarLb.BackColor = Power_CyraLix94.Mycolor11
+        Me.TaxEgarLb.BackColor = Global.ZenmeRix.My.Resources.Resources.Bottom_BackClr
         Me.TaxEgarLb.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TaxEgarLb.Location = New System.Drawing.Point(141, 1)
         Me.TaxEgarLb.Margin = New System.Windows.Forms.Padding(1)
@@ -1147,7 +1147,7 @@ Partial Class Mahal
         '
         'KahrbaadadTx
         '
-        Me.KahrbaadadTx.BackColor = Power_CyraLix94.Mycolor11
+        Me.KahrbaadadTx.BackColor = Global.ZenmeRix.My.Resources.Resources.Bottom_BackClr
         Me.KahrbaadadTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MahalBindingSource, "KhardAdd", True))
         Me.KahrbaadadTx.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.KahrbaadadTx.FormattingEnabled = True
@@ -1250,7 +1250,7 @@ Partial Class Mahal
         '
         'CityCb
         '
-        Me.CityCb.BackColor = Power_CyraLix94.Mycolor11
+        Me.CityCb.BackColor = Global.ZenmeRix.My.Resources.Resources.Bottom_BackClr
         Me.CityCb.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.AqarBindingSource, "CityName", True))
         Me.CityCb.DataSource = Me.CitiesTableBindingSource
         Me.CityCb.DisplayMember = "CityName"
@@ -1267,15 +1267,15 @@ Partial Class Mahal
         '
         'CitiesTableBindingSource
         '
-        Me.CitiesTableBindingSource.DataMember = "CitiesTable"
+        Me.CitiesTableBindingSource.DataMember = "Cities"
         Me.CitiesTableBindingSource.DataSource = Me.AqarElecDataSet
         '
         'BLoction1
         '
-        Me.BLoction1.BackColor = Power_CyraLix94.Mycolor3
+        Me.BLoction1.BackColor = Global.ZenmeRix.My.Resources.Resources.Tol_Bottnav_BackClr
         Me.BLoction1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.BLoction1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!, System.Drawing.FontStyle.Bold)
-        Me.BLoction1.ForeColor = Power_CyraLix94.Mycolor1
+        Me.BLoction1.ForeColor = Global.ZenmeRix.My.Resources.Resources.Tol_Tol_Btn_ForClr
         Me.BLoction1.Image = CType(resources.GetObject("BLoction1.Image"), System.Drawing.Image)
         Me.BLoction1.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.BLoction1.Location = New System.Drawing.Point(183, 203)
@@ -1288,7 +1288,7 @@ Partial Class Mahal
         '
         'CountryCb
         '
-        Me.CountryCb.BackColor = Power_CyraLix94.Mycolor11
+        Me.CountryCb.BackColor = Global.ZenmeRix.My.Resources.Resources.Bottom_BackClr
         Me.CountryCb.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.AqarBindingSource, "Country", True))
         Me.CountryCb.DataSource = Me.CountryTableBindingSource
         Me.CountryCb.DisplayMember = "CountryName"
@@ -1305,15 +1305,15 @@ Partial Class Mahal
         '
         'CountryTableBindingSource
         '
-        Me.CountryTableBindingSource.DataMember = "CountryTable"
+        Me.CountryTableBindingSource.DataMember = "Countries"
         Me.CountryTableBindingSource.DataSource = Me.AqarElecDataSet
         '
         'BLoction
         '
-        Me.BLoction.BackColor = Power_CyraLix94.Mycolor3
+        Me.BLoction.BackColor = Global.ZenmeRix.My.Resources.Resources.Tol_Bottnav_BackClr
         Me.BLoction.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.BLoction.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
-        Me.BLoction.ForeColor = Power_CyraLix94.Mycolor1
+        Me.BLoction.ForeColor = Global.ZenmeRix.My.Resources.Resources.Tol_Tol_Btn_ForClr
         Me.BLoction.Image = CType(resources.GetObject("BLoction.Image"), System.Drawing.Image)
         Me.BLoction.Location = New System.Drawing.Point(207, 203)
         Me.BLoction.Margin = New System.Windows.Forms.Padding(4, 2, 4, 2)
@@ -1430,10 +1430,10 @@ Partial Class Mahal
         '
         'MalkBros
         '
-        Me.MalkBros.BackColor = Power_CyraLix94.Mycolor3
+        Me.MalkBros.BackColor = Global.ZenmeRix.My.Resources.Resources.Tol_Bottnav_BackClr
         Me.MalkBros.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.MalkBros.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
-        Me.MalkBros.ForeColor = Power_CyraLix94.Mycolor1
+        Me.MalkBros.ForeColor = Global.ZenmeRix.My.Resources.Resources.Tol_Tol_Btn_ForClr
         Me.MalkBros.Image = CType(resources.GetObject("MalkBros.Image"), System.Drawing.Image)
         Me.MalkBros.Location = New System.Drawing.Point(28, 11)
         Me.MalkBros.Margin = New System.Windows.Forms.Padding(5, 3, 5, 3)
@@ -1444,10 +1444,10 @@ Partial Class Mahal
         '
         'MalkNew
         '
-        Me.MalkNew.BackColor = Power_CyraLix94.Mycolor3
+        Me.MalkNew.BackColor = Global.ZenmeRix.My.Resources.Resources.Tol_Bottnav_BackClr
         Me.MalkNew.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.MalkNew.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
-        Me.MalkNew.ForeColor = Power_CyraLix94.Mycolor1
+        Me.MalkNew.ForeColor = Global.ZenmeRix.My.Resources.Resources.Tol_Tol_Btn_ForClr
         Me.MalkNew.Location = New System.Drawing.Point(3, 11)
         Me.MalkNew.Margin = New System.Windows.Forms.Padding(5, 3, 5, 3)
         Me.MalkNew.Name = "MalkNew"
@@ -1687,11 +1687,11 @@ Partial Class Mahal
         '
         'AqdEgar
         '
-        Me.AqdEgar.BackColor = Power_CyraLix94.Mycolor3
+        Me.AqdEgar.BackColor = Global.ZenmeRix.My.Resources.Resources.Tol_Bottnav_BackClr
         Me.AqdEgar.Dock = System.Windows.Forms.DockStyle.Fill
         Me.AqdEgar.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.AqdEgar.Font = New System.Drawing.Font("Tahoma", 10.0!, System.Drawing.FontStyle.Bold)
-        Me.AqdEgar.ForeColor = Power_CyraLix94.Mycolor1
+        Me.AqdEgar.ForeColor = Global.ZenmeRix.My.Resources.Resources.Tol_Tol_Btn_ForClr
         Me.AqdEgar.Location = New System.Drawing.Point(788, 1)
         Me.AqdEgar.Margin = New System.Windows.Forms.Padding(5, 1, 1, 1)
         Me.AqdEgar.Name = "AqdEgar"

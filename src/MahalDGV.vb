@@ -2,13 +2,13 @@ Public Class MahalDGV
     Private Sub MahalDGV_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             Me.AqareDS.Mahal.Rows.Clear()
-            Me.FormTA.SelectCommand.Connection = DbConnect1.con1
-            Me.FormTA.SelectCommand.CommandText = DbConnect1.strr
+            Me.FormTA.SelectCommand.Connection = Conn
+            Me.FormTA.SelectCommand.CommandText = RepSql
             Me.FormTA.Fill(Me.AqareDS.Mahal)
             ArodDGV.ColumnHeadersDefaultCellStyle.Font = New Font("Calibri", 12)
 
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, AqareMain.MainAqar.Text)
+            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
     End Sub
 
@@ -18,7 +18,7 @@ Public Class MahalDGV
             ' link columns, so reordering columns changes which clicks open the window.
             If e.ColumnIndex = 1 Or e.ColumnIndex = 2 Then
                 Dim NewN As New Mahal
-                NewN.idmhl = "0" & DbConnect1.aMaxInsert(ArodDGV("IqarID", e.RowIndex).Value, 0)
+                NewN.idmhl = " AND AqarID=" & ToInt(ArodDGV("IqarID", e.RowIndex).Value, 0)
                 NewN.ShowDialog()
             End If
         Catch ex As Exception
@@ -30,7 +30,7 @@ Public Class MahalDGV
     Private Sub ArodDGV_Sorted(sender As Object, e As EventArgs) Handles ArodDGV.Sorted
         ' Stores the column and order name, e.g. "PricEgar Descending"; an unsorted grid leaves
         ' only the column name.
-        DbConnect1.HowOstalarm = ArodDGV.SortedColumn.DataPropertyName & " " & Replace(ArodDGV.SortOrder.ToString, "None", "")
+        RepSubSql = ArodDGV.SortedColumn.DataPropertyName & " " & Replace(ArodDGV.SortOrder.ToString, "None", "")
     End Sub
 
 

@@ -3,30 +3,40 @@ Imports System.Threading
 Partial Public Class MainAqar
     Inherits System.Windows.Forms.Form
 
-    Dim ClsQuery As ClssQyery
+    Dim ClsQuery As New ClssQyery
+    Private Const Reg_Key_Name As String = "ElecSys"
+    Private Const ReadAlarmSetting As String = "Akap_End"
+    Private Const ReadDOFSetting As String = "Rkab_End"
+    Private Const ReadUserId As String = "UserId"
+    Private Const Reg_Key_Act As String = "CompanySetings"
+    Private Const ReadActCode As String = "progid"
+    Private Const ReadDataAct As String = "CompanySetings"
+    Private Const ReadKeyAct As String = "progid"
+    Private Const ReadDataBase As String = "CompanySetings"
+    Private Const ReadKeyBase As String = "progbase"
     Dim VersionDev As String
     Public Sub EsharViow()
         Try
             'Esahar----------------------------------
-            Dim AlarmAkd As Integer = CheckEsahar("")
-            Dim AlarmDOF As Integer = CheckEsaharDof("")
+            Dim AlarmAkd As Integer = W011A4mCiH5("")
+            Dim AlarmDOF As Integer = W011A4mCiH5("")
             ' With both alerts enabled, the contract title shrinks to 129 wide and the payment
             ' date moves to x=142, so both sit side by side. Otherwise the title takes the full
             ' 268 width.
-            If objSettings.GetInteger(Reg_Key_Name, ReadDOFSetting, 0) <> 0 And objSettings.GetInteger(Reg_Key_Name, ReadAlarmSetting, 0) <> 0 Then
+            If AppIni.GetInteger(Reg_Key_Name, ReadDOFSetting, 0) <> 0 And AppIni.GetInteger(Reg_Key_Name, ReadAlarmSetting, 0) <> 0 Then
                 TitlAkd.Size = New Size(129, 37)
                 DofDate.Location = New Point(142, 25)
             Else
                 TitlAkd.Size = New Size(268, 37)
                 DofDate.Location = New Point(5, 25)
             End If
-            If objSettings.GetInteger(Reg_Key_Name, ReadAlarmSetting, 0) <> 0 And AlarmAkd >= 1 Then
+            If AppIni.GetInteger(Reg_Key_Name, ReadAlarmSetting, 0) <> 0 And AlarmAkd >= 1 Then
                 AkdDat.Visible = True
                 TitlAkd.Visible = True
                 AkdPnl.Visible = True
-                ' The shown due date is today plus SetDataAkd days. For example, SetDataAkd = 7 on
+                ' The shown due date is today plus AkodDays days. For example, AkodDays = 7 on
                 ' the 1st shows the 8th.
-                AkdDat.Text = "تاريخ الإستحقاق: " & (Now.AddDays(SetDataAkd)).ToString(DateFormat)
+                AkdDat.Text = "تاريخ الإستحقاق: " & (Now.AddDays(AkodDays)).ToString(DateFmt)
                 TitlAkd.Text = "لديك " & AlarmAkd
                 ' This method never hides PnlEsharShow. Once an earlier call has shown it, it
                 ' stays visible and the sound below plays again.
@@ -36,11 +46,11 @@ Partial Public Class MainAqar
                 TitlAkd.Visible = False
                 AkdPnl.Visible = False
             End If
-            If objSettings.GetInteger(Reg_Key_Name, ReadDOFSetting, 0) <> 0 And AlarmDOF >= 1 Then
+            If AppIni.GetInteger(Reg_Key_Name, ReadDOFSetting, 0) <> 0 And AlarmDOF >= 1 Then
                 DofDate.Visible = True
                 TitlDof.Visible = True
                 DofPnl.Visible = True
-                DofDate.Text = "تاريخ الإستحقاق: " & (Now.AddDays(SetDataDof)).ToString(DateFormat)
+                DofDate.Text = "تاريخ الإستحقاق: " & (Now.AddDays(DofatDays)).ToString(DateFmt)
                 TitlDof.Text = "لديك " & AlarmDOF
                 PnlEsharShow.Visible = True
             Else
@@ -50,7 +60,7 @@ Partial Public Class MainAqar
             End If
             ' The trial panel is shown only when the stored activation code decrypts to an empty
             ' string. Nothing here hides it again.
-            If DecryptData(objSettings.GetString(Reg_Key_Act, ReadActCode, ""), "") = "" Then
+            If ClsConst.ReadIniString(AppIni.GetString(Reg_Key_Act, ReadActCode, ""), "") = "" Then
                 PnlTest.Visible = True
             End If
             If PnlEsharShow.Visible Then
@@ -59,10 +69,10 @@ Partial Public Class MainAqar
                 My.Computer.Audio.Play(My.Application.Info.DirectoryPath & "\resources\EsharNow.wav")
             End If
         Catch ex As Exception
-            MsgBox(ex.Message, vbRight + vbInformation + vbOKOnly, Text)
+            MsgBox(ex.Message, vbMsgBoxRight + vbInformation + vbOKOnly, Text)
         End Try
     End Sub
-    Private Sub UpFormMain(sender As System.Object, e As System.EventArgs)
+    Private Sub UpFormMain(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Try
             Me.Text = "ZenmeRix" & " Version: " & My.Application.Info.Version.ToString
             VersionDev = Replace(My.Application.Info.Version.ToString, ".", "")
@@ -90,36 +100,36 @@ Partial Public Class MainAqar
                 ' if the two network timestamps fall on different days.
                 If DateDiff(DateInterval.Day, Today, SettForm.GetDateNet(False)) > 180 Or DateDiff(DateInterval.Day, SettForm.UpToDateTimeNet(True), SettForm.UpToDateTimeNet(False)) <> 0 Then
                     SettForm.ActiveOnline = False
-                    objSettings.WriteInteger(Reg_Key_Name, ReadUserId, 0)
-                    OpenForm(New ActivPro)
+                    AppIni.WriteInteger(Reg_Key_Name, ReadUserId, 0)
+                    ShowControl(New ActivPro)
                     Panel1.Visible = False
                     HeadrBN.Visible = False
                     ' This branch clears the activation key. The branch below writes the notice
                     ' text into it instead.
-                    objSettings.WriteString(ReadDataAct, ReadKeyAct, "")
-                    objSettings.WriteString(ReadDataBase, ReadKeyBase, "")
-                    Notify("انتهت النسخة التجريبيه", False, False, My.Resources.Alert, Color.Red)
+                    AppIni.WriteString(ReadDataAct, ReadKeyAct, "")
+                    AppIni.WriteString(ReadDataBase, ReadKeyBase, "")
+                    ShowMessage("انتهت النسخة التجريبيه", False, False, My.Resources.Alert, Color.Red)
                     ' Leaving here skips the alarm thread. The branch below does not leave, so
                     ' alarms still load after it.
                     Exit Sub
                 ElseIf DateDiff(DateInterval.Day, SettForm.Verdate, SettForm.VerFdate) > 180 Then
                     SettForm.ActiveOnline = False
-                    objSettings.WriteInteger(Reg_Key_Name, ReadUserId, 0)
-                    OpenForm(New ActivPro)
+                    AppIni.WriteInteger(Reg_Key_Name, ReadUserId, 0)
+                    ShowControl(New ActivPro)
                     Panel1.Visible = False
                     HeadrBN.Visible = False
-                    objSettings.WriteString(ReadDataAct, ReadKeyAct, "انتهت النسخة التجريبيه")
-                    objSettings.WriteString(ReadDataBase, ReadKeyBase, "")
-                    Notify("انتهت النسخة التجريبيه", False, False, My.Resources.Alert, Color.Red)
+                    AppIni.WriteString(ReadDataAct, ReadKeyAct, "انتهت النسخة التجريبيه")
+                    AppIni.WriteString(ReadDataBase, ReadKeyBase, "")
+                    ShowMessage("انتهت النسخة التجريبيه", False, False, My.Resources.Alert, Color.Red)
                 End If
             Else
                 ' A newer remote version code forces the activation form, but startup still
                 ' continues to load alarms.
                 If compare > SettForm.VerCode Then
                     SettForm.ActiveOnline = False
-                    objSettings.WriteInteger(Reg_Key_Name, ReadUserId, 0)
-                    Notify("هناك تحديث جديد", False, False, My.Resources.Alert, Color.Red)
-                    OpenForm(New ActivPro)
+                    AppIni.WriteInteger(Reg_Key_Name, ReadUserId, 0)
+                    ShowMessage("هناك تحديث جديد", False, False, My.Resources.Alert, Color.Red)
+                    ShowControl(New ActivPro)
                     Panel1.Visible = False
                     HeadrBN.Visible = False
                 End If
@@ -129,35 +139,42 @@ Partial Public Class MainAqar
             th.Start()
         Catch ex As Exception
             ' Any startup failure hides the working area and falls back to the activation form.
-            OpenForm(New ActivPro)
+            ShowControl(New ActivPro)
             Panel1.Visible = False
             HeadrBN.Visible = False
-            MsgBox(ex.Message, vbRight + vbInformation + vbOKOnly, Text)
+            MsgBox(ex.Message, vbMsgBoxRight + vbInformation + vbOKOnly, Text)
         End Try
+    End Sub
+    ''' <summary>
+    ''' The alarm thread: the alarm panel and then the update check run on the form's thread.
+    ''' </summary>
+    Private Sub LoadAlarms()
+        Invoke(New MethodInvoker(AddressOf EsharViow))
+        Invoke(New MethodInvoker(AddressOf StartUpdateCheck))
     End Sub
     Private Sub HoveOver(Frm As UserControl, Btn As ToolStripButton)
         Try
             ' A white background marks the active section. Returning here stops repeated hovers
             ' from rebuilding its control.
             If Btn.BackColor = Color.White Then Return
-            MHom.BackColor = MenuBackCol
+            MHom.BackColor = NavBCol
             MHom.Image = My.Resources.home
-            MHom.ForeColor = Activecol
-            MAqar.BackColor = MenuBackCol
+            MHom.ForeColor = NavFCol
+            MAqar.BackColor = NavBCol
             MAqar.Image = My.Resources.home
-            MAqar.ForeColor = Activecol
-            MEgar.BackColor = MenuBackCol
+            MAqar.ForeColor = NavFCol
+            MEgar.BackColor = NavBCol
             MEgar.Image = My.Resources.home
-            MEgar.ForeColor = Activecol
-            MSand.BackColor = MenuBackCol
+            MEgar.ForeColor = NavFCol
+            MSand.BackColor = NavBCol
             MSand.Image = My.Resources.home
-            MSand.ForeColor = Activecol
-            MSerch.BackColor = MenuBackCol
+            MSand.ForeColor = NavFCol
+            MSerch.BackColor = NavBCol
             MSerch.Image = My.Resources.home
-            MSerch.ForeColor = Activecol
-            MSeting.BackColor = MenuBackCol
+            MSerch.ForeColor = NavFCol
+            MSeting.BackColor = NavBCol
             MSeting.Image = My.Resources.home
-            MSeting.ForeColor = Activecol
+            MSeting.ForeColor = NavFCol
             Frm.Dock = DockStyle.Fill
             ' Panel1 holds at most one section control, so the current one is removed before the
             ' new one is added.
@@ -168,7 +185,7 @@ Partial Public Class MainAqar
             Btn.Image = My.Resources.app149561
             If Panel1.Visible = False Then Panel1.Visible = True
         Catch ex As Exception
-            MsgBox(ex.Message, vbRight + vbInformation + vbOKOnly, Text)
+            MsgBox(ex.Message, vbMsgBoxRight + vbInformation + vbOKOnly, Text)
         End Try
     End Sub
     ''' <summary>
@@ -191,7 +208,7 @@ Partial Public Class MainAqar
                 MHom.Image = My.Resources.home
             End If
         Catch ex As Exception
-            MsgBox(ex.Message, vbRight + vbInformation + vbOKOnly, Text)
+            MsgBox(ex.Message, vbMsgBoxRight + vbInformation + vbOKOnly, Text)
         End Try
     End Sub
     Private Sub MEgar_HoverMouse(sender As System.Object, e As System.EventArgs) Handles MEgar.Click, MEgar.MouseHover
@@ -227,16 +244,16 @@ Partial Public Class MainAqar
                 Panel1.Visible = True
             End If
         Catch ex As Exception
-            MsgBox(ex.Message, vbRight + vbInformation + vbOKOnly, Text)
+            MsgBox(ex.Message, vbMsgBoxRight + vbInformation + vbOKOnly, Text)
         End Try
     End Sub
     ''' <summary>
     ''' Errors are swallowed so a failing tick does not open a message box on every timer interval.
     ''' </summary>
-    Private Sub TmTimer_Tick(sender As System.Object, e As System.EventArgs)
+    Private Sub TmTimer_Tick(sender As System.Object, e As System.EventArgs) Handles Timer1.Tick
         Try
             Hor.Text = Now.ToShortTimeString
-            Dat.Text = Now.ToString(DateFormat) & " / " & GetNamfDaw(Now, DateFormat)
+            Dat.Text = Now.ToString(DateFmt) & " / " & ToHijri(Now, DateFmt)
         Catch ex As Exception
         End Try
     End Sub
@@ -254,13 +271,13 @@ Partial Public Class MainAqar
         APPSMS.ShowDialog()
     End Sub
     Private Sub MapGogl_Click(sender As Object, e As EventArgs) Handles MapGogl.Click
-        OpenForm(New MapsWB)
+        ShowControl(New MapsWB)
     End Sub
     ''' <summary>
     ''' The colour items behave like radio buttons: all are cleared, then only the chosen one is
     ''' checked.
     ''' </summary>
-    Private Sub CheckColorItem(MenuItem As ToolStripMenuItem)
+    Private Sub Pba1NKuXmF0(MenuItem As ToolStripMenuItem)
         Try
             Dim t1 As ToolStripMenuItem
             For Each t1 In Color_.DropDownItems
@@ -268,7 +285,7 @@ Partial Public Class MainAqar
             Next
             MenuItem.Checked = True
         Catch ex As Exception
-            MsgBox(ex.Message, vbRight + vbInformation + vbOKOnly, Text)
+            MsgBox(ex.Message, vbMsgBoxRight + vbInformation + vbOKOnly, Text)
         End Try
     End Sub
 End Class

@@ -7,7 +7,8 @@ Imports Microsoft.Reporting.WinForms
 Partial Public Class MainAqar
     Inherits System.Windows.Forms.Form
 
-    Dim Qry As ClssQyery
+    Dim Qry As New ClssQyery
+    Dim UserLev As String = ""
     Dim DmlResult As String
     Dim CustSrcWhere As String
     Dim CustSrcFirndFld As String
@@ -21,23 +22,23 @@ Partial Public Class MainAqar
 
     Sub SetThemeColors(ByVal fx As String, ByVal bx As String, ByVal SX As String)
         Try
-            XcsV.WinBCol = Color.FromName(fx)
-            XcsV.NavBCol = Color.FromName(bx)
-            XcsV.NavFCol = Color.FromName(SX)
-            XcsV.ColorString.WriteString("List", "WinBColor", fx)
-            XcsV.ColorString.WriteString("List", "NavBColor", bx)
-            XcsV.ColorString.WriteString("List", "NavFColor", SX)
-            TablHom.BackColor = XcsV.WinBCol
-            HeadrBN.BackColor = XcsV.WinBCol
-            StatusStrip1.BackColor = XcsV.WinBCol
-            PnlEsharShow.BackColor = XcsV.WinBCol
+            WinBCol = Color.FromName(fx)
+            NavBCol = Color.FromName(bx)
+            NavFCol = Color.FromName(SX)
+            AppIni.WriteString("List", "WinBColor", fx)
+            AppIni.WriteString("List", "NavBColor", bx)
+            AppIni.WriteString("List", "NavFColor", SX)
+            TablHom.BackColor = WinBCol
+            HeadrBN.BackColor = WinBCol
+            StatusStrip1.BackColor = WinBCol
+            PnlEsharShow.BackColor = WinBCol
             If MHom.BackColor = Color.White Then
                 MSeting.PerformClick()
             Else
                 MHom.PerformClick()
             End If
             For Each x As ToolStripLabel In StatusStrip1.Items
-                x.ForeColor = XcsV.NavFCol
+                x.ForeColor = NavFCol
             Next
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, Text)
@@ -151,7 +152,7 @@ Partial Public Class MainAqar
             Dim Dt3 As DateTimePicker = New DateTimePicker
             Dt3.Value = Now.AddDays(Nday)
             Dim Dt As DateTimePicker = Dt3
-            Return "AND (" & DaysConvert(ShamsiDate, Dt, Dt, True)
+            Return "AND (" & DateRangeFilter(ShamsiDate, Dt, Dt, True)
         Catch ex As Exception
             Return ""
         End Try
@@ -161,7 +162,7 @@ Partial Public Class MainAqar
         Try
             Return Qry.IntFn("SELECT Max(Fesh)FROM " &
                                   UserLev & "Fesh WHERE FValue>=0 AND Drop Is Null AND Pak<>'*' AND " &
-                                  Cod & DaysRemain("FDate", YearFmax), False)
+                                  Cod & DaysRemain("FDate", AkodDays), False)
 
 
         Catch ex As Exception : Return 0 : End Try
@@ -171,7 +172,7 @@ Partial Public Class MainAqar
         Try
             Return "FSELECT Max(Fesh)FROM " &
                                   UserLev & "Fesh WHERE FValue>=0 AND Drop Is Null AND Pak<>'*' AND " &
-                                  Cod & DaysRemain("FDate", YearFmax) & ")"
+                                  Cod & DaysRemain("FDate", AkodDays) & ")"
 
 
         Catch ex As Exception : Return "" : End Try
@@ -194,15 +195,15 @@ Partial Public Class MainAqar
             ChkFescCnt = 0
             ChkPkCnt = 0
             ChkFescDSplay = 0
-            KrD = XcsV.ColorString.GetString("List", "Cred", "")
-            AdapHi.SelectCommand = New OleDbCommand(ChkInvnTablData, HotTrAdd)
+            KrD = AppIni.GetString("List", "Cred", "")
+            AdapHi.SelectCommand = New OleDbCommand(ChkInvnTablData, Conn)
             AdapHi.Fill(Dtt)
             FscvNo = ""
             ColIdHTML = ""
             For Each row As DataRow In Dtt.Rows
                 ChkFescDSplay += 1
                 Cmd = KrD
-                ChkInvnColum = ("<tr PCod=" & CStr(FescAdd(row("FDate").ToString)) & "  style='background-color:" & row("Backcolor").ToString & "; color:" & row("Forecolor").ToString & "; font-family:'" & MainReport.kftCtl.Font.Name & "'; font-size:" & MainReport.kftCtl.Font.Size & "pt'>" & Chr(10 + 3))
+                ChkInvnColum = ("<tr PCod=" & CStr(FescAdd(row("FDate").ToString)) & "  style='background-color:" & row("Backcolor").ToString & "; color:" & row("Forecolor").ToString & "; font-family:'" & Font.Name & "'; font-size:" & Font.Size & "pt'>" & Chr(10 + 3))
 
                 If row("Discription").ToString.Length > 7 Then
                     Cmd = Strings.Replace(Cmd, "!RPTCustOpn!", row("Name").ToString)
@@ -213,14 +214,14 @@ Partial Public Class MainAqar
                     Cmd = Strings.Replace(Cmd, "!RPTCustPhone!", row("Pcod").ToString)
                     ColIdHTML = ""
                     If CustSrcFirndFld = "Tahvil" Then
-                        FscvNo = mAtITc6j47E(row("Pcod").ToString, Cmd)
+                        FscvNo = SendSms(row("Pcod").ToString, Cmd)
                         ColIdHTML = "Cred"
                     ElseIf CustSrcFirndFld = "Adviz" Then
                         ColIdHTML = "Debt"
-                        FscvNo = OotITddF49m(row("Pcod").ToString, Cmd)
+                        FscvNo = SendSmsWeb(row("Pcod").ToString, Cmd)
                     End If
 
-                    If FscvNo = "Rec" Then
+                    If FscvNo = "Sms Send Succefuly " Or FscvNo = "1" Then
 
                         ChkFescCnt += 1
 

@@ -7,7 +7,7 @@ Imports ExcelDataReader
 Partial Public Class MainAqar
     Inherits System.Windows.Forms.Form
 
-    Private VVv1kJplhvm As ClssQyery
+    Private VVv1kJplhvm As New ClssQyery
     Private q5o1k8aaNAG As String
     Private BFN1kjP0fQw As String
     Private dhv1kYLfmUG As String
@@ -33,8 +33,8 @@ Partial Public Class MainAqar
             ix01kGCGL8f = 0 : Qjg1kQDD5FI = 0 : dFC1kRxFfVc = 0
 
             Dim My_mesg, str2mesg As String
-            str2mesg = MGSet.GetString("My_mesg") ' My_mesg 
-            Kad11.SelectCommand = New OleDb.OleDbCommand(cXU1keaIBSg, QFJIJGnBoBR)
+            str2mesg = My.Resources.ResourceManager.GetString("My_mesg") ' My_mesg 
+            Kad11.SelectCommand = New OleDb.OleDbCommand(cXU1keaIBSg, Conn)
             Kad11.Fill(Kdt11)
 
             Dim ID_Love, Love_Fld As String : ID_Love = "" : Love_Fld = ""
@@ -56,13 +56,13 @@ Partial Public Class MainAqar
                     My_mesg = Replace(My_mesg, "|Dat|", Kar111("Dat").ToString)  ' Dat
                     My_mesg = Replace(My_mesg, "|Slc|", Kar111("Slc").ToString)  ' slc
                     If dhv1kYLfmUG = "sms" Then
-                        Love_Fld = "Sms1" : ID_Love = mAtITc6j47E(Kar111("Tel").ToString, My_mesg)
+                        Love_Fld = "Sms1" : ID_Love = SendSms(Kar111("Tel").ToString, My_mesg)
                     ElseIf dhv1kYLfmUG = "mailsp" Then
-                        Love_Fld = "Ms1" : ID_Love = OotITddF49m(Kar111("Tel").ToString, My_mesg)
+                        Love_Fld = "Ms1" : ID_Love = SendSmsWeb(Kar111("Tel").ToString, My_mesg)
                     End If
                     ' The result is compared to the exact text "Sucess", spelling included; any
                     ' other return value counts as a failure.
-                    If ID_Love = "Sucess" Then
+                    If ID_Love = "Sms Send Succefuly " Or ID_Love = "1" Then
                         ix01kGCGL8f += 1
                         ' Increments the column named by Love_Fld from the value read at query
                         ' time and stamps DatSend with the row's Dat.
@@ -83,24 +83,24 @@ Partial Public Class MainAqar
     End Sub
     Private Function W011A4mCiH5(ByVal e As String) As Integer
         ' Any failure returns 0, so a displayed 0 can also mean the query failed.
-        Try : Return VVv1kJplhvm.IntFn("Qury.mlksudan where Point=" & ByEIJ2G4YE5 & e & zS21AyyTFlJ("", S22I7k9JFWL), False)
+        Try : Return VVv1kJplhvm.IntFn("Qury.mlksudan where Point=" & WorkYear & e & DaysRemain("", AkodDays), False)
         Catch ex As Exception : Return 0
         End Try
     End Function
     Private Function a7a1AauISIF(ByVal e As String) As String
         ' Only rows with Red=1 and Dat in the server's current year, in ascending ID order; e is
         ' appended right after the Point value.
-        Try : Return "declare @Dat as date set @Dat=getdate() Select ID,Ms1,Mo,Alk,Tel,FORMAT (Rit, '0,00') as 'Rit',convert(varchar,Dat,101) as Dat ,Red,DatSend,Sms1,Ms1,Slc From Mlk where Red=1 and year(Dat)=year(@Dat) and Point=" & ByEIJ2G4YE5 & e & zS21AyyTFlJ("", S22I7k9JFWL) & " Order By ID ASC"
+        Try : Return "declare @Dat as date set @Dat=getdate() Select ID,Ms1,Mo,Alk,Tel,FORMAT (Rit, '0,00') as 'Rit',convert(varchar,Dat,101) as Dat ,Red,DatSend,Sms1,Ms1,Slc From Mlk where Red=1 and year(Dat)=year(@Dat) and Point=" & WorkYear & e & DaysRemain("", AkodDays) & " Order By ID ASC"
         Catch ex As Exception : Return ""
         End Try
     End Function
-    Private Sub ERH1AXNje7B(ByVal e As Object, ByVal n As System.EventArgs)
+    Private Sub ERH1AXNje7B(ByVal e As Object, ByVal n As System.EventArgs) Handles Timer2.Tick
         Try
             ' The query text is tested in order and the first name found picks the label.
             If cXU1keaIBSg.Contains("Sms1") Then
-                SendReslt.Text = "SMS:" & dFC1kRxFfVc & " Cost: " & g171AfxxNty("")
+                SendReslt.Text = "SMS:" & dFC1kRxFfVc & " Cost: " & W011A4mCiH5("")
             ElseIf cXU1keaIBSg.Contains("Ms1") Then
-                SendReslt.Text = "MLS:" & dFC1kRxFfVc & " Cost: " & g171AfxxNty("")
+                SendReslt.Text = "MLS:" & dFC1kRxFfVc & " Cost: " & W011A4mCiH5("")
             ElseIf cXU1keaIBSg.Contains("Alk") Then
                 SendReslt.Text = "TEL:" & dFC1kRxFfVc & " Cost: " & W011A4mCiH5("")
             ElseIf cXU1keaIBSg.Contains("MasafLk") Then
@@ -111,9 +111,9 @@ Partial Public Class MainAqar
             ' taken from the in-memory counter, and the timer stops.
             If JJL1kq7DF1w Then
                 If cXU1keaIBSg.Contains("Sms1") Then
-                    SendSucesTx.Text = g171AfxxNty("Sms1") : SendReslt.Text = "SMS:" & SendSucesTx.Text & " Cost: " & g171AfxxNty("")
+                    SendSucesTx.Text = W011A4mCiH5("Sms1") : SendReslt.Text = "SMS:" & SendSucesTx.Text & " Cost: " & W011A4mCiH5("")
                 ElseIf cXU1keaIBSg.Contains("Ms1") Then
-                    SendSucesTx.Text = g171AfxxNty("Ms1") : SendReslt.Text = "MLS:" & SendSucesTx.Text & " Cost: " & g171AfxxNty("")
+                    SendSucesTx.Text = W011A4mCiH5("Ms1") : SendReslt.Text = "MLS:" & SendSucesTx.Text & " Cost: " & W011A4mCiH5("")
                 ElseIf cXU1keaIBSg.Contains("Alk") Then
                     SendSucesTx.Text = W011A4mCiH5("Alk") : SendReslt.Text = "TEL:" & SendSucesTx.Text & " Cost: " & W011A4mCiH5("")
                 ElseIf cXU1keaIBSg.Contains("MasafLk") Then
@@ -121,9 +121,9 @@ Partial Public Class MainAqar
                 End If
                 ' Replaces the progress text only when an exception message was recorded.
                 If nJx1kOQLlMY.Length > 2 Then TxtMsg.Text = nJx1kOQLlMY
-                WaitSend.Visible = False : Me.WaitClock.Enabled = False
+                WaitSend.Visible = False : Me.Timer2.Enabled = False
             End If
-        Catch ex As Exception : Me.WaitClock.Enabled = False : Beep()
+        Catch ex As Exception : Me.Timer2.Enabled = False : Beep()
         End Try
     End Sub
     Private Sub zwB1AiY2Ked(ByVal e As Object, ByVal n As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles ProgStop.LinkClicked
@@ -134,13 +134,13 @@ Partial Public Class MainAqar
     Private Sub Gv91AgL9bDk(ByVal e As Object, ByVal n As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles SendErrTx.LinkClicked
         Try
             If cXU1keaIBSg.Contains("Sms1") Then
-                dNII7yZiPGZ = "ببيانات غير صحيحة  " : raDI7fhNbiU = Tmp1ArSO8fr("") : KlIITVdJQbA(New DofatTahsel)
+                FormTitle = "ببيانات غير صحيحة  " : FormQuery = a7a1AauISIF("") : ShowControl(New DofatTahsel)
             ElseIf cXU1keaIBSg.Contains("Ms1") Then
-                dNII7yZiPGZ = "ببيانات غير صحيحة  " : raDI7fhNbiU = Tmp1ArSO8fr("") : KlIITVdJQbA(New DofatTahsel)
+                FormTitle = "ببيانات غير صحيحة  " : FormQuery = a7a1AauISIF("") : ShowControl(New DofatTahsel)
             ElseIf cXU1keaIBSg.Contains("Alk") Then
-                dNII7yZiPGZ = "TEL:ا" : raDI7fhNbiU = a7a1AauISIF("") : KlIITVdJQbA(New Mstagreen)
+                FormTitle = "TEL:ا" : FormQuery = a7a1AauISIF("") : ShowControl(New Mstagreen)
             ElseIf cXU1keaIBSg.Contains("MasafLk") Then
-                dNII7yZiPGZ = "TEL:ا" : raDI7fhNbiU = a7a1AauISIF("") : KlIITVdJQbA(New Mstagreen)
+                FormTitle = "TEL:ا" : FormQuery = a7a1AauISIF("") : ShowControl(New Mstagreen)
             End If
         Catch ex As Exception : Beep()
         End Try
@@ -152,16 +152,16 @@ Partial Public Class MainAqar
     Private Sub A8j1ADKwQR9(ByVal e As Object, ByVal n As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles SendSucesTx.LinkClicked
         Try
             If cXU1keaIBSg.Contains("Sms1") Then
-                dNII7yZiPGZ = "تم ارسال رسالة الجوال" : raDI7fhNbiU = Tmp1ArSO8fr("Sms1") : KlIITVdJQbA(New DofatTahsel)
+                FormTitle = "تم ارسال رسالة الجوال" : FormQuery = a7a1AauISIF("Sms1") : ShowControl(New DofatTahsel)
             End If
             If cXU1keaIBSg.Contains("Ms1") Then
-                dNII7yZiPGZ = "تم ارسال رسالة الايميل" : raDI7fhNbiU = Tmp1ArSO8fr("Ms1") : KlIITVdJQbA(New DofatTahsel)
+                FormTitle = "تم ارسال رسالة الايميل" : FormQuery = a7a1AauISIF("Ms1") : ShowControl(New DofatTahsel)
             End If
             If cXU1keaIBSg.Contains("Alk") Then
-                dNII7yZiPGZ = "تم اتصال الجوال" : raDI7fhNbiU = a7a1AauISIF("Alk") : KlIITVdJQbA(New Mstagreen)
+                FormTitle = "تم اتصال الجوال" : FormQuery = a7a1AauISIF("Alk") : ShowControl(New Mstagreen)
             End If
             If cXU1keaIBSg.Contains("MasafLk") Then
-                dNII7yZiPGZ = "تم اتصال المطوري" : raDI7fhNbiU = a7a1AauISIF("MasafLk") : KlIITVdJQbA(New Mstagreen)
+                FormTitle = "تم اتصال المطوري" : FormQuery = a7a1AauISIF("MasafLk") : ShowControl(New Mstagreen)
             End If
         Catch ex As Exception : Beep()
         End Try
@@ -172,10 +172,10 @@ Partial Public Class MainAqar
     Private Sub iVs1AMl14u0(ByVal e As Object, ByVal n As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles TitlDof.LinkClicked
         Try
             Dim My_mes As String = "دفع الإيجار عن شهر "
-            ' Shifted by YqxI7v1txvR days, so the month in the title can differ from the current
+            ' Shifted by DofatDays days, so the month in the title can differ from the current
             ' one.
-            Dim str_dat As Date = Now : str_dat = str_dat.AddDays(YqxI7v1txvR)
-            dNII7yZiPGZ = My_mes & str_dat.ToString(UnHIJ0oCD5G) : raDI7fhNbiU = Tmp1ArSO8fr("") : KlIITVdJQbA(New DofatTahsel)
+            Dim str_dat As Date = Now : str_dat = str_dat.AddDays(DofatDays)
+            FormTitle = My_mes & str_dat.ToString(DateFmt) : FormQuery = a7a1AauISIF("") : ShowControl(New DofatTahsel)
         Catch ex As Exception : Beep()
         End Try
     End Sub

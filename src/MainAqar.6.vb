@@ -5,7 +5,9 @@ Imports Langug
 Partial Public Class MainAqar
     Inherits Form
 
-    Dim Qer As ClssQyery
+    Dim Qer As New ClssQyery
+    Dim cR_Err As String
+    Dim SerlNum As Integer
     Dim TitlMsg, TypeMsg As String
 
     ''' <summary>
@@ -20,13 +22,13 @@ Partial Public Class MainAqar
                 MsgId = "MS_Sms"
                 ' When SndSms returns True, the handler stops before the title prompt and the
                 ' panel switch.
-                If SndSms() Then Return
+                If CheckSmsSettings() Then Return
             ElseIf TypeMsg = "DofEmil" Then
                 MsgId = "MS_Emil"
             End If
             ' The answer is read from the DialogMsg default instance. OK and No give two title
             ' variants, and Cancel leaves the panels unchanged.
-            ShowMsgDesign(DirectCast(gMs(MsgTitlSend).Clone, String), True, True, ClassSettings.TitlWarnning, Color.Blue)
+            ShowMessage(DirectCast(gMs(MsgTitlSend).Clone, String), True, True, My.Resources.Warning, Color.Blue)
             Select Case My.Forms.DialogMsg.DialogResult
                 Case DialogResult.OK
                     TitlMsg = DirectCast(gMs(MsgTitlokl).Clone, String) & MsgId & DirectCast(gMs(MsgTitlFkr).Clone, String)
@@ -40,7 +42,7 @@ Partial Public Class MainAqar
             PnlViwe.Visible = False
             PnlSend.Visible = True
             WaitSend.Visible = True
-            txCurnt().Enabled = True
+            Timer2.Enabled = True
             GetAccAct()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, Text)
@@ -63,13 +65,13 @@ Partial Public Class MainAqar
         Try
             TypeMsg = e.Name
             Dim MsgId As String = ""
-            If TypeMsg = "DofSms" Then
+            If TypeMsg = "AkdSms" Then
                 MsgId = "MS_Sms"
-                If SndSms() Then Return
-            ElseIf TypeMsg = "DofEmil" Then
+                If CheckSmsSettings() Then Return
+            ElseIf TypeMsg = "AkdEmil" Then
                 MsgId = "MS_Emil"
             End If
-            ShowMsgDesign(DirectCast(gMs(MsgTitlSend).Clone, String), True, True, ClassSettings.TitlWarnning, Color.Blue)
+            ShowMessage(DirectCast(gMs(MsgTitlSend).Clone, String), True, True, My.Resources.Warning, Color.Blue)
             Select Case My.Forms.DialogMsg.DialogResult
                 Case DialogResult.OK
                     TitlMsg = DirectCast(gMs(MsgTitlAkd).Clone, String) & MsgId & DirectCast(gMs(MsgTitlFkr).Clone, String)
@@ -81,7 +83,7 @@ Partial Public Class MainAqar
             PnlViwe.Visible = False
             PnlSend.Visible = True
             WaitSend.Visible = True
-            txCurnt().Enabled = True
+            Timer2.Enabled = True
             GetAkdAct()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, Text)
@@ -92,9 +94,9 @@ Partial Public Class MainAqar
         Try
             Dim Strtg As String = "https://vendor.example/pAqar.aspx?G="
             ' The G parameter is today shifted by BeforDId days in FrmtDt format.
-            UrlAkd = Strtg & Now.AddDays(BeforDId).ToString(FrmtDt)
-            SerlAkd = OrdrIfo("")
-            Iudeform(New Mstagreen())
+            FormTitle = Strtg & Now.AddDays(AkodDays).ToString(DateFmt)
+            FormQuery = a7a1AauISIF("")
+            ShowControl(New Mstagreen())
         Catch ex As Exception
             Beep()
         End Try
@@ -102,20 +104,20 @@ Partial Public Class MainAqar
 
     Private Sub SettingSall()
         Try
-            Dim DyAktvat As Integer = Fichierini.GetInteger(_OPR, _DMO, 1)
-            Dim EndDemoDte As String = Fichierini.GetString(_inf, _dcl, Now.ToString(FrmtDt))
+            Dim DyAktvat As Integer = AppIni.GetInteger(_OPR, _DMO, 1)
+            Dim EndDemoDte As String = AppIni.GetString(_inf, _dcl, Now.ToString(DateFmt))
             ' Backs up only when the activation flag is non-zero and FileTx holds more than one
             ' character.
-            If Fichierini.GetInteger(_OPR, _ACTIV, 0) <> 0 And FileTx.Text.Length > 1 Then
+            If AppIni.GetInteger(_OPR, MainAqarStrings._ACTIV, 0) <> 0 And FileTx.Text.Length > 1 Then
                 ' DateDiff counts day boundaries crossed. With DyAktvat = 1 and a last date of
                 ' yesterday, the difference is 1, which is not less than 1, so a backup runs. A
                 ' missing date defaults to now, giving 0, so no backup runs.
                 If Not (DateDiff("d", CDate(EndDemoDte), Now) < DyAktvat) Then
-                    cR_Err = _PSF & ConvUf(Fichierini.GetString(_cfg, _cde, ""), "")
-                    ExcuteBackup(_BkPth & FileTx.Text & _AQRBK & Fichierini.GetString(_inf, _lAq, _EnCr) & _BIN & FileTx.Text & _D & Now.ToString(FrmtDt) & _ITM)
+                    cR_Err = _PSF & Decrypt(AppIni.GetString(_cfg, _cde, ""), "")
+                    ExcuteBackup(_BkPth & FileTx.Text & _AQRBK & AppIni.GetString(_inf, _lAq, _EnCr) & _BIN & FileTx.Text & _D & Now.ToString(DateFmt) & _ITM)
                     ' The backup date is stored only after ExcuteBackup returns, which restarts
                     ' the interval.
-                    Fichierini.WriteString(_inf, _dcl, Now.ToString(FrmtDt))
+                    AppIni.WriteString(_inf, _dcl, Now.ToString(DateFmt))
                 End If
             End If
         Catch ex As Exception
@@ -123,14 +125,44 @@ Partial Public Class MainAqar
         End Try
     End Sub
 
-    Private Sub MainAqar_FormClosing(e As Object, n As FormClosingEventArgs)
+    ''' <summary>
+    ''' Starts the payment notices: by SMS or e-mail as TypeMsg says, sent by cBf1AlGwCQu on its own
+    ''' thread while Timer2 shows its progress.
+    ''' </summary>
+    Private Sub GetAccAct()
+        dhv1kYLfmUG = If(TypeMsg = "DofSms", "sms", "mailsp")
+        BFN1kjP0fQw = ""
+        Dim sender As New Threading.Thread(AddressOf cBf1AlGwCQu)
+        sender.Start()
+    End Sub
+
+    ''' <summary>
+    ''' Starts the contract notices: by SMS or e-mail as TypeMsg says, sent by LodCustInfo1 on its
+    ''' own thread.
+    ''' </summary>
+    Private Sub GetAkdAct()
+        CustSrcFirndFld = If(TypeMsg = "AkdSms", "Tahvil", "Adviz")
+        CustSrcWhere = "1=1 "
+        Dim sender As New Threading.Thread(AddressOf LodCustInfo1)
+        sender.Start()
+    End Sub
+
+    ''' <summary>Copies the open database file to the given backup file.</summary>
+    Private Sub ExcuteBackup(backupFile As String)
+        Dim target As String = backupFile.Replace("\"c, IO.Path.DirectorySeparatorChar)
+        Dim folder As String = IO.Path.GetDirectoryName(target)
+        If folder <> "" AndAlso Not IO.Directory.Exists(folder) Then IO.Directory.CreateDirectory(folder)
+        IO.File.Copy(Conn.DataSource, target, True)
+    End Sub
+
+    Private Sub MainAqar_FormClosing(e As Object, n As FormClosingEventArgs) Handles MyBase.FormClosing
         Try
-            If Fichierini.GetInteger(_OPR, _ASK, 0) <> 0 Then
-                ShowMsgDesign(_C21, False, True, ClassSettings.CloseMessage, Color.Red)
+            If AppIni.GetInteger(_OPR, _ASK, 0) <> 0 Then
+                ShowMessage(_C21, False, True, My.Resources.Warning, Color.Red)
                 ' Closing is cancelled only when the user answers No and a backup setting is
                 ' stored; otherwise the window closes.
-                If My.Forms.DialogMsg.DialogResult = DialogResult.No And Fichierini.GetString(_cfg, _bkp, "") <> "" Then
-                    n.Cancel = Cancle
+                If My.Forms.DialogMsg.DialogResult = DialogResult.No And AppIni.GetString(_cfg, _bkp, "") <> "" Then
+                    n.Cancel = True
                     Exit Sub
                 End If
             End If
@@ -148,13 +180,13 @@ Partial Public Class MainAqar
         Try
             ' The report body carries the machine name, OS details, primary screen height then
             ' width, and the version text.
-            BodyMsg = gMs(MsgTitlSdmRpr).Clone & My.Computer.Name & " [Aqare { " & My.Computer.Info.OSFullName & " " & My.Computer.Info.OSPlatform & vbCrLf & "Version : " & My.Computer.Info.OSVersion & _I & CStr(SystemInformation.PrimaryMonitorSize.Height) & _LL & CStr(SystemInformation.PrimaryMonitorSize.Width) & " }] [Ver. " & DemoVer.Text & " - " & Qer.TxtFn(_BBSDA & CStr(SerlNum), False) & " - " & Qer.TxtFn(_PCN & CStr(SerlNum), False)
-            E2mail = _reprt
-            Iudeform(New AppEmil())
+            EmailBody = gMs(MsgTitlSdmRpr).Clone & My.Computer.Name & " [Aqare { " & My.Computer.Info.OSFullName & " " & My.Computer.Info.OSPlatform & vbCrLf & "Version : " & My.Computer.Info.OSVersion & _I & CStr(SystemInformation.PrimaryMonitorSize.Height) & _LL & CStr(SystemInformation.PrimaryMonitorSize.Width) & " }] [Ver. " & DemoVer.Text & " - " & Qer.TxtFn(_BBSDA & CStr(SerlNum), False) & " - " & Qer.TxtFn(_PCN & CStr(SerlNum), False)
+            EmailMode = _reprt
+            ShowControl(New AppEmil())
             ' E2mail is set only for the AppEmil call and cleared once it returns.
-            E2mail = ""
-            Dim UseEmil As String = Fichierini.GetString(_Mail, _EMl, "")
-            Dim ScertEml As String = ConvUf(Fichierini.GetString(_Mail, _ImL, ""), "")
+            EmailMode = ""
+            Dim UseEmil As String = AppIni.GetString(_Mail, _EMl, "")
+            Dim ScertEml As String = Decrypt(AppIni.GetString(_Mail, _ImL, ""), "")
             ' The e-mail wizard opens only when the stored address is under 7 characters and the
             ' decoded secret is under 4.
             If UseEmil.Length < 7 And ScertEml.Length < 4 Then
@@ -168,12 +200,12 @@ Partial Public Class MainAqar
 
     Private Sub TelFrend_Click(e As Object, n As EventArgs) Handles TelFrend.Click
         Try
-            BodyMsg = gMs(MsgTitlSdmInv).Clone & Qer.TxtFn(_BBSDA & CStr(SerlNum), False)
-            E2mail = _invit
-            Iudeform(New AppEmil())
-            E2mail = ""
-            Dim UseEmil As String = Fichierini.GetString(_Mail, _EMl, "")
-            Dim ScertEml As String = ConvUf(Fichierini.GetString(_Mail, _ImL, ""), "")
+            EmailBody = gMs(MsgTitlSdmInv).Clone & Qer.TxtFn(_BBSDA & CStr(SerlNum), False)
+            EmailMode = _invit
+            ShowControl(New AppEmil())
+            EmailMode = ""
+            Dim UseEmil As String = AppIni.GetString(_Mail, _EMl, "")
+            Dim ScertEml As String = Decrypt(AppIni.GetString(_Mail, _ImL, ""), "")
             If UseEmil.Length < 7 And ScertEml.Length < 4 Then
                 Dim wizrd = New WizrdEmail
                 wizrd.ShowDialog()
@@ -188,13 +220,13 @@ Partial Public Class MainAqar
     End Sub
 
     Private Sub Activ_Click(e As Object, n As EventArgs) Handles Activ.Click
-        Iudeform(New ActivPro())
+        ShowControl(New ActivPro())
     End Sub
 
     Private Sub DemoVer_Click(e As Object, n As EventArgs) Handles DemoVer.Click
         Try
             ' Activated copies ignore this click; others open the activation screen through Activ.
-            If IsActivated Then Return
+            If SystemActivated Then Return
             Activ.PerformClick()
         Catch ex As Exception
             Beep()

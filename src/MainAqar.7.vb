@@ -3,8 +3,8 @@ Imports System.Threading
 Partial Public Class MainAqar
     Inherits System.Windows.Forms.Form
 
-    Dim QClass As ClssQyery
-    Private ReadOnly QClassNet As ClssQyery_Net
+    Dim QClass As New ClssQyery
+    Private ReadOnly QClassNet As New ClssQyery_Net
 
     Dim Tread As Thread
     Dim AqarServ As String
@@ -22,7 +22,7 @@ Partial Public Class MainAqar
         Try
             ' The installation key joins log file, database, folder and file with "_" after
             ' removing every "..\" prefix, so one install always maps to one aqarmd row.
-            NewPath = Replace(QReady.SqlLogFile & "_" & QReady.CintDataBase & "_" & QReady.DataFolder & "_" & QReady.DataFile, "..\", "")
+            NewPath = Replace(SqlLogFile & "_" & CintDataBase & "_" & DataFolder & "_" & DataFile, "..\", "")
 
             Dim PathText As String = SqlText(NewPath)
 
@@ -31,11 +31,11 @@ Partial Public Class MainAqar
             If DrAqar.Rows.Count > 0 Then
                 AqarDr = DrAqar.Rows(0)
                 QClassNet.RunDml("update aqarmd set LastVer='" & SqlText(My.Application.Info.Version.ToString()) & "'  where namepath ='" & PathText & "'", False)
-                QReady.SetServerInfo(AqarDr("LastId").ToString(), AqarDr("Prog").ToString())
-                QReady.IniSettings.WriteString("Setting", "LastCu", AqarDr("Maiuser").ToString())
+                SetServerInfo(AqarDr("LastId").ToString(), AqarDr("Prog").ToString())
+                AppIni.WriteString("Setting", "LastCu", AqarDr("Maiuser").ToString())
             Else
                 If QClassNet.IntFn("select LastId from aqarmd where NamePath ='" & PathText & "'", False) > 0 Then
-                    Dim LastI As DataRow = QClass.RunQuery("select * from aqarmd where id =" & CStr(QReady.ProjectCat), False).Rows(0)
+                    Dim LastI As DataRow = QClass.RunQuery("select * from aqarmd where id =" & CStr(ProjectCat), False).Rows(0)
                     QClassNet.RunDml("insert into aqarmd ( NamePath,Own,Ver,LastId,Maiuser) values ('" & PathText & "','" & SqlText(LastI("Own").ToString()) & "','" & SqlText(LastI("Ver").ToString()) & "'," & LastI("LastId").ToString() & ",'" & PathText & "')", False)
                 Else
                     QClassNet.RunDml("insert into aqarmd ( Own,LastId,Prog,NamePath) values ('" & SqlText(My.Computer.Name.ToString()) & "',0 ,0,'" & PathText & "')", False)
@@ -47,7 +47,7 @@ Partial Public Class MainAqar
             Msg = AqarDr("Notes").ToString()
 
             ' Server notes of five characters or fewer are not shown.
-            If Msg.Length > 5 Then QReady.ShowMessage(Msg, False, False, Attention, Color.Blue)
+            If Msg.Length > 5 Then ShowMessage(Msg, False, False, My.Resources.Alert, Color.Blue)
 
         Catch ex As Exception
         End Try
@@ -70,18 +70,18 @@ Partial Public Class MainAqar
         ' starts.
         On Error Resume Next
         ' A ChkUpdate of 0 turns the startup check off; a missing key counts as 1.
-        If QReady.IniSettings.GetInteger("Setting", "ChkUpdate", 1) <> 0 Then
+        If AppIni.GetInteger("Setting", "ChkUpdate", 1) <> 0 Then
             Dim Row As DataRow = QClassNet.RunQuery("select * from AqarUpdate", False).Rows(0)
             AqarServ = Row("Ver").ToString()
             MsdQ = Replace(AqarServ, ".", "")
-            QReady.IniSettings.WriteString("Setting", "UpdDate", Row("UpdDate").ToString())
+            AppIni.WriteString("Setting", "UpdDate", Row("UpdDate").ToString())
             If Row("Notes").ToString().Length > 3 Then
                 LastChe = Row("Notes").ToString() & vbCrLf
             End If
             LastChe = "يوجد إصدار جديد " & AqarServ & vbCrLf & LastChe & "هل تريد التحديث الآن؟"
             If MsdQ.Length > 3 Then
-                If QReady.ValOfText(FirstUp, 0) < QReady.ValOfText(MsdQ, 0) Then
-                    QReady.ShowMessage(LastChe, False, True, Attention, Color.Blue)
+                If ToInt(VersionDev, 0) < ToInt(MsdQ, 0) Then
+                    ShowMessage(LastChe, False, True, My.Resources.Alert, Color.Blue)
                     ' The user's choice is read from DialogMsg's DialogResult after ShowMessage
                     ' returns.
                     If My.Forms.DialogMsg.DialogResult = DialogResult.OK Then
@@ -110,7 +110,7 @@ Partial Public Class MainAqar
         Dim Row As DataRow = QClassNet.RunQuery("select * from AqarUpdate", False).Rows(0)
         AqarServ = Row("Ver").ToString()
         MsdQ = Replace(AqarServ, ".", "")
-        QReady.IniSettings.WriteString("Setting", "UpdDate", Row("UpdDate").ToString())
+        AppIni.WriteString("Setting", "UpdDate", Row("UpdDate").ToString())
         If Row("Notes").ToString().Length > 3 Then
             LastChe = Row("Notes").ToString() & vbCrLf
         End If
@@ -131,13 +131,13 @@ Partial Public Class MainAqar
             If MsdQ.Length > 3 Then
 
 
-                If QReady.ValOfText(FirstUp, 0) < QReady.ValOfText(MsdQ, 0) Then
-                    QReady.ShowMessage(LastChe, False, True, Attention, Color.Blue)
+                If ToInt(VersionDev, 0) < ToInt(MsdQ, 0) Then
+                    ShowMessage(LastChe, False, True, My.Resources.Alert, Color.Blue)
                     If My.Forms.DialogMsg.DialogResult = DialogResult.OK Then
                         Process.Start(My.Application.Info.DirectoryPath & "\NW\UpdateQAqarelec.exe")
                     End If
                 Else
-                    QReady.ShowMessage("هذا البرنامج  مطابق للاحدث", False, False, Attention, Color.Blue)
+                    ShowMessage("هذا البرنامج  مطابق للاحدث", False, False, My.Resources.Alert, Color.Blue)
                 End If
 
 
@@ -154,51 +154,51 @@ Partial Public Class MainAqar
 
 
     Private Sub AaeShqqat(sender As Object, e As EventArgs) Handles RB_MosafatShaqq.Click
-        QReady.OpenUnits(2914)
+        OpenUnits(2914)
     End Sub
 
     Private Sub AaeGrofat(sender As Object, e As EventArgs) Handles RB_MosafatGrf.Click
-        QReady.OpenUnits(2880)
+        OpenUnits(2880)
     End Sub
 
     Private Sub AaeMhlat(sender As Object, e As EventArgs) Handles RB_MosafatMahlat.Click
-        QReady.OpenUnits(2690)
+        OpenUnits(2690)
     End Sub
 
     Private Sub AaeMard(sender As Object, e As EventArgs) Handles RB_MosafatMard.Click
         Try
 
-            QReady.ExecuteSaved("update sal1 set state = 'True'  where custompropertycat=" & CStr(QReady.ProjectCat), "نجاح الاضافة ", 2)
+            ExecuteSaved("update sal1 set state = 'True'  where custompropertycat=" & CStr(ProjectCat), "نجاح الاضافة ", 2)
             ' The report is built only when CustBros closed with OK.
             If My.Forms.CustBros.DialogResult = DialogResult.OK Then
-                My.Forms.FrmRepV.MrakezAdapter.SelectCommand.CommandText = "select distinct property1 FROM Aqarmas WHERE Custompropertycat  =" & CStr(QReady.ProjectName)
+                My.Forms.FrmRepV.MrakezAdapter.SelectCommand.CommandText = "select distinct property1 FROM Aqarmas WHERE Custompropertycat  =" & CStr(ProjectName)
 
                 ' Rows are cleared before Fill so repeated clicks do not pile up duplicate project
                 ' rows.
                 My.Forms.FrmRepV.DsAqare.Mrakez.Rows.Clear()
-                My.Forms.FrmRepV.MrakezAdapter.SelectCommand.Connection = QReady.Conn
+                My.Forms.FrmRepV.MrakezAdapter.SelectCommand.Connection = Conn
                 My.Forms.FrmRepV.MrakezSource.DataMember = "Mrakez"
                 My.Forms.FrmRepV.MrakezAdapter.Fill(My.Forms.FrmRepV.DsAqare.Mrakez)
                 ' Today's date is matched twice, as a #date# literal on startdate and as formatted
                 ' text on pub_Developer, and only sales with state 0 are listed.
-                My.Forms.FrmRepV.SalesAdapter.SelectCommand.CommandText = "SELECT aqarmas.pub_Developer,aqarmas.Custompropertycat,Aqaresales.PlanProp, aqarmas.AqarType,Aqaresales.*, Aqarmas.AqarName As Pr1,Aqarmas.UNITPROJECT Mrc FROM Aqaresales INNER JOIN (Aqarmas INNER JOIN Aqarsub ON Aqarmas.AqarSubId = Aqarsub.SUBID) ON Aqaresales.AqardDiff =Aqarmas.id WHERE ((Aqaresales.startdate) = #" & Now.ToString(QReady.DateFormat) & "#) AND aqarmas.pub_Developer= '" & QReady.FormatDate(Now, QReady.DateFormat) & "' AND ((Aqaresales.state)=0 and aqarsub.SUBName like '%%')  AND (aqarmas.Custompropertycat)=" & CStr(QReady.ProjectCat)
+                My.Forms.FrmRepV.SalesAdapter.SelectCommand.CommandText = "SELECT aqarmas.pub_Developer,aqarmas.Custompropertycat,Aqaresales.PlanProp, aqarmas.AqarType,Aqaresales.*, Aqarmas.AqarName As Pr1,Aqarmas.UNITPROJECT Mrc FROM Aqaresales INNER JOIN (Aqarmas INNER JOIN Aqarsub ON Aqarmas.AqarSubId = Aqarsub.SUBID) ON Aqaresales.AqardDiff =Aqarmas.id WHERE ((Aqaresales.startdate) = #" & Now.ToString(DateFmt) & "#) AND aqarmas.pub_Developer= '" & FormatDate(Now, DateFmt) & "' AND ((Aqaresales.state)=0 and aqarsub.SUBName like '%%')  AND (aqarmas.Custompropertycat)=" & CStr(ProjectCat)
 
-                QReady.ShowReport("مبيعـات ", CStr(QReady.ProjectName), "Mard", "RepMard.rdlc", "مبيعـات لكل مشروع خلال اليوم" & CStr(QReady.ProjectName), My.Forms.FrmRepV.DsAqare.Mard, "dsAqare_dataset", True, "", Nothing)
+                ShowReport("مبيعـات ", CStr(ProjectName), "Mard", "RepMard.rdlc", "مبيعـات لكل مشروع خلال اليوم" & CStr(ProjectName), My.Forms.FrmRepV.DsAqare.Mard, "dsAqare_dataset", True, "", Nothing)
 
             End If
         Catch ex As Exception
-            QReady.ShowError(ex.Message)
+            ShowReportError(ex.Message)
         End Try
     End Sub
     Private Sub AaeVilla(sender As Object, e As EventArgs) Handles RB_MosafatVill.Click
         Try
 
             ' Villas are AqarType 1; the workshop report is the same query with AqarType 0.
-            My.Forms.FrmRepV.SalesAdapter.SelectCommand.CommandText = "SELECT aqarmas.pub_Developer,aqarmas.Custompropertycat,Aqaresales.PlanProp, aqarmas.AqarType,Aqaresales.*, Aqarmas.AqarName As Pr1,Aqarmas.UNITPROJECT Mrc FROM Aqaresales INNER JOIN (Aqarmas INNER JOIN Aqarsub ON Aqarmas.AqarSubId = Aqarsub.SUBID) ON Aqaresales.AqardDiff =Aqarmas.id WHERE ((Aqaresales.startdate) = #" & Now.ToString(QReady.DateFormat) & "#) AND aqarmas.pub_Developer= '" & QReady.FormatDate(Now, QReady.DateFormat) & "' AND ((Aqaresales.state)=0 and aqarsub.SUBName like '%%') And aqarmas.AqarType=1 AND (aqarmas.Custompropertycat)=" & CStr(QReady.ProjectCat)
+            My.Forms.FrmRepV.SalesAdapter.SelectCommand.CommandText = "SELECT aqarmas.pub_Developer,aqarmas.Custompropertycat,Aqaresales.PlanProp, aqarmas.AqarType,Aqaresales.*, Aqarmas.AqarName As Pr1,Aqarmas.UNITPROJECT Mrc FROM Aqaresales INNER JOIN (Aqarmas INNER JOIN Aqarsub ON Aqarmas.AqarSubId = Aqarsub.SUBID) ON Aqaresales.AqardDiff =Aqarmas.id WHERE ((Aqaresales.startdate) = #" & Now.ToString(DateFmt) & "#) AND aqarmas.pub_Developer= '" & FormatDate(Now, DateFmt) & "' AND ((Aqaresales.state)=0 and aqarsub.SUBName like '%%') And aqarmas.AqarType=1 AND (aqarmas.Custompropertycat)=" & CStr(ProjectCat)
 
-            QReady.ShowReport("مبيعـات", "0", "Vailge", "RepVilla.rdlc", "مبيعـات لكل مشروع خلال اليوم" & CStr(QReady.ProjectName), My.Forms.FrmRepV.DsAqare.Vailge, "dsAqare_dataset", True, "", Nothing)
+            ShowReport("مبيعـات", "0", "Vailge", "RepVilla.rdlc", "مبيعـات لكل مشروع خلال اليوم" & CStr(ProjectName), My.Forms.FrmRepV.DsAqare.Vailge, "dsAqare_dataset", True, "", Nothing)
         Catch ex As Exception
-            QReady.ShowError(ex.Message)
+            ShowReportError(ex.Message)
         End Try
     End Sub
 
@@ -206,11 +206,11 @@ Partial Public Class MainAqar
     Private Sub AaeWarsh(sender As Object, e As EventArgs) Handles RB_MosafatWrsh.Click
         Try
 
-            My.Forms.FrmRepV.SalesAdapter.SelectCommand.CommandText = "SELECT aqarmas.pub_Developer,aqarmas.Custompropertycat,Aqaresales.PlanProp, aqarmas.AqarType,Aqaresales.*, Aqarmas.AqarName As Pr1,Aqarmas.UNITPROJECT Mrc FROM Aqaresales INNER JOIN (Aqarmas INNER JOIN Aqarsub ON Aqarmas.AqarSubId = Aqarsub.SUBID) ON Aqaresales.AqardDiff =Aqarmas.id WHERE ((Aqaresales.startdate) = #" & Now.ToString(QReady.DateFormat) & "#) AND aqarmas.pub_Developer= '" & QReady.FormatDate(Now, QReady.DateFormat) & "' AND ((Aqaresales.state)=0 and aqarsub.SUBName like '%%') AND aqarmas.AqarType=0 AND (aqarmas.Custompropertycat)=" & CStr(QReady.ProjectCat)
+            My.Forms.FrmRepV.SalesAdapter.SelectCommand.CommandText = "SELECT aqarmas.pub_Developer,aqarmas.Custompropertycat,Aqaresales.PlanProp, aqarmas.AqarType,Aqaresales.*, Aqarmas.AqarName As Pr1,Aqarmas.UNITPROJECT Mrc FROM Aqaresales INNER JOIN (Aqarmas INNER JOIN Aqarsub ON Aqarmas.AqarSubId = Aqarsub.SUBID) ON Aqaresales.AqardDiff =Aqarmas.id WHERE ((Aqaresales.startdate) = #" & Now.ToString(DateFmt) & "#) AND aqarmas.pub_Developer= '" & FormatDate(Now, DateFmt) & "' AND ((Aqaresales.state)=0 and aqarsub.SUBName like '%%') AND aqarmas.AqarType=0 AND (aqarmas.Custompropertycat)=" & CStr(ProjectCat)
 
-            QReady.ShowReport("مبيعـات", "0", "Warsh", "RepWarsh.rdlc", "مبيعـات لكل مشروع خلال اليوم" & CStr(QReady.ProjectName), My.Forms.FrmRepV.DsAqare.Warsh, "dsAqare_dataset", True, "", Nothing)
+            ShowReport("مبيعـات", "0", "Warsh", "RepWarsh.rdlc", "مبيعـات لكل مشروع خلال اليوم" & CStr(ProjectName), My.Forms.FrmRepV.DsAqare.Warsh, "dsAqare_dataset", True, "", Nothing)
         Catch ex As Exception
-            QReady.ShowError(ex.Message)
+            ShowReportError(ex.Message)
         End Try
     End Sub
 

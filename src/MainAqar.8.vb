@@ -4,21 +4,21 @@ Partial Public Class MainAqar
     Private Sub RB_MosafatMstoda_Click(e As Object, n As EventArgs) Handles RB_MosafatMstoda.Click
         Try
             ' Only rows entered by the signed-in user (MO_Nam = UserID) whose CDate lies between
-            ' two bounds built from the same Now. The range covers just today only if DateFrmt
+            ' two bounds built from the same Now. The range covers just today only if DateFmt
             ' drops the time part. The query is assigned before OpenReportFrom is called, so the
             ' report opened next uses this filter.
             My.Forms.FrmRepV.GetTblForms.SelectCommand.CommandText = "Select Number,BarCode,NameArabic AS 'العقار'," _
             & " CDate AS 'تاريخ الاضافة',ADDate AS 'تاريخ الادخال',Mosafa AS 'مصدر الاضافة' From VillInfo " _
-            & " Where CDate Between '" & Now.ToString(DateFrmt) & "' And '" & FormatDate(Now, DateFrmt) _
-            & "' And MO_Nam=" & UserID
-            Dim TitlRep As String = "تقرير عقارات مستدركة بتاريخ اليوم : " & UserNo
+            & " Where CDate Between '" & Now.ToString(DateFmt) & "' And '" & FormatDate(Now, DateFmt) _
+            & "' And MO_Nam=" & DataModule.LoginUserNo
+            Dim TitlRep As String = "تقرير عقارات مستدركة بتاريخ اليوم : " & DataModule.LoginUserNo
             ' The title and the DsRep table passed here are what tell this report apart from the
             ' sibling handlers below.
-            OpenReportFrom("", 0, "", "", TitlRep, My.Forms.FrmRepV.DsRep.Mostodat, "", True, "", Nothing)
+            ShowReport("", 0, "", "", TitlRep, My.Forms.FrmRepV.DsRep.Mostodat, "", True, "", Nothing)
         Catch ex As Exception
             ' A failure in building or opening the report is shown to the user, and the main form
             ' stays usable.
-            ShowErrMsg(ex.Message)
+            ShowReportError(ex.Message)
         End Try
     End Sub
 
@@ -30,12 +30,12 @@ Partial Public Class MainAqar
         Try
             My.Forms.FrmRepV.GetTblForms.SelectCommand.CommandText = "Select Number,BarCode,NameArabic AS 'العقار'," _
               & " CDate AS 'تاريخ الاضافة',ADDate AS 'تاريخ الادخال',Mosafa AS 'مصدر الاضافة' From VillInfo " _
-              & " Where CDate Between '" & Now.ToString(DateFrmt) & "' And '" & FormatDate(Now, DateFrmt) _
-              & "' And MO_Nam=" & UserID
-            Dim TitlRep As String = "تقرير عقارات مسجلة بتاريخ اليوم : " & UserNo
-            OpenReportFrom("", 0, "", "", TitlRep, My.Forms.FrmRepV.DsRep.Mathra, "", True, "", Nothing)
+              & " Where CDate Between '" & Now.ToString(DateFmt) & "' And '" & FormatDate(Now, DateFmt) _
+              & "' And MO_Nam=" & DataModule.LoginUserNo
+            Dim TitlRep As String = "تقرير عقارات مسجلة بتاريخ اليوم : " & DataModule.LoginUserNo
+            ShowReport("", 0, "", "", TitlRep, My.Forms.FrmRepV.DsRep.Mathra, "", True, "", Nothing)
         Catch ex As Exception
-            ShowErrMsg(ex.Message)
+            ShowReportError(ex.Message)
         End Try
     End Sub
 
@@ -47,12 +47,12 @@ Partial Public Class MainAqar
         Try
             My.Forms.FrmRepV.GetTblForms.SelectCommand.CommandText = "Select Number,BarCode,NameArabic AS 'العقار'," _
              & " CDate AS 'تاريخ الاضافة',ADDate AS 'تاريخ الادخال',Mosafa AS 'مصدر الاضافة' From VillInfo " _
-             & " Where CDate Between '" & Now.ToString(DateFrmt) & "' And '" & FormatDate(Now, DateFrmt) _
-             & "' And MO_Nam=" & UserID
-            Dim TitlRep As String = "تقرير عقارات لارصدة اول المدة بتاريخ اليوم : " & UserNo
-            OpenReportFrom("", 0, "", "", TitlRep, My.Forms.FrmRepV.DsRep.Arady, "", True, "", Nothing)
+             & " Where CDate Between '" & Now.ToString(DateFmt) & "' And '" & FormatDate(Now, DateFmt) _
+             & "' And MO_Nam=" & DataModule.LoginUserNo
+            Dim TitlRep As String = "تقرير عقارات لارصدة اول المدة بتاريخ اليوم : " & DataModule.LoginUserNo
+            ShowReport("", 0, "", "", TitlRep, My.Forms.FrmRepV.DsRep.Arady, "", True, "", Nothing)
         Catch ex As Exception
-            ShowErrMsg(ex.Message)
+            ShowReportError(ex.Message)
         End Try
     End Sub
 
@@ -60,12 +60,12 @@ Partial Public Class MainAqar
         Try
             My.Forms.FrmRepV.GetTblForms.SelectCommand.CommandText = "Select Number,BarCode,NameArabic AS 'العقار'," _
            & " CDate AS 'تاريخ الاضافة',ADDate AS 'تاريخ الادخال',Mosafa AS 'مصدر الاضافة' From VillInfo " _
-           & " Where CDate Between '" & Now.ToString(DateFrmt) & "' And '" & FormatDate(Now, DateFrmt) _
-           & "' And MO_Nam=" & UserID
-            Dim TitlRep As String = "تقرير اقتراحات بتاريخ اليوم : " & UserNo
-            OpenReportFrom("", 0, "", "", TitlRep, My.Forms.FrmRepV.DsRep.Estrha, "", True, "", Nothing)
+           & " Where CDate Between '" & Now.ToString(DateFmt) & "' And '" & FormatDate(Now, DateFmt) _
+           & "' And MO_Nam=" & DataModule.LoginUserNo
+            Dim TitlRep As String = "تقرير اقتراحات بتاريخ اليوم : " & DataModule.LoginUserNo
+            ShowReport("", 0, "", "", TitlRep, My.Forms.FrmRepV.DsRep.Estrha, "", True, "", Nothing)
         Catch ex As Exception
-            ShowErrMsg(ex.Message)
+            ShowReportError(ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -75,24 +75,24 @@ Partial Public Class MainAqar
         Try
             My.Forms.FrmRepV.GetTblForms.SelectCommand.CommandText = "Select Number,BarCode,NameArabic AS 'العقار'," _
            & " CDate AS 'تاريخ الاضافة',ADDate AS 'تاريخ الادخال',Mosafa AS 'مصدر الاضافة' From VillInfo " _
-           & " Where CDate Between '" & Now.ToString(DateFrmt) & "' And '" & FormatDate(Now, DateFrmt) _
-           & "' And MO_Nam=" & UserID
-            Dim TitlRep As String = "تقرير اعمار بتاريخ اليوم : " & UserID
-            OpenReportFrom("", 0, "", "", TitlRep, My.Forms.FrmRepV.DsRep.Amaer, "", True, "", Nothing)
+           & " Where CDate Between '" & Now.ToString(DateFmt) & "' And '" & FormatDate(Now, DateFmt) _
+           & "' And MO_Nam=" & DataModule.LoginUserNo
+            Dim TitlRep As String = "تقرير اعمار بتاريخ اليوم : " & DataModule.LoginUserNo
+            ShowReport("", 0, "", "", TitlRep, My.Forms.FrmRepV.DsRep.Amaer, "", True, "", Nothing)
         Catch ex As Exception
-            ShowErrMsg(ex.Message)
+            ShowReportError(ex.Message)
         End Try
     End Sub
     Private Sub RB_MosafatMrakez_Click(e As Object, n As EventArgs) Handles RB_MosafatMrakez.Click
         Try
             My.Forms.FrmRepV.GetTblForms.SelectCommand.CommandText = "Select Number,BarCode,NameArabic AS 'العقار'," _
              & " CDate AS 'تاريخ الاضافة',ADDate AS 'تاريخ الادخال',Mosafa AS 'مصدر الاضافة' From VillInfo " _
-             & " Where CDate Between '" & Now.ToString(DateFrmt) & "' And '" & FormatDate(Now, DateFrmt) _
-             & "' And MO_Nam=" & UserID
-            Dim TitlRep As String = "تقرير تلقائي للعقارات بتاريخ اليوم : " & UserID
-            OpenReportFrom("", 0, "", "", TitlRep, My.Forms.FrmRepV.DsRep.Mrakez, "", True, "", Nothing)
+             & " Where CDate Between '" & Now.ToString(DateFmt) & "' And '" & FormatDate(Now, DateFmt) _
+             & "' And MO_Nam=" & DataModule.LoginUserNo
+            Dim TitlRep As String = "تقرير تلقائي للعقارات بتاريخ اليوم : " & DataModule.LoginUserNo
+            ShowReport("", 0, "", "", TitlRep, My.Forms.FrmRepV.DsRep.Mrakez, "", True, "", Nothing)
         Catch ex As Exception
-            ShowErrMsg(ex.Message)
+            ShowReportError(ex.Message)
         End Try
     End Sub
     Private Sub RB_MstagryVill_Click(e As Object, n As EventArgs) Handles RB_MstagryVill.Click
@@ -183,7 +183,7 @@ Partial Public Class MainAqar
             Dim FreedkTbKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("")
 
             If FreedkTbKey IsNot Nothing Then
-                MsgBo("", False, False, sMesgs.VrsnNumbr, Drawing.Color.Blue)
+                ShowMessage("", False, False, My.Resources.MsgInfo, Drawing.Color.Blue)
                 ' ShowDialog blocks until the wizard closes, so the message above is seen first.
                 My.Forms.WizrdCretDB.ShowDialog()
             Else

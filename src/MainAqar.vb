@@ -16,7 +16,7 @@ Partial Public Class MainAqar
     ''' Renaming a field breaks every Handles clause that names it.
     ''' </summary>
     Friend WithEvents CardAccBindingSource As BindingSource
-    Friend WithEvents Timer3 As Timer
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
 
     ''' <summary>
     ''' From here on the fields hold state rather than controls. A class-level Dim declares a

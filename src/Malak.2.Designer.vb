@@ -29,16 +29,16 @@ Partial Class Malak
     Friend WithEvents BindingSource1 As BindingSource
     Friend WithEvents MalkIDTx As TextBox
     Friend WithEvents SelectCommand As System.Data.OleDb.OleDbCommand
-    Friend WithEvents InsertCommand As System.Data.OleDb.OleDbCommand
-    Friend WithEvents UpdateCommand As System.Data.OleDb.OleDbCommand
-    Friend WithEvents DeleteCommand As System.Data.OleDb.OleDbCommand
+    Friend WithEvents InsertCommand1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents UpdateCommand1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents DeleteCommand1 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbDataAdapter1 As System.Data.OleDb.OleDbDataAdapter
     Friend WithEvents bindingSource As BindingSource
     Friend WithEvents BindingSource2 As BindingSource
-    Friend WithEvents OleDbSelectCommand3 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbInsertCommand4 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbUpdateCommand4 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbDeleteCommand4 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbCommand15 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents InsertCommand4 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents UpdateCommand4 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents DeleteCommand4 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbDataAdapter4 As System.Data.OleDb.OleDbDataAdapter
     Friend WithEvents OleDbInsertCommand1 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbUpdateCommand1 As System.Data.OleDb.OleDbCommand

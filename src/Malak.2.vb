@@ -19,24 +19,24 @@ Partial Public Class Malak
 
             ' Close does not end this method, so the remaining lines still run on the closing
             ' form.
-            If MainAqr.ThoolMalaky.Contains("Malak") = False Then
+            If SettForm.SignAqar.Contains("Malak") = False Then
                 Me.Close()
             End If
             ' A button whose permission is missing keeps whatever state it already had.
-            If MainAqr.ThoolMalaky.Contains("MalakNew") = True Then
+            If SettForm.SignAqar.Contains("MalakNew") = True Then
                 BNew.Enabled = e
             End If
-            If MainAqr.ThoolMalaky.Contains("MalakEdit") = True Then
+            If SettForm.SignAqar.Contains("MalakEdit") = True Then
                 BEdt.Enabled = e
             End If
-            If MainAqr.ThoolMalaky.Contains("MalakDel") = True Then
+            If SettForm.SignAqar.Contains("MalakDel") = True Then
                 BDelt.Enabled = e
             End If
-            If MainAqr.ThoolMalaky.Contains("MalakSearch") = True Then
+            If SettForm.SignAqar.Contains("MalakSearch") = True Then
                 BFind.Enabled = e
                 Tnql.Enabled = e
             End If
-            If MainAqr.ThoolMalaky.Contains("MalakPrint") = True Then
+            If SettForm.SignAqar.Contains("MalakPrint") = True Then
                 BPrnt.Enabled = e
 
             End If
@@ -91,10 +91,10 @@ Partial Public Class Malak
 
                 ' Viewing clears the image filter; editing limits it to the country's image
                 ' extension plus all files.
-                ImgFl.Filter = ""
+                OpenFile.Filter = ""
             Else
 
-                ImgFl.Filter = "ملفات الصورة|*" & CStr(GetCountryImg(CStr(CountryCb.SelectedValue), 0)) & "|كل الملفات|*.*"
+                OpenFile.Filter = "ملفات الصورة|*" & CStr(ToInt(CStr(CountryCb.SelectedValue), 0)) & "|كل الملفات|*.*"
             End If
 
             CityCb.SelectedValue = CitySI
@@ -105,15 +105,22 @@ Partial Public Class Malak
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The columns ShowMalak selects beside "*": none for "", else ", " and the given list.
+    ''' </summary>
+    Private Shared Function selMalakMolk(columns As String) As String
+        Return If(columns = "", "", ", " & columns)
+    End Function
+
     Private Sub ShowMalak()
         ' اظهار السجلات 
-        MalakDataSet.Malak.Rows.Clear()
-        Malaktbl.SelectCommand.Connection = ConectDB
+        ZenmeRixDataSet.Malak.Rows.Clear()
+        MALKOleDbDataAdapter.SelectCommand.Connection = Conn
         ' The inner joins drop an owner with no matching country or city row; s1 is true when
         ' gender is 0.
-        Malaktbl.SelectCommand.CommandText = "SELECT  *" & selMalakMolk("") & ", iif(Malak.gender=0,true,false) As s1 " & " FROM (Malak INNER JOIN countrytbl ON Malak.NatinID = countrytbl.codecoun) INNER JOIN citytbl ON (Malak.cityID = citytbl.codecity) AND (Malak.cntryID = citytbl.cntryID)  where idmalk=" & CStr(MalakCond) & idmalk & ""
+        MALKOleDbDataAdapter.SelectCommand.CommandText = "SELECT  *" & selMalakMolk("") & ", iif(Malak.gender=0,true,false) As s1 " & " FROM (Malak INNER JOIN countrytbl ON Malak.NatinID = countrytbl.codecoun) INNER JOIN citytbl ON (Malak.cityID = citytbl.codecity) AND (Malak.cntryID = citytbl.cntryID)  where idmalk=" & CStr(WorkYear) & idmalk & ""
 
-        Malaktbl.Fill(MalakDataSet.Malak)
+        MALKOleDbDataAdapter.Fill(ZenmeRixDataSet.Malak)
 
     End Sub
 End Class

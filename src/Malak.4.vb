@@ -11,27 +11,27 @@ Partial Public Class Malak
     Private Sub BPrnt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BPrnt.Click
         Try
             Dim Optin As String = ""
-            FrmRepV.RepAdapter().SelectCommand.CommandText = "Select Id,Name,Surname,NickName,Tel,Mob,Fax,NatId,BirthDate,Country,Nationallity,BirthPlace,Sex,Condition,HusWifName,Job,Bank,BnkAcnt,HnAdress,HomeTele,WrkPlace,WorkTele,Emails,Website,Notes,DoInsert,DoUpdate,BarCode From Malak WHERE Malak.ID>=" & Now.ToString(daty.USDF) & " AND Malak.ID<=" & daty.dateformatString(Now, daty.USDF) & " AND Malak.ID<=" & CStr(daty.MaxID)
+            FrmRepV.ReportTA.SelectCommand.CommandText = "Select Id,Name,Surname,NickName,Tel,Mob,Fax,NatId,BirthDate,Country,Nationallity,BirthPlace,Sex,Condition,HusWifName,Job,Bank,BnkAcnt,HnAdress,HomeTele,WrkPlace,WorkTele,Emails,Website,Notes,DoInsert,DoUpdate,BarCode From Malak WHERE Malak.ID>=" & Now.ToString(DateFmt) & " AND Malak.ID<=" & FormatDate(Now, DateFmt) & " AND Malak.ID<=" & CStr(ToInt(MalkIDTx.Text, 0))
             PrntTyp.MsgTxt.Text = "Ø·Ø¨Ø§Ø¹Ø© Ø¬Ù…ÙŠØ¹ Ø§Ù„Ù…Ù„Ø§Ù„ÙƒØŸ Ø¹Ù„Ù…Ø§Ù‹ Ø¨Ø£Ù† Ø¹Ø¯Ø¯ÙŽÙ‡Ù… "
             ' With Cancel hidden, the dialog is expected to return OK or No. Any other result
             ' skips both branches and loads nothing.
             PrntTyp.Cancel_Button.Visible = False
             PrntTyp.ShowDialog()
-            ' Both branches run the same query into FrmRepV.DS().Malak. OK adds "ID <= MaxID" (all
+            ' Both branches run the same query into FrmRepV.AqareDS.Malak. OK adds "ID <= MaxID" (all
             ' owners up to MaxID); No adds "ID = MaxID" (only that owner).
             Select Case PrntTyp.DialogResult
                 Case Windows.Forms.DialogResult.OK
-                    Optin = "and ID <=" & CStr(daty.MaxID)
-                    daty.SDmpDoit("Select Malak.ID,Name,Surname,Tel,Mob,NatId,BirthDate,Malak.Country,Countries.Name as CountriesName,BirthPlace,Job,Bank,HomeTele,HnAdress,WorkTele,WrkPlace From Malak Inner Join Countries ON Malak.Country=Countries.ID", CStr(0), "", "Where Malak.ID>0 ", Optin, FrmRepV.DS().Malak, "", True, "", Nothing)
+                    Optin = "and ID <=" & CStr(ToInt(MalkIDTx.Text, 0))
+                    ShowReport("Select Malak.ID,Name,Surname,Tel,Mob,NatId,BirthDate,Malak.Country,Countries.Name as CountriesName,BirthPlace,Job,Bank,HomeTele,HnAdress,WorkTele,WrkPlace From Malak Inner Join Countries ON Malak.Country=Countries.ID", CStr(0), "", "Where Malak.ID>0 ", Optin, FrmRepV.AqareDS.Malak, "", True, "", Nothing)
                 Case Windows.Forms.DialogResult.No
-                    Optin = "And ID =" & CStr(daty.MaxID)
-                    daty.SDmpDoit("Select Malak.ID,Name,Surname,Tel,Mob,NatId,BirthDate,Malak.Country,Countries.Name as CountriesName,BirthPlace,Job,Bank,HomeTele,HnAdress,WorkTele,WrkPlace From Malak Inner Join Countries ON Malak.Country=Countries.ID", CStr(0), "", "Where Malak.ID>0 ", Optin, FrmRepV.DS().Malak, "", True, "", Nothing)
+                    Optin = "And ID =" & CStr(ToInt(MalkIDTx.Text, 0))
+                    ShowReport("Select Malak.ID,Name,Surname,Tel,Mob,NatId,BirthDate,Malak.Country,Countries.Name as CountriesName,BirthPlace,Job,Bank,HomeTele,HnAdress,WorkTele,WrkPlace From Malak Inner Join Countries ON Malak.Country=Countries.ID", CStr(0), "", "Where Malak.ID>0 ", Optin, FrmRepV.AqareDS.Malak, "", True, "", Nothing)
             End Select
-        Catch ex As Exception : daty.ShowError(ex.Message)
+        Catch ex As Exception : ShowReportError(ex.Message)
         End Try
     End Sub
 
-    Private Sub Malak_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub Malak_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         ' Errors raised by the button handlers below are ignored, so a failing shortcut does not
         ' break keyboard handling.
         On Error Resume Next
@@ -67,17 +67,17 @@ Partial Public Class Malak
         End Select
     End Sub
 
-    Private Sub Malak_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Malak_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
         Try
             ' If ActiveControl is Nothing this throws, and the empty Catch lets the key through
             ' unfiltered.
             Select Case ActiveControl.Name
                 Case "NationCb", "CountryCb"
-                    daty.FilterKey(e, "")
+                    DigitsOnly(e, "")
                 Case "CityCb", "BirthCity", "HnAdress", "WrkPlace"
-                    daty.FilterKey(e, NtReplace)
+                    DigitsOnly(e, NtReplace)
                 Case "BirthDate"
-                    daty.FilterKey(e, SlashReplace)
+                    DigitsOnly(e, SlashReplace)
             End Select
         Catch
         End Try
@@ -90,7 +90,7 @@ Partial Public Class Malak
             ' so rows removed in the dialog do not remain, and the combo then takes the row that
             ' was current in the dialog.
             If CountryCb.SelectedValue = -1 Then
-                fExntDic.ShowDialog() : DS().Countries.Rows.Clear() : CountriesTabTable().Fill(CType(DS().Countries, DataTable)) : CountryCb.SelectedValue = fExntDic.LstBx("0", fExntDic.MainBS.Position).Value
+                fExntDic.ShowDialog() : ZenmeRixDataSet.Countries.Rows.Clear() : OleDbDataAdapter2.Fill(CType(ZenmeRixDataSet.Countries, DataTable)) : CountryCb.SelectedValue = fExntDic.LstBx("ID", fExntDic.FormBS.Position).Value
             End If
             OpenFile.Filter = "All Files (*.*)|*.jpg;*.jpeg;*.bmp" & CountryCb.SelectedValue & "|Jpeg Files (*.jpg;*.jpeg)|*.jpg;*.jpeg|Bit Map Files (*.bmp) *.bmp"
         Catch ex As Exception
@@ -103,7 +103,7 @@ Partial Public Class Malak
             Dim fExntDic As New Cities
             ' The Cities dialog is filtered to the chosen country, so the city picked afterwards
             ' belongs to that country's list.
-            If CityCb.SelectedValue = -1 Then : fExntDic.MainBS.Filter = "CountryID=" & CountryCb.SelectedValue : fExntDic.ShowDialog() : DS().Cities.Rows.Clear() : CitiesTabTable().Fill(CType(DS().Cities, DataTable)) : CityCb.SelectedValue = fExntDic.LstBx("0", fExntDic.MainBS.Position).Value : End If
+            If CityCb.SelectedValue = -1 Then : fExntDic.FormBS.Filter = "CCode = " & CountryCb.SelectedValue : fExntDic.ShowDialog() : ZenmeRixDataSet.Cities.Rows.Clear() : OleDbDataAdapter1.Fill(CType(ZenmeRixDataSet.Cities, DataTable)) : CityCb.SelectedValue = fExntDic.LstBx("ID", fExntDic.FormBS.Position).Value : End If
         Catch ex As Exception
         End Try
     End Sub
@@ -113,9 +113,9 @@ Partial Public Class Malak
             If Panel5.Visible = False Then
                 ' The form is 45 px shorter when the search panel is hidden, because FRec is
                 ' hidden with it.
-                FRec.Visible = False : BFind.Text = "Ø±Ù‚Ù… Ø§Ù„Ù…Ù„Ø§Ù„Ùƒ" : BFind.BackColor = RecNo : ClientSize = New System.Drawing.Size(890, 470)
+                FRec.Visible = False : BFind.Text = "Ø±Ù‚Ù… Ø§Ù„Ù…Ù„Ø§Ù„Ùƒ" : BFind.BackColor = NavBCol : ClientSize = New System.Drawing.Size(890, 470)
             Else
-                FRec.Visible = True : BFind.Text = "Ø§Ø³ØªÙ„Ø§Ù… Ø¨Ø­Ø«" : BFind.BackColor = Audio : ClientSize = New System.Drawing.Size(890, 515)
+                FRec.Visible = True : BFind.Text = "Ø§Ø³ØªÙ„Ø§Ù… Ø¨Ø­Ø«" : BFind.BackColor = WinBCol : ClientSize = New System.Drawing.Size(890, 515)
             End If
         Catch
         End Try
@@ -163,23 +163,23 @@ Partial Public Class Malak
     Private Sub SerchTx_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SerchTx.TextChanged
         Try
             If IsDBNull(TypFld.Text) Then Exit Sub
-            If SerchTx.Text = "" Then MainBS().Filter = ""
+            If SerchTx.Text = "" Then MalakBindingSource.Filter = ""
             If SearchField = "BirthDate" Then
                 ' Date searches return here, so FRec is not refreshed for them.
-                MainBS().Filter = "BirthDate=" & SerchTx.Text : Exit Sub
+                MalakBindingSource.Filter = "BirthDate=" & SerchTx.Text : Exit Sub
             End If
             ' Checked gives a prefix match and unchecked a contains match. For example, "ab" on
             ' Name gives "Name like 'ab%'" or "Name like '%ab%'".
-            If TypSerch.Checked = True Then MainBS().Filter = SearchField & " like '" & SerchTx.Text & "%" & "'" Else MainBS().Filter = SearchField & " like '" & "%" & SerchTx.Text & "%" & "'"
+            If TypSerch.Checked = True Then MalakBindingSource.Filter = SearchField & " like '" & SerchTx.Text & "%" & "'" Else MalakBindingSource.Filter = SearchField & " like '" & "%" & SerchTx.Text & "%" & "'"
             If SerchTx.Text = "" Then
                 FRec.Text = ""
             Else
-                FRec.Text = "Ø¹Ø¯Ø¯ Ø§Ù„Ù…Ù„Ø§Ù„ÙƒØŸ " & CStr(MainBS().Count)
+                FRec.Text = "Ø¹Ø¯Ø¯ Ø§Ù„Ù…Ù„Ø§Ù„ÙƒØŸ " & CStr(MalakBindingSource.Count)
             End If
         Catch ex As Exception
             ' An invalid filter expression, for example with an empty SearchField, throws here.
             ' Clearing the filter then shows all rows.
-            MainBS().Filter = ""
+            MalakBindingSource.Filter = ""
         End Try
     End Sub
 
@@ -189,7 +189,7 @@ Partial Public Class Malak
             ' Same flow as CountryCb: -1 opens the Countries dialog, then reloads the table and
             ' selects the dialog's current row.
             If NationCb.SelectedValue = -1 Then
-                fExntDic.ShowDialog() : DS().Countries.Rows.Clear() : CountriesTabTable().Fill(CType(DS().Countries, DataTable)) : NationCb.SelectedValue = fExntDic.LstBx("0", fExntDic.MainBS.Position).Value
+                fExntDic.ShowDialog() : ZenmeRixDataSet.Countries.Rows.Clear() : OleDbDataAdapter2.Fill(CType(ZenmeRixDataSet.Countries, DataTable)) : NationCb.SelectedValue = fExntDic.LstBx("ID", fExntDic.FormBS.Position).Value
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text) : Exit Sub
@@ -201,7 +201,7 @@ Partial Public Class Malak
             Dim aBank As New Bank
             ' Reloads the bank table after the dialog closes, so banks added there appear in the
             ' list.
-            aBank.ShowDialog() : DS().Bank.Rows.Clear() : BankTabTable().Fill(CType(DS().Bank, DataTable))
+            aBank.ShowDialog() : ZenmeRixDataSet.Bank.Rows.Clear() : OleDbDataAdapter3.Fill(CType(ZenmeRixDataSet.Bank, DataTable))
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text) : Exit Sub
         End Try
@@ -211,7 +211,7 @@ Partial Public Class Malak
         Try
             ' Owner ID and record ID both come from MalkIDTx, with 0 as the ToNum fallback when
             ' the text is empty or not a number.
-            AlbumOwnerID = ToNum(MalkIDTx.Text, 0) : AlbumRecID = ToNum(MalkIDTx.Text, 0) : AlbumKind = ""
+            MalkID = ToInt(MalkIDTx.Text, 0) : ItemID = ToInt(MalkIDTx.Text, 0) : TypID = ""
             Dim AlbumForm As New AlbumAll : AlbumForm.ShowDialog()
         Catch ex As Exception : MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text) : End Try
     End Sub
@@ -219,29 +219,29 @@ Partial Public Class Malak
     Private Sub ButDiale4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButDiale4.Click
         ' The mobile number is dialed with True and no prefixes. The other numbers pass Teltx0 and
         ' Teltx1.
-        PhoneDial.DialNumber(MobilTx.Text, True, "", "")
+        DialNumber.Dial(MobilTx.Text, True, "", "")
     End Sub
 
     Private Sub ButDiale1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButDiale1.Click
-        PhoneDial.DialNumber(HomTelTx.Text, False, Teltx0.Text, Teltx1.Text)
+        DialNumber.Dial(HomTelTx.Text, False, Teltx0.Text, Teltx1.Text)
     End Sub
 
     Private Sub ButDiale2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButDiale2.Click
-        PhoneDial.DialNumber(WorkTelTx.Text, False, Teltx0.Text, Teltx1.Text)
+        DialNumber.Dial(WorkTelTx.Text, False, Teltx0.Text, Teltx1.Text)
     End Sub
 
     Private Sub ButDiale3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButDiale3.Click
-        PhoneDial.DialNumber(FaxNoTx.Text, False, Teltx0.Text, Teltx1.Text)
+        DialNumber.Dial(FaxNoTx.Text, False, Teltx0.Text, Teltx1.Text)
     End Sub
 
     Private Sub RefreshData(lastId As Integer)
         Try
-            IniFile.WriteString("Setting", "", CStr(ToNum(CStr(lastId), 0)))
-            ' LoadMalakData runs behind a modal wait form, which the Using block disposes when it
+            AppIni.WriteString("Printing", "Malak", CStr(ToInt(CStr(lastId), 0)))
+            ' ShowMalak runs behind a modal wait form, which the Using block disposes when it
             ' closes.
-            Using WaitFrm As New WaitForm(AddressOf LoadMalakData) : WaitFrm.ShowDialog(Me) : End Using
+            Using WaitFrm As New WaitForm(AddressOf ShowMalak) : WaitFrm.ShowDialog(Me) : End Using
             ' After the reload, the row count label is refreshed and the last row becomes current.
-            ViowRowLbl.Text = RowsCountText("") : MainBS().MoveLast()
+            ViowRowLbl.Text = PrintValue("Malak") : MalakBindingSource.MoveLast()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text) : Exit Sub
         End Try

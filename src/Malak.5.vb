@@ -6,38 +6,38 @@ Partial Public Class Malak
     ''' item's name.
     ''' </summary>
     Private Sub TSM1_Click(sender As Object, e As EventArgs) Handles TSM1.Click
-        YPp1ySBSrhG(1)
+        RefreshData(1)
     End Sub
     Private Sub TSM5_Click(sender As Object, e As EventArgs) Handles TSM5.Click
-        YPp1ySBSrhG(5)
+        RefreshData(5)
     End Sub
     Private Sub TSM10_Click(sender As Object, e As EventArgs) Handles TSM10.Click
-        YPp1ySBSrhG(10)
+        RefreshData(10)
     End Sub
     Private Sub TSM25_Click(sender As Object, e As EventArgs) Handles TSM25.Click
-        YPp1ySBSrhG(25)
+        RefreshData(25)
     End Sub
     Private Sub TSM50_Click(sender As Object, e As EventArgs) Handles TSM50.Click
-        YPp1ySBSrhG(50)
+        RefreshData(50)
     End Sub
     Private Sub TSM100_Click(sender As Object, e As EventArgs) Handles TSM100.Click
-        YPp1ySBSrhG(100)
+        RefreshData(100)
     End Sub
     Private Sub TSM500_Click(sender As Object, e As EventArgs) Handles TSM500.Click
-        YPp1ySBSrhG(500)
+        RefreshData(500)
     End Sub
     Private Sub TSM1000_Click(sender As Object, e As EventArgs) Handles TSM1000.Click
-        YPp1ySBSrhG(1000)
+        RefreshData(1000)
     End Sub
     Private Sub TolBtn_RefreshItems(sender As Object, e As EventArgs) Handles TolBtn.RefreshItems
 
     End Sub
 
     ''' <summary>
-    ''' The All item passes 0 rather than a record count, so YPp1ySBSrhG must keep treating 0 as its
+    ''' The All item passes 0 rather than a record count, so RefreshData must keep treating 0 as its
     ''' own case.
     ''' </summary>
     Private Sub TSMAll_Click(sender As Object, e As EventArgs) Handles TSMAll.Click
-        YPp1ySBSrhG(0)
+        RefreshData(0)
     End Sub
 End Class

@@ -775,12 +775,12 @@ Partial Class Malak
         '
         'CITYBindingSource
         '
-        Me.CITYBindingSource.DataMember = "CITY"
+        Me.CITYBindingSource.DataMember = "Cities"
         Me.CITYBindingSource.DataSource = Me.ZenmeRixDataSet
         '
         'COUNTRYBindingSource
         '
-        Me.COUNTRYBindingSource.DataMember = "COUNTRY"
+        Me.COUNTRYBindingSource.DataMember = "Countries"
         Me.COUNTRYBindingSource.DataSource = Me.ZenmeRixDataSet
         '
         'OleDbDataAdapter2
@@ -1145,7 +1145,7 @@ Partial Class Malak
         '
         'BANKBindingSource
         '
-        Me.BANKBindingSource.DataMember = "BANK"
+        Me.BANKBindingSource.DataMember = "Bank"
         Me.BANKBindingSource.DataSource = Me.ZenmeRixDataSet
         '
         'BankAccNoTx
@@ -1213,7 +1213,7 @@ Partial Class Malak
         '
         'NATIONALITY_BindingSource
         '
-        Me.NATIONALITY_BindingSource.DataMember = "COUNTRY"
+        Me.NATIONALITY_BindingSource.DataMember = "Countries"
         Me.NATIONALITY_BindingSource.DataSource = Me.ZenmeRixDataSet
         '
         'Panel3

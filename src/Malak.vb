@@ -11,33 +11,33 @@ Partial Public Class Malak
     ''' Controls bound through the same BindingSource share one current position, so moving it
     ''' changes the record all of them show at once.
     ''' </summary>
-    Friend WithEvents MalakBS As System.Windows.Forms.BindingSource
+    Friend WithEvents MalakBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents OleDbSelectCommand1 As System.Data.OleDb.OleDbCommand
     ''' <summary>
     ''' An OleDbDataAdapter writes back only the row states it has a command for. If the insert,
     ''' update or delete command is missing, Update throws when it meets an added, changed or
     ''' deleted row.
     ''' </summary>
-    Friend WithEvents MalakTA As System.Data.OleDb.OleDbDataAdapter
-    Friend WithEvents CountriesBS As System.Windows.Forms.BindingSource
-    Friend WithEvents CitiesBS As System.Windows.Forms.BindingSource
-    Friend WithEvents OleDbSelectCommand2 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbInsertCommand2 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbUpdateCommand2 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbDeleteCommand2 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents MALKOleDbDataAdapter As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents COUNTRYBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents CITYBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents OleDbCommand11 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents InsertCommand2 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents UpdateCommand2 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents DeleteCommand2 As System.Data.OleDb.OleDbCommand
     Friend WithEvents CitiesTA As System.Data.OleDb.OleDbDataAdapter
-    Friend WithEvents OleDbInsertCommand3 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbUpdateCommand3 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbDeleteCommand3 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents CountriesTA As System.Data.OleDb.OleDbDataAdapter
-    Friend WithEvents NationBS As System.Windows.Forms.BindingSource
-    Friend WithEvents BankBS As System.Windows.Forms.BindingSource
+    Friend WithEvents InsertCommand3 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents UpdateCommand3 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents DeleteCommand3 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbDataAdapter2 As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents NATIONALITY_BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents BANKBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents OleDbCommand5 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbCommand7 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbCommand10 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbCommand12 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbSelectCommand4 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents BankTA As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents OleDbCommand19 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbDataAdapter3 As System.Data.OleDb.OleDbDataAdapter
     Friend WithEvents BImag As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents MasdrhaTx As System.Windows.Forms.TextBox
@@ -78,4 +78,13 @@ Partial Public Class Malak
     ''' starts as Nothing, not an empty string.
     ''' </summary>
     Public idmalk As String
+    ''' <summary>
+    ''' The picture file dialog; its filter follows the chosen country.
+    ''' </summary>
+    Private ReadOnly OpenFile As New OpenFileDialog
+    ''' <summary>
+    ''' The extra characters the key filter lets through: "/" in a date, none in the other boxes.
+    ''' </summary>
+    Private Const SlashReplace As String = "/"
+    Private Const NtReplace As String = ""
 End Class

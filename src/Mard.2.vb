@@ -2,7 +2,7 @@ Partial Public Class Mard
     Inherits Form
 
 #Region  "Form Define"
-    Private ReadOnly Moreg As ClssQyery
+    Private ReadOnly Moreg As New ClssQyery
     Dim SQL1168 As String
     Dim vNot As String
     Dim SQLAmarNam As String
@@ -10,23 +10,23 @@ Partial Public Class Mard
         Try
             ' Without permission 1033 the form closes. Buttons whose permission is missing keep
             ' their current Enabled state instead of following e.
-            If Not FormsWork.Contains("1033") Then
+            If Not SettForm.SignAqar.Contains("1033") Then
                 Me.Close()
             End If
-            If FormsWork.Contains("1041") Then
+            If SettForm.SignAqar.Contains("1041") Then
                 Me.BNew.Enabled = e
             End If
-            If FormsWork.Contains("1056") Then
+            If SettForm.SignAqar.Contains("1056") Then
                 Me.BEdt.Enabled = e
             End If
-            If FormsWork.Contains("1087") Then
+            If SettForm.SignAqar.Contains("1087") Then
                 Me.BDelt.Enabled = e
             End If
-            If FormsWork.Contains("1094") Then
+            If SettForm.SignAqar.Contains("1094") Then
                 Me.BFind.Enabled = e
                 Me.Tnql.Enabled = e
             End If
-            If FormsWork.Contains("1PrntCustAmawl") Then
+            If SettForm.SignAqar.Contains("1PrntCustAmawl") Then
                 Me.BPrnt.Enabled = e
             End If
 
@@ -64,16 +64,16 @@ Partial Public Class Mard
             ' and restored after the filter is set.
             Dim LastCity As Integer = CityCb.SelectedValue
             If e = True Then
-                Me.CityBs.Filter = ""
+                MwakaleinBindingSource.Filter = ""
             Else
-                Me.CityBs.Filter = Txt179192 & ValInt(CountryCb.SelectedValue, 0) & Txt179218
+                MwakaleinBindingSource.Filter = Txt179192 & ToInt(CountryCb.SelectedValue, 0) & Txt179218
             End If
             Me.CityCb.SelectedValue = LastCity
             ' Refilling the Mard table rebinds the activity combo, so its text is kept and written
             ' back after the fill.
             vNot = NshatMardCB.Text
-            Me.AqarDataSet.Mard.Rows.Clear()
-            Me.MardAdapter.Fill(Me.AqarDataSet.Mard)
+            RomAddTable1BindingSource1.Mard.Rows.Clear()
+            NqlATableAdapter1.Fill(RomAddTable1BindingSource1.Mard)
 
             Me.NshatMardCB.Text = vNot
 
@@ -83,16 +83,16 @@ Partial Public Class Mard
     End Sub
     Private Sub BNew_Click(ByVal e As Object, ByVal n As EventArgs) Handles BNew.Click
         Try
-            Dim Img As String = Moreg.TxtFn("Pics/Mard/M" & ValInt(MrakezIDTx.Text, 0) & "/" & BranchID & ".jpg", False)
+            Dim Img As String = Moreg.TxtFn("Pics/Mard/M" & ToInt(MrakezIDTx.Text, 0) & "/" & BranchID & ".jpg", False)
 
             ' These are read before AddNew, which moves the bindings to a blank row. They are then
             ' copied into the new row so it inherits area, price and center.
-            Dim EgarPric As Double = ValDbl(EgarPricTx.Text)
-            Dim MesahL As Double = ValDbl(MesahTx.Text)
-            Dim MrakzID As Integer = ValInt(MrakezIDTx.Text, 0)
+            Dim EgarPric As Double = ToDbl(EgarPricTx.Text)
+            Dim MesahL As Double = ToDbl(MesahTx.Text)
+            Dim MrakzID As Integer = ToInt(MrakezIDTx.Text, 0)
 
-            SQLAmarNam = ""
-            Me.Mard1Bs.AddNew()
+            oh8IZJfAqUu = ""
+            AqarBindingSource.AddNew()
             Me.AqarStatCB.Text = Txt183522
             Me.Add_New.Text = Txt134290
             ' An empty value marks an insert. BEdt keeps the unit number as it was before editing.
@@ -104,7 +104,7 @@ Partial Public Class Mard
             Me.MrakezIDTx.Text = MrakzID
             ' Finds the numeric part of the returned text and replaces it with that value plus
             ' one, for example "A12" becomes "A13".
-            Me.AqarNoTx.Text = Replace(Img, NumPart(Img), ValInt(NumPart(Img), 0) + 1)
+            Me.AqarNoTx.Text = Replace(Img, ExtractNumber(Img), ToInt(ExtractNumber(Img), 0) + 1)
         Catch ex As Exception
             ' Any failure while numbering, such as text with no digits, starts the unit numbering
             ' at 1.
@@ -115,31 +115,31 @@ Partial Public Class Mard
         Try
 
             If Me.MoagrahCB.Checked = True Then
-                ImgNew(True)
+                AkdStat(True)
             Else
-                ImgNew(False)
+                AkdStat(False)
             End If
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, Main.MainAqar.Text)
+            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
     End Sub
     Private Sub MalkBros_Click(ByVal e As Object, ByVal n As EventArgs) Handles MalkBros.Click
         Try
 
 
-            CustIDBrowse(Txt249004 & BranchID, Txt249238, Txt154432)
+            ShowBrowse(Txt249004 & BranchID, Txt249238, Txt154432)
             ' SelectedID is taken only when the browse dialog closes with OK.
-            If Main.CustBros.DialogResult = DialogResult.OK Then
-                Me.MrakezIDTx.Text = SelectedID
+            If CustBros.DialogResult = DialogResult.OK Then
+                Me.MrakezIDTx.Text = SelectedCustId
             End If
 
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, Main.MainAqar.Text)
+            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
     End Sub
     Private Sub BEdt_Click(ByVal e As Object, ByVal n As EventArgs) Handles BEdt.Click
         Try
-            SQLAmarNam = AmarNamTx.Text & Txt249258 & NshatMardCB.Text & Txt130172 & Me.AqarNoTx.Text
+            oh8IZJfAqUu = AmarNamTx.Text & Txt249258 & NshatMardCB.Text & Txt130172 & Me.AqarNoTx.Text
             SQL1168 = AqarNoTx.Text
             ActButtons(False, True)
             Me.Add_New.Text = Txt134414
@@ -148,24 +148,24 @@ Partial Public Class Mard
             ' MoagrahCB is checked.
             If Me.MoagrahCB.Checked = True Then Me.MalkBros.Enabled = False
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, Main.MainAqar.Text)
+            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
     End Sub
     Private Sub BExt_Click(ByVal e As Object, ByVal n As EventArgs) Handles BExt.Click
         Try
             If Me.BExt.Text = Txt132728 Then
-                Me.Mard1Bs.CancelEdit()
+                AqarBindingSource.CancelEdit()
                 ActButtons(True, False)
                 ' If cancelling leaves no rows, such as an abandoned first record, there is
                 ' nothing to browse and the form closes.
-                If Me.Mard1Bs.Count = 0 Then
+                If AqarBindingSource.Count = 0 Then
                     Me.Close()
                 End If
             Else
                 Me.Close()
             End If
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, Main.MainAqar.Text)
+            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
     End Sub
     Private Sub TakeefCB_CheckedChanged(ByVal e As Object, ByVal n As EventArgs) Handles TakeefCB.CheckedChanged
@@ -177,10 +177,10 @@ Partial Public Class Mard
             End If
 
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, Main.MainAqar.Text)
+            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
     End Sub
-    Private Sub Mard3_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub Mard3_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         On Error Resume Next
         Select Case e.KeyCode
             Case Keys.Enter

@@ -1,7 +1,7 @@
 Partial Public Class Mard
     Inherits System.Windows.Forms.Form
 
-    Private ReadOnly WaeIZ3YO1lB As ClssQyery
+    Private ReadOnly WaeIZ3YO1lB As New ClssQyery
     Private oAwIZWWrwXm As String
     Private OAPIZBxU9HS As String
     Private nNuIZ2ckD1y As String
@@ -15,49 +15,49 @@ Partial Public Class Mard
         Try
             nNuIZ2ckD1y = LangAuto("yes_msg")
 
-            If ModGeneralFN.Nz(MrakezIDTx.Text, 0) = 0 Then
-                MsgEvent(LangAuto("message_MrakezID_Is_0_Cls"), False, False, MsgTitles.QuestionTitle(), Color.Blue)
+            If ToInt(MrakezIDTx.Text, 0) = 0 Then
+                ShowMessage(LangAuto("message_MrakezID_Is_0_Cls"), False, False, My.Resources.MsgInfo, Color.Blue)
                 MalkBros.PerformClick()
                 Return
             End If
 
             If Trim(AqarNoTx.Text).Length < 1 Then
-                MsgEvent(LangAuto("message_EgarNo_Is_Null_Cls"), False, False, MsgTitles.QuestionTitle(), Color.Blue)
+                ShowMessage(LangAuto("message_EgarNo_Is_Null_Cls"), False, False, My.Resources.MsgInfo, Color.Blue)
                 AqarNoTx.Focus()
                 Return
 
             End If
 
-            If AqarNoTx.Text <> oAwIZWWrwXm Then
-                If Not WaeIZ3YO1lB.IntFn("select EgarID from EG_Egazat " + "where MrakezID=" + CStr(Nz(MrakezIDTx.Text, 0)) + "  and  EgarNo='" + SqlStr(AqarNoTx.Text) + "' AND Year=" + CStr(WorkYear), False) < 1 Then
-                    MsgEvent(LangAuto("There is a similar case"), False, False, MsgTitles.QuestionTitle(), Color.Blue)
+            If AqarNoTx.Text <> SQL1168 Then
+                If Not WaeIZ3YO1lB.IntFn("select EgarID from EG_Egazat " + "where MrakezID=" + CStr(ToInt(MrakezIDTx.Text, 0)) + "  and  EgarNo='" + SqlStr(AqarNoTx.Text) + "' AND Year=" + CStr(WorkYear), False) < 1 Then
+                    ShowMessage(LangAuto("There is a similar case"), False, False, My.Resources.MsgInfo, Color.Blue)
                     Return
                 End If
             End If
 
-            If Nz(AqarIDTx.Text, 0) < 1 Then
-                nNuIZ2ckD1y = WaeIZ3YO1lB.RunDml("insert into EG_Egazat(MrakezID,Year,EgarNo) Values(" + CStr(Nz(MrakezIDTx.Text, 0)) + "," + CStr(Nz(CStr(WorkYear), 0)) + ",'" + SqlStr(AqarNoTx.Text) + "')", False)
+            If ToInt(AqarIDTx.Text, 0) < 1 Then
+                nNuIZ2ckD1y = WaeIZ3YO1lB.RunDml("insert into EG_Egazat(MrakezID,Year,EgarNo) Values(" + CStr(ToInt(MrakezIDTx.Text, 0)) + "," + CStr(ToInt(CStr(WorkYear), 0)) + ",'" + SqlStr(AqarNoTx.Text) + "')", False)
                 If nNuIZ2ckD1y <> LangAuto("yes_msg") Then Return
-                AqarIDTx.Text = CStr(WaeIZ3YO1lB.IntFn("select EgarID from EG_Egazat " + "where MrakezID=" + CStr(Nz(MrakezIDTx.Text, 0)) + " AND Year=" + CStr(WorkYear) + "  and  EgarNo='" + SqlStr(AqarNoTx.Text) + "'", False))
+                AqarIDTx.Text = CStr(WaeIZ3YO1lB.IntFn("select EgarID from EG_Egazat " + "where MrakezID=" + CStr(ToInt(MrakezIDTx.Text, 0)) + " AND Year=" + CStr(WorkYear) + "  and  EgarNo='" + SqlStr(AqarNoTx.Text) + "'", False))
             End If
 
             OAPIZBxU9HS = "Update EG_Egazat  set " _
-            + " MrakezID=" + CStr(Nz(MrakezIDTx.Text, 0)) _
-            + " ,Year=" + CStr(Nz(CStr(WorkYear), 0)) _
-            + " ,UserID=" + CStr(Nz(CStr(UserID), 0)) _
+            + " MrakezID=" + CStr(ToInt(MrakezIDTx.Text, 0)) _
+            + " ,Year=" + CStr(ToInt(CStr(WorkYear), 0)) _
+            + " ,UserID=" + CStr(ToInt(CStr(DataModule.LoginUserNo), 0)) _
             + " ,EgarNo='" + SqlStr(AqarNoTx.Text) _
             + "',NoeEgar='" + SqlStr(NshatMardCB.Text) _
             + "',HalEgar='" + SqlStr(AqarStatCB.Text) _
             + "',AghsatCnt='" + SqlStr(WaghhCB.Text) _
             + "',NoeTashtep='" + SqlStr(TashtebTypCB.Text) _
-            + "',Takeefe=" + CStr(BoolToBit(TakeefCB.Checked)) _
-            + ",Ghimah=" + CStr(NumVal(MesahTx.Text)) _
-            + ",MsharahPrice=" + CStr(NumVal(SomPricTx.Text)) _
-            + ",ArdPrice=" + CStr(NumVal(EgarPricTx.Text)) _
-            + ",VatTaxes=" + CStr(NumVal(VatTaxTx.Text)) _
-            + ",Mizanyet=" + CStr(Nz(CStr(RomAddTx.Value), 0)) _
-            + ",Mebnyet=" + CStr(Nz(CStr(MdakhlAddTx.Value), 0)) _
-            + ",ProfitNonReen=" + CStr(Nz(CStr(HamamatTx.Value), 0)) _
+            + "',Takeefe=" + CStr(BoolToInt(TakeefCB.Checked)) _
+            + ",Ghimah=" + CStr(ToDbl(MesahTx.Text)) _
+            + ",MsharahPrice=" + CStr(ToDbl(SomPricTx.Text)) _
+            + ",ArdPrice=" + CStr(ToDbl(EgarPricTx.Text)) _
+            + ",VatTaxes=" + CStr(ToDbl(VatTaxTx.Text)) _
+            + ",Mizanyet=" + CStr(ToInt(CStr(RomAddTx.Value), 0)) _
+            + ",Mebnyet=" + CStr(ToInt(CStr(MdakhlAddTx.Value), 0)) _
+            + ",ProfitNonReen=" + CStr(ToInt(CStr(HamamatTx.Value), 0)) _
             + "  ,MStnd='" + SqlStr(KahrbaadadTx.Text) + "',Notes='" + SqlStr(NotsTx.Text) _
     + "'  where EgarID=" & CStr(CLng(AqarIDTx.Text))
 
@@ -78,8 +78,8 @@ Partial Public Class Mard
             nNuIZ2ckD1y = WaeIZ3YO1lB.RunDml(OAPIZBxU9HS, False)
 
             If nNuIZ2ckD1y = LangAuto("yes_msg") Then
-                SetViewMode(True, False)
-                AqarBS.EndEdit()
+                ActButtons(True, False)
+                AqarBindingSource.EndEdit()
             Else
                 MsgBox(nNuIZ2ckD1y, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
             End If
@@ -90,10 +90,10 @@ Partial Public Class Mard
     Private Sub BFind_Click(ByVal e As System.Object, ByVal n As System.EventArgs) Handles BFind.Click
         Try
             If BFind.Text = LangAuto("find") Then
-                Call FExcel("select TopOfRamz  from masolat where EktsarE=" + CStr(WorkYear), LangAuto("What_do_you_want"), LangAuto("enter_the_name_of_the_product_you_want_to_find"))
+                Call ShowBrowse("select TopOfRamz  from masolat where EktsarE=" + CStr(WorkYear), LangAuto("What_do_you_want"), LangAuto("enter_the_name_of_the_product_you_want_to_find"))
                 If CustBros.DialogResult = DialogResult.OK Then
-                    Dim index As Integer = AqarBS.Find(SaCN.IntlisenseWord, FindValue)
-                    AqarBS.Position = index
+                    Dim index As Integer = AqarBindingSource.Find(SaCN.IntlisenseWord, SelectedCustId)
+                    AqarBindingSource.Position = index
                 End If
             End If
         Catch ex As Exception
@@ -101,34 +101,34 @@ Partial Public Class Mard
         End Try
     End Sub
 
-    Private Sub FormatPrices(ByVal e As System.Object, ByVal n As System.EventArgs)
+    Private Sub FormatPrices(ByVal e As System.Object, ByVal n As System.EventArgs) Handles AqarBindingSource.PositionChanged
         On Error Resume Next
-        SomPricTx.Text = FormatNumber(NumVal(SomPricTx.Text), 2)
-        EgarPricTx.Text = FormatNumber(NumVal(EgarPricTx.Text), 2)
-        VatTaxTx.Text = FormatNumber(NumVal(VatTaxTx.Text), 2)
-        EgarNoTaxTx.Text = FormatNumber(NumVal(EgarNoTaxTx.Text), 2)
+        SomPricTx.Text = FormatNumber(ToDbl(SomPricTx.Text), 2)
+        EgarPricTx.Text = FormatNumber(ToDbl(EgarPricTx.Text), 2)
+        VatTaxTx.Text = FormatNumber(ToDbl(VatTaxTx.Text), 2)
+        EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text), 2)
 
         If MoagrahCB.Checked Then
-            ShowLeaseFields(True)
+            AkdStat(True)
         Else
-            ShowLeaseFields(False)
+            AkdStat(False)
         End If
 
     End Sub
-    Private Sub Control_KeyPress(ByVal e As Object, ByVal n As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub Control_KeyPress(ByVal e As Object, ByVal n As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         On Error Resume Next
         Select Case ActiveControl.Name
 
-            Case BNayb.Name
-                SendKeyMove(n, "")
-            Case BSom3.Name, BSav.Name, BUnDo.Name, BNMaksT.Name, EzhharTx.Name
-                SendKeyMove(n, LangAuto("Enter"))
+            Case "BNayb"
+                DigitsOnly(n, "")
+            Case "BSom3", BSav.Name, "BUnDo", "BNMaksT", "EzhharTx"
+                DigitsOnly(n, LangAuto("Enter"))
         End Select
     End Sub
     Private Sub BDelt_Click(ByVal e As System.Object, ByVal n As System.EventArgs) Handles BDelt.Click
         Try
             nNuIZ2ckD1y = LangAuto("yes_msg")
-            MsgEvent(LangAuto("Mlkeits") + AmarNamTx.Text + LangAuto("CaptionTitM1") + NshatMardCB.Text + LangAuto("CaptionTitM2") + AqarNoTx.Text, False, True, MsgTitles.DeleteTitle(), Color.Red)
+            ShowMessage(LangAuto("Mlkeits") + AmarNamTx.Text + LangAuto("CaptionTitM1") + NshatMardCB.Text + LangAuto("CaptionTitM2") + AqarNoTx.Text, False, True, My.Resources.MsgError, Color.Red)
             If DialogMsg.DialogResult = DialogResult.OK Then
                 OAPIZBxU9HS = "Update EG_Egazat  set Takeefe=0" _
                 + " ,Ghimah='0'"
@@ -137,7 +137,7 @@ Partial Public Class Mard
                 OAPIZBxU9HS += " where EgarID=" + CStr(CLng(AqarIDTx.Text)) + ""
                 OAPIZBxU9HS += " Insert into EG_EgStatus(EgarID,EgtyaziID,kYear" _
       + " ,sTime,HessaEdafy,Raseed,UpDays,Notes,InputDate) " _
-      + "  Values (" + CStr(CLng(AqarIDTx.Text)) + "," + CStr(WorkYear) + "," + CStr(UserID) + "," + CStr(CLng(Nz(AqarIDTx.Text, 0))) + ",'" + CStr(Now) + "','" + SqlStr(Text) + "','" + SqlStr(AmarNamTx.Text) + LangAuto("CaptionTitM10") + SqlStr(NshatMardCB.Text) + LangAuto("afea_mardD") _
+      + "  Values (" + CStr(CLng(AqarIDTx.Text)) + "," + CStr(WorkYear) + "," + CStr(DataModule.LoginUserNo) + "," + CStr(CLng(ToInt(AqarIDTx.Text, 0))) + ",'" + CStr(Now) + "','" + SqlStr(Text) + "','" + SqlStr(AmarNamTx.Text) + LangAuto("CaptionTitM10") + SqlStr(NshatMardCB.Text) + LangAuto("afea_mardD") _
         + "','" + SqlStr(AqarNoTx.Text) + LangAuto("CaptionTitM11") + SqlStr(EgarPricTx.Text) + LangAuto("lm_ard_text") _
     + "')"
 
@@ -148,8 +148,8 @@ Partial Public Class Mard
             End If
 
             If nNuIZ2ckD1y = LangAuto("yes_msg") Then
-                AqarBS.RemoveCurrent()
-                If AqarBS.Count = 0 Then
+                AqarBindingSource.RemoveCurrent()
+                If AqarBindingSource.Count = 0 Then
                     BNew.PerformClick()
                 End If
             Else

@@ -1,14 +1,14 @@
 Partial Public Class Mard
     Inherits System.Windows.Forms.Form
 
-    Private ReadOnly ClsQry As ClssQyery
+    Private ReadOnly ClsQry As New ClssQyery
 
     Private Sub BPrnt_Click(e As Object, n As EventArgs) Handles BPrnt.Click
         Try
             ' These values are read by AlbumAll. A non-numeric id becomes 0.
-            PrntAqarId = ToNumFn(AqarIDTx.Text, 0)
-            PrntAqarTyp = "Mard"
-            PrntMalkId = ToNumFn(MalkIDTx.Text, 0)
+            ItemID = ToInt(AqarIDTx.Text, 0)
+            TypID = "Mard"
+            MalkID = ToInt(MalkIDTx.Text, 0)
 
             Dim A As New AlbumAll
             A.ShowDialog()
@@ -21,7 +21,7 @@ Partial Public Class Mard
     Private Sub SomPricTx_Validated(e As Object, n As EventArgs) Handles SomPricTx.Validated
         On Error Resume Next
         ' When leaving the field, the text is reformatted to two decimals. Bad input is ignored.
-        SomPricTx.Text = FormatNumber(NumbrFn(SomPricTx.Text), 2)
+        SomPricTx.Text = FormatNumber(ToDbl(SomPricTx.Text), 2)
 
     End Sub
 
@@ -30,7 +30,7 @@ Partial Public Class Mard
             Dim Frm2 As New Mrakez
             Frm2.ShowDialog()
             ' The centres are refilled so that one added in the dialog can be picked at once.
-            MrakezAdapter.Fill(ZenmeRixDataSet.Mrakez)
+            QqlasTableAdapter.Fill(AqarElecDataSet.Mrakez)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information Or MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
@@ -39,47 +39,47 @@ Partial Public Class Mard
     Private Sub SomPricTx_TextChanged(e As Object, n As EventArgs) Handles SomPricTx.TextChanged
         Try
             If Not BSav.Enabled Then
-                SomPricTx.Text = FormatNumber(NumbrFn(SomPricTx.Text), 2)
+                SomPricTx.Text = FormatNumber(ToDbl(SomPricTx.Text), 2)
             End If
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub BLoction_Click(e As Object, n As EventArgs) Handles BLoction.Click
-        ShowLocation(LoctionTx)
+        SelectMapLocation(LoctionTx)
 
     End Sub
 
     Private Sub BLoction1_Click(e As Object, n As EventArgs) Handles BLoction1.Click
-        ShowAddress(AdresATx, CityCb, CountryCb)
+        OpenMap(AdresATx, CityCb, CountryCb)
     End Sub
 
 
     Private Sub RefreshData()
         ' Rows are cleared first so that rows from an earlier, larger limit do not stay in the
         ' table after Fill.
-        ZenmeRixDataSet.Mard.Rows.Clear()
-        MardAdapter.SelectCommand.Connection = SqlConn
+        AqarElecDataSet.Mard.Rows.Clear()
+        NqlATableAdapter1.SelectCommand.Connection = Conn
         ' idmard is appended directly after the type code, so it must be empty or continue the
         ' WHERE clause.
-        MardAdapter.SelectCommand.CommandText = "SELECT " & TopRowsFn("Mard") & " * FROM Mard where AqarTypCod=" & AqarTypCod & idmard
-        MardAdapter.Fill(ZenmeRixDataSet.Mard)
+        NqlATableAdapter1.SelectCommand.CommandText = "SELECT " & TopRowsSql("Mard") & " * FROM Mard where AqarTypCod=" & WorkYear & idmard
+        NqlATableAdapter1.Fill(AqarElecDataSet.Mard)
     End Sub
 
-    Private Sub Mard_Laod(e As Object, n As EventArgs)
+    Private Sub Mard_Laod(e As Object, n As EventArgs) Handles MyBase.Load
         Try
-            ZenmeRixDataSet.Mrakez.Rows.Clear()
-            MrakezAdapter.SelectCommand.Connection = SqlConn
-            CountriesAdapter.SelectCommand.Connection = SqlConn
-            CitiesAdapter.SelectCommand.Connection = SqlConn
-            MrakezAdapter.SelectCommand.CommandText = "Select * FROM Mrakez order by Mrakez asc"
-            CitiesAdapter.SelectCommand.CommandText = "Select* from Cities order by City asc "
-            CountriesAdapter.SelectCommand.CommandText = "Select* from Countries order by Country asc "
-            ElectAdapter.SelectCommand.Connection = SqlConn
-            ElectAdapter.SelectCommand.CommandText = "SELECT * FROM Elect order by ElectNam asc"
-            CountriesAdapter.Fill(ZenmeRixDataSet.Countries)
-            CitiesAdapter.Fill(ZenmeRixDataSet.Cities)
-            MrakezAdapter.Fill(ZenmeRixDataSet.Mrakez)
+            AqarElecDataSet.Mrakez.Rows.Clear()
+            QqlasTableAdapter.SelectCommand.Connection = Conn
+            EmlakTypesTableAdapter.SelectCommand.Connection = Conn
+            MwakaleinTableAdapter.SelectCommand.Connection = Conn
+            QqlasTableAdapter.SelectCommand.CommandText = "Select * FROM Mrakez order by Mrakez asc"
+            MwakaleinTableAdapter.SelectCommand.CommandText = "Select* from Cities order by City asc "
+            EmlakTypesTableAdapter.SelectCommand.CommandText = "Select* from Countries order by Country asc "
+            OleDbDataAdapter1.SelectCommand.Connection = Conn
+            OleDbDataAdapter1.SelectCommand.CommandText = "SELECT * FROM Elect order by ElectNam asc"
+            EmlakTypesTableAdapter.Fill(AqarElecDataSet.Countries)
+            MwakaleinTableAdapter.Fill(AqarElecDataSet.Cities)
+            QqlasTableAdapter.Fill(AqarElecDataSet.Mrakez)
 
 
             BNew.Enabled = False
@@ -89,9 +89,9 @@ Partial Public Class Mard
             Tnql.Enabled = False
             BPrnt.Enabled = False
 
-            ViowRowLbl.Text = ViewRowsText("Mard")
+            ViowRowLbl.Text = PrintValue("Mard")
             RefreshData()
-            HideShowFild(True, False)
+            ActButtons(True, False)
             If MoagrahCB.Checked Then
                 AkdStat(True)
             Else
@@ -100,16 +100,16 @@ Partial Public Class Mard
 
             ' With no records the screen starts a new record. Otherwise a Position equal to Count
             ' is clamped by the binding source, so it lands on the last record.
-            If MardBS.Count = 0 Then
+            If AqarBindingSource.Count = 0 Then
                 BNew.PerformClick()
             Else
-                MardBS.Position = MardBS.Count
+                AqarBindingSource.Position = AqarBindingSource.Count
             End If
 
-            TaxEgarLb.Text = "الضريبة بنسبة ( " & VatRate & " % )"
+            TaxEgarLb.Text = "الضريبة بنسبة ( " & VatPercent & " % )"
             ' The net is computed after the bound fields are filled, so it matches the current
             ' record.
-            EgarNoTaxTx.Text = FormatNumber(NumbrFn(EgarPricTx.Text) - NumbrFn(VatTaxTx.Text), 2)
+            EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarPricTx.Text) - ToDbl(VatTaxTx.Text), 2)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information Or MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
@@ -118,7 +118,7 @@ Partial Public Class Mard
 
     Private Sub MrakezIDTx_TextChanged(e As Object, n As EventArgs) Handles MrakezIDTx.TextChanged
         ' Only the centre matching the id stays visible. A non-numeric id filters on 0.
-        MrakezBS.Filter = "Idmrakez =" & ToNumFn(MrakezIDTx.Text, 0)
+        GnwanalatBindingSource.Filter = "Idmrakez =" & ToInt(MrakezIDTx.Text, 0)
     End Sub
 
     Private Sub MasadCB_CheckedChanged(e As Object, n As EventArgs) Handles MasadCB.CheckedChanged
@@ -136,10 +136,10 @@ Partial Public Class Mard
     Private Sub EgarPricTx_TextChanged(e As Object, n As EventArgs) Handles EgarPricTx.TextChanged
         Try
             If Not BSav.Enabled Then
-                EgarPricTx.Text = FormatNumber(NumbrFn(EgarPricTx.Text), 2)
+                EgarPricTx.Text = FormatNumber(ToDbl(EgarPricTx.Text), 2)
                 ' Outside editing, the net is derived as price minus tax. For example, a price of
                 ' 1150 and a tax of 150 give a net of 1000.00.
-                EgarNoTaxTx.Text = FormatNumber(NumbrFn(EgarPricTx.Text) - NumbrFn(VatTaxTx.Text), 2)
+                EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarPricTx.Text) - ToDbl(VatTaxTx.Text), 2)
             End If
         Catch ex As Exception
         End Try
@@ -149,20 +149,20 @@ Partial Public Class Mard
 
     Private Sub EgarPricTx_Validated(e As Object, n As EventArgs) Handles EgarPricTx.Validated
         On Error Resume Next
-        EgarPricTx.Text = FormatNumber(NumbrFn(EgarPricTx.Text), 2)
+        EgarPricTx.Text = FormatNumber(ToDbl(EgarPricTx.Text), 2)
     End Sub
 
     Private Sub EgarNoTaxTx_TextChanged(e As Object, n As EventArgs) Handles EgarNoTaxTx.TextChanged
         Try
             If Not BSav.Enabled Then
-                EgarNoTaxTx.Text = FormatNumber(NumbrFn(EgarNoTaxTx.Text), 2)
+                EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text), 2)
             Else
                 ' While editing, a change to the net amount recomputes the tax at VatRate percent,
                 ' then the gross as net plus tax. For example, a net of 1000 at a rate of 15 gives
                 ' a tax of 150.00 and a price of 1150.00. An empty or non-numeric net makes CDbl
                 ' throw, and the empty Catch leaves the tax and the price as they were.
-                VatTaxTx.Text = FormatNumber(NumbrFn(CStr(CDbl(EgarNoTaxTx.Text) * (VatRate / 100))), 2)
-                EgarPricTx.Text = FormatNumber(NumbrFn(EgarNoTaxTx.Text) + NumbrFn(VatTaxTx.Text), 2)
+                VatTaxTx.Text = FormatNumber(ToDbl(CStr(CDbl(EgarNoTaxTx.Text) * (VatPercent / 100))), 2)
+                EgarPricTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text) + ToDbl(VatTaxTx.Text), 2)
             End If
         Catch ex As Exception
         End Try
@@ -170,18 +170,18 @@ Partial Public Class Mard
 
     Private Sub EgarNoTaxTx_Validated(e As Object, n As EventArgs) Handles EgarNoTaxTx.Validated
         On Error Resume Next
-        EgarNoTaxTx.Text = FormatNumber(NumbrFn(EgarNoTaxTx.Text), 2)
+        EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text), 2)
     End Sub
 
 
     Private Sub VatTaxTx_TextChanged(e As Object, n As EventArgs) Handles VatTaxTx.TextChanged
         Try
             If Not BSav.Enabled Then
-                VatTaxTx.Text = FormatNumber(NumbrFn(VatTaxTx.Text), 2)
+                VatTaxTx.Text = FormatNumber(ToDbl(VatTaxTx.Text), 2)
             Else
                 ' While editing, a change to the tax rebuilds the price from net plus tax. For
                 ' example, a net of 1000 and a tax of 150 give 1150.00.
-                EgarPricTx.Text = FormatNumber(NumbrFn(EgarNoTaxTx.Text) + NumbrFn(VatTaxTx.Text), 2)
+                EgarPricTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text) + ToDbl(VatTaxTx.Text), 2)
             End If
         Catch ex As Exception
         End Try
@@ -191,7 +191,7 @@ Partial Public Class Mard
 
     Private Sub VatTaxTx_Validated(e As Object, n As EventArgs) Handles VatTaxTx.Validated
         On Error Resume Next
-        VatTaxTx.Text = FormatNumber(NumbrFn(VatTaxTx.Text), 2)
+        VatTaxTx.Text = FormatNumber(ToDbl(VatTaxTx.Text), 2)
     End Sub
 
     Private Sub AkdStat(e As Boolean)
@@ -257,27 +257,27 @@ Partial Public Class Mard
             ' Unit and owner details are passed only when the unit is not yet leased. A leased
             ' unit opens its existing contract through AkodFiltr.
             If Not MoagrahCB.Checked Then
-                Frm.typidx = cbtidx(AqdEgar)
-                ModuleThree = True
-                Frm.AqarIdAkod = ToNumFn(AqarIDTx.Text, 0)
+                Frm.typidx = CalendarIndex(AqdEgar)
+                PresetAkod = True
+                Frm.AqarIdAkod = ToInt(AqarIDTx.Text, 0)
                 Frm.TypAkod = "Mard"
                 Frm.AqarNoAkod = AqarNoTx.Text
                 Frm.AqarNamAkod = AmarNamTx.Text & " - " & NshatMardCB.Text & " - " & AqarNoTx.Text
                 ' This holds one entry of type name, id and a bar. For example, unit 12 gives
                 ' Mard12|.
                 Frm.AqarIdMultiAkod = Frm.TypAkod & Frm.AqarIdAkod & "|"
-                Frm.MalkIdAkod = ToNumFn(MalkIDTx.Text, 0)
+                Frm.MalkIdAkod = ToInt(MalkIDTx.Text, 0)
                 Frm.MalkNoAkod = MalkNoTx.Text
                 Frm.MalkNamAkod = MalkNamATx.Text
                 Frm.MultiAkod = 1
-                Frm.VatTaxAkod = NumbrFn(VatTaxTx.Text)
-                Frm.PricEgarAkod = NumbrFn(EgarPricTx.Text)
+                Frm.VatTaxAkod = ToDbl(VatTaxTx.Text)
+                Frm.PricEgarAkod = ToDbl(EgarPricTx.Text)
             End If
             Frm.ShowDialog()
             ' The linked contract number is read back by type code and unit id, so a link made or
             ' removed in the dialog shows up here. For example, type 3 and unit 12 give the key
             ' AkdAqr3_12_Akd.
-            Dim spp As String = ClsQry.TxtFn("AkdAqr" & AqarTypCod & "_" & ToNumFn(AqarIDTx.Text, 0) & "_Akd", False)
+            Dim spp As String = ClsQry.TxtFn("AkdAqr" & WorkYear & "_" & ToInt(AqarIDTx.Text, 0) & "_Akd", False)
 
             If Trim(spp).Length > 0 Then
                 MoagrahCB.Checked = True
@@ -306,15 +306,15 @@ Partial Public Class Mard
     Private Sub HideWinDocOp(e As Integer)
         Try
             ' The chosen row count is saved under ViewRows, key Mard, before the list is reloaded.
-            IniCls.WriteString("ViewRows", "Mard", ToNumFn(e, 0))
+            AppIni.WriteString("ViewRows", "Mard", ToInt(e, 0))
             Using waitForm As New WaitForm(New Action(AddressOf RefreshData))
                 waitForm.ShowDialog(Me)
 
             End Using
 
-            ViowRowLbl.Text = ViewRowsText("Mard")
+            ViowRowLbl.Text = PrintValue("Mard")
             ' After the reload, the selection goes to the last record, the same as on load.
-            MardBS.MoveLast()
+            AqarBindingSource.MoveLast()
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information Or MsgBoxStyle.MsgBoxRight, MainAqar.Text)

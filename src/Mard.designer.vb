@@ -945,17 +945,17 @@ Partial Class Mard
         '
         'GnwanalatBindingSource
         '
-        Me.GnwanalatBindingSource.DataMember = "QqlasTable"
+        Me.GnwanalatBindingSource.DataMember = "Mrakez"
         Me.GnwanalatBindingSource.DataSource = Me.AqarElecDataSet
         '
         'MwakaleinBindingSource
         '
-        Me.MwakaleinBindingSource.DataMember = "ArabyData"
+        Me.MwakaleinBindingSource.DataMember = "Cities"
         Me.MwakaleinBindingSource.DataSource = Me.AqarElecDataSet
         '
         'EmlakTypesBindingSource
         '
-        Me.EmlakTypesBindingSource.DataMember = "AqarTable"
+        Me.EmlakTypesBindingSource.DataMember = "Countries"
         Me.EmlakTypesBindingSource.DataSource = Me.AqarElecDataSet
         '
         'QqlasTableAdapter

@@ -3,8 +3,8 @@ Public Class MardDGV
         Try
             ' Cleared first so a reload does not add to rows from an earlier fill.
             AqareDS.Mard.Rows.Clear()
-            FormTA.SelectCommand.Connection = Cn
-            FormTA.SelectCommand.CommandText = MardSlct
+            FormTA.SelectCommand.Connection = Conn
+            FormTA.SelectCommand.CommandText = RepSql
             FormTA.Fill(AqareDS.Mard)
             ArodDGV.ColumnHeadersDefaultCellStyle.Font = New System.Drawing.Font("Times New Roman", 12)
         Catch ex As Exception
@@ -17,7 +17,7 @@ Public Class MardDGV
             ' Indexes 1 and 2 are the AqarNo and AqarNam link columns, so reordering the designer
             ' columns changes which clicks open the detail window.
             If e.ColumnIndex = 1 Or e.ColumnIndex = 2 Then
-                Dim fMard As New Mard With {.idmard = " AND AqarNum=" & CStr(FindAqarNum(CStr(ArodDGV.Item("AqarID", e.RowIndex).Value), 0))}
+                Dim fMard As New Mard With {.idmard = " AND AqarNum=" & CStr(ToInt(CStr(ArodDGV.Item("AqarID", e.RowIndex).Value), 0))}
                 fMard.ShowDialog()
             End If
         Catch ex As Exception
@@ -27,6 +27,6 @@ Public Class MardDGV
 
     Private Sub Sort_Changed(ByVal sender As Object, ByVal e As EventArgs) Handles ArodDGV.Sorted
         ' Gives e.g. "AqarNam Ascending"; "None" leaves only the column name.
-        MardSort = ArodDGV.SortedColumn.DataPropertyName & " " & Replace(ArodDGV.SortOrder.ToString, "None", "")
+        RepSubSql = ArodDGV.SortedColumn.DataPropertyName & " " & Replace(ArodDGV.SortOrder.ToString, "None", "")
     End Sub
 End Class

@@ -8,20 +8,21 @@ Partial Public Class Mathra
     ''' E is view mode and n is edit mode. Callers pass opposite values, so (False, True) makes the
     ''' fields writable and locks the browse buttons.
     ''' </summary>
+    Private ReadOnly ImgOpenDlg As New OpenFileDialog
     Private Sub SetAllowences(E As Boolean, n As Boolean)
         Try
 
 
             ' Close does not stop this method. The remaining assignments still run on the closing
             ' form.
-            If Not BNwExist.Contains(170838) Then Me.Close()
-            If BNwExist.Contains(170864) Then BNew.Enabled = E
-            If BNwExist.Contains(170888) Then BEdt.Enabled = E
-            If BNwExist.Contains(170912) Then BDelt.Enabled = E
+            If Not SettForm.SignAqar.Contains(170838) Then Me.Close()
+            If SettForm.SignAqar.Contains(170864) Then BNew.Enabled = E
+            If SettForm.SignAqar.Contains(170888) Then BEdt.Enabled = E
+            If SettForm.SignAqar.Contains(170912) Then BDelt.Enabled = E
             ' In a single-line If, every colon-separated statement belongs to the If, so Tnql is
             ' only touched when this permission exists.
-            If BNwExist.Contains(170936) Then BFind.Enabled = E : Tnql.Enabled = e
-            If BNwExist.Contains(170964) Then BPrnt.Enabled = E
+            If SettForm.SignAqar.Contains(170936) Then BFind.Enabled = E : Tnql.Enabled = e
+            If SettForm.SignAqar.Contains(170964) Then BPrnt.Enabled = E
 
             BSav.Enabled = n : BReport.Enabled = e : MalkNew.Enabled = n : MalkBros.Enabled = n
 
@@ -52,7 +53,7 @@ Partial Public Class Mathra
             If E = True Then
                 ImgOpenDlg.Filter = ""
             Else
-                ImgOpenDlg.Filter = "صور ملف ( *" + CStr(CodFn(CStr(CountryCb.SelectedValue), 0)) + "*  )|*.*"
+                ImgOpenDlg.Filter = "صور ملف ( *" + CStr(ToInt(CStr(CountryCb.SelectedValue), 0)) + "*  )|*.*"
             End If
             CityCb.SelectedValue = CCsel
         Catch ex As Exception : MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text) : End Try
@@ -62,14 +63,14 @@ Partial Public Class Mathra
         Try
             ' The order is by Mathra_ID, so the number comes from the last inserted record for
             ' this BrosIdU, not from the highest number.
-            Dim NoAqar As String = GN_CUNT.TxtFn("select Mathra_NO from Mathra where Mathra_ID_U=" + BrosIdU.ToString + " order by Mathra_ID desc", False)
+            Dim NoAqar As String = x.TxtFn("select Mathra_NO from Mathra where Mathra_ID_U=" + DataModule.LoginUserNo.ToString + " order by Mathra_ID desc", False)
 
-            AqarTbl.AddNew() : AqarStatCB.Text = "0" : DatDP.Checked = False : OldAqarNam = ""
+            AqarElecDataSetBindingSource.AddNew() : AqarStatCB.Text = "0" : DatDP.Checked = False : AqarFr = ""
             Add_New.Text = "اضافة جديد"
-            OldAqarNo = "" : AqarNamATx.Focus() : SetAllowences(False, True)
+            AqarNoFr = "" : AqarNamATx.Focus() : SetAllowences(False, True)
             ' Only the part returned by NonNUM is replaced, by its CodFn value plus one. The rest
             ' of the previous number is kept.
-            AqarNoTx.Text = Replace(NoAqar, NonNUM(NoAqar), CStr(CodFn(NonNUM(NoAqar), 0) + 1))
+            AqarNoTx.Text = Replace(NoAqar, ExtractNumber(NoAqar), CStr(ToInt(ExtractNumber(NoAqar), 0) + 1))
         Catch
             AqarNoTx.Text = 1
         End Try
@@ -78,19 +79,19 @@ Partial Public Class Mathra
     Private Sub MoagrahCB_CheckedChanged(sender As Object, e As EventArgs) Handles MoagrahCB.CheckedChanged
         Try
             If MoagrahCB.Checked = True Then
-                Moagrah(True)
+                ChangeCase(True)
             Else
-                Moagrah(False)
+                ChangeCase(False)
             End If
         Catch ex As Exception : MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text) : End Try
     End Sub
 
     Private Sub MalkBros_Click(sender As Object, e As EventArgs) Handles MalkBros.Click
         Try
-            OpenBros("select نوع_السجل as الاسم ,n°_سجل as الكود,الايجاربشكل_قطعه,الايجاربشكل_نسبه,نسبه_الايجار,مره_لكل_فترة,رقم_التسلسل from Mathra where Mathra_ID_U=" & BrosIdU.ToString, "", "Mathra_NO")
+            ShowBrowse("select نوع_السجل as الاسم ,n°_سجل as الكود,الايجاربشكل_قطعه,الايجاربشكل_نسبه,نسبه_الايجار,مره_لكل_فترة,رقم_التسلسل from Mathra where Mathra_ID_U=" & DataModule.LoginUserNo.ToString, "", "Mathra_NO")
             ' The owner fields change only when the lookup closes with OK.
             If CustBros.DialogResult = System.Windows.Forms.DialogResult.OK Then
-                MalkIDTx.Text = BrosSelID
+                MalkIDTx.Text = SelectedCustId
                 MalkNoTx.Text = CustBros.BrosNo.Text
                 MalkNamATx.Text = CustBros.BrosNam.Text
             End If
@@ -100,7 +101,7 @@ Partial Public Class Mathra
     Private Sub BEdt_Click(sender As Object, e As EventArgs) Handles BEdt.Click
         Try
             ' Editing keeps the current number and name here, while a new record clears them.
-            OldAqarNo = AqarNoTx.Text : OldAqarNam = AqarNamATx.Text : SetAllowences(False, True)
+            AqarNoFr = AqarNoTx.Text : AqarFr = AqarNamATx.Text : SetAllowences(False, True)
             Add_New.Text = "تعديل سجل"
             AqdEgar.Enabled = False
             ' This must follow SetAllowences, which re-enables MalkBros.

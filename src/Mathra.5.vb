@@ -1,23 +1,23 @@
 Partial Public Class Mathra
     Inherits System.Windows.Forms.Form
 
-    Private ReadOnly Qry As ClssQyery
+    Private ReadOnly Qry As New ClssQyery
     Dim SqlTxt As String
     Dim Rslt As String
 
     Private Sub BDelt_Click(sender As Object, e As EventArgs) Handles BDelt.Click
         Try
             Rslt = ""
-            CmnFn.MsgNot("" & AqarNamATx.Text, False, True, My.Resources.Warning, Color.Red)
+            ShowMessage("" & AqarNamATx.Text, False, True, My.Resources.Warning, Color.Red)
             If My.Forms.DialogMsg.DialogResult <> DialogResult.OK Then
                 Exit Sub
             Else
-                SqlTxt = vbCrLf & " INSERT INTO Mathra" & vbCrLf & "               ( MathraID ,[MalkaID] , [DateIn] , [Remark] , [AqarID] , " & vbCrLf & "                  Hsabnumber, PriceEgr, TaxEgr, PriceEgrNoTax ) " & vbCrLf & "      VALUES (" & AqarIDTx.Text & "" & AqarIDTx.Text & " , " & UsrID & "," & BrnID & "," & ValDef(AqarIDTx.Text, 0) & "  ,  " & vbCrLf & "                '" & Now & "','" & Me.Text & "','" & AqarNoTx.Text & "','" & AqarNamATx.Text & "','" & EgarPricTx.Text & "')  "
+                SqlTxt = vbCrLf & " INSERT INTO Mathra" & vbCrLf & "               ( MathraID ,[MalkaID] , [DateIn] , [Remark] , [AqarID] , " & vbCrLf & "                  Hsabnumber, PriceEgr, TaxEgr, PriceEgrNoTax ) " & vbCrLf & "      VALUES (" & AqarIDTx.Text & "" & AqarIDTx.Text & " , " & DataModule.LoginUserNo & "," & BranchId & "," & ToInt(AqarIDTx.Text, 0) & "  ,  " & vbCrLf & "                '" & Now & "','" & Me.Text & "','" & AqarNoTx.Text & "','" & AqarNamATx.Text & "','" & EgarPricTx.Text & "')  "
                 Rslt = Qry.RunDml(SqlTxt, False)
-                If Rslt = "" Then
+                If Rslt = "Record(s) Updated" Then
 
-                    BndSrc.RemoveCurrent()
-                    If BndSrc.Count = 0 Then
+                    AqarElecDataSetBindingSource.RemoveCurrent()
+                    If AqarElecDataSetBindingSource.Count = 0 Then
                         BNew.PerformClick()
                     End If
                 Else
@@ -35,9 +35,9 @@ Partial Public Class Mathra
 
     Private Sub BPrnt_Click(sender As Object, e As EventArgs) Handles BPrnt.Click
         Try
-            hsabLast = ValDef(AqarIDTx.Text, 0)
-            HsabyalIDTx = ""
-            MalakIDTx = ValDef(MalkIDTx.Text, 0)
+            ItemID = ToInt(AqarIDTx.Text, 0)
+            TypID = ""
+            MalkID = ToInt(MalkIDTx.Text, 0)
             Dim frm As New AlbumAll
             frm.ShowDialog()
         Catch ex As Exception
@@ -50,7 +50,7 @@ Partial Public Class Mathra
 
     Private Sub SomPricTx_Validated(sender As Object, e As EventArgs) Handles SomPricTx.Validated
         On Error Resume Next
-        SomPricTx.Text = FormatNumber(TxtNum(SomPricTx.Text), 2)
+        SomPricTx.Text = FormatNumber(ToInt(SomPricTx.Text), 2)
 
     End Sub
 
@@ -68,7 +68,7 @@ Partial Public Class Mathra
     Private Sub SomPricTx_TextChanged(sender As Object, e As EventArgs) Handles SomPricTx.TextChanged
         Try
             If Not BSav.Enabled Then
-                SomPricTx.Text = FormatNumber(TxtNum(SomPricTx.Text), 2)
+                SomPricTx.Text = FormatNumber(ToInt(SomPricTx.Text), 2)
             End If
         Catch ex As Exception
 
@@ -76,12 +76,12 @@ Partial Public Class Mathra
     End Sub
 
     Private Sub BLoction_Click(sender As Object, e As EventArgs) Handles BLoction.Click
-        OpenLoction(LoctionTx)
+        SelectMapLocation(LoctionTx)
 
     End Sub
 
     Private Sub BLoction1_Click(sender As Object, e As EventArgs) Handles BLoction1.Click
-        ToClipBrd(AdresATx, CityCb, CountryCb)
+        OpenMap(AdresATx, CityCb, CountryCb)
 
     End Sub
 
@@ -90,13 +90,13 @@ Partial Public Class Mathra
             Dim frm As New Countries
             If CountryCb.SelectedValue = -1 Then
                 frm.ShowDialog()
-                ds.Countries.Rows.Clear()
-                CountriesTA.Fill(ds.Countries)
-                CountryCb.SelectedValue = frm.LstBx("", frm.BndSrc.Position).Value
+                AqarElecDataSet.Countries.Rows.Clear()
+                OleDbDataAdapter15.Fill(AqarElecDataSet.Countries)
+                CountryCb.SelectedValue = frm.LstBx("", frm.FormBS.Position).Value
 
             End If
 
-            Shrh.Filter = "CountryID=" & CountryCb.SelectedValue & ""
+            GheratListBindingSource.Filter = "CountryID=" & CountryCb.SelectedValue & ""
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, My.Forms.MainAqar.Text)
             Exit Sub
@@ -108,11 +108,11 @@ Partial Public Class Mathra
             Dim FrmCity As New Cities
             If Not CityCb.SelectedValue = -1 Then
             Else
-                FrmCity.BndSrc.Filter = "CountryID=" & CountryCb.SelectedValue
+                FrmCity.FormBS.Filter = "CountryID=" & CountryCb.SelectedValue
                 FrmCity.ShowDialog()
-                ds.Cities.Rows.Clear()
-                CitiesTA.Fill(ds.Cities)
-                CityCb.SelectedValue = FrmCity.LstBx("", FrmCity.BndSrc.Position).Value
+                AqarElecDataSet.Cities.Rows.Clear()
+                OleDbDataAdapter16.Fill(AqarElecDataSet.Cities)
+                CityCb.SelectedValue = FrmCity.LstBx("", FrmCity.FormBS.Position).Value
             End If
 
         Catch ex As Exception
@@ -182,29 +182,29 @@ Partial Public Class Mathra
 
     Private Sub FillMathra()
 
-        ds.Mathra.Rows.Clear()
+        AqarElecDataSet.Mathra.Rows.Clear()
 
-        MathraAqarTA.SelectCommand.Connection = Cnn
+        OleDbDataAdapter14.SelectCommand.Connection = Conn
 
-        MathraAqarTA.SelectCommand.CommandText = "" & SqlFltr("") & "" & UsrID & idmathra
+        OleDbDataAdapter14.SelectCommand.CommandText = "" & TopRowsSql("") & "" & DataModule.LoginUserNo & idmathra
 
-        MathraAqarTA.Fill(ds.Mathra)
+        OleDbDataAdapter14.Fill(AqarElecDataSet.Mathra)
 
     End Sub
 
-    Private Sub Mathra_Load(sender As Object, e As EventArgs)
+    Private Sub Mathra_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            CountriesTA.SelectCommand.Connection = Cnn
+            OleDbDataAdapter15.SelectCommand.Connection = Conn
 
-            CitiesTA.SelectCommand.Connection = Cnn
+            OleDbDataAdapter16.SelectCommand.Connection = Conn
 
-            CitiesTA.SelectCommand.CommandText = ""
+            OleDbDataAdapter16.SelectCommand.CommandText = ""
 
-            CountriesTA.SelectCommand.CommandText = ""
+            OleDbDataAdapter15.SelectCommand.CommandText = ""
 
-            CountriesTA.Fill(ds.Countries)
+            OleDbDataAdapter15.Fill(AqarElecDataSet.Countries)
 
-            CitiesTA.Fill(ds.Cities)
+            OleDbDataAdapter16.Fill(AqarElecDataSet.Cities)
 
             BNew.Enabled = False
             BEdt.Enabled = False
@@ -214,27 +214,27 @@ Partial Public Class Mathra
             BPrnt.Enabled = False
 
 
-            ViowRowLbl.Text = RowsTxt("")
+            ViowRowLbl.Text = PrintValue("")
 
             FillMathra()
 
-            pnldesing(True, False)
+            SetAllowences(True, False)
 
             If MoagrahCB.Checked Then
-                MoagrahFn(True)
+                ChangeCase(True)
             Else
-                MoagrahFn(False)
+                ChangeCase(False)
             End If
 
 
-            If BndSrc.Count = 0 Then
+            If AqarElecDataSetBindingSource.Count = 0 Then
                 BNew.PerformClick()
             Else
-                BndSrc.Position = BndSrc.Count
+                AqarElecDataSetBindingSource.Position = AqarElecDataSetBindingSource.Count
             End If
 
-            TaxEgarLb.Text = "%" & VatRate & " نسبة الضريبة"
-            EgarNoTaxTx.Text = FormatNumber(TxtNum(EgarPricTx.Text) - TxtNum(VatTaxTx.Text), 2)
+            TaxEgarLb.Text = "%" & VatPercent & " نسبة الضريبة"
+            EgarNoTaxTx.Text = FormatNumber(ToInt(EgarPricTx.Text) - ToInt(VatTaxTx.Text), 2)
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, My.Forms.MainAqar.Text)
@@ -245,8 +245,8 @@ Partial Public Class Mathra
     Private Sub EgarPricTx_TextChanged(sender As Object, e As EventArgs) Handles EgarPricTx.TextChanged
         Try
             If Not BSav.Enabled Then
-                EgarPricTx.Text = FormatNumber(TxtNum(EgarPricTx.Text), 2)
-                EgarNoTaxTx.Text = FormatNumber(TxtNum(EgarPricTx.Text) - TxtNum(VatTaxTx.Text), 2)
+                EgarPricTx.Text = FormatNumber(ToInt(EgarPricTx.Text), 2)
+                EgarNoTaxTx.Text = FormatNumber(ToInt(EgarPricTx.Text) - ToInt(VatTaxTx.Text), 2)
 
             End If
         Catch ex As Exception
@@ -258,17 +258,17 @@ Partial Public Class Mathra
 
     Private Sub EgarPricTx_Validated(sender As Object, e As EventArgs) Handles EgarPricTx.Validated
         On Error Resume Next
-        EgarPricTx.Text = FormatNumber(TxtNum(EgarPricTx.Text), 2)
+        EgarPricTx.Text = FormatNumber(ToInt(EgarPricTx.Text), 2)
 
     End Sub
 
     Private Sub EgarNoTaxTx_TextChanged(sender As Object, e As EventArgs) Handles EgarNoTaxTx.TextChanged
         Try
             If Not BSav.Enabled Then
-                EgarNoTaxTx.Text = FormatNumber(TxtNum(EgarNoTaxTx.Text), 2)
+                EgarNoTaxTx.Text = FormatNumber(ToInt(EgarNoTaxTx.Text), 2)
             Else
-                VatTaxTx.Text = FormatNumber(TxtNum(CStr(CDbl(EgarNoTaxTx.Text) * (VatRate / 100))), 2)
-                EgarPricTx.Text = FormatNumber(TxtNum(EgarNoTaxTx.Text) + TxtNum(VatTaxTx.Text), 2)
+                VatTaxTx.Text = FormatNumber(ToInt(CStr(CDbl(EgarNoTaxTx.Text) * (VatPercent / 100))), 2)
+                EgarPricTx.Text = FormatNumber(ToInt(EgarNoTaxTx.Text) + ToInt(VatTaxTx.Text), 2)
 
             End If
 
@@ -280,16 +280,16 @@ Partial Public Class Mathra
 
     Private Sub EgarNoTaxTx_Validated(sender As Object, e As EventArgs) Handles EgarNoTaxTx.Validated
         On Error Resume Next
-        EgarNoTaxTx.Text = FormatNumber(TxtNum(EgarNoTaxTx.Text), 2)
+        EgarNoTaxTx.Text = FormatNumber(ToInt(EgarNoTaxTx.Text), 2)
 
     End Sub
 
     Private Sub VatTaxTx_TextChanged(sender As Object, e As EventArgs) Handles VatTaxTx.TextChanged
         Try
             If Not BSav.Enabled Then
-                VatTaxTx.Text = FormatNumber(TxtNum(VatTaxTx.Text), 2)
+                VatTaxTx.Text = FormatNumber(ToInt(VatTaxTx.Text), 2)
             Else
-                EgarPricTx.Text = FormatNumber(TxtNum(EgarNoTaxTx.Text) + TxtNum(VatTaxTx.Text), 2)
+                EgarPricTx.Text = FormatNumber(ToInt(EgarNoTaxTx.Text) + ToInt(VatTaxTx.Text), 2)
             End If
 
         Catch ex As Exception
@@ -300,7 +300,7 @@ Partial Public Class Mathra
 
     Private Sub VatTaxTx_Validated(sender As Object, e As EventArgs) Handles VatTaxTx.Validated
         On Error Resume Next
-        VatTaxTx.Text = FormatNumber(TxtNum(VatTaxTx.Text), 2)
+        VatTaxTx.Text = FormatNumber(ToInt(VatTaxTx.Text), 2)
 
     End Sub
 

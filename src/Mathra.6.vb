@@ -1,7 +1,7 @@
 Partial Public Class Mathra
     Inherits System.Windows.Forms.Form
 
-    Private ReadOnly pPUIgiuxGTN As ClssQyery
+    Private ReadOnly pPUIgiuxGTN As New ClssQyery
 
     ''' <summary>
     ''' Chooses the action and checkbox labels from the legal status; e picks which of each pair to
@@ -58,25 +58,25 @@ Partial Public Class Mathra
             ' The dialog is filled with the property, owner and price fields only when no contract
             ' is linked yet. Otherwise it opens with just the filter built from AkdNoTx.
             If Not MoagrahCB.Checked Then
-                FrmPopAkod.typidx = _mathi.IMJIJbGpLRK(AqdEgar)
-                _mathi.eY9I7cJPe3x = True
-                FrmPopAkod.AqarIdAkod = _mathi.l0OITBmKRam(AqarIDTx.Text, 0)
+                FrmPopAkod.typidx = CalendarIndex(AqdEgar)
+                PresetAkod = True
+                FrmPopAkod.AqarIdAkod = ToInt(AqarIDTx.Text, 0)
                 FrmPopAkod.TypAkod = "Mathra"
                 FrmPopAkod.AqarNoAkod = AqarNoTx.Text
                 FrmPopAkod.AqarNamAkod = AqarNamATx.Text
                 ' For example, if the id resolves to 42, the key is "Mathra42_".
                 FrmPopAkod.AqarIdMultiAkod = FrmPopAkod.TypAkod & FrmPopAkod.AqarIdAkod & "_"
-                FrmPopAkod.MalkIdAkod = _mathi.l0OITBmKRam(MalkIDTx.Text, 0)
+                FrmPopAkod.MalkIdAkod = ToInt(MalkIDTx.Text, 0)
                 FrmPopAkod.MalkNoAkod = MalkNoTx.Text
                 FrmPopAkod.MalkNamAkod = MalkNamATx.Text
                 FrmPopAkod.MultiAkod = 1
-                FrmPopAkod.VatTaxAkod = _mathi.QOmIT2SrgwF(VatTaxTx.Text)
-                FrmPopAkod.PricEgarAkod = _mathi.QOmIT2SrgwF(EgarPricTx.Text)
+                FrmPopAkod.VatTaxAkod = ToDbl(VatTaxTx.Text)
+                FrmPopAkod.PricEgarAkod = ToDbl(EgarPricTx.Text)
             End If
             FrmPopAkod.ShowDialog()
             ' The record is read again after the dialog closes, because the dialog may have added
             ' or removed the contract.
-            Dim TmpStr = pPUIgiuxGTN.TxtFn("SELECT  [DocNo] FROM [ZenmeRix_TfkytEgar] where typidx=" & _mathi.ByEIJ2G4YE5 & " and AqarIdAkod=" & _mathi.l0OITBmKRam(AqarIDTx.Text, 0) & " order by [date]", False)
+            Dim TmpStr = pPUIgiuxGTN.TxtFn("SELECT  [DocNo] FROM [ZenmeRix_TfkytEgar] where typidx=" & WorkYear & " and AqarIdAkod=" & ToInt(AqarIDTx.Text, 0) & " order by [date]", False)
             ' A DocNo found means a contract is linked. The checkbox, labels and AkdNoTx all
             ' switch together.
             If Trim(TmpStr).Length > 0 Then
@@ -89,7 +89,7 @@ Partial Public Class Mathra
                 AkdNoTx.Text = ""
             End If
         Catch ex As Exception
-            MsgBox(ex.Message, vbInformation + vbMsgBoxRight, Mainacc.MainAqar.Text)
+            MsgBox(ex.Message, vbInformation + vbMsgBoxRight, MainAqar.Text)
         End Try
     End Sub
     Private Sub AkdNoTx_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles AkdNoTx.LinkClicked
@@ -101,15 +101,15 @@ Partial Public Class Mathra
         Try
             ' The count is saved before the wait form runs, so the reload already uses it. The All
             ' item passes 0.
-            _mathi.aP4IJMm0OkN.WriteString("TopReportsStages", "Mathra", _mathi.l0OITBmKRam(CStr(iRows), 0))
-            Using FrmWait As New WaitForm(AddressOf FgGIXkEVDv3)
+            AppIni.WriteString("TopReportsStages", "Mathra", ToInt(CStr(iRows), 0))
+            Using FrmWait As New WaitForm(AddressOf FillMathra)
                 FrmWait.ShowDialog(Me)
             End Using
-            ViowRowLbl.Text = _mathi.dx2IJZkj7j5("Mathra")
+            ViowRowLbl.Text = PrintValue("Mathra")
             ' After the reload, the view moves to the last record.
-            YIAayY7HJLq.MoveLast()
+            AqarElecDataSetBindingSource.MoveLast()
         Catch ex As Exception
-            MsgBox(ex.Message, vbInformation + vbMsgBoxRight, Mainacc.MainAqar.Text)
+            MsgBox(ex.Message, vbInformation + vbMsgBoxRight, MainAqar.Text)
         End Try
     End Sub
     Private Sub TSM1_Click(sender As Object, e As EventArgs) Handles TSM1.Click
@@ -151,7 +151,7 @@ Partial Public Class Mathra
 
     Private Sub RB_Mstagry_Click(sender As Object, e As EventArgs) Handles RB_Mstagry.Click
 
-        _mathi.uowIJsNMxR9("MstagryQuery", "Mathra")
+        PrintCustomerBills("MstagryQuery", "Mathra")
 
     End Sub
 
@@ -160,13 +160,13 @@ Partial Public Class Mathra
 
 
         Try
-            FrmRepV.FQy.SelectCommand.CommandText = "Select * from [Aqar] where [MoSafatTx] like '%مقفولة بأمر الرقابة%'" & $" and end_date>#{Date.Now.ToString(_mathi.UnHIJ0oCD5G)}#" & _mathi.mXqITtGKXhl(Date.Now, _mathi.UnHIJ0oCD5G) & $" and is_transfared <> {_mathi.ByEIJ2G4YE5}"
-            Dim SttTx = "مساوىء ايجار لعربية النقل برقم " & _mathi.gg7IJJ25XRh
+            FrmRepV.CompanyAdapter.SelectCommand.CommandText = "Select * from [Aqar] where [MoSafatTx] like '%مقفولة بأمر الرقابة%'" & $" and end_date>#{Date.Now.ToString(DateFmt)}#" & ToHijri(Date.Now, DateFmt) & $" and is_transfared <> {WorkYear}"
+            Dim SttTx = "مساوىء ايجار لعربية النقل برقم " & SelectedCustId
             ' The row query and the count query use the same MoSafatTx filter, so the count
             ' matches the rows.
-            _mathi.gZEITpKuKO2("Select [aqar_id] AS[رقم العقار],[aqar_not] AS [ت],[aqar_num] AS [كود],[aqar_name] as [اسم العقار], [shaks_name] as [اسم المستأجر] from [Aqar]  where [MoSafatTx] like '%مقفولة بأمر الرقابة%'", CStr(0), "Mathra", "select count(*) from [Aqar] where [MoSafatTx] like '%مقفولة بأمر الرقابة%'", SttTx, FrmRepV.uRFabLZUbe3.Mathra, "[aqar_id]", True, "", Nothing)
+            ShowReport("Select [aqar_id] AS[رقم العقار],[aqar_not] AS [ت],[aqar_num] AS [كود],[aqar_name] as [اسم العقار], [shaks_name] as [اسم المستأجر] from [Aqar]  where [MoSafatTx] like '%مقفولة بأمر الرقابة%'", CStr(0), "Mathra", "select count(*) from [Aqar] where [MoSafatTx] like '%مقفولة بأمر الرقابة%'", SttTx, FrmRepV.ReportDataSet.Mathra, "[aqar_id]", True, "", Nothing)
         Catch ex As Exception
-            _mathi.dEQIT5RDK3l(ex.Message)
+            ShowReportError(ex.Message)
         End Try
 
     End Sub

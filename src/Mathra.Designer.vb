@@ -972,12 +972,12 @@ Partial Class Mathra
         '
         'GheratListBindingSource
         '
-        Me.GheratListBindingSource.DataMember = "GheratList"
+        Me.GheratListBindingSource.DataMember = "Cities"
         Me.GheratListBindingSource.DataSource = Me.AqarElecDataSet
         '
         'CountryBindingSource
         '
-        Me.CountryBindingSource.DataMember = "Country"
+        Me.CountryBindingSource.DataMember = "Countries"
         Me.CountryBindingSource.DataSource = Me.AqarElecDataSet
         '
         'OleDbDataAdapter14

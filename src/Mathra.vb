@@ -6,26 +6,27 @@ Partial Public Class Mathra
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    Friend WithEvents AqareDS As ZenmeRix.ZenmeRixDataSet
-    Friend WithEvents FormBS As System.Windows.Forms.BindingSource
-    Friend WithEvents CountriesBS As System.Windows.Forms.BindingSource
-    Friend WithEvents CitiesBS As System.Windows.Forms.BindingSource
+    Friend WithEvents AqarElecDataSet As ZenmeRix.ZenmeRixDataSet
+    Friend WithEvents AqarElecDataSetBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents CountryBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents GheratListBindingSource As System.Windows.Forms.BindingSource
     ''' <summary>
     ''' Each adapter runs its own Select, Insert, Update and Delete commands. The numeric suffixes
     ''' on the command fields do not run in step, so check the adapter's settings rather than the
     ''' names to see which command belongs to it.
     ''' </summary>
-    Friend WithEvents FormTA As System.Data.OleDb.OleDbDataAdapter
-    Friend WithEvents OleDbSelectCommand4 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbInsertCommand4 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbUpdateCommand4 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbDeleteCommand3 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents CountriesTA As System.Data.OleDb.OleDbDataAdapter
-    Friend WithEvents OleDbSelectCommand5 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbInsertCommand5 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbUpdateCommand5 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbDeleteCommand4 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents CitiesTA As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents OleDbDataAdapter14 As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents OleDbSelectCommand14 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand14 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand14 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbDeleteCommand14 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbDataAdapter15 As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents OleDbSelectCommand15 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand15 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand15 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbDeleteCommand15 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbDataAdapter16 As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents OleDbSelectCommand16, OleDbInsertCommand16, OleDbUpdateCommand16, OleDbDeleteCommand16 As System.Data.OleDb.OleDbCommand
     Friend WithEvents AqarStatCB As System.Windows.Forms.ComboBox
     Friend WithEvents MalkIDTx As System.Windows.Forms.TextBox
     Friend WithEvents AqarIDTx As System.Windows.Forms.TextBox
@@ -55,7 +56,7 @@ Partial Public Class Mathra
     ''' ReadOnly means this can be assigned only in a constructor of this class. It has no
     ''' initializer here, so it stays Nothing until a constructor sets it.
     ''' </summary>
-    Private ReadOnly MQr As ClssQyery
+    Private ReadOnly MQr As New ClssQyery
     ''' <summary>
     ''' Dim at class level makes these four fields Private. They start as Nothing until assigned, so
     ''' member calls such as Length on them throw before then.

@@ -3,8 +3,8 @@ Public Class MathraDGV
         Try
             ' Cleared first so a reload doesn't stack rows on earlier ones.
             AqareDS.Mathra.Rows.Clear()
-            FormTA.SelectCommand.Connection = cn
-            FormTA.SelectCommand.CommandText = hhhhhhhhh
+            FormTA.SelectCommand.Connection = Conn
+            FormTA.SelectCommand.CommandText = RepSql
             FormTA.Fill(AqareDS.Mathra)
             ArodDGV.ColumnHeadersDefaultCellStyle.Font = New Font("Tahoma", 12)
         Catch ex As Exception
@@ -19,7 +19,7 @@ Public Class MathraDGV
             ' changes which clicks open the dialog.
             If e.ColumnIndex = 1 Or e.ColumnIndex = 2 Then
                 Dim fff As New Mathra With {
-                  .idmathra = "AqarID = " & AqaratIdDGV(CStr(ArodDGV("AqarID", e.RowIndex).Value), 0)
+                  .idmathra = " AND AqarID=" & ToInt(CStr(ArodDGV("AqarID", e.RowIndex).Value), 0)
                 }
                 fff.ShowDialog()
             End If
@@ -28,7 +28,7 @@ Public Class MathraDGV
     End Sub
     Private Sub ArodDGV_Sorted(sender As Object, e As EventArgs) Handles ArodDGV.Sorted
         ' SortOrder text is Ascending or Descending; None becomes empty, leaving e.g. "AqarNo ".
-        myOrder = ArodDGV.SortedColumn.DataPropertyName & " " & Replace(ArodDGV.SortOrder.ToString, "None", "")
+        RepSubSql = ArodDGV.SortedColumn.DataPropertyName & " " & Replace(ArodDGV.SortOrder.ToString, "None", "")
     End Sub
 
 End Class

@@ -3,17 +3,17 @@ Imports ZenmeRix.clsStrings
 Partial Public Class Mostodat
     Inherits Form
 
-    Private ReadOnly WftI9KDZD1B As ClssQyery
+    Private ReadOnly WftI9KDZD1B As New ClssQyery
     Private p1nI9LjwMrh As String
     Private DW8I9OXrkbs As String
     Private zGvI9R1vOpB As String
     Private M1vI9Grkli8 As String
 
-    Private Sub add_New_Click(sender As Object, e As EventArgs) Handles BEdt.Click
+    Private Sub BEdt_Click(sender As Object, e As EventArgs) Handles BEdt.Click
         Try
             p1nI9LjwMrh = AqarNoTx.Text
             M1vI9Grkli8 = AqarNamATx.Text
-            RecStatus(False, True)
+            EnableTools(False, True)
             Add_New.Text = My.Resources.menadoob_1
             AqdEgar.Enabled = False
             If MoagrahCB.Checked Then MalkBros.Enabled = False
@@ -38,9 +38,9 @@ Partial Public Class Mostodat
     Private Sub Bebext_Click(sender As Object, e As EventArgs) Handles BExt.Click
         Try
             If BExt.Text = My.Resources.ElgaeSawaa Then
-                CmntdBY.CancelEdit()
-                RecStatus(True, False)
-                If CmntdBY.Count = 0 Then Close()
+                MftyhBindingSource.CancelEdit()
+                EnableTools(True, False)
+                If MftyhBindingSource.Count = 0 Then Close()
             Else : Close()
             End If
         Catch ex As Exception
@@ -49,7 +49,7 @@ Partial Public Class Mostodat
     End Sub
 
 
-    Private Sub ChnkRentStatus(sender As Object, n As KeyEventArgs)
+    Private Sub ChnkRentStatus(sender As Object, n As KeyEventArgs) Handles Me.KeyDown
         On Error Resume Next
         Select Case n.KeyCode
             Case Keys.Enter
@@ -73,29 +73,29 @@ Partial Public Class Mostodat
     Private Sub BSav_Click(sender As Object, e As EventArgs) Handles BSav.Click
         Try
             zGvI9R1vOpB = My.Resources.okeey
-            If DatDP.Checked Then DatTx.Text = DatDP.Value.ToString(MyFormarsdat) Else DatTx.Text = ""
-            If Trim(AqarNoTx.Text).Length < 1 Then MsgX(My.Resources.MndobBlank, False, False, , Color.Blue) : AqarNoTx.Focus() : Exit Sub
-            If lG(MalkIDTx.Text) = 0 Then MsgX(My.Resources.adkhalAlmalek, False, False, , Color.Blue) : MalkBros.PerformClick() : Exit Sub
-            If AqarNamATx.Text.Length < 4 Then MsgX(My.Resources.AqarNameE, False, False, , Color.Blue) : AqarNamATx.Focus() : Exit Sub
+            If DatDP.Checked Then DatTx.Text = DatDP.Value.ToString(DateFmt) Else DatTx.Text = ""
+            If Trim(AqarNoTx.Text).Length < 1 Then ShowMessage(My.Resources.MndobBlank, False, False, My.Resources.MsgInfo, Color.Blue) : AqarNoTx.Focus() : Exit Sub
+            If ToInt(MalkIDTx.Text) = 0 Then ShowMessage(My.Resources.adkhalAlmalek, False, False, My.Resources.MsgInfo, Color.Blue) : MalkBros.PerformClick() : Exit Sub
+            If AqarNamATx.Text.Length < 4 Then ShowMessage(My.Resources.AqarNameE, False, False, My.Resources.MsgInfo, Color.Blue) : AqarNamATx.Focus() : Exit Sub
 
-            If AqarNoTx.Text <> p1nI9LjwMrh Then If WftI9KDZD1B.IntFn(My.Resources.menAqardy & AqarNoTx.Text & My.Resources.LBranch & PcBranch, False) >= 1 Then MsgX(My.Resources.ExistMndobNo, False, False, , Color.Blue) : Exit Sub
-            If lG(AqarIDTx.Text) < 1 Then
-                zGvI9R1vOpB = WftI9KDZD1B.RunDml(My.Resources.delMostadTrans & lG(PcBranch) & My.Resources.LMalkID & lG(MalkIDTx.Text) & My.Resources.LAqarNO & AqarNoTx.Text & My.Resources.LAqardName, False)
+            If AqarNoTx.Text <> p1nI9LjwMrh Then If WftI9KDZD1B.IntFn(My.Resources.menAqardy & AqarNoTx.Text & My.Resources.LBranch & BranchId, False) >= 1 Then ShowMessage(My.Resources.ExistMndobNo, False, False, My.Resources.MsgInfo, Color.Blue) : Exit Sub
+            If ToInt(AqarIDTx.Text) < 1 Then
+                zGvI9R1vOpB = WftI9KDZD1B.RunDml(My.Resources.delMostadTrans & ToInt(BranchId) & My.Resources.LMalkID & ToInt(MalkIDTx.Text) & My.Resources.LAqarNO & AqarNoTx.Text & My.Resources.LAqardName, False)
                 If zGvI9R1vOpB <> My.Resources.okeey Then Exit Sub
-                AqarIDTx.Text = WftI9KDZD1B.IntFn(My.Resources.AddMandob & PcBranch & My.Resources.AddMandobNo & AqarNoTx.Text & My.Resources.AddMandobEnd, False)
+                AqarIDTx.Text = WftI9KDZD1B.IntFn(My.Resources.AddMandob & BranchId & My.Resources.AddMandobNo & AqarNoTx.Text & My.Resources.AddMandobEnd, False)
             End If
-            DW8I9OXrkbs = My.Resources.EdtMostadat & lG(MalkIDTx.Text) & My.Resources.lg2 & lG(PcBranch) & My.Resources.lg3 & lG(PcUser) & My.Resources.SetAqarNo & AqarNoTx.Text _
-                     & My.Resources.SetAqarName & AqarNamATx.Text & My.Resources.setDT & SakNoTx.Text & My.Resources.Sakdate & FDate(DatTx.Text, SQLdataT) _
-                     & My.Resources.comma & DatTx.Text & My.Resources.AqarStat & AqarStatCB.Text & My.Resources.Waghh & WaghhCB.Text & My.Resources.SomPric & NumVal(SomPricTx.Text) & My.Resources.EgarPrice & NumVal(EgarPricTx.Text) & My.Resources.VatTax & NumVal(VatTaxTx.Text) & My.Resources.ShmlTol & NumVal(ShmalTolTx.Text) & My.Resources.GnoobTol & NumVal(GnobTolTx.Text) & My.Resources.ShraqTol & NumVal(ShrqTolTx.Text) & My.Resources.GrbTol & NumVal(GrbTolTx.Text) & My.Resources.masahh & NumVal(MesahTx.Text)
-            DW8I9OXrkbs = DW8I9OXrkbs & My.Resources.notes & NotsTx.Text & My.Resources.adress & AdresATx.Text & My.Resources.ResC & lG(CountryCb.SelectedValue) & My.Resources.Ahyia & lG(CityCb.SelectedValue) _
-                             & My.Resources.gnsAgara & AqarAgeTx.Text & My.Resources.mqs_no & LoctionTx.Text & My.Resources.tashotyb & TashtebTypCB.Text & My.Resources.TakeefKahrba & BoolVal(TakeefCB.Checked) _
-                             & My.Resources.ramAdad & lG(RomAddTx.Text) & My.Resources.ramHmm & lG(HamamatAddTx.Text) _
+            DW8I9OXrkbs = My.Resources.EdtMostadat & ToInt(MalkIDTx.Text) & My.Resources.lg2 & ToInt(BranchId) & My.Resources.lg3 & ToInt(DataModule.LoginUserNo) & My.Resources.SetAqarNo & AqarNoTx.Text _
+                     & My.Resources.SetAqarName & AqarNamATx.Text & My.Resources.setDT & SakNoTx.Text & My.Resources.Sakdate & FormatDate(DatTx.Text, SQLdataT) _
+                     & My.Resources.comma & DatTx.Text & My.Resources.AqarStat & AqarStatCB.Text & My.Resources.Waghh & WaghhCB.Text & My.Resources.SomPric & ToDbl(SomPricTx.Text) & My.Resources.EgarPrice & ToDbl(EgarPricTx.Text) & My.Resources.VatTax & ToDbl(VatTaxTx.Text) & My.Resources.ShmlTol & ToDbl(ShmalTolTx.Text) & My.Resources.GnoobTol & ToDbl(GnobTolTx.Text) & My.Resources.ShraqTol & ToDbl(ShrqTolTx.Text) & My.Resources.GrbTol & ToDbl(GrbTolTx.Text) & My.Resources.masahh & ToDbl(MesahTx.Text)
+            DW8I9OXrkbs = DW8I9OXrkbs & My.Resources.notes & NotsTx.Text & My.Resources.adress & AdresATx.Text & My.Resources.ResC & ToInt(CountryCb.SelectedValue) & My.Resources.Ahyia & ToInt(CityCb.SelectedValue) _
+                             & My.Resources.gnsAgara & AqarAgeTx.Text & My.Resources.mqs_no & LoctionTx.Text & My.Resources.tashotyb & TashtebTypCB.Text & My.Resources.TakeefKahrba & BoolToInt(TakeefCB.Checked) _
+                             & My.Resources.ramAdad & ToInt(RomAddTx.Text) & My.Resources.ramHmm & ToInt(HamamatAddTx.Text) _
                              & My.Resources.garagetyp & AqarGhrdTX.Text & My.Resources.AqarID & AqarIDTx.Text
 
             If M1vI9Grkli8 <> AqarNamATx.Text And M1vI9Grkli8.Length > 2 Then DW8I9OXrkbs = DW8I9OXrkbs & My.Resources.childorderTransUpdate & AqarNamATx.Text & My.Resources.FromChildordTransColumnToUpdate & M1vI9Grkli8 & My.Resources.childordTrans2 & AqarNamATx.Text & My.Resources.FromChildordTransColumnToUpdate & M1vI9Grkli8 & My.Resources.childordTrans3 & AqarNamATx.Text & My.Resources.FromChildordTransColumnToUpdate & M1vI9Grkli8 & My.Resources.childordTrans4 & AqarNamATx.Text & My.Resources.FromChildordTransColumnToUpdate & M1vI9Grkli8 & My.Resources.childordTransupdate2 & AqarNamATx.Text & My.Resources.FromChildordTransColumnToUpdate & M1vI9Grkli8 & My.Resources.childordTransupdate3
 
             zGvI9R1vOpB = WftI9KDZD1B.RunDml(DW8I9OXrkbs, False)
-            If zGvI9R1vOpB = My.Resources.okeey Then RecStatus(True, False) : CmntdBY.EndEdit() Else MsgBox(zGvI9R1vOpB, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
+            If zGvI9R1vOpB = My.Resources.okeey Then EnableTools(True, False) : MftyhBindingSource.EndEdit() Else MsgBox(zGvI9R1vOpB, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
@@ -104,12 +104,12 @@ Partial Public Class Mostodat
     Private Sub Findbutton_Click(sender As Object, e As EventArgs) Handles BFind.Click
         Try
             If BFind.Text = My.Resources.Bahtha Then
-                FindInGridAqarINMostah(My.Resources.AqarNoinMostah & PcBranch, My.Resources.KhedmatbahtHa, My.Resources.bahthMaAqar)
+                ShowBrowse(My.Resources.AqarNoinMostah & BranchId, My.Resources.KhedmatbahtHa, My.Resources.bahthMaAqar)
 
-                If MainAqar.CustBros.DialogResult = DialogResult.OK Then
+                If CustBros.DialogResult = DialogResult.OK Then
 
-                    Dim i As Integer = CmntdBY.Find(My.Resources.ID, gg7)
-                    CmntdBY.Position = i
+                    Dim i As Integer = MftyhBindingSource.Find(My.Resources.ID, SelectedCustId)
+                    MftyhBindingSource.Position = i
                 End If
             End If
         Catch ex As Exception
@@ -117,20 +117,20 @@ Partial Public Class Mostodat
         End Try
     End Sub
 
-    Private Sub TxtLeave(sender As Object, e As EventArgs)
+    Private Sub TxtLeave(sender As Object, e As EventArgs) Handles MftyhBindingSource.PositionChanged
         On Error Resume Next
-        SomPricTx.Text = FormatNumber(NumVal(SomPricTx.Text), 2)
-        EgarPricTx.Text = FormatNumber(NumVal(EgarPricTx.Text), 2)
-        VatTaxTx.Text = FormatNumber(NumVal(VatTaxTx.Text), 2)
-        EgarNoTaxTx.Text = FormatNumber(NumVal(EgarNoTaxTx.Text), 2)
-        If MoagrahCB.Checked Then ret2zrb(True) Else ret2zrb(False)
+        SomPricTx.Text = FormatNumber(ToDbl(SomPricTx.Text), 2)
+        EgarPricTx.Text = FormatNumber(ToDbl(EgarPricTx.Text), 2)
+        VatTaxTx.Text = FormatNumber(ToDbl(VatTaxTx.Text), 2)
+        EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text), 2)
+        If MoagrahCB.Checked Then MoagrahTxIaf(True) Else MoagrahTxIaf(False)
     End Sub
 
-    Private Sub PressEnterMostodtFrm(sender As Object, n As KeyPressEventArgs)
+    Private Sub PressEnterMostodtFrm(sender As Object, n As KeyPressEventArgs) Handles Me.KeyPress
         On Error Resume Next
         Select Case Me.ActiveControl.Name
-            Case My.Resources.SakNoT, My.Resources.SComgD : vIInt(n, "")
-            Case My.Resources.SomPricN, My.Resources.EgarPriceN, My.Resources.VatTaxN, My.Resources.ShmlTolN, My.Resources.GnoobTolN, My.Resources.ShraqTolN, My.Resources.GrbTolN, My.Resources.msahh : vIInt(n, My.Resources.NumKeys)
+            Case My.Resources.SakNoT, My.Resources.SComgD : DigitsOnly(n, "")
+            Case My.Resources.SomPricN, My.Resources.EgarPriceN, My.Resources.VatTaxN, My.Resources.ShmlTolN, My.Resources.GnoobTolN, My.Resources.ShraqTolN, My.Resources.GrbTolN, My.Resources.msahh : DigitsOnly(n, My.Resources.NumKeys)
         End Select
     End Sub
 End Class

@@ -1,19 +1,19 @@
 Partial Public Class Mostodat
     Inherits System.Windows.Forms.Form
 
-    Private ReadOnly QueryCls As ClssQyery
+    Private ReadOnly QueryCls As New ClssQyery
     Private InsSqlTx, MsgTx As String
 
     Private Sub BDelt_Click(ByVal e As Object, ByVal n As EventArgs) Handles BDelt.Click
         Try
             MsgTx = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130146)
-            ShowMsg(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(255468) & AqarNamATx.Text, False, True, MsgTitle(), System.Drawing.Color.Red)
+            ShowMessage(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(255468) & AqarNamATx.Text, False, True, My.Resources.MsgError, System.Drawing.Color.Red)
             If DialogMsg.DialogResult = DialogResult.OK Then
-                InsSqlTx = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(185980) & ValInt(AqarIDTx.Text, 0) & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(270574) & ValInt(AqarIDTx.Text, 0) & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(186156) & CompanyID & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130114) & CurrentUserID & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130114) & ValInt(AqarIDTx.Text, 0) & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130120) & Now & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130128) & Text & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130128) & Replace(AqarNoTx.Text, "'", "''") & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(129074) & Replace(AqarNamATx.Text, "'", "''") & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(129074) & Replace(EgarPricTx.Text, "'", "''") & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(180774)
+                InsSqlTx = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(185980) & ToInt(AqarIDTx.Text, 0) & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(270574) & ToInt(AqarIDTx.Text, 0) & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(186156) & BranchId & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130114) & DataModule.LoginUserNo & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130114) & ToInt(AqarIDTx.Text, 0) & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130120) & Now & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130128) & Text & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130128) & Replace(AqarNoTx.Text, "'", "''") & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(129074) & Replace(AqarNamATx.Text, "'", "''") & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(129074) & Replace(EgarPricTx.Text, "'", "''") & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(180774)
                 MsgTx = QueryCls.RunDml(InsSqlTx, False)
                 If MsgTx = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130146) Then
-                    DataBS.RemoveCurrent()
-                    If DataBS.Count = 0 Then BNew.PerformClick()
+                    MftyhBindingSource.RemoveCurrent()
+                    If MftyhBindingSource.Count = 0 Then BNew.PerformClick()
                 Else
                     MsgBox(MsgTx, MsgBoxStyle.MsgBoxRight Or MsgBoxStyle.Information, MainAqar.Text)
                 End If
@@ -25,9 +25,9 @@ Partial Public Class Mostodat
 
     Private Sub BPrnt_Click(ByVal e As Object, ByVal n As EventArgs) Handles BPrnt.Click
         Try
-            CalNametitle = ValInt(AqarIDTx.Text, 0)
-            CalTitl = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(2788)
-            CalTyped = ValInt(MalkIDTx.Text, 0)
+            ItemID = ToInt(AqarIDTx.Text, 0)
+            TypID = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(2788)
+            MalkID = ToInt(MalkIDTx.Text, 0)
             Dim Frm As New AlbumAll
             Frm.ShowDialog()
         Catch ex As Exception
@@ -37,14 +37,14 @@ Partial Public Class Mostodat
 
     Private Sub SomPricTx_TextChanged(ByVal e As Object, ByVal n As EventArgs) Handles SomPricTx.TextChanged
         Try
-            If BSav.Enabled = False Then SomPricTx.Text = FormatNumber(MkataTaxTx(SomPricTx.Text), 2)
+            If BSav.Enabled = False Then SomPricTx.Text = FormatNumber(ToDbl(SomPricTx.Text), 2)
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub SomPricTx_Validated(ByVal e As Object, ByVal n As EventArgs) Handles SomPricTx.Validated
         On Error Resume Next
-        SomPricTx.Text = FormatNumber(MkataTaxTx(SomPricTx.Text), 2)
+        SomPricTx.Text = FormatNumber(ToDbl(SomPricTx.Text), 2)
     End Sub
 
     Private Sub MalkNew_Click(ByVal e As Object, ByVal n As EventArgs) Handles MalkNew.Click
@@ -57,11 +57,11 @@ Partial Public Class Mostodat
     End Sub
 
     Private Sub BLoction_Click(ByVal e As Object, ByVal n As EventArgs) Handles BLoction.Click
-        MakamADress(LoctionTx)
+        SelectMapLocation(LoctionTx)
     End Sub
 
     Private Sub BLoction1_Click(ByVal e As Object, ByVal n As EventArgs) Handles BLoction1.Click
-        GetAdress(AdresATx, CityCb, CountryCb)
+        OpenMap(AdresATx, CityCb, CountryCb)
     End Sub
 
     Private Sub CountryCb_SelectionChangeCommitted(ByVal e As Object, ByVal n As EventArgs) Handles CountryCb.SelectionChangeCommitted
@@ -69,11 +69,11 @@ Partial Public Class Mostodat
             Dim FrmCountries As New Countries
             If CountryCb.SelectedValue = -1 Then
                 FrmCountries.ShowDialog()
-                CeDataSet.Countries.Rows.Clear()
-                CountriesTableAdapter1.Fill(CeDataSet.Countries)
-                CountryCb.SelectedValue = FrmCountries.LstBx.Rows(FrmCountries.DataBS.Position).Cells(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(9600)).Value
+                ZenmeRixDataSet.Countries.Rows.Clear()
+                OleDbDataAdapter_Mst_doc.Fill(ZenmeRixDataSet.Countries)
+                CountryCb.SelectedValue = FrmCountries.LstBx.Rows(FrmCountries.FormBS.Position).Cells(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(9600)).Value
             End If
-            ImgFn1.Filter = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(179192) & CountryCb.SelectedValue & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(181456)
+            MftyhGrMoasasBindingSource2.Filter = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(179192) & CountryCb.SelectedValue & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(181456)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight Or MsgBoxStyle.Information, MainAqar.Text)
         End Try
@@ -83,11 +83,11 @@ Partial Public Class Mostodat
         Try
             Dim FrmCities As New Cities
             If CityCb.SelectedValue = -1 Then
-                FrmCities.DataBS.Filter = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(181492) & CountryCb.SelectedValue
+                FrmCities.FormBS.Filter = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(181492) & CountryCb.SelectedValue
                 FrmCities.ShowDialog()
-                CeDataSet.Cities.Rows.Clear()
-                CitiesTableAdapter1.Fill(CeDataSet.Cities)
-                CityCb.SelectedValue = FrmCities.LstBx.Rows(FrmCities.DataBS.Position).Cells(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(9600)).Value
+                ZenmeRixDataSet.Cities.Rows.Clear()
+                OleDbDataAdapter_Mstgr.Fill(ZenmeRixDataSet.Cities)
+                CityCb.SelectedValue = FrmCities.LstBx.Rows(FrmCities.FormBS.Position).Cells(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(9600)).Value
             End If
         Catch ex As Exception
 
@@ -97,8 +97,8 @@ Partial Public Class Mostodat
     Private Sub EgarPricTx_TextChanged(ByVal e As Object, ByVal n As EventArgs) Handles EgarPricTx.TextChanged
         Try
             If BSav.Enabled = False Then
-                EgarPricTx.Text = FormatNumber(MkataTaxTx(EgarPricTx.Text), 2)
-                EgarNoTaxTx.Text = FormatNumber(MkataTaxTx(EgarPricTx.Text) - MkataTaxTx(VatTaxTx.Text), 2)
+                EgarPricTx.Text = FormatNumber(ToDbl(EgarPricTx.Text), 2)
+                EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarPricTx.Text) - ToDbl(VatTaxTx.Text), 2)
             End If
         Catch ex As Exception
         End Try
@@ -106,16 +106,16 @@ Partial Public Class Mostodat
 
     Private Sub EgarPricTx_Validated(ByVal e As Object, ByVal n As EventArgs) Handles EgarPricTx.Validated
         On Error Resume Next
-        EgarPricTx.Text = FormatNumber(MkataTaxTx(EgarPricTx.Text), 2)
+        EgarPricTx.Text = FormatNumber(ToDbl(EgarPricTx.Text), 2)
     End Sub
 
     Private Sub EgarNoTaxTx_TextChanged(ByVal e As Object, ByVal n As EventArgs) Handles EgarNoTaxTx.TextChanged
         Try
             If BSav.Enabled = False Then
-                EgarNoTaxTx.Text = FormatNumber(MkataTaxTx(EgarNoTaxTx.Text), 2)
+                EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text), 2)
             Else
-                VatTaxTx.Text = FormatNumber(MkataTaxTx(EgarNoTaxTx.Text * (KaemaTax / 100)), 2)
-                EgarPricTx.Text = FormatNumber(MkataTaxTx(EgarNoTaxTx.Text) + MkataTaxTx(VatTaxTx.Text), 2)
+                VatTaxTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text * (VatPercent / 100)), 2)
+                EgarPricTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text) + ToDbl(VatTaxTx.Text), 2)
             End If
         Catch ex As Exception
         End Try
@@ -123,15 +123,15 @@ Partial Public Class Mostodat
 
     Private Sub EgarNoTaxTx_Validated(ByVal e As Object, ByVal n As EventArgs) Handles EgarNoTaxTx.Validated
         On Error Resume Next
-        EgarNoTaxTx.Text = FormatNumber(MkataTaxTx(EgarNoTaxTx.Text), 2)
+        EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text), 2)
     End Sub
 
     Private Sub VatTaxTx_TextChanged(ByVal e As Object, ByVal n As EventArgs) Handles VatTaxTx.TextChanged
         Try
             If BSav.Enabled = False Then
-                VatTaxTx.Text = FormatNumber(MkataTaxTx(VatTaxTx.Text), 2)
+                VatTaxTx.Text = FormatNumber(ToDbl(VatTaxTx.Text), 2)
             Else
-                EgarPricTx.Text = FormatNumber(MkataTaxTx(EgarNoTaxTx.Text) + MkataTaxTx(VatTaxTx.Text), 2)
+                EgarPricTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text) + ToDbl(VatTaxTx.Text), 2)
             End If
         Catch ex As Exception
         End Try
@@ -139,7 +139,7 @@ Partial Public Class Mostodat
 
     Private Sub VatTaxTx_Validated(ByVal e As Object, ByVal n As EventArgs) Handles VatTaxTx.Validated
         On Error Resume Next
-        VatTaxTx.Text = FormatNumber(MkataTaxTx(VatTaxTx.Text), 2)
+        VatTaxTx.Text = FormatNumber(ToDbl(VatTaxTx.Text), 2)
     End Sub
 
     Private Sub MoagrahTxIaf(ByVal e As Boolean)
@@ -188,22 +188,22 @@ Partial Public Class Mostodat
             Dim Frm As New Akod
             Frm.AkodFiltr = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(186814) & AkdNoTx.Text & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(133862)
             If MoagrahCB.Checked = False Then
-                Frm.typidx = GetTextFromButton(AqdEgar)
-                AkodNew = True
-                Frm.AqarIdAkod = ValInt(AqarIDTx.Text, 0)
+                Frm.typidx = CalendarIndex(AqdEgar)
+                PresetAkod = True
+                Frm.AqarIdAkod = ToInt(AqarIDTx.Text, 0)
                 Frm.TypAkod = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(2788)
                 Frm.AqarNoAkod = AqarNoTx.Text
                 Frm.AqarNamAkod = AqarNamATx.Text
                 Frm.AqarIdMultiAkod = Frm.TypAkod & Frm.AqarIdAkod & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130114)
-                Frm.MalkIdAkod = ValInt(MalkIDTx.Text, 0)
+                Frm.MalkIdAkod = ToInt(MalkIDTx.Text, 0)
                 Frm.MalkNoAkod = MalkNoTx.Text
                 Frm.MalkNamAkod = MalkNamATx.Text
                 Frm.MultiAkod = 1
-                Frm.VatTaxAkod = MkataTaxTx(VatTaxTx.Text)
-                Frm.PricEgarAkod = MkataTaxTx(EgarPricTx.Text)
+                Frm.VatTaxAkod = ToDbl(VatTaxTx.Text)
+                Frm.PricEgarAkod = ToDbl(EgarPricTx.Text)
             End If
             Frm.ShowDialog()
-            Dim AkdNo As String = QueryCls.TxtFn(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(186858) & CompanyID & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(270694) & ValInt(AqarIDTx.Text, 0) & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(187014), False)
+            Dim AkdNo As String = QueryCls.TxtFn(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(186858) & BranchId & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(270694) & ToInt(AqarIDTx.Text, 0) & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(187014), False)
             If Trim(AkdNo).Length > 0 Then
                 MoagrahCB.Checked = True
                 MoagrahTxIaf(True)
@@ -224,12 +224,12 @@ Partial Public Class Mostodat
 
     Private Sub TxNIaf(ByVal e As Integer)
         Try
-            RightData.WriteString(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(171472), AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(2788), ValInt(e, 0))
-            Using Frm = New WaitForm(AddressOf FillData)
+            AppIni.WriteString(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(171472), AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(2788), ToInt(e, 0))
+            Using Frm = New WaitForm(AddressOf FillingGrid)
                 Frm.ShowDialog(Me)
             End Using
-            ViowRowLbl.Text = GetViewRow(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(2788))
-            DataBS.MoveLast()
+            ViowRowLbl.Text = PrintValue(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(2788))
+            MftyhBindingSource.MoveLast()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight Or MsgBoxStyle.Information, MainAqar.Text)
         End Try

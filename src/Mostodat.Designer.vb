@@ -844,12 +844,12 @@ Partial Class Mostodat
         '
         'MftyhGrMoasasBindingSource2
         '
-        Me.MftyhGrMoasasBindingSource2.DataMember = "MftyhGrMoasas"
+        Me.MftyhGrMoasasBindingSource2.DataMember = "Cities"
         Me.MftyhGrMoasasBindingSource2.DataSource = Me.ZenmeRixDataSet
         '
         'MasaryfAardyBindingSource
         '
-        Me.MasaryfAardyBindingSource.DataMember = "MasaryfAardy"
+        Me.MasaryfAardyBindingSource.DataMember = "Countries"
         Me.MasaryfAardyBindingSource.DataSource = Me.ZenmeRixDataSet
         '
         'OleDbDataAdapter_Moste

@@ -35,17 +35,17 @@ Partial Class Mostodat
     Private Sub EnableTools(ByVal edt As Boolean, Optional ByVal Dsabl As Boolean = False)
         Try
             ' Close does not stop this method; the remaining lines still run.
-            If Not UsrAuth.Contains(ST50) Then Me.Close()
+            If Not SettForm.SignAqar.Contains(ST50) Then Me.Close()
             ' Buttons the user has no right to are left untouched. Load turns them off first, so
             ' they stay off.
-            If UsrAuth.Contains(ST27) Then BNew.Enabled = edt
-            If UsrAuth.Contains(ST28) Then BEdt.Enabled = edt
-            If UsrAuth.Contains(ST29) Then BDelt.Enabled = edt
-            If UsrAuth.Contains(ST30) Then
+            If SettForm.SignAqar.Contains(ST27) Then BNew.Enabled = edt
+            If SettForm.SignAqar.Contains(ST28) Then BEdt.Enabled = edt
+            If SettForm.SignAqar.Contains(ST29) Then BDelt.Enabled = edt
+            If SettForm.SignAqar.Contains(ST30) Then
                 BFind.Enabled = edt
                 Tnql.Enabled = edt
             End If
-            If UsrAuth.Contains(ST31) Then BPrnt.Enabled = edt
+            If SettForm.SignAqar.Contains(ST31) Then BPrnt.Enabled = edt
             BSav.Enabled = Dsabl
             BReport.Enabled = edt
             MalkNew.Enabled = Dsabl
@@ -91,9 +91,9 @@ Partial Class Mostodat
             If edt = True Then
                 ' Browse mode lists every city so each stored record shows its own. Edit mode
                 ' lists only the chosen country's cities, using 0 when no country is chosen.
-                SrcFile.Filter = ""
+                MftyhGrMoasasBindingSource2.Filter = ""
             Else
-                SrcFile.Filter = FilFsX & ValOr(CountryCb.SelectedValue, 0) & thFilter
+                MftyhGrMoasasBindingSource2.Filter = FilFsX & ToInt(CountryCb.SelectedValue, 0) & thFilter
             End If
             CityCb.SelectedValue = x
         Catch ex As Exception
@@ -107,45 +107,45 @@ Partial Class Mostodat
 
     Private Sub FillingGrid()
         ' Rows are cleared first so the grid holds only the rows this query returns.
-        DSPayements.Mostodat.Rows.Clear()
-        MostodatTableAdapter.SelectCommand.Connection = SqlCon
-        MostodatTableAdapter.SelectCommand.CommandText = sldwy & CCodec(TypAqar) & valAND & tawly & CurrentNo & idmost
-        Me.MostodatTableAdapter.Fill(Me.DSPayements.Mostodat)
+        ZenmeRixDataSet.Mostodat.Rows.Clear()
+        OleDbDataAdapter_Moste.SelectCommand.Connection = Conn
+        OleDbDataAdapter_Moste.SelectCommand.CommandText = sldwy & CCodec(TypAqar) & valAND & tawly & BranchId & idmost
+        Me.OleDbDataAdapter_Moste.Fill(Me.ZenmeRixDataSet.Mostodat)
     End Sub
 
 #End Region
 
 #Region "Form"
-    Private Sub Mostodat_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Mostodat_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            Me.CountriesTableAdapter.SelectCommand.Connection = SqlCon
-            Me.CitiesTableAdapter.SelectCommand.Connection = SqlCon
-            Me.CitiesTableAdapter.SelectCommand.CommandText = chackW28
-            Me.CountriesTableAdapter.SelectCommand.CommandText = chackW29
-            Me.CountriesTableAdapter.Fill(Me.DSPayements.Countries)
-            Me.CitiesTableAdapter.Fill(Me.DSPayements.Cities)
+            Me.OleDbDataAdapter_Mst_doc.SelectCommand.Connection = Conn
+            Me.OleDbDataAdapter_Mstgr.SelectCommand.Connection = Conn
+            Me.OleDbDataAdapter_Mstgr.SelectCommand.CommandText = chackW28
+            Me.OleDbDataAdapter_Mst_doc.SelectCommand.CommandText = chackW29
+            Me.OleDbDataAdapter_Mst_doc.Fill(Me.ZenmeRixDataSet.Countries)
+            Me.OleDbDataAdapter_Mstgr.Fill(Me.ZenmeRixDataSet.Cities)
             ' Every action starts off so that EnableTools only turns on the ones the user holds.
             BNew.Enabled = False : BEdt.Enabled = False : BDelt.Enabled = False : BFind.Enabled = False : Tnql.Enabled = False
             BPrnt.Enabled = False
-            ViowRowLbl.Text = TabName(thiaql17)
+            ViowRowLbl.Text = PrintValue(thiaql17)
             FillingGrid()
             EnableTools(True)
             If MoagrahCB.Checked = True Then
-                TaxMoagrah(True)
+                MoagrahTxIaf(True)
             Else
-                TaxMoagrah(False)
+                MoagrahTxIaf(False)
             End If
             ' An empty table opens straight into adding the first record.
-            If PayementsBindingSource.Count = 0 Then
+            If MftyhBindingSource.Count = 0 Then
                 BNew.PerformClick()
             Else
                 ' Setting the position to Count lands on the last record.
-                PayementsBindingSource.Position = PayementsBindingSource.Count
+                MftyhBindingSource.Position = MftyhBindingSource.Count
             End If
-            TaxEgarLb.Text = MohtawatTxt & AgogTax & thmgof
+            TaxEgarLb.Text = MohtawatTxt & VatPercent & thmgof
             ' Rent without tax is rent minus VAT. For example, 1150 and 150 give 1000, shown with
             ' two decimals.
-            EgarNoTaxTx.Text = FormatNumber(CNmbr(EgarPricTx.Text) - CNmbr(VatTaxTx.Text), 2)
+            EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarPricTx.Text) - ToDbl(VatTaxTx.Text), 2)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
@@ -159,19 +159,19 @@ Partial Class Mostodat
     Private Sub Add_New_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BNew.Click
         Try
             ' The last number is read before AddNew adds a blank row.
-            Dim No1 As String = DataFn.TxtFn(thiaql17 & CurrentNo & idmost, False)
-            PayementsBindingSource.AddNew()
+            Dim No1 As String = QueryObj.TxtFn(thiaql17 & BranchId & idmost, False)
+            MftyhBindingSource.AddNew()
             AqarStatCB.Text = Oqod
             DatDP.Checked = False
-            tmp1 = ""
+            p1nI9LjwMrh = ""
             Add_New.Text = AddedNewTbs
-            tmp2 = ""
+            M1vI9Grkli8 = ""
             AqarNamATx.Focus()
             EnableTools(False, True)
             ' The new number keeps the text of the last stored number and puts its numeric part
             ' plus one in place of every occurrence of that part. For example, if NumPart gives
             ' 41, it becomes 42.
-            AqarNoTx.Text = Replace(No1, NumPart(No1), ValOr(NumPart(No1), 0) + 1)
+            AqarNoTx.Text = Replace(No1, ExtractNumber(No1), ToInt(ExtractNumber(No1), 0) + 1)
         Catch ex As Exception
             ' Any failure above falls back to number 1. Steps that ran before the failing one stay
             ' done.
@@ -183,10 +183,10 @@ Partial Class Mostodat
     ' ║ Malk Bros ║
     Private Sub Mulk_Bros_Click(sender As Object, e As EventArgs) Handles MalkBros.Click
         Try
-            BrosFndr(MalkBros.Name & CurrentNo, SakNoTx.Name, MalkNoTx.Name)
+            ShowBrowse(MalkBros.Name & BranchId, SakNoTx.Name, MalkNoTx.Name)
             ' Owner fields change only on OK; a cancelled search leaves them as they were.
             If CustBros.DialogResult = Windows.Forms.DialogResult.OK Then
-                Me.MalkIDTx.Text = BrosId
+                Me.MalkIDTx.Text = SelectedCustId
                 Me.MalkNoTx.Text = CustBros.BrosNo.Text
                 Me.MalkNamATx.Text = CustBros.BrosNam.Text
             End If
@@ -199,9 +199,9 @@ Partial Class Mostodat
         Try
             ' Tax fields follow the checkbox here, as they do at load.
             If MoagrahCB.Checked = True Then
-                TaxMoagrah(True)
+                MoagrahTxIaf(True)
             Else
-                TaxMoagrah(False)
+                MoagrahTxIaf(False)
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)

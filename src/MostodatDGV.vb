@@ -7,8 +7,8 @@ Public Class MostodatDGV
             ' Fill adds to existing rows, so clearing first makes a reload show only what the
             ' query returns.
             Me.AqareDS.Mostodat.Rows.Clear()
-            Me.FormTA.SelectCommand.Connection = ConnectDB
-            Me.FormTA.SelectCommand.CommandText = FormSQLselect
+            Me.FormTA.SelectCommand.Connection = Conn
+            Me.FormTA.SelectCommand.CommandText = RepSql
 
             Me.FormTA.Fill(Me.AqareDS.Mostodat)
 
@@ -24,7 +24,7 @@ Public Class MostodatDGV
             ' Indexes 1 and 2 are the number and name link columns in the grid's column order, so
             ' reordering the columns changes which clicks open the detail window.
             If e.ColumnIndex = 1 Or e.ColumnIndex = 2 Then
-                Dim x = New Mostodat() With {.idmost = "~" & RKM3GAR3KD(CStr(ArodDGV("AqarID", e.RowIndex).Value), 0)}
+                Dim x = New Mostodat() With {.idmost = " AND AqarID=" & ToInt(CStr(ArodDGV("AqarID", e.RowIndex).Value), 0)}
 
                 x.ShowDialog()
             End If
@@ -37,6 +37,6 @@ Public Class MostodatDGV
 
     Private Sub Handle_ArodDGV_Sorted(ByVal sender As Object, ByVal e As EventArgs) Handles ArodDGV.Sorted
         ' For example, "MostNam Descending"; an unsorted order leaves a trailing space.
-        OrdBy = ArodDGV.SortedColumn.DataPropertyName + " " + Replace(ArodDGV.SortOrder.ToString, "None", "")
+        RepSubSql = ArodDGV.SortedColumn.DataPropertyName + " " + Replace(ArodDGV.SortOrder.ToString, "None", "")
     End Sub
 End Class

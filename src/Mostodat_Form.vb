@@ -11,25 +11,26 @@ Partial Public Class Mostodat
     ''' </summary>
     Private components As System.ComponentModel.IContainer
 
-    Friend WithEvents AqareDS As ZenmeRixDataSet
-    Friend WithEvents FormBS As BindingSource
-    Friend WithEvents CountriesBS As BindingSource
-    Friend WithEvents CitiesBS As BindingSource
-    Friend WithEvents FormTA As OleDb.OleDbDataAdapter
-    Friend WithEvents OleDbSelectCommand4 As OleDb.OleDbCommand
-    Friend WithEvents OleDbInsertCommand4 As OleDb.OleDbCommand
-    Friend WithEvents OleDbDeleteCommand3 As OleDb.OleDbCommand
-    Friend WithEvents CountriesTA As OleDb.OleDbDataAdapter
-    Friend WithEvents OleDbSelectCommand5 As OleDb.OleDbCommand
-    Friend WithEvents OleDbInsertCommand5 As OleDb.OleDbCommand
-    Friend WithEvents OleDbUpdateCommand5 As OleDb.OleDbCommand
-    Friend WithEvents CitiesTA As OleDb.OleDbDataAdapter
+    Friend WithEvents ZenmeRixDataSet As ZenmeRixDataSet
+    Friend WithEvents MftyhBindingSource As BindingSource
+    Friend WithEvents MasaryfAardyBindingSource As BindingSource
+    Friend WithEvents MftyhGrMoasasBindingSource2 As BindingSource
+    Friend WithEvents OleDbDataAdapter_Moste As OleDb.OleDbDataAdapter
+    Friend WithEvents OleDbSelectCommand1 As OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand6 As OleDb.OleDbCommand
+    Friend WithEvents OleDbDeleteCommand1 As OleDb.OleDbCommand
+    Friend WithEvents OleDbDataAdapter_Mst_doc As OleDb.OleDbDataAdapter
+    Friend WithEvents OleDbSelectCommand3 As OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand7 As OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand1 As OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand8, OleDbUpdateCommand, OleDbDeleteCommand3 As OleDb.OleDbCommand
+    Friend WithEvents OleDbDataAdapter_Mstgr As OleDb.OleDbDataAdapter
 
     ''' <summary>
     ''' ReadOnly means this can be assigned only in a constructor, and there is no initializer here.
     ''' If no constructor sets it, it stays Nothing.
     ''' </summary>
-    Private ReadOnly QueryObj As ClssQyery
+    Private ReadOnly QueryObj As New ClssQyery
     ''' <summary>
     ''' These four strings start as Nothing, not as empty text, until something assigns them.
     ''' </summary>

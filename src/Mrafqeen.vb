@@ -9,7 +9,7 @@ Public Class Mrafqeen
         ' AmelIDTx is bound to the current row's AmelID, so it is empty only when the grid has no
         ' current row.
         If AmelIDTx.Text = "" Then
-            ShowMsg("اختر عنصر اولً", False, False, My_Icons_16.Warning_Ico, Color.Black)
+            ShowMessage("اختر عنصر اولً", False, False, My_Icons_16.Warning_Ico, Color.Black)
         Else
             Me.DialogResult = System.Windows.Forms.DialogResult.OK
 
@@ -85,10 +85,10 @@ Public Class Mrafqeen
         Serch_Tx.Focus()
         ' Setting this text runs TypFld_TextChanged, which fills TypSQL before the first search.
         TypFld.Text = "عميل"
-        OK_Button.BackColor = MainColor
-        Cancel_Button.BackColor = MainColor
-        OK_Button.ForeColor = FontColor
-        Cancel_Button.ForeColor = FontColor
+        OK_Button.BackColor = NavBCol
+        Cancel_Button.BackColor = NavBCol
+        OK_Button.ForeColor = NavFCol
+        Cancel_Button.ForeColor = NavFCol
         If Me.Text.Contains("تعديل") Then
             TableLayoutPanel3.Visible = False
             Labl.Visible = False
@@ -121,7 +121,7 @@ Public Class Mrafqeen
             Labl.Visible = True
             ' Old rows are cleared so that reopening the dialog does not keep stale customers.
             ZenmeRixDS.Customers.Rows.Clear()
-            Me.FormTA.SelectCommand.Connection = Connect_Aqar
+            Me.FormTA.SelectCommand.Connection = Conn
 
             Me.FormTA.Fill(Me.ZenmeRixDS.Customers)
         Catch ex As Exception
@@ -134,9 +134,9 @@ Public Class Mrafqeen
             Dim BrosFrm As New Customers
             ' Column 1 is the AmelNamA link column.
             If e.ColumnIndex = 1 Then
-                BrosFrm.FormBS.Filter = "AmelID= " & MrafqeenDGV("AmelID", e.RowIndex).Value
+                BrosFrm.CustomersBindingSource.Filter = "AmelID= " & MrafqeenDGV("AmelID", e.RowIndex).Value
                 BrosFrm.ShowDialog()
-                BrosFrm.FormBS.Filter = ""
+                BrosFrm.CustomersBindingSource.Filter = ""
             End If
         Catch ex As Exception
 

@@ -1,7 +1,7 @@
 Partial Public Class Mrakez
     Inherits System.Windows.Forms.Form
 
-    Private ReadOnly Qyery As ClssQyery
+    Private ReadOnly Qyery As New ClssQyery
     Dim BackUpBindListNewOrNot, BackUpValueNewOrNot As String
 
 
@@ -12,15 +12,15 @@ Partial Public Class Mrakez
     Private Sub GobtnsEgr(ByVal FNewOrSrch As Boolean, ByVal FSav As Boolean)
         Try
             ' A user without the Close permission for this form has it closed at once.
-            If Not iSql.Access.Contains(Language.EOnum(EFormsNme.Mrakez, EBtnsNme.Close)) Then Close()
-            If iSql.Access.Contains(Language.EOnum(EFormsNme.Mrakez, EBtnsNme.AddNew)) Then BNew.Enabled = FNewOrSrch
-            If iSql.Access.Contains(Language.EOnum(EFormsNme.Mrakez, EBtnsNme.Modify)) Then BEdt.Enabled = FNewOrSrch
-            If iSql.Access.Contains(Language.EOnum(EFormsNme.Mrakez, EBtnsNme.Delete)) Then BDelt.Enabled = FNewOrSrch
-            If iSql.Access.Contains(Language.EOnum(EFormsNme.Mrakez, EBtnsNme.Search)) Then
+            If Not SettForm.SignAqar.Contains(Language.EOnum(EFormsNme.Mrakez, EBtnsNme.Close)) Then Close()
+            If SettForm.SignAqar.Contains(Language.EOnum(EFormsNme.Mrakez, EBtnsNme.AddNew)) Then BNew.Enabled = FNewOrSrch
+            If SettForm.SignAqar.Contains(Language.EOnum(EFormsNme.Mrakez, EBtnsNme.Modify)) Then BEdt.Enabled = FNewOrSrch
+            If SettForm.SignAqar.Contains(Language.EOnum(EFormsNme.Mrakez, EBtnsNme.Delete)) Then BDelt.Enabled = FNewOrSrch
+            If SettForm.SignAqar.Contains(Language.EOnum(EFormsNme.Mrakez, EBtnsNme.Search)) Then
                 BFind.Enabled = FNewOrSrch
                 Tnql.Enabled = FNewOrSrch
             End If
-            If iSql.Access.Contains(Language.EOnum(EFormsNme.Mrakez, EBtnsNme.Print)) Then BPrnt.Enabled = FNewOrSrch
+            If SettForm.SignAqar.Contains(Language.EOnum(EFormsNme.Mrakez, EBtnsNme.Print)) Then BPrnt.Enabled = FNewOrSrch
             BSav.Enabled = FSav
             BReport.Enabled = FNewOrSrch
             MalkNew.Enabled = FSav
@@ -58,7 +58,7 @@ Partial Public Class Mrakez
 
             ' The image filter is empty while browsing and built from the selected country while
             ' editing.
-            If FNewOrSrch Then ImgDialog().Filter = "" Else ImgDialog().Filter = Language.EOnum(EImgFil.jpg) & iSql.CntrPoNme(CStr(CountryCb.SelectedValue), 0) & Language.EOnum(EImgFil.Png)
+            If FNewOrSrch Then Mrakez_CityBindingSource.Filter = "" Else Mrakez_CityBindingSource.Filter = Language.EOnum(EImgFil.jpg) & ToInt(CStr(CountryCb.SelectedValue), 0) & Language.EOnum(EImgFil.Png)
             CityCb.SelectedValue = intCIty
 
         Catch ex As Exception
@@ -69,40 +69,40 @@ Partial Public Class Mrakez
         Dim SQLFndMRkz As String
 
         ' Old rows are cleared so that reloading does not add duplicates.
-        AqarDataSet().Mrakez.Rows.Clear()
+        AqarElecDataSet.Mrakez.Rows.Clear()
 
-        MrakezAdapter().SelectCommand.Connection = iSql.DTB_Consng
+        OleDbDataAdapter1.SelectCommand.Connection = Conn
 
-        SQLFndMRkz = Language.EOnum(ETable.Mrakez) & iSql.GetTable(Language.EOnum(EStados.Mrakez)) & Language.EOnum(EHaderSlct.WhereSakn) & iSql.IdCompany & idmrkz
-        MrakezAdapter().SelectCommand.CommandText = SQLFndMRkz
-        MrakezAdapter().Fill(AqarDataSet().Mrakez)
+        SQLFndMRkz = Language.EOnum(ETable.Mrakez) & TopRowsSql(Language.EOnum(EStados.Mrakez)) & Language.EOnum(EHaderSlct.WhereSakn) & BranchId & idmrkz
+        OleDbDataAdapter1.SelectCommand.CommandText = SQLFndMRkz
+        OleDbDataAdapter1.Fill(AqarElecDataSet.Mrakez)
 
     End Sub
-    Private Sub LDeMrakez(sender As Object, e As EventArgs)
+    Private Sub LDeMrakez(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            CountriesAdapter().SelectCommand.Connection = iSql.DTB_Consng
-            CitiesAdapter().SelectCommand.Connection = iSql.DTB_Consng
-            CitiesAdapter().SelectCommand.CommandText = Language.EOnum(EStados.Cities2)
-            CountriesAdapter().SelectCommand.CommandText = Language.EOnum(EStados.CountriesAll)
-            CountriesAdapter().Fill(AqarDataSet().Countries)
-            CitiesAdapter().Fill(AqarDataSet().Cities)
+            OleDbDataAdapter2.SelectCommand.Connection = Conn
+            OleDbDataAdapter3.SelectCommand.Connection = Conn
+            OleDbDataAdapter3.SelectCommand.CommandText = Language.EOnum(EStados.Cities2)
+            OleDbDataAdapter2.SelectCommand.CommandText = Language.EOnum(EStados.CountriesAll)
+            OleDbDataAdapter2.Fill(AqarElecDataSet.Countries)
+            OleDbDataAdapter3.Fill(AqarElecDataSet.Cities)
             ' All action buttons start disabled; GobtnsEgr only changes the ones the user has
             ' permission for, so the others stay off.
             BNew.Enabled = False : BEdt.Enabled = False
             BDelt.Enabled = False : BFind.Enabled = False
             Tnql.Enabled = False : BPrnt.Enabled = False
 
-            ViowRowLbl.Text = iSql.ValueBuilte(Language.EOnum(EStados.Mrakez))
+            ViowRowLbl.Text = PrintValue(Language.EOnum(EStados.Mrakez))
             SrcMrakez()
             GobtnsEgr(True, False)
-            If MoagrahCB.Checked Then VwMoagrh2(True) Else VwMoagrh2(False)
+            If MoagrahCB.Checked Then SetAqdStat(True) Else SetAqdStat(False)
 
             ' With no properties yet the form goes straight into a new entry. Otherwise Count is
             ' one past the end, and BindingSource keeps the position at the last row.
-            If GetbindsurcMrakez().Count = 0 Then BNew.PerformClick() Else GetbindsurcMrakez().Position = GetbindsurcMrakez().Count
-            TaxEgarLb.Text = Language.EOnum(EHeaderText.EawdEgr) & iSql.TaxEgarNo & Language.EOnum(EHeaderText.PrYab)
+            If MrakezBindingSource.Count = 0 Then BNew.PerformClick() Else MrakezBindingSource.Position = MrakezBindingSource.Count
+            TaxEgarLb.Text = Language.EOnum(EHeaderText.EawdEgr) & VatPercent & Language.EOnum(EHeaderText.PrYab)
             ' Rent before VAT is price minus VAT, to two decimals: 1150 and 150 show as 1,000.00.
-            EgarNoTaxTx.Text = FormatNumber(iSql.ToDbl(EgarPricTx.Text) - iSql.ToDbl(VatTaxTx.Text), 2)
+            EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarPricTx.Text) - ToDbl(VatTaxTx.Text), 2)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
@@ -110,8 +110,8 @@ Partial Public Class Mrakez
     Private Sub LnwMrakez(ByVal sender As Object, e As EventArgs) Handles BNew.Click
         Try
             ' The highest existing number is read before AddNew.
-            Dim XSaknNum As String = Qyery.TxtFn(Language.EOnum(EHeaderSlct.MaxNum) & iSql.IdCompany & Language.EOnum(EHeaderSlct.Mrakez), False)
-            GetbindsurcMrakez().AddNew()
+            Dim XSaknNum As String = Qyery.TxtFn(Language.EOnum(EHeaderSlct.MaxNum) & BranchId & Language.EOnum(EHeaderSlct.Mrakez), False)
+            MrakezBindingSource.AddNew()
             AqarStatCB.Text = Language.EOnum(EAqarStts.Mtstj)
             DatDP.Checked = False
             ' Empty backups mark the current row as a new entry.
@@ -122,7 +122,7 @@ Partial Public Class Mrakez
             GobtnsEgr(False, True)
             ' The number part of the highest existing number, after CntrPoNme and plus one,
             ' replaces every match of that part in the text.
-            AqarNoTx.Text = Replace(XSaknNum, iSql.NumPart(XSaknNum), iSql.CntrPoNme(iSql.NumPart(XSaknNum), 0) + 1, 1, -1, CompareMethod.Binary)
+            AqarNoTx.Text = Replace(XSaknNum, ExtractNumber(XSaknNum), ToInt(ExtractNumber(XSaknNum), 0) + 1, 1, -1, CompareMethod.Binary)
         Catch ex As Exception
             ' Any error while numbering silently sets the number to 1.
             AqarNoTx.Text = 1
@@ -131,7 +131,7 @@ Partial Public Class Mrakez
     Private Sub ChkMrakez(ByVal sender As Object, e As EventArgs) Handles MoagrahCB.CheckedChanged
         Try
             ' This repeats the check in LDeMrakez so the view follows the box after load as well.
-            If MoagrahCB.Checked Then VwMoagrh2(True) Else VwMoagrh2(False)
+            If MoagrahCB.Checked Then SetAqdStat(True) Else SetAqdStat(False)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try

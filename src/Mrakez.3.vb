@@ -3,11 +3,11 @@ Partial Public Class Mrakez
 
     Private Sub MalkBros_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MalkBros.Click
         Try
-            FrmSer(LangObj.E004 & FrmNam, LangObj.E001 + "Brosha_Frm", LangObj.E002)
+            ShowBrowse(LangObj.E004 & BranchId, LangObj.E001 + "Brosha_Frm", LangObj.E002)
             ' Owner fields change only on OK; cancelling the lookup leaves the current owner
             ' untouched.
             If CustBros.DialogResult = Windows.Forms.DialogResult.OK Then
-                MalkIDTx.Text = FK_Brosha
+                MalkIDTx.Text = SelectedCustId
                 MalkNoTx.Text = CustBros.BrosNo.Text
                 MalkNamATx.Text = CustBros.BrosNam.Text
             End If
@@ -23,7 +23,7 @@ Partial Public Class Mrakez
             ' These keep the number and name as they were before editing began.
             OldAqarNo = AqarNoTx.Text
             OldAqarName = AqarNamATx.Text
-            rbtns(False, True)
+            GobtnsEgr(False, True)
             Add_New.Text = My.Resources.E027
             AqdEgar.Enabled = False
             ' The picker is checked only when DatTx holds a valid date, so blank or invalid text
@@ -63,11 +63,11 @@ Partial Public Class Mrakez
             ' BExt shows E021 only while a record is being edited, so Escape first cancels the
             ' edit and closes the form only when no edit is in progress.
             If BExt.Text = My.Resources.E021 Then
-                Actions.CancelEdit()
-                rbtns(True, False)
+                MrakezBindingSource.CancelEdit()
+                GobtnsEgr(True, False)
                 ' After cancelling, an empty record set leaves nothing to display, so the form
                 ' closes too.
-                If Actions.Count = 0 Then Me.Close()
+                If MrakezBindingSource.Count = 0 Then Me.Close()
             Else
                 Me.Close()
             End If
@@ -76,7 +76,7 @@ Partial Public Class Mrakez
         End Try
     End Sub
 
-    Private Sub Mrakez_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub Mrakez_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         On Error Resume Next
         Select Case e.KeyCode
             Case Keys.Enter

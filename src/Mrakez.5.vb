@@ -1,50 +1,50 @@
 Partial Public Class Mrakez
     Inherits System.Windows.Forms.Form
 
-    Private ReadOnly ClasQry As ClssQyery
+    Private ReadOnly ClasQry As New ClssQyery
     Private SqlStr As String
     Private ReturnedStr As String
 
-    Private Sub TxtClearFix(e As Object, n As KeyPressEventArgs)
+    Private Sub TxtClearFix(e As Object, n As KeyPressEventArgs) Handles Me.KeyPress
         On Error Resume Next
         Select Case ActiveControl.Name
             Case AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(183320), AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(185900)
-                KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.vXKITmrFKCh(n, "")
+                DigitsOnly(n, "")
 
             Case AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(138378), AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(138470), AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(178774), AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(178792), AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(178812), AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(178836), AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(178858), AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(183474)
-                KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.vXKITmrFKCh(n, AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(134408))
+                DigitsOnly(n, AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(134408))
         End Select
 
     End Sub
     Private Sub BDelt_Click(e As Object, n As EventArgs) Handles BDelt.Click
         Try
             ReturnedStr = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130146)
-            KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.iQKITu1UCm4(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(255468) & AqarNamATx.Text, False, True, Ik9euk1VLTFsdKqwSJ.Dajg8cXjqtAQHnbFNw.HjUIIH8t4R(), Color.Red)
-            If W9xmTDjSHXcd6d0Kwu.GFghVUAGXw21dEcZup.x9wycgM4i.DialogMsg.DialogResult = DialogResult.OK Then
+            ShowMessage(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(255468) & AqarNamATx.Text, False, True, My.Resources.MsgError, Color.Red)
+            If DialogMsg.DialogResult = DialogResult.OK Then
                 Dim i As Integer = ClasQry.IntFn(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(255530) & AqarIDTx.Text, False)
                 If i > 0 Then
                     Dim b As String = ""
                     If i > 0 Then
                         b = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(255634) & i
                     End If
-                    KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.iQKITu1UCm4(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(255662) & b, False, False, Ik9euk1VLTFsdKqwSJ.Dajg8cXjqtAQHnbFNw.HjUIIH8t4R(), Color.Red)
+                    ShowMessage(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(255662) & b, False, False, My.Resources.MsgError, Color.Red)
                     Return
                 Else
-                    SqlStr = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(185980) & AqarIDTx.Text & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(255782) & AqarIDTx.Text & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(186156) & KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.ByEIJ2G4YE5 & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130114) & KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.wUAIJBIUTeF & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130114) & KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.l0OITBmKRam(AqarIDTx.Text, 0) & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130120) & Now & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130128) & Text & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130128) & AqarNoTx.Text & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(129074) & AqarNamATx.Text & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(129074) & EgarPricTx.Text & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(180774)
+                    SqlStr = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(185980) & AqarIDTx.Text & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(255782) & AqarIDTx.Text & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(186156) & WorkYear & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130114) & BranchId & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130114) & ToInt(AqarIDTx.Text, 0) & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130120) & Now & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130128) & Text & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130128) & AqarNoTx.Text & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(129074) & AqarNamATx.Text & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(129074) & EgarPricTx.Text & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(180774)
                     ReturnedStr = ClasQry.RunDml(SqlStr, False)
                     If ReturnedStr = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130146) Then
-                        YIAayY7HJLq.RemoveCurrent()
-                        If YIAayY7HJLq.Count = 0 Then
+                        MrakezBindingSource.RemoveCurrent()
+                        If MrakezBindingSource.Count = 0 Then
                             BNew.PerformClick()
                         End If
                         Return
                     End If
-                    MsgBox(ReturnedStr, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, W9xmTDjSHXcd6d0Kwu.GFghVUAGXw21dEcZup.x9wycgM4i.MainAqar.Text)
+                    MsgBox(ReturnedStr, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
 
                 End If
             End If
         Catch ar As Exception
-            MsgBox(ar.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, W9xmTDjSHXcd6d0Kwu.GFghVUAGXw21dEcZup.x9wycgM4i.MainAqar.Text)
+            MsgBox(ar.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
     End Sub
 
@@ -52,19 +52,19 @@ Partial Public Class Mrakez
         Try
 
 
-            KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.d2LIJ8ATUvG = KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.l0OITBmKRam(AqarIDTx.Text, 0)
-            KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.LGOIJtM1O0P = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(2830)
-            KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.TeSIJmX3EJf = KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.l0OITBmKRam(MalkIDTx.Text, 0)
+            ItemID = ToInt(AqarIDTx.Text, 0)
+            TypID = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(2830)
+            MalkID = ToInt(MalkIDTx.Text, 0)
             Dim v As New AlbumAll
             v.ShowDialog()
         Catch i As Exception
-            MsgBox(i.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, W9xmTDjSHXcd6d0Kwu.GFghVUAGXw21dEcZup.x9wycgM4i.MainAqar.Text)
+            MsgBox(i.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
     End Sub
 
     Private Sub SomPricTx_Validated(e As Object, n As EventArgs) Handles SomPricTx.Validated
         On Error Resume Next
-        SomPricTx.Text = FormatNumber(KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QOmIT2SrgwF(SomPricTx.Text), 2)
+        SomPricTx.Text = FormatNumber(ToDbl(SomPricTx.Text), 2)
 
     End Sub
 
@@ -73,49 +73,49 @@ Partial Public Class Mrakez
             Dim Malk As New Malak
             Malk.ShowDialog()
         Catch a As Exception
-            MsgBox(a.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, W9xmTDjSHXcd6d0Kwu.GFghVUAGXw21dEcZup.x9wycgM4i.MainAqar.Text)
+            MsgBox(a.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
     End Sub
     Private Sub SomPricTx_TextChanged(e As Object, n As EventArgs) Handles SomPricTx.TextChanged
         Try
 
             If BSav.Enabled = False Then
-                SomPricTx.Text = FormatNumber(KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QOmIT2SrgwF(SomPricTx.Text), 2)
+                SomPricTx.Text = FormatNumber(ToDbl(SomPricTx.Text), 2)
             End If
         Catch a As Exception
         End Try
     End Sub
     Private Sub BLoction_Click(e As Object, n As EventArgs) Handles BLoction.Click
-        KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.To5ITeGiNEx(LoctionTx)
+        SelectMapLocation(LoctionTx)
     End Sub
     Private Sub BLoction1_Click(e As Object, n As EventArgs) Handles BLoction1.Click
-        KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.gMLITKjdgTT(AdresATx, CityCb, CountryCb)
+        OpenMap(AdresATx, CityCb, CountryCb)
     End Sub
     Private Sub CountryCb_SelectionChangeCommitted(e As Object, n As EventArgs) Handles CountryCb.SelectionChangeCommitted
         Try
             Dim co As New Countries
             If CountryCb.SelectedValue = -1 Then
                 co.ShowDialog()
-                uRFabLZUbe3.Countries.Rows.Clear()
-                JJBFnJa7mAH.Fill(uRFabLZUbe3.Countries)
-                CountryCb.SelectedValue = co.LstBx(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(9600), co.YIAayY7HJLq.Position).Value
+                AqarElecDataSet.Countries.Rows.Clear()
+                OleDbDataAdapter2.Fill(AqarElecDataSet.Countries)
+                CountryCb.SelectedValue = co.LstBx(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(9600), co.FormBS.Position).Value
             End If
-            ImgFn1Oev76.Filter = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(179192) & CountryCb.SelectedValue & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(181456)
+            Mrakez_CityBindingSource.Filter = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(179192) & CountryCb.SelectedValue & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(181456)
 
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, W9xmTDjSHXcd6d0Kwu.GFghVUAGXw21dEcZup.x9wycgM4i.MainAqar.Text)
+            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
     End Sub
     Private Sub CityCb_SelectionChangeCommitted(e As Object, n As EventArgs) Handles CityCb.SelectionChangeCommitted
         Try
             Dim Cit As New Cities
             If CityCb.SelectedValue = -1 Then
-                Cit.YIAayY7HJLq.Filter = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(181492) & CountryCb.SelectedValue
+                Cit.FormBS.Filter = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(181492) & CountryCb.SelectedValue
                 Cit.ShowDialog()
-                uRFabLZUbe3.Cities.Rows.Clear()
+                AqarElecDataSet.Cities.Rows.Clear()
 
-                pWrFn24S3V6.Fill(uRFabLZUbe3.Cities)
-                CityCb.SelectedValue = Cit.LstBx(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(9600), Cit.YIAayY7HJLq.Position).Value
+                OleDbDataAdapter3.Fill(AqarElecDataSet.Cities)
+                CityCb.SelectedValue = Cit.LstBx(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(9600), Cit.FormBS.Position).Value
             End If
 
 
@@ -131,46 +131,46 @@ Partial Public Class Mrakez
     Private Sub EgarPricTx_TextChanged(e As Object, n As EventArgs) Handles EgarPricTx.TextChanged
         Try
             If BSav.Enabled = False Then
-                EgarPricTx.Text = FormatNumber(KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QOmIT2SrgwF(EgarPricTx.Text), 2)
-                EgarNoTaxTx.Text = FormatNumber(KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QOmIT2SrgwF(EgarPricTx.Text) - KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QOmIT2SrgwF(VatTaxTx.Text), 2)
+                EgarPricTx.Text = FormatNumber(ToDbl(EgarPricTx.Text), 2)
+                EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarPricTx.Text) - ToDbl(VatTaxTx.Text), 2)
             End If
         Catch ex As Exception
         End Try
     End Sub
     Private Sub EgarPricTx_Validated(e As Object, n As EventArgs) Handles EgarPricTx.Validated
         On Error Resume Next
-        EgarPricTx.Text = FormatNumber(KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QOmIT2SrgwF(EgarPricTx.Text), 2)
+        EgarPricTx.Text = FormatNumber(ToDbl(EgarPricTx.Text), 2)
     End Sub
 
     Private Sub EgarNoTaxTx_TextChanged(e As Object, n As EventArgs) Handles EgarNoTaxTx.TextChanged
         Try
             If BSav.Enabled = False Then
-                EgarNoTaxTx.Text = FormatNumber(KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QOmIT2SrgwF(EgarNoTaxTx.Text), 2)
+                EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text), 2)
             Else
-                VatTaxTx.Text = FormatNumber(KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QOmIT2SrgwF(EgarNoTaxTx.Text * (KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.WsFI7Auq0Ld / 100)), 2)
-                EgarPricTx.Text = FormatNumber(KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QOmIT2SrgwF(EgarNoTaxTx.Text) + KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QOmIT2SrgwF(VatTaxTx.Text), 2)
+                VatTaxTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text * (VatPercent / 100)), 2)
+                EgarPricTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text) + ToDbl(VatTaxTx.Text), 2)
             End If
         Catch ex As Exception
         End Try
     End Sub
     Private Sub EgarNoTaxTx_Validated(e As Object, n As EventArgs) Handles EgarNoTaxTx.Validated
         On Error Resume Next
-        EgarNoTaxTx.Text = FormatNumber(KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QOmIT2SrgwF(EgarNoTaxTx.Text), 2)
+        EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text), 2)
     End Sub
 
     Private Sub VatTaxTx_TextChanged(e As Object, n As EventArgs) Handles VatTaxTx.TextChanged
         Try
             If BSav.Enabled = False Then
-                VatTaxTx.Text = FormatNumber(KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QOmIT2SrgwF(VatTaxTx.Text), 2)
+                VatTaxTx.Text = FormatNumber(ToDbl(VatTaxTx.Text), 2)
             Else
-                EgarPricTx.Text = FormatNumber(KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QOmIT2SrgwF(EgarNoTaxTx.Text) + KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QOmIT2SrgwF(VatTaxTx.Text), 2)
+                EgarPricTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text) + ToDbl(VatTaxTx.Text), 2)
             End If
         Catch ex As Exception
         End Try
     End Sub
     Private Sub VatTaxTx_Validated(e As Object, n As EventArgs) Handles VatTaxTx.Validated
         On Error Resume Next
-        VatTaxTx.Text = FormatNumber(KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QOmIT2SrgwF(VatTaxTx.Text), 2)
+        VatTaxTx.Text = FormatNumber(ToDbl(VatTaxTx.Text), 2)
     End Sub
 
     Private Sub SetAqdStat(e As Boolean)

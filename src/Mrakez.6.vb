@@ -19,37 +19,37 @@ Partial Public Class Mrakez
             ' Unit and owner fields are prefilled only for a unit without a contract. Otherwise
             ' the dialog gets only AkodFiltr, built from the current AkdNoTx.
             If MoagrahCB.Checked = False Then
-                AkodFrm.typidx = IMJIJbGpLRK(AqdEgar)
-                eY9I7cJPe3x = True
-                AkodFrm.AqarIdAkod = l0OITBmKRam(AqarIDTx.Text, 0)
+                AkodFrm.typidx = CalendarIndex(AqdEgar)
+                PresetAkod = True
+                AkodFrm.AqarIdAkod = ToInt(AqarIDTx.Text, 0)
                 AkodFrm.TypAkod = lJk1KNiAJ1f(2830)
                 AkodFrm.AqarNoAkod = AqarNoTx.Text
                 AkodFrm.AqarNamAkod = AqarNamATx.Text
                 AkodFrm.AqarIdMultiAkod = AkodFrm.TypAkod & AkodFrm.AqarIdAkod & lJk1KNiAJ1f(130114)
 
-                AkodFrm.MalkIdAkod = l0OITBmKRam(MalkIDTx.Text, 0)
+                AkodFrm.MalkIdAkod = ToInt(MalkIDTx.Text, 0)
                 AkodFrm.MalkNoAkod = MalkNoTx.Text
                 AkodFrm.MalkNamAkod = MalkNamATx.Text
                 AkodFrm.MultiAkod = 1
-                AkodFrm.VatTaxAkod = QOmIT2SrgwF(VatTaxTx.Text)
-                AkodFrm.PricEgarAkod = QOmIT2SrgwF(EgarPricTx.Text)
+                AkodFrm.VatTaxAkod = ToDbl(VatTaxTx.Text)
+                AkodFrm.PricEgarAkod = ToDbl(EgarPricTx.Text)
             End If
 
             ' The dialog is modal, so the re-read below runs only after it closes.
             AkodFrm.ShowDialog()
 
             Dim RVar As String = ""
-            RVar = W3fINAhfywX.TxtFn(lJk1KNiAJ1f(186858) & ByEIJ2G4YE5 & lJk1KNiAJ1f(255894) & l0OITBmKRam(AqarIDTx.Text, 0) & lJk1KNiAJ1f(187014), False)
+            RVar = W3fINAhfywX.TxtFn(lJk1KNiAJ1f(186858) & WorkYear & lJk1KNiAJ1f(255894) & ToInt(AqarIDTx.Text, 0) & lJk1KNiAJ1f(187014), False)
 
             ' A blank or whitespace-only result counts as no contract. AkdNoTx is then cleared and
             ' MoagrahCB unchecked.
             If Trim(RVar).Length > 0 Then
                 MoagrahCB.Checked = True
-                KRhIbFqspoP(True)
+                SetAqdStat(True)
                 AkdNoTx.Text = RVar
             Else
                 MoagrahCB.Checked = False
-                KRhIbFqspoP(False)
+                SetAqdStat(False)
                 AkdNoTx.Text = ""
             End If
         Catch ex As Exception
@@ -69,12 +69,12 @@ Partial Public Class Mrakez
         Try
             ' The limit is stored before the wait form runs YewIZtsDk0f. The label and the move to
             ' the last row follow that run.
-            aP4IJMm0OkN.WriteString(lJk1KNiAJ1f(171472), lJk1KNiAJ1f(2830), CStr(l0OITBmKRam(CStr(s), 0)))
-            Using waitDlg As New WaitForm(AddressOf YewIZtsDk0f)
+            AppIni.WriteString(lJk1KNiAJ1f(171472), lJk1KNiAJ1f(2830), CStr(ToInt(CStr(s), 0)))
+            Using waitDlg As New WaitForm(AddressOf SrcMrakez)
                 waitDlg.ShowDialog(Me)
             End Using
-            ViowRowLbl.Text = dx2IJZkj7j5(lJk1KNiAJ1f(2830))
-            YIAayY7HJLq().MoveLast()
+            ViowRowLbl.Text = PrintValue(lJk1KNiAJ1f(2830))
+            MrakezBindingSource.MoveLast()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
@@ -118,18 +118,18 @@ Partial Public Class Mrakez
     End Sub
 
     Private Sub RB_Mstagry_Click(sender As Object, e As EventArgs) Handles RB_Mstagry.Click
-        uowIJsNMxR9(lJk1KNiAJ1f(162538), lJk1KNiAJ1f(2830))
+        PrintCustomerBills(lJk1KNiAJ1f(162538), lJk1KNiAJ1f(2830))
     End Sub
 
     Private Sub RB_Mosafat_Click(sender As Object, e As EventArgs) Handles RB_Mosafat.Click
         Try
             ' The adapter's SELECT text is replaced before printing, with the current time
             ' formatted by UnHIJ0oCD5G.
-            FrmRepV.QTuFsJ7iCM6().SelectCommand.CommandText = lJk1KNiAJ1f(140308) & Now.ToString(UnHIJ0oCD5G) & lJk1KNiAJ1f(140366) & mXqITtGKXhl(Now, UnHIJ0oCD5G) & lJk1KNiAJ1f(255958) & ByEIJ2G4YE5
-            Dim RepWhere As String = lJk1KNiAJ1f(256096) & ByEIJ2G4YE5
-            gZEITpKuKO2(lJk1KNiAJ1f(257814), CStr(0), lJk1KNiAJ1f(2830), lJk1KNiAJ1f(257846), RepWhere, FrmRepV.uRFabLZUbe3().Mrakez, lJk1KNiAJ1f(141010), True, "", Nothing)
+            FrmRepV.ReportTA.SelectCommand.CommandText = lJk1KNiAJ1f(140308) & Now.ToString(DateFmt) & lJk1KNiAJ1f(140366) & ToHijri(Now, DateFmt) & lJk1KNiAJ1f(255958) & WorkYear
+            Dim RepWhere As String = lJk1KNiAJ1f(256096) & WorkYear
+            ShowReport(lJk1KNiAJ1f(257814), CStr(0), lJk1KNiAJ1f(2830), lJk1KNiAJ1f(257846), RepWhere, FrmRepV.AqareDS.Mrakez, lJk1KNiAJ1f(141010), True, "", Nothing)
         Catch ex As Exception
-            dEQIT5RDK3l(ex.Message)
+            ShowReportError(ex.Message)
         End Try
     End Sub
 
@@ -137,7 +137,7 @@ Partial Public Class Mrakez
         ' This runs only while BSav is enabled, so a status change outside editing leaves the
         ' fields as they are.
         If BSav.Enabled = True Then
-            KRhIbFqspoP(MoagrahCB.Checked)
+            SetAqdStat(MoagrahCB.Checked)
         End If
     End Sub
 End Class

@@ -939,12 +939,12 @@ Partial Class Mrakez
         '
         'Mrakez_CityBindingSource
         '
-        Me.Mrakez_CityBindingSource.DataMember = "Mrakez_City"
+        Me.Mrakez_CityBindingSource.DataMember = "Cities"
         Me.Mrakez_CityBindingSource.DataSource = Me.AqarElecDataSet
         '
         'Mrakez_CountryBindingSource
         '
-        Me.Mrakez_CountryBindingSource.DataMember = "Mrakez_Country"
+        Me.Mrakez_CountryBindingSource.DataMember = "Countries"
         Me.Mrakez_CountryBindingSource.DataSource = Me.AqarElecDataSet
         '
         'OleDbDataAdapter1

@@ -12,8 +12,8 @@ Partial Public Class Mrakez
     ''' The typed dataset holds the tables the adapters fill. Bound controls show its rows through
     ''' the binding sources.
     ''' </summary>
-    Friend WithEvents AqareDS As ZenmeRixDataSet
-    Friend WithEvents FormBS As BindingSource
+    Friend WithEvents AqarElecDataSet As ZenmeRixDataSet
+    Friend WithEvents MrakezBindingSource As BindingSource
     ''' <summary>
     ''' These commands take effect only when attached to an adapter. Their SQL parameters must match
     ''' the dataset columns they are mapped to.
@@ -27,14 +27,15 @@ Partial Public Class Mrakez
     ''' changed row's state. A missing command makes Update throw for rows in that state.
     ''' </summary>
     Friend WithEvents FormTA As OleDb.OleDbDataAdapter
-    Friend WithEvents CountriesBS As BindingSource
-    Friend WithEvents CitiesBS As BindingSource
-    Friend WithEvents CountriesTA As OleDb.OleDbDataAdapter
+    Friend WithEvents Mrakez_CountryBindingSource As BindingSource
+    Friend WithEvents Mrakez_CityBindingSource As BindingSource
+    Friend WithEvents OleDbDataAdapter2 As OleDb.OleDbDataAdapter
     Friend WithEvents OleDbInsertCommand3 As OleDb.OleDbCommand
     Friend WithEvents OleDbSelectCommand3 As OleDb.OleDbCommand
     Friend WithEvents OleDbUpdateCommand3 As OleDb.OleDbCommand
-    Friend WithEvents CitiesTA As OleDb.OleDbDataAdapter
-    Friend WithEvents OleDbCommand4 As OleDb.OleDbCommand
+    Friend WithEvents OleDbDataAdapter3 As OleDb.OleDbDataAdapter
+    Friend WithEvents OleDbSelectCommand2 As OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand2, OleDbUpdateCommand2 As OleDb.OleDbCommand
     Friend WithEvents AkdNoTx As LinkLabel
     Friend WithEvents AqdEgar As Button
     Friend WithEvents RaqmTx As Label
@@ -60,7 +61,7 @@ Partial Public Class Mrakez
     ''' ReadOnly means Qry can be assigned only in a constructor of this class. If none assigns it,
     ''' it stays Nothing for the form's whole life.
     ''' </summary>
-    Private ReadOnly Qry As ClssQyery
+    Private ReadOnly Qry As New ClssQyery
     ''' <summary>
     ''' One As clause covers all four names, so each is a String, private to the form, and starts as
     ''' Nothing.

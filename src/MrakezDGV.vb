@@ -4,8 +4,8 @@ Public Class MrakezDGV
         Try
             ' Cleared so a reload keeps no earlier rows.
             AqareDS.Mrakez.Rows.Clear()
-            FormTA.SelectCommand.Connection = AqarCommon.Connection
-            FormTA.SelectCommand.CommandText = AqarCommon.MrakezSelectCommand
+            FormTA.SelectCommand.Connection = Conn
+            FormTA.SelectCommand.CommandText = RepSql
             FormTA.Fill(AqareDS.Mrakez)
             ArodDGV.ColumnHeadersDefaultCellStyle.Font = New Font("Arial", 12)
         Catch ex As Exception
@@ -18,7 +18,7 @@ Public Class MrakezDGV
             ' columns changes which clicks open the window.
             If e.ColumnIndex = 1 Or e.ColumnIndex = 2 Then
                 Dim frmbaqa As New Mrakez With {
-                        .idmrkz = "MrakezIDz" & CStr(AqarCommon.SearchID(CStr(ArodDGV.Item("AqarID", e.RowIndex).Value), 0))
+                        .idmrkz = " AND AqarID=" & CStr(ToInt(CStr(ArodDGV.Item("AqarID", e.RowIndex).Value), 0))
                     }
                 frmbaqa.ShowDialog()
             End If
@@ -28,6 +28,6 @@ Public Class MrakezDGV
     End Sub
     Private Sub ArodDGV_Sorted(sender As Object, e As EventArgs) Handles ArodDGV.Sorted
         ' Stores e.g. "AqarNo Ascending"; "None" becomes blank, leaving the column name.
-        AqarCommon.SortSymbol = ArodDGV.SortedColumn.DataPropertyName & " " & Replace(ArodDGV.SortOrder.ToString(), "None", "")
+        RepSubSql = ArodDGV.SortedColumn.DataPropertyName & " " & Replace(ArodDGV.SortOrder.ToString(), "None", "")
     End Sub
 End Class

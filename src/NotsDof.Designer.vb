@@ -43,10 +43,10 @@ Partial Class NotsDof
         '
         'ButInsrt
         '
-        Me.ButInsrt.BackColor = RClass.BtnBackColor
+        Me.ButInsrt.BackColor = NavBCol
         Me.ButInsrt.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.ButInsrt.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold)
-        Me.ButInsrt.ForeColor = RClass.BtnForeColor
+        Me.ButInsrt.ForeColor = NavFCol
         Me.ButInsrt.Image = My.Resources.Save
         Me.ButInsrt.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.ButInsrt.Location = New System.Drawing.Point(355, 102)

@@ -10,13 +10,13 @@ Public Class NotsDof
         Catch ex As Exception
             KktFH = ex.Message
         Finally
-            ' An empty result means success. Otherwise the message shows and the dialog closes
+            ' "Record(s) Updated" means success. Otherwise the message shows and the dialog closes
             ' without OK.
-            If KktFH = "" Then
+            If KktFH = "Record(s) Updated" Then
                 DialogResult = DialogResult.OK
                 Close()
             Else
-                MsgBox(KktFH, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, cmnQueyWork.GFGQwerty1.MainAqar.Text)
+                MsgBox(KktFH, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
                 Close()
             End If
         End Try

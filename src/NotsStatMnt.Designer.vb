@@ -108,7 +108,7 @@ Partial Class NotsStatMnt
         '
         Me.TolBtn.AddNewItem = Nothing
         Me.TolBtn.AutoSize = False
-        Me.TolBtn.BackColor = QustData.WindowsBackColor
+        Me.TolBtn.BackColor = WinBCol
         Me.TolBtn.CountItem = Nothing
         Me.TolBtn.DeleteItem = Nothing
         Me.TolBtn.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!)
@@ -131,7 +131,7 @@ Partial Class NotsStatMnt
         'StateMent
         '
         Me.StateMent.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NotsMalk, Me.NotsAmel})
-        Me.StateMent.ForeColor = QustData.ButtonsForeColor
+        Me.StateMent.ForeColor = NavFCol
         Me.StateMent.Image = Global.ZenmeRix.My.Resources.Resources.ReportLibrary_16x
         Me.StateMent.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.StateMent.Name = "StateMent"
@@ -157,7 +157,7 @@ Partial Class NotsStatMnt
         '
         'BSav
         '
-        Me.BSav.ForeColor = QustData.ButtonsForeColor
+        Me.BSav.ForeColor = NavFCol
         Me.BSav.Image = CType(resources.GetObject("BSav.Image"), System.Drawing.Image)
         Me.BSav.Name = "BSav"
         Me.BSav.Size = New System.Drawing.Size(60, 25)
@@ -170,7 +170,7 @@ Partial Class NotsStatMnt
         '
         'BExt
         '
-        Me.BExt.ForeColor = QustData.ButtonsForeColor
+        Me.BExt.ForeColor = NavFCol
         Me.BExt.Image = CType(resources.GetObject("BExt.Image"), System.Drawing.Image)
         Me.BExt.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.BExt.Name = "BExt"
@@ -194,10 +194,10 @@ Partial Class NotsStatMnt
         '
         'ButInsrt
         '
-        Me.ButInsrt.BackColor = QustData.WindowsBackColor
+        Me.ButInsrt.BackColor = WinBCol
         Me.ButInsrt.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.ButInsrt.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!, System.Drawing.FontStyle.Bold)
-        Me.ButInsrt.ForeColor = QustData.ButtonsForeColor
+        Me.ButInsrt.ForeColor = NavFCol
         Me.ButInsrt.Image = Global.ZenmeRix.My.Resources.Resources.ReportLibrary_16x
         Me.ButInsrt.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.ButInsrt.Location = New System.Drawing.Point(10, 5)

@@ -20,11 +20,10 @@ Public Class NotsStatMnt
             ' caption, so saving before any pick writes the NotsMalk entry.
             If Me.StateMent.Text = NotsMalk.Text Then
                 ' The item's Name is the ini key, so renaming an item orphans its stored text.
-                QustData.Ini.WriteString("StateMent", NotsMalk.Name, NoteTx.Text)
+                AppIni.WriteString("StateMent", NotsMalk.Name, NoteTx.Text)
             Else
-                QustData.Ini.WriteString("StateMent", NotsAmel.Name, NoteTx.Text)
+                AppIni.WriteString("StateMent", NotsAmel.Name, NoteTx.Text)
             End If
-            QustData.UpdateIni()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.OkOnly + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
@@ -52,7 +51,7 @@ Public Class NotsStatMnt
             ' BSav_Click compares this caption, so both items need distinct captions.
             Me.StateMent.Text = idd.Text
             ' This replaces any unsaved edit, and a missing entry loads as empty.
-            NoteTx.Text = QustData.Ini.GetString("StateMent", idd.Name, "")
+            NoteTx.Text = AppIni.GetString("StateMent", idd.Name, "")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.OkOnly + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try

@@ -141,11 +141,11 @@ Partial Class PagSetup
         'Cancel_Button
         '
         Me.Cancel_Button.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.Cancel_Button.BackColor = ButtonBackColor
+        Me.Cancel_Button.BackColor = NavBCol
         Me.Cancel_Button.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.Cancel_Button.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Cancel_Button.Font = New System.Drawing.Font("Dubai", 10!, System.Drawing.FontStyle.Bold)
-        Me.Cancel_Button.ForeColor = ButtonForeColor
+        Me.Cancel_Button.ForeColor = NavFCol
         Me.Cancel_Button.Location = New System.Drawing.Point(42, 4)
         Me.Cancel_Button.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
         Me.Cancel_Button.Name = "Cancel_Button"
@@ -158,10 +158,10 @@ Partial Class PagSetup
         'OK_Button
         '
         Me.OK_Button.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.OK_Button.BackColor = ButtonBackColor
+        Me.OK_Button.BackColor = NavBCol
         Me.OK_Button.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.OK_Button.Font = New System.Drawing.Font("Dubai", 10!, System.Drawing.FontStyle.Bold)
-        Me.OK_Button.ForeColor = ButtonForeColor
+        Me.OK_Button.ForeColor = NavFCol
         Me.OK_Button.Location = New System.Drawing.Point(400, 4)
         Me.OK_Button.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
         Me.OK_Button.Name = "OK_Button"
@@ -174,10 +174,10 @@ Partial Class PagSetup
         'NO_But
         '
         Me.NO_But.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.NO_But.BackColor = ButtonBackColor
+        Me.NO_But.BackColor = NavBCol
         Me.NO_But.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.NO_But.Font = New System.Drawing.Font("Dubai", 10!, System.Drawing.FontStyle.Bold)
-        Me.NO_But.ForeColor = ButtonForeColor
+        Me.NO_But.ForeColor = NavFCol
         Me.NO_But.Location = New System.Drawing.Point(197, 4)
         Me.NO_But.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
         Me.NO_But.Name = "NO_But"
@@ -242,7 +242,7 @@ Partial Class PagSetup
         '
         'PaperSizCB
         '
-        Me.PaperSizCB.BackColor = ComboBackColor
+        Me.PaperSizCB.BackColor = WinBCol
         Me.PaperSizCB.DisplayMember = "([Text])"
         Me.PaperSizCB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.PaperSizCB.FlatStyle = System.Windows.Forms.FlatStyle.Popup
@@ -429,7 +429,7 @@ Partial Class PagSetup
         '
         'PaperSourc
         '
-        Me.PaperSourc.BackColor = ComboBackColor
+        Me.PaperSourc.BackColor = WinBCol
         Me.PaperSourc.DisplayMember = "([Text])"
         Me.PaperSourc.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.PaperSourc.FlatStyle = System.Windows.Forms.FlatStyle.Popup

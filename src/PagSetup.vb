@@ -16,10 +16,10 @@ Public Class PagSetup
     Public Sub New(ByVal methodName As String, ByVal size As Size,
                    ByVal location As Point, ByVal formStartPosition As FormStartPosition)
         InitializeComponent()
-        methodName_son = methodName
-        Size_son = size
-        location_son = location
-        formStartPosition_son = formStartPosition
+        FormMethodName = methodName
+        FormSize = size
+        FormLocation = location
+        FormStartPos = formStartPosition
     End Sub
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         Me.DialogResult = Windows.Forms.DialogResult.OK
@@ -45,21 +45,21 @@ Public Class PagSetup
             Page_Sets.PrinterSettings.PrinterName = PrntNam_setup
 
             ' The saved text is converted to Decimal. A value outside the control's range throws,
-            ' and the Catch then skips the rest of the loading. Keys such as "RightND.Value"
-            ' differ from the control names.
-            TopND.Value = IniSettings.GetString(PrintrTyp, "TopND.Value", 0)
-            LeftND.Value = IniSettings.GetString(PrintrTyp, "LeftND.Value", 0)
-            ReghtND.Value = IniSettings.GetString(PrintrTyp, "RightND.Value", 0)
-            ButonND.Value = IniSettings.GetString(PrintrTyp, "ButtonND.Value", 0)
+            ' and the Catch then skips the rest of the loading. The keys are those the caller
+            ' writes back after OK.
+            TopND.Value = AppIni.GetString(PrintrTyp, "Top", 0)
+            LeftND.Value = AppIni.GetString(PrintrTyp, "Left", 0)
+            ReghtND.Value = AppIni.GetString(PrintrTyp, "Right", 0)
+            ButonND.Value = AppIni.GetString(PrintrTyp, "Button", 0)
             ' A stored 0, or a missing key, checks VirtclPag. Any other value checks HrozintlPag.
-            If IniSettings.GetInteger(PrintrTyp, "VirtclPag.checked", 0) = 0 Then
+            If AppIni.GetInteger(PrintrTyp, "Center", 0) = 0 Then
                 VirtclPag.Checked = True
             Else
                 HrozintlPag.Checked = True
             End If
-            PaperSizDeflt.Checked = IniSettings.GetInteger(PrintrTyp, "PaperSizDeflt", 0)
+            PaperSizDeflt.Checked = AppIni.GetInteger(PrintrTyp, "Default", 0)
             ' CopyAddND only accepts 1 to 10.
-            CopyAddND.Value = IniSettings.GetInteger(PrintrTyp, "CopyAddND.Value", 1)
+            CopyAddND.Value = AppIni.GetInteger(PrintrTyp, "Copy", 1)
 
             ' msizLst and mapTaypsLst are only created inside Fun, so the wait window must finish
             ' running it before the list checks below.
@@ -69,20 +69,20 @@ Public Class PagSetup
             ' With no sizes the combo is disabled and keeps its designer items A3 to B5.
             If msizLst.Count >= 1 Then
                 PaperSizCB.DataSource = msizLst
-                PaperSizCB.DisplayMember = "[Text]"
-                PaperSizCB.ValueMember = "[Text]"
+                PaperSizCB.DisplayMember = "PaperName"
+                PaperSizCB.ValueMember = "RawKind"
 
                 PaperSizCB.Enabled = True
-                PaperSizCB.SelectedValue = IniSettings.GetInteger(PrintrTyp, "PaperSizCB.SelectedIndex", 1)
+                PaperSizCB.SelectedValue = AppIni.GetInteger(PrintrTyp, "PagSiz", 1)
             Else
                 PaperSizCB.Enabled = False
             End If
             If mapTaypsLst.Count >= 1 Then
                 PaperSourc.DataSource = mapTaypsLst
-                PaperSourc.DisplayMember = "[Text]"
-                PaperSourc.ValueMember = "[Text]"
+                PaperSourc.DisplayMember = "SourceName"
+                PaperSourc.ValueMember = "RawKind"
                 PaperSourc.Enabled = True
-                PaperSourc.SelectedValue = IniSettings.GetInteger(PrintrTyp, "PaperSourc.SelectedIndex", 1)
+                PaperSourc.SelectedValue = AppIni.GetInteger(PrintrTyp, "PagSorc", 1)
             Else
                 PaperSourc.Enabled = False
 

@@ -56,11 +56,11 @@ Partial Class PrntTyp
         '
         'NO_Button
         '
-        Me.NO_Button.BackColor = My_Color
+        Me.NO_Button.BackColor = NavBCol
         Me.NO_Button.Dock = System.Windows.Forms.DockStyle.Fill
         Me.NO_Button.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.NO_Button.Font = New System.Drawing.Font("FontName1", 10.0!, System.Drawing.FontStyle.Bold)
-        Me.NO_Button.ForeColor = LabelForColor
+        Me.NO_Button.ForeColor = NavFCol
         Me.NO_Button.Location = New System.Drawing.Point(159, 4)
         Me.NO_Button.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
         Me.NO_Button.Name = "NO_Button"
@@ -72,12 +72,12 @@ Partial Class PrntTyp
         '
         'Cancel_Button
         '
-        Me.Cancel_Button.BackColor = My_Color
+        Me.Cancel_Button.BackColor = NavBCol
         Me.Cancel_Button.DialogResult = System.Windows.Forms.DialogResult.Ignore
         Me.Cancel_Button.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Cancel_Button.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Cancel_Button.Font = New System.Drawing.Font("FontName1", 10.0!, System.Drawing.FontStyle.Bold)
-        Me.Cancel_Button.ForeColor = LabelForColor
+        Me.Cancel_Button.ForeColor = NavFCol
         Me.Cancel_Button.Location = New System.Drawing.Point(4, 4)
         Me.Cancel_Button.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
         Me.Cancel_Button.Name = "Cancel_Button"
@@ -89,11 +89,11 @@ Partial Class PrntTyp
         '
         'OK_Button
         '
-        Me.OK_Button.BackColor = My_Color
+        Me.OK_Button.BackColor = NavBCol
         Me.OK_Button.Dock = System.Windows.Forms.DockStyle.Fill
         Me.OK_Button.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.OK_Button.Font = New System.Drawing.Font("FontName1", 10.0!, System.Drawing.FontStyle.Bold)
-        Me.OK_Button.ForeColor = LabelForColor
+        Me.OK_Button.ForeColor = NavFCol
         Me.OK_Button.Location = New System.Drawing.Point(314, 4)
         Me.OK_Button.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
         Me.OK_Button.Name = "OK_Button"

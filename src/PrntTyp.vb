@@ -7,10 +7,10 @@ Public Class PrntTyp
     Public Sub New(ByVal methodName As String, ByVal size As Size, ByVal location As Point, ByVal formStartPosition As FormStartPosition)
         MyBase.New
         InitializeComponent()
-        Frm_MethodName = methodName
-        Frm_Size = size
-        Frm_Location = location
-        Frm_StartPosition = formStartPosition
+        FormMethodName = methodName
+        FormSize = size
+        FormLocation = location
+        FormStartPos = formStartPosition
     End Sub
 
     ''' <summary>
@@ -39,11 +39,11 @@ Public Class PrntTyp
     ''' construction.
     ''' </summary>
     Private Sub PrntTyp_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
-        OK_Button.BackColor = My_Color
-        NO_Button.BackColor = My_Color
-        Cancel_Button.BackColor = My_Color
-        OK_Button.ForeColor = LabelForColor
-        NO_Button.ForeColor = LabelForColor
-        Cancel_Button.ForeColor = LabelForColor
+        OK_Button.BackColor = NavBCol
+        NO_Button.BackColor = NavBCol
+        Cancel_Button.BackColor = NavBCol
+        OK_Button.ForeColor = NavFCol
+        NO_Button.ForeColor = NavFCol
+        Cancel_Button.ForeColor = NavFCol
     End Sub
 End Class

@@ -125,10 +125,10 @@ Partial Class Rep_DialogMsg
         '
         Me.OK_Button.Anchor = System.Windows.Forms.AnchorStyles.None
         Me.OK_Button.AutoSize = True
-        Me.OK_Button.BackColor = my_Functions.Button
+        Me.OK_Button.BackColor = NavBCol
         Me.OK_Button.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.OK_Button.Font = New System.Drawing.Font("Sakkal Majalla", 10.0!)
-        Me.OK_Button.ForeColor = my_Functions.TXTButton
+        Me.OK_Button.ForeColor = NavFCol
         Me.OK_Button.Image = My.Resources.Resources.check_mark_4_16_0_search2
         Me.OK_Button.Location = New System.Drawing.Point(367, 3)
         Me.OK_Button.Margin = New System.Windows.Forms.Padding(30, 3, 3, 3)
@@ -143,10 +143,10 @@ Partial Class Rep_DialogMsg
         '
         Me.NO_Button.Anchor = System.Windows.Forms.AnchorStyles.None
         Me.NO_Button.AutoSize = True
-        Me.NO_Button.BackColor = my_Functions.Button
+        Me.NO_Button.BackColor = NavBCol
         Me.NO_Button.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.NO_Button.Font = New System.Drawing.Font("Sakkal Majalla", 10.0!)
-        Me.NO_Button.ForeColor = my_Functions.TXTButton
+        Me.NO_Button.ForeColor = NavFCol
         Me.NO_Button.Image = My.Resources.Resources._54_Folder_Document
         Me.NO_Button.Location = New System.Drawing.Point(260, 3)
         Me.NO_Button.Name = "NO_Button"
@@ -160,11 +160,11 @@ Partial Class Rep_DialogMsg
         '
         Me.Cancel_Button.Anchor = System.Windows.Forms.AnchorStyles.None
         Me.Cancel_Button.AutoSize = True
-        Me.Cancel_Button.BackColor = my_Functions.Button
+        Me.Cancel_Button.BackColor = NavBCol
         Me.Cancel_Button.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.Cancel_Button.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Cancel_Button.Font = New System.Drawing.Font("Sakkal Majalla", 10.0!)
-        Me.Cancel_Button.ForeColor = my_Functions.TXTButton
+        Me.Cancel_Button.ForeColor = NavFCol
         Me.Cancel_Button.Image = My.Resources.Resources.Close_16x16
         Me.Cancel_Button.Location = New System.Drawing.Point(156, 3)
         Me.Cancel_Button.Name = "Cancel_Button"

@@ -7,12 +7,12 @@ Public Class Rep_DialogMsg
         Else
             OK_Button.Focus()
         End If
-        OK_Button.BackColor = my_Functions.Button
-        NO_Button.BackColor = my_Functions.Button
-        Cancel_Button.BackColor = my_Functions.Button
-        OK_Button.ForeColor = my_Functions.TXTButton
-        NO_Button.ForeColor = my_Functions.TXTButton
-        Cancel_Button.ForeColor = my_Functions.TXTButton
+        OK_Button.BackColor = NavBCol
+        NO_Button.BackColor = NavBCol
+        Cancel_Button.BackColor = NavBCol
+        OK_Button.ForeColor = NavFCol
+        NO_Button.ForeColor = NavFCol
+        Cancel_Button.ForeColor = NavFCol
 
     End Sub
 
@@ -55,7 +55,7 @@ Public Class Rep_DialogMsg
             ' the viewer opens on the next press.
             If OK_Button.Enabled = True Then
 
-                my_Functions.ShowMessage_Hint("برجاء الضغط مرة واحدة مره اخري للعرض", False, False, My.Resources.notification, Color.Blue)
+                ShowMessage("برجاء الضغط مرة واحدة مره اخري للعرض", False, False, My.Resources.notification, Color.Blue)
                 OK_Button.PerformClick()
 
             Else

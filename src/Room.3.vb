@@ -659,7 +659,7 @@ Partial Public Class Room
         '
         'MalkBindSor
         '
-        Me.MalkBindSor.DataMember = "Table"
+        Me.MalkBindSor.DataMember = "Room"
         Me.MalkBindSor.DataSource = Me.AqarElecDataSet
         '
         'AqarElecDataSet
@@ -979,7 +979,7 @@ Partial Public Class Room
         '
         'AqarBindSor
         '
-        Me.AqarBindSor.DataMember = "AqarJadwal"
+        Me.AqarBindSor.DataMember = "Amaer"
         Me.AqarBindSor.DataSource = Me.AqarElecDataSet
         '
         'SharfatCb
@@ -1054,12 +1054,12 @@ Partial Public Class Room
         '
         'ImgBindSor
         '
-        Me.ImgBindSor.DataMember = "Districts"
+        Me.ImgBindSor.DataMember = "Cities"
         Me.ImgBindSor.DataSource = Me.AqarElecDataSet
         '
         'UoitBindSor
         '
-        Me.UoitBindSor.DataMember = "UnitCountry"
+        Me.UoitBindSor.DataMember = "Countries"
         Me.UoitBindSor.DataSource = Me.AqarElecDataSet
         '
         'OleDbDataAdapter5

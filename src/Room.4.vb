@@ -3,7 +3,7 @@ Imports System.Data.SqlClient
 Partial Public Class Room
     Inherits System.Windows.Forms.Form
 
-    Private ReadOnly TxtSrch As ClssQyery
+    Private ReadOnly TxtSrch As New ClssQyery
     Dim AqarNoTxOld As String
     Dim AsasTxOld As String
     Dim NameTxNew As String
@@ -12,29 +12,29 @@ Partial Public Class Room
 
             ' Permission 531 is required to use the form at all. Close does not return, so the
             ' rest of this method still runs.
-            If Not (MyNumOne.WinGrp.Contains("531")) Then
+            If Not (SettForm.SignAqar.Contains("531")) Then
                 Me.Close()
             End If
 
             ' Each button below changes only when the user holds its permission. Otherwise it
             ' keeps whatever state it already had.
-            If MyNumOne.WinGrp.Contains("532") Then
+            If SettForm.SignAqar.Contains("532") Then
                 BNew.Enabled = Cnt1
             End If
 
-            If MyNumOne.WinGrp.Contains("533") Then
+            If SettForm.SignAqar.Contains("533") Then
                 BEdt.Enabled = Cnt1
             End If
-            If MyNumOne.WinGrp.Contains("534") Then
+            If SettForm.SignAqar.Contains("534") Then
                 BDelt.Enabled = Cnt1
             End If
-            If MyNumOne.WinGrp.Contains("535") Then
+            If SettForm.SignAqar.Contains("535") Then
                 BFind.Enabled = Cnt1
                 Tnql.Enabled = Cnt1
             End If
 
 
-            If MyNumOne.WinGrp.Contains("536") Then
+            If SettForm.SignAqar.Contains("536") Then
                 BPrnt.Enabled = Cnt1
             End If
 
@@ -85,7 +85,7 @@ Partial Public Class Room
 
                 ImgFn1.Filter = ""
             Else
-                ImgFn1.Filter = "Ø§ÙØµÙØ± |*.jpg;*.png;*.gif*|Ø®ÙØ§Ø±Ø¬â " & CStr(MyNumOne.ValInt(CStr(CountryCb.SelectedValue), 0)) & "â "
+                ImgFn1.Filter = "Ø§ÙØµÙØ± |*.jpg;*.png;*.gif*|Ø®ÙØ§Ø±Ø¬â " & CStr(ToInt(CStr(CountryCb.SelectedValue), 0)) & "â "
             End If
             CityCb.SelectedValue = CityIdTmp
 
@@ -93,8 +93,8 @@ Partial Public Class Room
             ' first and restored afterwards.
             AsasTxOld = AsasCB.Text
 
-            RoomBS.Room.Rows.Clear()
-            RoomTA.Fill(RoomBS.Room)
+            AqarElecDataSet.Room.Rows.Clear()
+            OleDbDataAdapter2.Fill(AqarElecDataSet.Room)
             AsasCB.Text = AsasTxOld
 
         Catch ex As Exception
@@ -106,7 +106,7 @@ Partial Public Class Room
         Try
 
             Dim AqarNoTxTmp As String
-            AqarNoTxTmp = TxtSrch.TxtFn("Select T.* from Sakan as T where AmaerID=" & CStr(MyNumOne.ValInt(AmaerIDTx.Text, 0)) & " and Offices_ID =" & CStr(MyNumOne.OfficeID) & "", False)
+            AqarNoTxTmp = TxtSrch.TxtFn("Select T.* from Sakan as T where AmaerID=" & CStr(ToInt(AmaerIDTx.Text, 0)) & " and Offices_ID =" & CStr(BranchId) & "", False)
 
 
             ' These values are read before AddNew moves to a blank row. They are written back
@@ -115,12 +115,12 @@ Partial Public Class Room
             Dim EgarPricTxtmp As Double
             Dim AmaerIDTxtmp As Integer
 
-            EgarPricTxtmp = MyNumOne.ValDbl(EgarPricTx.Text)
-            MesahTxtmp = MyNumOne.ValDbl(MesahTx.Text)
-            AmaerIDTxtmp = MyNumOne.ValInt(AmaerIDTx.Text, 0)
+            EgarPricTxtmp = ToDbl(EgarPricTx.Text)
+            MesahTxtmp = ToDbl(MesahTx.Text)
+            AmaerIDTxtmp = ToInt(AmaerIDTx.Text, 0)
             NameTxNew = ""
 
-            SakanBS.AddNew()
+            MalkBindSor.AddNew()
 
             AqarStatCB.Text = "Ø¬Ø¯ÙØ¯â– "
             Add_New.Text = "Ø¬Ø¯ÙØ¯â– "
@@ -137,7 +137,7 @@ Partial Public Class Room
             AmaerIDTx.Text = CStr(AmaerIDTxtmp)
             ' The next unit number swaps the numeric part for that number plus one. If NumPart
             ' gives "12" from "A12", the result is "A13".
-            AqarNoTx.Text = Replace(AqarNoTxTmp, MyNumOne.NumPart(AqarNoTxTmp), CStr(MyNumOne.ValInt(MyNumOne.NumPart(AqarNoTxTmp), 0) + 1))
+            AqarNoTx.Text = Replace(AqarNoTxTmp, ExtractNumber(AqarNoTxTmp), CStr(ToInt(ExtractNumber(AqarNoTxTmp), 0) + 1))
 
         Catch ex As Exception
             ' Any failure while preparing the new row falls back to unit number 1.
@@ -149,9 +149,9 @@ Partial Public Class Room
     Private Sub MoagrahCBCheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MoagrahCB.CheckedChanged
         Try
             If MoagrahCB.Checked Then
-                CheckOnEgarBox(True)
+                UpdateAqdText(True)
             Else
-                CheckOnEgarBox(False)
+                UpdateAqdText(False)
             End If
 
         Catch ex As Exception
@@ -161,9 +161,9 @@ Partial Public Class Room
 
     Private Sub MalkBros_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MalkBros.Click
         Try
-            MyNumOne.ShowBrowser("Select * From AmaerVw Where Offices_ID=" & CStr(MyNumOne.OfficeID), "Ø¨ÙØ§ØªØ± Ø§ÙØ¹ÙÙØ§Ø¡â– ", "Ø¨ÙØ§ØªØ±IDâ– ")
+            ShowBrowse("Select * From AmaerVw Where Offices_ID=" & CStr(BranchId), "Ø¨ÙØ§ØªØ± Ø§ÙØ¹ÙÙØ§Ø¡â– ", "Ø¨ÙØ§ØªØ±IDâ– ")
             If CustBros.DialogResult = System.Windows.Forms.DialogResult.OK Then
-                AmaerIDTx.Text = CStr(MyNumOne.BrowsID)
+                AmaerIDTx.Text = CStr(SelectedCustId)
             End If
 
         Catch ex As Exception
@@ -207,10 +207,10 @@ Partial Public Class Room
     Private Sub BExtClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BExt.Click
         Try
             If BExt.Text = "Ø¥ÙÙØ§ÙØ§â – " Then
-                SakanBS.CancelEdit()
+                MalkBindSor.CancelEdit()
                 FrmSetng(True, False)
                 ' If cancelling leaves no rows, there is nothing to browse, so the form closes.
-                If SakanBS.Count = 0 Then
+                If MalkBindSor.Count = 0 Then
                     Me.Close()
                 End If
             Else
@@ -221,7 +221,7 @@ Partial Public Class Room
         End Try
     End Sub
 
-    Private Sub AqarBck_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub AqarBck_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         On Error Resume Next
 
         Select Case e.KeyCode

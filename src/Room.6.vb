@@ -4,7 +4,7 @@ Imports System.Data.SqlClient
 Partial Public Class Room
     Inherits System.Windows.Forms.Form
 
-    Private ReadOnly myonj As ClssQyery
+    Private ReadOnly myonj As New ClssQyery
 
     Private Sub AqdEgar_Click(sender As Object, e As EventArgs) Handles AqdEgar.Click
         Try
@@ -12,32 +12,32 @@ Partial Public Class Room
             Dim ifrm As New Akod With {.AkodFiltr = "Amaken.FacilitiesID like '%" & AkdNoTx.Text & "%'"}
             '=====================
             If MoagrahCB.Checked = False Then
-                ifrm.typidx = KZ1Vm1fChfdj8egJV0.IMJIJbGpLRK(AqdEgar)
-                KZ1Vm1fChfdj8egJV0.eY9I7cJPe3x = True
-                ifrm.AqarIdAkod = KZ1Vm1fChfdj8egJV0.l0OITBmKRam(AqarIDTx.Text, 0)
+                ifrm.typidx = CalendarIndex(AqdEgar)
+                PresetAkod = True
+                ifrm.AqarIdAkod = ToInt(AqarIDTx.Text, 0)
                 ifrm.TypAkod = "Amaken"
                 ifrm.AqarNoAkod = AqarNoTx.Text
                 ifrm.AqarNamAkod = AmarNamTx.Text & " لسنة " & AsasCB.Text & " عدد " & AqarNoTx.Text
                 ifrm.AqarIdMultiAkod =
                     ifrm.TypAkod & CType(ifrm.AqarIdAkod, String) & " )"
-                ifrm.MalkIdAkod = KZ1Vm1fChfdj8egJV0.l0OITBmKRam(MalkIDTx.Text, 0)
+                ifrm.MalkIdAkod = ToInt(MalkIDTx.Text, 0)
                 ifrm.MalkNoAkod = MalkNoTx.Text
                 ifrm.MalkNamAkod = MalkNamATx.Text
                 ifrm.MultiAkod = 1
-                ifrm.VatTaxAkod = KZ1Vm1fChfdj8egJV0.QOmIT2SrgwF(VatTaxTx.Text)
-                ifrm.PricEgarAkod = KZ1Vm1fChfdj8egJV0.QOmIT2SrgwF(EgarPricTx.Text)
+                ifrm.VatTaxAkod = ToDbl(VatTaxTx.Text)
+                ifrm.PricEgarAkod = ToDbl(EgarPricTx.Text)
             End If
             ifrm.ShowDialog()
             Dim TxtFnVar As String = myonj.TxtFn(
-                "select Akds.id from Akds where Akds.OperationsID=" & CStr(KZ1Vm1fChfdj8egJV0.ByEIJ2G4YE5) &
-                " And Akds.OwnersID=" & CStr(KZ1Vm1fChfdj8egJV0.l0OITBmKRam(AqarIDTx.Text, 0)) & "", False)
+                "select Akds.id from Akds where Akds.OperationsID=" & CStr(WorkYear) &
+                " And Akds.OwnersID=" & CStr(ToInt(AqarIDTx.Text, 0)) & "", False)
             If Trim(TxtFnVar).Length > 0 Then
                 MoagrahCB.Checked = True
-                u12Iv7dKS2W(True)
+                UpdateAqdText(True)
                 AkdNoTx.Text = TxtFnVar
             Else
                 MoagrahCB.Checked = False
-                u12Iv7dKS2W(False)
+                UpdateAqdText(False)
                 AkdNoTx.Text = ""
             End If
         Catch ex As Exception
@@ -54,14 +54,14 @@ Partial Public Class Room
     Private Sub SetRowCount(count As Integer)
         Try
 
-            KZ1Vm1fChfdj8egJV0.aP4IJMm0OkN.WriteString("settings", "Amaken",
-                CStr(KZ1Vm1fChfdj8egJV0.l0OITBmKRam(CType(count, String), 0)))
-            Using waitFrm As New WaitForm(AddressOf wDcIvVbA9q4)
+            AppIni.WriteString("settings", "Amaken",
+                CStr(ToInt(CType(count, String), 0)))
+            Using waitFrm As New WaitForm(AddressOf Doms_)
                 waitFrm.ShowDialog(Me)
             End Using
 
-            ViowRowLbl.Text = KZ1Vm1fChfdj8egJV0.dx2IJZkj7j5("Amaken")
-            YIAayY7HJLq().MoveLast()
+            ViowRowLbl.Text = PrintValue("Amaken")
+            MalkBindSor.MoveLast()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
@@ -104,16 +104,16 @@ Partial Public Class Room
     End Sub
 
     Private Sub RB_Mstagry_Click(sender As Object, e As EventArgs) Handles RB_Mstagry.Click
-        KZ1Vm1fChfdj8egJV0.uowIJsNMxR9("stgryb", "Amaken")
+        PrintCustomerBills("stgryb", "Amaken")
     End Sub
 
     Private Sub RB_Mosafat_Click(sender As Object, e As EventArgs) Handles RB_Mosafat.Click
-        KZ1Vm1fChfdj8egJV0.uuSIJN31hjB("Amaken")
+        PrintCustomerProperties("Amaken")
     End Sub
 
     Private Sub AqarStatCB_SelectedIndexChanged(sender As Object, e As EventArgs) Handles AqarStatCB.SelectedIndexChanged
         If BSav.Enabled = True Then _
-            u12Iv7dKS2W(MoagrahCB.Checked)
+            UpdateAqdText(MoagrahCB.Checked)
     End Sub
 
 End Class

@@ -29,7 +29,7 @@ Partial Class Room
     Friend WithEvents MainBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents TakeefCB As System.Windows.Forms.CheckBox
     Friend WithEvents tRoomBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents ImgFn1 As System.Windows.Forms.BindingSource
+    Friend WithEvents ImgFn1 As New System.Windows.Forms.BindingSource
     Friend WithEvents GazeCB As System.Windows.Forms.CheckBox
     Friend WithEvents MatabkhCB As System.Windows.Forms.CheckBox
     Friend WithEvents ROW_Delete As System.Data.OleDb.OleDbCommand

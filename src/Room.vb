@@ -9,10 +9,10 @@ Partial Public Class Room
     ''' This dataset instance is separate from WasfDS, so rows filled into one are not seen through
     ''' the other unless both are filled or merged.
     ''' </summary>
-    Friend WithEvents AqareDS As ZenmeRixDataSet
-    Friend WithEvents FormBS As System.Windows.Forms.BindingSource
-    Friend WithEvents CountriesBS As System.Windows.Forms.BindingSource
-    Friend WithEvents CitiesBS As System.Windows.Forms.BindingSource
+    Friend WithEvents AqarElecDataSet As ZenmeRixDataSet
+    Friend WithEvents MalkBindSor As System.Windows.Forms.BindingSource
+    Friend WithEvents UoitBindSor As System.Windows.Forms.BindingSource
+    Friend WithEvents ImgBindSor As System.Windows.Forms.BindingSource
     ''' <summary>
     ''' Each adapter only sends a row change to the database when a command is assigned for that
     ''' kind of change. A missing insert, update or delete command makes Update throw when such a
@@ -23,22 +23,23 @@ Partial Public Class Room
     Friend WithEvents OleDbInsertCommand4 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbUpdateCommand4 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbDeleteCommand3 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents CountriesTA As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents OleDbDataAdapter3 As System.Data.OleDb.OleDbDataAdapter
     Friend WithEvents OleDbSelectCommand5 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbInsertCommand5 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbUpdateCommand5 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbDeleteCommand4 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents CitiesTA As System.Data.OleDb.OleDbDataAdapter
-    Friend WithEvents AmaerBS As System.Windows.Forms.BindingSource
-    Friend WithEvents AmaerTA As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents OleDbDataAdapter4 As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents AqarBindSor As System.Windows.Forms.BindingSource
+    Friend WithEvents OleDbDataAdapter5 As System.Data.OleDb.OleDbDataAdapter
     ''' <summary>
     ''' Both datasets share the ZenmeRixDataSet type, so the same table names exist in each.
     ''' Binding a control to the wrong one still compiles but shows different rows.
     ''' </summary>
-    Friend WithEvents WasfDS As ZenmeRixDataSet
+    Friend WithEvents AqarElecDataSet1 As ZenmeRixDataSet
     Friend WithEvents WasfTA As System.Data.OleDb.OleDbDataAdapter
-    Friend WithEvents WasfBS As System.Windows.Forms.BindingSource
+    Friend WithEvents MalkNamBindSor As System.Windows.Forms.BindingSource
     Friend WithEvents OleDbCommand9 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbSelectCommand1, OleDbSelectCommand3, OleDbInsertCommand3, OleDbUpdateCommand1, OleDbUpdateCommand3, OleDbDeleteCommand1, OleDbDeleteCommand5, OleDbDeleteCommand24 As System.Data.OleDb.OleDbCommand
     Friend WithEvents RB_Mstagry As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RB_Mosafat As System.Windows.Forms.ToolStripMenuItem
 
@@ -46,7 +47,7 @@ Partial Public Class Room
     ''' ReadOnly means queryHelper can be assigned only here or in a constructor. After that the
     ''' reference never changes, although the object it points to can.
     ''' </summary>
-    Private ReadOnly queryHelper As ClssQyery
+    Private ReadOnly queryHelper As New ClssQyery
     ''' <summary>
     ''' These strings start as Nothing, not as empty text, until something assigns them.
     ''' </summary>

@@ -4,9 +4,9 @@ Partial Public Class Room
     Private Sub BPrnt_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BPrnt.Click
         Try
             ' These shared values are set before the album form is created.
-            AlbumAll_id = ST1(AqarIDTx.Text, 0)
-            AlbumAll_Catgory = AppText.GetText(2880)
-            AlbumAll_itherid = ST1(MalkIDTx.Text, 0)
+            ItemID = ToInt(AqarIDTx.Text, 0)
+            TypID = AppText.GetText(2880)
+            MalkID = ToInt(MalkIDTx.Text, 0)
 
             Dim Frm As New AlbumAll
             Frm.ShowDialog()
@@ -19,7 +19,7 @@ Partial Public Class Room
     Private Sub SomPricTx_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles SomPricTx.Validated
         ' If the number cannot be converted, the text stays as typed.
         On Error Resume Next
-        SomPricTx.Text = FormatNumber(ToNum(SomPricTx.Text), 2)
+        SomPricTx.Text = FormatNumber(ToDbl(SomPricTx.Text), 2)
     End Sub
 
     Private Sub MalkNew_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MalkNew.Click
@@ -27,7 +27,7 @@ Partial Public Class Room
             Dim Frm As New Amaer
             Frm.ShowDialog()
             ' Refilled after the dialog closes so an owner added there appears in the list.
-            TAmaerTableAdapter.Fill(ZenmeRixDataSet.Amaer)
+            OleDbDataAdapter5.Fill(AqarElecDataSet.Amaer)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
@@ -36,24 +36,24 @@ Partial Public Class Room
     Private Sub SomPricTx_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SomPricTx.TextChanged
         Try
             If Not BSav.Enabled Then
-                SomPricTx.Text = FormatNumber(ToNum(SomPricTx.Text), 2)
+                SomPricTx.Text = FormatNumber(ToDbl(SomPricTx.Text), 2)
             End If
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub BLoction_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BLoction.Click
-        Call ShowLocation(LoctionTx)
+        Call SelectMapLocation(LoctionTx)
     End Sub
 
     Private Sub BLoction1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BLoction1.Click
-        Call ShowAddressLocation(AdresATx, CityCb, CountryCb)
+        Call OpenMap(AdresATx, CityCb, CountryCb)
     End Sub
 
     Private Sub CountryCb_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles CountryCb.SelectionChangeCommitted
         Try
             ' Limits the city list to the selected country.
-            CitiesBindingSource.Filter = AppText.GetText(179192) & CountryCb.SelectedValue & AppText.GetText(181456)
+            ImgBindSor.Filter = AppText.GetText(179192) & CountryCb.SelectedValue & AppText.GetText(181456)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
@@ -86,47 +86,47 @@ Partial Public Class Room
 
     Private Sub Doms_()
         ' Rows are cleared first so a repeated fill does not mix in rows from an earlier query.
-        ZenmeRixDataSet.Room.Rows.Clear()
+        AqarElecDataSet.Room.Rows.Clear()
 
-        TRoomTableAdapter.SelectCommand.Connection = Conn
+        OleDbDataAdapter2.SelectCommand.Connection = Conn
 
         ' The query is filtered by the current branch and idrom, which are appended as text.
-        TRoomTableAdapter.SelectCommand.CommandText = AppText.GetText(169264) & SqlTable(AppText.GetText(2880)) & AppText.GetText(261494) & CStr(BranchID) & idrom
+        OleDbDataAdapter2.SelectCommand.CommandText = AppText.GetText(169264) & TopRowsSql(AppText.GetText(2880)) & AppText.GetText(261494) & CStr(BranchID) & idrom
 
 
-        TRoomTableAdapter.Fill(ZenmeRixDataSet.Room)
+        OleDbDataAdapter2.Fill(AqarElecDataSet.Room)
 
     End Sub
 
-    Private Sub Room_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Room_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            ZenmeRixDataSet.Amaer.Rows.Clear()
+            AqarElecDataSet.Amaer.Rows.Clear()
 
-            TAmaerTableAdapter.SelectCommand.Connection = Conn
-            TCountriesTableAdapter.SelectCommand.Connection = Conn
-            TCitiesTableAdapter.SelectCommand.Connection = Conn
+            OleDbDataAdapter5.SelectCommand.Connection = Conn
+            OleDbDataAdapter3.SelectCommand.Connection = Conn
+            OleDbDataAdapter4.SelectCommand.Connection = Conn
 
-            TAmaerTableAdapter.SelectCommand.CommandText = AppText.GetText(259586)
-            TCitiesTableAdapter.SelectCommand.CommandText = AppText.GetText(181600)
-            TCountriesTableAdapter.SelectCommand.CommandText = AppText.GetText(181868)
+            OleDbDataAdapter5.SelectCommand.CommandText = AppText.GetText(259586)
+            OleDbDataAdapter4.SelectCommand.CommandText = AppText.GetText(181600)
+            OleDbDataAdapter3.SelectCommand.CommandText = AppText.GetText(181868)
 
-            TCategoryTableAdapter.SelectCommand.Connection = Conn
-            TCategoryTableAdapter.SelectCommand.CommandText = AppText.GetText(261564)
+            OleDbDataAdapter1.SelectCommand.Connection = Conn
+            OleDbDataAdapter1.SelectCommand.CommandText = AppText.GetText(261564)
 
             ' Countries, cities and owners are loaded before the room rows so the bound lists can
             ' resolve the record's values.
-            TCountriesTableAdapter.Fill(ZenmeRixDataSet.Countries)
-            TCitiesTableAdapter.Fill(ZenmeRixDataSet.Cities)
-            TAmaerTableAdapter.Fill(ZenmeRixDataSet.Amaer)
+            OleDbDataAdapter3.Fill(AqarElecDataSet.Countries)
+            OleDbDataAdapter4.Fill(AqarElecDataSet.Cities)
+            OleDbDataAdapter5.Fill(AqarElecDataSet.Amaer)
             BNew.Enabled = False
             BEdt.Enabled = False
             BDelt.Enabled = False
             BFind.Enabled = False
             Tnql.Enabled = False
             BPrnt.Enabled = False
-            ViowRowLbl.Text = ViewRowText(AppText.GetText(2880))
+            ViowRowLbl.Text = PrintValue(AppText.GetText(2880))
             Doms_()
-            EnDiSab(True, False)
+            FrmSetng(True, False)
             ' Contract labels follow the loaded record's checkbox state.
             If MoagrahCB.Checked = True Then
                 UpdateAqdText(True)
@@ -135,15 +135,15 @@ Partial Public Class Room
             End If
             ' An empty result opens a new record at once. Otherwise setting Position to Count
             ' lands on the last row, because BindingSource clamps the position.
-            If RoomBindingSource.Count = 0 Then
+            If MalkBindSor.Count = 0 Then
                 BNew.PerformClick()
             Else
-                RoomBindingSource.Position = RoomBindingSource.Count
+                MalkBindSor.Position = MalkBindSor.Count
             End If
-            TaxEgarLb.Text = AppText.GetText(186578) & CStr(VatRate) & AppText.GetText(186598)
+            TaxEgarLb.Text = AppText.GetText(186578) & CStr(VatPercent) & AppText.GetText(186598)
             ' The pre-tax amount is derived from the loaded rent and tax rather than read from the
             ' record.
-            EgarNoTaxTx.Text = FormatNumber(ToNum(EgarPricTx.Text) - ToNum(VatTaxTx.Text), 2)
+            EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarPricTx.Text) - ToDbl(VatTaxTx.Text), 2)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
@@ -151,7 +151,7 @@ Partial Public Class Room
 
     Private Sub AmaerIDTx_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles AmaerIDTx.TextChanged
         ' Shows only the owner row whose ID is in AmaerIDTx.
-        AmaerdBindingSource.Filter = AppText.GetText(250988) & CStr(ST1(AmaerIDTx.Text, 0))
+        AqarBindSor.Filter = AppText.GetText(250988) & CStr(ToInt(AmaerIDTx.Text, 0))
     End Sub
 
     Private Sub MasadCB_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MasadCB.CheckedChanged
@@ -195,9 +195,9 @@ Partial Public Class Room
             ' In edit mode a changed rent recomputes nothing. The pre-tax amount is recalculated
             ' here only while browsing.
             If Not BSav.Enabled Then
-                EgarPricTx.Text = FormatNumber(ToNum(EgarPricTx.Text), 2)
+                EgarPricTx.Text = FormatNumber(ToDbl(EgarPricTx.Text), 2)
                 ' Pre-tax rent is the rent minus the tax, so 1150.00 − 150.00 gives 1000.00.
-                EgarNoTaxTx.Text = FormatNumber(ToNum(EgarPricTx.Text) - ToNum(VatTaxTx.Text), 2)
+                EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarPricTx.Text) - ToDbl(VatTaxTx.Text), 2)
             End If
         Catch ex As Exception
         End Try
@@ -206,7 +206,7 @@ Partial Public Class Room
     Private Sub EgarPricTx_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles EgarPricTx.Validated
         ' If the number cannot be converted, the text stays as typed.
         On Error Resume Next
-        EgarPricTx.Text = FormatNumber(ToNum(EgarPricTx.Text), 2)
+        EgarPricTx.Text = FormatNumber(ToDbl(EgarPricTx.Text), 2)
     End Sub
 
 
@@ -215,13 +215,13 @@ Partial Public Class Room
             ' With saving disabled, the record is only being shown, so the text is just
             ' reformatted to two decimals and no other field is recalculated.
             If Not BSav.Enabled Then
-                EgarNoTaxTx.Text = FormatNumber(ToNum(EgarNoTaxTx.Text), 2)
+                EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text), 2)
             Else
                 ' While editing, a new pre-tax rent recomputes the tax as pre-tax × VatRate / 100
                 ' and the rent as their sum. For example, 1000 at a VatRate of 15 gives 150.00 tax
                 ' and 1150.00 rent.
-                VatTaxTx.Text = FormatNumber(ToNum(EgarNoTaxTx.Text * (VatRate / 100)), 2)
-                EgarPricTx.Text = FormatNumber(ToNum(EgarNoTaxTx.Text) + ToNum(VatTaxTx.Text), 2)
+                VatTaxTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text * (VatPercent / 100)), 2)
+                EgarPricTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text) + ToDbl(VatTaxTx.Text), 2)
             End If
         Catch ex As Exception
         End Try
@@ -229,17 +229,17 @@ Partial Public Class Room
 
     Private Sub EgarNoTaxTx_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles EgarNoTaxTx.Validated
         On Error Resume Next
-        EgarNoTaxTx.Text = FormatNumber(ToNum(EgarNoTaxTx.Text), 2)
+        EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text), 2)
     End Sub
 
     Private Sub VatTaxTx_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles VatTaxTx.TextChanged
         Try
             If Not BSav.Enabled Then
-                VatTaxTx.Text = FormatNumber(ToNum(VatTaxTx.Text), 2)
+                VatTaxTx.Text = FormatNumber(ToDbl(VatTaxTx.Text), 2)
             Else
                 ' In edit mode a changed tax updates only the rent. The pre-tax amount stays as
                 ' entered.
-                EgarPricTx.Text = FormatNumber(ToNum(EgarNoTaxTx.Text) + ToNum(VatTaxTx.Text), 2)
+                EgarPricTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text) + ToDbl(VatTaxTx.Text), 2)
             End If
         Catch ex As Exception
         End Try
@@ -247,7 +247,7 @@ Partial Public Class Room
 
     Private Sub VatTaxTx_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles VatTaxTx.Validated
         On Error Resume Next
-        VatTaxTx.Text = FormatNumber(ToNum(VatTaxTx.Text), 2)
+        VatTaxTx.Text = FormatNumber(ToDbl(VatTaxTx.Text), 2)
     End Sub
 
     Private Sub UpdateAqdText(ByVal e As Boolean)

@@ -4,12 +4,12 @@ Public Class RoomDGV
         Try
             ' Emptied first so the Fill starts from an empty table.
             Me.AqareDS.Room.Rows.Clear()
-            FormTA.SelectCommand.Connection = mycn
-            FormTA.SelectCommand.CommandText = sqlroom
+            FormTA.SelectCommand.Connection = Conn
+            FormTA.SelectCommand.CommandText = RepSql
             Me.FormTA.Fill(Me.AqareDS.Room)
             ArodDGV.ColumnHeadersDefaultCellStyle.Font = New Font("Arial", 12)
         Catch ex As Exception
-            MsgBox(ex.Message, vbMsgBoxRight + vbInformation, Form1.MainAqar.Text)
+            MsgBox(ex.Message, vbMsgBoxRight + vbInformation, MainAqar.Text)
         End Try
     End Sub
 
@@ -18,7 +18,7 @@ Public Class RoomDGV
             ' Indexes 1 and 2 are the code and name link columns in the AddRange order; reordering
             ' the columns breaks this check.
             If e.ColumnIndex = 1 Or e.ColumnIndex = 2 Then
-                Dim newroom As New Room With {.idrom = "idrom=" & CStr(myfrole.RunSqlFunction(CStr(ArodDGV(AqarID.Name, e.RowIndex).Value), 0))}
+                Dim newroom As New Room With {.idrom = " AND AqarID=" & CStr(ToInt(CStr(ArodDGV(AqarID.Name, e.RowIndex).Value), 0))}
                 newroom.ShowDialog()
             End If
         Catch ex As Exception
@@ -28,6 +28,6 @@ Public Class RoomDGV
 
     Private Sub ArodDGV_Sorted(sender As Object, e As EventArgs) Handles ArodDGV.Sorted
         ' Stores the column and direction, e.g. "aqarid Ascending".
-        sqrm = ArodDGV.SortedColumn.DataPropertyName & " " & Replace(ArodDGV.SortOrder.ToString, " ", "")
+        RepSubSql = ArodDGV.SortedColumn.DataPropertyName & " " & Replace(ArodDGV.SortOrder.ToString, " ", "")
     End Sub
 End Class

@@ -11,14 +11,14 @@ Partial Public Class SandS
     ''' </summary>
     Private Sub ThisIsReadOnly(ByVal Cursor_State As Boolean, ByVal Butn_State As Boolean)
         Try
-            If Pursal.Contains("227564") = False Then Me.Close()
-            If Pursal.Contains("227594") Then Me.BNew.Enabled = Cursor_State
-            If Pursal.Contains("227622") Then Me.BEdt.Enabled = Cursor_State
-            If Pursal.Contains("227650") Then Me.BDelt.Enabled = Cursor_State
+            If SettForm.SignAqar.Contains("227564") = False Then Me.Close()
+            If SettForm.SignAqar.Contains("227594") Then Me.BNew.Enabled = Cursor_State
+            If SettForm.SignAqar.Contains("227622") Then Me.BEdt.Enabled = Cursor_State
+            If SettForm.SignAqar.Contains("227650") Then Me.BDelt.Enabled = Cursor_State
             ' In a single-line If, both statements after Then depend on the condition, so Tnql is
             ' toggled with BFind.
-            If Pursal.Contains("227678") Then Me.BFind.Enabled = Cursor_State : Me.Tnql.Enabled = Cursor_State
-            If Pursal.Contains("227710") Then Me.BPrnt.Enabled = Cursor_State
+            If SettForm.SignAqar.Contains("227678") Then Me.BFind.Enabled = Cursor_State : Me.Tnql.Enabled = Cursor_State
+            If SettForm.SignAqar.Contains("227710") Then Me.BPrnt.Enabled = Cursor_State
 
             Me.BSav.Enabled = Butn_State
             Me.AmelBros.Enabled = Butn_State
@@ -59,12 +59,12 @@ Partial Public Class SandS
 
     Private Sub Snd_Sarf_LoadFun()
         ' Clearing first makes a reload replace the rows instead of adding to them.
-        AqarElecDataSet.Snd_Sarf.Rows.Clear()
-        Snd_SarfTblAdtr.SelectCommand.Connection = YearCn
+        ZenmeRixDataSet.Snd_Sarf.Rows.Clear()
+        VillTableAdapter.SelectCommand.Connection = Conn
         ' Sn_TopRows is joined straight onto the column list, so it must return empty text or text
         ' ending in a space.
-        Snd_SarfTblAdtr.SelectCommand.CommandText = "Select " & Sn_TopRows("2966") & "Snd_Rkm,Snd_Num,Snd_Mozakker,Snd_Nam,Snd_Dat,Snd_Br,Snd_Mont,Snd_Moqabl,Snd_Mount,Snd_SheqNo,Snd_SheqDat,Snd_ComInterest,Interest,PwsntID from Snd_Sarf where Snd_Mozakker=0 and Snd_FirstRe=-1 and Snd_Rkm>0 and Yer=" & Yer & ""
-        Snd_SarfTblAdtr.Fill(AqarElecDataSet.Snd_Sarf)
+        VillTableAdapter.SelectCommand.CommandText = "Select " & TopRowsSql("2966") & "Snd_Rkm,Snd_Num,Snd_Mozakker,Snd_Nam,Snd_Dat,Snd_Br,Snd_Mont,Snd_Moqabl,Snd_Mount,Snd_SheqNo,Snd_SheqDat,Snd_ComInterest,Interest,PwsntID from Snd_Sarf where Snd_Mozakker=0 and Snd_FirstRe=-1 and Snd_Rkm>0 and Yer=" & WorkYear & ""
+        VillTableAdapter.Fill(ZenmeRixDataSet.Snd_Sarf)
     End Sub
 
     Private Sub Me_ReadOnly(ByVal Enbl As Boolean)
@@ -72,14 +72,14 @@ Partial Public Class SandS
         Me.SheqPanl.Visible = Enbl
     End Sub
 
-    Private Sub SandS_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SandS_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            Me.TopMenu.Renderer = New ToolStripProfessionalRenderer(New ControlDarkCls)
+            Me.TolBtn.Renderer = New ToolStripProfessionalRenderer(New ControlDarkCls)
 
-            AqarElecDataSet.Bank.Rows.Clear()
-            BankTblAdp.SelectCommand.Connection = YearCn
-            BankTblAdp.SelectCommand.CommandText = "Select Bnk_ID,Bnk_Bank from Bank"
-            BankTblAdp.Fill(AqarElecDataSet.Bank)
+            ZenmeRixDataSet.Bank.Rows.Clear()
+            BanksTableAdapter.SelectCommand.Connection = Conn
+            BanksTableAdapter.SelectCommand.CommandText = "Select Bnk_ID,Bnk_Bank from Bank"
+            BanksTableAdapter.Fill(ZenmeRixDataSet.Bank)
 
             ' Everything starts disabled so ThisIsReadOnly enables only the buttons the user has
             ' permission for.
@@ -100,12 +100,12 @@ Partial Public Class SandS
             End If
             ThisIsReadOnly(True, False)
 
-            Me.ViowRowLbl.Text = Sn_GetFildName("2966")
+            Me.ViowRowLbl.Text = PrintValue("2966")
             Call Snd_Sarf_LoadFun()
             ' This selects the last loaded voucher.
-            Me.Snd_SarfBS.Position = Me.Snd_SarfBS.Count
+            Me.SandsBS.Position = Me.SandsBS.Count
             ' With no vouchers this year, the form opens straight into a new entry.
-            If Me.Snd_SarfBS.Count = 0 Then Me.BNew.PerformClick()
+            If Me.SandsBS.Count = 0 Then Me.BNew.PerformClick()
         Catch ex As Exception
             MsgBox(ex.Message, vbInformation + vbMsgBoxRight, MainAqar.Text)
         End Try
@@ -114,18 +114,18 @@ Partial Public Class SandS
     Private Sub BNew_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BNew.Click
         Try
             ' The year's highest number is read before AddNew.
-            Dim MaxSrf As String = TxtFn("Select Max(Snd_Rkm) from Snd_Sarf where Yer=" & Yer & "", False)
-            Me.Snd_SarfBS.AddNew()
+            Dim MaxSrf As String = SicUse.TxtFn("Select Max(Snd_Rkm) from Snd_Sarf where Yer=" & WorkYear & "", False)
+            Me.SandsBS.AddNew()
             Me.PayWayCB.SelectedIndex = 0
             Me.DatDP.Value = Today()
             Me.Add_New.Text = "إضافة جديد"
             ' An empty SandNoTmp marks a new voucher, while BEdt stores the current number here.
-            SandNoTmp = ""
+            SSand = ""
             Me.AmelBros.Focus()
             ThisIsReadOnly(False, True)
             ' This replaces the TxtSerial part of the highest number with that part plus one. If
             ' anything fails, numbering starts at 1.
-            Me.SandNoTx.Text = Replace(MaxSrf, TxtSerial(MaxSrf), TxtToInt(TxtSerial(MaxSrf), 0) + 1)
+            Me.SandNoTx.Text = Replace(MaxSrf, ExtractNumber(MaxSrf), ToInt(ExtractNumber(MaxSrf), 0) + 1)
         Catch
             Me.SandNoTx.Text = 1
         End Try
@@ -133,11 +133,11 @@ Partial Public Class SandS
 
     Private Sub MountTx_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MountTx.TextChanged
         Try
-            Me.MontTX.Text = NmsrTKTBID(CDbl(Me.MountTx.Text))
+            Me.MontTX.Text = NumToWords(CDbl(Me.MountTx.Text))
             If Me.BSav.Enabled = False Then
                 ' Formatting happens only outside editing, so typing isn't rewritten. Setting Text
                 ' raises this handler again.
-                Me.MountTx.Text = FormatNumber(OneSecondNumber(Me.MountTx.Text), 2)
+                Me.MountTx.Text = FormatNumber(ToDbl(Me.MountTx.Text), 2)
             End If
         Catch
             ' Non-numeric input resets the amount to 0.
@@ -145,15 +145,15 @@ Partial Public Class SandS
         End Try
     End Sub
 
-    Private Sub Tnql_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Tnql_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tnql.TextChanged
         Try
             ' With a filter active, the button offers to fetch all records again.
-            If Me.Snd_SarfBS.Filter = "" Then
+            If Me.SandsBS.Filter = "" Then
                 Me.BFind.Text = "إستعلام"
-                Me.BFind.BackColor = TBFindNam
+                Me.BFind.BackColor = NavBCol
             Else
                 Me.BFind.Text = "جلب الكل"
-                Me.BFind.BackColor = ToolBar
+                Me.BFind.BackColor = WinBCol
             End If
         Catch
 
@@ -162,7 +162,7 @@ Partial Public Class SandS
 
     Private Sub BEdt_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BEdt.Click
         Try
-            SandNoTmp = SandNoTx.Text
+            SSand = SandNoTx.Text
             ThisIsReadOnly(False, True)
             Add_New.Text = "تعديل الموجود"
             ' Pickers are checked only when a valid date is stored, so empty dates stay empty.

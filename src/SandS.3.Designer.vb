@@ -2,10 +2,10 @@ Partial Class SandS
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents ToolStripTextBox1 As System.Windows.Forms.ToolStripTextBox
-    Friend WithEvents OleDbSelectCommand1 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbInsertCommand1 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbUpdateCommand1 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbDeleteCommand1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents VillSelectCommand As System.Data.OleDb.OleDbCommand
+    Friend WithEvents VillInsertCommand As System.Data.OleDb.OleDbCommand
+    Friend WithEvents VillUpdateCommand As System.Data.OleDb.OleDbCommand
+    Friend WithEvents VillDeleteCommand As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbDataAdapter1 As System.Data.OleDb.OleDbDataAdapter
     Friend WithEvents AmelNew As System.Windows.Forms.Button
     Friend WithEvents SheqPanl As Panel
@@ -28,7 +28,7 @@ Partial Class SandS
     Friend WithEvents AmelIDTx As TextBox
     Friend WithEvents MalkBros As Button
     Friend WithEvents Botn_Bros1 As Button
-    Friend WithEvents ListsMenu As ContextMenuStrip
+    Friend WithEvents ContextMenuStrip1 As ContextMenuStrip
     Friend WithEvents Amarlst As ToolStripMenuItem
     Friend WithEvents Amar As ToolStripMenuItem
     Friend WithEvents Shaqaq As ToolStripMenuItem

@@ -2,17 +2,22 @@ Imports ZenmeRix.MainClass
 Partial Public Class SandS
     Inherits System.Windows.Forms.Form
 
-    Private ReadOnly CSand As ClssQyery
+    Private ReadOnly CSand As New ClssQyery
     Private SSand As String
     Private QrySandNew As String
     Private Res As String
+
+    ''' <summary>The text, or nullText when it is empty (a date left blank is saved as nullText).</summary>
+    Private Function IsNull(value As String, nullText As String) As String
+        If String.IsNullOrEmpty(value) Then Return nullText Else Return value
+    End Function
 
     Private Sub BSav_Click(sender As Object, e As EventArgs) Handles BSav.Click
         Try
 
             Res = AppStr.GetText(130146)
-            DatTx.Text = DatDP.Value.ToString(SqlDateFormat)
-            If SandNoTx.Text.Length < 1 Then ShowMsg(AppStr.GetText(338982), False, False, AppExit.InfoImg(), drawing.Color.Blue) : SandNoTx.Focus() : Exit Sub
+            DatTx.Text = DatDP.Value.ToString(DateFmt)
+            If SandNoTx.Text.Length < 1 Then ShowMessage(AppStr.GetText(338982), False, False, My.Resources.MsgInfo, drawing.Color.Blue) : SandNoTx.Focus() : Exit Sub
 
             If PayWayCB.Text = AppStr.GetText(155290) Then
                 BankTx.Text = ""
@@ -21,34 +26,34 @@ Partial Public Class SandS
 
             End If
             If SheqDatDP.Checked Then
-                SheqDatTx.Text = SheqDatDP.Value.ToString(SqlDateFormat)
+                SheqDatTx.Text = SheqDatDP.Value.ToString(DateFmt)
 
             Else
                 SheqDatTx.Text = ""
             End If
 
-            If NULtint(MountTx.Text) = 0 Then ShowMsg(AppStr.GetText(342748), False, False, AppExit.InfoImg(), drawing.Color.Blue) : MountTx.Focus() : Exit Sub
-            If NamTx.Text.Length < 3 Then ShowMsg(AppStr.GetText(342792), False, False, AppExit.InfoImg(), drawing.Color.Blue) : BSyana.PerformClick() : Exit Sub
-            If SandNoTx.Text <> SSand Then If Not CSand.IntFn(AppStr.GetText(342844) & SandNoTx.Text & AppStr.GetText(169704) & AqarDetID, False) < 1 Then ShowMsg(AppStr.GetText(339126), False, False, AppExit.InfoImg(), drawing.Color.Blue) : Exit Sub
+            If ToDbl(MountTx.Text) = 0 Then ShowMessage(AppStr.GetText(342748), False, False, My.Resources.MsgInfo, drawing.Color.Blue) : MountTx.Focus() : Exit Sub
+            If NamTx.Text.Length < 3 Then ShowMessage(AppStr.GetText(342792), False, False, My.Resources.MsgInfo, drawing.Color.Blue) : BSyana.PerformClick() : Exit Sub
+            If SandNoTx.Text <> SSand Then If Not CSand.IntFn(AppStr.GetText(342844) & SandNoTx.Text & AppStr.GetText(169704) & WorkYear, False) < 1 Then ShowMessage(AppStr.GetText(339126), False, False, My.Resources.MsgInfo, drawing.Color.Blue) : Exit Sub
 
-            If Not FnumArb(ComisionTx.Text, 0) > 0 Then Else ComisionTx.Text = AppStr.GetText(146022) & ComisionTx.Text
+            If Not ToDbl(ComisionTx.Text) > 0 Then Else ComisionTx.Text = AppStr.GetText(146022) & ComisionTx.Text
 
-            If FnumArb(SandIDTx.Text, 0) < 1 Then
-                Res = CSand.RunDml(AppStr.GetText(342946) & FnumArb(AqarDetID, 0) & AppStr.GetText(130120) & SandNoTx.Text & AppStr.GetText(130138), False)
+            If ToInt(SandIDTx.Text, 0) < 1 Then
+                Res = CSand.RunDml(AppStr.GetText(342946) & ToInt(WorkYear, 0) & AppStr.GetText(130120) & SandNoTx.Text & AppStr.GetText(130138), False)
                 If Res = AppStr.GetText(130146) Then Else Exit Sub
 
 
-                SandIDTx.Text = CSand.IntFn(AppStr.GetText(343048) & AqarDetID & AppStr.GetText(142824) & SandNoTx.Text & AppStr.GetText(133862), False)
+                SandIDTx.Text = CSand.IntFn(AppStr.GetText(343048) & WorkYear & AppStr.GetText(142824) & SandNoTx.Text & AppStr.GetText(133862), False)
 
 
             End If
 
-            QrySandNew = AppStr.GetText(343154) & AqarDetID & AppStr.GetText(134540) & AqarID & AppStr.GetText(343220) & SandNoTx.Text & AppStr.GetText(330190) & IsNull(DatTx.Text, AppStr.GetText(142192)) & AppStr.GetText(150660) & DatTx.Text & AppStr.GetText(343248) & NamTx.Text & AppStr.GetText(343272) & FnumArb(MoassaIDTx.Text, 0) & AppStr.GetText(318296) & FnumArb(AmelIDTx.Text, 0) & AppStr.GetText(134484) & FnumArb(AqarIDTx.Text, 0) & AppStr.GetText(184604) & AqarNoTX.Text & AppStr.GetText(150524) & AqarNamATX.Text & AppStr.GetText(318544) & TypTx.Text & FnumArb(AqarIDTx.Text, 0) & AppStr.GetText(330278) & FnumArb(MalkIDTx.Text, 0) & AppStr.GetText(343302) & PayWayCB.Text & AppStr.GetText(343330) & SheqNoTx.Text & AppStr.GetText(340046) & BankTx.Text & AppStr.GetText(340072) & IsNull(SheqDatTx.Text, AppStr.GetText(142192)) & AppStr.GetText(340102) & SheqDatTx.Text & AppStr.GetText(340136) & NULtint(MountTx.Text) & AppStr.GetText(343358) & NULtint(ComisionTx.Text) & AppStr.GetText(343388) & MoqablTx.Text & AppStr.GetText(134628) & TypTx.Text & AppStr.GetText(343416) & FnumArb(SandIDTx.Text, 0)
-            QrySandNew &= AppStr.GetText(186156) & AqarDetID & AppStr.GetText(130114) & AqarID & AppStr.GetText(130114) & FnumArb(SandIDTx.Text, 0) & AppStr.GetText(130120) & Now & AppStr.GetText(130128) & Text & AppStr.GetText(130128) & SandNoTx.Text & AppStr.GetText(129074) & DatTx.Text & AppStr.GetText(129074) & NamTx.Text & AppStr.GetText(129074) & MountTx.Text & AppStr.GetText(129074) & AqarNamATX.Text & AppStr.GetText(129074) & MoqablTx.Text & AppStr.GetText(130128) & Add_New.Text & AppStr.GetText(130138)
+            QrySandNew = AppStr.GetText(343154) & WorkYear & AppStr.GetText(134540) & BranchId & AppStr.GetText(343220) & SandNoTx.Text & AppStr.GetText(330190) & IsNull(DatTx.Text, AppStr.GetText(142192)) & AppStr.GetText(150660) & DatTx.Text & AppStr.GetText(343248) & NamTx.Text & AppStr.GetText(343272) & ToInt(MoassaIDTx.Text, 0) & AppStr.GetText(318296) & ToInt(AmelIDTx.Text, 0) & AppStr.GetText(134484) & ToInt(AqarIDTx.Text, 0) & AppStr.GetText(184604) & AqarNoTX.Text & AppStr.GetText(150524) & AqarNamATX.Text & AppStr.GetText(318544) & TypTx.Text & ToInt(AqarIDTx.Text, 0) & AppStr.GetText(330278) & ToInt(MalkIDTx.Text, 0) & AppStr.GetText(343302) & PayWayCB.Text & AppStr.GetText(343330) & SheqNoTx.Text & AppStr.GetText(340046) & BankTx.Text & AppStr.GetText(340072) & IsNull(SheqDatTx.Text, AppStr.GetText(142192)) & AppStr.GetText(340102) & SheqDatTx.Text & AppStr.GetText(340136) & ToDbl(MountTx.Text) & AppStr.GetText(343358) & ToDbl(ComisionTx.Text) & AppStr.GetText(343388) & MoqablTx.Text & AppStr.GetText(134628) & TypTx.Text & AppStr.GetText(343416) & ToInt(SandIDTx.Text, 0)
+            QrySandNew &= AppStr.GetText(186156) & WorkYear & AppStr.GetText(130114) & BranchId & AppStr.GetText(130114) & ToInt(SandIDTx.Text, 0) & AppStr.GetText(130120) & Now & AppStr.GetText(130128) & Text & AppStr.GetText(130128) & SandNoTx.Text & AppStr.GetText(129074) & DatTx.Text & AppStr.GetText(129074) & NamTx.Text & AppStr.GetText(129074) & MountTx.Text & AppStr.GetText(129074) & AqarNamATX.Text & AppStr.GetText(129074) & MoqablTx.Text & AppStr.GetText(130128) & Add_New.Text & AppStr.GetText(130138)
             Res = CSand.RunDml(QrySandNew, False)
             If Res = AppStr.GetText(130146) Then
-                RefreshData(True, False)
-                SandBindingSource.EndEdit()
+                ThisIsReadOnly(True, False)
+                SandsBS.EndEdit()
 
 
             Else
@@ -65,9 +70,9 @@ Partial Public Class SandS
     Private Sub BExt_Click(sender As Object, e As EventArgs) Handles BExt.Click
         Try
             If BExt.Text = AppStr.GetText(132728) Then
-                RefreshData(True, False)
-                SandBindingSource.CancelEdit()
-                If SandBindingSource.Count = 0 Then Me.Close()
+                ThisIsReadOnly(True, False)
+                SandsBS.CancelEdit()
+                If SandsBS.Count = 0 Then Me.Close()
 
 
             Else
@@ -86,18 +91,18 @@ Partial Public Class SandS
         Try
 
             Res = AppStr.GetText(130146)
-            ShowMsg(AppStr.GetText(343452) & SandNoTx.Text & AppStr.GetText(343512) & NamTx.Text, False, True, AppExit.DeleteImg(), Color.Red)
+            ShowMessage(AppStr.GetText(343452) & SandNoTx.Text & AppStr.GetText(343512) & NamTx.Text, False, True, My.Resources.MsgError, Color.Red)
             If DialogMsg.DialogResult() = System.Windows.Forms.DialogResult.OK Then
 
 
-                QrySandNew = AppStr.GetText(343524) & FnumArb(SandIDTx.Text, 0)
-                QrySandNew &= AppStr.GetText(186156) & AqarDetID & AppStr.GetText(130114) & AqarID & AppStr.GetText(130114) & FnumArb(SandIDTx.Text, 0) & AppStr.GetText(130120) & Now & AppStr.GetText(130128) & Text & AppStr.GetText(130128) & SandNoTx.Text & AppStr.GetText(129074) & DatTx.Text & AppStr.GetText(129074) & NamTx.Text & AppStr.GetText(129074) & MountTx.Text & AppStr.GetText(129074) & AqarNamATX.Text & AppStr.GetText(129074) & MoqablTx.Text & AppStr.GetText(180774)
+                QrySandNew = AppStr.GetText(343524) & ToInt(SandIDTx.Text, 0)
+                QrySandNew &= AppStr.GetText(186156) & WorkYear & AppStr.GetText(130114) & BranchId & AppStr.GetText(130114) & ToInt(SandIDTx.Text, 0) & AppStr.GetText(130120) & Now & AppStr.GetText(130128) & Text & AppStr.GetText(130128) & SandNoTx.Text & AppStr.GetText(129074) & DatTx.Text & AppStr.GetText(129074) & NamTx.Text & AppStr.GetText(129074) & MountTx.Text & AppStr.GetText(129074) & AqarNamATX.Text & AppStr.GetText(129074) & MoqablTx.Text & AppStr.GetText(180774)
                 Res = CSand.RunDml(QrySandNew, False)
 
                 If Res = AppStr.GetText(130146) Then
-                    SandBindingSource.RemoveCurrent()
+                    SandsBS.RemoveCurrent()
 
-                    If SandBindingSource.Count = 0 Then
+                    If SandsBS.Count = 0 Then
                         BNew.PerformClick()
 
                         Exit Sub
@@ -123,9 +128,9 @@ Partial Public Class SandS
     Private Sub BFind_Click(sender As Object, e As EventArgs) Handles BFind.Click
         Try
             If BFind.Text = AppStr.GetText(147018) Then
-                ChooseSearch(AppStr.GetText(138356), AppStr.GetText(282392), SandBindingSource, AppStr.GetText(25800), AppStr.GetText(89274), AppStr.GetText(45506), True, False, False)
+                SearchFilterSource(AppStr.GetText(138356), AppStr.GetText(282392), SandsBS, AppStr.GetText(25800), AppStr.GetText(89274), AppStr.GetText(45506), True, False, False)
             Else
-                SandBindingSource.Filter = ""
+                SandsBS.Filter = ""
             End If
 
         Catch ex As Exception
@@ -145,27 +150,27 @@ Partial Public Class SandS
                 SheqDat = Sheq_DatLb.Text
                 BankNam = BankLb.Text
             End If
-            FrmRepV.SndSarfAdapter.SelectCommand.CommandText = AppStr.GetText(284848) & SheqNo & AppStr.GetText(149840) & SheqDat & AppStr.GetText(149872) & BankNam & AppStr.GetText(149904) & AqarDetID
-            RepAmount1 = NULtint(MountTx.Text)
-            RepAmount2 = 0
+            FrmRepV.HeadrTA.SelectCommand.CommandText = AppStr.GetText(284848) & SheqNo & AppStr.GetText(149840) & SheqDat & AppStr.GetText(149872) & BankNam & AppStr.GetText(149904) & WorkYear
+            SumTotal = ToDbl(MountTx.Text)
+            SumVat = 0
 
             Dim MalkNamAqr As String = ""
-            If IniSettings.GetInteger(AppStr.GetText(141166), AppStr.GetText(211250), 0) = 0 Then
+            If AppIni.GetInteger(AppStr.GetText(141166), AppStr.GetText(211250), 0) = 0 Then
                 MalkNamAqr = ""
             Else
                 MalkNamAqr = AppStr.GetText(146718) & MalkNamATX.Text & AppStr.GetText(343598)
             End If
 
-            QrySandNew = AppStr.GetText(343628) & MainAqar.UsrNamTx.Text & AppStr.GetText(343672) & MalkNamAqr & AppStr.GetText(130120) & AqarNamATX.Text & AppStr.GetText(308198) & MontTX.Text & AppStr.GetText(343708) & FnumArb(SandIDTx.Text, 0)
+            QrySandNew = AppStr.GetText(343628) & MainAqar.UsrNamTx.Text & AppStr.GetText(343672) & MalkNamAqr & AppStr.GetText(130120) & AqarNamATX.Text & AppStr.GetText(308198) & MontTX.Text & AppStr.GetText(343708) & ToInt(SandIDTx.Text, 0)
 
-            If IniSettings.GetInteger(AppStr.GetText(211126), AppStr.GetText(211152), 0) = 0 Then
-                ShowReport(AppStr.GetText(226298), SandNoTx.Text, AppStr.GetText(2966), AppStr.GetText(343792), QrySandNew, FrmRepV.RepDataSet.Snd_Sarf, AppStr.GetText(211126), False, "", Nothing)
+            If AppIni.GetInteger(AppStr.GetText(211126), AppStr.GetText(211152), 0) = 0 Then
+                ShowReport(AppStr.GetText(226298), SandNoTx.Text, AppStr.GetText(2966), AppStr.GetText(343792), QrySandNew, FrmRepV.AqareDS.Snd_Sarf, AppStr.GetText(211126), False, "", Nothing)
             Else
-                ShowReport(AppStr.GetText(226298), SandNoTx.Text, AppStr.GetText(2966), AppStr.GetText(343820), QrySandNew, FrmRepV.RepDataSet.Snd_Sarf, AppStr.GetText(211126), False, "", Nothing)
+                ShowReport(AppStr.GetText(226298), SandNoTx.Text, AppStr.GetText(2966), AppStr.GetText(343820), QrySandNew, FrmRepV.AqareDS.Snd_Sarf, AppStr.GetText(211126), False, "", Nothing)
             End If
 
         Catch ex As Exception
-            ShowErr(ex.Message)
+            ShowReportError(ex.Message)
         End Try
     End Sub
 End Class

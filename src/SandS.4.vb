@@ -4,15 +4,15 @@ Imports ZenmeRix.Ik9euk1VLTFsdKqwSJ
 Partial Public Class SandS
     Inherits Form
 
-    Private ReadOnly nM8IQKsYO6f As ClssQyery
+    Private ReadOnly nM8IQKsYO6f As New ClssQyery
 
     Private Sub AmelBros_Click(sender As Object, e As EventArgs) Handles AmelBros.Click
         Try
-            Yh6ITS3cTP9(lJk1KNiAJ1f(154756) & ByEIJ2G4YE5, lJk1KNiAJ1f(154964), lJk1KNiAJ1f(154984))
+            ShowBrowse(lJk1KNiAJ1f(154756) & WorkYear, lJk1KNiAJ1f(154964), lJk1KNiAJ1f(154984))
             If CustBros.DialogResult = Windows.Forms.DialogResult.OK Then
                 AmelNoTX.Text = CustBros.BrosNo.Text
                 AmelNamATX.Text = CustBros.BrosNam.Text
-                AmelIDTx.Text = gg7IJJ25XRh
+                AmelIDTx.Text = SelectedCustId
                 NamTx.Text = CustBros.BrosNam.Text
             End If
         Catch ex As Exception
@@ -22,15 +22,15 @@ Partial Public Class SandS
 
     Private Sub AqarSelect(aqarTbl As String, brosCol1 As String, brosCol2 As String)
         Try
-            Yh6ITS3cTP9(lJk1KNiAJ1f(331306) & aqarTbl & lJk1KNiAJ1f(331484) & ByEIJ2G4YE5, brosCol1, brosCol2)
+            ShowBrowse(lJk1KNiAJ1f(331306) & aqarTbl & lJk1KNiAJ1f(331484) & WorkYear, brosCol1, brosCol2)
             If CustBros.DialogResult = Windows.Forms.DialogResult.OK Then
-                AqarIDTx.Text = gg7IJJ25XRh
+                AqarIDTx.Text = SelectedCustId
                 AqarNoTX.Text = CustBros.BrosNo.Text
                 AqarNamATX.Text = CustBros.BrosNam.Text
                 TypTx.Text = aqarTbl.Replace(lJk1KNiAJ1f(133862), "")
-                iQKITu1UCm4(lJk1KNiAJ1f(343848) & CustBros.BrosNam.Text, False, True, y8x3fS1tx(), Color.Blue)
+                ShowMessage(lJk1KNiAJ1f(343848) & CustBros.BrosNam.Text, False, True, My.Resources.MsgInfo, Color.Blue)
                 If DialogMsg.DialogResult = Windows.Forms.DialogResult.OK Then
-                    MalkIDTx.Text = nM8IQKsYO6f.TxtFn(lJk1KNiAJ1f(343922) & aqarTbl & lJk1KNiAJ1f(344014) & gg7IJJ25XRh, False)
+                    MalkIDTx.Text = nM8IQKsYO6f.TxtFn(lJk1KNiAJ1f(343922) & aqarTbl & lJk1KNiAJ1f(344014) & SelectedCustId, False)
                     With nM8IQKsYO6f.RunQuery(lJk1KNiAJ1f(319448) & MalkIDTx.Text, False).Rows(0)
                         MalkNoTX.Text = .Item(lJk1KNiAJ1f(8630)).ToString
                         MalkNamATX.Text = .Item(lJk1KNiAJ1f(8646)).ToString
@@ -95,7 +95,7 @@ Partial Public Class SandS
         AqarSelect(lJk1KNiAJ1f(283216), lJk1KNiAJ1f(332164), lJk1KNiAJ1f(154402))
     End Sub
 
-    Private Sub SandS_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub SandS_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         On Error Resume Next
         Select Case e.KeyCode
             Case Keys.Enter : e.SuppressKeyPress = True : SendKeys.Send(lJk1KNiAJ1f(132770))
@@ -113,22 +113,22 @@ Partial Public Class SandS
         End Select
     End Sub
 
-    Private Sub SandS_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub SandS_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
         On Error Resume Next
         Select Case Me.ActiveControl.Name
             Case lJk1KNiAJ1f(148486), lJk1KNiAJ1f(342008)
-                vXKITmrFKCh(e, lJk1KNiAJ1f(134408))
+                DigitsOnly(e, lJk1KNiAJ1f(134408))
             Case Else
         End Select
     End Sub
 
     Private Sub SheqDatDP_ValueChanged(sender As Object, e As EventArgs) Handles SheqDatDP.ValueChanged
-        SheqDatTx.Text = SheqDatDP.Value.ToString(UnHIJ0oCD5G)
+        SheqDatTx.Text = SheqDatDP.Value.ToString(DateFmt)
     End Sub
 
     Private Sub MountTx_Validated(sender As Object, e As EventArgs) Handles MountTx.Validated
         On Error Resume Next
-        MountTx.Text = FormatNumber(QOmIT2SrgwF(MountTx.Text), 2)
+        MountTx.Text = FormatNumber(ToDbl(MountTx.Text), 2)
     End Sub
 
     Private Sub AmelNew_Click(sender As Object, e As EventArgs) Handles AmelNew.Click
@@ -139,11 +139,11 @@ Partial Public Class SandS
     Private Sub PayWayCB_TextChanged(sender As Object, e As EventArgs) Handles PayWayCB.TextChanged
         On Error Resume Next
         If PayWayCB.Text = lJk1KNiAJ1f(155290) Then
-            XX5IRDj3cOO(False)
+            Me_ReadOnly(False)
         Else
             SheqNoLb.Text = PayWayCB.Text & lJk1KNiAJ1f(341620)
             Sheq_DatLb.Text = lJk1KNiAJ1f(341634) & PayWayCB.Text & lJk1KNiAJ1f(341654)
-            XX5IRDj3cOO(True)
+            Me_ReadOnly(True)
             SheqDatDP.Checked = True
         End If
     End Sub
@@ -152,8 +152,8 @@ Partial Public Class SandS
         Try
             Dim frm As New Bank
             frm.ShowDialog()
-            RahnAqarDs1.Bank.Rows.Clear()
-            BankTableAdapter.Fill(RahnAqarDs1.Bank)
+            ZenmeRixDataSet.Bank.Rows.Clear()
+            BanksTableAdapter.Fill(ZenmeRixDataSet.Bank)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + vbMsgBoxRight, MainAqar.Text)
         End Try
@@ -162,7 +162,7 @@ Partial Public Class SandS
     Private Sub ComisionTx_TextChanged(sender As Object, e As EventArgs) Handles ComisionTx.TextChanged
         Try
             If BSav.Enabled = False Then
-                ComisionTx.Text = FormatNumber(QOmIT2SrgwF(ComisionTx.Text), 2)
+                ComisionTx.Text = FormatNumber(ToDbl(ComisionTx.Text), 2)
             End If
         Catch ex As Exception
             ComisionTx.Text = 0
@@ -171,15 +171,15 @@ Partial Public Class SandS
 
     Private Sub ComisionTx_Validated(sender As Object, e As EventArgs) Handles ComisionTx.Validated
         On Error Resume Next
-        ComisionTx.Text = FormatNumber(QOmIT2SrgwF(ComisionTx.Text), 2)
+        ComisionTx.Text = FormatNumber(ToDbl(ComisionTx.Text), 2)
     End Sub
 
 
     Private Sub MalkBros_Click(sender As Object, e As EventArgs) Handles MalkBros.Click
         Try
-            Yh6ITS3cTP9(lJk1KNiAJ1f(154512) & ByEIJ2G4YE5, lJk1KNiAJ1f(154712), lJk1KNiAJ1f(154730))
+            ShowBrowse(lJk1KNiAJ1f(154512) & WorkYear, lJk1KNiAJ1f(154712), lJk1KNiAJ1f(154730))
             If CustBros.DialogResult = Windows.Forms.DialogResult.OK Then
-                MalkIDTx.Text = gg7IJJ25XRh
+                MalkIDTx.Text = SelectedCustId
                 MalkNoTX.Text = CustBros.BrosNo.Text
                 MalkNamATX.Text = CustBros.BrosNam.Text
                 AmelIDTx.Text = 0
@@ -202,24 +202,24 @@ Partial Public Class SandS
     Private Sub Botn_Bros1_Click(sender As Object, e As EventArgs) Handles Botn_Bros1.Click
         Try
             Botn_Bros1.BackColor = SystemColors.ControlDarkDark
-            Og6FPueg1S0.Show(Botn_Bros1, 28, 24)
+            ContextMenuStrip1.Show(Botn_Bros1, 28, 24)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + vbMsgBoxRight, MainAqar.Text)
         End Try
     End Sub
 
-    Private Sub BrosMenu_Closed(sender As Object, e As ToolStripDropDownClosedEventArgs)
-        Botn_Bros1.BackColor = CraIJERtZBY
+    Private Sub BrosMenu_Closed(sender As Object, e As ToolStripDropDownClosedEventArgs) Handles ContextMenuStrip1.Closed
+        Botn_Bros1.BackColor = HeaderColor
     End Sub
 
     Private Sub SetShownRows(rowCount As Integer)
         Try
-            aP4IJMm0OkN.WriteString(lJk1KNiAJ1f(171472), lJk1KNiAJ1f(2966), l0OITBmKRam(rowCount, 0))
-            Using waitFrm As New WaitForm(AddressOf PqlIRgOOcna)
+            AppIni.WriteString(lJk1KNiAJ1f(171472), lJk1KNiAJ1f(2966), ToInt(rowCount, 0))
+            Using waitFrm As New WaitForm(AddressOf Snd_Sarf_LoadFun)
                 waitFrm.ShowDialog(Me)
             End Using
-            ViowRowLbl.Text = dx2IJZkj7j5(lJk1KNiAJ1f(2966))
-            NV5FDtZhT2H.MoveLast()
+            ViowRowLbl.Text = PrintValue(lJk1KNiAJ1f(2966))
+            SandsBS.MoveLast()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + vbMsgBoxRight, MainAqar.Text)
         End Try

@@ -3,11 +3,11 @@ Partial Class SandS
 
     Private Sub BSyana_Click(sender As Object, e As EventArgs) Handles BSyana.Click
         Try
-            SearchCustOwn("Name,ICODE", "*", "")
+            ShowBrowse("Name,ICODE", "*", "")
             ' Fields change only if the lookup closed with OK; a cancelled lookup leaves the
             ' current code and name untouched.
             If CustBros.DialogResult = DialogResult.OK Then
-                MoassaIDTx.Text = CodeRo
+                MoassaIDTx.Text = SelectedCustId
                 NamTx.Text = CustBros.BrosNam.Text
             End If
         Catch ex As Exception
@@ -18,10 +18,15 @@ Partial Class SandS
 
     Private Sub ComisionTx_MouseHover(sender As Object, e As EventArgs) Handles ComisionTx.MouseHover
         On Error Resume Next
-        ToolTip.SetToolTip(ComisionTx, "النسبة بالمائة")
+        ToolTip1.SetToolTip(ComisionTx, "النسبة بالمائة")
+    End Sub
+
+    Private Sub AqarKodLabel_MouseHover(sender As Object, e As EventArgs)
+        On Error Resume Next
+        ToolTip1.SetToolTip(CType(sender, Label), CType(sender, Label).Text)
     End Sub
 
     Private Sub TSMAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSMAll.Click
-        ContMnu(0)
+        SetShownRows(0)
     End Sub
 End Class

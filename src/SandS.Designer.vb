@@ -399,7 +399,7 @@ Partial Class SandS
         'SandsBS
         '
         Me.SandsBS.AllowNew = True
-        Me.SandsBS.DataMember = "Sands"
+        Me.SandsBS.DataMember = "Snd_Sarf"
         Me.SandsBS.DataSource = Me.ZenmeRixDataSet
         Me.SandsBS.Sort = ""
         '
@@ -1041,7 +1041,7 @@ Partial Class SandS
         '
         'BankBS
         '
-        Me.BankBS.DataMember = "Banks"
+        Me.BankBS.DataMember = "Bank"
         Me.BankBS.DataSource = Me.ZenmeRixDataSet
         '
         'BanksTableAdapter

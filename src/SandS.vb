@@ -9,7 +9,7 @@ Partial Public Class SandS
     ''' The BindingSource holds the current position. Every control bound through it shows the row
     ''' at that position, so changing Position moves them all together.
     ''' </summary>
-    Friend WithEvents Snd_SarfBS As System.Windows.Forms.BindingSource
+    Friend WithEvents SandsBS As System.Windows.Forms.BindingSource
     ''' <summary>
     ''' Edits made through the bindings stay in this in-memory DataSet until an adapter's Update
     ''' sends them to the database.
@@ -20,13 +20,13 @@ Partial Public Class SandS
     ''' state. If a changed row needs a command that is not set, Update throws instead of skipping
     ''' the row.
     ''' </summary>
-    Friend WithEvents Snd_SarfTA As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents VillTableAdapter As System.Data.OleDb.OleDbDataAdapter
     Friend WithEvents BankBS As System.Windows.Forms.BindingSource
-    Friend WithEvents BankTA As System.Data.OleDb.OleDbDataAdapter
-    Friend WithEvents OleDbDeleteCommand4 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbInsertCommand4 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbSelectCommand4 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbUpdateCommand4 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents BanksTableAdapter As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents DeletCommand As System.Data.OleDb.OleDbCommand
+    Friend WithEvents InsertCommand As System.Data.OleDb.OleDbCommand
+    Friend WithEvents SelectCommand As System.Data.OleDb.OleDbCommand
+    Friend WithEvents UpdateCommand As System.Data.OleDb.OleDbCommand
     Friend WithEvents CMmore As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents MazraLst As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AradyLst As System.Windows.Forms.ToolStripMenuItem
@@ -53,7 +53,7 @@ Partial Public Class SandS
     ''' ReadOnly means SicUse can be assigned only in its declaration or in a constructor of this
     ''' class. An assignment anywhere else will not compile. Until it is assigned, it holds Nothing.
     ''' </summary>
-    ReadOnly SicUse As ClssQyery
+    ReadOnly SicUse As New ClssQyery
     ''' <summary>
     ''' These Dim fields are private to the form and start as Nothing. Code that reads them before
     ''' they are set gets Nothing.

@@ -9,7 +9,7 @@ Partial Public Class Shaqaqe
     Public idshaq As String = ""
 
     Public Sub New()
-        NOMIf1UEONh()
+        InitializeComponent
     End Sub
 
     'Form overrides dispose to clean up the component list.
@@ -17,8 +17,8 @@ Partial Public Class Shaqaqe
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         Try
             ' Components are skipped when this is called from the finalizer.
-            If disposing AndAlso S08IfeK44bu IsNot Nothing Then
-                S08IfeK44bu.Dispose()
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
             End If
         Finally
             ' Base disposal sits in Finally so it still runs if disposing the components throws.

@@ -3,9 +3,10 @@ Imports System.Data.SqlClient
 
 Partial Public Class Shaqaqe
     Inherits System.Windows.Forms.Form
+    Private ReadOnly OpenFileDialog1 As New OpenFileDialog
 
     '-------------------------------------------------
-    Private ReadOnly Qr As ClssQyery
+    Private ReadOnly Qr As New ClssQyery
     Dim NewFlg As String
     Dim AsasTxt As String
     Dim CodTxt As String
@@ -14,16 +15,16 @@ Partial Public Class Shaqaqe
         Try
 
             ' Close does not end this call, so the remaining controls are still set.
-            If Not Permisions.Contains("TGdadAqar") Then Close()
+            If Not SettForm.SignAqar.Contains("TGdadAqar") Then Close()
             ' Without TGdaddirct these buttons are not touched and keep their current state.
-            If Permisions.Contains("TGdaddirct") Then BNew.Enabled = Vew
-            If Permisions.Contains("TGdaddirct") Then BEdt.Enabled = Vew
-            If Permisions.Contains("TGdaddirct") Then BDelt.Enabled = Vew
-            If Permisions.Contains("TGdaddirct") Then
+            If SettForm.SignAqar.Contains("TGdaddirct") Then BNew.Enabled = Vew
+            If SettForm.SignAqar.Contains("TGdaddirct") Then BEdt.Enabled = Vew
+            If SettForm.SignAqar.Contains("TGdaddirct") Then BDelt.Enabled = Vew
+            If SettForm.SignAqar.Contains("TGdaddirct") Then
                 BFind.Enabled = Vew
                 Tnql.Enabled = Vew
             End If
-            If Permisions.Contains("TGdaddirct") Then BPrnt.Enabled = Vew
+            If SettForm.SignAqar.Contains("TGdaddirct") Then BPrnt.Enabled = Vew
             BSav.Enabled = Edt
             BReport.Enabled = Vew
             MalkNew.Enabled = Edt
@@ -70,13 +71,13 @@ Partial Public Class Shaqaqe
             If Vew = True Then
                 OpenFileDialog1.Filter = ""
             Else
-                OpenFileDialog1.Filter = "جميع الملفات ( * ) |*|Images (*.jpg)|*.jpg" & IntVal(CountryCb.SelectedValue, 0) & ""
+                OpenFileDialog1.Filter = "جميع الملفات ( * ) |*|Images (*.jpg)|*.jpg" & ToInt(CountryCb.SelectedValue, 0) & ""
             End If
             CityCb.SelectedValue = m
             ' The AsasCB text is saved before the table is refilled and restored afterwards.
             AsasTxt = AsasCB.Text
-            AqarDataSet.Shaqaqe.Rows.Clear()
-            ShaqaqeTableAdapter.Fill(AqarDataSet.Shaqaqe)
+            ZenmeRixDataSet.Shaqaqe.Rows.Clear()
+            OleDbDataAdapter2.Fill(ZenmeRixDataSet.Shaqaqe)
 
             AsasCB.Text = AsasTxt
         Catch ex As Exception
@@ -88,15 +89,15 @@ Partial Public Class Shaqaqe
         Try
             ' Reads the highest unit number for this owner and year before AddNew, since the new
             ' row starts with empty bound fields.
-            Dim A As String = Qr.TxtFn("SELECT Max(AqarNo) FROM Shaqaqe WHERE (CmpCod = '" & IntVal(AmaerIDTx.Text, 0) & "') AND (YrCode = '" & YrCode & "')", False)
+            Dim A As String = Qr.TxtFn("SELECT Max(AqarNo) FROM Shaqaqe WHERE (CmpCod = '" & ToInt(AmaerIDTx.Text, 0) & "') AND (YrCode = '" & WorkYear & "')", False)
             ' Area, rent and owner code are held here and written back after AddNew, so the new
             ' unit keeps the current screen's values.
-            Dim B As Double = DblVal(EgarPricTx.Text)   'إيجار فعلي
-            Dim C As Double = DblVal(MesahTx.Text)   'متر
-            Dim D As Integer = IntVal(AmaerIDTx.Text, 0)   'كود المالك
+            Dim B As Double = ToDbl(EgarPricTx.Text)   'إيجار فعلي
+            Dim C As Double = ToDbl(MesahTx.Text)   'متر
+            Dim D As Integer = ToInt(AmaerIDTx.Text, 0)   'كود المالك
             '=================
             CodTxt = ""
-            ShaqaqeBindingSource.AddNew()
+            TasgelAqarBindingSource.AddNew()
 
             '========================================
             AqarStatCB.Text = "ايجار" 'ايجار فعلي
@@ -114,7 +115,7 @@ Partial Public Class Shaqaqe
 
             ' Only the numeric part is raised by one and any text around it is kept. If ExtractNum
             ' gives 12 from "A12", the new number is "A13".
-            AqarNoTx.Text = Replace(A, ExtractNum(A), IntVal(ExtractNum(A), 0) + 1)
+            AqarNoTx.Text = Replace(A, ExtractNumber(A), ToInt(ExtractNumber(A), 0) + 1)
         Catch ex As Exception
             ' Any failure in the steps above leaves the new unit numbered 1.
             AqarNoTx.Text = 1
@@ -125,9 +126,9 @@ Partial Public Class Shaqaqe
     Private Sub MoagrahCB_CheckedChanged(sender As Object, e As EventArgs) Handles MoagrahCB.CheckedChanged
         Try
             If MoagrahCB.Checked = True Then
-                ShDAqarMocwld(True)
+                SetAkdState(True)
             Else
-                ShDAqarMocwld(False)
+                SetAkdState(False)
             End If
 
         Catch ex As Exception
@@ -136,9 +137,9 @@ Partial Public Class Shaqaqe
     End Sub
     Private Sub MalkBros_Click(sender As Object, e As EventArgs) Handles MalkBros.Click
         Try
-            CustBrowse("Where CmpCod = '" & YrCode, "", "MstagryTbl")
+            ShowBrowse("Where CmpCod = '" & WorkYear, "", "MstagryTbl")
             If CustBros.DialogResult = System.Windows.Forms.DialogResult.OK Then
-                AmaerIDTx.Text = CustID
+                AmaerIDTx.Text = SelectedCustId
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
@@ -161,11 +162,11 @@ Partial Public Class Shaqaqe
         Try
             If BExt.Text = "الغاء" Then
                 ' Discards the pending new or edited row and returns to view mode.
-                ShaqaqeBindingSource.CancelEdit()
+                TasgelAqarBindingSource.CancelEdit()
                 LockForm(True, False)
 
                 ' With no records left there is nothing to view, so the form closes.
-                If ShaqaqeBindingSource.Count = 0 Then Me.Close()
+                If TasgelAqarBindingSource.Count = 0 Then Me.Close()
             Else
                 Me.Close()
             End If
@@ -176,7 +177,7 @@ Partial Public Class Shaqaqe
     End Sub
     ''-------------------------------------------------
     '***  Handel Key down   ****'
-    Private Sub HandelKeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub HandelKeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         ' Any error raised by a shortcut is ignored.
         On Error Resume Next
         Select Case e.KeyCode

@@ -1,25 +1,26 @@
 Partial Public Class Shaqaqe
     Inherits System.Windows.Forms.Form
+    Private ReadOnly OpenImgDlg As New OpenFileDialog
 
-    Private ReadOnly Qyery As ClssQyery
+    Private ReadOnly Qyery As New ClssQyery
     Dim sQyery, Result As String
 
     Private Sub BDelt_Click(sender As Object, e As EventArgs) Handles BDelt.Click
         Try
             ' Result starts as "Done" so it has a value when the user declines.
             Result = "Done"
-            clsRgster.MsgDlg("هل أنت متأكد من حذف السجلات التالية ؟؟ " & vbCrLf & vbCrLf & "العمارة   :  " & AmarNamTx.Text & vbCrLf & "الشقة : " & AsasCB.Text & "   " & AqarNoTx.Text, False, True, ZenmeRix.SMsgType.YN, Color.Red)
+            ShowMessage("هل أنت متأكد من حذف السجلات التالية ؟؟ " & vbCrLf & vbCrLf & "العمارة   :  " & AmarNamTx.Text & vbCrLf & "الشقة : " & AsasCB.Text & "   " & AqarNoTx.Text, False, True, My.Resources.MsgError, Color.Red)
             ' Only an OK answer on the shared DialogMsg form goes on to delete.
             If My.Forms.DialogMsg.DialogResult = Windows.Forms.DialogResult.OK Then
                 ' The Company_ID condition limits the delete to the current company's apartment. A
                 ' non-numeric ID becomes 0.
-                sQyery = "Delete From Shaqaqe Where Shaqa_ID = " & clsRgster.GetNumber(AqarIDTx.Text, 0) & " AND Company_ID = " & clsRgster.Company_ID
+                sQyery = "Delete From Shaqaqe Where Shaqa_ID = " & ToInt(AqarIDTx.Text, 0) & " AND Company_ID = " & BranchId
                 Result = Qyery.RunDml(sQyery, False)
-                If Result = "Done" Then
+                If Result = "Record(s) Updated" Then
                     ' The row leaves the binding only after the database delete reports "Done".
-                    bind.RemoveCurrent()
+                    TasgelAqarBindingSource.RemoveCurrent()
                     ' When the last apartment is gone, the form switches to a new record.
-                    If bind.Count = 0 Then BNew.PerformClick()
+                    If TasgelAqarBindingSource.Count = 0 Then BNew.PerformClick()
                 Else
                     MsgBox(Result, MsgBoxStyle.MsgBoxRight Or MsgBoxStyle.Information, My.Forms.MainAqar.Text)
                 End If
@@ -33,9 +34,9 @@ Partial Public Class Shaqaqe
         Try
             ' The album form reads these shared clsRgster fields, so they are set before it is
             ' created.
-            clsRgster.AqarNo = clsRgster.GetNumber(AqarIDTx.Text, 0)
-            clsRgster.Shaqa = "Shaqaqe"
-            clsRgster.MalkName = clsRgster.GetNumber(MalkIDTx.Text, 0)
+            ItemID = ToInt(AqarIDTx.Text, 0)
+            TypID = "Shaqaqe"
+            MalkID = ToInt(MalkIDTx.Text, 0)
             Dim Report_Viewer As New AlbumAll
             Report_Viewer.ShowDialog()
         Catch ex As Exception
@@ -46,7 +47,7 @@ Partial Public Class Shaqaqe
     Private Sub ValidaterGetFormat(ByVal sender As Object, ByVal e As EventArgs) Handles SomPricTx.Validated
         ' If formatting fails, the text stays as typed.
         On Error Resume Next
-        SomPricTx.Text = FormatNumber(clsRgster.GetFormated(SomPricTx.Text), 2)
+        SomPricTx.Text = FormatNumber(ToDbl(SomPricTx.Text), 2)
     End Sub
 
     Private Sub MalkNew_Click(sender As Object, e As EventArgs) Handles MalkNew.Click
@@ -54,7 +55,7 @@ Partial Public Class Shaqaqe
             Dim AmaerFrm As New Amaer
             AmaerFrm.ShowDialog()
             ' Buildings are reloaded after the dialog closes so one added there can be chosen.
-            AmaerAdapter.Fill(AqarDataSet.Amaer)
+            OleDbDataAdapter5.Fill(ZenmeRixDataSet.Amaer)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight Or MsgBoxStyle.Information, My.Forms.MainAqar.Text)
         End Try
@@ -64,18 +65,18 @@ Partial Public Class Shaqaqe
     Private Sub SomPricTx_TextChanged(sender As Object, e As EventArgs) Handles SomPricTx.TextChanged
         Try
             ' The text is only reformatted while not editing, so typing is not disturbed.
-            If BSav.Enabled = False Then SomPricTx.Text = FormatNumber(clsRgster.GetFormated(SomPricTx.Text), 2)
+            If BSav.Enabled = False Then SomPricTx.Text = FormatNumber(ToDbl(SomPricTx.Text), 2)
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub BLoction_Click(sender As Object, e As EventArgs) Handles BLoction.Click
-        clsRgster.GetLocation(LoctionTx)
+        SelectMapLocation(LoctionTx)
 
     End Sub
 
     Private Sub BLoction1_Click(sender As Object, e As EventArgs) Handles BLoction1.Click
-        clsRgster.GetAdress(AdresATx, CityCb, CountryCb)
+        OpenMap(AdresATx, CityCb, CountryCb)
     End Sub
 
     Private Sub CountryCb_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles CountryCb.SelectionChangeCommitted
@@ -112,46 +113,46 @@ Partial Public Class Shaqaqe
 
     Private Sub FillShaqaqe()
         ' Clearing first keeps a refill from adding the same rows again.
-        AqarDataSet.Shaqaqe.Rows.Clear()
-        ShaqaqeAdapter.SelectCommand.Connection = clsRgster.WDataConn
+        ZenmeRixDataSet.Shaqaqe.Rows.Clear()
+        OleDbDataAdapter2.SelectCommand.Connection = Conn
         ' idshaq is appended as it stands after the Company_ID condition, so it must be empty or
         ' start with its own " AND ...".
-        ShaqaqeAdapter.SelectCommand.CommandText = "Select * From " & clsRgster.TableName("Shaqaqe") & " Where Company_ID = " & clsRgster.Company_ID & idshaq
-        ShaqaqeAdapter.Fill(AqarDataSet.Shaqaqe)
+        OleDbDataAdapter2.SelectCommand.CommandText = "Select * From " & TopRowsSql("Shaqaqe") & " Where Company_ID = " & BranchId & idshaq
+        OleDbDataAdapter2.Fill(ZenmeRixDataSet.Shaqaqe)
 
     End Sub
 
-    Private Sub Shaqaqe_Load(sender As Object, e As EventArgs)
+    Private Sub Shaqaqe_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            AqarDataSet.Amaer.Rows.Clear()
-            AmaerAdapter.SelectCommand.Connection = clsRgster.WDataConn
-            CountryAdapter.SelectCommand.Connection = clsRgster.WDataConn
-            CitisAdapter.SelectCommand.Connection = clsRgster.WDataConn
-            AmaerAdapter.SelectCommand.CommandText = "Select * From Amaer"
-            CitisAdapter.SelectCommand.CommandText = "Select Citis_ID , Citis_Name From Citis Order by Citis_Name"
-            CountryAdapter.SelectCommand.CommandText = "Select Country_ID , Country_Name from Country order by Country_Name"
-            CompanyAdapter.SelectCommand.Connection = clsRgster.WDataConn
-            CompanyAdapter.SelectCommand.CommandText = "Select Comp_ID  from Company"
-            CountryAdapter.Fill(AqarDataSet.Countries)
-            CitisAdapter.Fill(AqarDataSet.Cities)
-            AmaerAdapter.Fill(AqarDataSet.Amaer)
+            ZenmeRixDataSet.Amaer.Rows.Clear()
+            OleDbDataAdapter5.SelectCommand.Connection = Conn
+            OleDbDataAdapter3.SelectCommand.Connection = Conn
+            OleDbDataAdapter4.SelectCommand.Connection = Conn
+            OleDbDataAdapter5.SelectCommand.CommandText = "Select * From Amaer"
+            OleDbDataAdapter4.SelectCommand.CommandText = "Select Citis_ID , Citis_Name From Citis Order by Citis_Name"
+            OleDbDataAdapter3.SelectCommand.CommandText = "Select Country_ID , Country_Name from Country order by Country_Name"
+            OleDbDataAdapter1.SelectCommand.Connection = Conn
+            OleDbDataAdapter1.SelectCommand.CommandText = "Select Comp_ID  from Company"
+            OleDbDataAdapter3.Fill(ZenmeRixDataSet.Countries)
+            OleDbDataAdapter4.Fill(ZenmeRixDataSet.Cities)
+            OleDbDataAdapter5.Fill(ZenmeRixDataSet.Amaer)
             BNew.Enabled = False
             BEdt.Enabled = False
             BDelt.Enabled = False
             BFind.Enabled = False
             Tnql.Enabled = False
             BPrnt.Enabled = False
-            ViowRowLbl.Text = clsRgster.CountRow("Shaqaqe")
+            ViowRowLbl.Text = PrintValue("Shaqaqe")
             FillShaqaqe()
-            SetControls(True, False)
+            LockForm(True, False)
             ' The rented-state controls follow the loaded checkbox.
-            If MoagrahCB.Checked = True Then Moagrah(True) Else Moagrah(False)
+            If MoagrahCB.Checked = True Then SetAkdState(True) Else SetAkdState(False)
             ' With no apartments the form opens ready for a new one.
-            If bind.Count = 0 Then BNew.PerformClick() Else bind.Position = bind.Count
-            TaxEgarLb.Text = "الضريبة الكلية " & clsRgster.TaxVAT & " %"
+            If TasgelAqarBindingSource.Count = 0 Then BNew.PerformClick() Else TasgelAqarBindingSource.Position = TasgelAqarBindingSource.Count
+            TaxEgarLb.Text = "الضريبة الكلية " & VatPercent & " %"
             ' Before-tax rent for the first record shown is derived the same way as in
             ' EgarPricTx_TextChanged.
-            EgarNoTaxTx.Text = FormatNumber(clsRgster.GetFormated(EgarPricTx.Text) - clsRgster.GetFormated(VatTaxTx.Text), 2)
+            EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarPricTx.Text) - ToDbl(VatTaxTx.Text), 2)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight Or MsgBoxStyle.Information, My.Forms.MainAqar.Text)
         End Try
@@ -159,7 +160,7 @@ Partial Public Class Shaqaqe
 
     Private Sub AmaerIDTx_TextChanged(sender As Object, e As EventArgs) Handles AmaerIDTx.TextChanged
         ' This shows only the current apartment's building. Non-numeric text filters on 0.
-        AmaerBind.Filter = "Amaer_ID = " & clsRgster.GetNumber(AmaerIDTx.Text, 0)
+        MalkBindingSource.Filter = "Amaer_ID = " & ToInt(AmaerIDTx.Text, 0)
 
     End Sub
 
@@ -181,9 +182,9 @@ Partial Public Class Shaqaqe
             ' to two decimals. Setting Text here raises this handler again, and that pass gives
             ' the same string.
             If BSav.Enabled = False Then
-                EgarPricTx.Text = FormatNumber(clsRgster.GetFormated(EgarPricTx.Text), 2)
+                EgarPricTx.Text = FormatNumber(ToDbl(EgarPricTx.Text), 2)
                 ' Before-tax rent is the rent minus VAT: 1150.00 - 150.00 = 1000.00.
-                EgarNoTaxTx.Text = FormatNumber(clsRgster.GetFormated(EgarPricTx.Text) - clsRgster.GetFormated(VatTaxTx.Text), 2)
+                EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarPricTx.Text) - ToDbl(VatTaxTx.Text), 2)
             End If
         Catch ex As Exception
         End Try
@@ -191,7 +192,7 @@ Partial Public Class Shaqaqe
 
     Private Sub EgarPricTx_Validated(sender As Object, e As EventArgs) Handles EgarPricTx.Validated
         On Error Resume Next
-        EgarPricTx.Text = FormatNumber(clsRgster.GetFormated(EgarPricTx.Text), 2)
+        EgarPricTx.Text = FormatNumber(ToDbl(EgarPricTx.Text), 2)
 
     End Sub
 
@@ -199,15 +200,15 @@ Partial Public Class Shaqaqe
 
         Try
             If BSav.Enabled = False Then
-                EgarNoTaxTx.Text = FormatNumber(clsRgster.GetFormated(EgarNoTaxTx.Text), 2)
+                EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text), 2)
             Else
                 ' In edit mode VAT is the before-tax rent times TaxVAT percent: 1000.00 at 15
                 ' gives 150.00. Setting VatTaxTx raises its TextChanged, which already sums the
                 ' rent, so this must run before the line below reads VatTaxTx.
-                VatTaxTx.Text = FormatNumber(clsRgster.GetFormated(CDbl(EgarNoTaxTx.Text) * (clsRgster.TaxVAT / 100)), 2)
+                VatTaxTx.Text = FormatNumber(ToDbl(CDbl(EgarNoTaxTx.Text) * (VatPercent / 100)), 2)
                 ' Rent is before-tax rent plus VAT: 1000.00 + 150.00 = 1150.00. In edit mode
                 ' EgarPricTx_TextChanged does nothing, so this does not loop back.
-                EgarPricTx.Text = FormatNumber(clsRgster.GetFormated(EgarNoTaxTx.Text) + clsRgster.GetFormated(VatTaxTx.Text), 2)
+                EgarPricTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text) + ToDbl(VatTaxTx.Text), 2)
             End If
         Catch ex As Exception
         End Try
@@ -215,15 +216,15 @@ Partial Public Class Shaqaqe
 
     Private Sub EgarNoTaxTx_Validated(sender As Object, e As EventArgs) Handles EgarNoTaxTx.Validated
         On Error Resume Next
-        EgarNoTaxTx.Text = FormatNumber(clsRgster.GetFormated(EgarNoTaxTx.Text), 2)
+        EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text), 2)
     End Sub
 
     Private Sub VatTaxTx_TextChanged(sender As Object, e As EventArgs) Handles VatTaxTx.TextChanged
         Try
             If BSav.Enabled = False Then
-                VatTaxTx.Text = FormatNumber(clsRgster.GetFormated(VatTaxTx.Text), 2)
+                VatTaxTx.Text = FormatNumber(ToDbl(VatTaxTx.Text), 2)
             Else
-                EgarPricTx.Text = FormatNumber(clsRgster.GetFormated(EgarNoTaxTx.Text) + clsRgster.GetFormated(VatTaxTx.Text), 2)
+                EgarPricTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text) + ToDbl(VatTaxTx.Text), 2)
             End If
         Catch ex As Exception
         End Try
@@ -231,7 +232,7 @@ Partial Public Class Shaqaqe
 
     Private Sub VatTaxTx_Validated(sender As Object, e As EventArgs) Handles VatTaxTx.Validated
         On Error Resume Next
-        VatTaxTx.Text = FormatNumber(clsRgster.GetFormated(VatTaxTx.Text), 2)
+        VatTaxTx.Text = FormatNumber(ToDbl(VatTaxTx.Text), 2)
     End Sub
 
 End Class

@@ -1,7 +1,9 @@
 Partial Public Class Shaqaqe
     Inherits System.Windows.Forms.Form
 
-    Private ReadOnly Qry As ClssQyery
+    Private ReadOnly Qry As New ClssQyery
+    ' Type code of this kind of property, as MnSerch names it (Case "2914" opens ShaqaqeDGV).
+    Private Const TypTabNo As Integer = 2914
 
     Private Sub SetAkdState(IsAkd As Boolean)
         ' With no matching case, BnText and RaqmText stay Nothing, so both captions are cleared.
@@ -52,26 +54,26 @@ Partial Public Class Shaqaqe
             ' Only when no contract exists is the new one prefilled with this property's and
             ' owner's data, VAT and rent.
             If Not MoagrahCB.Checked Then
-                FrmEgar.typidx = ClssFrm.BtnTypIdx(AqdEgar)
-                ClssFrm.AkodFromAqar = True
-                FrmEgar.AqarIdAkod = ClssFrm.ValNum(AqarIDTx.Text, 0)
+                FrmEgar.typidx = CalendarIndex(AqdEgar)
+                PresetAkod = True
+                FrmEgar.AqarIdAkod = ToInt(AqarIDTx.Text, 0)
                 FrmEgar.TypAkod = "0"
                 FrmEgar.AqarNoAkod = AqarNoTx.Text
                 FrmEgar.AqarNamAkod = AmarNamTx.Text & " - " & AsasCB.Text & " - " & AqarNoTx.Text
                 ' Built as type, then ID, then "&"; for example TypAkod "0" and property ID 12
                 ' give "012&".
                 FrmEgar.AqarIdMultiAkod = FrmEgar.TypAkod & CStr(FrmEgar.AqarIdAkod) & "&"
-                FrmEgar.MalkIdAkod = ClssFrm.ValNum(MalkIDTx.Text, 0)
+                FrmEgar.MalkIdAkod = ToInt(MalkIDTx.Text, 0)
                 FrmEgar.MalkNoAkod = MalkNoTx.Text
                 FrmEgar.MalkNamAkod = MalkNamATx.Text
                 FrmEgar.MultiAkod = 1
-                FrmEgar.VatTaxAkod = ClssFrm.ValDbl(VatTaxTx.Text)
-                FrmEgar.PricEgarAkod = ClssFrm.ValDbl(EgarPricTx.Text)
+                FrmEgar.VatTaxAkod = ToDbl(VatTaxTx.Text)
+                FrmEgar.PricEgarAkod = ToDbl(EgarPricTx.Text)
             End If
             FrmEgar.ShowDialog()
             ' The dialog may have created or removed a contract, so the state is re-read from Tab
             ' and not kept from before it opened.
-            Dim Rras As String = Qry.TxtFn("Select AqarIdTab,YearTab from Tab where TypTab=" & CStr(ClssFrm.TypTabNo) & " and AqarIdTab=" & CStr(ClssFrm.ValNum(AqarIDTx.Text, 0)) & " and KasemTab > 0", False)
+            Dim Rras As String = Qry.TxtFn("Select AqarIdTab,YearTab from Tab where TypTab=" & CStr(TypTabNo) & " and AqarIdTab=" & CStr(ToInt(AqarIDTx.Text, 0)) & " and KasemTab > 0", False)
             ' Any non-empty result counts as an existing contract, and the returned text becomes
             ' the shown number.
             If Trim(Rras).Length > 0 Then
@@ -98,13 +100,13 @@ Partial Public Class Shaqaqe
         Try
             ' The row count is saved before reloading, because the reload and the row label read
             ' it back; 0 means all rows.
-            ClssFrm.IniSet.WriteString("BntTyp", "0", CStr(ClssFrm.ValNum(CStr(i), 0)))
-            Using F As New WaitForm(AddressOf LoadAqarRows)
+            AppIni.WriteString("BntTyp", "0", CStr(ToInt(CStr(i), 0)))
+            Using F As New WaitForm(AddressOf FillShaqaqe)
                 F.ShowDialog(Me)
             End Using
-            ViowRowLbl.Text = ClssFrm.ViewRowTxt("0")
+            ViowRowLbl.Text = PrintValue("0")
             ' After the reload, the last row is selected.
-            AqarTableBindingSource.MoveLast()
+            TasgelAqarBindingSource.MoveLast()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
@@ -138,11 +140,11 @@ Partial Public Class Shaqaqe
     End Sub
 
     Private Sub RB_Mstagry_Click(sender As Object, e As EventArgs) Handles RB_Mstagry.Click
-        ClssFrm.ResetNumTab("CeqarNumTab", "0")
+        PrintCustomerBills("CeqarNumTab", "0")
     End Sub
 
     Private Sub RB_Mosafat_Click(sender As Object, e As EventArgs) Handles RB_Mosafat.Click
-        ClssFrm.ResetMosafat("0")
+        PrintCustomerProperties("0")
     End Sub
 
     Private Sub AqarStatCB_SelectedIndexChanged(sender As Object, e As EventArgs) Handles AqarStatCB.SelectedIndexChanged

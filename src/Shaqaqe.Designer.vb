@@ -718,7 +718,7 @@ Partial Class Shaqaqe
         '
         'TasgelAqarBindingSource
         '
-        Me.TasgelAqarBindingSource.DataMember = "تسجيل_عقار"
+        Me.TasgelAqarBindingSource.DataMember = "Shaqaqe"
         Me.TasgelAqarBindingSource.DataSource = Me.ZenmeRixDataSet
         '
         'ZenmeRixDataSet
@@ -1038,7 +1038,7 @@ Partial Class Shaqaqe
         '
         'MalkBindingSource
         '
-        Me.MalkBindingSource.DataMember = "المالك"
+        Me.MalkBindingSource.DataMember = "Amaer"
         Me.MalkBindingSource.DataSource = Me.ZenmeRixDataSet
         '
         'AsasCB
@@ -1177,12 +1177,12 @@ Partial Class Shaqaqe
         '
         'CityBindingSource
         '
-        Me.CityBindingSource.DataMember = "city"
+        Me.CityBindingSource.DataMember = "Cities"
         Me.CityBindingSource.DataSource = Me.ZenmeRixDataSet
         '
         'CountryBindingSource
         '
-        Me.CountryBindingSource.DataMember = "country"
+        Me.CountryBindingSource.DataMember = "Countries"
         Me.CountryBindingSource.DataSource = Me.ZenmeRixDataSet
         '
         'OleDbDataAdapter1

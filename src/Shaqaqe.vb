@@ -8,27 +8,28 @@ Partial Public Class Shaqaqe
     Private components As System.ComponentModel.IContainer
 
     Friend WithEvents AqareDS As ZenmeRixDataSet
-    Friend WithEvents FormBS As System.Windows.Forms.BindingSource
-    Friend WithEvents CountriesBS As System.Windows.Forms.BindingSource
-    Friend WithEvents CitiesBS As System.Windows.Forms.BindingSource
+    Friend WithEvents TasgelAqarBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents CountryBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents CityBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents OleDbSelectCommand2 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbInsertCommand2 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbUpdateCommand2 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbDeleteCommand2 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents FormTA As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents OleDbDataAdapter2 As System.Data.OleDb.OleDbDataAdapter
     Friend WithEvents OleDbSelectCommand4 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbInsertCommand4 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbUpdateCommand4 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbDeleteCommand3 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents CountriesTA As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents OleDbDataAdapter3 As System.Data.OleDb.OleDbDataAdapter
     Friend WithEvents OleDbSelectCommand5 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbInsertCommand5 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbUpdateCommand5 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbDeleteCommand4 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents CitiesTA As System.Data.OleDb.OleDbDataAdapter
-    Friend WithEvents AmaerBS As System.Windows.Forms.BindingSource
-    Friend WithEvents AmaerTA As System.Data.OleDb.OleDbDataAdapter
-    Friend WithEvents WasfBS As System.Windows.Forms.BindingSource
+    Friend WithEvents OleDbDataAdapter4 As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents MalkBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents OleDbDataAdapter5 As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents OleDbSelectCommand1, OleDbSelectCommand3, OleDbInsertCommand1, OleDbInsertCommand3, OleDbUpdateCommand1, OleDbUpdateCommand3, OleDbDeleteCommand1, OleDbDeleteCommand5 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents TasgelAqarBindingSource1 As System.Windows.Forms.BindingSource
     Friend WithEvents WasfTA As System.Data.OleDb.OleDbDataAdapter
     Friend WithEvents OleDbCommand5 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbCommand6 As System.Data.OleDb.OleDbCommand
@@ -50,7 +51,7 @@ Partial Public Class Shaqaqe
     ''' ReadOnly, so it can only be assigned here or in a constructor of this class. Any other
     ''' assignment does not compile.
     ''' </summary>
-    Private ReadOnly ObjQyery As ClssQyery
+    Private ReadOnly ObjQyery As New ClssQyery
 
     ''' <summary>
     ''' Dim at class level is Private, unlike idshaq above. It is Nothing until assigned.

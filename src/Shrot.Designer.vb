@@ -133,9 +133,9 @@ Partial Class Shrot
         'BExt
         '
         Me.BExt.AutoSize = True
-        Me.BExt.BackColor = BGFB
+        Me.BExt.BackColor = NavBCol
         Me.BExt.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.BExt.ForeColor = BGFF
+        Me.BExt.ForeColor = NavFCol
         Me.BExt.Image = My.Resources.Resources.deleteimg
         Me.BExt.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.BExt.Location = New System.Drawing.Point(21, 3)
@@ -150,9 +150,9 @@ Partial Class Shrot
         'BSav
         '
         Me.BSav.AutoSize = True
-        Me.BSav.BackColor = BGFB
+        Me.BSav.BackColor = NavBCol
         Me.BSav.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.BSav.ForeColor = BGFF
+        Me.BSav.ForeColor = NavFCol
         Me.BSav.Image = My.Resources.Resources.save
         Me.BSav.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.BSav.Location = New System.Drawing.Point(559, 3)
@@ -167,9 +167,9 @@ Partial Class Shrot
         'BEdt
         '
         Me.BEdt.AutoSize = True
-        Me.BEdt.BackColor = BGFB
+        Me.BEdt.BackColor = NavBCol
         Me.BEdt.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.BEdt.ForeColor = BGFF
+        Me.BEdt.ForeColor = NavFCol
         Me.BEdt.Image = My.Resources.Resources.edit
         Me.BEdt.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.BEdt.Location = New System.Drawing.Point(659, 3)
@@ -284,7 +284,7 @@ Partial Class Shrot
         Me.ShrotDGV.AllowUserToResizeColumns = False
         Me.ShrotDGV.AllowUserToResizeRows = False
         DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
-        DataGridViewCellStyle1.BackColor = AlternatingRowsDefaultCellStyle
+        DataGridViewCellStyle1.BackColor = WinBCol
         Me.ShrotDGV.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle1
         Me.ShrotDGV.AutoGenerateColumns = False
         Me.ShrotDGV.BackgroundColor = System.Drawing.Color.White

@@ -68,7 +68,7 @@ Public Class Shrot
         DelTxt = ""
         ' With no terms for this type, offers to copy another type's terms through TypCMS.
         If FormBS.Count < 1 Then
-            ShowMsg("لاتوجد شروط قبل الإضافة لهذا " & TypCb.Text & "، هل تريد النسخ من نوع آخر؟", False,
+            ShowMessage("لاتوجد شروط قبل الإضافة لهذا " & TypCb.Text & "، هل تريد النسخ من نوع آخر؟", False,
                     True, My.Resources.Resources.recycle, Color.Blue)
             If DialogMsg.DialogResult = Windows.Forms.DialogResult.OK Then
                 TypCMS.Show(BEdt, BEdt.Width, BEdt.Height)
@@ -99,9 +99,9 @@ Public Class Shrot
                         ' A row loaded from the table carries its ID and is updated. A typed or
                         ' copied row has no ID, so ToInt gives 0 and the row is inserted.
                         If Iid > 0 Then
-                            StrSq &= " UPDATE Shrot SET UsrID=" & ToInt(CStr(UsrID), 0) & ", YrID=" & ToInt(CStr(YrID), 0) & ", Lst='" & Replace(ShrotNo, "'", "''") & "', Arg='" & StrTyp & "', Nme='" & Akd & "', Bayan='" & Replace(ShrotBayan, "'", "''") & "' WHERE ID=" & Iid
+                            StrSq &= " UPDATE Shrot SET UsrID=" & ToInt(CStr(DataModule.LoginUserNo), 0) & ", YrID=" & ToInt(CStr(WorkYear), 0) & ", Lst='" & Replace(ShrotNo, "'", "''") & "', Arg='" & StrTyp & "', Nme='" & Akd & "', Bayan='" & Replace(ShrotBayan, "'", "''") & "' WHERE ID=" & Iid
                         Else
-                            StrSq &= " INSERT INTO Shrot (UsrID,YrID,Lst,Arg,Nme,Bayan) VALUES(" & ToInt(CStr(UsrID), 0) & "," & ToInt(CStr(YrID), 0) & ",'" & Replace(ShrotNo, "'", "''") & "','" & StrTyp & "','" & Akd & "','" & Replace(ShrotBayan, "'", "''") & "')"
+                            StrSq &= " INSERT INTO Shrot (UsrID,YrID,Lst,Arg,Nme,Bayan) VALUES(" & ToInt(CStr(DataModule.LoginUserNo), 0) & "," & ToInt(CStr(WorkYear), 0) & ",'" & Replace(ShrotNo, "'", "''") & "','" & StrTyp & "','" & Akd & "','" & Replace(ShrotBayan, "'", "''") & "')"
                         End If
                     End If
                     X += 1
@@ -112,7 +112,7 @@ Public Class Shrot
             StrRslt = FoQry.RunDml(StrSq, False)
             ' DelTxt is cleared only after a successful run, so a failed save keeps its deletes
             ' for the next attempt.
-            If StrRslt <> "OK" Then
+            If StrRslt <> "Record(s) Updated" Then
                 MsgBox(StrRslt)
             Else
                 FuwQuery()
@@ -202,7 +202,7 @@ Public Class Shrot
         Try
             ' Cleared first so rows of the previously selected type do not stay in the grid.
             AqareDS.Shrot.Rows.Clear()
-            FormTA.SelectCommand.Connection = ConMain
+            FormTA.SelectCommand.Connection = Conn
             FormTA.SelectCommand.CommandText = "SELECT ID,Lst AS ShrotNo,Bayan FROM Shrot WHERE Nme='" & AkdTypCb.Text & "' AND Arg='" & ReplcString(TypCb.Text) & "'"
             FormTA.Fill(AqareDS.Shrot)
         Catch ex As Exception
@@ -227,7 +227,7 @@ Public Class Shrot
                     X += 1
                 Next
             Else
-                ShowMsg("لاتوجد شروط قبل الإضافة لهذا العام", False, False, My.Resources.Resources.plus, Color.Blue)
+                ShowMessage("لاتوجد شروط قبل الإضافة لهذا العام", False, False, My.Resources.Resources.plus, Color.Blue)
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)

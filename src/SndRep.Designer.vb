@@ -11,7 +11,7 @@ Partial Class SndRep
             End If
         Finally
             MyBase.Dispose(disposing)
-            SetTheme()
+            HideProgress()
         End Try
     End Sub
 
@@ -222,7 +222,7 @@ Partial Class SndRep
         '
         Me.Dat.DataPropertyName = "Dat"
         DataGridViewCellStyle15.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
-        DataGridViewCellStyle15.Format = DateFormat
+        DataGridViewCellStyle15.Format = DateFmt
         DataGridViewCellStyle15.NullValue = Nothing
         Me.Dat.DefaultCellStyle = DataGridViewCellStyle15
         Me.Dat.HeaderText = "التاريــــــــخ"
@@ -292,7 +292,7 @@ Partial Class SndRep
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 16.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
-        Me.BackColor = FormBackColor
+        Me.BackColor = WinBCol
         Me.Controls.Add(Me.TableLayoutPanel1)
         Me.Font = New System.Drawing.Font("Arial", 10.0!)
         Me.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)

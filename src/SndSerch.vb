@@ -18,7 +18,7 @@ Public Class SndSerch
             If DatCB.Checked = True Then
                 ' Equal dates pass, so a one-day range is allowed.
                 If DatMen.Value > DatTo.Value Then
-                    ShowMsg("بترتيب التورايخ ! " & Chr(10) & "وضح تاريخ البداية يختلف عن تاريخ النهاية.", False, False, My.Resources.Warning, Color.Blue)
+                    ShowMessage("بترتيب التورايخ ! " & Chr(10) & "وضح تاريخ البداية يختلف عن تاريخ النهاية.", False, False, My.Resources.Warning, Color.Blue)
                     Exit Sub
                 End If
             End If
@@ -38,11 +38,11 @@ Public Class SndSerch
     End Sub
     Private Sub Amel_Botn_Click(sender As Object, e As EventArgs) Handles Amel_Botn.Click
         Try
-            ' The picked ID comes back through BrosID and CustBros. A cancelled browse leaves the
+            ' The picked ID comes back through SelectedCustId and CustBros. A cancelled browse leaves the
             ' previous selection in place.
-            BrosShow("ElemSearch" & melhaz, "", "BtnSearchAmel")
+            ShowBrowse("ElemSearch" & WorkYear, "", "BtnSearchAmel")
             If CustBros.DialogResult = System.Windows.Forms.DialogResult.OK Then
-                AmelIDTx.Text = BrosID
+                AmelIDTx.Text = SelectedCustId
                 AmelNamATx.Text = CustBros.BrosNam.Text
             End If
         Catch ex As Exception
@@ -51,9 +51,9 @@ Public Class SndSerch
     End Sub
     Private Sub Malk_Botn_Click(sender As Object, e As EventArgs) Handles Malk_Botn.Click
         Try
-            BrosShow("ElemSearch" & melhaz, "", "BtnSearchMalk")
+            ShowBrowse("ElemSearch" & WorkYear, "", "BtnSearchMalk")
             If CustBros.DialogResult = System.Windows.Forms.DialogResult.OK Then
-                MalkIDTx.Text = BrosID
+                MalkIDTx.Text = SelectedCustId
                 MalkNamATx.Text = CustBros.BrosNam.Text
             End If
         Catch ex As Exception
@@ -67,10 +67,10 @@ Public Class SndSerch
     Private Sub GetAqarData(ByVal QweryNam As String, ByVal [GetType] As String, ByVal Hdr As String, ByVal IconType As String)
         Try
             Dim teqrer As String
-            teqrer = "اﻷقار :  " & QweryNam & Chr(10) & "رقم : " & melhaz
-            BrosShow(teqrer, Hdr, IconType)
+            teqrer = "اﻷقار :  " & QweryNam & Chr(10) & "رقم : " & WorkYear
+            ShowBrowse(teqrer, Hdr, IconType)
             If CustBros.DialogResult = System.Windows.Forms.DialogResult.OK Then
-                AqarIDTx.Text = BrosID
+                AqarIDTx.Text = SelectedCustId
                 AqarNamATx.Text = CustBros.BrosNam.Text
                 TypTx.Text = [GetType]
             End If
@@ -142,7 +142,7 @@ Public Class SndSerch
             ' Fill adds rows to the table, so it is cleared first to keep repeated loads from
             ' stacking rows.
             Me.KhadmaDS.Servc_Fil.Rows.Clear()
-            Me.KhadmaTA.SelectCommand.Connection = cnn
+            Me.KhadmaTA.SelectCommand.Connection = Conn
             Me.KhadmaTA.SelectCommand.CommandText = "Select * From qCaseType Order by CaseType_Ser"
             Me.KhadmaTA.Fill(Me.KhadmaDS.Servc_Fil)
 
@@ -169,7 +169,7 @@ Public Class SndSerch
         Select Case Me.ActiveControl.Name
             ' Only the file number and amount boxes are limited to numeric input.
             Case NoMenTx.Name, MoqablTX.Name
-                NumOnlyTyp(e, "")
+                DigitsOnly(e, "")
         End Select
     End Sub
 

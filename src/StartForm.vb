@@ -36,13 +36,13 @@ Public NotInheritable Class StartForm
 
         Try
 
-            ClsConst.UseServer = CBool(ClsConst.aPI.GetInteger("DataBase", "UseServer", 0) <> 0)
+            ClsConst.UseServer = CBool(AppIni.GetInteger("DataBase", "UseServer", 0) <> 0)
 
             Dim DbPath As String
 
             If ClsConst.UseServer = False Then
                 ClsConst.ConDb = 77
-                DbPath = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & ClsConst.ReadIniString(ClsConst.aPI.GetString("DataBase", "IniPath", ""), "") & ";Jet OLEDB:Database Password=" & ClsConst.aPI.GetString("DataBase", "DbPassword", "<db-password>") & ";"
+                DbPath = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & ClsConst.ReadIniString(AppIni.GetString("DataBase", "IniPath", ""), "") & ";Jet OLEDB:Database Password=" & AppIni.GetString("DataBase", "DbPassword", "<db-password>") & ";"
             Else
                 ClsConst.ConDb = 477
                 DbPath = ClsConst.dbServer
@@ -51,15 +51,15 @@ Public NotInheritable Class StartForm
             ShowInfo1()
             Shoinfo2()
             My.Settings("PathDb1") = DbPath
-            ClsConst.connection.ConnectionString = DbPath
+            Conn.ConnectionString = DbPath
             ' Opening and closing at once only tests the connection string. A failure skips
             ' everything below and goes to Catch.
-            ClsConst.connection.Open()
-            ClsConst.connection.Close()
+            Conn.Open()
+            Conn.Close()
 
             ''''======NewTable
             Dim newTable1 As Boolean = False
-            ClsConst.Sign = ClsConst.aPI.GetInteger("Sign", "AqarKey.ini", 0) <> 0
+            ClsConst.Sign = AppIni.GetInteger("Sign", "AqarKey.ini", 0) <> 0
 
             ' The table is created, and newTable1 set, whenever the count is below one, so an
             ' empty table takes this branch too.
@@ -84,8 +84,8 @@ Public NotInheritable Class StartForm
             End If
 
             Dim oldPath As String = My.Application.Info.DirectoryPath
-            If ClsConst.aPI.GetString("SignPath", "AqarKey.ini", "") = "" Then
-                ClsConst.aPI.WriteString("SignPath", "AqarKey.ini", My.Application.Info.DirectoryPath & "\sign")
+            If AppIni.GetString("SignPath", "AqarKey.ini", "") = "" Then
+                AppIni.WriteString("SignPath", "AqarKey.ini", My.Application.Info.DirectoryPath & "\sign")
             End If
             Dim Instr As String = "  ALTER TABLE   Client  ADD Column CleanBill Long"
             ' Splitting on vbCr lets several statements share one string. Trimmed lines of 9
@@ -94,7 +94,7 @@ Public NotInheritable Class StartForm
             For Each TMP As String In sar
                 If Trim(TMP).Length > 9 Then Query.RunDml(TMP, False)
             Next
-            ClsConst.OldInfo = ClsConst.aPI.GetString("SignPath", "AqarKey.ini", My.Application.Info.DirectoryPath & "\sign")
+            ClsConst.OldInfo = AppIni.GetString("SignPath", "AqarKey.ini", My.Application.Info.DirectoryPath & "\sign")
 
 
             If Not Directory.Exists(oldPath & "\wID") Then Directory.CreateDirectory(oldPath & "\wID")
@@ -111,7 +111,7 @@ Public NotInheritable Class StartForm
         Finally
             ' Runs on both success and failure, so the connection is always closed when the thread
             ' ends.
-            ClsConst.connection.Close()
+            Conn.Close()
 
         End Try
     End Sub
@@ -127,12 +127,12 @@ Public NotInheritable Class StartForm
             ' only through LoadMainForm.
             th = New Thread(AddressOf ShowDb)
             th.Start()
-            Dim SkinOFForm As String = ClsConst.aPI.GetString("Skin", "AqarKey.ini", "Color_Classic") & "Item"
+            Dim SkinOFForm As String = AppIni.GetString("Skin", "AqarKey.ini", "Color_Classic") & "Item"
             For Each menuitem As ToolStripMenuItem In MainAqar.Color_.DropDownItems
                 If SkinOFForm = menuitem.Name Then menuitem.Checked = True
             Next
             For Each ToolItem As ToolStripLabel In MainAqar.StatusStrip1.Items
-                ToolItem.ForeColor = ClsConst.FormForeColor
+                ToolItem.ForeColor = NavFCol
             Next
 
             Timer1.Enabled = True
@@ -152,16 +152,16 @@ Public NotInheritable Class StartForm
             Else
                 Exit Sub
             End If
-            ClsConst.MsgLogs(ClsConst.aPI.GetString("MsgLogs", "AqarKey.ini", ""))
+            ClsConst.MsgLogs(AppIni.GetString("MsgLogs", "AqarKey.ini", ""))
             Me.Timer1.Enabled = False
-            If ClsConst.SignEnabled Then
+            If ClsConst.Sign Then
                 ClsConst.TodaySign = ClsConst.CheckDate(True)
                 ClsConst.ExpiredSign = ClsConst.CheckDateExpired(True)
                 ' When the stored date is at least one day before today, lastDateUse is rewritten
                 ' with today's date without slashes and read back, so TodaySign matches it.
                 If DateDiff("d", ClsConst.TodaySign, Today) > 0 Then
 
-                    ClsConst.aPI.WriteString("lastDateUse", "AqarKey.ini", ClsConst.msg(Replace(ClsConst.ToEnglish(Today.ToString, "en"), "/", ""), "-1"))
+                    AppIni.WriteString("lastDateUse", "AqarKey.ini", ClsConst.msg(Replace(ClsConst.ToEnglish(Today.ToString, "en"), "/", ""), "-1"))
                     ClsConst.TodaySign = ClsConst.CheckDate(True)
                 End If
 
@@ -176,7 +176,7 @@ Public NotInheritable Class StartForm
                 ' other uses of DialogMsg.
                 DialogMsg.OK_Button.Text = "نعم "
                 DialogMsg.NO_Button.Text = "لا "
-                ClsConst.FrmMsgBoxP(LoadMainForm, False, True, My.Resources.Resources.ErrorImage, Color.Red)
+                ShowMessage(LoadMainForm, False, True, My.Resources.Resources.ErrorImage, Color.Red)
 
                 Select Case DialogMsg.DialogResult()
                     Case Windows.Forms.DialogResult.OK

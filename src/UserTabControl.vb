@@ -233,8 +233,6 @@ Public Class UserTabControl
     Protected Overrides Sub OnMouseUp(ByVal e As MouseEventArgs)
         Me.MouseClickState1 = False
         Me.Invalidate()
-        ' Every mouse release resets the main form's Amaer text to Msg.gt1.
-        AppForms.MainForm.Amaer.Text = Msg.gt1
         MyBase.OnMouseUp(e)
     End Sub
     ''' <summary>

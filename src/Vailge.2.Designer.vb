@@ -947,12 +947,12 @@ Partial Class Vailge
         '
         'ImgFnBindingSource
         '
-        Me.ImgFnBindingSource.DataMember = "ImgFn"
+        Me.ImgFnBindingSource.DataMember = "Cities"
         Me.ImgFnBindingSource.DataSource = Me.ZenmeRixDataSet
         '
         'bindingSource1
         '
-        Me.bindingSource1.DataMember = "Country"
+        Me.bindingSource1.DataMember = "Countries"
         Me.bindingSource1.DataSource = Me.ZenmeRixDataSet
         '
         'OleDbDataAdapter1

@@ -1,7 +1,7 @@
 Partial Public Class Vailge
     Inherits System.Windows.Forms.Form
 
-    Private ReadOnly x21ISAvkibI As ClssQyery
+    Private ReadOnly x21ISAvkibI As New ClssQyery
     Private sMxISF3TFbI As String
     Private xhDISy6pqko As String
 
@@ -10,9 +10,9 @@ Partial Public Class Vailge
             ' The highest existing number is read only for the current ByEIJ2G4YE5 and before
             ' AddNew, so the blank new row cannot affect it. Single quotes are doubled to keep the
             ' filter literal intact.
-            Dim lastid = x21ISAvkibI.TxtFn("SELECT CAST(MAX(AqrNo) as int) FROM qrAqar WHERE ByEIJ2G4YE5='" & Replace(CStr(Globals.ByEIJ2G4YE5), "'", "''") & "'", False)
+            Dim lastid = x21ISAvkibI.TxtFn("SELECT CAST(MAX(AqrNo) as int) FROM qrAqar WHERE ByEIJ2G4YE5='" & Replace(CStr(WorkYear), "'", "''") & "'", False)
 
-            Qar_AqarsBindingSource.AddNew()
+            VailgeBindingSource.AddNew()
             AqarStatCB.Text = "ايجار"
             DatDP.Checked = False
             ' Blank originals mark an add; BEdt fills them instead.
@@ -20,11 +20,11 @@ Partial Public Class Vailge
             Add_New.Text = "اضافى"
             sMxISF3TFbI = ""
             AqarNamATx.Focus()
-            Call JTBIduhE136(False, True)
+            Call SetEditMode(False, True)
 
             ' Replaces the part that Globals.YnWIJPn8P91 picks out of the last number with that
             ' value plus one, keeping the rest of the text.
-            AqarNoTx.Text = Replace(lastid, Globals.YnWIJPn8P91(lastid), CStr(Globals.l0OITBmKRam(Globals.YnWIJPn8P91(lastid), 0) + 1))
+            AqarNoTx.Text = Replace(lastid, ExtractNumber(lastid), CStr(ToInt(ExtractNumber(lastid), 0) + 1))
         Catch ex As Exception
             ' Any failure in this block, whether in the lookup or after AddNew, falls back to
             ' number 1.
@@ -36,9 +36,9 @@ Partial Public Class Vailge
     Private Sub MoagrahCB_CheckedChanged(e As Object, n As EventArgs) Handles MoagrahCB.CheckedChanged
         Try
             If MoagrahCB.Checked = True Then
-                Call a1yIVPFtaLn(True)
+                Call CheckNumAkod(True)
 
-            Else : Call a1yIVPFtaLn(False)
+            Else : Call CheckNumAkod(False)
 
             End If
         Catch ex As Exception
@@ -48,9 +48,9 @@ Partial Public Class Vailge
 
     Private Sub MalkBros_Click(e As Object, n As EventArgs) Handles MalkBros.Click
         Try
-            Call Globals.Yh6ITS3cTP9("SELECT *  FROM [CustBorasC] WHERE ByEIJ2G4YE5='" & Replace(CStr(Globals.ByEIJ2G4YE5), "'", "''"), "رقم", "معرف الملاك")
+            Call ShowBrowse("SELECT *  FROM [CustBorasC] WHERE ByEIJ2G4YE5='" & Replace(CStr(WorkYear), "'", "''"), "رقم", "معرف الملاك")
             If CustBros.DialogResult = Windows.Forms.DialogResult.OK Then
-                MalkIDTx.Text = CStr(Globals.gg7IJJ25XRh)
+                MalkIDTx.Text = CStr(SelectedCustId)
                 MalkNoTx.Text = CustBros.BrosNo.Text
                 MalkNamATx.Text = CustBros.BrosNam.Text
             Else
@@ -68,7 +68,7 @@ Partial Public Class Vailge
             ' Keeps the number and name as they were before editing.
             sMxISF3TFbI = AqarNoTx.Text
             xhDISy6pqko = AqarNamATx.Text
-            Call JTBIduhE136(False, True)
+            Call SetEditMode(False, True)
 
             Add_New.Text = "تعديل"
             AqdEgar.Enabled = False
@@ -119,12 +119,12 @@ Partial Public Class Vailge
             ' With this caption the button cancels the pending add or edit, and closes the form
             ' only if no record is left.
             If BExt.Text = "رجوع" Then
-                Me.Qar_AqarsBindingSource.CancelEdit()
+                Me.VailgeBindingSource.CancelEdit()
 
-                Call JTBIduhE136(True, False)
+                Call SetEditMode(True, False)
 
 
-                If Me.Qar_AqarsBindingSource.Count = 0 Then
+                If Me.VailgeBindingSource.Count = 0 Then
                     Me.Close()
                 End If
             Else
@@ -136,7 +136,7 @@ Partial Public Class Vailge
         End Try
     End Sub
 
-    Private Sub FormKeyDown(e As Object, n As KeyEventArgs)
+    Private Sub FormKeyDown(e As Object, n As KeyEventArgs) Handles Me.KeyDown
         ' A failing shortcut is ignored rather than shown.
         On Error Resume Next
         Select Case n.KeyCode

@@ -1,19 +1,19 @@
 Partial Public Class Vailge
     Inherits System.Windows.Forms.Form
-    Private ReadOnly ClsQry As ClssQyery
+    Private ReadOnly ClsQry As New ClssQyery
     Private Dml As String
     Private Msg As String
     Private Sub BNw_Click(sender As Object, e As EventArgs) Handles BDelt.Click
         Try
 
             Msg = Language.Text(130146)
-            LogEvent(Language.Text(185922) & AqarNamATx.Text, False, True, My.Resources.DeleteIcon, Color.Red)
+            ShowMessage(Language.Text(185922) & AqarNamATx.Text, False, True, My.Resources.DeleteIcon, Color.Red)
             If DialogMsg.DialogResult = DialogResult.OK Then
-                Dml = Language.Text(185980) & AqarIDTx.Text & Language.Text(275226) & AqarIDTx.Text & Language.Text(186156) & UserID & Language.Text(130114) & Company & Language.Text(130114) & CodeMakr(AqarIDTx.Text, 0) & Language.Text(130120) & Now & Language.Text(130128) & Text & Language.Text(130128) & AqarNoTx.Text & Language.Text(129074) & AqarNamATx.Text & Language.Text(129074) & EgarPricTx.Text & Language.Text(180774)
+                Dml = Language.Text(185980) & AqarIDTx.Text & Language.Text(275226) & AqarIDTx.Text & Language.Text(186156) & DataModule.LoginUserNo & Language.Text(130114) & BranchId & Language.Text(130114) & ToInt(AqarIDTx.Text, 0) & Language.Text(130120) & Now & Language.Text(130128) & Text & Language.Text(130128) & AqarNoTx.Text & Language.Text(129074) & AqarNamATx.Text & Language.Text(129074) & EgarPricTx.Text & Language.Text(180774)
                 Msg = ClsQry.RunDml(Dml, False)
                 If Msg = Language.Text(130146) Then
-                    DbstAqrd.RemoveCurrent()
-                    If DbstAqrd.Count = 0 Then BNew.PerformClick()
+                    VailgeBindingSource.RemoveCurrent()
+                    If VailgeBindingSource.Count = 0 Then BNew.PerformClick()
                 Else
                     MsgBox(Msg, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
                 End If
@@ -26,9 +26,9 @@ Partial Public Class Vailge
 
     Private Sub BShow2_Click(sender As Object, e As EventArgs) Handles BPrnt.Click
         Try
-            MalkID = CodeMakr(AqarIDTx.Text, 0)
-            woor = Language.Text(3018)
-            AqarID = CodeMakr(MalkIDTx.Text, 0)
+            ItemID = ToInt(AqarIDTx.Text, 0)
+            TypID = Language.Text(3018)
+            MalkID = ToInt(MalkIDTx.Text, 0)
             Dim fr As AlbumAll = New AlbumAll()
             fr.ShowDialog()
         Catch ex As Exception
@@ -39,7 +39,7 @@ Partial Public Class Vailge
 
     Private Sub SomPricTx_Validated(sender As Object, e As EventArgs) Handles SomPricTx.Validated
         On Error Resume Next
-        SomPricTx.Text = FormatNumber(QBSE(SomPricTx.Text), 2)
+        SomPricTx.Text = FormatNumber(ToDbl(SomPricTx.Text), 2)
     End Sub
 
     Private Sub MalkNew_Click(sender As Object, e As EventArgs) Handles MalkNew.Click
@@ -54,7 +54,7 @@ Partial Public Class Vailge
     Private Sub SomPricTx_TextChanged(sender As Object, e As EventArgs) Handles SomPricTx.TextChanged
         Try
             If BSav.Enabled Then Exit Sub
-            SomPricTx.Text = FormatNumber(QBSE(SomPricTx.Text), 2)
+            SomPricTx.Text = FormatNumber(ToDbl(SomPricTx.Text), 2)
             Exit Sub
         Catch ex As Exception
             Exit Sub
@@ -62,11 +62,11 @@ Partial Public Class Vailge
     End Sub
 
     Private Sub BLoction_Click(sender As Object, e As EventArgs) Handles BLoction.Click
-        OpnSrLoction(LoctionTx)
+        SelectMapLocation(LoctionTx)
     End Sub
 
     Private Sub BLoction1_Click(sender As Object, e As EventArgs) Handles BLoction1.Click
-        OpnSrAdres(AdresATx, CityCb, CountryCb)
+        OpenMap(AdresATx, CityCb, CountryCb)
     End Sub
 
     Private Sub CountryCb_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles CountryCb.SelectionChangeCommitted
@@ -74,11 +74,11 @@ Partial Public Class Vailge
             Dim frm As Countries = New Countries
             If CountryCb.SelectedValue = -1 Then
                 frm.ShowDialog()
-                VailgeDataSet.Countries.Rows.Clear()
-                Me.CountriesTableAdapter.Fill(Me.VailgeDataSet.Countries)
-                CountryCb.SelectedValue = frm.LstBx.Item(Language.Text(9600), frm.DbstAqrd.Position).Value
+                ZenmeRixDataSet.Countries.Rows.Clear()
+                Me.OleDbDataAdapter2.Fill(Me.ZenmeRixDataSet.Countries)
+                CountryCb.SelectedValue = frm.LstBx.Item(Language.Text(9600), frm.FormBS.Position).Value
             End If
-            Me.ImgFn.Filter = Language.Text(179192) & CountryCb.SelectedValue & Language.Text(181456)
+            Me.ImgFnBindingSource.Filter = Language.Text(179192) & CountryCb.SelectedValue & Language.Text(181456)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
@@ -88,11 +88,11 @@ Partial Public Class Vailge
         Try
             Dim frm As Cities = New Cities
             If CityCb.SelectedValue = -1 Then
-                frm.DbstAqrd.Filter = Language.Text(181492) & CountryCb.SelectedValue
+                frm.FormBS.Filter = Language.Text(181492) & CountryCb.SelectedValue
                 frm.ShowDialog()
-                VailgeDataSet.Cities.Rows.Clear()
-                Me.CitiesTableAdapter.Fill(Me.VailgeDataSet.Cities)
-                CityCb.SelectedValue = frm.LstBx.Item(Language.Text(9600), frm.DbstAqrd.Position).Value
+                ZenmeRixDataSet.Cities.Rows.Clear()
+                Me.OleDbDataAdapter3.Fill(Me.ZenmeRixDataSet.Cities)
+                CityCb.SelectedValue = frm.LstBx.Item(Language.Text(9600), frm.FormBS.Position).Value
             End If
         Catch ex As Exception
         End Try
@@ -132,37 +132,37 @@ Partial Public Class Vailge
 
 
     Private Sub FMap()
-        VailgeDataSet.Vailge.Rows.Clear()
-        VailgeTableAdapter.SelectCommand.Connection = OleCon
-        VailgeTableAdapter.SelectCommand.CommandText = Language.Text(169264) & UserFltr(Language.Text(3018)) & Language.Text(275338) & UserID & idvla
-        VailgeTableAdapter.Fill(Me.VailgeDataSet.Vailge)
+        ZenmeRixDataSet.Vailge.Rows.Clear()
+        OleDbDataAdapter1.SelectCommand.Connection = Conn
+        OleDbDataAdapter1.SelectCommand.CommandText = Language.Text(169264) & TopRowsSql(Language.Text(3018)) & Language.Text(275338) & DataModule.LoginUserNo & idvla
+        OleDbDataAdapter1.Fill(Me.ZenmeRixDataSet.Vailge)
 
     End Sub
-    Private Sub Vailge_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Vailge_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            CountriesTableAdapter.SelectCommand.Connection = OleCon
-            CitiesTableAdapter.SelectCommand.Connection = OleCon
-            CitiesTableAdapter.SelectCommand.CommandText = Language.Text(181600)
-            CountriesTableAdapter.SelectCommand.CommandText = Language.Text(181868)
-            Me.CountriesTableAdapter.Fill(Me.VailgeDataSet.Countries)
-            Me.CitiesTableAdapter.Fill(Me.VailgeDataSet.Cities)
+            OleDbDataAdapter2.SelectCommand.Connection = Conn
+            OleDbDataAdapter3.SelectCommand.Connection = Conn
+            OleDbDataAdapter3.SelectCommand.CommandText = Language.Text(181600)
+            OleDbDataAdapter2.SelectCommand.CommandText = Language.Text(181868)
+            Me.OleDbDataAdapter2.Fill(Me.ZenmeRixDataSet.Countries)
+            Me.OleDbDataAdapter3.Fill(Me.ZenmeRixDataSet.Cities)
             BNew.Enabled = False
             BEdt.Enabled = False
             BDelt.Enabled = False
             BFind.Enabled = False
             Tnql.Enabled = False
             BPrnt.Enabled = False
-            ViowRowLbl.Text = SumRco(Language.Text(3018))
+            ViowRowLbl.Text = PrintValue(Language.Text(3018))
             FMap()
-            Lckwu(True, False)
-            If MoagrahCB.Checked Then subbua(True) Else subbua(False)
-            If DbstAqrd.Count = 0 Then
+            SetEditMode(True, False)
+            If MoagrahCB.Checked Then CheckNumAkod(True) Else CheckNumAkod(False)
+            If VailgeBindingSource.Count = 0 Then
                 BNew.PerformClick()
             Else
-                DbstAqrd.Position = DbstAqrd.Count
+                VailgeBindingSource.Position = VailgeBindingSource.Count
             End If
-            TaxEgarLb.Text = Language.Text(186578) & Vattx & Language.Text(186598)
-            EgarNoTaxTx.Text = FormatNumber(QBSE(EgarPricTx.Text) - QBSE(VatTaxTx.Text), 2)
+            TaxEgarLb.Text = Language.Text(186578) & VatPercent & Language.Text(186598)
+            EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarPricTx.Text) - ToDbl(VatTaxTx.Text), 2)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
@@ -171,46 +171,46 @@ Partial Public Class Vailge
     Private Sub EgarPricTx_TextChanged(sender As Object, e As EventArgs) Handles EgarPricTx.TextChanged
         Try
             If Not BSav.Enabled Then
-                EgarPricTx.Text = FormatNumber(QBSE(EgarPricTx.Text), 2)
-                EgarNoTaxTx.Text = FormatNumber(QBSE(EgarPricTx.Text) - QBSE(VatTaxTx.Text), 2)
+                EgarPricTx.Text = FormatNumber(ToDbl(EgarPricTx.Text), 2)
+                EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarPricTx.Text) - ToDbl(VatTaxTx.Text), 2)
             End If
         Catch ex As Exception
         End Try
     End Sub
     Private Sub EgarPricTx_Validated(sender As Object, e As EventArgs) Handles EgarPricTx.Validated
         On Error Resume Next
-        EgarPricTx.Text = FormatNumber(QBSE(EgarPricTx.Text), 2)
+        EgarPricTx.Text = FormatNumber(ToDbl(EgarPricTx.Text), 2)
     End Sub
 
     Private Sub EgarNoTaxTx_TextChanged(sender As Object, e As EventArgs) Handles EgarNoTaxTx.TextChanged
         Try
             If Not BSav.Enabled Then
-                EgarNoTaxTx.Text = FormatNumber(QBSE(EgarNoTaxTx.Text), 2)
+                EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text), 2)
             Else
-                VatTaxTx.Text = FormatNumber(QBSE(EgarNoTaxTx.Text * (Vattx / 100)), 2)
-                EgarPricTx.Text = FormatNumber(QBSE(EgarNoTaxTx.Text) + QBSE(VatTaxTx.Text), 2)
+                VatTaxTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text * (VatPercent / 100)), 2)
+                EgarPricTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text) + ToDbl(VatTaxTx.Text), 2)
             End If
         Catch ex As Exception
         End Try
     End Sub
     Private Sub EgarNoTaxTx_Validated(sender As Object, e As EventArgs) Handles EgarNoTaxTx.Validated
         On Error Resume Next
-        EgarNoTaxTx.Text = FormatNumber(QBSE(EgarNoTaxTx.Text), 2)
+        EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text), 2)
     End Sub
 
     Private Sub VatTaxTx_TextChanged(sender As Object, e As EventArgs) Handles VatTaxTx.TextChanged
         Try
             If Not BSav.Enabled Then
-                VatTaxTx.Text = FormatNumber(QBSE(VatTaxTx.Text), 2)
+                VatTaxTx.Text = FormatNumber(ToDbl(VatTaxTx.Text), 2)
             Else
-                EgarPricTx.Text = FormatNumber(QBSE(EgarNoTaxTx.Text) + QBSE(VatTaxTx.Text), 2)
+                EgarPricTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text) + ToDbl(VatTaxTx.Text), 2)
             End If
         Catch ex As Exception
         End Try
     End Sub
     Private Sub VatTaxTx_Validated(sender As Object, e As EventArgs) Handles VatTaxTx.Validated
         On Error Resume Next
-        VatTaxTx.Text = FormatNumber(QBSE(VatTaxTx.Text), 2)
+        VatTaxTx.Text = FormatNumber(ToDbl(VatTaxTx.Text), 2)
     End Sub
 
 End Class

@@ -1,5 +1,7 @@
 Partial Public Class Vailge
     Inherits System.Windows.Forms.Form
+    ' Type code of this kind of property, as MnSerch names it (Case "3018" opens VailgeDGV).
+    Private Const TypAkodNo As Integer = 3018
 
     ''' <summary>
     ''' Sets the button and checkbox captions for the current status. True marks the record with a
@@ -62,9 +64,9 @@ Partial Public Class Vailge
             Dim VailgFrm As New Akod With {.AkodFiltr = "الرقم التسلسلى = " _
                 + AkdNoTx.Text + " AND 1=1"}
             If MoagrahCB.Checked = False Then
-                VailgFrm.typidx = GetTypIdx(AqdEgar)
-                CanclTyp = True
-                VailgFrm.AqarIdAkod = num(AqarIDTx.Text, 0)
+                VailgFrm.typidx = CalendarIndex(AqdEgar)
+                PresetAkod = True
+                VailgFrm.AqarIdAkod = ToInt(AqarIDTx.Text, 0)
                 VailgFrm.TypAkod = "بيع"
                 VailgFrm.AqarNoAkod = AqarNoTx.Text
                 VailgFrm.AqarNamAkod = AqarNamATx.Text
@@ -72,12 +74,12 @@ Partial Public Class Vailge
                 ' "بيع" and ID 12 give "بيع12 ".
                 VailgFrm.AqarIdMultiAkod = VailgFrm.TypAkod +
                     CStr(VailgFrm.AqarIdAkod) + " "
-                VailgFrm.MalkIdAkod = num(MalkIDTx.Text, 0)
+                VailgFrm.MalkIdAkod = ToInt(MalkIDTx.Text, 0)
                 VailgFrm.MalkNoAkod = MalkNoTx.Text
                 VailgFrm.MalkNamAkod = MalkNamATx.Text
                 VailgFrm.MultiAkod = 1
-                VailgFrm.VatTaxAkod = DblNum(VatTaxTx.Text)
-                VailgFrm.PricEgarAkod = DblNum(EgarPricTx.Text)
+                VailgFrm.VatTaxAkod = ToDbl(VatTaxTx.Text)
+                VailgFrm.PricEgarAkod = ToDbl(EgarPricTx.Text)
 
             End If
 
@@ -86,7 +88,7 @@ Partial Public Class Vailge
             ' reflects whatever was saved or deleted there.
             Dim _akodNo As String = x21ISAvkibI.TxtFn("SELECT AkdNo FROM AkodTbl WHERE TypAkod = " _
 + CStr(TypAkodNo) _
-+ " AND ID = " + CStr(num(AqarIDTx.Text, 0)) _
++ " AND ID = " + CStr(ToInt(AqarIDTx.Text, 0)) _
 + " ORDER BY ID DESC", False)
             ' Trim makes a whitespace-only result count as no contract, which unchecks the box and
             ' clears the number.
@@ -101,7 +103,7 @@ Partial Public Class Vailge
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information,
-                   FrmMainAqar.MainAqar.Text)
+                   MainAqar.Text)
         End Try
     End Sub
 
@@ -116,14 +118,14 @@ Partial Public Class Vailge
     ''' </summary>
     Private Sub SetMainCount(count As Integer)
         Try
-            IniSet.WriteString("MainCount", "بيع",
-            CStr(num(CStr(count), 0)))
-            Using _Frm As New WaitForm(AddressOf QdrPmagPrf) : _Frm.ShowDialog(Me) : End Using
-            ViowRowLbl.Text = TotalBook("بيع")
-            Dedtbl.MoveLast()
+            AppIni.WriteString("MainCount", "بيع",
+            CStr(ToInt(CStr(count), 0)))
+            Using _Frm As New WaitForm(AddressOf FMap) : _Frm.ShowDialog(Me) : End Using
+            ViowRowLbl.Text = PrintValue("بيع")
+            VailgeBindingSource.MoveLast()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information,
-                   FrmMainAqar.MainAqar.Text)
+                   MainAqar.Text)
         End Try
     End Sub
 
@@ -168,27 +170,27 @@ Partial Public Class Vailge
     End Sub
 
     Private Sub RB_Mstagry_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RB_Mstagry.Click
-        RepTbl("AqarTbl", "بيع")
+        PrintCustomerBills("AqarTbl", "بيع")
     End Sub
 
     Private Sub RB_Mosafat_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RB_Mosafat.Click
         Try
             ' Reports contracts of this form's type dated between now and the date Adte returns.
-            FrmMainAqar.FrmRepV.SelC1.SelectCommand.CommandText =
+            FrmRepV.ReportTA.SelectCommand.CommandText =
                 "SELECT * FROM QryAqar WHERE CDate(AkodDate) BETWEEN Cdate('" +
-            Now.ToString(DateFormt) +
+            Now.ToString(DateFmt) +
             "') And cDate('" +
-            Adte(Now, DateFormt) +
+            ToHijri(Now, DateFmt) +
         "') AND TypAkod = " + CStr(TypAkodNo)
             Dim p = "Qaryb = " +
-                        CStr(WData)
-            RepVew("QryAqr", CStr(0), "بيع",
+                        CStr(WorkYear)
+            ShowReport("QryAqr", CStr(0), "بيع",
                                  "AqarTbl",
             p,
-                FrmMainAqar.FrmRepV.RprtVew.Vailge,
+                FrmRepV.AqareDS.Vailge,
             "qrAqar.rdlc", True, "", Nothing)
         Catch ex As Exception
-            ErrTry(ex.Message)
+            ShowReportError(ex.Message)
         End Try
 
     End Sub

@@ -30,24 +30,24 @@ Partial Public Class Vailge
     Friend WithEvents MovLast As ToolStripButton
     Friend WithEvents AqareDS As ZenmeRixDataSet
     Friend WithEvents ToolStripTextBox1 As ToolStripTextBox
-    Friend WithEvents FormBS As BindingSource
-    Friend WithEvents CountriesBS As BindingSource
-    Friend WithEvents CitiesBS As BindingSource
+    Friend WithEvents VailgeBindingSource As BindingSource
+    Friend WithEvents bindingSource1 As BindingSource
+    Friend WithEvents ImgFnBindingSource As BindingSource
     Friend WithEvents OleDbSelectCommand2 As OleDb.OleDbCommand
     Friend WithEvents OleDbInsertCommand2 As OleDb.OleDbCommand
     Friend WithEvents OleDbUpdateCommand2 As OleDb.OleDbCommand
     Friend WithEvents OleDbDeleteCommand2 As OleDb.OleDbCommand
     Friend WithEvents FormTA As OleDb.OleDbDataAdapter
-    Friend WithEvents OleDbSelectCommand4 As OleDb.OleDbCommand
-    Friend WithEvents OleDbInsertCommand4 As OleDb.OleDbCommand
-    Friend WithEvents OleDbUpdateCommand4 As OleDb.OleDbCommand
+    Friend WithEvents OleDbSelectCommand1 As OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand1 As OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand1 As OleDb.OleDbCommand
     Friend WithEvents OleDbDeleteCommand3 As OleDb.OleDbCommand
-    Friend WithEvents CountriesTA As OleDb.OleDbDataAdapter
-    Friend WithEvents OleDbSelectCommand5 As OleDb.OleDbCommand
-    Friend WithEvents OleDbInsertCommand5 As OleDb.OleDbCommand
-    Friend WithEvents OleDbUpdateCommand5 As OleDb.OleDbCommand
-    Friend WithEvents OleDbDeleteCommand4 As OleDb.OleDbCommand
-    Friend WithEvents CitiesTA As OleDb.OleDbDataAdapter
+    Friend WithEvents OleDbDataAdapter2 As OleDb.OleDbDataAdapter
+    Friend WithEvents OleDbSelectCommand3 As OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand3 As OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand3 As OleDb.OleDbCommand
+    Friend WithEvents OleDbDeleteCommand1 As OleDb.OleDbCommand
+    Friend WithEvents OleDbDataAdapter3 As OleDb.OleDbDataAdapter
     Friend WithEvents CarKrageCB As CheckBox
     Friend WithEvents BrkatSbahaCB As CheckBox
     Friend WithEvents KhadmRoomCB As CheckBox
@@ -121,7 +121,7 @@ Partial Public Class Vailge
     Friend WithEvents RB_Mstagry As ToolStripMenuItem
     Friend WithEvents RB_Mosafat As ToolStripMenuItem
 
-    Private ReadOnly ob21 As ClssQyery
+    Private ReadOnly ob21 As New ClssQyery
     Private xx As String
     Private TId As String
     Private TMalkNo As String

@@ -16,16 +16,16 @@ Partial Public Class Vailge
 
             ' Close does not leave this method, so the remaining lines still run on a closing
             ' form.
-            If UsPr.Contains(Trns.Tran(228592)) = False Then Me.Close()
+            If SettForm.SignAqar.Contains(Trns.Tran(228592)) = False Then Me.Close()
             ' Without the matching permission a button's Enabled state is left untouched, not
             ' forced off.
-            If UsPr.Contains(Trns.Tran(228618)) Then BNew.Enabled = viewMode
-            If UsPr.Contains(Trns.Tran(228642)) Then BEdt.Enabled = viewMode
-            If UsPr.Contains(Trns.Tran(228666)) Then BDelt.Enabled = viewMode
+            If SettForm.SignAqar.Contains(Trns.Tran(228618)) Then BNew.Enabled = viewMode
+            If SettForm.SignAqar.Contains(Trns.Tran(228642)) Then BEdt.Enabled = viewMode
+            If SettForm.SignAqar.Contains(Trns.Tran(228666)) Then BDelt.Enabled = viewMode
             ' In a single-line If, every statement after Then is conditional, so Tnql also changes
             ' only with this permission.
-            If UsPr.Contains(Trns.Tran(228690)) Then BFind.Enabled = viewMode : Tnql.Enabled = viewMode
-            If UsPr.Contains(Trns.Tran(228718)) Then BPrnt.Enabled = viewMode
+            If SettForm.SignAqar.Contains(Trns.Tran(228690)) Then BFind.Enabled = viewMode : Tnql.Enabled = viewMode
+            If SettForm.SignAqar.Contains(Trns.Tran(228718)) Then BPrnt.Enabled = viewMode
             BSav.Enabled = editMode
             BReport.Enabled = viewMode
             MalkNew.Enabled = editMode : MalkBros.Enabled = editMode
@@ -58,7 +58,7 @@ Partial Public Class Vailge
             Dim CityCbSel As Integer = CityCb.SelectedValue
             ' View mode clears the filter so any stored city can display. Edit mode lists only
             ' cities of the chosen country.
-            If viewMode = True Then CitySource().Filter = "" Else CitySource().Filter = Trns.Tran(179192) & FixStr(CountryCb.SelectedValue, 0) & Trns.Tran(179218)
+            If viewMode = True Then ImgFnBindingSource.Filter = "" Else ImgFnBindingSource.Filter = Trns.Tran(179192) & ToInt(CountryCb.SelectedValue, 0) & Trns.Tran(179218)
             ' If the saved city is outside the filtered list, it cannot be selected.
             CityCb.SelectedValue = CityCbSel
         Catch ex As Exception

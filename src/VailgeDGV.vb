@@ -3,10 +3,10 @@ Public Class VailgeDGV
         Try
             ' Cleared first so a reload doesn't keep old rows.
             Me.AqareDS.Vailge.Rows.Clear()
-            Me.FormTA.SelectCommand.Connection = MAIN.acssCon
-            Me.FormTA.SelectCommand.CommandText = MAIN.loadVailgeQuery
+            Me.FormTA.SelectCommand.Connection = Conn
+            Me.FormTA.SelectCommand.CommandText = RepSql
             Me.FormTA.Fill(Me.AqareDS.Vailge)
-            Me.ArodDGV.ColumnHeadersDefaultCellStyle.Font = New Font(MAIN.HeadTableFont, 12)
+            Me.ArodDGV.ColumnHeadersDefaultCellStyle.Font = New Font("Arial", 12)
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
@@ -20,7 +20,7 @@ Public Class VailgeDGV
             ' columns changes which clicks open a villa.
             If e.ColumnIndex = 1 Or e.ColumnIndex = 2 Then
                 Dim iform As New Vailge
-                iform.idvla = " WHERE AqarID=" & MAIN.GetAqarID(ArodDGV.Item("AqarID", e.RowIndex).Value, 0)
+                iform.idvla = " AND AqarID=" & ToInt(ArodDGV.Item("AqarID", e.RowIndex).Value, 0)
                 iform.ShowDialog()
             End If
         Catch ex As Exception
@@ -32,7 +32,7 @@ Public Class VailgeDGV
     Private Sub ArodDGV_Sorted(sender As Object, e As EventArgs) Handles ArodDGV.Sorted
         ' Ascending is dropped, so sorting AqarNo gives "AqarNo " upward and "AqarNo Descending"
         ' downward.
-        MAIN.sortDGV = Me.ArodDGV.SortedColumn.DataPropertyName & " " & Replace(Me.ArodDGV.SortOrder.ToString, "Ascending", "")
+        RepSubSql = Me.ArodDGV.SortedColumn.DataPropertyName & " " & Replace(Me.ArodDGV.SortOrder.ToString, "Ascending", "")
 
     End Sub
 End Class

@@ -65,11 +65,11 @@ Partial Class Viw_HarktSandoq
         'Cancel_Button
         '
         Me.Cancel_Button.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.Cancel_Button.BackColor = GlXpiX_X.MainColor
+        Me.Cancel_Button.BackColor = NavBCol
         Me.Cancel_Button.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.Cancel_Button.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Cancel_Button.Font = New System.Drawing.Font("Times New Roman", 10.0!, System.Drawing.FontStyle.Bold)
-        Me.Cancel_Button.ForeColor = GlXpiX_X.WhiteColor
+        Me.Cancel_Button.ForeColor = NavFCol
         Me.Cancel_Button.Location = New System.Drawing.Point(100, 7)
         Me.Cancel_Button.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Cancel_Button.Name = "Cancel_Button"
@@ -81,10 +81,10 @@ Partial Class Viw_HarktSandoq
         'OK_Button
         '
         Me.OK_Button.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.OK_Button.BackColor = GlXpiX_X.MainColor
+        Me.OK_Button.BackColor = NavBCol
         Me.OK_Button.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.OK_Button.Font = New System.Drawing.Font("Times New Roman", 10.0!, System.Drawing.FontStyle.Bold)
-        Me.OK_Button.ForeColor = GlXpiX_X.WhiteColor
+        Me.OK_Button.ForeColor = NavFCol
         Me.OK_Button.Location = New System.Drawing.Point(197, 7)
         Me.OK_Button.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.OK_Button.Name = "OK_Button"
@@ -95,7 +95,7 @@ Partial Class Viw_HarktSandoq
         '
         'DatTo
         '
-        Me.DatTo.CustomFormat = GlXpiX_X.DateFormat
+        Me.DatTo.CustomFormat = DateFmt
         Me.DatTo.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.DatTo.Location = New System.Drawing.Point(7, 8)
         Me.DatTo.Name = "DatTo"
@@ -105,7 +105,7 @@ Partial Class Viw_HarktSandoq
         '
         'DatMen
         '
-        Me.DatMen.CustomFormat = GlXpiX_X.DateFormat
+        Me.DatMen.CustomFormat = DateFmt
         Me.DatMen.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.DatMen.Location = New System.Drawing.Point(182, 8)
         Me.DatMen.Name = "DatMen"
@@ -194,7 +194,7 @@ Partial Class Viw_HarktSandoq
         '
         'BankCB
         '
-        Me.BankCB.BackColor = GlXpiX_X.BackColor1
+        Me.BankCB.BackColor = WinBCol
         Me.BankCB.DataSource = Me.BankBS
         Me.BankCB.DisplayMember = "Name"
         Me.BankCB.FlatStyle = System.Windows.Forms.FlatStyle.Popup

@@ -5,15 +5,15 @@ Public Class Viw_HarktSandoq
         Try
             ' Equal dates pass, so a single-day range is allowed.
             If DatMen.Value > DatTo.Value Then
-                ShTrMsgTls("خطأ فى التاريخ", False, False, Viw601.Xpi_X1.Name, Color.Blue)
+                ShowMessage("خطأ فى التاريخ", False, False, My.Resources.MsgError, Color.Blue)
                 Exit Sub
 
             End If
 
-            DatSt_Str = " تقرير" & GlXpiX_X.CondPrpStr("BenDat", DatMen, DatTo, False)
+            DatSt_Str = " AND " & DateRangeFilter("BenDat", DatMen, DatTo, False)
 
             ' Uses the start date for both bounds, unlike DatSt_Str.
-            DatPrv_Str = " تقرير" & GlXpiX_X.CondPrpStr("BenDat", DatMen, DatMen, True)
+            DatPrv_Str = " AND " & DateRangeFilter("BenDat", DatMen, DatMen, True)
 
             ' Index 0 is the first item, the one Load selects. With no selection (-1), no branch
             ' runs and the strings keep their earlier values.
@@ -23,29 +23,29 @@ Public Class Viw_HarktSandoq
                 FormTitl_Str = "تقرير حركة الصناديق"
                 RepNam_Str = "Rpt_HarktSandoq1"
             ElseIf PayWayCB.SelectedIndex = 1 Then
-                PayWay_Str = " لل" & Me.PayWayCB.Text & " "
+                PayWay_Str = " AND PayWay = '" & Replace(Me.PayWayCB.Text, "'", "''") & "' "
                 Bank_Str = ""
                 FormTitl_Str = " تقرير حركه الصناديق "
                 RepNam_Str = "Rpt_HarktSandoq2"
             ElseIf PayWayCB.SelectedIndex = 2 Then
-                PayWay_Str = " لل" & "شيكات"
+                PayWay_Str = " AND PayWay LIKE '%شيك%' "
                 If BankCB.Text = "الكل" Then
                     Bank_Str = ""
                     FormTitl_Str = " تقرير حركه الصناديق الشيكات "
                     RepNam_Str = "Rpt_HarktSandoq8"
                 Else
-                    Bank_Str = " لبنك " & Me.BankCB.Text & " "
+                    Bank_Str = " AND Bank = '" & Replace(Me.BankCB.Text, "'", "''") & "' "
                     FormTitl_Str = " تقرير " & Me.BankCB.Text & " الصناديق "
                     RepNam_Str = " تقرير " & Me.BankCB.Text
                 End If
             ElseIf PayWayCB.SelectedIndex > 2 Then
-                PayWay_Str = " لل" & Me.PayWayCB.Text & " "
+                PayWay_Str = " AND PayWay = '" & Replace(Me.PayWayCB.Text, "'", "''") & "' "
                 If BankCB.Text = "الكل" Then
                     Bank_Str = ""
                     FormTitl_Str = "تقرير " & PayWayCB.Text & " الصناديق "
                     RepNam_Str = "تقرير " & PayWayCB.Text
                 Else
-                    Bank_Str = " لبنك " & Me.BankCB.Text & " "
+                    Bank_Str = " AND Bank = '" & Replace(Me.BankCB.Text, "'", "''") & "' "
                     FormTitl_Str = " تقرير " & Me.BankCB.Text & " " + "وسيلة الدفع" & " " & PayWayCB.Text & " الصناديق "
                     RepNam_Str = " تقرير " & Me.BankCB.Text & " " + "وسيلة الدفع" & " " & PayWayCB.Text
                 End If
@@ -64,7 +64,7 @@ Public Class Viw_HarktSandoq
         Try
             ' Fill appends rows, so the table is emptied first.
             Me.AqareDS.Bank.Rows.Clear()
-            Me.BankTA.SelectCommand.Connection = MainConnection
+            Me.BankTA.SelectCommand.Connection = Conn
             Me.BankTA.SelectCommand.CommandText = "Select Name from Bank order by Name asc "
             Me.BankTA.Fill(Me.AqareDS.Bank)
             Me.PayWayCB.Text = "الكل"

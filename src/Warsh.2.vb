@@ -12,16 +12,16 @@ Partial Public Class Warsh
         Try
             ' Me.Close does not end this call, so the remaining lines still run after a form
             ' without AddMod starts closing.
-            If Not fpIIJTjADdb.Contains(MyPrmsn13150.MyPrmsn.AddMod) Then
+            If Not SettForm.SignAqar.Contains(MyPrmsn13150.MyPrmsn.AddMod) Then
                 Me.Close()
             End If
             ' Buttons are only switched when the permission is held. Otherwise they keep the
             ' disabled state Warsh_Load gives them.
-            If fpIIJTjADdb.Contains(MyPrmsn13150.MyPrmsn.AddNew) Then BNew.Enabled = e
-            If fpIIJTjADdb.Contains(MyPrmsn13150.MyPrmsn.EdtMod) Then BEdt.Enabled = e
-            If fpIIJTjADdb.Contains(MyPrmsn13150.MyPrmsn.DelMod) Then BDelt.Enabled = e
-            If fpIIJTjADdb.Contains(MyPrmsn13150.MyPrmsn.FindMod) Then BFind.Enabled = e : Tnql.Enabled = e
-            If fpIIJTjADdb.Contains(MyPrmsn13150.MyPrmsn.PrntMod) Then BPrnt.Enabled = e
+            If SettForm.SignAqar.Contains(MyPrmsn13150.MyPrmsn.AddNew) Then BNew.Enabled = e
+            If SettForm.SignAqar.Contains(MyPrmsn13150.MyPrmsn.EdtMod) Then BEdt.Enabled = e
+            If SettForm.SignAqar.Contains(MyPrmsn13150.MyPrmsn.DelMod) Then BDelt.Enabled = e
+            If SettForm.SignAqar.Contains(MyPrmsn13150.MyPrmsn.FindMod) Then BFind.Enabled = e : Tnql.Enabled = e
+            If SettForm.SignAqar.Contains(MyPrmsn13150.MyPrmsn.PrntMod) Then BPrnt.Enabled = e
             BSav.Enabled = n : BReport.Enabled = e
             MalkNew.Enabled = n : MalkBros.Enabled = n
             ' Text boxes take ReadOnly = e while pickers take Enabled = n, so callers pass n as
@@ -44,35 +44,35 @@ Partial Public Class Warsh
             If e Then
                 ' In view mode no filter applies, so a record from any country still shows its
                 ' city. Editing limits the choice to the selected country.
-                ImgFn1Oev76().Filter = ""
+                CitiesBS.Filter = ""
             Else
-                ImgFn1Oev76().Filter = "*" & l0OITBmKRam(CStr(CountryCb.SelectedValue), 0) & "*"
+                CitiesBS.Filter = "*" & ToInt(CStr(CountryCb.SelectedValue), 0) & "*"
             End If
             CityCb.SelectedValue = City
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MDIvsnBil.MainAqar.Text)
+            MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text)
         End Try
     End Sub
     Sub LoadWarsh()
         ' Rows are cleared first so that reloading replaces the records instead of adding to them.
-        uRFabLZUbe3().Warsh.Rows.Clear()
-        Dl6aypaPfqK().SelectCommand.Connection = QFJIJGnBoBR
+        AqareDS.Warsh.Rows.Clear()
+        FormTA.SelectCommand.Connection = Conn
         ' Only the current division's records are loaded. The WHERE clause is built by plain
         ' concatenation.
-        Dl6aypaPfqK().SelectCommand.CommandText = "SELECT * FROM " & xybIJxmRfWD(My_Sql_Connic13660.My_Sql.Warshe) & " WHERE DivsnNm1Id= " & ByEIJ2G4YE5 & idwrsh
-        Dl6aypaPfqK().Fill(uRFabLZUbe3().Warsh)
+        FormTA.SelectCommand.CommandText = "SELECT * FROM " & TopRowsSql(My_Sql_Connic13660.My_Sql.Warshe) & " WHERE DivsnNm1Id= " & WorkYear & idwrsh
+        FormTA.Fill(AqareDS.Warsh)
     End Sub
 
-    Private Sub Warsh_Load(e As Object, n As EventArgs)
+    Private Sub Warsh_Load(e As Object, n As EventArgs) Handles MyBase.Load
         Try
-            JJBFnJa7mAH().SelectCommand.Connection = QFJIJGnBoBR
-            pWrFn24S3V6().SelectCommand.Connection = QFJIJGnBoBR
+            CountriesTA.SelectCommand.Connection = Conn
+            CitiesTA.SelectCommand.Connection = Conn
 
-            pWrFn24S3V6().SelectCommand.CommandText = "Select *,IIF(CountrySyid = 1,CountryNam,CountryNama) As CountryNams from Countris order by CountryNams"
-            JJBFnJa7mAH().SelectCommand.CommandText = "Select *,IIF(CountrySyid = 1,CountryNam,CountryNama) As CountryNams from Countris order by CountryNams"
+            CitiesTA.SelectCommand.CommandText = "Select *,IIF(CountrySyid = 1,CountryNam,CountryNama) As CountryNams from Countris order by CountryNams"
+            CountriesTA.SelectCommand.CommandText = "Select *,IIF(CountrySyid = 1,CountryNam,CountryNama) As CountryNams from Countris order by CountryNams"
 
-            JJBFnJa7mAH().Fill(uRFabLZUbe3().Countries)
-            pWrFn24S3V6().Fill(uRFabLZUbe3().Cities)
+            CountriesTA.Fill(AqareDS.Countries)
+            CitiesTA.Fill(AqareDS.Cities)
 
 
             ' Every permission-gated button starts disabled, and SetEditMode enables only those
@@ -85,30 +85,30 @@ Partial Public Class Warsh
             BPrnt.Enabled = False
 
 
-            ViowRowLbl.Text = dx2IJZkj7j5(My_Sql_Connic13660.My_Sql.Warshe)
+            ViowRowLbl.Text = PrintValue(My_Sql_Connic13660.My_Sql.Warshe)
             LoadWarsh()
 
             SetEditMode(True, False)
 
             If MoagrahCB.Checked = True Then
-                H25IMcmhGvn(True)
+                UpdtWarshLbl(True)
             Else
-                H25IMcmhGvn(False)
+                UpdtWarshLbl(False)
             End If
 
             ' An empty division opens straight into a new record. Otherwise the form moves to the
             ' end of the list.
-            If YIAayY7HJLq().Count = 0 Then
+            If FormBS.Count = 0 Then
                 BNew.PerformClick()
             Else
-                YIAayY7HJLq().Position = YIAayY7HJLq().Count
+                FormBS.Position = FormBS.Count
             End If
-            TaxEgarLb.Text = "نسبة ضريبة العقار %" & WsFI7Auq0Ld & " ضمن قيمة الأصل"
+            TaxEgarLb.Text = "نسبة ضريبة العقار %" & VatPercent & " ضمن قيمة الأصل"
             ' The price without tax is the price minus VAT, shown to two decimals. For example,
             ' 500 and 50 give 450.00.
-            EgarNoTaxTx.Text = FormatNumber(QOmIT2SrgwF(EgarPricTx.Text) - QOmIT2SrgwF(VatTaxTx.Text), 2)
+            EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarPricTx.Text) - ToDbl(VatTaxTx.Text), 2)
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MDIvsnBil.MainAqar.Text)
+            MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text)
         End Try
     End Sub
     Private Sub BNew_Click(e As Object, n As EventArgs) Handles BNew.Click
@@ -117,18 +117,18 @@ Partial Public Class Warsh
 
             ' The highest AqarNo in this division is read before AddNew, and the new number is
             ' based on it.
-            Dim T As String = ByyIdDqXqRJ.TxtFn("select TOP(1) AqarNo from Warshe Where DivsnNm1Id= " & ByEIJ2G4YE5 & " order by AqarNo Desc", False)
-            YIAayY7HJLq().AddNew()
+            Dim T As String = QueryHelper.TxtFn("select TOP(1) AqarNo from Warshe Where DivsnNm1Id= " & WorkYear & " order by AqarNo Desc", False)
+            FormBS.AddNew()
             AqarStatCB.Text = "نشط"
             DatDP.Checked = False
-            wr6IddCawec = ""
+            Nm = ""
             Add_New.Text = "جديد"
-            r8LId9FZ2B1 = ""
+            NameCust = ""
             AqarNamATx.Focus()
             SetEditMode(False, True)
             ' With a count of 1, only the first occurrence of the extracted part is replaced by
             ' its value plus one.
-            AqarNoTx.Text = Replace(T, YnWIJPn8P91(T), l0OITBmKRam(YnWIJPn8P91(T), 0) + 1, 1)
+            AqarNoTx.Text = Replace(T, ExtractNumber(T), ToInt(ExtractNumber(T), 0) + 1, 1)
         Catch ex As Exception
             ' Any exception in the block falls back to number 1, whether or not AddNew has already
             ' run.
@@ -140,12 +140,12 @@ Partial Public Class Warsh
     Private Sub MoagrahCB_CheckedChanged(e As Object, n As EventArgs) Handles MoagrahCB.CheckedChanged
         Try
             If MoagrahCB.Checked = True Then
-                H25IMcmhGvn(True)
+                UpdtWarshLbl(True)
             Else
-                H25IMcmhGvn(False)
+                UpdtWarshLbl(False)
             End If
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MDIvsnBil.MainAqar.Text)
+            MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text)
         End Try
 
     End Sub
@@ -153,15 +153,15 @@ Partial Public Class Warsh
         Try
             ' Only owners with MalkLayOpen = 0 and a positive MalkPerc in the current division are
             ' offered.
-            Yh6ITS3cTP9("WHERE MalkAqarView.MalkLayOpen= 0  AND   MalkAqar LIKE '%' + Malk + '%'  AND MalkPerc >0 AND DivsnNm1Id= " & ByEIJ2G4YE5, "العملاء", "16")
+            ShowBrowse("WHERE MalkAqarView.MalkLayOpen= 0  AND   MalkAqar LIKE '%' + Malk + '%'  AND MalkPerc >0 AND DivsnNm1Id= " & WorkYear, "العملاء", "16")
             ' If the lookup is cancelled, the owner fields are left unchanged.
-            If MDIvsnBil.CustBros.DialogResult = Windows.Forms.DialogResult.OK Then
-                MalkIDTx.Text = gg7IJJ25XRh
-                MalkNoTx.Text = MDIvsnBil.CustBros.BrosNo.Text
-                MalkNamATx.Text = MDIvsnBil.CustBros.BrosNam.Text
+            If CustBros.DialogResult = Windows.Forms.DialogResult.OK Then
+                MalkIDTx.Text = SelectedCustId
+                MalkNoTx.Text = CustBros.BrosNo.Text
+                MalkNamATx.Text = CustBros.BrosNam.Text
             End If
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MDIvsnBil.MainAqar.Text)
+            MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text)
         End Try
     End Sub
 End Class

@@ -6,26 +6,26 @@ Imports QRCoder
 Partial Public Class Warsh
     Inherits System.Windows.Forms.Form
 
-    ReadOnly myQyery As ClssQyery
+    ReadOnly myQyery As New ClssQyery
     Dim TxtRnTi As String
     Private Sub BDelt_Click(sender As Object, e As EventArgs) Handles BDelt.Click
         Try
             TxtRnTi = Rnt.True
-            myE.Say(Rnt.Del & AqarNamATx.Text, False, True, My.Resources.DelImg, Color.Red)
+            ShowMessage(Rnt.Del & AqarNamATx.Text, False, True, My.Resources.DelImg, Color.Red)
             If DialogMsg.DialogResult = DialogResult.OK Then
                 ' One batch both deletes the row and appends a log insert. The log records the
                 ' user, the time, the form caption, and the unit's number, name and rent. These
                 ' are read from the text boxes before RemoveCurrent, while they still show the
                 ' deleted unit.
-                SqlTxt = "delete from Warsh where AqarDId=" & myE.VtoD(AqarIDTx.Text, 0) & " and WarshId = " & myE.VtoD(AqarIDTx.Text, 0) & Rnt.InsLogSql & myE.UsrId & Rnt.T_BlankSpace & myE.UsrNo & Rnt.T_BlankSpace & myE.VtoD(AqarIDTx.Text, 0) & Rnt.T_LogDate & Now & Rnt.T_LogTxt & SqlLit(Text) & Rnt.T_LogTxt & SqlLit(AqarNoTx.Text) & Rnt.T_LogTxt2 & SqlLit(AqarNamATx.Text) & Rnt.T_LogTxt2 & SqlLit(EgarPricTx.Text) & Rnt.T_LogEnd
+                SqlTxt = "delete from Warsh where AqarDId=" & ToInt(AqarIDTx.Text, 0) & " and WarshId = " & ToInt(AqarIDTx.Text, 0) & Rnt.InsLogSql & DataModule.LoginUserNo & Rnt.T_BlankSpace & DataModule.LoginUser & Rnt.T_BlankSpace & ToInt(AqarIDTx.Text, 0) & Rnt.T_LogDate & Now & Rnt.T_LogTxt & SqlLit(Text) & Rnt.T_LogTxt & SqlLit(AqarNoTx.Text) & Rnt.T_LogTxt2 & SqlLit(AqarNamATx.Text) & Rnt.T_LogTxt2 & SqlLit(EgarPricTx.Text) & Rnt.T_LogEnd
                 TxtRnTi = myQyery.RunDml(SqlTxt, False)
                 If TxtRnTi = Rnt.True Then
                     ' The row leaves the binder only after the database reports success. On
                     ' failure the returned message is shown and the row stays.
-                    Me.AqarBinder.RemoveCurrent()
+                    Me.FormBS.RemoveCurrent()
                     ' When no unit is left, a new record is started so the form is not bound to an
                     ' empty list.
-                    If AqarBinder.Count = 0 Then
+                    If FormBS.Count = 0 Then
                         BNew.PerformClick()
                     End If
                 Else
@@ -51,9 +51,9 @@ Partial Public Class Warsh
     Private Sub PrnTx_Click(sender As Object, e As EventArgs) Handles BPrnt.Click
         Try
             ' The filter values are set on myE before the album form is created.
-            myE.FilterId = myE.VtoD(AqarIDTx.Text, 0)
-            myE.YrId = AtiToriRc(4060)
-            myE.MalkFilterId = myE.VtoD(MalkIDTx.Text, 0)
+            ItemID = ToInt(AqarIDTx.Text, 0)
+            TypID = AtiToriRc(4060)
+            MalkID = ToInt(MalkIDTx.Text, 0)
             Dim RprtFrm As New AlbumAll
             RprtFrm.ShowDialog()
         Catch ex As Exception
@@ -65,7 +65,7 @@ Partial Public Class Warsh
     Private Sub SomPricTx_Validated(sender As Object, e As EventArgs) Handles SomPricTx.Validated
         ' A failed conversion is skipped and the text keeps its current value.
         On Error Resume Next
-        SomPricTx.Text = FormatNumber(myE.QtoD(SomPricTx.Text), 2)
+        SomPricTx.Text = FormatNumber(ToDbl(SomPricTx.Text), 2)
     End Sub
 
     Private Sub MalkNew_Click(sender As Object, e As EventArgs) Handles MalkNew.Click
@@ -83,18 +83,18 @@ Partial Public Class Warsh
             ' typing is left untouched and formatting waits for Validated. A value that cannot be
             ' converted raises an error, the empty Catch swallows it, and the text stays as typed.
             If BSav.Enabled = False Then
-                SomPricTx.Text = FormatNumber(myE.QtoD(SomPricTx.Text), 2)
+                SomPricTx.Text = FormatNumber(ToDbl(SomPricTx.Text), 2)
             End If
         Catch
         End Try
     End Sub
 
     Private Sub LoctionBn_Click(sender As Object, e As EventArgs) Handles BLoction.Click
-        myE.GPSto(LoctionTx)
+        SelectMapLocation(LoctionTx)
     End Sub
 
     Private Sub BLoction1_Click(sender As Object, e As EventArgs) Handles BLoction1.Click
-        myE.AddreMapo(AdresATx, CityCb, CountryCb)
+        OpenMap(AdresATx, CityCb, CountryCb)
     End Sub
 
 
@@ -106,12 +106,12 @@ Partial Public Class Warsh
             If CountryCb.SelectedValue = -1 Then
                 frm.ShowDialog()
                 ' Clearing first keeps Fill from adding the reloaded rows beside the old ones.
-                AllDataSet.Countries.Rows.Clear()
-                CountriesTableAdapter.Fill(AllDataSet.Countries)
-                CountryCb.SelectedValue = frm.LstBx(Rnt.Col_Id, frm.AqarBinder.Position).Value
+                AqareDS.Countries.Rows.Clear()
+                CountriesTA.Fill(AqareDS.Countries)
+                CountryCb.SelectedValue = frm.LstBx(Rnt.Col_Id, frm.FormBS.Position).Value
             End If
             ' Cities are narrowed to the selected country, including one just added.
-            Me.CitiesBindingSource.Filter = "Con=" & CountryCb.SelectedValue & Rnt.T_FltrEnd
+            Me.CitiesBS.Filter = "Con=" & CountryCb.SelectedValue & Rnt.T_FltrEnd
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
@@ -122,11 +122,11 @@ Partial Public Class Warsh
             Dim frm As New Cities
             If CityCb.SelectedValue = -1 Then
                 ' The cities form opens already filtered to the current country.
-                frm.AqarBinder.Filter = "Con=" & CountryCb.SelectedValue
+                frm.FormBS.Filter = "Con=" & CountryCb.SelectedValue
                 frm.ShowDialog()
-                AllDataSet.Cities.Rows.Clear()
-                CitiesTableAdapter.Fill(AllDataSet.Cities)
-                CityCb.SelectedValue = frm.LstBx(Rnt.Col_Id, frm.AqarBinder.Position).Value
+                AqareDS.Cities.Rows.Clear()
+                CitiesTA.Fill(AqareDS.Cities)
+                CityCb.SelectedValue = frm.LstBx(Rnt.Col_Id, frm.FormBS.Position).Value
             End If
         Catch
         End Try
@@ -135,53 +135,53 @@ Partial Public Class Warsh
     Private Sub EgarPricTx_TextChanged(sender As Object, e As EventArgs) Handles EgarPricTx.TextChanged
         Try
             If BSav.Enabled = False Then
-                EgarPricTx.Text = FormatNumber(myE.QtoD(EgarPricTx.Text), 2)
+                EgarPricTx.Text = FormatNumber(ToDbl(EgarPricTx.Text), 2)
 
                 ' Net is gross minus VAT, for example 1150.00 - 150.00 = 1000.00.
-                EgarNoTaxTx.Text = FormatNumber(myE.QtoD(EgarPricTx.Text) - myE.QtoD(VatTaxTx.Text), 2)
+                EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarPricTx.Text) - ToDbl(VatTaxTx.Text), 2)
             End If
         Catch
         End Try
     End Sub
     Private Sub EgarPricTx_Validated(sender As Object, e As EventArgs) Handles EgarPricTx.Validated
         On Error Resume Next
-        EgarPricTx.Text = FormatNumber(myE.QtoD(EgarPricTx.Text), 2)
+        EgarPricTx.Text = FormatNumber(ToDbl(EgarPricTx.Text), 2)
     End Sub
     Private Sub EgarNoTaxTx_TextChanged(sender As Object, e As EventArgs) Handles EgarNoTaxTx.TextChanged
         Try
             If BSav.Enabled = False Then
-                EgarNoTaxTx.Text = FormatNumber(myE.QtoD(EgarNoTaxTx.Text), 2)
+                EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text), 2)
             Else
 
                 ' While BSav is enabled, VAT is the net rent times VatPersntLbl percent, and the
                 ' gross is net plus VAT. For example, net 1000 at rate 15 gives VAT 150.00 and
                 ' gross 1150.00. Setting VatTaxTx raises its TextChanged, which recomputes the
                 ' same gross.
-                VatTaxTx.Text = FormatNumber(myE.QtoD(EgarNoTaxTx.Text * (myE.VatPersntLbl / 100)), 2)
-                EgarPricTx.Text = FormatNumber(myE.QtoD(EgarNoTaxTx.Text) + myE.QtoD(VatTaxTx.Text), 2)
+                VatTaxTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text * (VatPercent / 100)), 2)
+                EgarPricTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text) + ToDbl(VatTaxTx.Text), 2)
             End If
         Catch
         End Try
     End Sub
     Private Sub EgarNoTaxTx_Validated(sender As Object, e As EventArgs) Handles EgarNoTaxTx.Validated
         On Error Resume Next
-        EgarNoTaxTx.Text = FormatNumber(myE.QtoD(EgarNoTaxTx.Text), 2)
+        EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text), 2)
     End Sub
 
     Private Sub VatTaxTx_TextChanged(sender As Object, e As EventArgs) Handles VatTaxTx.TextChanged
         Try
             If BSav.Enabled = False Then
-                VatTaxTx.Text = FormatNumber(myE.QtoD(VatTaxTx.Text), 2)
+                VatTaxTx.Text = FormatNumber(ToDbl(VatTaxTx.Text), 2)
             Else
                 ' An edited VAT changes only the gross; the net amount is kept.
-                EgarPricTx.Text = FormatNumber(myE.QtoD(EgarNoTaxTx.Text) + myE.QtoD(VatTaxTx.Text), 2)
+                EgarPricTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text) + ToDbl(VatTaxTx.Text), 2)
             End If
         Catch
         End Try
     End Sub
     Private Sub VatTaxTx_Validated(sender As Object, e As EventArgs) Handles VatTaxTx.Validated
         On Error Resume Next
-        VatTaxTx.Text = FormatNumber(myE.QtoD(VatTaxTx.Text), 2)
+        VatTaxTx.Text = FormatNumber(ToDbl(VatTaxTx.Text), 2)
     End Sub
 
 
@@ -235,25 +235,25 @@ Partial Public Class Warsh
             ' With no lease checked, the contract form is prefilled with this unit and its owner
             ' so a new contract can be written.
             If MoagrahCB.Checked = False Then
-                AqadFrm.typidx = myE.GetTypIdx(AqdEgar)
-                myE.MultiSet = True
-                AqadFrm.AqarIdAkod = myE.VtoD(AqarIDTx.Text, 0)
+                AqadFrm.typidx = CalendarIndex(AqdEgar)
+                PresetAkod = True
+                AqadFrm.AqarIdAkod = ToInt(AqarIDTx.Text, 0)
                 AqadFrm.TypAkod = AtiToriRc(4060)
                 AqadFrm.AqarNoAkod = AqarNoTx.Text
                 AqadFrm.AqarNamAkod = AqarNamATx.Text
                 AqadFrm.AqarIdMultiAkod = AqadFrm.TypAkod & AqadFrm.AqarIdAkod & Rnt.T_BlankSpace
-                AqadFrm.MalkIdAkod = myE.VtoD(MalkIDTx.Text, 0)
+                AqadFrm.MalkIdAkod = ToInt(MalkIDTx.Text, 0)
                 AqadFrm.MalkNoAkod = MalkNoTx.Text
                 AqadFrm.MalkNamAkod = MalkNamATx.Text
                 AqadFrm.MultiAkod = 1
-                AqadFrm.VatTaxAkod = myE.QtoD(VatTaxTx.Text)
-                AqadFrm.PricEgarAkod = myE.QtoD(EgarPricTx.Text)
+                AqadFrm.VatTaxAkod = ToDbl(VatTaxTx.Text)
+                AqadFrm.PricEgarAkod = ToDbl(EgarPricTx.Text)
             End If
             AqadFrm.ShowDialog()
             Dim ast As String
             ' The lease state is read again from the database after the dialog closes. Non-blank
             ' text marks the unit as leased and shows the contract number.
-            ast = myQyery.TxtFn(Rnt.T_AqarMalik & myE.UsrId & AtiToriRc(4131) & myE.VtoD(AqarIDTx.Text, 0) & Rnt.T_AqarMalikEnd, False)
+            ast = myQyery.TxtFn(Rnt.T_AqarMalik & DataModule.LoginUserNo & AtiToriRc(4131) & ToInt(AqarIDTx.Text, 0) & Rnt.T_AqarMalikEnd, False)
             If Trim(ast).Length > 0 Then
                 MoagrahCB.Checked = True
                 UpdtWarshLbl(True)
@@ -280,12 +280,12 @@ Partial Public Class Warsh
         Try
             ' The count is written to the settings before Paiment runs under the wait dialog. The
             ' label then shows the stored value.
-            myE.MyCfg.WriteString(AtiToriRc(3870), AtiToriRc(4060), myE.VtoD(cun, 0))
-            Using ss As New WaitForm(AddressOf Paiment)
+            AppIni.WriteString(AtiToriRc(3870), AtiToriRc(4060), ToInt(cun, 0))
+            Using ss As New WaitForm(AddressOf LoadWarsh)
                 ss.ShowDialog(Me)
             End Using
-            ViowRowLbl.Text = myE.NoTo1(AtiToriRc(4060))
-            AqarBinder.MoveLast()
+            ViowRowLbl.Text = PrintValue(AtiToriRc(4060))
+            FormBS.MoveLast()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try

@@ -60,7 +60,7 @@ Partial Public Class Warsh
     ''' ReadOnly lets this field be assigned only in its declaration or in a constructor of this
     ''' class. After construction the reference cannot be replaced.
     ''' </summary>
-    Private ReadOnly QueryHelper As ClssQyery
+    Private ReadOnly QueryHelper As New ClssQyery
 
     ''' <summary>
     ''' In Visual Basic one As clause covers every name before it, so all four fields are String.

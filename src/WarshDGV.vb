@@ -4,8 +4,8 @@ Public Class WarshDGV
         Try
             ' Fill adds rows, so clearing first stops a reload from duplicating them.
             AqareDS.Warsh.Rows.Clear()
-            FormTA.SelectCommand.Connection = AqareConD.Con
-            FormTA.SelectCommand.CommandText = AqareConD.WarshSql
+            FormTA.SelectCommand.Connection = Conn
+            FormTA.SelectCommand.CommandText = RepSql
             FormTA.Fill(AqareDS.Warsh)
             ArodDGV.ColumnHeadersDefaultCellStyle.Font = New Font("B Titr", 12)
         Catch ex As Exception
@@ -18,7 +18,7 @@ Public Class WarshDGV
             ' Indexes 1 and 2 are the AqarNo and AqarNamA link columns, so reordering the
             ' designer's column list changes which clicks open a record.
             If e.ColumnIndex = 1 Or e.ColumnIndex = 2 Then
-                Dim Aqar = New Warsh With {.idwrsh = "where wrshid=" & CStr(AqareConD.ToNum(CStr(ArodDGV.Item("AqarID", e.RowIndex).Value), 0))}
+                Dim Aqar = New Warsh With {.idwrsh = " AND AqarID=" & CStr(ToInt(CStr(ArodDGV.Item("AqarID", e.RowIndex).Value), 0))}
                 Aqar.ShowDialog()
             End If
         Catch ex As Exception
@@ -29,7 +29,7 @@ Public Class WarshDGV
     Private Sub ArodDGV_Sorted(sender As Object, e As EventArgs) Handles ArodDGV.Sorted
         ' Stores e.g. "AqarNo Ascending"; with no sort order only the column name and a space
         ' remain.
-        AqareConD.SortBy = ArodDGV.SortedColumn.DataPropertyName & " " & Replace(ArodDGV.SortOrder.ToString, "None", "")
+        RepSubSql = ArodDGV.SortedColumn.DataPropertyName & " " & Replace(ArodDGV.SortOrder.ToString, "None", "")
     End Sub
 
 End Class

@@ -11,6 +11,13 @@ Public Class WorkTable
     Public DRow As DataRow
     Public intgr As Integer
     Public Txt, Fun_Str As String
+    ''' <summary>The wait dialog runs the work only on Windows 8 and later.</summary>
+    Public Shared ClassOS_win8 As Boolean = Environment.OSVersion.Platform = PlatformID.Win32NT AndAlso Environment.OSVersion.Version >= New Version(6, 2)
+    Private ReadOnly Property Connection As OleDbConnection
+        Get
+            Return Cmd.Connection
+        End Get
+    End Property
     Public Sub New()
         Cmd.Connection = DataModule.Connection
     End Sub

@@ -72,11 +72,11 @@ Partial Public Class ZenmeRixDataSet
             MyBase.Columns.Add(Me.TR91Yo3pLaC)
             Me.iSK1YpG3cAF = New Global.System.Data.DataColumn(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(4828), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.iSK1YpG3cAF)
-            Me.Ird1YUffbjT = New Global.System.Data.DataColumn(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(8024), GetType(Global.System.TimeSpan), Nothing, Global.System.Data.MappingType.Element)
+            Me.Ird1YUffbjT = New Global.System.Data.DataColumn(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(8024), GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.Ird1YUffbjT)
             Me.Jo21Y3Wj9AS = New Global.System.Data.DataColumn(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(8034), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.Jo21Y3Wj9AS)
-            Me.GdW1YWVxrv4 = New Global.System.Data.DataColumn(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(74578), GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            Me.GdW1YWVxrv4 = New Global.System.Data.DataColumn(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(74578), GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.GdW1YWVxrv4)
             Me.IUC1YBaLRqs = New Global.System.Data.DataColumn(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(85746), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.IUC1YBaLRqs)
@@ -249,7 +249,7 @@ Partial Public Class ZenmeRixDataSet
             MyBase.New
             Me.TableName = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(3188)
             Me.BeginInit
-            Me.idm1Ym01QZZ
+            Me.InitClass
             Me.EndInit
         End Sub
         
@@ -275,7 +275,7 @@ Partial Public Class ZenmeRixDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
             MyBase.New(info, context)
-            Me.Chu1Yt89cNd()
+            Me.InitVars()
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

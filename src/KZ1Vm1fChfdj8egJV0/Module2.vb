@@ -70,7 +70,7 @@ Module Module2
     Public ConnString As String = "Provider=Microsoft.ACE.OLEDB.12.0;Mode=Share Deny None;Data Source = " & DbPath & "; Jet OLEDB:Database Password=" & DbPassword & DbExtra
 
 
-    Public Conn As New OleDbConnection(ConnString)
+    Public Conn As OleDbConnection = DataModule.Connection
 
 
     Public Conn2Ready As Boolean
@@ -157,6 +157,32 @@ Module Module2
     Public LastResult As String
     Public NextDocNo As String
     Public AutoCompleteList As AutoCompleteStringCollection
+    Public FormTitle As String = "" '====== title of the list form a caller opens (DofatTahsel, Mstagreen)
+    Public FormQuery As String = "" '====== query that list form fills from
+    Public PresetAkod As Boolean '====== the contract form takes property and owner from its caller's fields
+    Public ItemID As Integer '====== item whose album opens
+    Public TypID As String = "" '====== type of that item
+    Public MalkID As Integer '====== owner of that item
+    Public CompCode As String = "" '====== OptionSys settings, set when saved there
+    Public Ramz As Integer
+    Public SandPrice As Double
+    Public Currency1 As String = ""
+    Public Currency2 As String = ""
+    Public SubPrint As Integer
+    Public AkodDays As Integer '====== days ahead for contract alarms
+    Public DofatDays As Integer '====== days ahead for payment alarms
+    Public HijriDates As Boolean
+    Public WinBCol As Color = Color.FromName(AppIni.GetString("List", "WinBColor", "HotTrack")) '====== theme: window colour
+    Public NavBCol As Color = Color.FromName(AppIni.GetString("List", "NavBColor", "DeepSkyBlue")) '====== theme: menu back colour
+    Public NavFCol As Color = Color.FromName(AppIni.GetString("List", "NavFColor", "FloralWhite")) '====== theme: menu and status text colour
+    Public EmailMode As String = "" '====== what AppEmil sends
+    Public EmailBody As String = "" '====== the text AppEmil opens with
+    Public ProjectName As String = "" '====== project whose sales the reports list
+    Public ProjectCat As Integer
+    Public SqlLogFile As String = "" '====== parts of the install's name at the vendor's server
+    Public CintDataBase As String = ""
+    Public DataFolder As String = ""
+    Public DataFile As String = ""
     Public Function SendSms(phones As String, message As String) As String
         Dim result As String = "Person code Temper  "
         Dim failCount As Integer = 0
@@ -897,7 +923,7 @@ Module Module2
         Try
             Dim result = des.DecryptData(text)
             Return result
-        Catch eo As Security.Cryptography.CryptographicException
+        Catch eo As CryptographicException
             Return ""
         End Try
 
@@ -1387,7 +1413,7 @@ stored = Decrypt(LocalIni.GetString("DBInfo", "DBPas", "KEY_END_DEFAULT"), "Dt")
                 Exit Sub
             End If
 
-            amountWords = wQfLa4c0Ec0Lf2Fd8H.NumberWords.ToWords(ToDbl(CStr(totalCash)))
+            amountWords = NumToWords(ToDbl(CStr(totalCash)))
 
             officeName = AppIni.GetString("AqarSetings", "OfficNam", "")
 
@@ -1500,7 +1526,7 @@ stored = Decrypt(LocalIni.GetString("DBInfo", "DBPas", "KEY_END_DEFAULT"), "Dt")
 
                 LastResult = MainAqar.BillQ1.RunDml(query, False)
 
-                If LastResult = "Add Billd Succeful " Then
+                If LastResult = "Record(s) Updated" Then
 
                     billId = MainAqar.BillQ1.IntFn("SELECT TOP 1 T_Id FROM Billd WHERE Vat = " & CStr(WorkYear) & " AND BillNo = '" & docNoLiteral & "'", False)
 
@@ -1508,7 +1534,7 @@ stored = Decrypt(LocalIni.GetString("DBInfo", "DBPas", "KEY_END_DEFAULT"), "Dt")
 
                 End If
 
-                If LastResult = "Add Billd Succeful " Then
+                If LastResult = "Record(s) Updated" Then
 
                     SumTotal = ToDbl(contract.Rows(0)("CashMDino").ToString)
                     SumVat = ToDbl(contract.Rows(0)("VatValue").ToString)
@@ -1526,7 +1552,7 @@ stored = Decrypt(LocalIni.GetString("DBInfo", "DBPas", "KEY_END_DEFAULT"), "Dt")
 
                         End If
 
-                        query = "SELECT Billd.* " & extraColumn & ", '" & SqlLiteral(contract.Rows(0)("BillClerId").ToString) & "' AS ClerId, '" & SqlLiteral(wQfLa4c0Ec0Lf2Fd8H.NumberWords.ToWords(ToInt(contract.Rows(0)("CashMDino").ToString, 0))) & "' AS mblgHruf FROM Billd WHERE T_Id = " & billId
+                        query = "SELECT Billd.* " & extraColumn & ", '" & SqlLiteral(contract.Rows(0)("BillClerId").ToString) & "' AS ClerId, '" & SqlLiteral(NumToWords(ToInt(contract.Rows(0)("CashMDino").ToString, 0))) & "' AS mblgHruf FROM Billd WHERE T_Id = " & billId
 
                         If AppIni.GetInteger("KabdPrint", "SmallPaper", 0) = 0 Then
                             ShowReport("Contract Receipt", NextDocNo, "Snd_Kabd", "SndKabd.rdlc", query, FrmRepV.ReportDataSet.Snd_Kabd, "KabdPrint", False, "", Nothing)
@@ -1579,6 +1605,103 @@ stored = Decrypt(LocalIni.GetString("DBInfo", "DBPas", "KEY_END_DEFAULT"), "Dt")
 
 
     End Sub
+
+    ''' <summary>Keeps the install's numbers the vendor's server sent back.</summary>
+    Public Sub SetServerInfo(lastId As String, prog As String)
+        AppIni.WriteString("Setting", "LastId", lastId)
+        AppIni.WriteString("Setting", "Prog", prog)
+    End Sub
+
+    ''' <summary>Runs a statement and reports it: the given text on success, the engine's error otherwise.</summary>
+    Public Sub ExecuteSaved(query As String, successText As String, messageKind As Integer)
+        Dim result As String = New ClssQyery().RunDml(query, False)
+        If result = "Record(s) Updated" Then
+            ShowMessage(successText, False, False, My.Resources.MsgInfo, Color.Blue)
+        Else
+            ShowReportError(result)
+        End If
+    End Sub
+
+    ''' <summary>Lists the units of one type (AqarTyp) in the browse window.</summary>
+    Public Sub OpenUnits(unitType As Integer)
+        ShowBrowse("Select * From Aqar Where AqarTyp = '" & CStr(unitType) & "'", "Aqar", CStr(unitType))
+    End Sub
+
+    ''' <summary>Shows a query's rows as a read-only table under the given title.</summary>
+    Public Sub OpenReport(query As String, title As String)
+        Try
+            Dim rows As New DataTable
+            Using adapter As New OleDbDataAdapter(query, Conn)
+                adapter.Fill(rows)
+            End Using
+            Dim viewer As New Form With {.Text = If(title = "", MainAqar.Text, title), .Size = New Size(800, 500), .StartPosition = FormStartPosition.CenterScreen, .RightToLeft = RightToLeft.Yes, .RightToLeftLayout = True}
+            viewer.Controls.Add(New DataGridView With {.Dock = DockStyle.Fill, .DataSource = rows, .ReadOnly = True, .AllowUserToAddRows = False})
+            viewer.Show()
+        Catch ee As Exception
+            ShowReportError(ee.Message)
+        End Try
+    End Sub
+
+    Public Function GMD5(text As String, Optional salt As String = "") As String
+        Using hasher As MD5 = MD5.Create()
+            Dim hash As Byte() = hasher.ComputeHash(Encoding.UTF8.GetBytes(text & salt))
+            Return BitConverter.ToString(hash).Replace("-", "").ToLowerInvariant()
+        End Using
+    End Function
+
+    ''' <summary>An amount in Arabic words, riyals and halalas, e.g. 115.5 gives "مائة وخمسة عشر ريال و خمسون هللة".</summary>
+    Public Function NumToWords(value As Double) As String
+        Dim riyals As Long = CLng(Math.Floor(Math.Abs(value)))
+        Dim halalas As Integer = CInt(Math.Round((Math.Abs(value) - riyals) * 100))
+        If halalas = 100 Then riyals += 1 : halalas = 0
+        Dim words As String = If(riyals = 0, "صفر", WholeWords(riyals)) & " ريال"
+        If halalas > 0 Then words &= " و " & WholeWords(halalas) & " هللة"
+        Return words
+    End Function
+
+    Private Function WholeWords(number As Long) As String
+        Dim scales As String() = {"", "ألف", "مليون", "مليار"}
+        Dim dualScales As String() = {"", "ألفان", "مليونان", "ملياران"}
+        Dim pluralScales As String() = {"", "آلاف", "ملايين", "مليارات"}
+        Dim parts As New List(Of String)
+        Dim scale As Integer = 0
+        While number > 0 AndAlso scale < scales.Length
+            Dim group As Integer = CInt(number Mod 1000)
+            If group > 0 Then
+                Dim text As String
+                If scale = 0 Then
+                    text = HundredsWords(group)
+                ElseIf group = 1 Then
+                    text = scales(scale)
+                ElseIf group = 2 Then
+                    text = dualScales(scale)
+                ElseIf group <= 10 Then
+                    text = HundredsWords(group) & " " & pluralScales(scale)
+                Else
+                    text = HundredsWords(group) & " " & scales(scale)
+                End If
+                parts.Insert(0, text)
+            End If
+            number \= 1000
+            scale += 1
+        End While
+        Return String.Join(" و", parts)
+    End Function
+
+    Private Function HundredsWords(number As Integer) As String
+        Dim ones As String() = {"", "واحد", "اثنان", "ثلاثة", "أربعة", "خمسة", "ستة", "سبعة", "ثمانية", "تسعة", "عشرة", "أحد عشر", "اثنا عشر", "ثلاثة عشر", "أربعة عشر", "خمسة عشر", "ستة عشر", "سبعة عشر", "ثمانية عشر", "تسعة عشر"}
+        Dim tens As String() = {"", "", "عشرون", "ثلاثون", "أربعون", "خمسون", "ستون", "سبعون", "ثمانون", "تسعون"}
+        Dim hundreds As String() = {"", "مائة", "مائتان", "ثلاثمائة", "أربعمائة", "خمسمائة", "ستمائة", "سبعمائة", "ثمانمائة", "تسعمائة"}
+        Dim parts As New List(Of String)
+        If number >= 100 Then parts.Add(hundreds(number \ 100))
+        Dim rest As Integer = number Mod 100
+        If rest > 0 AndAlso rest < 20 Then
+            parts.Add(ones(rest))
+        ElseIf rest >= 20 Then
+            parts.Add(If(rest Mod 10 > 0, ones(rest Mod 10) & " و" & tens(rest \ 10), tens(rest \ 10)))
+        End If
+        Return String.Join(" و", parts)
+    End Function
 
 End Module
 End Namespace

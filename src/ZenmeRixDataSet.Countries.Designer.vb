@@ -1,0 +1,209 @@
+Option Strict Off
+Option Explicit On
+
+' The parts of the typed DataSet's Countries table that its other files do not hold, in the generated shape.
+Partial Public Class ZenmeRixDataSet
+    Inherits Global.System.Data.DataSet
+
+    Partial Public Class CountriesDataTable
+        Inherits Global.System.Data.TypedTableBase(Of CountriesRow)
+
+        Private columnID As Global.System.Data.DataColumn
+        Private columnCKey As Global.System.Data.DataColumn
+        Private columnCountry As Global.System.Data.DataColumn
+        Private columnNation As Global.System.Data.DataColumn
+        Private columnName As Global.System.Data.DataColumn
+        Private columnnamC As Global.System.Data.DataColumn
+        Private columnCountry_Kod As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(2580)
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+
+        Public ReadOnly Property IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnID
+            End Get
+        End Property
+
+        Public ReadOnly Property NationColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNation
+            End Get
+        End Property
+
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As CountriesRow
+            Get
+                Return CType(Me.Rows(index),CountriesRow)
+            End Get
+        End Property
+
+        Public Event CountriesRowChanging As CountriesRowChangeEventHandler
+
+        Public Event CountriesRowChanged As CountriesRowChangeEventHandler
+
+        Public Event CountriesRowDeleting As CountriesRowChangeEventHandler
+
+        Public Event CountriesRowDeleted As CountriesRowChangeEventHandler
+
+        Public Overloads Sub AddCountriesRow(ByVal row As CountriesRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Function FindByID(ByVal ID As Integer) As CountriesRow
+            Return CType(Me.Rows.Find(New Object() {ID}),CountriesRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As CountriesDataTable = CType(MyBase.Clone,CountriesDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New CountriesDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnID = MyBase.Columns("ID")
+            Me.columnCKey = MyBase.Columns("CKey")
+            Me.columnCountry = MyBase.Columns("Country")
+            Me.columnNation = MyBase.Columns("Nation")
+            Me.columnName = MyBase.Columns("Name")
+            Me.columnnamC = MyBase.Columns("namC")
+            Me.columnCountry_Kod = MyBase.Columns("Country_Kod")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnID = New Global.System.Data.DataColumn("ID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnID)
+            Me.columnCKey = New Global.System.Data.DataColumn("CKey", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCKey)
+            Me.columnCountry = New Global.System.Data.DataColumn("Country", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCountry)
+            Me.columnNation = New Global.System.Data.DataColumn("Nation", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNation)
+            Me.columnName = New Global.System.Data.DataColumn("Name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnName)
+            Me.columnnamC = New Global.System.Data.DataColumn("namC", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnnamC)
+            Me.columnCountry_Kod = New Global.System.Data.DataColumn("Country_Kod", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCountry_Kod)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnID}, true))
+            Me.columnID.AutoIncrement = true
+            Me.columnID.AutoIncrementSeed = -1
+            Me.columnID.AutoIncrementStep = -1
+            Me.columnID.AllowDBNull = false
+            Me.columnID.Unique = true
+        End Sub
+
+        Public Function NewCountriesRow() As CountriesRow
+            Return CType(Me.NewRow,CountriesRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New CountriesRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(CountriesRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent CountriesRowChanged(Me, New CountriesRowChangeEvent(CType(e.Row,CountriesRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent CountriesRowChanging(Me, New CountriesRowChangeEvent(CType(e.Row,CountriesRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent CountriesRowDeleted(Me, New CountriesRowChangeEvent(CType(e.Row,CountriesRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent CountriesRowDeleting(Me, New CountriesRowChangeEvent(CType(e.Row,CountriesRow), e.Action))
+        End Sub
+
+        Public Sub RemoveCountriesRow(ByVal row As CountriesRow)
+            Me.Rows.Remove(row)
+        End Sub
+
+    End Class
+
+    Partial Public Class CountriesRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableCountries As CountriesDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableCountries = CType(Me.Table,CountriesDataTable)
+        End Sub
+
+    End Class
+
+    Public Delegate Sub CountriesRowChangeEventHandler(ByVal sender As Object, ByVal e As CountriesRowChangeEvent)
+
+    Public Class CountriesRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As CountriesRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As CountriesRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As CountriesRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+End Class

@@ -1,0 +1,73 @@
+' The program shares one connection (DataModule.Connection), so tests run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' The program's own WorkTable/ClssQyery over the database stand-in, on a fresh database in a
+''' temporary folder.
+''' </summary>
+Public Class DataTests
+    Implements IDisposable
+    Private ReadOnly Dir As String = Path.Combine(Path.GetTempPath(), "zr" & Guid.NewGuid().ToString("N"))
+
+    Public Sub New()
+        Directory.CreateDirectory(Dir)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Directory.Delete(Dir, True)
+    End Sub
+
+    ''' <summary>A new empty Access-style database file, opened the way Module2 builds its string.</summary>
+    Private Function NewJetQuery() As ClssQyery
+        Dim file = Path.Combine(Dir, "Aqar.mdb")
+        IO.File.WriteAllBytes(file, New Byte() {})
+        DataModule.Connection.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Mode=Share Deny None;Data Source = " & file & "; Jet OLEDB:Database Password=x"
+        Return New ClssQyery
+    End Function
+
+    <Fact>
+    Public Sub RunDmlWritesRowsThatIntFnTxtFnAndRunQueryReadBack()
+        Dim Query = NewJetQuery()
+        ' StartForm's own schema upgrade: the count fails on a missing table, so IntFn answers 0.
+        Assert.Equal(0, Query.IntFn("select count(ID) from Product", False))
+        Assert.Equal("Record(s) Updated", Query.RunDml("create table Product (ID Integer,Name Memo,RenteYear Integer)", False))
+        Assert.Equal("Record(s) Updated", Query.RunDml("insert into Product(ID,Name,RenteYear) values (7, N'دار', 2024)", False))
+        Assert.Equal(1, Query.IntFn("select count(ID) from Product", False))
+        Assert.Equal("دار", Query.TxtFn("select TOP 1 Name from Product where RenteYear = 2024", False))
+        Dim t = Query.RunQuery("select * from Product", False)
+        Assert.Equal(1, t.Rows.Count)
+        Assert.Equal(7, CInt(t.Rows(0)("ID")))
+    End Sub
+
+    <Fact>
+    Public Sub MissingJetFileComesBackAsWorkTablesError()
+        DataModule.Connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Path.Combine(Dir, "none.mdb") & ";Jet OLEDB:Database Password=x;"
+        Dim Query As New ClssQyery
+        Dim reply = Query.RunDml("create table Product (ID Integer)", False)
+        Assert.StartsWith("Error", reply)
+        Assert.Contains("Could not find file", reply)
+        Assert.False(IO.File.Exists(Path.Combine(Dir, "none.mdb")))
+        Assert.Equal(0, Query.IntFn("select 5", False))
+        Assert.Equal("", Query.TxtFn("select 'a'", False))
+    End Sub
+
+    <Fact>
+    Public Sub BackupAndRestoreThroughFileMangsStatements()
+        AppDomain.CurrentDomain.SetData("DataDirectory", Dir)
+        Dim template = Path.Combine(Dir, "DataBase.bak")
+        IO.File.WriteAllText(template, "CREATE TABLE Client (ID INTEGER PRIMARY KEY, Name TEXT); INSERT INTO Client (ID, Name) VALUES (1, 'a');")
+        ' A new database from the template, as FileMang.gGenerBase restores it on the server.
+        DataModule.Connection.ConnectionString = "Provider=SQLOLEDB.1;Data Source=.;Integrated Security=SSPI;Initial Catalog=master;"
+        Dim Query As New ClssQyery
+        Assert.Equal("Record(s) Updated", Query.RunDml("RESTORE VERIFYONLY FROM DISK = '" & template & "' RESTORE DATABASE [Shop] FROM DISK = '" & template & "' WITH REPLACE, MOVE N'DataBase' TO N'x.mdf', MOVE N'DataBase_log' TO N'x_log.ldf'", False))
+        DataModule.Connection.ConnectionString = "Provider=SQLOLEDB.1;Data Source=.;Integrated Security=SSPI;Initial Catalog=Shop;"
+        Assert.Equal(1, Query.IntFn("select count(*) from Client", False))
+        ' FileMang.gAddBaseloadImg's backup, then a change, then FileMang.gSendHigr's restore.
+        Dim backup = Dir & "\Shop." & Now.ToString("ddMMyyyyHHmmss") & ".bak"
+        Assert.Equal("Record(s) Updated", Query.RunDml("BACKUP DATABASE [Shop] TO DISK = '" & backup & "'", False))
+        Query.RunDml("DELETE FROM Client", False)
+        Assert.Equal(0, Query.IntFn("select count(*) from Client", False))
+        Assert.Equal("Record(s) Updated", Query.RunDml("ALTER DATABASE [Shop] SET SINGLE_USER WITH ROLLBACK IMMEDIATE  RESTORE DATABASE [Shop] FROM DISK = '" & backup & "'  With CheckSum ", False))
+        Assert.Equal("a", Query.TxtFn("select Name from Client where ID = 1", False))
+    End Sub
+End Class
