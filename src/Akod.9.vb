@@ -105,7 +105,7 @@ Partial Public Class Akod
     Private Sub ButAkdEnd_Click(sender As Object, e As EventArgs) Handles ButAkdEnd.Click
         Try
             If ToInt(DofatIDTx.Text, 0) < 1 Then Exit Sub
-            ShowMessage(ButAkdEnd.Text & " " & AkdNoTx.Text, True, False, My.Resources.MsgInfo, Color.Red)
+            ShowMessage("هل تريد إنهاء العقد رقم " & AkdNoTx.Text & " ؟", False, True, My.Resources.MsgInfo, Color.Red)
             If DialogMsg.DialogResult <> DialogResult.OK Then Exit Sub
             Dim ids As New List(Of Integer)
             If ToInt(MultiTx.Text, 0) > 1 Then

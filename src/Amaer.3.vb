@@ -79,7 +79,7 @@ Partial Public Class Amaer
         Mst_TableAdapter.SelectCommand.Connection = Conn
         ' idamr is appended as raw SQL right after the user id, so it must be empty or begin with
         ' a space and continue the WHERE clause.
-        Mst_TableAdapter.SelectCommand.CommandText = "SELECT * FROM [Amaer] WHERE IdBaiaa='" + TopRowsSql("2516") + "' and ID_AQAR=" + CStr(DataModule.LoginUserNo) + idamr
+        Mst_TableAdapter.SelectCommand.CommandText = "SELECT * FROM [Amaer] WHERE IdBaiaa='" + PrintSelect("2516") + "' and ID_AQAR=" + CStr(DataModule.LoginUserNo) + idamr
         Mst_TableAdapter.Fill(ZenmeRixDataSet.Amaer)
     End Sub
     Private Sub mdeRJadwl_Load(sender As Object, e As EventArgs) Handles MyBase.Load 'فى حدث التحميل

@@ -8,7 +8,7 @@ Partial Public Class Amaer
     Private Sub BTop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BFind.Click
         Try
             If BFind.Text = "بحـــث    " Then
-                ShowBrowse("موظف:" & vbNewLine & DataModule.LoginUserNo, "عقـار", "مسـلسل")
+                ShowBrowse("موظف:" & vbNewLine & WorkYear, "عقـار", "مسـلسل")
                 If My.Forms.CustBros.DialogResult = DialogResult.OK Then
                     Dim NxtPosi As Integer : NxtPosi = Mst_BindingSource.Find("_Row", SelectedCustId)
                     Mst_BindingSource.Position = NxtPosi
@@ -56,7 +56,7 @@ Partial Public Class Amaer
                     Exit Sub
                 Else
                     AddSql = "" & ToInt(AqarIDTx.Text, 0) & "" & ToInt(AqarIDTx.Text, 0) & _
-                             "" & DataModule.LoginUserNo & "" & UserGroupID & _
+                             "" & WorkYear & "" & DataModule.LoginUserNo & _
                              "" & ToInt(AqarIDTx.Text, 0) & "" & Now & _
                              "" & Text.Replace("'", "''") & "" & AqarNoTx.Text.Replace("'", "''") & _
                              "" & AqarNamATx.Text.Replace("'", "''") & "" & EgarPricTx.Text.Replace("'", "''") & ""

@@ -895,7 +895,7 @@ Partial Class Amaer
         '
         Me.AqarIDTx.BackColor = System.Drawing.Color.White
         Me.AqarIDTx.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.AqarIDTx.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.Mst_BindingSource, "Egar_No", True))
+        Me.AqarIDTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Mst_BindingSource, "Egar_No", True))
         Me.AqarIDTx.Font = New System.Drawing.Font("Tahoma", 6.0!)
         Me.AqarIDTx.Location = New System.Drawing.Point(1, 3)
         Me.AqarIDTx.Margin = New System.Windows.Forms.Padding(5, 3, 5, 3)
@@ -907,7 +907,7 @@ Partial Class Amaer
         '
         Me.MalkIDTx.BackColor = System.Drawing.Color.White
         Me.MalkIDTx.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.MalkIDTx.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.Mst_BindingSource, "Malk_Id", True))
+        Me.MalkIDTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Mst_BindingSource, "Malk_Id", True))
         Me.MalkIDTx.Font = New System.Drawing.Font("Tahoma", 6.0!)
         Me.MalkIDTx.Location = New System.Drawing.Point(1, 3)
         Me.MalkIDTx.Margin = New System.Windows.Forms.Padding(5, 3, 5, 3)
@@ -918,7 +918,7 @@ Partial Class Amaer
         'AqarStatCB
         '
         Me.AqarStatCB.BackColor = Global.ZenmeRix.My.Resources.Resources.Bottom_BackClr
-        Me.AqarStatCB.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.Mst_BindingSource, "Egar_Status", True))
+        Me.AqarStatCB.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Mst_BindingSource, "Egar_Status", True))
         Me.AqarStatCB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.AqarStatCB.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.AqarStatCB.FormattingEnabled = True
@@ -957,7 +957,7 @@ Partial Class Amaer
         'VatTaxTx
         '
         Me.VatTaxTx.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.VatTaxTx.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.Mst_BindingSource, "nasab3", True))
+        Me.VatTaxTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Mst_BindingSource, "nasab3", True))
         Me.VatTaxTx.Dock = System.Windows.Forms.DockStyle.Fill
         Me.VatTaxTx.Location = New System.Drawing.Point(337, 36)
         Me.VatTaxTx.Margin = New System.Windows.Forms.Padding(1)
@@ -970,7 +970,7 @@ Partial Class Amaer
         'EgarPricTx
         '
         Me.EgarPricTx.BackColor = Global.ZenmeRix.My.Resources.Resources.Bottom_BackClr
-        Me.EgarPricTx.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.Mst_BindingSource, "Soa3", True))
+        Me.EgarPricTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Mst_BindingSource, "Soa3", True))
         Me.EgarPricTx.Dock = System.Windows.Forms.DockStyle.Fill
         Me.EgarPricTx.Location = New System.Drawing.Point(164, 36)
         Me.EgarPricTx.Margin = New System.Windows.Forms.Padding(1)
@@ -984,7 +984,7 @@ Partial Class Amaer
         'SomPricTx
         '
         Me.SomPricTx.BackColor = System.Drawing.Color.White
-        Me.SomPricTx.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.Mst_BindingSource, "Egar_Price", True))
+        Me.SomPricTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Mst_BindingSource, "Egar_Price", True))
         Me.SomPricTx.Dock = System.Windows.Forms.DockStyle.Fill
         Me.SomPricTx.Location = New System.Drawing.Point(1, 36)
         Me.SomPricTx.Margin = New System.Windows.Forms.Padding(1)
@@ -1035,7 +1035,7 @@ Partial Class Amaer
         'WaghhCB
         '
         Me.WaghhCB.BackColor = Global.ZenmeRix.My.Resources.Resources.Bottom_BackClr
-        Me.WaghhCB.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.Mst_BindingSource, "Egar_col", True))
+        Me.WaghhCB.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Mst_BindingSource, "Egar_col", True))
         Me.WaghhCB.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.WaghhCB.FormattingEnabled = True
         Me.WaghhCB.Items.AddRange(New Object() {"مكتملة", "غير مكتملة", "نصف مكتملة", "مهملة"})
@@ -1049,7 +1049,7 @@ Partial Class Amaer
         'CarStopCB
         '
         Me.CarStopCB.BackColor = Global.ZenmeRix.My.Resources.Resources.Bottom_BackClr
-        Me.CarStopCB.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.Mst_BindingSource, "Ras_Mal_Ramz_Rkam", True))
+        Me.CarStopCB.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Mst_BindingSource, "Ras_Mal_Ramz_Rkam", True))
         Me.CarStopCB.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.CarStopCB.FormattingEnabled = True
         Me.CarStopCB.Items.AddRange(New Object() {"لا يوجد", "التالت", "أرضى"})
@@ -1063,7 +1063,7 @@ Partial Class Amaer
         'AqarAgeTx
         '
         Me.AqarAgeTx.BackColor = System.Drawing.Color.White
-        Me.AqarAgeTx.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.Mst_BindingSource, "Egar_age", True))
+        Me.AqarAgeTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Mst_BindingSource, "Egar_age", True))
         Me.AqarAgeTx.Location = New System.Drawing.Point(3, 138)
         Me.AqarAgeTx.Margin = New System.Windows.Forms.Padding(5, 3, 5, 3)
         Me.AqarAgeTx.MaxLength = 4
@@ -1088,7 +1088,7 @@ Partial Class Amaer
         'SakNoTx
         '
         Me.SakNoTx.BackColor = System.Drawing.Color.White
-        Me.SakNoTx.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.Mst_BindingSource, "Egar_sakn", True))
+        Me.SakNoTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Mst_BindingSource, "Egar_sakn", True))
         Me.SakNoTx.Location = New System.Drawing.Point(405, 138)
         Me.SakNoTx.Margin = New System.Windows.Forms.Padding(5, 3, 5, 3)
         Me.SakNoTx.MaxLength = 15
@@ -1129,7 +1129,7 @@ Partial Class Amaer
         'TashtebTypCB
         '
         Me.TashtebTypCB.BackColor = Global.ZenmeRix.My.Resources.Resources.Bottom_BackClr
-        Me.TashtebTypCB.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.Mst_BindingSource, "Taht7yd_type", True))
+        Me.TashtebTypCB.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Mst_BindingSource, "Taht7yd_type", True))
         Me.TashtebTypCB.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.TashtebTypCB.FormattingEnabled = True
         Me.TashtebTypCB.Items.AddRange(New Object() {"شبه مشطب", "بلا تشطيب", "تحت التشطيب"})
@@ -1143,7 +1143,7 @@ Partial Class Amaer
         'MalkNoTx
         '
         Me.MalkNoTx.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.MalkNoTx.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.Mst_BindingSource, "Malk_No", True))
+        Me.MalkNoTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Mst_BindingSource, "Malk_No", True))
         Me.MalkNoTx.Location = New System.Drawing.Point(424, 42)
         Me.MalkNoTx.Margin = New System.Windows.Forms.Padding(5, 0, 5, 0)
         Me.MalkNoTx.Name = "MalkNoTx"
@@ -1154,7 +1154,7 @@ Partial Class Amaer
         'MalkNamATx
         '
         Me.MalkNamATx.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.MalkNamATx.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.Mst_BindingSource, "Malk_Name", True))
+        Me.MalkNamATx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Mst_BindingSource, "Malk_Name", True))
         Me.MalkNamATx.Location = New System.Drawing.Point(61, 42)
         Me.MalkNamATx.Margin = New System.Windows.Forms.Padding(5, 0, 5, 0)
         Me.MalkNamATx.Name = "MalkNamATx"
@@ -1197,7 +1197,7 @@ Partial Class Amaer
         '
         Me.DatTx.BackColor = System.Drawing.Color.White
         Me.DatTx.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.DatTx.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.Mst_BindingSource, "DatTx", True))
+        Me.DatTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Mst_BindingSource, "DatTx", True))
         Me.DatTx.Font = New System.Drawing.Font("Tahoma", 10.0!)
         Me.DatTx.Location = New System.Drawing.Point(238, 144)
         Me.DatTx.Margin = New System.Windows.Forms.Padding(5, 3, 5, 3)
@@ -1209,7 +1209,7 @@ Partial Class Amaer
         'AdresATx
         '
         Me.AdresATx.BackColor = System.Drawing.Color.White
-        Me.AdresATx.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.Mst_BindingSource, "Aqar_Address", True))
+        Me.AdresATx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Mst_BindingSource, "Aqar_Address", True))
         Me.AdresATx.Location = New System.Drawing.Point(3, 74)
         Me.AdresATx.Margin = New System.Windows.Forms.Padding(5, 3, 5, 3)
         Me.AdresATx.MaxLength = 100
@@ -1222,7 +1222,7 @@ Partial Class Amaer
         'AqarNamATx
         '
         Me.AqarNamATx.BackColor = System.Drawing.Color.White
-        Me.AqarNamATx.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.Mst_BindingSource, "Egar_Name", True))
+        Me.AqarNamATx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Mst_BindingSource, "Egar_Name", True))
         Me.AqarNamATx.Location = New System.Drawing.Point(3, 9)
         Me.AqarNamATx.Margin = New System.Windows.Forms.Padding(5, 3, 5, 3)
         Me.AqarNamATx.MaxLength = 60
@@ -1234,7 +1234,7 @@ Partial Class Amaer
         'AqarNoTx
         '
         Me.AqarNoTx.BackColor = System.Drawing.Color.White
-        Me.AqarNoTx.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.Mst_BindingSource, "Egar_No_eng", True))
+        Me.AqarNoTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Mst_BindingSource, "Egar_No_eng", True))
         Me.AqarNoTx.Font = New System.Drawing.Font("Tahoma", 10.0!, System.Drawing.FontStyle.Bold)
         Me.AqarNoTx.ForeColor = System.Drawing.Color.Red
         Me.AqarNoTx.Location = New System.Drawing.Point(424, 9)
@@ -1314,7 +1314,7 @@ Partial Class Amaer
         'GnobTolTx
         '
         Me.GnobTolTx.BackColor = System.Drawing.Color.White
-        Me.GnobTolTx.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.Mst_BindingSource, "Gnob_gba2s", True))
+        Me.GnobTolTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Mst_BindingSource, "Gnob_gba2s", True))
         Me.GnobTolTx.Location = New System.Drawing.Point(7, 39)
         Me.GnobTolTx.Margin = New System.Windows.Forms.Padding(5, 3, 5, 3)
         Me.GnobTolTx.MaxLength = 9
@@ -1341,7 +1341,7 @@ Partial Class Amaer
         'ShrqTolTx
         '
         Me.ShrqTolTx.BackColor = System.Drawing.Color.White
-        Me.ShrqTolTx.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.Mst_BindingSource, "sharq", True))
+        Me.ShrqTolTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Mst_BindingSource, "sharq", True))
         Me.ShrqTolTx.Location = New System.Drawing.Point(7, 72)
         Me.ShrqTolTx.Margin = New System.Windows.Forms.Padding(5, 3, 5, 3)
         Me.ShrqTolTx.MaxLength = 9
@@ -1368,7 +1368,7 @@ Partial Class Amaer
         'ShmalTolTx
         '
         Me.ShmalTolTx.BackColor = System.Drawing.Color.White
-        Me.ShmalTolTx.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.Mst_BindingSource, "Shmal_gba2s", True))
+        Me.ShmalTolTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Mst_BindingSource, "Shmal_gba2s", True))
         Me.ShmalTolTx.Location = New System.Drawing.Point(7, 7)
         Me.ShmalTolTx.Margin = New System.Windows.Forms.Padding(5, 3, 5, 3)
         Me.ShmalTolTx.MaxLength = 9
@@ -1391,7 +1391,7 @@ Partial Class Amaer
         'GrbTolTx
         '
         Me.GrbTolTx.BackColor = System.Drawing.Color.White
-        Me.GrbTolTx.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.Mst_BindingSource, "Grb_gba2s", True))
+        Me.GrbTolTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Mst_BindingSource, "Grb_gba2s", True))
         Me.GrbTolTx.Location = New System.Drawing.Point(7, 104)
         Me.GrbTolTx.Margin = New System.Windows.Forms.Padding(5, 3, 5, 3)
         Me.GrbTolTx.MaxLength = 9
@@ -1404,7 +1404,7 @@ Partial Class Amaer
         'MesahTx
         '
         Me.MesahTx.BackColor = System.Drawing.Color.White
-        Me.MesahTx.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.Mst_BindingSource, "Mesahh", True))
+        Me.MesahTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Mst_BindingSource, "Mesahh", True))
         Me.MesahTx.Location = New System.Drawing.Point(7, 136)
         Me.MesahTx.Margin = New System.Windows.Forms.Padding(5, 3, 5, 3)
         Me.MesahTx.MaxLength = 12
@@ -1448,7 +1448,7 @@ Partial Class Amaer
         'NotsTx
         '
         Me.NotsTx.BackColor = System.Drawing.Color.White
-        Me.NotsTx.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.Mst_BindingSource, "Notes", True))
+        Me.NotsTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Mst_BindingSource, "Notes", True))
         Me.NotsTx.Location = New System.Drawing.Point(633, 294)
         Me.NotsTx.Margin = New System.Windows.Forms.Padding(5, 3, 5, 3)
         Me.NotsTx.Multiline = True
@@ -1461,7 +1461,7 @@ Partial Class Amaer
         'LoctionTx
         '
         Me.LoctionTx.BackColor = System.Drawing.Color.White
-        Me.LoctionTx.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.Mst_BindingSource, "loction", True))
+        Me.LoctionTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Mst_BindingSource, "loction", True))
         Me.LoctionTx.Location = New System.Drawing.Point(740, 255)
         Me.LoctionTx.Margin = New System.Windows.Forms.Padding(5, 3, 5, 3)
         Me.LoctionTx.Name = "LoctionTx"
@@ -1501,7 +1501,7 @@ Partial Class Amaer
         'AqarGhrdTX
         '
         Me.AqarGhrdTX.BackColor = System.Drawing.Color.White
-        Me.AqarGhrdTX.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.Mst_BindingSource, "Another_Desc_Egar", True))
+        Me.AqarGhrdTX.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Mst_BindingSource, "Another_Desc_Egar", True))
         Me.AqarGhrdTX.Location = New System.Drawing.Point(740, 223)
         Me.AqarGhrdTX.Margin = New System.Windows.Forms.Padding(5, 3, 5, 3)
         Me.AqarGhrdTX.Name = "AqarGhrdTX"
@@ -1534,7 +1534,7 @@ Partial Class Amaer
         Me.AkdNoTx.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.AkdNoTx.AutoSize = True
-        Me.AkdNoTx.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.Mst_BindingSource, "Akd_No", True))
+        Me.AkdNoTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Mst_BindingSource, "Akd_No", True))
         Me.AkdNoTx.Font = New System.Drawing.Font("Tahoma", 14.0!, System.Drawing.FontStyle.Bold)
         Me.AkdNoTx.LinkBehavior = System.Windows.Forms.LinkBehavior.HoverUnderline
         Me.AkdNoTx.Location = New System.Drawing.Point(823, 3)

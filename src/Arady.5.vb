@@ -118,7 +118,7 @@ Partial Public Class Arady
     Private Sub LoadAradyData()
         ZenmeRixDataSet.Arady.Rows.Clear()
         OleDbDataAdapter1.SelectCommand.Connection = Conn
-        OleDbDataAdapter1.SelectCommand.CommandText = StrTable.GetStr(169264) & TopRowsSql(StrTable.GetStr(272)) & StrTable.GetStr(186326) & WorkYear & idardy
+        OleDbDataAdapter1.SelectCommand.CommandText = StrTable.GetStr(169264) & PrintSelect(StrTable.GetStr(272)) & StrTable.GetStr(186326) & WorkYear & idardy
         OleDbDataAdapter1.Fill(ZenmeRixDataSet.Arady)
     End Sub
     Private Sub Arady_Load(e As Object, n As EventArgs) Handles MyBase.Load

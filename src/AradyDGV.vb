@@ -18,7 +18,7 @@ Public Class AradyDGV
             If e.ColumnIndex = 1 Or e.ColumnIndex = 2 Then
                 Dim FACT As Arady
                 FACT = New Arady
-                FACT.idardy = "where idardy = " & ToInt(CStr(ArodDGV("idardy", e.RowIndex).Value), 0)
+                FACT.idardy = " AND AqarID=" & ToInt(CStr(ArodDGV("idardy", e.RowIndex).Value), 0)
                 FACT.ShowDialog()
             End If
         Catch ex As Exception

@@ -501,7 +501,7 @@ Partial Class Eshar
         'EsharNoTx
         '
         Me.EsharNoTx.BackColor = System.Drawing.Color.White
-        Me.EsharNoTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EshaBindingSource, "No", True))
+        Me.EsharNoTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EshaBindingSource, "EsharNo", True))
         Me.EsharNoTx.Font = New System.Drawing.Font("Arabic Typesetting", 12.0!, System.Drawing.FontStyle.Bold)
         Me.EsharNoTx.ForeColor = System.Drawing.Color.Red
         Me.EsharNoTx.Location = New System.Drawing.Point(672, 15)
@@ -580,7 +580,7 @@ Partial Class Eshar
         'EsharIDTx
         '
         Me.EsharIDTx.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.EsharIDTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EshaBindingSource, "EsharID", True))
+        Me.EsharIDTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EshaBindingSource, "ID", True))
         Me.EsharIDTx.Enabled = False
         Me.EsharIDTx.Font = New System.Drawing.Font("Arabic Typesetting", 6.0!)
         Me.EsharIDTx.Location = New System.Drawing.Point(741, 65)
@@ -753,7 +753,7 @@ Partial Class Eshar
         'EsharTypCb
         '
         Me.EsharTypCb.BackColor = System.Drawing.Color.SkyBlue
-        Me.EsharTypCb.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EshaBindingSource, "AqarTypeNO", True))
+        Me.EsharTypCb.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.EshaBindingSource, "EsharTyp", True))
         Me.EsharTypCb.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.EsharTypCb.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.EsharTypCb.FormattingEnabled = True

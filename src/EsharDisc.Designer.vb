@@ -214,7 +214,7 @@ Partial Class EsharDisc
         '
         Me.Dat.DataPropertyName = "Dat"
         DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
-        DataGridViewCellStyle2.Format = DatFormat
+        DataGridViewCellStyle2.Format = DateFmt
         DataGridViewCellStyle2.NullValue = Nothing
         Me.Dat.DefaultCellStyle = DataGridViewCellStyle2
         Me.Dat.HeaderText = "التاريخ"
@@ -292,7 +292,7 @@ Partial Class EsharDisc
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 16.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
-        Me.BackColor = BackClr
+        Me.BackColor = WinBCol
         Me.Controls.Add(Me.TableLayoutPanel1)
         Me.Font = New System.Drawing.Font("Arabic Typesetting", 10.0!)
         Me.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)

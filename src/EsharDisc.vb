@@ -7,21 +7,28 @@ Public Class EsharDisc
             AqareDS.Snd_Kabd.Rows.Clear()
 
             FormTA.SelectCommand.Connection = Conn
-            FormTA.SelectCommand.CommandText = Sel_Snd
+            FormTA.SelectCommand.CommandText = FormQuery
             FormTA.Fill(AqareDS.Snd_Kabd)
-            SndCont.Text = CStr(NoCurrncy(AqareDS.Snd_Kabd.Compute("Count(ID)", "").ToString, 0))
+            SndCont.Text = CStr(ToInt(AqareDS.Snd_Kabd.Compute("Count(ID)", "").ToString, 0))
             ' SUM over an empty table gives DBNull, so an empty string reaches CurrncyToDbl.
-            SndSum.Text = FormatNumber(CurrncyToDbl(AqareDS.Snd_Kabd.Compute("SUM(Mount)", "").ToString), 2)
+            SndSum.Text = FormatNumber(ToDbl(AqareDS.Snd_Kabd.Compute("SUM(Mount)", "").ToString), 2)
             SndDGV.ColumnHeadersDefaultCellStyle.Font = New Font("Arabic Typesetting", 12.0!)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Called by Dispose: frees what the closed list held.
+    ''' </summary>
+    Private Sub ReleaseMemory()
+        GC.Collect()
+    End Sub
+
     Private Sub SndDGV_Sorted(sender As Object, e As EventArgs) Handles SndDGV.Sorted
         ' Stores the column name plus the SortOrder name, e.g. "Mount Descending"; a None order
         ' leaves just "Mount ".
-        Sort_Table = SndDGV.SortedColumn.DataPropertyName & " " & Replace(SndDGV.SortOrder.ToString, "None", "")
+        RepSubSql = SndDGV.SortedColumn.DataPropertyName & " " & Replace(SndDGV.SortOrder.ToString, "None", "")
     End Sub
 
     Private Sub SndDGV_CellMouseUp(sender As Object, e As DataGridViewCellMouseEventArgs) Handles SndDGV.CellMouseUp
@@ -45,12 +52,12 @@ Public Class EsharDisc
         Try
 
             Dim CurnRO = SndDGV.CurrentRow.Index
-            CallDialogMsg("هل تريد حذف هذا السند؟", False, True, Global.ZenmeRix.My.Resources.Resources.error1, Color.Red)
+            ShowMessage("هل تريد حذف هذا السند؟", False, True, Global.ZenmeRix.My.Resources.Resources.error1, Color.Red)
             If DialogMsg.DialogResult = Windows.Forms.DialogResult.OK Then
-                ' The row is removed from the bound list only when RunDml returns an empty string,
-                ' so a failed delete leaves the grid and the database matching.
-                Stmnt = Qry.RunDml("Delete From Snd_Kabd Where ID = " & CStr(NoCurrncy(CStr(SndDGV.Item("ID", CurnRO).Value), 0)), False) 'حذف السجل من الداتا بيز
-                If Stmnt = "" Then
+                ' The row is removed from the bound list only when RunDml reports the delete, so a
+                ' failed delete leaves the grid and the database matching.
+                Stmnt = Qry.RunDml("Delete From Snd_Kabd Where ID = " & CStr(ToInt(CStr(SndDGV.Item("ID", CurnRO).Value), 0)), False) 'حذف السجل من الداتا بيز
+                If Stmnt = "Record(s) Updated" Then
                     FormBS.RemoveCurrent()
                 Else
                     MsgBox(Stmnt, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)

@@ -157,7 +157,7 @@ Partial Public Class Estrha
     Private Sub LoadEstrha()
         AqarElecDataSet.Estrha.Rows.Clear()
         EstrhatTableAdapter.SelectCommand.Connection = Conn
-        EstrhatTableAdapter.SelectCommand.CommandText = My.Resources.Afj7Z + TopRowsSql("2674") + My.Resources.Agj3F & DataModule.LoginUserNo & idestra
+        EstrhatTableAdapter.SelectCommand.CommandText = My.Resources.Afj7Z + PrintSelect("2674") + My.Resources.Agj3F & DataModule.LoginUserNo & idestra
         EstrhatTableAdapter.Fill(AqarElecDataSet.Estrha)
     End Sub
 

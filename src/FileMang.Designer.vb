@@ -226,10 +226,10 @@ Partial Class FileMang
         '
         'ButConct
         '
-        Me.ButConct.BackColor = Global.ZenmeRix.defin.ButBackColor
+        Me.ButConct.BackColor = NavBCol
         Me.ButConct.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.ButConct.Font = New System.Drawing.Font("Sakkal Majalla", 12.0!, System.Drawing.FontStyle.Bold)
-        Me.ButConct.ForeColor = Global.ZenmeRix.defin.ButForeColor
+        Me.ButConct.ForeColor = NavFCol
         Me.ButConct.Location = New System.Drawing.Point(170, 339)
         Me.ButConct.Margin = New System.Windows.Forms.Padding(4)
         Me.ButConct.Name = "ButConct"
@@ -442,7 +442,7 @@ Partial Class FileMang
         '
         'UsrNamTx
         '
-        Me.UsrNamTx.BackColor = Global.ZenmeRix.defin.BoxBackColor
+        Me.UsrNamTx.BackColor = WinBCol
         Me.UsrNamTx.Enabled = False
         Me.UsrNamTx.Font = New System.Drawing.Font("Sakkal Majalla", 10.0!, System.Drawing.FontStyle.Bold)
         Me.UsrNamTx.Location = New System.Drawing.Point(15, 21)
@@ -489,7 +489,7 @@ Partial Class FileMang
         '
         'ListBox1
         '
-        Me.ListBox1.BackColor = Global.ZenmeRix.defin.BoxBackColor
+        Me.ListBox1.BackColor = WinBCol
         Me.ListBox1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.ListBox1.FormattingEnabled = True
         Me.ListBox1.ItemHeight = 25
@@ -501,10 +501,10 @@ Partial Class FileMang
         '
         'DeltFil
         '
-        Me.DeltFil.BackColor = Global.ZenmeRix.defin.ButBackColor
+        Me.DeltFil.BackColor = NavBCol
         Me.DeltFil.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.DeltFil.Font = New System.Drawing.Font("Sakkal Majalla", 10.0!, System.Drawing.FontStyle.Bold)
-        Me.DeltFil.ForeColor = Global.ZenmeRix.defin.ButForeColor
+        Me.DeltFil.ForeColor = NavFCol
         Me.DeltFil.Location = New System.Drawing.Point(36, 435)
         Me.DeltFil.Margin = New System.Windows.Forms.Padding(4)
         Me.DeltFil.Name = "DeltFil"
@@ -515,10 +515,10 @@ Partial Class FileMang
         '
         'OpenFil
         '
-        Me.OpenFil.BackColor = Global.ZenmeRix.defin.ButBackColor
+        Me.OpenFil.BackColor = NavBCol
         Me.OpenFil.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.OpenFil.Font = New System.Drawing.Font("Sakkal Majalla", 10.0!, System.Drawing.FontStyle.Bold)
-        Me.OpenFil.ForeColor = Global.ZenmeRix.defin.ButForeColor
+        Me.OpenFil.ForeColor = NavFCol
         Me.OpenFil.Location = New System.Drawing.Point(169, 435)
         Me.OpenFil.Margin = New System.Windows.Forms.Padding(4)
         Me.OpenFil.Name = "OpenFil"
@@ -529,10 +529,10 @@ Partial Class FileMang
         '
         'ButCreatDataBas
         '
-        Me.ButCreatDataBas.BackColor = Global.ZenmeRix.defin.ButBackColor
+        Me.ButCreatDataBas.BackColor = NavBCol
         Me.ButCreatDataBas.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.ButCreatDataBas.Font = New System.Drawing.Font("Sakkal Majalla", 10.0!, System.Drawing.FontStyle.Bold)
-        Me.ButCreatDataBas.ForeColor = Global.ZenmeRix.defin.ButForeColor
+        Me.ButCreatDataBas.ForeColor = NavFCol
         Me.ButCreatDataBas.Location = New System.Drawing.Point(343, 435)
         Me.ButCreatDataBas.Margin = New System.Windows.Forms.Padding(4)
         Me.ButCreatDataBas.Name = "ButCreatDataBas"
@@ -572,10 +572,10 @@ Partial Class FileMang
         '
         'BrosCopy
         '
-        Me.BrosCopy.BackColor = Global.ZenmeRix.defin.ButBackColor
+        Me.BrosCopy.BackColor = NavBCol
         Me.BrosCopy.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.BrosCopy.Font = New System.Drawing.Font("Mangal", 10.0!, System.Drawing.FontStyle.Bold)
-        Me.BrosCopy.ForeColor = Global.ZenmeRix.defin.ButForeColor
+        Me.BrosCopy.ForeColor = NavFCol
         Me.BrosCopy.Image = Global.ZenmeRix.My.Resources.Resources.Bros
         Me.BrosCopy.Location = New System.Drawing.Point(7, 392)
         Me.BrosCopy.Margin = New System.Windows.Forms.Padding(4)
@@ -587,10 +587,10 @@ Partial Class FileMang
         'ButCopy
         '
         Me.ButCopy.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.ButCopy.BackColor = Global.ZenmeRix.defin.ButBackColor
+        Me.ButCopy.BackColor = NavBCol
         Me.ButCopy.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.ButCopy.Font = New System.Drawing.Font("Sakkal Majalla", 10.0!, System.Drawing.FontStyle.Bold)
-        Me.ButCopy.ForeColor = Global.ZenmeRix.defin.ButForeColor
+        Me.ButCopy.ForeColor = NavFCol
         Me.ButCopy.Location = New System.Drawing.Point(165, 435)
         Me.ButCopy.Margin = New System.Windows.Forms.Padding(4, 6, 4, 6)
         Me.ButCopy.Name = "ButCopy"
@@ -601,7 +601,7 @@ Partial Class FileMang
         '
         'DirListCopy
         '
-        Me.DirListCopy.BackColor = Global.ZenmeRix.defin.BoxBackColor
+        Me.DirListCopy.BackColor = WinBCol
         Me.DirListCopy.FormattingEnabled = True
         Me.DirListCopy.IntegralHeight = False
         Me.DirListCopy.Location = New System.Drawing.Point(9, 93)
@@ -613,8 +613,8 @@ Partial Class FileMang
         '
         'DriveListCopy
         '
-        Me.DriveListCopy.BackColor = Global.ZenmeRix.defin.ButBackColor
-        Me.DriveListCopy.ForeColor = Global.ZenmeRix.defin.ButForeColor
+        Me.DriveListCopy.BackColor = NavBCol
+        Me.DriveListCopy.ForeColor = NavFCol
         Me.DriveListCopy.FormattingEnabled = True
         Me.DriveListCopy.Location = New System.Drawing.Point(9, 63)
         Me.DriveListCopy.Margin = New System.Windows.Forms.Padding(4)
@@ -637,7 +637,7 @@ Partial Class FileMang
         '
         'DataBasCopyCb
         '
-        Me.DataBasCopyCb.BackColor = Global.ZenmeRix.defin.BoxBackColor
+        Me.DataBasCopyCb.BackColor = WinBCol
         Me.DataBasCopyCb.DisplayMember = "0"
         Me.DataBasCopyCb.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.DataBasCopyCb.FlatStyle = System.Windows.Forms.FlatStyle.Popup
@@ -707,10 +707,10 @@ Partial Class FileMang
         'ButRestor
         '
         Me.ButRestor.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.ButRestor.BackColor = Global.ZenmeRix.defin.ButBackColor
+        Me.ButRestor.BackColor = NavBCol
         Me.ButRestor.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.ButRestor.Font = New System.Drawing.Font("Sakkal Majalla", 10.0!, System.Drawing.FontStyle.Bold)
-        Me.ButRestor.ForeColor = Global.ZenmeRix.defin.ButForeColor
+        Me.ButRestor.ForeColor = NavFCol
         Me.ButRestor.Location = New System.Drawing.Point(180, 435)
         Me.ButRestor.Margin = New System.Windows.Forms.Padding(4, 6, 4, 6)
         Me.ButRestor.Name = "ButRestor"
@@ -721,7 +721,7 @@ Partial Class FileMang
         '
         'DirListRestor
         '
-        Me.DirListRestor.BackColor = Global.ZenmeRix.defin.BoxBackColor
+        Me.DirListRestor.BackColor = WinBCol
         Me.DirListRestor.FormattingEnabled = True
         Me.DirListRestor.IntegralHeight = False
         Me.DirListRestor.Location = New System.Drawing.Point(6, 72)
@@ -733,8 +733,8 @@ Partial Class FileMang
         '
         'DriveListRestor
         '
-        Me.DriveListRestor.BackColor = Global.ZenmeRix.defin.ButBackColor
-        Me.DriveListRestor.ForeColor = Global.ZenmeRix.defin.ButForeColor
+        Me.DriveListRestor.BackColor = NavBCol
+        Me.DriveListRestor.ForeColor = NavFCol
         Me.DriveListRestor.FormattingEnabled = True
         Me.DriveListRestor.Location = New System.Drawing.Point(6, 43)
         Me.DriveListRestor.Margin = New System.Windows.Forms.Padding(4)
@@ -745,7 +745,7 @@ Partial Class FileMang
         '
         'DataBasRestorCb
         '
-        Me.DataBasRestorCb.BackColor = Global.ZenmeRix.defin.BoxBackColor
+        Me.DataBasRestorCb.BackColor = WinBCol
         Me.DataBasRestorCb.DisplayMember = "0"
         Me.DataBasRestorCb.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.DataBasRestorCb.FlatStyle = System.Windows.Forms.FlatStyle.Popup
@@ -769,10 +769,10 @@ Partial Class FileMang
         '
         'BrosRestor
         '
-        Me.BrosRestor.BackColor = Global.ZenmeRix.defin.ButBackColor
+        Me.BrosRestor.BackColor = NavBCol
         Me.BrosRestor.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.BrosRestor.Font = New System.Drawing.Font("Mangal", 10.0!, System.Drawing.FontStyle.Bold)
-        Me.BrosRestor.ForeColor = Global.ZenmeRix.defin.ButForeColor
+        Me.BrosRestor.ForeColor = NavFCol
         Me.BrosRestor.Image = Global.ZenmeRix.My.Resources.Resources.Bros
         Me.BrosRestor.Location = New System.Drawing.Point(6, 370)
         Me.BrosRestor.Margin = New System.Windows.Forms.Padding(4)
@@ -807,10 +807,10 @@ Partial Class FileMang
         'but_run_query
         '
         Me.but_run_query.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.but_run_query.BackColor = Global.ZenmeRix.defin.ButBackColor
+        Me.but_run_query.BackColor = NavBCol
         Me.but_run_query.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.but_run_query.Font = New System.Drawing.Font("Sakkal Majalla", 10.0!, System.Drawing.FontStyle.Bold)
-        Me.but_run_query.ForeColor = Global.ZenmeRix.defin.ButForeColor
+        Me.but_run_query.ForeColor = NavFCol
         Me.but_run_query.Location = New System.Drawing.Point(173, 434)
         Me.but_run_query.Margin = New System.Windows.Forms.Padding(4, 6, 4, 6)
         Me.but_run_query.Name = "but_run_query"

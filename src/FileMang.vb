@@ -5,6 +5,7 @@ Public Class FileMang
     Private ReadOnly FilDialog As New OpenFileDialog
     Private ReadOnly Qry As New ClssQyery
     Private rReq As String = ""
+    Private SqlAuth As String = ""
     'Declare the PagDeflt variable
     Public PagDeflt As TabPage = PagConct
     Private IThrad As Thread
@@ -35,7 +36,7 @@ Public Class FileMang
     ''' </summary>
     Private Sub InstRestr()
         Try
-            defin.LoadDataBases("SELECT name FROM sys.databases WHERE database_id > 4 ORDER BY name")
+            SqlReaderFill("SELECT name FROM sys.databases WHERE database_id > 4 ORDER BY name")
             BackLoopImg = True
         Catch ex As Exception
             nErr = ex.Message
@@ -58,7 +59,7 @@ Public Class FileMang
             Me.DataBasCopyCb.Items.Clear()
             Me.DataBasRestorCb.Items.Clear()
             Me.ListBox1.Items.Clear()
-            For Each Row As Object In defin.rsData.Items
+            For Each Row As Object In ResultList.Items
                 Me.DataBasCopyCb.Items.Add(Row)
                 Me.DataBasRestorCb.Items.Add(Row)
                 Me.ListBox1.Items.Add(Row)
@@ -116,7 +117,7 @@ Public Class FileMang
                 Exit Sub
             End If
             If Me.RB_WindowsAuth.Checked = True Then
-                defin.SqlAuth = Me.ServerNamTx.Text & ";Integrated Security=SSPI;Persist Security Info=False"
+                SqlAuth = Me.ServerNamTx.Text & ";Integrated Security=SSPI;Persist Security Info=False"
             ElseIf Me.RB_SQLAuth.Checked = True Or Me.RB_TCP.Checked = True Then
                 If Not Len(Trim(Me.LoginNamTx.Text)) >= 1 Then
                     nErr = "انتبه.. يجب ادخال اسم الدخول للسيرفر"
@@ -129,25 +130,25 @@ Public Class FileMang
                     Exit Sub
                 End If
                 If Me.RB_SQLAuth.Checked = True Then
-                    defin.SqlAuth = Me.ServerNamTx.Text & ";Uid=" & Me.LoginNamTx.Text & ";Pwd=" & Me.UsrPasswordTx.Text
+                    SqlAuth = Me.ServerNamTx.Text & ";Uid=" & Me.LoginNamTx.Text & ";Pwd=" & Me.UsrPasswordTx.Text
                 ElseIf Me.RB_TCP.Checked = True Then
                     ' TCP mode fixes port 1433 and the DBMSSOCN (TCP/IP) network library. For
                     ' example, "srv" becomes "Data Source=srv,1433;Network
                     ' Library=DBMSSOCN;Uid=...;Pwd=...".
-                    defin.SqlAuth = Me.ServerNamTx.Text & ",1433;Network Library=DBMSSOCN;Uid=" & Me.LoginNamTx.Text & ";Pwd=" & Me.UsrPasswordTx.Text
+                    SqlAuth = Me.ServerNamTx.Text & ",1433;Network Library=DBMSSOCN;Uid=" & Me.LoginNamTx.Text & ";Pwd=" & Me.UsrPasswordTx.Text
                 End If
             End If
             ' Example: with Windows login and server "PC\SQLEXPRESS" this gives "Data
             ' Source=PC\SQLEXPRESS;Integrated Security=SSPI;Persist Security Info=False".
-            defin.ConnStr = "Data Source=" & defin.SqlAuth
+            SqlConnString = "Data Source=" & SqlAuth
             ' InstRestr catches its own errors, so the settings below are written even when the
             ' database list could not be loaded.
             Call InstRestr()
-            defin.IniFile.WriteString("filename", "ServerName", defin.EncryptText(ServerNamTx.Text, ""))
-            defin.IniFile.WriteInteger("filename", "WndwAuth", defin.BoolToInt(RB_WindowsAuth.Checked))
-            defin.IniFile.WriteInteger("filename", "TP/IP", defin.BoolToInt(RB_TCP.Checked))
+            AppIni.WriteString("filename", "ServerName", Encrypt(ServerNamTx.Text, ""))
+            AppIni.WriteInteger("filename", "WndwAuth", BoolToInt(RB_WindowsAuth.Checked))
+            AppIni.WriteInteger("filename", "TP/IP", BoolToInt(RB_TCP.Checked))
             ' LoadSettings reads these same section and key names back, so they must stay in step.
-            defin.IniFile.WriteString("SqlAuth", "Server", defin.EncryptText(defin.SqlAuth, ""))
+            AppIni.WriteString("SqlAuth", "Server", Encrypt(SqlAuth, ""))
         Catch ex As Exception
             nErr = ex.Message
         End Try
@@ -191,18 +192,18 @@ Public Class FileMang
         Try
             ' Proceeds only when saved server settings exist; otherwise the form opens on the
             ' connection page only.
-            If defin.DecryptText(defin.IniFile.GetString("SqlAuth", "Server", ""), "") <> "" Then
-                defin.ConnStr = "Data Source=" & defin.DecryptText(defin.IniFile.GetString("SqlAuth", "Server", ""), "")
+            If Decrypt(AppIni.GetString("SqlAuth", "Server", ""), "") <> "" Then
+                SqlConnString = "Data Source=" & Decrypt(AppIni.GetString("SqlAuth", "Server", ""), "")
                 ' "C:\" is the start folder when none is saved. The same path feeds the drive and
                 ' folder lists on both pages.
-                Dim rPath As String = defin.IniFile.GetString("Recovery", "LastPatch", "C:\")
+                Dim rPath As String = AppIni.GetString("Recovery", "LastPatch", "C:\")
                 Me.DriveListCopy.Drive = rPath
                 Me.DirListCopy.Path = rPath
                 Me.DriveListRestor.Drive = rPath
                 Me.DirListRestor.Path = rPath
                 Me.PatchRestor.Text = ""
-                If defin.IniFile.GetString("Restore", "LastPatch", "") <> "" Then
-                    Me.LastPatch.Text = "آخر استعادة: " & defin.IniFile.GetString("Restore", "LastPatch", "")
+                If AppIni.GetString("Restore", "LastPatch", "") <> "" Then
+                    Me.LastPatch.Text = "آخر استعادة: " & AppIni.GetString("Restore", "LastPatch", "")
                 Else
                     Me.LastPatch.Text = ""
                 End If
@@ -218,11 +219,11 @@ Public Class FileMang
             ' day-month-year-hour-minute-second stamp, then ".bak". "]" is doubled inside the
             ' bracketed name and "'" is doubled inside the string literal. SQL Server resolves the
             ' DISK path itself.
-            defin.ExecuteSqlNon("BACKUP DATABASE [" & Replace(rPerson, "]", "]]") & "] TO DISK = '" & Replace(rResol, "'", "''") & "\" & Replace(rPerson, "'", "''") & "." & Now.ToString("ddMMyyyyHHmmss") & ".bak'")
+            SqlExecute("BACKUP DATABASE [" & Replace(rPerson, "]", "]]") & "] TO DISK = '" & Replace(rResol, "'", "''") & "\" & Replace(rPerson, "'", "''") & "." & Now.ToString("ddMMyyyyHHmmss") & ".bak'")
             ' Reached only when the BACKUP did not throw. LoadSettings uses this folder as the
             ' start path for both browsers.
-            defin.IniFile.WriteString("Recovery", "LastPatch", rResol)
-            defin.IniFile.WriteString("Recovery", "UpDateExecute", Now.ToString(defin.DateFormat))
+            AppIni.WriteString("Recovery", "LastPatch", rResol)
+            AppIni.WriteString("Recovery", "UpDateExecute", Now.ToString(DateFmt))
             Call InstRestr()
             nErr = "تمت عملية أخذ نسخة إحتياطية لنظام البيانات بنجاح"
         Catch ex As Exception
@@ -232,11 +233,11 @@ Public Class FileMang
     Private Sub ButCopy_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButCopy.Click
         Try
             If Me.DataBasCopyCb.Text = "" Then
-                defin.ShowMsg("برجاء اختيار أسم القاعده المراد عمل نسخة إحتياطية لها", False, False, My.Resources.ErrorPh, Color.Blue)
+                ShowMessage("برجاء اختيار أسم القاعده المراد عمل نسخة إحتياطية لها", False, False, My.Resources.ErrorPh, Color.Blue)
                 Me.DataBasCopyCb.Focus()
                 Exit Sub
             ElseIf Not Len(Me.PatchBukbTx.Text) >= 3 Then
-                defin.ShowMsg("انتبه... يجب اختيار مسار الحفظ", False, False, My.Resources.ErrorPh, Color.Blue)
+                ShowMessage("انتبه... يجب اختيار مسار الحفظ", False, False, My.Resources.ErrorPh, Color.Blue)
                 Me.PatchBukbTx.Focus()
                 Exit Sub
             End If
@@ -265,9 +266,9 @@ Public Class FileMang
             ' RESTORE in the same batch can get exclusive access.
             rReq = "ALTER DATABASE [" & Replace(rInOut, "]", "]]") & "] SET SINGLE_USER WITH ROLLBACK IMMEDIATE  "
             rReq &= "RESTORE DATABASE [" & Replace(rInOut, "]", "]]") & "] FROM DISK = '" & Replace(rtrailor, "'", "''") & "'  With CheckSum "
-            defin.ExecuteSqlNon(rReq)
-            defin.IniFile.WriteString("Restore", "LastPatch", rtrailor)
-            defin.IniFile.WriteString("Restore", "UpDateExecute", Now.ToString(defin.DateFormat))
+            SqlExecute(rReq)
+            AppIni.WriteString("Restore", "LastPatch", rtrailor)
+            AppIni.WriteString("Restore", "UpDateExecute", Now.ToString(DateFmt))
             Call InstRestr()
             nErr = "تمت عملية الاستعادة بنجاح" & Chr(13) & Chr(10) & "لذا.. يجب غلق البرنامج ثم يعيد تشغيله"
         Catch ex As Exception
@@ -308,10 +309,10 @@ Public Class FileMang
     Private Sub gGenerBase()
         Try
             Dim rFilePath As String = ""
-            ' The scalar result comes back in defin.nTermins. An existing name stops here before
+            ' The scalar result comes back in ScalarResult. An existing name stops here before
             ' any restore runs.
-            defin.ExecuteSqlValue("SELECT COUNT(*) FROM sys.databases WHERE name = N'" & Replace(rBaseNamTrans, "'", "''") & "'")
-            If CInt(defin.nTermins) > 0 Then
+            SqlScalar("SELECT COUNT(*) FROM sys.databases WHERE name = N'" & Replace(rBaseNamTrans, "'", "''") & "'")
+            If CInt(ScalarResult) > 0 Then
                 nErr = "قاعدة البيانات موجودة بالفعل"
                 Exit Sub
             End If
@@ -319,14 +320,14 @@ Public Class FileMang
             ' the data folder. For example, "...\DATA\master.mdf" with name "Shop" gives
             ' "...\DATA\Shop", then ".mdf" and "_log.ldf" are appended. If the lookup returns
             ' empty, rFilePath stays "".
-            defin.ExecuteSqlValue("SELECT physical_name FROM sys.master_files WHERE database_id = 1 AND file_id = 1")
-            If defin.nTermins <> "" Then rFilePath = Replace(defin.nTermins, "master.mdf", "") & rBaseNamTrans
+            SqlScalar("SELECT physical_name FROM sys.master_files WHERE database_id = 1 AND file_id = 1")
+            If ScalarResult <> "" Then rFilePath = Replace(ScalarResult, "master.mdf", "") & rBaseNamTrans
             ' Verifies the template DataBase.bak in the application folder and restores it in the
             ' same batch. The logical names DataBase and DataBase_log in MOVE must match the files
             ' inside that backup.
             rReq = "RESTORE VERIFYONLY FROM DISK = '" & My.Application.Info.DirectoryPath & "\DataBase.bak' "
             rReq &= "RESTORE DATABASE [" & Replace(rBaseNamTrans, "]", "]]") & "] FROM DISK = '" & My.Application.Info.DirectoryPath & "\DataBase.bak' WITH REPLACE, MOVE N'DataBase' TO N'" & Replace(rFilePath, "'", "''") & ".mdf', MOVE N'DataBase_log' TO N'" & Replace(rFilePath, "'", "''") & "_log.ldf'"
-            defin.ExecuteSqlNon(rReq)
+            SqlExecute(rReq)
             Call InstRestr()
             nErr = "تمت عملية إنشاء قاعدة البيانات بنجاح"
         Catch ex As Exception
@@ -338,7 +339,7 @@ Public Class FileMang
             ' Dots are removed before the 4-character minimum is checked.
             Me.FilNamTx.Text = Replace(Me.FilNamTx.Text, ".", "")
             If Len(Trim(Me.FilNamTx.Text)) < 4 Then
-                defin.ShowMsg("بيانات مسار الحفظ غير سليمة....يجب اتباع إرشادات الخطأ الموضحة أدناه", False, False, My.Resources.ErrorPh, Color.Blue)
+                ShowMessage("بيانات مسار الحفظ غير سليمة....يجب اتباع إرشادات الخطأ الموضحة أدناه", False, False, My.Resources.ErrorPh, Color.Blue)
                 Me.FilNamTx.Focus()
                 Exit Sub
             End If
@@ -378,7 +379,7 @@ Public Class FileMang
     End Sub
     Private Sub gDeleteCreat()
         Try
-            defin.ExecuteSqlNon("DROP DATABASE [" & Replace(rFail2, "]", "]]") & "];")
+            SqlExecute("DROP DATABASE [" & Replace(rFail2, "]", "]]") & "];")
             Call InstRestr()
             nErr = "تم حذف المستخدم بنجاح"
         Catch ex As Exception
@@ -389,15 +390,15 @@ Public Class FileMang
         Try
             ' The database that MainAqar.FileTx shows as open cannot be dropped.
             If Me.ListBox1.Text = "" Or Me.ListBox1.Items.Count < 1 Then
-                defin.ShowMsg("انتبه... يجب اختيار أسم المستخدم الموجود داخل القائمة", False, False, My.Resources.ErrorPh, Color.Blue)
+                ShowMessage("انتبه... يجب اختيار أسم المستخدم الموجود داخل القائمة", False, False, My.Resources.ErrorPh, Color.Blue)
                 Me.ListBox1.Focus()
                 Exit Sub
             ElseIf Me.ListBox1.Text = MainAqar.FileTx.Text Then
-                defin.ShowMsg("انتبه... لا يمكن هزف المستخدم الذي يعمل خلال", False, False, My.Resources.ErrorPh, Color.Blue)
+                ShowMessage("انتبه... لا يمكن هزف المستخدم الذي يعمل خلال", False, False, My.Resources.ErrorPh, Color.Blue)
                 Me.ListBox1.Focus()
                 Exit Sub
             Else
-                defin.ShowMsg("هل أنت متأكد من حذف المستخدم: " & Me.ListBox1.Text, False, True, My.Resources.InfoPh, Color.Red)
+                ShowMessage("هل أنت متأكد من حذف المستخدم: " & Me.ListBox1.Text, False, True, My.Resources.InfoPh, Color.Red)
                 ' ShowMsg with its third argument True asks for confirmation, and the answer is
                 ' read from DialogMsg.DialogResult.
                 If DialogMsg.DialogResult = DialogResult.OK Then
@@ -424,17 +425,17 @@ Public Class FileMang
     Private Sub OpenFil_Click(ByVal VcloseP As Object, ByVal ValueGet As EventArgs) Handles OpenFil.Click
         Try
             If Me.ListBox1.Text = "" Or Me.ListBox1.Items.Count < 1 Then
-                defin.ShowMsg("انتبه... يجب اختيار أسم المستخدم الموجود داخل القائمة", False, False, My.Resources.ErrorPh, Color.Blue)
+                ShowMessage("انتبه... يجب اختيار أسم المستخدم الموجود داخل القائمة", False, False, My.Resources.ErrorPh, Color.Blue)
                 Me.ListBox1.Focus()
                 Exit Sub
             Else
-                defin.ShowMsg("هل أنت متأكد من تغيير المستخدم إلى : " & Me.ListBox1.Text, False, True, My.Resources.ErrorPh, Color.Blue)
+                ShowMessage("هل أنت متأكد من تغيير المستخدم إلى : " & Me.ListBox1.Text, False, True, My.Resources.ErrorPh, Color.Blue)
                 If DialogMsg.DialogResult = DialogResult.OK Then
                     ' Saves the chosen database, then rebuilds the connection string from the
                     ' saved server with that catalog, defaulting to master. The form closes before
                     ' Lok is clicked.
-                    defin.IniFile.WriteString("SqlAuth", "DataBase", Me.ListBox1.Text)
-                    defin.Qery.ConnectionString = "Data Source=" & defin.DecryptText(defin.IniFile.GetString("SqlAuth", "Server", ""), "") & ";Initial Catalog=" & defin.IniFile.GetString("SqlAuth", "DataBase", "master") & ";"
+                    AppIni.WriteString("SqlAuth", "DataBase", Me.ListBox1.Text)
+                    Conn.ConnectionString = "Data Source=" & Decrypt(AppIni.GetString("SqlAuth", "Server", ""), "") & ";Initial Catalog=" & AppIni.GetString("SqlAuth", "DataBase", "master") & ";"
                     Me.Close()
                     MainAqar.Lok.PerformClick()
                 End If
@@ -507,7 +508,7 @@ Public Class FileMang
         Try
             ' The server name is filled in before the wait so it shows even when no saved
             ' connection exists.
-            Me.ServerNamTx.Text = defin.DecryptText(defin.IniFile.GetString("filename", "ServerName", ""), "")
+            Me.ServerNamTx.Text = Decrypt(AppIni.GetString("filename", "ServerName", ""), "")
             nErr = ""
             BackLoopImg = False
             Using frm As New WaitForm(AddressOf LoadSettings)
@@ -522,9 +523,9 @@ Public Class FileMang
             End If
             ' The login mode is set after the wait so the CheckedChanged handlers update the login
             ' fields. The Windows flag wins over TCP, and SQL login is used when neither is set.
-            If defin.IniFile.GetInteger("filename", "WndwAuth", 0) <> 0 Then
+            If AppIni.GetInteger("filename", "WndwAuth", 0) <> 0 Then
                 Me.RB_WindowsAuth.Checked = True
-            ElseIf defin.IniFile.GetInteger("filename", "TP/IP", 0) <> 0 Then
+            ElseIf AppIni.GetInteger("filename", "TP/IP", 0) <> 0 Then
                 Me.RB_TCP.Checked = True
             Else
                 Me.RB_SQLAuth.Checked = True
@@ -548,9 +549,9 @@ Public Class FileMang
             End If
             Me.FileOperatioButn.Enabled = True
             Me.Timer2.Enabled = False
-            If defin.IniFile.GetInteger("filename", "WndwAuth", 0) <> 0 Then
+            If AppIni.GetInteger("filename", "WndwAuth", 0) <> 0 Then
                 Me.RB_WindowsAuth.Checked = True
-            ElseIf defin.IniFile.GetInteger("filename", "TP/IP", 0) <> 0 Then
+            ElseIf AppIni.GetInteger("filename", "TP/IP", 0) <> 0 Then
                 Me.RB_TCP.Checked = True
             Else
                 Me.RB_SQLAuth.Checked = True
@@ -564,7 +565,7 @@ Public Class FileMang
     ''' <summary>
     ''' Runs each line of the query box as its own statement by splitting on CR. The LF of each CRLF
     ''' stays at the start of the next piece; Trim is used only for the length test. Pieces of 9
-    ''' characters or fewer after trimming are skipped. Results equal to "Numeric" are counted in
+    ''' characters or fewer after trimming are skipped. Results equal to "Record(s) Updated" are counted in
     ''' iADDQery and all others in lABQly. The first exception stops the remaining lines and leaves
     ''' its message in rstrgony.
     ''' </summary>
@@ -573,7 +574,7 @@ Public Class FileMang
             For Each qrcy As String In text_query.Text.Split(CChar(vbCr))
                 If Trim(qrcy).Length > 9 Then
                     rstrgony = Qry.RunDml(qrcy, False)
-                    If rstrgony = "Numeric" Then
+                    If rstrgony = "Record(s) Updated" Then
                         iADDQery += 1
                     Else
                         lABQly += 1
@@ -587,7 +588,7 @@ Public Class FileMang
 
     Private Sub but_run_query_Click(ByVal Sender As Object, ByVal eBackgroundVImg As EventArgs) Handles but_run_query.Click
         Try
-            defin.ShowMsg("قبل التنفيذ مرر على كودك تنفيد عمليات التحديث بشكل يدوي" & Chr(13) & Chr(10) & "احترس...! التنفيذ", False, True, My.Resources.InfoPh, Color.Red)
+            ShowMessage("قبل التنفيذ مرر على كودك تنفيد عمليات التحديث بشكل يدوي" & Chr(13) & Chr(10) & "احترس...! التنفيذ", False, True, My.Resources.InfoPh, Color.Red)
             If DialogMsg.DialogResult = DialogResult.OK Then
                 ' The counters are reset before each run so the summary covers only this batch.
                 iADDQery = 0
@@ -595,16 +596,16 @@ Public Class FileMang
                 Using frm As New WaitForm(AddressOf RunQueries)
                     frm.ShowDialog(Me)
                 End Using
-                ' The count summary is built only when the last result was "Numeric". Otherwise
+                ' The count summary is built only when the last result was "Record(s) Updated". Otherwise
                 ' the last returned value or the error text is shown as it is.
-                If rstrgony = "Numeric" Then
+                If rstrgony = "Record(s) Updated" Then
                     If iADDQery > 0 Then rstrgony = "هناك عدد " & iADDQery & " أمر يعمل بالفعل"
                     If lABQly > 0 Then
                         rstrgony += "هناك عدد " & lABQly & " أمر تم تنفيذه"
                     End If
-                    Call defin.ShowMsg(CStr(rstrgony), False, False, My.Resources.ErrorPh, Color.Blue)
+                    Call ShowMessage(CStr(rstrgony), False, False, My.Resources.ErrorPh, Color.Blue)
                 Else
-                    defin.ShowMsg(CStr(rstrgony), False, False, My.Resources.ErrorPh, Color.Blue)
+                    ShowMessage(CStr(rstrgony), False, False, My.Resources.ErrorPh, Color.Blue)
                 End If
             End If
         Catch ex As Exception

@@ -160,7 +160,7 @@ Partial Class FrmRepV
         '
         'ComBS
         '
-        Me.ComBS.DataMember = "Com"
+        Me.ComBS.DataMember = "Company"
         Me.ComBS.DataSource = Me.AqareDS
         '
         'ReportBS

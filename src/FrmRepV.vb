@@ -3,9 +3,6 @@ Imports ZenmeRix.MySharedFunctions
 
 Public Class FrmRepV
     Private ReadOnly ComQyery As New ClssQyery
-    Private Sub ReportV_PrintingBegin(ByVal sender As Object, ByVal e As ReportPrintEventArgs)
-        ComQyery.RunDml("INSERT INTO LogHis(TranDt,ComNm,Time1,TranNm,NoTran,Acc) VALUES ('" & [Date] & "','" & EmpName & "','" & Replace(RepNo.Text, "'", "''") & "','" & Now & "','" & Replace(Text, "'", "''") & "',False)", False)
-    End Sub
     Private Sub Report_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
     End Sub
     ''' <summary>
@@ -13,6 +10,6 @@ Public Class FrmRepV
     ''' </summary>
     Private Sub ReportPrintingBegin(ByVal sender As Object, ByVal e As ReportPrintEventArgs) Handles ReportV.PrintingBegin
         ' Quotes in the report number and title are doubled to stay inside their SQL literals.
-        ComQyery.RunDml("INSERT INTO LogHis(TranDt,ComNm,Time1,TranNm,NoTran,Acc) VALUES ('" & [Date] & "','" & EmpName & "','" & Replace(RepNo.Text, "'", "''") & "','" & Now & "','" & Replace(Text, "'", "''") & "',False)", False)
+        ComQyery.RunDml("INSERT INTO LogHis(TranDt,ComNm,Time1,TranNm,NoTran,Acc) VALUES ('" & Today & "','" & DataModule.LoginUser & "','" & Now & "','" & Replace(Text, "'", "''") & "','" & Replace(RepNo.Text, "'", "''") & "',False)", False)
     End Sub
 End Class

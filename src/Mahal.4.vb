@@ -73,7 +73,7 @@ Partial Public Class Mahal
         OleDbDataAdapter11.SelectCommand.Connection = Conn
         ' idmhl is appended raw after the AqarID test. It must be empty or begin with a further
         ' condition, such as " AND ...".
-        OleDbDataAdapter11.SelectCommand.CommandText = "SELECT * FROM " & TopRowsSql("Mahal") & " WHERE AqarID = " & CStr(DataModule.LoginUserNo) & idmhl
+        OleDbDataAdapter11.SelectCommand.CommandText = "SELECT * FROM " & PrintSelect("Mahal") & " WHERE AqarID = " & CStr(WorkYear) & idmhl
         OleDbDataAdapter11.Fill(AqarElecDataSet.Mahal)
 
     End Sub
@@ -273,7 +273,7 @@ Partial Public Class Mahal
             ' The lease state comes from a fresh query after the contract screen closes, not from
             ' that screen's result. A lease tied to this property and shop marks the shop leased
             ' and shows the lease number. Otherwise the tie is cleared.
-            idAkd = Qry.TxtFn("AND Akod.property_id = " & CStr(DataModule.LoginUserNo) & " AND Akod.AqarID = " & CStr(ToInt(AqarIDTx.Text, 0)) & "", False)
+            idAkd = Qry.TxtFn("AND Akod.property_id = " & CStr(WorkYear) & " AND Akod.AqarID = " & CStr(ToInt(AqarIDTx.Text, 0)) & "", False)
 
             If Trim(idAkd).Length > 0 Then
                 MoagrahCB.Checked = True

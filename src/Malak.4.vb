@@ -92,7 +92,7 @@ Partial Public Class Malak
             If CountryCb.SelectedValue = -1 Then
                 fExntDic.ShowDialog() : ZenmeRixDataSet.Countries.Rows.Clear() : OleDbDataAdapter2.Fill(CType(ZenmeRixDataSet.Countries, DataTable)) : CountryCb.SelectedValue = fExntDic.LstBx("ID", fExntDic.FormBS.Position).Value
             End If
-            OpenFile.Filter = "All Files (*.*)|*.jpg;*.jpeg;*.bmp" & CountryCb.SelectedValue & "|Jpeg Files (*.jpg;*.jpeg)|*.jpg;*.jpeg|Bit Map Files (*.bmp) *.bmp"
+            OpenFile.Filter = "All Files (*.*)|*.jpg;*.jpeg;*.bmp" & CountryCb.SelectedValue & "|Jpeg Files (*.jpg;*.jpeg)|*.jpg;*.jpeg|Bit Map Files (*.bmp)|*.bmp"
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text) : Exit Sub
         End Try

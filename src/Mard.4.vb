@@ -62,7 +62,7 @@ Partial Public Class Mard
         NqlATableAdapter1.SelectCommand.Connection = Conn
         ' idmard is appended directly after the type code, so it must be empty or continue the
         ' WHERE clause.
-        NqlATableAdapter1.SelectCommand.CommandText = "SELECT " & TopRowsSql("Mard") & " * FROM Mard where AqarTypCod=" & WorkYear & idmard
+        NqlATableAdapter1.SelectCommand.CommandText = "SELECT " & PrintSelect("Mard") & " * FROM Mard where AqarTypCod=" & WorkYear & idmard
         NqlATableAdapter1.Fill(AqarElecDataSet.Mard)
     End Sub
 

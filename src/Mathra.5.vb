@@ -186,7 +186,7 @@ Partial Public Class Mathra
 
         OleDbDataAdapter14.SelectCommand.Connection = Conn
 
-        OleDbDataAdapter14.SelectCommand.CommandText = "" & TopRowsSql("") & "" & DataModule.LoginUserNo & idmathra
+        OleDbDataAdapter14.SelectCommand.CommandText = "" & PrintSelect("") & "" & DataModule.LoginUserNo & idmathra
 
         OleDbDataAdapter14.Fill(AqarElecDataSet.Mathra)
 

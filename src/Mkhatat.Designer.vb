@@ -593,7 +593,7 @@ Partial Class Mkhatat
         'LoctionTx
         '
         Me.LoctionTx.BackColor = System.Drawing.Color.White
-        Me.LoctionTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FormBS, "Mkhatat_inc7h1Tdl", True))
+        Me.LoctionTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.FormBS, "Bldd_LL2", True))
         Me.LoctionTx.Location = New System.Drawing.Point(277, 218)
         Me.LoctionTx.Name = "LoctionTx"
         Me.LoctionTx.ReadOnly = True
@@ -733,7 +733,7 @@ Partial Class Mkhatat
         'CityCb
         '
         Me.CityCb.BackColor = System.Drawing.SystemColors.ScrollBar
-        Me.CityCb.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.FormBS, "City_Kod", True))
+        Me.CityCb.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.FormBS, "localnam_b2", True))
         Me.CityCb.DataSource = Me.CitiesBS
         Me.CityCb.DisplayMember = "namC"
         Me.CityCb.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
@@ -748,7 +748,7 @@ Partial Class Mkhatat
         'CountryCb
         '
         Me.CountryCb.BackColor = System.Drawing.SystemColors.ScrollBar
-        Me.CountryCb.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.FormBS, "Country_Kod", True))
+        Me.CountryCb.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.FormBS, "localnam_c2", True))
         Me.CountryCb.DataSource = Me.CountriesBS
         Me.CountryCb.DisplayMember = "namC"
         Me.CountryCb.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList

@@ -36,23 +36,23 @@ Public Class Mkhatat
     End Sub
     Private Sub SetEditMode(ByVal ViewMode As Boolean, ByVal EditMode As Boolean)
         Try
-            If Not UserPermissions.Contains("MKHATAT_OPEN") Then Me.Close()
-            If UserPermissions.Contains("MKHATAT_NEW") Then
+            If Not SettForm.SignAqar.Contains("MKHATAT_OPEN") Then Me.Close()
+            If SettForm.SignAqar.Contains("MKHATAT_NEW") Then
                 BNew.Enabled = ViewMode
             End If
-            If UserPermissions.Contains("MKHATAT_EDIT") Then
+            If SettForm.SignAqar.Contains("MKHATAT_EDIT") Then
                 BEdt.Enabled = ViewMode
             End If
-            If UserPermissions.Contains("MKHATAT_DELETE") Then
+            If SettForm.SignAqar.Contains("MKHATAT_DELETE") Then
                 BDelt.Enabled = ViewMode
             End If
-            If UserPermissions.Contains("MKHATAT_FIND") Then
+            If SettForm.SignAqar.Contains("MKHATAT_FIND") Then
                 BFind.Enabled = ViewMode : Tnql.Enabled = ViewMode
             End If
-            If UserPermissions.Contains("MKHATAT_ATTACH") Then
+            If SettForm.SignAqar.Contains("MKHATAT_ATTACH") Then
                 BImag.Enabled = ViewMode
             End If
-            If UserPermissions.Contains("MKHATAT_PRINT") Then
+            If SettForm.SignAqar.Contains("MKHATAT_PRINT") Then
                 BPrnt.Enabled = ViewMode
             End If
             BSav.Enabled = EditMode
@@ -70,7 +70,7 @@ Public Class Mkhatat
             If ViewMode Then
                 CitiesBS.Filter = ""
             Else
-                CitiesBS.Filter = "Country_Kod='" & NumVal(CStr(CountryCb.SelectedValue), 0) & "'"
+                CitiesBS.Filter = "Country_Kod='" & ToInt(CStr(CountryCb.SelectedValue), 0) & "'"
             End If
             CityCb.SelectedValue = CiTyVl
         Catch ex As Exception
@@ -79,13 +79,13 @@ Public Class Mkhatat
     End Sub
     Private Sub BtAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BNew.Click
         Try
-            Dim MaxIDWh As String = QR.TxtFn("SELECT MAX(Khatat_Nw1) FROM Mkhatat WHERE Mkhatat_upuid ='" & UserID & "'", False)
+            Dim MaxIDWh As String = QR.TxtFn("SELECT MAX(Khatat_Nw1) FROM Mkhatat WHERE Mkhatat_upuid ='" & DataModule.LoginUserNo & "'", False)
             FormBS.AddNew()
             Add_New.Text = "جديد"
             Updating = ""
             NamArTx.Focus()
             SetEditMode(False, True)
-            MkhtatNoTx.Text = Replace(MaxIDWh, NumPart(MaxIDWh), NumVal(NumPart(MaxIDWh), 0) + 1)
+            MkhtatNoTx.Text = Replace(MaxIDWh, ExtractNumber(MaxIDWh), ToInt(ExtractNumber(MaxIDWh), 0) + 1)
         Catch
             MkhtatNoTx.Text = 1
         End Try
@@ -117,48 +117,48 @@ Public Class Mkhatat
         Try
             SqlCmd = "OK"
             If MkhtatNoTx.Text.Length < 1 Then
-                ShowMsg("لم يتم إدخال رقم العقــد", False, False, My.Resources.Resource.alrt, Color.Blue)
+                ShowMessage("لم يتم إدخال رقم العقــد", False, False, My.Resources.Resource.alrt, Color.Blue)
                 MkhtatNoTx.Focus()
                 Exit Sub
             End If
             If NamArTx.Text.Length < 4 Then
-                ShowMsg("ادخل اسم المـالك", False, False, My.Resources.Resource.alrt, Color.Blue)
+                ShowMessage("ادخل اسم المـالك", False, False, My.Resources.Resource.alrt, Color.Blue)
                 NamArTx.Focus()
                 Exit Sub
             End If
             If MkhtatNoTx.Text <> Updating Then
-                If QR.IntFn("SELECT [Mkhatat_Kod] FROM Mkhatat WHERE [Mkhatat_Kod]='" & SqlStr(MkhtatNoTx.Text) & "' AND [Mkhatat_upuid]=" & UserID, False) >= 1 Then
-                    ShowMsg("هذا العقد موجود بالفعل", False, False, My.Resources.Resource.alrt, Color.Blue)
+                If QR.IntFn("SELECT [Mkhatat_Kod] FROM Mkhatat WHERE [Mkhatat_Kod]='" & SqlStr(MkhtatNoTx.Text) & "' AND [Mkhatat_upuid]=" & DataModule.LoginUserNo, False) >= 1 Then
+                    ShowMessage("هذا العقد موجود بالفعل", False, False, My.Resources.Resource.alrt, Color.Blue)
                     Exit Sub
                 End If
             End If
-            If NumVal(IDTx.Text, 0) < 1 Then
+            If ToInt(IDTx.Text, 0) < 1 Then
                 SqlCmd = QR.RunDml("INSERT INTO Mkhatat ([Khatat_Nw1]
                     ,[Mkhatat_upuid]
-                    ,[Mkhatat_Kod])VALUES     ('" & NumVal(UserID, 0) & "'
-                    ,'" & NumVal(BranchID, 0) & "'
+                    ,[Mkhatat_Kod])VALUES     ('" & ToInt(DataModule.LoginUserNo, 0) & "'
+                    ,'" & ToInt(BranchID, 0) & "'
                     ,'" & SqlStr(MkhtatNoTx.Text) & "')", False)
-                If SqlCmd <> "OK" Then Exit Sub
-                IDTx.Text = QR.IntFn("SELECT [Bldd_ID] FROM Bldd WHERE [Nam_A]='" & UserID & "' AND [Bldd_Kod]='" & SqlStr(MkhtatNoTx.Text) & "'", False)
+                If SqlCmd <> "Record(s) Updated" Then Exit Sub
+                IDTx.Text = QR.IntFn("SELECT MAX([ID]) FROM Mkhatat WHERE [Khatat_Nw1]='" & ToInt(DataModule.LoginUserNo, 0) & "' AND [Mkhatat_Kod]='" & SqlStr(MkhtatNoTx.Text) & "'", False)
             End If
             StrSql = "UPDATE Mkhatat SET " _
-                & "[Khatat_Nw1]='" & NumVal(UserID, 0) & "', " _
-                & "[Mkhatat_upuid]='" & NumVal(BranchID, 0) & "', " _
+                & "[Khatat_Nw1]='" & ToInt(DataModule.LoginUserNo, 0) & "', " _
+                & "[Mkhatat_upuid]='" & ToInt(BranchID, 0) & "', " _
                 & "[Mkhatat_Kod]='" & SqlStr(MkhtatNoTx.Text) & "', " _
                 & "[ownerName]='" & SqlStr(NamArTx.Text) & "', " _
-                & "[Mkhatat_Shmal_vl]='" & DecVal(ShmalTolTx.Text) & "', " _
-                & "[Mkhatat_Jnob_vl]='" & DecVal(GnobTolTx.Text) & "', " _
-                & "[Mkhatat_Shrq_vl]='" & DecVal(ShrqTolTx.Text) & "', " _
-                & "[Mkhatat_Grb_vl]='" & DecVal(GrbTolTx.Text) & "', " _
-                & "[Mkhatat_inc6h1Kod]='" & DecVal(MesahTx.Text) & "', " _
+                & "[Mkhatat_Shmal_vl]='" & ToDbl(ShmalTolTx.Text) & "', " _
+                & "[Mkhatat_Jnob_vl]='" & ToDbl(GnobTolTx.Text) & "', " _
+                & "[Mkhatat_Shrq_vl]='" & ToDbl(ShrqTolTx.Text) & "', " _
+                & "[Mkhatat_Grb_vl]='" & ToDbl(GrbTolTx.Text) & "', " _
+                & "[Mkhatat_inc6h1Kod]='" & ToDbl(MesahTx.Text) & "', " _
                 & "[Bldd_LL2]='" & SqlStr(LoctionTx.Text) & "', " _
                 & "[Mkhatat_nts]='" & SqlStr(NotsTx.Text) & "', " _
                 & "[Mkhatat_Adresat]='" & SqlStr(AdresATx.Text) & "', " _
-                & "[localnam_c2]='" & NumVal(CStr(CountryCb.SelectedValue), 0) & "', " _
-                & "[localnam_b2]='" & NumVal(CStr(CityCb.SelectedValue), 0) & "' " _
-                & "WHERE [ID] = " & NumVal(IDTx.Text, 0)
+                & "[localnam_c2]='" & ToInt(CStr(CountryCb.SelectedValue), 0) & "', " _
+                & "[localnam_b2]='" & ToInt(CStr(CityCb.SelectedValue), 0) & "' " _
+                & "WHERE [ID] = " & ToInt(IDTx.Text, 0)
             SqlCmd = QR.RunDml(StrSql, False)
-            If SqlCmd = "OK" Then
+            If SqlCmd = "Record(s) Updated" Then
                 SetEditMode(True, False)
                 FormBS.EndEdit()
             Else
@@ -171,9 +171,9 @@ Public Class Mkhatat
     Private Sub BFnd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BFind.Click
         Try
             If BFind.Text = "بحث(F7)" Then
-                ShowFind("Mkhatat WHERE Mkhatat_upuid=" & UserID, "Mkhatat_Kod", "Mkhatat_Kod")
+                ShowFind("Mkhatat WHERE Mkhatat_upuid=" & DataModule.LoginUserNo, "Mkhatat_Kod", "Mkhatat_Kod")
                 If CustBros.DialogResult = Windows.Forms.DialogResult.OK Then
-                    Dim RRHMA As Integer = FormBS.Find("ID", FindID)
+                    Dim RRHMA As Integer = FormBS.Find("ID", SelectedCustId)
                     FormBS.Position = RRHMA
                 End If
             End If
@@ -185,25 +185,25 @@ Public Class Mkhatat
         On Error Resume Next
         Select Case Me.ActiveControl.Name
             Case "ShmalTolTx", "GnobTolTx", "ShrqTolTx", "GrbTolTx", "MesahTx"
-                KeyPressType(e, "Decimal")
+                DigitsOnly(e, ".")
             Case Else : Exit Sub
         End Select
     End Sub
     Private Sub BDlt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BDelt.Click
         Try
-            SqlCmd = "OK"
-            ShowMsg("تأكيد مسح العقد صاحب: " & NamArTx.Text, False, True, My.Resources.Resource.Hlp, Color.Red)
+            SqlCmd = "Record(s) Updated"
+            ShowMessage("تأكيد مسح العقد صاحب: " & NamArTx.Text, False, True, My.Resources.Resource.Hlp, Color.Red)
             If DialogMsg.DialogResult = Windows.Forms.DialogResult.OK Then
-                SqlCmd = QR.RunDml("DELETE FROM Mkhatat WHERE [ID] = " & NumVal(IDTx.Text, 0), False)
-                If SqlCmd <> "OK" Then Exit Sub
+                SqlCmd = QR.RunDml("DELETE FROM Mkhatat WHERE [ID] = " & ToInt(IDTx.Text, 0), False)
+                If SqlCmd <> "Record(s) Updated" Then Exit Sub
                 SqlCmd = QR.RunDml("INSERT INTO userActivity ([nem_do_3]
                     ,[nem_do_4]
                     ,[Date_do]
                     ,[Name_Form_do]
                     ,[ckqyRtbaEjar]
-                    ,[Katag])VALUES     ('" & UserID & "'
+                    ,[Katag])VALUES     ('" & DataModule.LoginUserNo & "'
                     ,'" & BranchID & "'
-                    ,'" & NumVal(IDTx.Text, 0) & "'
+                    ,'" & ToInt(IDTx.Text, 0) & "'
                     ,'" & Now & "'
                     ,'" & Me.Text & "'
                     ,'" & SqlStr(MkhtatNoTx.Text) & "," & SqlStr(NamArTx.Text) & "," & SqlStr(CountryCb.Text) & "," & SqlStr(CityCb.Text) & "," & SqlStr(AdresATx.Text) & "," & SqlStr(LoctionTx.Text) & "," & SqlStr(NotsTx.Text) & "')", False)
@@ -213,25 +213,25 @@ Public Class Mkhatat
         Catch ex As Exception
             SqlCmd = ex.Message
         Finally
-            If SqlCmd <> "OK" Then MsgBox(SqlCmd, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
+            If SqlCmd <> "Record(s) Updated" Then MsgBox(SqlCmd, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
     End Sub
     Private Sub BPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BPrnt.Click
         Try
             Dim MwqEjar As String = ""
-            FrmRepV.ReportTA.SelectCommand.CommandText = "SELECT '" & Now.ToString(DateFormat) & "' AS PrintDate, '" _
-            & FormatDate(Now, DateFormat) & "' AS PrintDateH, * FROM Mkhatat WHERE Mkhatat_upuid = " & UserID
-            MwqEjar = "Include Mkhatat_Kod = " & UserID
+            FrmRepV.ReportTA.SelectCommand.CommandText = "SELECT '" & Now.ToString(DateFmt) & "' AS PrintDate, '" _
+            & FormatDate(Now, DateFmt) & "' AS PrintDateH, * FROM Mkhatat WHERE Mkhatat_upuid = " & DataModule.LoginUserNo
+            MwqEjar = "Include Mkhatat_Kod = " & DataModule.LoginUserNo
             ShowReport("عـقود التأجير", CStr(0), "Mkhatat", "RptMkhatat", MwqEjar, FrmRepV.AqareDS.Mkhatat, "FrmReports", True, "", Nothing)
         Catch ex As Exception
-            ShowErr(ex.Message)
+            ShowReportError(ex.Message)
         End Try
     End Sub
     Private Sub BLoction1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BLoction1.Click
         OpenMap(AdresATx, CityCb, CountryCb)
     End Sub
     Private Sub BLoction_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BLoction.Click
-        GetLocation(LoctionTx)
+        SelectMapLocation(LoctionTx)
     End Sub
     Private Sub CntryCb_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles CountryCb.SelectionChangeCommitted
         Try
@@ -262,14 +262,14 @@ Public Class Mkhatat
     End Sub
     Private Sub FrmKwd1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            CountriesTA.SelectCommand.Connection = DbConn
-            CitiesTA.SelectCommand.Connection = DbConn
+            CountriesTA.SelectCommand.Connection = Conn
+            CitiesTA.SelectCommand.Connection = Conn
             CitiesTA.SelectCommand.CommandText = "SELECT ID, namC, namB, Country_Kod FROM Cities ORDER BY namC, namB"
             CountriesTA.SelectCommand.CommandText = "SELECT ID, namC, Country_Kod FROM Countries ORDER BY namC"
             CountriesTA.Fill(AqareDS.Countries)
             CitiesTA.Fill(AqareDS.Cities)
             BNew.Enabled = False : BEdt.Enabled = False : BDelt.Enabled = False : BFind.Enabled = False : Tnql.Enabled = False : BImag.Enabled = False : BPrnt.Enabled = False
-            ViowRowLbl.Text = ViowRowText("Mkhatat")
+            ViowRowLbl.Text = PrintValue("Mkhatat")
             Call LoadData()
             SetEditMode(True, False)
             If FormBS.Count = 0 Then BNew.PerformClick()
@@ -279,9 +279,9 @@ Public Class Mkhatat
     End Sub
     Private Sub ViewRows(ByVal RecodNo As Integer)
         Try
-            IniFile.WriteString("ViowRow", "Mkhatat", NumVal(CStr(RecodNo), 0))
+            AppIni.WriteString("Printing", "Mkhatat", ToInt(CStr(RecodNo), 0))
             Using wfOpining As New WaitForm(AddressOf LoadData) : wfOpining.ShowDialog(Me) : End Using
-            ViowRowLbl.Text = ViowRowText("Mkhatat")
+            ViowRowLbl.Text = PrintValue("Mkhatat")
             FormBS.MoveLast()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
@@ -289,8 +289,8 @@ Public Class Mkhatat
     End Sub
     Private Sub LoadData()
         AqareDS.Mkhatat.Rows.Clear()
-        FormTA.SelectCommand.Connection = DbConn
-        FormTA.SelectCommand.CommandText = "SELECT TOP " & ViowRowTop("Mkhatat") & " * FROM Mkhatat WHERE Mkhatat_upuid = " & UserID
+        FormTA.SelectCommand.Connection = Conn
+        FormTA.SelectCommand.CommandText = "SELECT TOP " & ViowRowTop("Mkhatat") & " * FROM Mkhatat WHERE Mkhatat_upuid = " & DataModule.LoginUserNo
         FormTA.Fill(AqareDS.Mkhatat)
     End Sub
     Private Sub TSM1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TSM1.Click
@@ -322,14 +322,27 @@ Public Class Mkhatat
     End Sub
     Private Sub BImag_Click(ByVal sender As Object, e As EventArgs) Handles BImag.Click
         Try
-            AlbumID = NumVal(IDTx.Text, 0)
-            AlbumTable = "Mkhatat"
+            ItemID = ToInt(IDTx.Text, 0)
+            TypID = "Mkhatat"
             Dim BridAl9wd As New AlbumAll
             BridAl9wd.ShowDialog()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
     End Sub
+    ''' <summary>
+    ''' Opens the browse list over fromWhere with its ID and the two columns; the pick comes back in SelectedCustId.
+    ''' </summary>
+    Private Sub ShowFind(ByVal fromWhere As String, ByVal noColumn As String, ByVal nameColumn As String)
+        ShowBrowse("SELECT ID, " & noColumn & ", " & nameColumn & " FROM " & fromWhere, noColumn, nameColumn)
+    End Sub
+    ''' <summary>
+    ''' The TOP count of the list: the rows menu's count saved under key, or every row when it is 0.
+    ''' </summary>
+    Private Function ViowRowTop(ByVal key As String) As String
+        Dim n As Integer = ToInt(PrintValue(key), 0)
+        Return If(n > 0, CStr(n), CStr(Integer.MaxValue))
+    End Function
     Private Function SqlStr(ByVal value As String) As String
         Return Replace(value, "'", "''")
     End Function

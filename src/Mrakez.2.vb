@@ -73,7 +73,7 @@ Partial Public Class Mrakez
 
         OleDbDataAdapter1.SelectCommand.Connection = Conn
 
-        SQLFndMRkz = Language.EOnum(ETable.Mrakez) & TopRowsSql(Language.EOnum(EStados.Mrakez)) & Language.EOnum(EHaderSlct.WhereSakn) & BranchId & idmrkz
+        SQLFndMRkz = Language.EOnum(ETable.Mrakez) & PrintSelect(Language.EOnum(EStados.Mrakez)) & Language.EOnum(EHaderSlct.WhereSakn) & BranchId & idmrkz
         OleDbDataAdapter1.SelectCommand.CommandText = SQLFndMRkz
         OleDbDataAdapter1.Fill(AqarElecDataSet.Mrakez)
 

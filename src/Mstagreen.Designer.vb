@@ -240,7 +240,7 @@ Partial Class Mstagreen
         '
         Me.SndDGV.AllowUserToAddRows = False
         Me.SndDGV.AllowUserToDeleteRows = False
-        DataGridViewCellStyle1.BackColor = CCont
+        DataGridViewCellStyle1.BackColor = WinBCol
         Me.SndDGV.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle1
         Me.SndDGV.AutoGenerateColumns = False
         Me.SndDGV.AutoSizeRowsMode = System.Windows.Forms.DataGridViewAutoSizeRowsMode.DisplayedCells
@@ -268,7 +268,7 @@ Partial Class Mstagreen
         '
         'CMStrip
         '
-        Me.CMStrip.BackColor = CGry
+        Me.CMStrip.BackColor = NavBCol
         Me.CMStrip.Font = New System.Drawing.Font("Tahoma", 12.0!)
         Me.CMStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TView, Me.TSms, Me.TWa, Me.TEmail, Me.TDial, Me.ToolStripMenuItem1, Me.BCancl})
         Me.CMStrip.Name = "CMStrip"
@@ -277,14 +277,14 @@ Partial Class Mstagreen
         '
         'TView
         '
-        Me.TView.ForeColor = CBtxt
+        Me.TView.ForeColor = NavFCol
         Me.TView.Name = "TView"
         Me.TView.Size = New System.Drawing.Size(143, 24)
         Me.TView.Text = "عرض تفاصيل"
         '
         'TSms
         '
-        Me.TSms.ForeColor = CBtxt
+        Me.TSms.ForeColor = NavFCol
         Me.TSms.Image = Global.ZenmeRix.My.Resources.SMS
         Me.TSms.Name = "TSms"
         Me.TSms.Size = New System.Drawing.Size(143, 24)
@@ -292,7 +292,7 @@ Partial Class Mstagreen
         '
         'TWa
         '
-        Me.TWa.ForeColor = CBtxt
+        Me.TWa.ForeColor = NavFCol
         Me.TWa.Image = Global.ZenmeRix.My.Resources.Wa
         Me.TWa.Name = "TWa"
         Me.TWa.Size = New System.Drawing.Size(143, 24)
@@ -300,7 +300,7 @@ Partial Class Mstagreen
         '
         'TEmail
         '
-        Me.TEmail.ForeColor = CBtxt
+        Me.TEmail.ForeColor = NavFCol
         Me.TEmail.Image = Global.ZenmeRix.My.Resources.User
         Me.TEmail.Name = "TEmail"
         Me.TEmail.Size = New System.Drawing.Size(143, 24)
@@ -308,7 +308,7 @@ Partial Class Mstagreen
         '
         'TDial
         '
-        Me.TDial.ForeColor = CBtxt
+        Me.TDial.ForeColor = NavFCol
         Me.TDial.Image = Global.ZenmeRix.My.Resources.Dial
         Me.TDial.Name = "TDial"
         Me.TDial.Size = New System.Drawing.Size(143, 24)
@@ -321,14 +321,14 @@ Partial Class Mstagreen
         '
         'BCancl
         '
-        Me.BCancl.ForeColor = CBtxt
+        Me.BCancl.ForeColor = NavFCol
         Me.BCancl.Name = "BCancl"
         Me.BCancl.Size = New System.Drawing.Size(143, 24)
         Me.BCancl.Text = "إلغاء"
         '
         'CMStrip2
         '
-        Me.CMStrip2.BackColor = CGry
+        Me.CMStrip2.BackColor = NavBCol
         Me.CMStrip2.Font = New System.Drawing.Font("Tahoma", 12.0!)
         Me.CMStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DeltRec})
         Me.CMStrip2.Name = "CMStrip"
@@ -337,7 +337,7 @@ Partial Class Mstagreen
         '
         'DeltRec
         '
-        Me.DeltRec.ForeColor = CBtxt
+        Me.DeltRec.ForeColor = NavFCol
         Me.DeltRec.Image = Global.ZenmeRix.My.Resources.Trash
         Me.DeltRec.Name = "DeltRec"
         Me.DeltRec.Size = New System.Drawing.Size(101, 24)
@@ -446,7 +446,7 @@ Partial Class Mstagreen
         '
         Me.StartEgar.DataPropertyName = "StartEgar"
         DataGridViewCellStyle9.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
-        DataGridViewCellStyle9.Format = dateshow
+        DataGridViewCellStyle9.Format = DateFmt
         Me.StartEgar.DefaultCellStyle = DataGridViewCellStyle9
         Me.StartEgar.HeaderText = "من تاريخ"
         Me.StartEgar.MinimumWidth = 2
@@ -459,7 +459,7 @@ Partial Class Mstagreen
         '
         Me.EndEgar.DataPropertyName = "EndEgar"
         DataGridViewCellStyle10.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
-        DataGridViewCellStyle10.Format = dateshow
+        DataGridViewCellStyle10.Format = DateFmt
         DataGridViewCellStyle10.NullValue = Nothing
         Me.EndEgar.DefaultCellStyle = DataGridViewCellStyle10
         Me.EndEgar.HeaderText = "إلى تاريخ"
@@ -484,7 +484,7 @@ Partial Class Mstagreen
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 16.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
-        Me.BackColor = CCont
+        Me.BackColor = WinBCol
         Me.Controls.Add(Me.TableLayoutPanel1)
         Me.Font = New System.Drawing.Font("Tahoma", 10.0!)
         Me.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)

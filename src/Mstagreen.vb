@@ -8,19 +8,21 @@ Public Class Mstagreen
     Dim AfterMsg As String = ""
     Dim CustMsg As String = ""
     Dim DayBeforSnd As Integer = 1
+    ' "Del" (set by the caller) offers the cancel menu; the owner column is shown unless the caller hides it.
+    Public SndMode As String = "", MalkNamAShow As Boolean = True
     Private Sub Mstagreen_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             CMStrip.Renderer = New ToolStripProfessionalRenderer(New ControlDarkCls())
             CMStrip2.Renderer = New ToolStripProfessionalRenderer(New ControlDarkCls())
-            SndTitl.Text = TitlFormSnd
+            SndTitl.Text = FormTitle
             ' Clearing first keeps a second load from adding rows on top of the earlier ones.
             AqareDS.Dofat.Rows.Clear()
-            FormTA.SelectCommand.Connection = ConToread
-            FormTA.SelectCommand.CommandText = SQLFormTA
+            FormTA.SelectCommand.Connection = Conn
+            FormTA.SelectCommand.CommandText = FormQuery
             FormTA.Fill(AqareDS.Dofat)
             ' On an empty table Sum returns DBNull, whose text is empty.
-            SndCont.Text = CheckMI((AqareDS.Dofat.Compute("Count(AmelNo)", "").ToString), 0)
-            SndSum.Text = FormatNumber(ckNo((AqareDS.Dofat.Compute("Sum(PricEgar)", "").ToString)), 2)
+            SndCont.Text = ToInt((AqareDS.Dofat.Compute("Count(AmelNo)", "").ToString), 0)
+            SndSum.Text = FormatNumber(ToDbl((AqareDS.Dofat.Compute("Sum(PricEgar)", "").ToString)), 2)
             MalkNamA.Visible = MalkNamAShow
             SndDGV.ColumnHeadersDefaultCellStyle.Font = New Font("Tahoma", 12)
         Catch ex As Exception
@@ -28,7 +30,7 @@ Public Class Mstagreen
         End Try
     End Sub
     Private Sub Streed_Click(sender As Object, e As EventArgs) Handles TDial.Click
-        MAAQS.MSDal(MobilTx.Text, True, "", "")
+        DialNumber.Dial(MobilTx.Text, True, "", "")
     End Sub
     Private Sub BWizardcalce(Optional SndTyp As String = "sms")
         Try
@@ -37,29 +39,29 @@ Public Class Mstagreen
             Dim Txtmssg As String = ""
             ' A tenant mobile needs at least 10 characters, or no message is built.
             If Len(MobilTx.Text) > 9 Then
-                Txtmssg = z_zr.GetString("SMS", "Wa_SMS", "")
+                Txtmssg = AppIni.GetString("SMS", "Wa_SMS", "")
                 Txtmssg = Replace(Txtmssg, "{AqarNamA}", SndDGV("AqarNamA", Indx).Value.ToString)
                 Txtmssg = Replace(Txtmssg, "{AmelNam}", SndDGV("AmelNamA", Indx).Value.ToString)
                 Txtmssg = Replace(Txtmssg, "{AkdNo}", SndDGV("AkdNo", Indx).Value.ToString)
                 ' The price is rounded to a whole number: 1500.6 becomes 1,501 followed by Curr.
-                Txtmssg = Replace(Txtmssg, "{PrceEgar}", FormatNumber(SndDGV("PricEgar", Indx).Value, 0) + " " + Curr)
-                Txtmssg = Replace(Txtmssg, "{StartDate}", Format(SndDGV("StartEgar", Indx).Value, dateshow))
-                Txtmssg = Replace(Txtmssg, "{EndDate}", Format(SndDGV("EndEgar", Indx).Value, dateshow))
+                Txtmssg = Replace(Txtmssg, "{PrceEgar}", FormatNumber(SndDGV("PricEgar", Indx).Value, 0) + " " + Currency1)
+                Txtmssg = Replace(Txtmssg, "{StartDate}", Format(SndDGV("StartEgar", Indx).Value, DateFmt))
+                Txtmssg = Replace(Txtmssg, "{EndDate}", Format(SndDGV("EndEgar", Indx).Value, DateFmt))
                 ' Only the value "إيميل" sends through SMSAqarEm and counts in Emil. Any other
                 ' value, including the default "sms", uses SMSOTPao and counts in Smss.
                 If SndTyp = "إيميل" Then
                     SndTyp = "Emil"
-                    SndTxt = SMSAqarEm(MobilTx.Text, Txtmssg)
+                    SndTxt = SendSmsWeb(MobilTx.Text, Txtmssg)
                 Else
                     SndTyp = "Smss"
-                    SndTxt = SMSOTPao(MobilTx.Text, Txtmssg)
+                    SndTxt = SendSms(MobilTx.Text, Txtmssg)
                 End If
-                If SndTxt = "Aok" Then
+                If SndTxt = "Sms Send Succefuly " Or SndTxt = "1" Then
                     ' SndTyp now names both the Dofat column and the grid column, Emil or Smss.
-                    ' The grid count goes up only when RunDml returns "Ok", so the grid never runs
+                    ' The grid count goes up only when RunDml reports the update, so the grid never runs
                     ' ahead of what was stored.
-                    If Aqaryquery.RunDml("Update Dofat SET " + SndTyp + "=" + CStr(CDbl(SndDGV(SndTyp, Indx).Value.ToString) + 1) + " where IDs=" + SndDGV("DofatID", Indx).Value.ToString, False) = "Ok" Then _
-                        SndDGV(SndTyp, Indx).Value = CheckMI(SndDGV(SndTyp, Indx).Value.ToString, 0) + 1
+                    If Aqaryquery.RunDml("Update Dofat SET " + SndTyp + "=" + CStr(CDbl(SndDGV(SndTyp, Indx).Value.ToString) + 1) + " where IDs=" + SndDGV("DofatID", Indx).Value.ToString, False) = "Record(s) Updated" Then _
+                        SndDGV(SndTyp, Indx).Value = ToInt(SndDGV(SndTyp, Indx).Value.ToString, 0) + 1
                 End If
             Else
                 Beep()
@@ -72,16 +74,16 @@ Public Class Mstagreen
     End Sub
     Private Sub WizSMSEgar(sender As Object, e As EventArgs) Handles TSms.Click
         Try
-            If SmsNotReady() Then Exit Sub
-            ' WaitForm runs BWizardcalce. The result comes back through SndTxt, where "Aok" means
+            If CheckSmsSettings() Then Exit Sub
+            ' WaitForm runs BWizardcalce. The result comes back through SndTxt, where the sender's success reply means
             ' sent.
             Using WF As New WaitForm(AddressOf BWizardcalce)
                 WF.ShowDialog(Me)
             End Using
-            If SndTxt = "Aok" Then
-                ShowMsg("تم الإرسال بنحاح", False, False, My.Resources.Success, Color.Green)
+            If SndTxt = "Sms Send Succefuly " Or SndTxt = "1" Then
+                ShowMessage("تم الإرسال بنحاح", False, False, My.Resources.Success, Color.Green)
             Else
-                ShowMsg(SndTxt, False, False, My.Resources.Warning, Color.Red)
+                ShowMessage(SndTxt, False, False, My.Resources.Warning, Color.Red)
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
@@ -95,13 +97,13 @@ Public Class Mstagreen
             Dim Indx As Integer = SndDGV.CurrentRow.Index
             If EmilCustTx.Text.Contains("@") Then
                 Dim MSN As String = ""
-                BeforMsg = z_zr.GetString("Email", "Email_MSG_Before", "")
-                AfterMsg = z_zr.GetString("Email", "Email_MSG_Aflter", "")
-                CustMsg = z_zr.GetString("Email", "Email_MSG_CustA", "")
-                DayBeforSnd = z_zr.GetInteger("Email", "Email_MSG_DayBeforSnd", 1)
+                BeforMsg = AppIni.GetString("Email", "Email_MSG_Before", "")
+                AfterMsg = AppIni.GetString("Email", "Email_MSG_Aflter", "")
+                CustMsg = AppIni.GetString("Email", "Email_MSG_CustA", "")
+                DayBeforSnd = AppIni.GetInteger("Email", "Email_MSG_DayBeforSnd", 1)
                 AfterMsg = Replace(AfterMsg, "{AkdNo}", SndDGV("AkdNo", Indx).Value.ToString)
-                AfterMsg = Replace(AfterMsg, "{StartDate}", Format(SndDGV("StartEgar", Indx).Value, dateshow))
-                AfterMsg = Replace(AfterMsg, "{EndDate}", Format(SndDGV("EndEgar", Indx).Value, dateshow))
+                AfterMsg = Replace(AfterMsg, "{StartDate}", Format(SndDGV("StartEgar", Indx).Value, DateFmt))
+                AfterMsg = Replace(AfterMsg, "{EndDate}", Format(SndDGV("EndEgar", Indx).Value, DateFmt))
                 ' A DayBeforSnd of 0 sends no owner name.
                 If DayBeforSnd = 0 Then
                     MSN = ""
@@ -112,7 +114,7 @@ Public Class Mstagreen
                 Dim AqdTxt As String = ""
                 ' A nonzero Email_Aqar_CustA uses the other subject key, strips the image
                 ' placeholders from the property name and leaves out the price in Arabic words.
-                If z_zr.GetInteger("Email", "Email_Aqar_CustA", 0) <> 0 Then
+                If AppIni.GetInteger("Email", "Email_Aqar_CustA", 0) <> 0 Then
                     BeSbi = "Email_Sub_Before_Aqar"
                     AqdTxt = Replace(SndDGV("AqarNamA", Indx).Value.ToString, "{ImgOkr}", "")
                     AqdTxt = Replace(AqdTxt, "{ImgAlam}", "")
@@ -121,13 +123,13 @@ Public Class Mstagreen
                     AfterMsg = Replace(AfterMsg, "{PrceEgar}", FormatNumber(SndDGV("PricEgar", Indx).Value.ToString, 2))
                 Else
                     AfterMsg = Replace(AfterMsg, "{AqarNamA}", SndDGV("AqarNamA", Indx).Value.ToString)
-                    AfterMsg = Replace(AfterMsg, "{PrceEgar}", FormatNumber(SndDGV("PricEgar", Indx).Value.ToString, 2) + " " + NumToArabicWords(CDbl(SndDGV("PricEgar", Indx).Value)))
+                    AfterMsg = Replace(AfterMsg, "{PrceEgar}", FormatNumber(SndDGV("PricEgar", Indx).Value.ToString, 2) + " " + wQfLa4c0Ec0Lf2Fd8H.NumberWords.ToWords(CDbl(SndDGV("PricEgar", Indx).Value)))
                 End If
                 ' The count passed is the next send number: a row with Emil 2 sends as 3.
-                DDD = SendEmaile(EmilCustTx.Text, BeforMsg, SndDGV("AmelNamA", Indx).Value.ToString, AfterMsg, CustMsg, MSN, CStr(CDbl(SndDGV("Emil", Indx).Value.ToString) + 1), BeSbi)
+                DDD = SendMail(EmilCustTx.Text, BeforMsg, SndDGV("AmelNamA", Indx).Value.ToString, AfterMsg, CustMsg, MSN, CStr(CDbl(SndDGV("Emil", Indx).Value.ToString) + 1), BeSbi)
                 If DDD Then
-                    If Aqaryquery.RunDml("Update Dofat SET Emil=" + CStr(CDbl(SndDGV("Emil", Indx).Value.ToString) + 1) + " where IDs=" + SndDGV("DofatID", Indx).Value.ToString, False) = "Ok" Then _
-                        SndDGV("Emil", Indx).Value = CheckMI(SndDGV("Emil", Indx).Value.ToString, 0) + 1
+                    If Aqaryquery.RunDml("Update Dofat SET Emil=" + CStr(CDbl(SndDGV("Emil", Indx).Value.ToString) + 1) + " where IDs=" + SndDGV("DofatID", Indx).Value.ToString, False) = "Record(s) Updated" Then _
+                        SndDGV("Emil", Indx).Value = ToInt(SndDGV("Emil", Indx).Value.ToString, 0) + 1
                 End If
             End If
         Catch ex As Exception
@@ -138,8 +140,8 @@ Public Class Mstagreen
         Try
             ' An address under 9 characters or a password under 5 counts as not set up. The setup
             ' wizard opens and nothing is sent.
-            If z_zr.GetString("EmailSet", "Email_Addres", "").Length < 9 Or z_zr.GetString("EmailSet", "Email_Pass", "").Length < 5 Then
-                ShowMsg("للأسف لا يوجد إيميل لإرسال رسائل إيميل", False, False, My.Resources.Warning, Color.Blue)
+            If AppIni.GetString("EmailSet", "Email_Addres", "").Length < 9 Or AppIni.GetString("EmailSet", "Email_Pass", "").Length < 5 Then
+                ShowMessage("للأسف لا يوجد إيميل لإرسال رسائل إيميل", False, False, My.Resources.Warning, Color.Blue)
                 Dim WE As New WizrdEmail
                 WE.ShowDialog()
                 Exit Sub
@@ -148,9 +150,9 @@ Public Class Mstagreen
                 WF.ShowDialog(Me)
             End Using
             If DDD Then
-                ShowMsg("تم الإرسال بنحاح", False, False, My.Resources.Success, Color.Green)
+                ShowMessage("تم الإرسال بنحاح", False, False, My.Resources.Success, Color.Green)
             Else
-                ShowMsg("للأسف لم يتم الإرسال", False, False, My.Resources.Trash, Color.Red)
+                ShowMessage("للأسف لم يتم الإرسال", False, False, My.Resources.Trash, Color.Red)
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
@@ -169,7 +171,7 @@ Public Class Mstagreen
                     ' In "Del" mode the cancel menu appears only when the Users/Psord setting is
                     ' "-1". Otherwise nothing opens.
                     If SndMode = "Del" Then
-                        If z_zr.GetString("Users", "Psord", "Users") = "-1" Then
+                        If AppIni.GetString("Users", "Psord", "Users") = "-1" Then
                             CMStrip2.Show(SndDGV, e.Location)
                             CMStrip2.Show(Cursor.Position)
                         End If
@@ -187,12 +189,12 @@ Public Class Mstagreen
         Try
             Dim Indx As Integer = SndDGV.CurrentRow.Index
             SndTx = "Ok"
-            ShowMsg("هل أنت متأكد من حذف هذا العقد؟", False, True, My.Resources.Trash, Color.Red)
+            ShowMessage("هل أنت متأكد من حذف هذا العقد؟", False, True, My.Resources.Trash, Color.Red)
             If DialogMsg.DialogResult = DialogResult.OK Then
                 ' A cancel only sets the Canced flag on the stored row. RemoveCurrent then takes
                 ' the row off this list.
                 SndTx = Aqaryquery.RunDml("Update Dofat SET Canced = -1 where IDs=" & SndDGV("DofatID", Indx).Value, False)
-                If SndTx = "Ok" Then
+                If SndTx = "Record(s) Updated" Then
                     FormBS.RemoveCurrent()
                 Else
                     MsgBox(SndTx, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
@@ -225,7 +227,7 @@ Public Class Mstagreen
             End Select
             ' The SortOrder text loses "ending", so Ascending becomes "Asc" and Descending becomes
             ' "Desc", for example "EndEgarTx Desc".
-            SrtFilt = SndDGV.SortedColumn.DataPropertyName + " " + Replace(SndDGV.SortOrder.ToString, "ending", "")
+            RepSubSql = SndDGV.SortedColumn.DataPropertyName + " " + Replace(SndDGV.SortOrder.ToString, "ending", "")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try

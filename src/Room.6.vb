@@ -54,7 +54,7 @@ Partial Public Class Room
     Private Sub SetRowCount(count As Integer)
         Try
 
-            AppIni.WriteString("settings", "Amaken",
+            AppIni.WriteString("Printing", "Amaken",
                 CStr(ToInt(CType(count, String), 0)))
             Using waitFrm As New WaitForm(AddressOf Doms_)
                 waitFrm.ShowDialog(Me)

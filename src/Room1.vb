@@ -91,7 +91,7 @@ Partial Public Class Room
         OleDbDataAdapter2.SelectCommand.Connection = Conn
 
         ' The query is filtered by the current branch and idrom, which are appended as text.
-        OleDbDataAdapter2.SelectCommand.CommandText = AppText.GetText(169264) & TopRowsSql(AppText.GetText(2880)) & AppText.GetText(261494) & CStr(BranchID) & idrom
+        OleDbDataAdapter2.SelectCommand.CommandText = AppText.GetText(169264) & PrintSelect(AppText.GetText(2880)) & AppText.GetText(261494) & CStr(BranchID) & idrom
 
 
         OleDbDataAdapter2.Fill(AqarElecDataSet.Room)

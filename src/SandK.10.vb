@@ -3,54 +3,54 @@ Imports KZ1Vm1fChfdj8egJV0
 Partial Public Class SandK
     Inherits System.Windows.Forms.Form
 
-    Private ReadOnly NZW1gYZosaL As ClssQyery
-    Private ReadOnly XFZ1gH0QWDS As ClssQyery
+    Private ReadOnly NZW1gYZosaL As New ClssQyery
+    Private ReadOnly XFZ1gH0QWDS As New ClssQyery
     Private Sub Amar2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Amar2.Click
-        wXZ1XvbYDCP(2516, 154164)
+        ShowConfirmMsg(2516, 154164)
     End Sub
 
     Private Sub Shaqaq2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Shaqaq2.Click
-        wXZ1XvbYDCP(2914, 154192)
+        ShowConfirmMsg(2914, 154192)
     End Sub
 
     Private Sub Grf2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Grf2.Click
-        wXZ1XvbYDCP(2880, 154216)
+        ShowConfirmMsg(2880, 154216)
     End Sub
 
     Private Sub Mahal2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Mahal2.Click
-        wXZ1XvbYDCP(2690, 154242)
+        ShowConfirmMsg(2690, 154242)
     End Sub
 
     Private Sub VillLst2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles VillLst2.Click
-        wXZ1XvbYDCP(3018, 154266)
+        ShowConfirmMsg(3018, 154266)
     End Sub
 
     Private Sub EstrahaLst2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles EstrahaLst2.Click
-        wXZ1XvbYDCP(2674, 154292)
+        ShowConfirmMsg(2674, 154292)
     End Sub
 
     Private Sub MazraLst2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MazraLst2.Click
-        wXZ1XvbYDCP(2730, 154324)
+        ShowConfirmMsg(2730, 154324)
     End Sub
 
     Private Sub AradyLst2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AradyLst2.Click
-        wXZ1XvbYDCP(272, 154352)
+        ShowConfirmMsg(272, 154352)
     End Sub
 
     Private Sub WrshLst2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles WrshLst2.Click
-        wXZ1XvbYDCP(3034, 154376)
+        ShowConfirmMsg(3034, 154376)
     End Sub
 
     Private Sub MostodaLst2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MostodaLst2.Click
-        wXZ1XvbYDCP(2788, 154402)
+        ShowConfirmMsg(2788, 154402)
     End Sub
 
     Private Sub Mrakez2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Mrakez2.Click
-        wXZ1XvbYDCP(2830, 154432)
+        ShowConfirmMsg(2830, 154432)
     End Sub
 
     Private Sub MardLst2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MardLst2.Click
-        wXZ1XvbYDCP(2718, 154458)
+        ShowConfirmMsg(2718, 154458)
     End Sub
 
     Private Sub AmelNew_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AmelNew.Click
@@ -88,25 +88,25 @@ Partial Public Class SandK
                 Dim AqarAdress As String = ""
 
                 Dim PartyDet As String = ""
-                uRFabLZUbe3().HrktSndoq.Rows.Clear()
+                ZenmeRixDataSet.HrktSndoq.Rows.Clear()
 
-                aDVFTumh3l5().AddNew()
-                aDVFTumh3l5().Current(114242) = QOmIT2SrgwF(MountTx.Text)
-                aDVFTumh3l5().Current(114230) = QOmIT2SrgwF(VatTaxTx.Text)
-                aDVFTumh3l5().Current(114256) = QOmIT2SrgwF(EgarNoTaxTx.Text)
-                aDVFTumh3l5().Current(89274) = MoqablTx.Text
-                aDVFTumh3l5().EndEdit()
-                khXI7CSlTiA = QOmIT2SrgwF(MountTx.Text)
-                QOmIT2SrgwF(VatTaxTx.Text)
+                BindingSource11.AddNew()
+                BindingSource11.Current(114242) = ToDbl(MountTx.Text)
+                BindingSource11.Current(114230) = ToDbl(VatTaxTx.Text)
+                BindingSource11.Current(114256) = ToDbl(EgarNoTaxTx.Text)
+                BindingSource11.Current(89274) = MoqablTx.Text
+                BindingSource11.EndEdit()
+                SumTotal = ToDbl(MountTx.Text)
+                SumVat = ToDbl(VatTaxTx.Text)
 
 
-                If aDVFTumh3l5().Count < 1 Then
-                    iQKITu1UCm4(284752, False, False, Ik9euk1VLTFsdKqwSJ.Dajg8cXjqtAQHnbFNw.xYrIRNQSbN(), Color.Blue)
+                If BindingSource11.Count < 1 Then
+                    ShowMessage(284752, False, False, My.Resources.MsgInfo, Color.Blue)
                     Exit Sub
                 End If
 
                 Mont = MontTX.Text
-                Dim TbmSL As String = aP4IJMm0OkN.GetString(141166, 284016, "")
+                Dim TbmSL As String = AppIni.GetString(141166, 284016, "")
 
 
                 SandNo = SandNoTx.Text
@@ -114,15 +114,15 @@ Partial Public Class SandK
                 Dim AmoutTax As Double
 
 
-                uMDI7qwtysn = DatDP.Value.Add(Now.TimeOfDay).ToString("yyyy-M-d HH:mm:ss.ff", Globalization.CultureInfo.InvariantCulture)
-                DtL2 = XFZ1gH0QWDS.RunQuery(402406 & l0OITBmKRam(MalkIDTx.Text, 0), False)
+                QrDateTime = DatDP.Value.Add(Now.TimeOfDay).ToString("yyyy-M-d HH:mm:ss.ff", Globalization.CultureInfo.InvariantCulture)
+                DtL2 = XFZ1gH0QWDS.RunQuery(402406 & ToInt(MalkIDTx.Text, 0), False)
                 If DtL2.Rows.Count > 0 Then
                     DtLR = DtL2.Rows(0)
                     MalkPhone = DtLR(8646).ToString()
-                    XHvI70jR4H6 = MalkPhone
+                    QrSellerName = MalkPhone
                     MalkAddress = DtLR(25940).ToString()
                     MalkMoqabel = Trim(DtLR(25876).ToString())
-                    ax0I7YBgqbi = MalkAddress
+                    QrVatNo = MalkAddress
                     Dim JoinTxt As New List(Of String)
 
                     Dim def As String = DtLR(8236).ToString().Trim()
@@ -143,7 +143,7 @@ Partial Public Class SandK
 
                 End If
 
-                DtL22 = NZW1gYZosaL.RunQuery(305776 & l0OITBmKRam(AmelIDTx.Text, 0), False)
+                DtL22 = NZW1gYZosaL.RunQuery(305776 & ToInt(AmelIDTx.Text, 0), False)
                 If DtL22.Rows.Count > 0 Then
                     DtLR2 = DtL22.Rows(0)
                     AmelPhone = DtLR2(25940).ToString()
@@ -166,25 +166,21 @@ Partial Public Class SandK
                     EqaratType = String.Join(CStr(129074), JoinTxt)
                 End If
 
-                AmoutTax = WsFI7Auq0Ld
-                If QOmIT2SrgwF(VatTaxTx.Text) = 0 Then
+                AmoutTax = VatPercent
+                If ToDbl(VatTaxTx.Text) = 0 Then
                     AmoutTax = 0
                 End If
 
 
-                FrmRepV.QTuFsJ7iCM6().SelectCommand.CommandText = 306496 & uMDI7qwtysn & 140366 & mXqITtGKXhl(DatDP.Value, UnHIJ0oCD5G) & 285860 & SqlText(SandNo) & 285906 & SqlText(NamTx.Text) & 285938 & AmoutTax & 285988 & AmoutTax & 140510 & SqlText(Mont) & 286064 & SqlText(TbmSL) & 286096 & WhdaType & 286128 & AmoutTax & 286160 & SqlText(EqaratType) & 286192 & SqlText(AmelPhone) & 286224 & SqlText(AmelAddress) & 286258 & SqlText(MalkPhone) & 286292 & SqlText(MalkAddress) & 286326 & SqlText(MalkMoqabel) & 286360 & EqaratDet & 286394 & CboType & 286428 & SlemAlWhda & 286462 & WhdaNo & 286496 & SqlText(AqarAdress) & 286530 & ByEIJ2G4YE5
+                FrmRepV.ComTA.SelectCommand.CommandText = 306496 & QrDateTime & 140366 & ToHijri(DatDP.Value, DateFmt) & 285860 & SqlTx(SandNo) & 285906 & SqlTx(NamTx.Text) & 285938 & AmoutTax & 285988 & AmoutTax & 140510 & SqlTx(Mont) & 286064 & SqlTx(TbmSL) & 286096 & WhdaType & 286128 & AmoutTax & 286160 & SqlTx(EqaratType) & 286192 & SqlTx(AmelPhone) & 286224 & SqlTx(AmelAddress) & 286258 & SqlTx(MalkPhone) & 286292 & SqlTx(MalkAddress) & 286326 & SqlTx(MalkMoqabel) & 286360 & EqaratDet & 286394 & CboType & 286428 & SlemAlWhda & 286462 & WhdaNo & 286496 & SqlTx(AqarAdress) & 286530 & WorkYear
 
 
-                RLr1XcBP7FM(286616, 3112, 286632, uRFabLZUbe3().HrktSndoq, 141010, False, "")
+                ShowReport(286616, SandNo, 3112, 286632, "", FrmRepV.AqareDS.HrktSndoq, 141010, False, "", ZenmeRixDataSet.HrktSndoq)
 
             End If
         Catch ex As Exception
-            dEQIT5RDK3l(ex.Message)
+            ShowReportError(ex.Message)
         End Try
     End Sub
-
-    Private Function SqlText(ByVal value As String) As String
-        Return Replace(value, "'", "''")
-    End Function
 
 End Class

@@ -11,26 +11,26 @@ Partial Public Class SandK
   Try
    Dim printerName As String = ""
    FrmRepV.Text = title
-   FrmRepV.apYFsTjKcaf().DataMember = dataMember
-   FrmRepV.apYFsTjKcaf().Sort = sortBy
-   FrmRepV.uRFabLZUbe3().Snd_Kabd.Rows.Clear()
-   FrmRepV.uRFabLZUbe3().Tables(dataMember).Merge(data)
+   FrmRepV.ReportBS.DataMember = dataMember
+   FrmRepV.ReportBS.Sort = sortBy
+   FrmRepV.AqareDS.Snd_Kabd.Rows.Clear()
+   FrmRepV.AqareDS.Tables(dataMember).Merge(data)
    FrmRepV.ReportV.ProcessingMode = ProcessingMode.Local
    FrmRepV.ReportV.LocalReport.ReportPath = My.Application.Info.DirectoryPath & "\" & reportFile
-   printerName = aP4IJMm0OkN.GetString(section, "PrinterName", "")
+   printerName = AppIni.GetString(section, "PrinterName", "")
    FrmRepV.ReportV.PrinterSettings.PrinterName = printerName
 
-   Dim paperSizeIndex As Integer = aP4IJMm0OkN.GetInteger(section, "PaperSize", 0), paperSourceIndex As Integer = aP4IJMm0OkN.GetInteger(section, "PaperSource", 0)
+   Dim paperSizeIndex As Integer = AppIni.GetInteger(section, "PaperSize", 0), paperSourceIndex As Integer = AppIni.GetInteger(section, "PaperSource", 0)
    Dim pgs As New Printing.PageSettings
    pgs.PrinterSettings.PrinterName = printerName
    ' Stored margins are multiplied by 3.937 (100 / 25.4), which turns millimetres into the
    ' hundredths of an inch that PageSettings uses. For example, 10 becomes 39.37, and the default
    ' top value of 1 becomes about 4.
-   pgs.Margins.Top = aP4IJMm0OkN.GetString(section, "MarginsTop", 1) * 3.937
-   pgs.Margins.Left = aP4IJMm0OkN.GetString(section, "MarginsLeft", 0) * 3.937
-   pgs.Margins.Right = aP4IJMm0OkN.GetString(section, "MarginsRight", 0) * 3.937
-   pgs.Margins.Bottom = aP4IJMm0OkN.GetString(section, "MarginsBottom", 0) * 3.937
-   If aP4IJMm0OkN.GetInteger(section, "SendToPrinter", 0) = 0 Then
+   pgs.Margins.Top = AppIni.GetString(section, "MarginsTop", 1) * 3.937
+   pgs.Margins.Left = AppIni.GetString(section, "MarginsLeft", 0) * 3.937
+   pgs.Margins.Right = AppIni.GetString(section, "MarginsRight", 0) * 3.937
+   pgs.Margins.Bottom = AppIni.GetString(section, "MarginsBottom", 0) * 3.937
+   If AppIni.GetInteger(section, "SendToPrinter", 0) = 0 Then
     If Not paperSizeIndex = -1 Then
      ' The saved index must exist in this printer's PaperSizes list, or the exception lands in the
      ' Catch below.
@@ -38,33 +38,33 @@ Partial Public Class SandK
     End If
    End If
    Dim paperSrc As New Printing.PaperSource
-   paperSrc.RawKind = aP4IJMm0OkN.GetInteger(section, "PaperSourceNew", 0)
+   paperSrc.RawKind = AppIni.GetInteger(section, "PaperSourceNew", 0)
    pgs.PaperSource = paperSrc
    If section = "SellReceiptPrinter" Then
     pgs.Landscape = landscape
-   ElseIf aP4IJMm0OkN.GetInteger(section, "LandScape", 0) = 0 Then
+   ElseIf AppIni.GetInteger(section, "LandScape", 0) = 0 Then
     pgs.Landscape = True
    Else
     pgs.Landscape = False
    End If
-   FrmRepV.ReportV.PrinterSettings.Copies = aP4IJMm0OkN.GetInteger(section, "Copies", 0)
+   FrmRepV.ReportV.PrinterSettings.Copies = AppIni.GetInteger(section, "Copies", 0)
    FrmRepV.ReportV.SetPageSettings(pgs)
    FrmRepV.ReportV.SetDisplayMode(DisplayMode.PrintLayout)
    FrmRepV.ReportV.ZoomMode = ZoomMode.FullPage
    ' Turns "--and" back into "and" so a commented-out filter in the query takes effect. Once it
    ' has been replaced, later calls leave the text unchanged.
-   If aP4IJMm0OkN.GetInteger("ReportOpts", "ShowAllRecords", 0) = 0 Then FrmRepV.QTuFsJ7iCM6().SelectCommand.CommandText = Replace(FrmRepV.QTuFsJ7iCM6().SelectCommand.CommandText, "--and", "and")
-   khXI7CSlTiA = QOmIT2SrgwF(MountTx.Text)
-   D68I7wfOODI = QOmIT2SrgwF(VatTaxTx.Text)
-   FrmRepV.uRFabLZUbe3().Company.Rows.Clear()
-   FrmRepV.QTuFsJ7iCM6().SelectCommand.Connection = QFJIJGnBoBR
-   FrmRepV.QTuFsJ7iCM6().Fill(FrmRepV.uRFabLZUbe3().Company)
-   If aP4IJMm0OkN.GetInteger("ReportOpts", "AllRowsInOnePage", 1) = 0 Or l0OITBmKRam(MalkIDTx.Text, 0) < 1 Then
-    XHvI70jR4H6 = FrmRepV.ExlFsu8kJWk().Current("MalkVillage")
-    ax0I7YBgqbi = FrmRepV.ExlFsu8kJWk().Current("MalkVillage_id")
-    FrmRepV.ExlFsu8kJWk().Current("Billid") = FrmRepV.ExlFsu8kJWk().Current("SndNote")
-    FrmRepV.ExlFsu8kJWk().Current("SndNote") = FrmRepV.ExlFsu8kJWk().Current("Bill")
-    FrmRepV.ExlFsu8kJWk().EndEdit()
+   If AppIni.GetInteger("ReportOpts", "ShowAllRecords", 0) = 0 Then FrmRepV.ComTA.SelectCommand.CommandText = Replace(FrmRepV.ComTA.SelectCommand.CommandText, "--and", "and")
+   SumTotal = ToDbl(MountTx.Text)
+   SumVat = ToDbl(VatTaxTx.Text)
+   FrmRepV.AqareDS.Company.Rows.Clear()
+   FrmRepV.ComTA.SelectCommand.Connection = Conn
+   FrmRepV.ComTA.Fill(FrmRepV.AqareDS.Company)
+   If AppIni.GetInteger("ReportOpts", "AllRowsInOnePage", 1) = 0 Or ToInt(MalkIDTx.Text, 0) < 1 Then
+    QrSellerName = FrmRepV.HeadrBS.Current("MalkVillage")
+    QrVatNo = FrmRepV.HeadrBS.Current("MalkVillage_id")
+    FrmRepV.HeadrBS.Current("Billid") = FrmRepV.HeadrBS.Current("SndNote")
+    FrmRepV.HeadrBS.Current("SndNote") = FrmRepV.HeadrBS.Current("Bill")
+    FrmRepV.HeadrBS.EndEdit()
 
    End If
 
@@ -72,29 +72,29 @@ Partial Public Class SandK
     Dim m As New InvSaQR
     ' These values are refreshed at the block above only when its condition holds. Otherwise they
     ' keep whatever they held before.
-    FrmRepV.ExlFsu8kJWk().Current("BillDate") = XHvI70jR4H6
-    FrmRepV.ExlFsu8kJWk().Current("CustomerName") = ax0I7YBgqbi
+    FrmRepV.HeadrBS.Current("BillDate") = QrSellerName
+    FrmRepV.HeadrBS.Current("CustomerName") = QrVatNo
     ' Amounts go to the QR code with two decimals, for example 115 becomes "115.00".
-    FrmRepV.ExlFsu8kJWk().Current("QRCodePic") = m.getQRbyt(XHvI70jR4H6, ax0I7YBgqbi, uMDI7qwtysn, khXI7CSlTiA.ToString("0.00"), D68I7wfOODI.ToString("0.00"))
-    FrmRepV.ExlFsu8kJWk().EndEdit()
+    FrmRepV.HeadrBS.Current("QRCodePic") = m.getQRbyt(QrSellerName, QrVatNo, QrDateTime, SumTotal.ToString("0.00"), SumVat.ToString("0.00"))
+    FrmRepV.HeadrBS.EndEdit()
    End If
    FrmRepV.ReportV.RefreshReport()
    FrmRepV.Show()
 
   Catch ex As Exception
-   dEQIT5RDK3l(ex.Message)
+   ShowReportError(ex.Message)
   End Try
  End Sub
 
  Private Sub MyPrint(ByVal copies As Integer)
   Try
-   aP4IJMm0OkN.WriteString("ReportOpts", "PrintedCopy_", l0OITBmKRam(copies, 0))
-   Using oFrmProg As New WaitForm(AddressOf mMq1aok83b4)
+   AppIni.WriteString("ReportOpts", "PrintedCopy_", ToInt(copies, 0))
+   Using oFrmProg As New WaitForm(AddressOf SndKabdTblAdpFill)
     oFrmProg.ShowDialog(Me)
    End Using
-   ViowRowLbl.Text = dx2IJZkj7j5("PrintedCopy_")
+   ViowRowLbl.Text = PrintValue("PrintedCopy_")
 
-   zo0FTvyS1CA().MoveLast()
+   BindingSource1.MoveLast()
   Catch ex As Exception
    MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text)
   End Try

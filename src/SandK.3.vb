@@ -6,7 +6,7 @@ Imports Microsoft.Reporting.WinForms
 Partial Public Class SandK
     Inherits System.Windows.Forms.Form
 
-    Private ReadOnly MDAL As ClssQyery
+    Private ReadOnly MDAL As New ClssQyery
 
 #Region "functions"
 
@@ -18,29 +18,29 @@ Partial Public Class SandK
         Try
             ' Without the menu permission for this screen, the form closes before any control is
             ' touched.
-            If Not User_Permision.Permissions.Contains(MainAqar.ToolStripMenuItem_سندات_عقود.Text) Then
+            If Not SettForm.SignAqar.Contains(MainAqar.MSand.Text) Then
             Me.Close()
         End If
         ' A button is only switched when the user holds its permission; otherwise it keeps
         ' whatever state it already had.
-        If User_Permision.Permissions.Contains(N_Sand.Text) Then
+        If SettForm.SignAqar.Contains(N_Sand.Text) Then
                 BNew.Enabled = flage
             End If
 
-        If User_Permision.Permissions.Contains(updateSand.Text) Then
+        If SettForm.SignAqar.Contains(updateSand.Text) Then
                 BEdt.Enabled = flage
             End If
 
-        If User_Permision.Permissions.Contains(DeleteSand.Text) Then
+        If SettForm.SignAqar.Contains(DeleteSand.Text) Then
                 BDelt.Enabled = flage
             End If
 
-        If User_Permision.Permissions.Contains(Find_Sand.Text) Then
+        If SettForm.SignAqar.Contains(Find_Sand.Text) Then
                 BFind.Enabled = flage
                 Tnql.Enabled = flage
             End If
 
-        If User_Permision.Permissions.Contains(PrintSand.Text) Then
+        If SettForm.SignAqar.Contains(PrintSand.Text) Then
                 BPrnt.Enabled = flage
                 Bbill.Enabled = flage
             End If
@@ -106,11 +106,11 @@ Partial Public Class SandK
 
 
 
-            Dim Rwscust As Integer = MDAL.IntFn("SELECT Id_Custmers,Cust_No,Cust_Nam,Isnull(EDEN.dbo.Dofatos.Dofat_No ,Dofatos.Dofat_ID ) as Dofat_No ,Isnull(EDEN.dbo.Dofatos.D_id ,Dofatos.Dofat_ID) as D_Id ,[Aseseyakan Aamilen]  FROM [EDEN].[dbo].[Aseseyakan_Aamilen] full join Custmers on IdDo=Id_Custmers  left join EDEN.dbo.Dofatos on EDEN.dbo.Dofatos.Dofat_ID=[Aseseyakan Aamilen].do_id where IdDo=" & CInt(CustBros.CU_ID.Text), False)
+            Dim Rwscust As Integer = MDAL.IntFn("SELECT Id_Custmers,Cust_No,Cust_Nam,Isnull(EDEN.dbo.Dofatos.Dofat_No ,Dofatos.Dofat_ID ) as Dofat_No ,Isnull(EDEN.dbo.Dofatos.D_id ,Dofatos.Dofat_ID) as D_Id ,[Aseseyakan Aamilen]  FROM [EDEN].[dbo].[Aseseyakan_Aamilen] full join Custmers on IdDo=Id_Custmers  left join EDEN.dbo.Dofatos on EDEN.dbo.Dofatos.Dofat_ID=[Aseseyakan Aamilen].do_id where IdDo=" & SelectedCustId, False)
             ' Fields are filled only when IntFn yields exactly 1. Any other value leaves the form
             ' as it was.
             If Rwscust = 1 Then
-                MDAL.RunQuery("SELECT  Id_Custmers,Cust_No,Cust_Nam,Isnull(EDEN.dbo.Dofatos.Dofat_No ,Dofatos.Dofat_ID ) as Dofat_No ,Isnull(EDEN.dbo.Dofatos.D_id ,Dofatos.Dofat_ID) as D_Id ,[Aseseyakan Aamilen]  FROM [EDEN].[dbo].[Aseseyakan_Aamilen] full join Custmers on IdDo=Id_Custmers  left join EDEN.dbo.Dofatos on EDEN.dbo.Dofatos.Dofat_ID=[Aseseyakan Aamilen].do_id where IdDo=" & CInt(CustBros.CU_ID.Text), False)
+                MDAL.RunQuery("SELECT  Id_Custmers,Cust_No,Cust_Nam,Isnull(EDEN.dbo.Dofatos.Dofat_No ,Dofatos.Dofat_ID ) as Dofat_No ,Isnull(EDEN.dbo.Dofatos.D_id ,Dofatos.Dofat_ID) as D_Id ,[Aseseyakan Aamilen]  FROM [EDEN].[dbo].[Aseseyakan_Aamilen] full join Custmers on IdDo=Id_Custmers  left join EDEN.dbo.Dofatos on EDEN.dbo.Dofatos.Dofat_ID=[Aseseyakan Aamilen].do_id where IdDo=" & SelectedCustId, False)
 
                 Dim row As DataRow = MDAL.Tbl.Rows(0)
                 AkdNoTx.Text = row("Cust_No").ToString
@@ -149,11 +149,11 @@ Partial Public Class SandK
         If CustBros.DialogResult = Windows.Forms.DialogResult.OK Then
 
 
-            Dim Rwscust As Integer = MDAL.IntFn("SELECT Id_Custmers,Cust_No,Cust_Nam,Isnull(EDEN.dbo.Dofatos.Dofat_No ,Dofatos.Dofat_ID ) as Dofat_No ,Isnull(EDEN.dbo.Dofatos.D_id ,Dofatos.Dofat_ID) as D_Id ,[Aseseyakan Aamilen]  FROM [EDEN].[dbo].[Aseseyakan_Aamilen] full join Custmers on IdDo=Id_Custmers  left join EDEN.dbo.Dofatos on EDEN.dbo.Dofatos.Dofat_ID=[Aseseyakan Aamilen].do_id where [Aseseyakan Aamilen].do_id=" & SelectedCust_ID & "", False)
+            Dim Rwscust As Integer = MDAL.IntFn("SELECT Id_Custmers,Cust_No,Cust_Nam,Isnull(EDEN.dbo.Dofatos.Dofat_No ,Dofatos.Dofat_ID ) as Dofat_No ,Isnull(EDEN.dbo.Dofatos.D_id ,Dofatos.Dofat_ID) as D_Id ,[Aseseyakan Aamilen]  FROM [EDEN].[dbo].[Aseseyakan_Aamilen] full join Custmers on IdDo=Id_Custmers  left join EDEN.dbo.Dofatos on EDEN.dbo.Dofatos.Dofat_ID=[Aseseyakan Aamilen].do_id where [Aseseyakan Aamilen].do_id=" & SelectedCustId & "", False)
             ' Any positive result is accepted, but only the first row is read.
             If Rwscust >= 1 Then
 
-                MDAL.RunQuery("SELECT Id_Custmers,Cust_No,Cust_Nam,Isnull(EDEN.dbo.Dofatos.Dofat_No ,Dofatos.Dofat_ID ) as Dofat_No ,Isnull(EDEN.dbo.Dofatos.D_id ,Dofatos.Dofat_ID) as D_Id ,[Aseseyakan Aamilen]  FROM [EDEN].[dbo].[Aseseyakan_Aamilen] full join Custmers on IdDo=Id_Custmers  left join EDEN.dbo.Dofatos on EDEN.dbo.Dofatos.Dofat_ID=[Aseseyakan Aamilen].do_id where [Aseseyakan Aamilen].do_id=" & SelectedCust_ID & "", False)
+                MDAL.RunQuery("SELECT Id_Custmers,Cust_No,Cust_Nam,Isnull(EDEN.dbo.Dofatos.Dofat_No ,Dofatos.Dofat_ID ) as Dofat_No ,Isnull(EDEN.dbo.Dofatos.D_id ,Dofatos.Dofat_ID) as D_Id ,[Aseseyakan Aamilen]  FROM [EDEN].[dbo].[Aseseyakan_Aamilen] full join Custmers on IdDo=Id_Custmers  left join EDEN.dbo.Dofatos on EDEN.dbo.Dofatos.Dofat_ID=[Aseseyakan Aamilen].do_id where [Aseseyakan Aamilen].do_id=" & SelectedCustId & "", False)
 
                 Dim row As DataRow = MDAL.Tbl.Rows(0)
                 AkdNoTx.Text = row("Cust_No").ToString
@@ -174,9 +174,9 @@ Partial Public Class SandK
                 TypTx.Text = row("Cust_No").ToString
                 ' The amount before VAT is the total minus VAT. For example, Do_Tot 1150 and
                 ' VatTax 150 give 1000 to two decimals.
-                EgarNoTaxTx.Text = FormatNumber(NumVal(row("Do_Tot").ToString) - NumVal(row("VatTax").ToString), 2)
-                VatTaxTx.Text = FormatNumber(NumVal(row("VatTax").ToString), 2)
-                MountTx.Text = FormatNumber(NumVal(row("Do_Tot").ToString), 2)
+                EgarNoTaxTx.Text = FormatNumber(ToDbl(row("Do_Tot").ToString) - ToDbl(row("VatTax").ToString), 2)
+                VatTaxTx.Text = FormatNumber(ToDbl(row("VatTax").ToString), 2)
+                MountTx.Text = FormatNumber(ToDbl(row("Do_Tot").ToString), 2)
                 MoqablTx.Text = "Muqabel " & "A'qar Rkm " & DofatNoTx.Text & " Muqam kiradaan Bil " & AqarNamATX.Text & " ila " & row("Aseseyakan_Aamilen").ToString & " min " & row("TimeSasakn").ToString & _
                     " li Aqd Isti'jar Rkm " & AkdNoTx.Text
 

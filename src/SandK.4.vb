@@ -1,7 +1,7 @@
 Partial Public Class SandK
     Inherits System.Windows.Forms.Form
 
-    Private ReadOnly pPX1g6I9pkk As ClssQyery
+    Private ReadOnly pPX1g6I9pkk As New ClssQyery
     Private RYh1gq2rcXk As String
     Private yhJ1geOByUM As Double
     Private rwe1gRvPmZl As String
@@ -101,29 +101,33 @@ Partial Public Class SandK
             MountTx.Text = FormatNumber(AXS1g5smVaN, 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
             yhJ1geOByUM = MountTx.Text
             ' This message is shown only when at least one record was left out.
-            If rP71gCH6Bbj > 0 Then mcP.clsMessageBox("يوجد عدد " & rP71gCH6Bbj & " متبرع تم استبعادة من المتبرعين لعدم دفع كمبيالة الايجار ", False, False, My.Resources.MsgInfo, Color.Blue)
+            If rP71gCH6Bbj > 0 Then ShowMessage("يوجد عدد " & rP71gCH6Bbj & " متبرع تم استبعادة من المتبرعين لعدم دفع كمبيالة الايجار ", False, False, My.Resources.MsgInfo, Color.Blue)
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, My.Forms.MainAqar.Text)
         End Try
     End Sub
+    ''' <summary>The column name as the voucher table names it.</summary>
+    Private Function FldNam(columnName As String) As String
+        Return columnName
+    End Function
     Private Sub SndKabdTblAdpFill()
 
         ' The table is cleared first because Fill adds to the rows already there.
-        Snd_Kabd.Snd_Kabd.Rows.Clear()
-        SndKabdTblAdp.SelectCommand.Connection = SqlCon
-        SndKabdTblAdp.SelectCommand.CommandText = "Select * From dbo.TblKabd AS B
-         Where B.Typ=4 and B." & FldNam("CmpId") & " = " & CmpIDPub & idsnd & " Order By Id"
-        SndKabdTblAdp.Fill(Snd_Kabd.Snd_Kabd)
+        ZenmeRixDataSet.Snd_Kabd.Rows.Clear()
+        OleDbDataAdapter1.SelectCommand.Connection = Conn
+        OleDbDataAdapter1.SelectCommand.CommandText = "Select * From dbo.TblKabd AS B
+         Where B.Typ=4 and B." & FldNam("CmpId") & " = " & WorkYear & idsnd & " Order By Id"
+        OleDbDataAdapter1.Fill(ZenmeRixDataSet.Snd_Kabd)
     End Sub
-    Private Sub SandK_Load(e As Object, n As EventArgs)
+    Private Sub SandK_Load(e As Object, n As EventArgs) Handles MyBase.Load
         Try
-            OfoloatMenu.Renderer = New ToolStripProfessionalRenderer(New ControlDarkCls)
-            BrosDataMenu.Renderer = New ToolStripProfessionalRenderer(New ControlDarkCls)
-            Snd_Kabd.Bank.Rows.Clear()
-            BankCashTblAdp.SelectCommand.Connection = SqlCon
-            BankCashTblAdp.SelectCommand.CommandText = "Select * From dbo.TblBank Order By Id"
-            BankCashTblAdp.Fill(Snd_Kabd.Bank)
+            ContextMenuStrip3.Renderer = New ToolStripProfessionalRenderer(New ControlDarkCls)
+            ContextMenuStrip4.Renderer = New ToolStripProfessionalRenderer(New ControlDarkCls)
+            ZenmeRixDataSet.Bank.Rows.Clear()
+            OleDbDataAdapter8.SelectCommand.Connection = Conn
+            OleDbDataAdapter8.SelectCommand.CommandText = "Select * From dbo.TblBank Order By Id"
+            OleDbDataAdapter8.Fill(ZenmeRixDataSet.Bank)
             BNew.Enabled = False
             BEdt.Enabled = False
             BDelt.Enabled = False
@@ -131,21 +135,21 @@ Partial Public Class SandK
             Tnql.Enabled = False
             BPrnt.Enabled = False
             If PayWayCB.Text = "نقدا" Then
-                PayWayCBFn(False)
+                Fun_Visble(False)
             Else
-                PayWayCBFn(True)
+                Fun_Visble(True)
             End If
-            ViowRowLbl.Text = ViowRowFn("Id")
+            ViowRowLbl.Text = PrintValue("Id")
             SndKabdTblAdpFill()
-            BindingNavigation(True, False)
-            If snd_kabdBind.Count = 0 Then
+            Fun_Enable(True, False)
+            If BindingSource1.Count = 0 Then
                 BNew.PerformClick()
             Else
                 ' A position past the end is clamped to the last row. Because the fill is ordered
                 ' by Id, that row is the highest voucher.
-                snd_kabdBind.Position = snd_kabdBind.Count
+                BindingSource1.Position = BindingSource1.Count
             End If
-            TaxLb.Text = "نسبة الضريبة : " & VatPercentPub & " % "
+            TaxLb.Text = "نسبة الضريبة : " & VatPercent & " % "
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, My.Forms.MainAqar.Text)
         End Try
@@ -153,9 +157,9 @@ Partial Public Class SandK
     Private Sub BNew_Click(e As Object, n As EventArgs) Handles BNew.Click
         Try
             ' The maximum is read before AddNew, so the blank row being added cannot affect it.
-            Dim Rw As String = pPX1g6I9pkk.TxtFn("Select isNUll(Max(Id),0) as SandNo From dbo.TblKabd  Where CmpId= " & CmpIDPub &
+            Dim Rw As String = pPX1g6I9pkk.TxtFn("Select isNUll(Max(Id),0) as SandNo From dbo.TblKabd  Where CmpId= " & WorkYear &
                                      " and typ =4", False)
-            snd_kabdBind.AddNew()
+            BindingSource1.AddNew()
             Add_New.Text = "اضافة عقد "
 
             rwe1gRvPmZl = ""
@@ -165,10 +169,10 @@ Partial Public Class SandK
             AkdNoTx.Focus()
 
             PayWayCB.SelectedIndex = 0
-            BindingNavigation(False, True)
+            Fun_Enable(False, True)
             ' Only the numeric part of the highest Id is incremented. For example, "17" becomes
             ' "18", and 0 from an empty table becomes "1".
-            SandNoTx.Text = Replace(Rw, NumPart(Rw), CStr(ToInt(NumPart(Rw), 0) + 1))
+            SandNoTx.Text = Replace(Rw, ExtractNumber(Rw), CStr(ToInt(ExtractNumber(Rw), 0) + 1))
             Botn_Bros2.Focus()
 
             EgarNoTaxTx.Text = 0
@@ -178,16 +182,16 @@ Partial Public Class SandK
             SandNoTx.Text = "1"
         End Try
     End Sub
-    Private Sub UpdateFindButton(e As Object, n As EventArgs)
+    Private Sub UpdateFindButton(e As Object, n As EventArgs) Handles BindingSource1.ListChanged
         Try
             ' An empty filter means all vouchers are listed, so the button offers the last one.
             ' Errors here are ignored.
-            If snd_kabdBind.Filter = "" Then
+            If BindingSource1.Filter = "" Then
                 BFind.Text = "عرض اخر سند"
-                BFind.BackColor = LastSandClr
+                BFind.BackColor = NavBCol
             Else
                 BFind.Text = "عرض السند"
-                BFind.BackColor = SandClr
+                BFind.BackColor = WinBCol
             End If
         Catch
         End Try
@@ -201,7 +205,7 @@ Partial Public Class SandK
             RYh1gq2rcXk = SandNoTx.Text
             yhJ1geOByUM = MountTx.Text
             rwe1gRvPmZl = DofatIDMultiTx.Text
-            BindingNavigation(False, True)
+            Fun_Enable(False, True)
 
             Add_New.Text = " تعديل عقد "
             ' The date picker is checked only when the stored text is a valid date.

@@ -7,8 +7,9 @@ Imports Microsoft.VisualBasic.Compatibility
 Partial Public Class SandK
     Inherits System.Windows.Forms.Form
 
-    Private ReadOnly _Cls As ClssQyery
+    Private ReadOnly _Cls As New ClssQyery
     Dim Tsql, ResultI As String
+    Private R2VNum As Integer
 
     ''' <summary>
     ''' Doubles each single quote so the value can sit inside a '...' SQL literal without ending it
@@ -20,12 +21,12 @@ Partial Public Class SandK
 
     Private Sub BExt_Click(sender As Object, e As EventArgs) Handles BExt.Click
         Try
-            ' An empty caption marks the edit state: the pending edit is dropped and the form
-            ' closes only if no record is left to show.
-            If BExt.Text = "" Then
-                GetBndSource().CancelEdit()
-                MovPos(True, False)
-                If GetBndSource().Count = 0 Then
+            ' The "Close" caption (Fun_Enable, edit mode) marks the edit state: the pending edit is
+            ' dropped and the form closes only if no record is left to show.
+            If BExt.Text = "Close" Then
+                BindingSource1.CancelEdit()
+                Fun_Enable(True, False)
+                If BindingSource1.Count = 0 Then
                     Close()
                 End If
             Else
@@ -40,11 +41,11 @@ Partial Public Class SandK
             ResultI = FrmLang._LangStr._SavSucc
             Tsql = ""
 
-            MsgShow(FrmLang._LangStr._DelSandk & vbCr & String.Concat(FrmLang._LangStr._SandNo, ": ", SandNoTx.Text, ", ", FrmLang._LangStr._Nam, ": ", NamTx.Text), False, True, BtnMesg.styl1, System.Drawing.Color.Red)
+            ShowMessage(FrmLang._LangStr._DelSandk & vbCr & String.Concat(FrmLang._LangStr._SandNo, ": ", SandNoTx.Text, ", ", FrmLang._LangStr._Nam, ": ", NamTx.Text), False, True, My.Resources.MsgError, System.Drawing.Color.Red)
             If DialogMsg.DialogResult = DialogResult.OK Then
                 ' The receipt delete, the repeat-entry deletes and the log insert go out as one
                 ' batch in a single RunDml call.
-                Tsql = String.Concat("DELETE FROM ", DBTbl._DBTbl.Settings_Sandk, " WHERE ", DBTbl._DBTbl.Settings_Sandk_ID, " = ", CStr(ValDb(SandIDTx.Text, 0)))
+                Tsql = String.Concat("DELETE FROM ", DBTbl._DBTbl.Settings_Sandk, " WHERE ", DBTbl._DBTbl.Settings_Sandk_ID, " = ", CStr(ToInt(SandIDTx.Text, 0)))
                 ' Repeat rows are deleted only when the ID list carries the marker text; otherwise
                 ' only the receipt row goes.
                 If DofatIDMultiTx.Text.Contains(FrmLang._LangStr._DosArabic) Then
@@ -57,7 +58,7 @@ Partial Public Class SandK
                         If ttext.Length > 0 Then
                             ' The marker is stripped from each piece before it is turned into a
                             ' numeric ID.
-                            Tsql &= String.Concat("; DELETE FROM ", DBTbl._DBTbl.Settings_Sandk_repeat, " WHERE ", DBTbl._DBTbl.Settings_Sandk_ID, " = ", CStr(ValDb(Replace(ttext, FrmLang._LangStr._DosArabic, ""), 0)))
+                            Tsql &= String.Concat("; DELETE FROM ", DBTbl._DBTbl.Settings_Sandk_repeat, " WHERE ", DBTbl._DBTbl.Settings_Sandk_ID, " = ", CStr(ToInt(Replace(ttext, FrmLang._LangStr._DosArabic, ""), 0)))
                         End If
                     Next
                 End If
@@ -67,17 +68,17 @@ Partial Public Class SandK
                 Tsql &= String.Concat(" ;INSERT INTO ", DBTbl._DBTbl.Settings_LogEvent, " (", DBTbl._DBTbl.Settings_LogEvent_User, ",", DBTbl._DBTbl.Settings_LogEvent_Doing, ",", DBTbl._DBTbl.Settings_LogEvent_ID,
                 ",", DBTbl._DBTbl.Settings_LogEvent_Date, ",", DBTbl._DBTbl.Settings_LogEvent_Tip, ",", DBTbl._DBTbl.Settings_LogEvent_IDNam, ",",
                 DBTbl._DBTbl.Settings_LogEvent_Name, ",", DBTbl._DBTbl.Settings_LogEvent_Moun, ",", DBTbl._DBTbl.Settings_LogEvent_SandNo, ",", DBTbl._DBTbl.Settings_LogEvent_SandDate, "," & DBTbl._DBTbl.Settings_LogEvent_SandInfo & ") VALUES(",
-                CStr(UsrID), ",", CStr(UsrDoing), ",", CStr(ValDb(SandIDTx.Text, 0)), ",'", CStr(Now), "','", SqlTx(Text), "','",
+                CStr(WorkYear), ",", CStr(BranchId), ",", CStr(ToInt(SandIDTx.Text, 0)), ",'", CStr(Now), "','", SqlTx(Text), "','",
                 SqlTx(SandNoTx.Text), "','", SqlTx(DatTx.Text), "','", SqlTx(NamTx.Text), "','", SqlTx(MountTx.Text), "','", SqlTx(AqarNamATX.Text), "','", SqlTx(MoqablTx.Text), "')")
 
                 ResultI = _Cls.RunDml(Tsql, False)
                 ' The bound row is removed only after the batch reports success, so a failed
                 ' delete leaves the list unchanged.
-                If ResultI = FrmLang._LangStr._SavSucc Then
-                    GetBndSource().RemoveCurrent()
+                If ResultI = "Record(s) Updated" Then
+                    BindingSource1.RemoveCurrent()
                     ' When the last receipt is gone the form switches to a new entry instead of
                     ' showing an empty record.
-                    If GetBndSource().Count = 0 Then
+                    If BindingSource1.Count = 0 Then
                         BNew.PerformClick()
                     End If
                 Else
@@ -94,10 +95,10 @@ Partial Public Class SandK
             ' other state the current filter is cleared.
             If BFind.Text = FrmLang._LangStr._DispAll Then
                 ' The LEFT JOIN keeps receipts whose sandnamID has no matching name row.
-                QueryBind("select ST.*,SeN.NAME FROM" & " " & DBTbl._DBTbl.Settings_Sandk & " ST LEFT JOIN " & " " & DBTbl._DBTbl.Settings_SandNam & " SeN ON  ST.sandnamID=SeN.ID",
-                          DBTbl._DBTbl.Settings_Sandk, GetBndSource(), "ID", "[Settings_Sandk_ID]", "SandNo", True, False, False)
+                SearchFilterSource("select ST.*,SeN.NAME FROM" & " " & DBTbl._DBTbl.Settings_Sandk & " ST LEFT JOIN " & " " & DBTbl._DBTbl.Settings_SandNam & " SeN ON  ST.sandnamID=SeN.ID",
+                          DBTbl._DBTbl.Settings_Sandk, BindingSource1, "ID", "[Settings_Sandk_ID]", "SandNo", True, False, False)
             Else
-                GetBndSource().Filter = ""
+                BindingSource1.Filter = ""
             End If
 
         Catch ex As Exception
@@ -123,15 +124,15 @@ Partial Public Class SandK
             BankNamTx = ""
             ' A VAT amount above zero switches the labels to the tax-invoice form and prints the
             ' pre-tax amount.
-            If QMoney(VatTaxTx.Text) > 0 Then
+            If ToDbl(VatTaxTx.Text) > 0 Then
                 SheqNoTx1 = FrmLang._LangStr._VatSheq
-                ServQaimNumTx = "(" & FrmLang._LangStr._SandFaturNo & " - " & FrmLang._LangStr._VatTx & ")" & VatNum
+                ServQaimNumTx = "(" & FrmLang._LangStr._SandFaturNo & " - " & FrmLang._LangStr._VatTx & ")" & CompanyVatNo
                 ServQaimDateTx = FrmLang._LangStr._VatSheqDat
-                QaimNum = QMoney(EgarNoTaxTx.Text)
+                QaimNum = ToDbl(EgarNoTaxTx.Text)
             End If
 
-            FDelgtTx = QMoney(MountTx.Text)
-            MKameshTx = QMoney(VatTaxTx.Text)
+            SumTotal = ToDbl(MountTx.Text)
+            SumVat = ToDbl(VatTaxTx.Text)
 
             ' Index 0 is the first payment method and uses the defaults; any other method takes
             ' the cheque number, date and bank from the labels.
@@ -141,11 +142,11 @@ Partial Public Class SandK
                 BankNamTx = BankLb.Text
             End If
 
-            FrmRepV.GetAdapter().SelectCommand.CommandText =
-            String.Concat("", BankTxt, "", SheqDatTx1, "", BankNamTx, "", CStr(UsrID))
+            FrmRepV.HeadrTA.SelectCommand.CommandText =
+            String.Concat("", BankTxt, "", SheqDatTx1, "", BankNamTx, "", CStr(WorkYear))
 
             ' The agent name is added only when this setting is nonzero.
-            If IniFile.GetInteger(DBTbl._DBTbl.Settings_Acc, DBTbl._DBTbl.Settings_Acc_UsrNam, 0) = 0 Then
+            If AppIni.GetInteger(DBTbl._DBTbl.Settings_Acc, DBTbl._DBTbl.Settings_Acc_UsrNam, 0) = 0 Then
                 UsDesc = ""
             Else
                 UsDesc = String.Concat(FrmLang._LangStr._BkelNam, MalkNamATX.Text, "")
@@ -157,25 +158,25 @@ Partial Public Class SandK
                       FrmLang._LangStr._KymaTbY, ServQaimNumTx, "", SheqNoTx1, "", MainAqar.UsrNamTx.Text,
                       "", SandIDTx.Text)
 
-            If IniFile.GetInteger(DBTbl._DBTbl.Settings_Acc, DBTbl._DBTbl.Settings_Acc_Use, 0) = 0 Then
-                SanKab(String.Empty, SandNoTx.Text, "", "", Tsql, FrmRepV.RepDataSet().Snd_Kabd,
+            If AppIni.GetInteger(DBTbl._DBTbl.Settings_Acc, DBTbl._DBTbl.Settings_Acc_Use, 0) = 0 Then
+                ShowReport(String.Empty, SandNoTx.Text, "Snd_Kabd", "", Tsql, FrmRepV.AqareDS.Snd_Kabd,
                             DBTbl._DBTbl.Settings_Acc, False, "", Nothing)
             Else
-                SanKab(String.Empty, SandNoTx.Text, "", "", Tsql, FrmRepV.RepDataSet().Snd_Kabd,
+                ShowReport(String.Empty, SandNoTx.Text, "Snd_Kabd", "", Tsql, FrmRepV.AqareDS.Snd_Kabd,
                             DBTbl._DBTbl.Settings_Acc, False, "", Nothing)
             End If
 
         Catch ex As Exception
-            MsgStr(ex.Message)
+            ShowReportError(ex.Message)
         End Try
     End Sub
     Private Sub Botn_Bros2_Click(sender As Object, e As EventArgs) Handles Botn_Bros2.Click
         Try
 
-            MsgQNumber(String.Concat("UPDATE ", DBTbl._DBTbl.Settings_Sandk, " SET SandNo = '' WHERE SandNo = ", CStr(UsrID)),
+            ShowBrowse(String.Concat("UPDATE ", DBTbl._DBTbl.Settings_Sandk, " SET SandNo = '' WHERE SandNo = ", CStr(WorkYear)),
                          FrmLang._LangStr._WrongNumMsgSNo, FrmLang._LangStr._IsNumCorrect)
 
-            BrosSand()
+            fun_SearchCustBros()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
@@ -185,10 +186,10 @@ Partial Public Class SandK
         Try
             ' Receipt numbers equal to the current user ID are cleared before the count is
             ' checked.
-            MsgQNumber(String.Concat("UPDATE ", tblName, " SET SandNo = '' WHERE SandNo = ", CStr(UsrID)),
+            ShowBrowse(String.Concat("UPDATE ", tblName, " SET SandNo = '' WHERE SandNo = ", CStr(WorkYear)),
                        FrmLang._LangStr._WrongNumMsgSNo, FrmLang._LangStr._IsNumCorrect)
             If CustBros.DialogResult = DialogResult.OK Then
-                MsgShow(String.Concat(FrmLang._LangStr._QBros, CustBros.BrosNam.Text), False, True, BtnMesg.styl2, System.Drawing.Color.Blue)
+                ShowMessage(String.Concat(FrmLang._LangStr._QBros, CustBros.BrosNam.Text), False, True, My.Resources.MsgInfo, System.Drawing.Color.Blue)
                 ' OK browses receipts and No shows receipt details; any other answer does nothing.
                 Select Case DialogMsg.DialogResult
                     Case DialogResult.OK, DialogResult.No
@@ -200,9 +201,9 @@ Partial Public Class SandK
 
                         ' More than one result goes through the multi-browse dialog; otherwise
                         ' R2VNum is set from the first-number query.
-                        If _Cls.IntFn(String.Concat("", CStr(R2VNum), "", tblName, "", CStr(UsrID)), False) > 1 Then
-                            MsgShow(String.Concat("", CStr(_Cls.intgr), FrmLang._LangStr._QBros, CustBros.BrosNam.Text), False, False, BtnMesg.styl3, System.Drawing.Color.Blue)
-                            FileMesg(String.Concat(FrmLang._LangStr._LastR2VNum, CStr(R2VNum), "", tblName, "", CStr(UsrID)), Replace(tblName, FrmLang._LangStr._Filepdf, ""), listName)
+                        If _Cls.IntFn(String.Concat("", CStr(R2VNum), "", tblName, "", CStr(WorkYear)), False) > 1 Then
+                            ShowMessage(String.Concat("", CStr(_Cls.intgr), FrmLang._LangStr._QBros, CustBros.BrosNam.Text), False, False, My.Resources.MsgInfo, System.Drawing.Color.Blue)
+                            ShowBrowseMulti(String.Concat(FrmLang._LangStr._LastR2VNum, CStr(R2VNum), "", tblName, "", CStr(WorkYear)), Replace(tblName, FrmLang._LangStr._Filepdf, ""), listName)
                             ' The multi path runs only if both the multi-browse dialog and the
                             ' confirmation return OK.
                             If BrosMulti.DialogResult = DialogResult.OK Then
@@ -211,12 +212,12 @@ Partial Public Class SandK
                                         ' MultiPub = 1 browses receipts; any other value browses
                                         ' by the other view.
                                         If BrosMulti.MultiPub = 1 Then
-                                            BrosSand()
+                                            fun_SearchCustBros()
                                         Else
-                                            RawdhBros()
+                                            FillBrosMulti()
                                         End If
                                     Else
-                                        TfasilQbd()
+                                        fun_SearchAsaseMultiMane3()
                                     End If
                                 End If
                             End If
@@ -224,11 +225,11 @@ Partial Public Class SandK
 
                         Else
                             R2VNum = _Cls.IntFn(String.Concat(FrmLang._LangStr._FirstR2VNum, CStr(R2VNum),
-                                    "", tblName, "", CStr(UsrID)), False)
+                                    "", tblName, "", CStr(WorkYear)), False)
                             If R2vRes Then
-                                BrosSand()
+                                fun_SearchCustBros()
                             Else
-                                TfasilQbd()
+                                fun_SearchAsaseMultiMane3()
                             End If
                         End If
                 End Select

@@ -5,21 +5,21 @@ Partial Public Class SandK
 
     Private Sub MountTx_Validated(sender As Object, e As EventArgs) Handles MountTx.Validated
         On Error Resume Next
-        MountTx.Text = FormatNumber(ToNumber(MountTx.Text), 2)
+        MountTx.Text = FormatNumber(ToDbl(MountTx.Text), 2)
     End Sub
 
     Private Sub EgarNoTaxTx_TextChanged(sender As Object, e As EventArgs) Handles EgarNoTaxTx.TextChanged
         Try
             If BSav.Enabled = False Then
                 ' Reformatting raises TextChanged again for the new text.
-                EgarNoTaxTx.Text = FormatNumber(ToNumber(EgarNoTaxTx.Text), 2)
+                EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text), 2)
             Else
                 ' CDbl throws on empty or non-numeric text, so tax and total keep their old
                 ' values. At a rate of 15, 100 gives 15.00 tax and 115.00 total.
-                VatTaxTx.Text = FormatNumber(ToNumber(CStr(CDbl(EgarNoTaxTx.Text) * (VatPercent / 100))), 2)
+                VatTaxTx.Text = FormatNumber(ToDbl(CStr(CDbl(EgarNoTaxTx.Text) * (VatPercent / 100))), 2)
                 ' Setting VatTaxTx above also fires its handler, which writes this same total;
                 ' VatTaxTx must be filled before being read here.
-                MountTx.Text = FormatNumber(ToNumber(EgarNoTaxTx.Text) + ToNumber(VatTaxTx.Text), 2)
+                MountTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text) + ToDbl(VatTaxTx.Text), 2)
             End If
         Catch ex As Exception
         End Try
@@ -27,15 +27,15 @@ Partial Public Class SandK
 
     Private Sub EgarNoTaxTx_Validated(sender As Object, e As EventArgs) Handles EgarNoTaxTx.Validated
         On Error Resume Next
-        EgarNoTaxTx.Text = FormatNumber(ToNumber(EgarNoTaxTx.Text), 2)
+        EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text), 2)
     End Sub
 
     Private Sub VatTaxTx_TextChanged(sender As Object, e As EventArgs) Handles VatTaxTx.TextChanged
         Try
             If BSav.Enabled = False Then
-                VatTaxTx.Text = FormatNumber(ToNumber(VatTaxTx.Text), 2)
+                VatTaxTx.Text = FormatNumber(ToDbl(VatTaxTx.Text), 2)
             Else
-                MountTx.Text = FormatNumber(ToNumber(EgarNoTaxTx.Text) + ToNumber(VatTaxTx.Text), 2)
+                MountTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text) + ToDbl(VatTaxTx.Text), 2)
             End If
         Catch ex As Exception
         End Try
@@ -43,7 +43,7 @@ Partial Public Class SandK
 
     Private Sub VatTaxTx_Validated(sender As Object, e As EventArgs) Handles VatTaxTx.Validated
         On Error Resume Next
-        VatTaxTx.Text = FormatNumber(ToNumber(VatTaxTx.Text), 2)
+        VatTaxTx.Text = FormatNumber(ToDbl(VatTaxTx.Text), 2)
     End Sub
 
 End Class

@@ -3,7 +3,7 @@ Imports System.Management
 Partial Public Class SandK
     Inherits System.Windows.Forms.Form
 
-    Private ReadOnly ClsData As ClssQyery
+    Private ReadOnly ClsData As New ClssQyery
 
     ''' <summary>
     ''' بيعرض الرساله التاكيئيه للتحقق من الاختيار
@@ -16,23 +16,23 @@ Partial Public Class SandK
             ' that empty text.
             Select Case e
                 Case ClsSt.GetStr(2516), ClsSt.GetStr(272), ClsSt.GetStr(2674), ClsSt.GetStr(2830), ClsSt.GetStr(2730), ClsSt.GetStr(2788), ClsSt.GetStr(3018), ClsSt.GetStr(3034)
-                    Mshat = ClsSt.GetStr(151360) & e & ClsSt.GetStr(151556) & PmlInf.BrdcstInf.Ver
+                    Mshat = ClsSt.GetStr(151360) & e & ClsSt.GetStr(151556) & WorkYear
 
                 Case ClsSt.GetStr(2914), ClsSt.GetStr(2880)
-                    Mshat = ClsSt.GetStr(151592) & e & ClsSt.GetStr(151610) & e & ClsSt.GetStr(151652) & e & ClsSt.GetStr(151746) & e & ClsSt.GetStr(151778) & e & ClsSt.GetStr(151822) & e & ClsSt.GetStr(151938) & e & ClsSt.GetStr(151980) & e & ClsSt.GetStr(152014) & PmlInf.BrdcstInf.Ver
+                    Mshat = ClsSt.GetStr(151592) & e & ClsSt.GetStr(151610) & e & ClsSt.GetStr(151652) & e & ClsSt.GetStr(151746) & e & ClsSt.GetStr(151778) & e & ClsSt.GetStr(151822) & e & ClsSt.GetStr(151938) & e & ClsSt.GetStr(151980) & e & ClsSt.GetStr(152014) & WorkYear
                 Case ClsSt.GetStr(2690)
-                    Mshat = ClsSt.GetStr(151592) & e & ClsSt.GetStr(151610) & e & ClsSt.GetStr(151652) & e & ClsSt.GetStr(152038) & e & ClsSt.GetStr(151778) & e & ClsSt.GetStr(151822) & e & ClsSt.GetStr(151938) & e & ClsSt.GetStr(151980) & e & ClsSt.GetStr(152014) & PmlInf.BrdcstInf.Ver
+                    Mshat = ClsSt.GetStr(151592) & e & ClsSt.GetStr(151610) & e & ClsSt.GetStr(151652) & e & ClsSt.GetStr(152038) & e & ClsSt.GetStr(151778) & e & ClsSt.GetStr(151822) & e & ClsSt.GetStr(151938) & e & ClsSt.GetStr(151980) & e & ClsSt.GetStr(152014) & WorkYear
                 Case ClsSt.GetStr(2718)
-                    Mshat = ClsSt.GetStr(151592) & e & ClsSt.GetStr(151610) & e & ClsSt.GetStr(152082) & e & ClsSt.GetStr(152178) & e & ClsSt.GetStr(151778) & e & ClsSt.GetStr(152220) & e & ClsSt.GetStr(152296) & e & ClsSt.GetStr(152322) & e & ClsSt.GetStr(152388) & e & ClsSt.GetStr(152432) & e & ClsSt.GetStr(152014) & PmlInf.BrdcstInf.Ver
+                    Mshat = ClsSt.GetStr(151592) & e & ClsSt.GetStr(151610) & e & ClsSt.GetStr(152082) & e & ClsSt.GetStr(152178) & e & ClsSt.GetStr(151778) & e & ClsSt.GetStr(152220) & e & ClsSt.GetStr(152296) & e & ClsSt.GetStr(152322) & e & ClsSt.GetStr(152388) & e & ClsSt.GetStr(152432) & e & ClsSt.GetStr(152014) & WorkYear
             End Select
 
             ' n is passed only to OpenBrosMsg and is not used anywhere else here.
-            PmlInf.BrdcstInf.OpenBrosMsg(Mshat, e, n)
+            ShowBrowse(Mshat, e, n)
             ' The choice is read from CustBros after OpenBrosMsg returns, so OpenBrosMsg must
             ' leave DialogResult set. Cancel leaves the form and data unchanged.
             Select Case CustBros.DialogResult
                 Case DialogResult.OK
-                    PmlInf.BrdcstInf.ShowDialogMsg(ClsSt.GetStr(400542) & CustBros.BrosNam.Text, False, True, ClsFnt.GetFont(), Color.Blue)
+                    ShowMessage(ClsSt.GetStr(400542) & CustBros.BrosNam.Text, False, True, My.Resources.MsgInfo, Color.Blue)
 
 
                     ' The result is read from DialogMsg after ShowDialogMsg returns. OK and No
@@ -48,27 +48,27 @@ Partial Public Class SandK
                                 ' runs, so the delete works on the found id rather than the
                                 ' earlier Br. A result of zero or less falls through to the update
                                 ' below.
-                                Dim id As Integer = ClsData.IntFn(ClsSt.GetStr(400634) & e & PmlInf.BrdcstInf.Br & ClsSt.GetStr(400752) & PmlInf.BrdcstInf.Ver, False)
+                                Dim id As Integer = ClsData.IntFn(ClsSt.GetStr(400634) & e & SelectedCustId & ClsSt.GetStr(400752) & WorkYear, False)
                                 If id >= 1 Then
-                                    PmlInf.BrdcstInf.Br = id
-                                    DelBrosInvoic()
+                                    SelectedCustId = id
+                                    fun_SearchAsaseMultiMane3()
                                 Else
                                     ' These update queries match the ones in the No branch case
                                     ' for case. Change both lists together, or OK and No will
                                     ' update different data.
                                     Select Case e
                                         Case ClsSt.GetStr(2516), ClsSt.GetStr(272), ClsSt.GetStr(2674), ClsSt.GetStr(2830), ClsSt.GetStr(2730), ClsSt.GetStr(2788), ClsSt.GetStr(3018), ClsSt.GetStr(3034)
-                                            ClsData.RunQuery(ClsSt.GetStr(151592) & e & ClsSt.GetStr(400790) & e & ClsSt.GetStr(152468) & e & ClsSt.GetStr(400812) & e & ClsSt.GetStr(400838) & e & ClsSt.GetStr(152584) & e & ClsSt.GetStr(152640) & e & ClsSt.GetStr(152702) & PmlInf.BrdcstInf.Br, False)
+                                            ClsData.RunQuery(ClsSt.GetStr(151592) & e & ClsSt.GetStr(400790) & e & ClsSt.GetStr(152468) & e & ClsSt.GetStr(400812) & e & ClsSt.GetStr(400838) & e & ClsSt.GetStr(152584) & e & ClsSt.GetStr(152640) & e & ClsSt.GetStr(152702) & SelectedCustId, False)
 
                                         Case ClsSt.GetStr(2914), ClsSt.GetStr(2880)
-                                            ClsData.RunQuery(ClsSt.GetStr(151592) & e & ClsSt.GetStr(400790) & e & ClsSt.GetStr(152724) & e & ClsSt.GetStr(151746) & e & ClsSt.GetStr(400928) & e & ClsSt.GetStr(151938) & e & ClsSt.GetStr(151980) & e & ClsSt.GetStr(152702) & PmlInf.BrdcstInf.Br, False)
+                                            ClsData.RunQuery(ClsSt.GetStr(151592) & e & ClsSt.GetStr(400790) & e & ClsSt.GetStr(152724) & e & ClsSt.GetStr(151746) & e & ClsSt.GetStr(400928) & e & ClsSt.GetStr(151938) & e & ClsSt.GetStr(151980) & e & ClsSt.GetStr(152702) & SelectedCustId, False)
 
                                         Case ClsSt.GetStr(2690)
-                                            ClsData.RunQuery(ClsSt.GetStr(401224) & PmlInf.BrdcstInf.Br, False)
+                                            ClsData.RunQuery(ClsSt.GetStr(401224) & SelectedCustId, False)
 
 
                                         Case ClsSt.GetStr(2718)
-                                            ClsData.RunQuery(ClsSt.GetStr(401816) & PmlInf.BrdcstInf.Br, False)
+                                            ClsData.RunQuery(ClsSt.GetStr(401816) & SelectedCustId, False)
 
                                     End Select
 
@@ -107,13 +107,13 @@ Partial Public Class SandK
 
                                 Select Case e
                                     Case ClsSt.GetStr(2516), ClsSt.GetStr(272), ClsSt.GetStr(2674), ClsSt.GetStr(2830), ClsSt.GetStr(2730), ClsSt.GetStr(2788), ClsSt.GetStr(3018), ClsSt.GetStr(3034)
-                                        ClsData.RunQuery(ClsSt.GetStr(151592) & e & ClsSt.GetStr(400790) & e & ClsSt.GetStr(152468) & e & ClsSt.GetStr(400812) & e & ClsSt.GetStr(400838) & e & ClsSt.GetStr(152584) & e & ClsSt.GetStr(152640) & e & ClsSt.GetStr(152702) & PmlInf.BrdcstInf.Br, False)
+                                        ClsData.RunQuery(ClsSt.GetStr(151592) & e & ClsSt.GetStr(400790) & e & ClsSt.GetStr(152468) & e & ClsSt.GetStr(400812) & e & ClsSt.GetStr(400838) & e & ClsSt.GetStr(152584) & e & ClsSt.GetStr(152640) & e & ClsSt.GetStr(152702) & SelectedCustId, False)
                                     Case ClsSt.GetStr(2914), ClsSt.GetStr(2880)
-                                        ClsData.RunQuery(ClsSt.GetStr(151592) & e & ClsSt.GetStr(400790) & e & ClsSt.GetStr(152724) & e & ClsSt.GetStr(151746) & e & ClsSt.GetStr(400928) & e & ClsSt.GetStr(151938) & e & ClsSt.GetStr(151980) & e & ClsSt.GetStr(152702) & PmlInf.BrdcstInf.Br, False)
+                                        ClsData.RunQuery(ClsSt.GetStr(151592) & e & ClsSt.GetStr(400790) & e & ClsSt.GetStr(152724) & e & ClsSt.GetStr(151746) & e & ClsSt.GetStr(400928) & e & ClsSt.GetStr(151938) & e & ClsSt.GetStr(151980) & e & ClsSt.GetStr(152702) & SelectedCustId, False)
                                     Case ClsSt.GetStr(2690)
-                                        ClsData.RunQuery(ClsSt.GetStr(401224) & PmlInf.BrdcstInf.Br, False)
+                                        ClsData.RunQuery(ClsSt.GetStr(401224) & SelectedCustId, False)
                                     Case ClsSt.GetStr(2718)
-                                        ClsData.RunQuery(ClsSt.GetStr(401816) & PmlInf.BrdcstInf.Br, False)
+                                        ClsData.RunQuery(ClsSt.GetStr(401816) & SelectedCustId, False)
                                 End Select
                                 ' As in the OK branch, the first row of the query result supplies
                                 ' the owner and property fields.

@@ -7,6 +7,9 @@ Partial Class SandK
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
+        Me.CheckTimer = New System.Windows.Forms.Timer(Me.components)
+        Me.CheckTimer.Interval = 60000
+        Me.CheckTimer.Enabled = True
         Dim Egar_DatLb As System.Windows.Forms.Label
         Dim AqarLb As System.Windows.Forms.Label
         Dim MoqablLb As System.Windows.Forms.Label
@@ -394,7 +397,7 @@ Partial Class SandK
         Me.Tnql.Text = "BindingNavigator1"
         'BindingSource1
         Me.BindingSource1.AllowNew = True
-        Me.BindingSource1.DataMember = "delet44"
+        Me.BindingSource1.DataMember = "Snd_Kabd"
         Me.BindingSource1.DataSource = Me.ZenmeRixDataSet
         Me.BindingSource1.Sort = ""
         'ZenmeRixDataSet
@@ -825,7 +828,7 @@ Partial Class SandK
         Me.BankTx.TabIndex = 142
         Me.BankTx.ValueMember = "NamA"
         'BindingSource15
-        Me.BindingSource15.DataMember = "Bnk1"
+        Me.BindingSource15.DataMember = "Bank"
         Me.BindingSource15.DataSource = Me.ZenmeRixDataSet
         'Panel3
         Me.Panel3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
@@ -1258,7 +1261,7 @@ Partial Class SandK
         Me.AqarIdMultiTx.TabIndex = 143
         Me.AqarIdMultiTx.Text = "0"
         'BindingSource11
-        Me.BindingSource11.DataMember = "Exmol8"
+        Me.BindingSource11.DataMember = "HrktSndoq"
         Me.BindingSource11.DataSource = Me.ZenmeRixDataSet
         'SandK
         Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 18.0!)

@@ -63,7 +63,7 @@ Partial Public Class SandS
         VillTableAdapter.SelectCommand.Connection = Conn
         ' Sn_TopRows is joined straight onto the column list, so it must return empty text or text
         ' ending in a space.
-        VillTableAdapter.SelectCommand.CommandText = "Select " & TopRowsSql("2966") & "Snd_Rkm,Snd_Num,Snd_Mozakker,Snd_Nam,Snd_Dat,Snd_Br,Snd_Mont,Snd_Moqabl,Snd_Mount,Snd_SheqNo,Snd_SheqDat,Snd_ComInterest,Interest,PwsntID from Snd_Sarf where Snd_Mozakker=0 and Snd_FirstRe=-1 and Snd_Rkm>0 and Yer=" & WorkYear & ""
+        VillTableAdapter.SelectCommand.CommandText = "Select " & PrintSelect("2966") & "Snd_Rkm,Snd_Num,Snd_Mozakker,Snd_Nam,Snd_Dat,Snd_Br,Snd_Mont,Snd_Moqabl,Snd_Mount,Snd_SheqNo,Snd_SheqDat,Snd_ComInterest,Interest,PwsntID from Snd_Sarf where Snd_Mozakker=0 and Snd_FirstRe=-1 and Snd_Rkm>0 and Yer=" & WorkYear & ""
         VillTableAdapter.Fill(ZenmeRixDataSet.Snd_Sarf)
     End Sub
 

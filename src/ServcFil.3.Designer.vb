@@ -11,12 +11,12 @@ Partial Class ServcFil
     Friend WithEvents BindingSource1 As BindingSource
     Friend WithEvents ZenmeRixDataSet1 As ZenmeRixDataSet
     Friend WithEvents OleDbDataAdapter2 As OleDb.OleDbDataAdapter
-    Friend WithEvents OleDbCommand5 As OleDb.OleDbCommand
-    Friend WithEvents OleDbCommand6 As OleDb.OleDbCommand
-    Friend WithEvents OleDbCommand7 As OleDb.OleDbCommand
-    Friend WithEvents OleDbCommand8 As OleDb.OleDbCommand
+    Friend WithEvents OleDbDeleteCommand2 As OleDb.OleDbCommand
+    Friend WithEvents OleDbInsertCommand2 As OleDb.OleDbCommand
+    Friend WithEvents OleDbSelectCommand2 As OleDb.OleDbCommand
+    Friend WithEvents OleDbUpdateCommand2 As OleDb.OleDbCommand
     Friend WithEvents Botn_Bros1 As Button
-    Friend WithEvents ContextMenuStrip1 As ContextMenuStrip
+    Friend WithEvents Og6 As ContextMenuStrip
     Friend WithEvents Amarlst As ToolStripMenuItem
     Friend WithEvents Amar As ToolStripMenuItem
     Friend WithEvents Shaqaq As ToolStripMenuItem

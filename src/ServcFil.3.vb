@@ -4,15 +4,15 @@ Imports ZenmeRix.Messages
 Partial Public Class ServcFil
     Inherits Form
 
-    Private ReadOnly d5eIq7jCTfv As ClssQyery
+    Private ReadOnly d5eIq7jCTfv As New ClssQyery
     Private tvWIqm6vh9t As String
 
     Private Sub BExt_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BExt.Click
         Try
             If BExt.Text = TextStore.GetText(132728) Then
-                Servc_FilBindingSource.CancelEdit()
-                SetEditMode(True, False)
-                If Servc_FilBindingSource.Count = 0 Then Close()
+                BindingSource1.CancelEdit()
+                TrnReplc(True, False)
+                If BindingSource1.Count = 0 Then Close()
             Else
                 Close()
             End If
@@ -23,16 +23,16 @@ Partial Public Class ServcFil
     Private Sub BDelt_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BDelt.Click
         Try
             tvWIqm6vh9t = TextStore.GetText(130146)
-            ShowMsgDialog(TextStore.GetText(330396), False, True, MsgTexts.DeleteConfirm(), Color.Red)
+            ShowMessage(TextStore.GetText(330396), False, True, My.Resources.MsgError, Color.Red)
             If DialogMsg.DialogResult = System.Windows.Forms.DialogResult.OK Then
                 tvWIqm6vh9t = d5eIq7jCTfv.RunDml(TextStore.GetText(330448) & KhadmaIDTx.Text, False)
                 If tvWIqm6vh9t = TextStore.GetText(130146) Then
-                    Servc_FilBindingSource.RemoveCurrent()
+                    BindingSource1.RemoveCurrent()
                     Dim TypText As String = KhadmaTypCb.Text
-                    AqarDataSet.Servc_Fil.Rows.Clear()
-                    Servc_FilTableAdapter.Fill(AqarDataSet.Servc_Fil)
+                    ZenmeRixDataSet.Servc_Fil.Rows.Clear()
+                    OleDbDataAdapter1.Fill(ZenmeRixDataSet.Servc_Fil)
                     KhadmaTypCb.Text = TypText
-                    If Servc_FilBindingSource.Count = 0 Then BNew.PerformClick()
+                    If BindingSource1.Count = 0 Then BNew.PerformClick()
                 Else
                     MsgBox(tvWIqm6vh9t, MsgBoxStyle.Information Or MsgBoxStyle.MsgBoxRight, MainAqar.Text)
                 End If
@@ -44,15 +44,15 @@ Partial Public Class ServcFil
     Private Sub BFind_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BFind.Click
         Try
             If BFind.Text = TextStore.GetText(147018) Then
-                FindRecord(TextStore.GetText(291594), TextStore.GetText(282392), Servc_FilBindingSource, TextStore.GetText(25800), TextStore.GetText(85746), TextStore.GetText(85704), True, False, True)
+                SearchFilterSource(TextStore.GetText(291594), TextStore.GetText(282392), BindingSource1, TextStore.GetText(25800), TextStore.GetText(85746), TextStore.GetText(85704), True, False, True)
             Else
-                Servc_FilBindingSource.Filter = ""
+                BindingSource1.Filter = ""
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information Or MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
     End Sub
-    Private Sub ServcFil_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub ServcFil_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         On Error Resume Next
         Select Case e.KeyCode
             Case Keys.Enter
@@ -81,14 +81,14 @@ Partial Public Class ServcFil
                 MovFrst.PerformClick()
         End Select
     End Sub
-    Private Sub SerfKhdmaTX_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub SerfKhdmaTX_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         On Error Resume Next
         Select Case ActiveControl.Name
-            Case KhadmaNamTX.Name : Press_Arb_Num(e, 23)
+            Case KhadmaNoTx.Name : DigitsOnly(e, 23)
         End Select
     End Sub
     Private Sub MountTx_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MountTx.Validated
-        MountTx.Text = FormatNumber(Syms(MountTx.Text), 2)
+        MountTx.Text = FormatNumber(ToDbl(MountTx.Text), 2)
     End Sub
     Private Sub AmelNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AmelNew.Click
         Dim frm = New Customers
@@ -101,20 +101,20 @@ Partial Public Class ServcFil
     Private Sub Botn_Bros1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Botn_Bros1.Click
         Try
             Botn_Bros1.BackColor = SystemColors.ControlDarkDark
-            JX_Bros.Show(Botn_Bros1, 28, 24)
+            Og6.Show(Botn_Bros1, 28, 24)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information Or MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
     End Sub
-    Private Sub ClsDrfFrm(ByVal sender As Object, ByVal e As ToolStripDropDownClosedEventArgs)
-        Botn_Bros1.BackColor = ButtonBackColor
+    Private Sub ClsDrfFrm(ByVal sender As Object, ByVal e As ToolStripDropDownClosedEventArgs) Handles Og6.Closed
+        Botn_Bros1.BackColor = HeaderColor
     End Sub
     Private Sub AmelBros_Click(ByVal sender As Object, ByVal e As EventArgs) Handles AmelBros.Click
         Try
-            OpenBros(TextStore.GetText(154756) & BranchId, TextStore.GetText(154964),
+            ShowBrowse(TextStore.GetText(154756) & BranchId, TextStore.GetText(154964),
                         TextStore.GetText(154984))
             If CustBros.DialogResult = System.Windows.Forms.DialogResult.OK Then
-                AmelIDTx.Text = SelectedId
+                AmelIDTx.Text = SelectedCustId
                 AmelNoTX.Text = CustBros.BrosNo.Text : AmelNamATX.Text = CustBros.BrosNam.Text
             End If
         Catch ex As Exception
@@ -123,10 +123,10 @@ Partial Public Class ServcFil
     End Sub
     Private Sub Bros(ByVal ProcNam As String, ByVal Tit As String, ByVal Tb_Bt As String)
         Try
-            OpenBros(TextStore.GetText(331306) & ProcNam & TextStore.GetText(331484) &
+            ShowBrowse(TextStore.GetText(331306) & ProcNam & TextStore.GetText(331484) &
                         BranchId, Tit, Tb_Bt)
             If CustBros.DialogResult = System.Windows.Forms.DialogResult.OK Then
-                d5eIq7jCTfv.RunQuery(TextStore.GetText(331516) & ProcNam & TextStore.GetText(331940) & SelectedId, False)
+                d5eIq7jCTfv.RunQuery(TextStore.GetText(331516) & ProcNam & TextStore.GetText(331940) & SelectedCustId, False)
                 If d5eIq7jCTfv.Tbl.Rows.Count = 1 Then
                     With d5eIq7jCTfv.Tbl.Rows(0)
                         MalkIDTx.Text = .Item(TextStore.GetText(4742)).ToString : MalkNoTX.Text = .Item(TextStore.GetText(8630)).ToString : MalkNamATX.Text = .Item(TextStore.GetText(8646)).ToString
@@ -176,23 +176,23 @@ Partial Public Class ServcFil
 #Region " Print "
     Private Sub PrintFrm(ByVal sender As Object, ByVal e As EventArgs) Handles BPrnt.Click
         Try
-            FrmRepV.QaryFil.SelectCommand.CommandText = TextStore.GetText(140308) & Date.Now.ToString(Yom_Formt) & TextStore.GetText(140366) & YomSubDate(Date.Now, Yom_Formt) & TextStore.GetText(170690) & BranchId
+            FrmRepV.CompanyAdapter.SelectCommand.CommandText = TextStore.GetText(140308) & Date.Now.ToString(DateFmt) & TextStore.GetText(140366) & ToHijri(Date.Now, DateFmt) & TextStore.GetText(170690) & BranchId
             Dim Filtr As String = TextStore.GetText(330528) & BranchId
-            PrntStg(TextStore.GetText(331244), CStr(0), TextStore.GetText(2892), TextStore.GetText(331276), Filtr, FrmRepV.AqarDataSet.Servc_Fil, TextStore.GetText(141010), True, "", Nothing)
+            ShowReport(TextStore.GetText(331244), CStr(0), TextStore.GetText(2892), TextStore.GetText(331276), Filtr, FrmRepV.ReportDataSet.Servc_Fil, TextStore.GetText(141010), True, "", Nothing)
         Catch ex As Exception
-            ErrMsg(ex.Message)
+            ShowReportError(ex.Message)
         End Try
     End Sub
 #End Region 'Print
 #Region " Rows "
     Private Sub ViewRows(ByVal RowsNo As Integer)
         Try
-            AppIni.WriteString(TextStore.GetText(171472), TextStore.GetText(2892), CStr(ToNum(CStr(RowsNo), 0)))
-            Using frm As New WaitForm(New Action(AddressOf FillData))
+            AppIni.WriteString(TextStore.GetText(171472), TextStore.GetText(2892), CStr(ToInt(CStr(RowsNo), 0)))
+            Using frm As New WaitForm(New Action(AddressOf FillTab))
                 frm.ShowDialog(Me)
             End Using
-            ViowRowLbl.Text = RowCountText(TextStore.GetText(2892))
-            Servc_FilBindingSource.MoveLast()
+            ViowRowLbl.Text = PrintValue(TextStore.GetText(2892))
+            BindingSource1.MoveLast()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information Or MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try

@@ -15,7 +15,7 @@ Partial Public Class ServcFil
     Friend WithEvents OleDbUpdateCommand1 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbDeleteCommand1 As System.Data.OleDb.OleDbCommand
     Friend WithEvents FormTA As System.Data.OleDb.OleDbDataAdapter
-    Friend WithEvents KhadmaTypBS As BindingSource
+    Friend WithEvents BindingSource2 As BindingSource
     Friend WithEvents KhadmaDS As ZenmeRixDataSet
     Friend WithEvents KhadmaTA As System.Data.OleDb.OleDbDataAdapter
     Friend WithEvents CMmore As ContextMenuStrip

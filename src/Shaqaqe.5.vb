@@ -117,7 +117,7 @@ Partial Public Class Shaqaqe
         OleDbDataAdapter2.SelectCommand.Connection = Conn
         ' idshaq is appended as it stands after the Company_ID condition, so it must be empty or
         ' start with its own " AND ...".
-        OleDbDataAdapter2.SelectCommand.CommandText = "Select * From " & TopRowsSql("Shaqaqe") & " Where Company_ID = " & BranchId & idshaq
+        OleDbDataAdapter2.SelectCommand.CommandText = "Select * From " & PrintSelect("Shaqaqe") & " Where Company_ID = " & BranchId & idshaq
         OleDbDataAdapter2.Fill(ZenmeRixDataSet.Shaqaqe)
 
     End Sub

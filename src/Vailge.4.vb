@@ -134,7 +134,7 @@ Partial Public Class Vailge
     Private Sub FMap()
         ZenmeRixDataSet.Vailge.Rows.Clear()
         OleDbDataAdapter1.SelectCommand.Connection = Conn
-        OleDbDataAdapter1.SelectCommand.CommandText = Language.Text(169264) & TopRowsSql(Language.Text(3018)) & Language.Text(275338) & DataModule.LoginUserNo & idvla
+        OleDbDataAdapter1.SelectCommand.CommandText = Language.Text(169264) & PrintSelect(Language.Text(3018)) & Language.Text(275338) & DataModule.LoginUserNo & idvla
         OleDbDataAdapter1.Fill(Me.ZenmeRixDataSet.Vailge)
 
     End Sub

@@ -1,10 +1,11 @@
 ''' <summary>
 ''' A small modal window that runs the work it is given off the UI thread and closes itself when the
-''' work ends, so the caller's ShowDialog returns only then.
+''' work ends; ShowDialog returns only then, and raises what the work raised.
 ''' </summary>
 Public Class WaitForm
     Inherits Form
     Private ReadOnly Work As Action
+    Private Worker As Threading.Thread
     Private Failure As Exception
 
     Public Sub New(work As Action)
@@ -16,10 +17,17 @@ Public Class WaitForm
         Controls.Add(New ProgressBar With {.Dock = DockStyle.Fill, .Style = ProgressBarStyle.Marquee})
     End Sub
 
+    Public Shadows Function ShowDialog(Optional owner As IWin32Window = Nothing) As DialogResult
+        Dim result = MyBase.ShowDialog(owner)
+        If Worker IsNot Nothing Then Worker.Join()
+        If Failure IsNot Nothing Then Throw New InvalidOperationException(Failure.Message, Failure)
+        Return result
+    End Function
+
     Protected Overrides Sub OnLoad(e As EventArgs)
         MyBase.OnLoad(e)
-        Dim worker As New Threading.Thread(AddressOf RunWork) With {.IsBackground = True}
-        worker.Start()
+        Worker = New Threading.Thread(AddressOf RunWork) With {.IsBackground = True}
+        Worker.Start()
     End Sub
 
     Private Sub RunWork()
@@ -27,13 +35,11 @@ Public Class WaitForm
             Work()
         Catch ex As Exception
             Failure = ex
-        Finally
-            BeginInvoke(New Action(AddressOf Finish))
         End Try
-    End Sub
-
-    Private Sub Finish()
-        Close()
-        If Failure IsNot Nothing Then Throw New InvalidOperationException(Failure.Message, Failure)
+        Try
+            BeginInvoke(New Action(AddressOf Close))
+        Catch ex As InvalidOperationException
+            ' The window is already gone.
+        End Try
     End Sub
 End Class

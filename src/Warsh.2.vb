@@ -59,7 +59,7 @@ Partial Public Class Warsh
         FormTA.SelectCommand.Connection = Conn
         ' Only the current division's records are loaded. The WHERE clause is built by plain
         ' concatenation.
-        FormTA.SelectCommand.CommandText = "SELECT * FROM " & TopRowsSql(My_Sql_Connic13660.My_Sql.Warshe) & " WHERE DivsnNm1Id= " & WorkYear & idwrsh
+        FormTA.SelectCommand.CommandText = "SELECT * FROM " & PrintSelect(My_Sql_Connic13660.My_Sql.Warshe) & " WHERE DivsnNm1Id= " & WorkYear & idwrsh
         FormTA.Fill(AqareDS.Warsh)
     End Sub
 

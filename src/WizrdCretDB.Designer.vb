@@ -102,10 +102,10 @@ Partial Class WizrdCretDB
         'ButPrv
         '
         Me.ButPrv.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.ButPrv.BackColor = UtilityForms.Clr_Btn_Header
+        Me.ButPrv.BackColor = NavBCol
         Me.ButPrv.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.ButPrv.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
-        Me.ButPrv.ForeColor = UtilityForms.Clr_Fonte_Btn_Header
+        Me.ButPrv.ForeColor = NavFCol
         Me.ButPrv.Location = New System.Drawing.Point(338, 3)
         Me.ButPrv.Name = "ButPrv"
         Me.ButPrv.Size = New System.Drawing.Size(100, 31)
@@ -116,10 +116,10 @@ Partial Class WizrdCretDB
         'ButNext
         '
         Me.ButNext.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.ButNext.BackColor = UtilityForms.Clr_Btn_Header
+        Me.ButNext.BackColor = NavBCol
         Me.ButNext.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.ButNext.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
-        Me.ButNext.ForeColor = UtilityForms.Clr_Fonte_Btn_Header
+        Me.ButNext.ForeColor = NavFCol
         Me.ButNext.Location = New System.Drawing.Point(444, 3)
         Me.ButNext.Name = "ButNext"
         Me.ButNext.Size = New System.Drawing.Size(100, 31)
@@ -130,11 +130,11 @@ Partial Class WizrdCretDB
         'Cancel_But
         '
         Me.Cancel_But.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.Cancel_But.BackColor = UtilityForms.Clr_Btn_Header
+        Me.Cancel_But.BackColor = NavBCol
         Me.Cancel_But.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.Cancel_But.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Cancel_But.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
-        Me.Cancel_But.ForeColor = UtilityForms.Clr_Fonte_Btn_Header
+        Me.Cancel_But.ForeColor = NavFCol
         Me.Cancel_But.Location = New System.Drawing.Point(110, 3)
         Me.Cancel_But.Name = "Cancel_But"
         Me.Cancel_But.Size = New System.Drawing.Size(96, 31)
@@ -214,7 +214,7 @@ Partial Class WizrdCretDB
         '
         'ServerNamCB
         '
-        Me.ServerNamCB.BackColor = UtilityForms.Clr_FieldBk
+        Me.ServerNamCB.BackColor = WinBCol
         Me.ServerNamCB.DisplayMember = "0"
         Me.ServerNamCB.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.ServerNamCB.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -389,7 +389,7 @@ Partial Class WizrdCretDB
         '
         'db_Com_Box
         '
-        Me.db_Com_Box.BackColor = UtilityForms.Clr_FieldBk
+        Me.db_Com_Box.BackColor = WinBCol
         Me.db_Com_Box.DisplayMember = "0"
         Me.db_Com_Box.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.db_Com_Box.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -403,11 +403,11 @@ Partial Class WizrdCretDB
         '
         'BrosPatch
         '
-        Me.BrosPatch.BackColor = UtilityForms.Clr_Btn_Header
+        Me.BrosPatch.BackColor = NavBCol
         Me.BrosPatch.Enabled = False
         Me.BrosPatch.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.BrosPatch.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold)
-        Me.BrosPatch.ForeColor = UtilityForms.Clr_Fonte_Btn_Header
+        Me.BrosPatch.ForeColor = NavFCol
         Me.BrosPatch.Image = Global.ZenmeRix.My.Resources.Resources.Bros
         Me.BrosPatch.Location = New System.Drawing.Point(13, 123)
         Me.BrosPatch.Name = "BrosPatch"
@@ -527,7 +527,7 @@ Partial Class WizrdCretDB
         Me.But_Sql_Net.Cursor = System.Windows.Forms.Cursors.Hand
         Me.But_Sql_Net.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.But_Sql_Net.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!)
-        Me.But_Sql_Net.ForeColor = UtilityForms.Clr_Fonte_Btn_Header
+        Me.But_Sql_Net.ForeColor = NavFCol
         Me.But_Sql_Net.Image = Global.ZenmeRix.My.Resources.Resources.Sql
         Me.But_Sql_Net.Location = New System.Drawing.Point(30, 13)
         Me.But_Sql_Net.Name = "But_Sql_Net"
@@ -543,7 +543,7 @@ Partial Class WizrdCretDB
         Me.But_Sql_Local.Cursor = System.Windows.Forms.Cursors.Hand
         Me.But_Sql_Local.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.But_Sql_Local.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!)
-        Me.But_Sql_Local.ForeColor = UtilityForms.Clr_Fonte_Btn_Header
+        Me.But_Sql_Local.ForeColor = NavFCol
         Me.But_Sql_Local.Image = Global.ZenmeRix.My.Resources.Resources.Access
         Me.But_Sql_Local.Location = New System.Drawing.Point(30, 81)
         Me.But_Sql_Local.Name = "But_Sql_Local"

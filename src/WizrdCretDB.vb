@@ -38,10 +38,10 @@ Public Class WizrdCretDB
 
         ' Add any initialization after the InitializeComponent() call.
 
-        UtilityForms.methodName = methodName
-        UtilityForms.size = size
-        UtilityForms.location = location
-        UtilityForms.formStartPosition = formStartPosition
+        FormName = methodName
+        FormSize = size
+        FormLocation = location
+        FormStartPos = formStartPosition
     End Sub
     Private Sub Save_DB_ConAs()
         Try
@@ -55,18 +55,31 @@ Public Class WizrdCretDB
                 AuthsComb = Trim(DBname.Text)
             End If
             UtilityForms.InitinReg("")
-            UtilityForms.RegSetting.WriteString(UtilityForms.baseReg, UtilityForms.lastserver, UtilityForms.EncryptText(Trim(ServerNamTx.Text), ""))
-            UtilityForms.RegSetting.WriteInteger(UtilityForms.baseReg, UtilityForms.winsdo, UtilityForms.BoolToInt(RB_WindowsAuth.Checked))
-            UtilityForms.RegSetting.WriteInteger(UtilityForms.baseReg, "TCP/IP", UtilityForms.BoolToInt(RB_TCP.Checked))
-            UtilityForms.RegSetting.WriteString(UtilityForms.core_url, UtilityForms.athr, UtilityForms.EncryptText(UtilityForms.Master_ConAsn_Str, ""))
-            UtilityForms.RegSetting.WriteString(UtilityForms.core_url, UtilityForms.auth, AuthsComb)
-            UtilityForms.RegSetting.WriteBoolean(UtilityForms.core_url, UtilityForms.upatch, False)
+            AppIni.WriteString(UtilityForms.baseReg, UtilityForms.lastserver, Encrypt(Trim(ServerNamTx.Text), ""))
+            AppIni.WriteInteger(UtilityForms.baseReg, UtilityForms.winsdo, BoolToInt(RB_WindowsAuth.Checked))
+            AppIni.WriteInteger(UtilityForms.baseReg, "TCP/IP", BoolToInt(RB_TCP.Checked))
+            AppIni.WriteString(UtilityForms.core_url, UtilityForms.athr, Encrypt(UtilityForms.Master_ConAsn_Str, ""))
+            AppIni.WriteString(UtilityForms.core_url, UtilityForms.auth, AuthsComb)
+            AppIni.WriteBoolean(UtilityForms.core_url, UtilityForms.upatch, False)
+            Save_Start_Db(AuthsComb)
             ' Set only after every registry write succeeds. Timer1_Tick treats it as the success
             ' flag.
             Qry_Rsul = True
         Catch ex As Exception
             Procss_Msg = ex.Message
         End Try
+    End Sub
+    ''' <summary>
+    ''' Stores the chosen database where StartForm opens it: AppIni [DataBase] UseServer = 0 and
+    ''' IniPath = the database's data file, as the server lists it in sys.master_files.
+    ''' </summary>
+    Private Sub Save_Start_Db(dbName As String)
+        Using cn As New SqlClient.SqlConnection(SqlConnString), cmd As New SqlClient.SqlCommand("SELECT f.physical_name FROM sys.master_files f INNER JOIN sys.databases d ON d.database_id = f.database_id WHERE d.name = @name AND f.file_id = 1", cn)
+            cmd.Parameters.AddWithValue("@name", dbName)
+            cn.Open()
+            AppIni.WriteInteger("DataBase", "UseServer", 0)
+            AppIni.WriteString("DataBase", "IniPath", CStr(cmd.ExecuteScalar()))
+        End Using
     End Sub
     Private Sub Conect_Server()
         Try
@@ -80,7 +93,7 @@ Public Class WizrdCretDB
                 ' Under Windows auth no connection is opened at this point. The settings are saved
                 ' and the database list is copied.
                 UtilityForms.Master_ConAsn_Str = ServerNamTx.Text + ";Integrated Security=SSPI"
-                UtilityForms.SqlConStr = "Data Source=" + UtilityForms.Master_ConAsn_Str
+                SqlConnString = "Data Source=" + UtilityForms.Master_ConAsn_Str
                 Save_DB_ConAs()
                 Chck_DB_auth()
             ElseIf RB_SQLAuth.Checked Or RB_TCP.Checked Then
@@ -101,18 +114,19 @@ Public Class WizrdCretDB
                     ' That string is encrypted only when it is written to the registry.
                     UtilityForms.Master_ConAsn_Str = Trim(ServerNamTx.Text) + ";Persist Security Info=True;User ID=" + Trim(LoginNamTx.Text) + ";Password=" + Trim(UsrPasswordTx.Text)
                 End If
-                UtilityForms.SqlConStr = "Data Source=" + UtilityForms.Master_ConAsn_Str
-                UtilityForms.OleConn.ConnectionString = "Provider=SQLOLEDB.1;" + UtilityForms.Master_ConAsn_Str + ";Initial Catalog=" + Trim(DBname.Text) + ";"
+                SqlConnString = "Data Source=" + UtilityForms.Master_ConAsn_Str
+                Conn.ConnectionString = "Provider=SQLOLEDB.1;" + UtilityForms.Master_ConAsn_Str + ";Initial Catalog=" + Trim(DBname.Text) + ";"
                 ' Opening and then closing the connection is the actual test. If Open throws, the
                 ' Catch skips every registry write below, and Qry_Rsul stays False.
-                UtilityForms.OleConn.Open()
-                UtilityForms.OleConn.Close()
-                UtilityForms.RegSetting.WriteString(UtilityForms.baseReg, UtilityForms.lastserver, UtilityForms.EncryptText(Trim(ServerNamTx.Text), ""))
-                UtilityForms.RegSetting.WriteInteger(UtilityForms.baseReg, UtilityForms.winsdo, UtilityForms.BoolToInt(RB_WindowsAuth.Checked))
-                UtilityForms.RegSetting.WriteInteger(UtilityForms.baseReg, "TCP/IP", UtilityForms.BoolToInt(RB_TCP.Checked))
-                UtilityForms.RegSetting.WriteString(UtilityForms.core_url, UtilityForms.athr, UtilityForms.EncryptText(UtilityForms.Master_ConAsn_Str, ""))
-                UtilityForms.RegSetting.WriteString(UtilityForms.core_url, UtilityForms.auth, Trim(DBname.Text))
-                UtilityForms.RegSetting.WriteBoolean(UtilityForms.core_url, UtilityForms.upatch, False)
+                Conn.Open()
+                Conn.Close()
+                AppIni.WriteString(UtilityForms.baseReg, UtilityForms.lastserver, Encrypt(Trim(ServerNamTx.Text), ""))
+                AppIni.WriteInteger(UtilityForms.baseReg, UtilityForms.winsdo, BoolToInt(RB_WindowsAuth.Checked))
+                AppIni.WriteInteger(UtilityForms.baseReg, "TCP/IP", BoolToInt(RB_TCP.Checked))
+                AppIni.WriteString(UtilityForms.core_url, UtilityForms.athr, Encrypt(UtilityForms.Master_ConAsn_Str, ""))
+                AppIni.WriteString(UtilityForms.core_url, UtilityForms.auth, Trim(DBname.Text))
+                AppIni.WriteBoolean(UtilityForms.core_url, UtilityForms.upatch, False)
+                Save_Start_Db(Trim(DBname.Text))
                 Qry_Rsul = True
                 Stat_Prog = True
             End If
@@ -128,28 +142,28 @@ Public Class WizrdCretDB
         Try
             Dim StrName As String = ""
             If Wz_DB_ExStat = -1 Then
-                UtilityForms.ShowReply("select name from [sys].databases where name='' ")
-                If CInt(UtilityForms.Qry_Result) < 1 And Did_done Then
-                    UtilityForms.ShowReply("select TOP 1 name  from [sys].[databases] where name like '%%' ORDER BY (name) ")
-                    If UtilityForms.Qry_Result <> "" Then StrName = Replace(UtilityForms.Qry_Result, "[", "(")
+                SqlScalar("select name from [sys].databases where name='' ")
+                If CInt(ScalarResult) < 1 And Did_done Then
+                    SqlScalar("select TOP 1 name  from [sys].[databases] where name like '%%' ORDER BY (name) ")
+                    If ScalarResult <> "" Then StrName = Replace(ScalarResult, "[", "(")
                     Restor_Qry = "Restore Database [] From  Disk='Dev-obp.win_" + My.Application.Info.DirectoryPath + "\.bak' WITH  REPLACE "
                     Restor_Qry = Restor_Qry + ", MOVE N'' TO N'Dev-obp.win_" + My.Application.Info.DirectoryPath + "\" + StrName + ".MDF', MOVE N'" + StrName + "_Log'  TO  N'Dev-obp.win_\_Log.LDF'"
-                    UtilityForms.ExecQuery(Restor_Qry)
+                    SqlExecute(Restor_Qry)
                 End If
                 ' Quotes are doubled so a name such as O'Neil (sent as O''Neil) stays inside the
                 ' SQL string literal.
-                UtilityForms.ShowReply("select name from [sys].databases where name='" + Replace(DbNamCom, "'", "''") + "' ")
+                SqlScalar("select name from [sys].databases where name='" + Replace(DbNamCom, "'", "''") + "' ")
                 ' If a database with the chosen name already exists, this exits before
                 ' Save_DB_ConAs. Nothing is written to the registry and Stat_Prog stays unchanged.
-                If CInt(UtilityForms.Qry_Result) > 0 Then
+                If CInt(ScalarResult) > 0 Then
                     Procss_Msg = "قاعدة البيانات موجوده بالفعل"
                     Exit Sub
                 End If
-                UtilityForms.ShowReply("select TOP 1 name  from [sys].[databases] where name like '%%' ORDER BY (name) ")
-                If UtilityForms.Qry_Result <> "" Then StrName = Replace(UtilityForms.Qry_Result, "[", "") + Replace(DbNamCom, "'", "''")
+                SqlScalar("select TOP 1 name  from [sys].[databases] where name like '%%' ORDER BY (name) ")
+                If ScalarResult <> "" Then StrName = Replace(ScalarResult, "[", "") + Replace(DbNamCom, "'", "''")
                 Restor_Qry = "Restore Database [] From  Disk='Dev-obp.win_" + My.Application.Info.DirectoryPath + "\.bak' WITH  REPLACE"
                 Restor_Qry = Restor_Qry + ", MOVE N'" + Replace(DbNamCom, "'", "''") + "' TO N'Dev-obp.win_" + My.Application.Info.DirectoryPath + "\" + StrName + ".MDF', MOVE N'" + StrName + "_Log'  TO  N'Dev-obp.win_\_Log.LDF'"
-                UtilityForms.ExecQuery(Restor_Qry)
+                SqlExecute(Restor_Qry)
             End If
             Save_DB_ConAs()
             Stat_Prog = True
@@ -270,7 +284,7 @@ Public Class WizrdCretDB
     Private Sub Dabase_Backup_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         Try
             UtilityForms.ViewList = False
-            UtilityForms.RegSetting.WriteInteger(UtilityForms.winame, UtilityForms.wipath, 0)
+            AppIni.WriteInteger(UtilityForms.winame, UtilityForms.wipath, 0)
             MainAqar.Close()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information Or MsgBoxStyle.MsgBoxRight, MainAqar.Text)
@@ -285,7 +299,7 @@ Public Class WizrdCretDB
     End Sub
     Private Sub WizrdCretDB_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         Try
-            ServerNamTx.Text = UtilityForms.DecryptText(UtilityForms.RegSetting.GetString(UtilityForms.baseReg, UtilityForms.lastserver, ""), "")
+            ServerNamTx.Text = Decrypt(AppIni.GetString(UtilityForms.baseReg, UtilityForms.lastserver, ""), "")
             Exmpl.Text = "مثال  :" + My.Computer.Name + "\"
             RB_WindowsAuth.Checked = True
         Catch ex As Exception
@@ -354,9 +368,9 @@ Public Class WizrdCretDB
                 Qry_Rsul = False
                 If Procss_Msg <> "" Then
                     If Procss_Msg.Contains("فشل") Then
-                        UtilityForms.ShowMsgL(Procss_Msg, False, False, My.Resources.Msg_Ok, Color.Green)
+                        ShowMessage(Procss_Msg, False, False, My.Resources.Msg_Ok, Color.Green)
                     Else
-                        UtilityForms.ShowMsgL(Procss_Msg, False, False, My.Resources.Msg_Err, Color.Red)
+                        ShowMessage(Procss_Msg, False, False, My.Resources.Msg_Err, Color.Red)
                     End If
                 End If
             End If
@@ -403,7 +417,7 @@ Public Class WizrdCretDB
                 If regKey Is Nothing Or ServerNamCB.Items.Count < 1 Then
 
                     DialogMsg.OK_Button.Text = "استعلام من الانترنت"
-                    UtilityForms.ShowMsgL("لم يتم اكتشاف اسم خادم SQL في جهازك " + vbNewLine + "سوف يتم نقلك الى موقع مساعد لاكتشاف خادم SQL في جهازك !", True, False, My.Resources.Msg_Info, Color.Blue)
+                    ShowMessage("لم يتم اكتشاف اسم خادم SQL في جهازك " + vbNewLine + "سوف يتم نقلك الى موقع مساعد لاكتشاف خادم SQL في جهازك !", True, False, My.Resources.Msg_Info, Color.Blue)
                     DialogMsg.OK_Button.Text = "اكتشاف"
                     Select Case DialogMsg.DialogResult
                         Case Windows.Forms.DialogResult.OK
@@ -446,12 +460,12 @@ Public Class WizrdCretDB
         End Try
     End Sub
     ''' <summary>
-    ''' Copies the entries already held by UtilityForms.DbList_CB; the server is not queried here.
+    ''' Copies the entries already held by ResultList; the server is not queried here.
     ''' </summary>
     Private Sub Chck_DB_auth()
         Try
             db_Com_Box.Items.Clear()
-            For Each rowitm In UtilityForms.DbList_CB.Items
+            For Each rowitm In ResultList.Items
                 db_Com_Box.Items.Add(rowitm)
             Next
         Catch ex As Exception
@@ -470,7 +484,7 @@ Public Class WizrdCretDB
     Private Sub Dasta_Open()
         ' Dots are removed from the whole combined path, not just from the name.
         Dim Pathdelet As String = Replace(UtilityForms.BakPath_1 + "\" + UtilityForms.BakPath_2 + "\" + UtilityForms.BakPath_3 + "\" + UtilityForms.BakPath_4, ".", "")
-        UtilityForms.OleConn.ConnectionString = UtilityForms.Master_OleConStr
+        Conn.ConnectionString = UtilityForms.Master_OleConStr
 
         ResltStrg_Qur = ClsExc_Sql.RunDml("Restore Database [" + CStr(UtilityForms.DbNameObj) + "] From  Disk='" + CStr(UtilityForms.DbNameObj), False)
 
@@ -487,7 +501,7 @@ Public Class WizrdCretDB
 
             ' Both front buttons do nothing until CheckBox_Type is ticked.
             If Not CheckBox_Type.Checked Then
-                UtilityForms.ShowMsgL("يجب تفعيل اضافه الاتصال اليدوى ", False, False, My.Resources.Msg_Info, Color.Blue)
+                ShowMessage("يجب تفعيل اضافه الاتصال اليدوى ", False, False, My.Resources.Msg_Info, Color.Blue)
                 Exit Sub
             Else
                 ' WaitForm runs Dasta_Open. ResltStrg_Qur must equal "Done" for the success
@@ -501,10 +515,10 @@ Public Class WizrdCretDB
                 Else
                     ' On success, upatch is set to True, and the last server and auth values are
                     ' cleared.
-                    UtilityForms.RegSetting.WriteBoolean(UtilityForms.core_url, UtilityForms.upatch, True)
-                    UtilityForms.RegSetting.WriteString(UtilityForms.baseReg, UtilityForms.lastserver, UtilityForms.EncryptText(Trim(""), ""))
-                    UtilityForms.RegSetting.WriteString(UtilityForms.core_url, UtilityForms.auth, "")
-                    UtilityForms.ShowMsgL("تم اضافه اتصال بقاعده البيانات بنجاح", False, False, My.Resources.Msg_Ok, Color.DarkGreen)
+                    AppIni.WriteBoolean(UtilityForms.core_url, UtilityForms.upatch, True)
+                    AppIni.WriteString(UtilityForms.baseReg, UtilityForms.lastserver, Encrypt(Trim(""), ""))
+                    AppIni.WriteString(UtilityForms.core_url, UtilityForms.auth, "")
+                    ShowMessage("تم اضافه اتصال بقاعده البيانات بنجاح", False, False, My.Resources.Msg_Ok, Color.DarkGreen)
                     Me.Close()
                 End If
             End If
@@ -516,7 +530,7 @@ Public Class WizrdCretDB
         Try
 
             If Not CheckBox_Type.Checked Then
-                UtilityForms.ShowMsgL("يجب تفعيل اضافه الاتصال اليدوى ", False, False, My.Resources.Msg_Info, Color.Blue)
+                ShowMessage("يجب تفعيل اضافه الاتصال اليدوى ", False, False, My.Resources.Msg_Info, Color.Blue)
                 Exit Sub
             Else
                 TLayoutP_Home.Visible = True
@@ -528,3 +542,37 @@ Public Class WizrdCretDB
         End Try
     End Sub
 End Class
+
+''' <summary>
+''' The wizard's own settings: the ini sections and keys it keeps the last server and sign-in in
+''' (each name's text is the name itself), and the values its steps hand on.
+''' </summary>
+Module UtilityForms
+    Public Const baseReg As String = "baseReg"
+    Public Const lastserver As String = "lastserver"
+    Public Const winsdo As String = "winsdo"
+    Public Const core_url As String = "core_url"
+    Public Const athr As String = "athr"
+    Public Const auth As String = "auth"
+    Public Const upatch As String = "upatch"
+    Public Const winame As String = "winame"
+    Public Const wipath As String = "wipath"
+    Public Master_ConAsn_Str As String = ""
+    Public Master_OleConStr As String = ""
+    Public DbNameObj As Object = ""
+    Public BakPath_1 As String = ""
+    Public BakPath_2 As String = ""
+    Public BakPath_3 As String = ""
+    Public BakPath_4 As String = ""
+    Public ViewList As Boolean
+
+    ''' <summary>Makes the program's key under HKEY_CURRENT_USER, which Timer2_Tick looks for.</summary>
+    Public Sub InitinReg(subKey As String)
+        Registry.CurrentUser.CreateSubKey("Dev-obp.win_" & If(subKey = "", "", "\" & subKey)).Close()
+    End Sub
+
+    ''' <summary>Writes the registry's pending changes out.</summary>
+    Public Sub RefreshReg()
+        Registry.CurrentUser.Flush()
+    End Sub
+End Module

@@ -145,6 +145,9 @@ Module Module2
     Public FormStartPos As System.Windows.Forms.FormStartPosition
     Public FormSize As System.Drawing.Size
     Public FormLocation As System.Drawing.Point
+    Public FormMethodName As String
+    Public RepSql As String
+    Public RepSubSql As String
     Public QrRobot As String '================== Qrcode Robot
     Public ResultList As New ListBox
     Public QrClearSymbols As String = " 20-30"
@@ -321,14 +324,14 @@ Module Module2
     Public Sub ShowBrowse(query As String, tableName As String, title As String)
 
         Try
-            CustBros.BrosDataSet.Bros.Rows.Clear()
+            CustBros.AEDataSet.Bros.Rows.Clear()
             CustBros.Serch_Tx.Text = ""
-            CustBros.Amaer.SelectCommand.Connection = Conn
-            CustBros.Amaer.SelectCommand.CommandText = query
-            CustBros.Amaer.Fill(CustBros.BrosDataSet.Bros)
+            CustBros.BrosDataTblA.SelectCommand.Connection = Conn
+            CustBros.BrosDataTblA.SelectCommand.CommandText = query
+            CustBros.BrosDataTblA.Fill(CustBros.AEDataSet.Bros)
             CustBros.TblNam.Text = tableName
             CustBros.Text = title
-            CustBros.LstBx_Cont.Text = "Count " & CustBros.BrosBindingSource.Count
+            CustBros.LstBx_Cont.Text = "Count " & CustBros.BrosDataBS.Count
             CustBros.ShowDialog()
 
         Catch ee As Exception    'operation aborted 
@@ -339,14 +342,14 @@ Module Module2
     Public Sub ShowBrowseMulti(query As String, tableName As String, title As String)
 
         Try
-            BrosMulti.BrosDataSet.Bros.Rows.Clear()
+            BrosMulti.BrosDS.Bros.Rows.Clear()
             BrosMulti.Serch_Tx.Text = ""
-            BrosMulti.Amaer.SelectCommand.Connection = Conn
-            BrosMulti.Amaer.SelectCommand.CommandText = query
-            BrosMulti.Amaer.Fill(BrosMulti.BrosDataSet.Bros)
+            BrosMulti.BrosTA.SelectCommand.Connection = Conn
+            BrosMulti.BrosTA.SelectCommand.CommandText = query
+            BrosMulti.BrosTA.Fill(BrosMulti.BrosDS.Bros)
             BrosMulti.TblNamTx.Text = tableName
             BrosMulti.Text = title
-            BrosMulti.LstBx_Cont.Text = "Count " & BrosMulti.BrosBindingSource.Count
+            BrosMulti.LstBx_Cont.Text = "Count " & BrosMulti.BrosBS.Count
             BrosMulti.ShowDialog()
         Catch ee As Exception    'operation aborted 
             MsgBox(ee.Message, MsgBoxStyle.Information + vbMsgBoxRight, MainAqar.Text)
@@ -1202,7 +1205,7 @@ stored = Decrypt(LocalIni.GetString("DBInfo", "DBPas", "KEY_END_DEFAULT"), "Dt")
             Dim count As Integer = AppIni.GetInteger("Printing", key, 0)
             If ToInt(count, 0) > 0 Then
 
-                result = "Select " & CStr(count) & " "
+                result = "TOP " & CStr(count) & " "
             Else
 
                 result = " "

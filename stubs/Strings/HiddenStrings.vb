@@ -62,6 +62,10 @@ Friend Module HiddenStrings
     Friend Function AtiToriRc(key As Integer) As String
         Return HiddenKey.AsText(key)
     End Function
+    ' Called as HiddenStrings.Tag(n) (ServcFil), since a bare Tag(n) would bind to the form's Tag.
+    Friend Function Tag(key As Integer) As String
+        Return HiddenKey.AsText(key)
+    End Function
 End Module
 
 ' Decoders called through a class name.
