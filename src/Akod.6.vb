@@ -130,7 +130,7 @@ Partial Public Class Akod
             Start_egar = Start_egarTx.Text
             End_egar = End_egarTx.Text
             Montelka = FormatNumber(ToDbl(MonteTx.Text), 0) + StrRes.StrTbl.GetStr(130172) + Currency1
-            Egar_date = wQfLa4c0Ec0Lf2Fd8H.NumberWords.ToWords(ToDbl(MonteTx.Text))
+            Egar_date = NumToWords(ToDbl(MonteTx.Text))
             PyWy = PyWyTx.Text
             aqartype = aqrTypTx.Text
             mostahkTamin = TaminTx.Text

@@ -2,7 +2,8 @@ Partial Public Class Akod
     Inherits System.Windows.Forms.Form
 
     Dim Error_Text As String
-    ' The multi-line notes box keeps Enter for a new line; the contract views' query end and the companions' list query.
+    ' CtrlTxt: the multi-line notes box keeps Enter for a new line. QryEnd: the end of the views' browse queries.
+    ' VEXTexts: the quote taken out of a companion before it goes into a SQL literal. DofatEgraat: the companions' list.
     Dim CtrlTxt As String = "NotsTx", QryEnd As String = "", VEXTexts As String = "'", DofatEgraat As String = "SELECT * FROM Customers"
     Private ReadOnly clsqry As New ClssQyery
 

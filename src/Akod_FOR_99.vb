@@ -16,9 +16,9 @@ Partial Public Class Akod
             AkdNoTx.Focus()
             SetComponents(False, True)
             ' The proposed number keeps the last number's text and replaces only the part
-            ' YnWIJPn8P91 picks out with that part plus one.
+            ' ExtractNumber picks out with that part plus one.
             AkdNoTx.Text = Replace(AkodNo, ExtractNumber(AkodNo), ToInt(ExtractNumber(AkodNo), 0) + 1)
-            ' When eY9I7cJPe3x is set, the property and owner come from the public fields the
+            ' When PresetAkod is set, the property and owner come from the public fields the
             ' caller filled; otherwise the property picker opens instead.
             If PresetAkod Then
                 PresetAkod = False

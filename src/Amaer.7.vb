@@ -151,10 +151,10 @@ Partial Public Class Amaer
     Private Sub RB_Mosafat_Click(ByVal sender As Object, ByVal e As EventArgs) Handles RB_Mosafat.Click
         Try
             ' The adapter command is set before ReportAmr runs, so the report uses it.
-            FrmRepV.CompanyAdapter.SelectCommand.CommandText = GetStr(140308) & Now.ToString(DateFmt) & GetStr(140366) & ToHijri(Now, DateFmt) & GetStr(311920) & WorkYear
+            FrmRepV.ComTA.SelectCommand.CommandText = GetStr(140308) & Now.ToString(DateFmt) & GetStr(140366) & ToHijri(Now, DateFmt) & GetStr(311920) & WorkYear
             Dim FlterTx As String = GetStr(312056) & WorkYear
 
-            ShowReport(GetStr(313796), 0, GetStr(2516), GetStr(313828), FlterTx, FrmRepV.ReportDataSet.Amaer, GetStr(141010), True, "", Nothing)
+            ShowReport(GetStr(313796), 0, GetStr(2516), GetStr(313828), FlterTx, FrmRepV.AqareDS.Amaer, GetStr(141010), True, "", Nothing)
 
         Catch ex As Exception
             ShowReportError(ex.Message)

@@ -101,7 +101,7 @@ Partial Class AppEmil
         '
         'TableLayoutPanel1
         '
-        Me.TableLayoutPanel1.BackColor = MainDb.VerGrColorF2
+        Me.TableLayoutPanel1.BackColor = WinBCol
         Me.TableLayoutPanel1.ColumnCount = 1
         Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
         Me.TableLayoutPanel1.Controls.Add(Me.ErrTx, 0, 7)
@@ -134,7 +134,7 @@ Partial Class AppEmil
         Me.ErrTx.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ErrTx.Dock = System.Windows.Forms.DockStyle.Fill
         Me.ErrTx.Font = New System.Drawing.Font("Calibri", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ErrTx.ForeColor = MainDb.VerGrColorE1
+        Me.ErrTx.ForeColor = NavFCol
         Me.ErrTx.Location = New System.Drawing.Point(3, 380)
         Me.ErrTx.Name = "ErrTx"
         Me.ErrTx.Size = New System.Drawing.Size(966, 20)
@@ -230,11 +230,11 @@ Partial Class AppEmil
         '
         Me.Button7.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Button7.BackColor = MainDb.VerGrColor13
+        Me.Button7.BackColor = NavBCol
         Me.Button7.FlatAppearance.BorderSize = 0
         Me.Button7.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Button7.Font = New System.Drawing.Font("Calibri", 8.0!, System.Drawing.FontStyle.Bold)
-        Me.Button7.ForeColor = MainDb.VerGrColorE1
+        Me.Button7.ForeColor = NavFCol
         Me.Button7.Image = CType(resources.GetObject("Button7.Image"), System.Drawing.Image)
         Me.Button7.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.Button7.Location = New System.Drawing.Point(945, -3)
@@ -249,11 +249,11 @@ Partial Class AppEmil
         '
         Me.Button8.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Button8.BackColor = MainDb.VerGrColor13
+        Me.Button8.BackColor = NavBCol
         Me.Button8.FlatAppearance.BorderSize = 0
         Me.Button8.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Button8.Font = New System.Drawing.Font("Calibri", 8.0!, System.Drawing.FontStyle.Bold)
-        Me.Button8.ForeColor = MainDb.VerGrColorE1
+        Me.Button8.ForeColor = NavFCol
         Me.Button8.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.Button8.Location = New System.Drawing.Point(849, -4)
         Me.Button8.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
@@ -319,11 +319,11 @@ Partial Class AppEmil
         '
         Me.Button4.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Button4.BackColor = MainDb.VerGrColor13
+        Me.Button4.BackColor = NavBCol
         Me.Button4.FlatAppearance.BorderSize = 0
         Me.Button4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Button4.Font = New System.Drawing.Font("Calibri", 8.0!, System.Drawing.FontStyle.Bold)
-        Me.Button4.ForeColor = MainDb.VerGrColorE1
+        Me.Button4.ForeColor = NavFCol
         Me.Button4.Image = CType(resources.GetObject("Button4.Image"), System.Drawing.Image)
         Me.Button4.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.Button4.Location = New System.Drawing.Point(946, -3)
@@ -338,11 +338,11 @@ Partial Class AppEmil
         '
         Me.Button5.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Button5.BackColor = MainDb.VerGrColor13
+        Me.Button5.BackColor = NavBCol
         Me.Button5.FlatAppearance.BorderSize = 0
         Me.Button5.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Button5.Font = New System.Drawing.Font("Calibri", 8.0!, System.Drawing.FontStyle.Bold)
-        Me.Button5.ForeColor = MainDb.VerGrColorE1
+        Me.Button5.ForeColor = NavFCol
         Me.Button5.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.Button5.Location = New System.Drawing.Point(850, -4)
         Me.Button5.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
@@ -421,11 +421,11 @@ Partial Class AppEmil
         '
         Me.Button3.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Button3.BackColor = MainDb.VerGrColor13
+        Me.Button3.BackColor = NavBCol
         Me.Button3.FlatAppearance.BorderSize = 0
         Me.Button3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Button3.Font = New System.Drawing.Font("Calibri", 8.0!, System.Drawing.FontStyle.Bold)
-        Me.Button3.ForeColor = MainDb.VerGrColorE1
+        Me.Button3.ForeColor = NavFCol
         Me.Button3.Image = CType(resources.GetObject("Button3.Image"), System.Drawing.Image)
         Me.Button3.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.Button3.Location = New System.Drawing.Point(945, -4)
@@ -440,11 +440,11 @@ Partial Class AppEmil
         '
         Me.Button2.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Button2.BackColor = MainDb.VerGrColor13
+        Me.Button2.BackColor = NavBCol
         Me.Button2.FlatAppearance.BorderSize = 0
         Me.Button2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Button2.Font = New System.Drawing.Font("Calibri", 8.0!, System.Drawing.FontStyle.Bold)
-        Me.Button2.ForeColor = MainDb.VerGrColorE1
+        Me.Button2.ForeColor = NavFCol
         Me.Button2.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.Button2.Location = New System.Drawing.Point(849, -5)
         Me.Button2.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
@@ -494,7 +494,7 @@ Partial Class AppEmil
         '
         'Panel_Tool
         '
-        Me.Panel_Tool.BackColor = MainDb.VerGrColor13
+        Me.Panel_Tool.BackColor = NavBCol
         Me.Panel_Tool.Controls.Add(Me.PicBox)
         Me.Panel_Tool.Controls.Add(Me.Button6)
         Me.Panel_Tool.Controls.Add(Me.FlowLayoutPanel1)
@@ -577,7 +577,7 @@ Partial Class AppEmil
         Me.Attach1.FlatAppearance.BorderSize = 0
         Me.Attach1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Attach1.Font = New System.Drawing.Font("Calibri", 8.0!, System.Drawing.FontStyle.Bold)
-        Me.Attach1.ForeColor = MainDb.VerGrColorE1
+        Me.Attach1.ForeColor = NavFCol
         Me.Attach1.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.Attach1.Location = New System.Drawing.Point(23, 5)
         Me.Attach1.Margin = New System.Windows.Forms.Padding(0)
@@ -640,7 +640,7 @@ Partial Class AppEmil
         Me.Attach2.FlatAppearance.BorderSize = 0
         Me.Attach2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Attach2.Font = New System.Drawing.Font("Calibri", 8.0!, System.Drawing.FontStyle.Bold)
-        Me.Attach2.ForeColor = MainDb.VerGrColorE1
+        Me.Attach2.ForeColor = NavFCol
         Me.Attach2.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.Attach2.Location = New System.Drawing.Point(23, 5)
         Me.Attach2.Margin = New System.Windows.Forms.Padding(0)
@@ -689,7 +689,7 @@ Partial Class AppEmil
         Me.Attach3.FlatAppearance.BorderSize = 0
         Me.Attach3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Attach3.Font = New System.Drawing.Font("Calibri", 8.0!, System.Drawing.FontStyle.Bold)
-        Me.Attach3.ForeColor = MainDb.VerGrColorE1
+        Me.Attach3.ForeColor = NavFCol
         Me.Attach3.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.Attach3.Location = New System.Drawing.Point(23, 5)
         Me.Attach3.Margin = New System.Windows.Forms.Padding(0)
@@ -738,7 +738,7 @@ Partial Class AppEmil
         Me.Attach4.FlatAppearance.BorderSize = 0
         Me.Attach4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Attach4.Font = New System.Drawing.Font("Calibri", 8.0!, System.Drawing.FontStyle.Bold)
-        Me.Attach4.ForeColor = MainDb.VerGrColorE1
+        Me.Attach4.ForeColor = NavFCol
         Me.Attach4.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.Attach4.Location = New System.Drawing.Point(23, 5)
         Me.Attach4.Margin = New System.Windows.Forms.Padding(0)
@@ -787,7 +787,7 @@ Partial Class AppEmil
         Me.Attach5.FlatAppearance.BorderSize = 0
         Me.Attach5.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Attach5.Font = New System.Drawing.Font("Calibri", 8.0!, System.Drawing.FontStyle.Bold)
-        Me.Attach5.ForeColor = MainDb.VerGrColorE1
+        Me.Attach5.ForeColor = NavFCol
         Me.Attach5.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.Attach5.Location = New System.Drawing.Point(23, 5)
         Me.Attach5.Margin = New System.Windows.Forms.Padding(0)
@@ -804,7 +804,7 @@ Partial Class AppEmil
         Me.Button1.FlatAppearance.BorderSize = 0
         Me.Button1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Button1.Font = New System.Drawing.Font("Calibri", 8.0!, System.Drawing.FontStyle.Bold)
-        Me.Button1.ForeColor = MainDb.VerGrColorE1
+        Me.Button1.ForeColor = NavFCol
         Me.Button1.Image = Global.ZenmeRix.My.Resources.Resources.Save1
         Me.Button1.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.Button1.ImeMode = System.Windows.Forms.ImeMode.NoControl
@@ -820,7 +820,7 @@ Partial Class AppEmil
         Me.btnSendSMS.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btnSendSMS.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnSendSMS.Font = New System.Drawing.Font("Calibri", 8.0!, System.Drawing.FontStyle.Bold)
-        Me.btnSendSMS.ForeColor = MainDb.VerGrColorE1
+        Me.btnSendSMS.ForeColor = NavFCol
         Me.btnSendSMS.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.btnSendSMS.Location = New System.Drawing.Point(790, 8)
         Me.btnSendSMS.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)

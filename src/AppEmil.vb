@@ -6,8 +6,8 @@ Imports System.Threading
 Imports System.Data.SqlClient
 Imports System.Net.Mail
 ''' <summary>
-''' This is the compose-and-send email control. Server settings, priority, body type and encoding
-''' are read from and written to the "EmailServ" section of MainDb.Ini.
+''' This is the compose-and-send email control. The account and encoding are kept in AppIni's
+''' "GMailSet" section (written by WizrdEmail, read by Module2.SendMail); priority and body type in "EmailServ".
 ''' </summary>
 Public Class AppEmil
     Dim FMsgError As String = ""
@@ -22,9 +22,9 @@ Public Class AppEmil
     ''' </summary>
     Sub Writeini()
         Try
-            MainDb.Ini.WriteString("EmailServ", "MsgPriority", MsgPriority.Text)
-            MainDb.Ini.WriteBoolean("EmailServ", "MsgBodyHtml", MsgBodyHtml.Checked)
-            MainDb.Ini.WriteInteger("EmailServ", "EncodingMsg", EncodingMsg.SelectedValue)
+            AppIni.WriteString("EmailServ", "MsgPriority", MsgPriority.Text)
+            AppIni.WriteBoolean("EmailServ", "MsgBodyHtml", MsgBodyHtml.Checked)
+            AppIni.WriteInteger("GMailSet", "Codpg", EncodingMsg.SelectedValue)
 
         Catch ex As Exception
             ErrTx.Text = ex.Message
@@ -107,17 +107,17 @@ Public Class AppEmil
             Encoding = EncodingMsg.SelectedValue
 
 
-            user = MainDb.Ini.GetString("EmailServ", "Email", "")
-            pass = MainDb.StringDecipher(MainDb.Ini.GetString("EmailServ", "Pass", ""), "")
-            Host = MainDb.Ini.GetString("EmailServ", "Host", "")
-            Port = MainDb.Ini.GetString("EmailServ", "Port", "")
+            user = AppIni.GetString("GMailSet", "Account", "")
+            pass = Decrypt(AppIni.GetString("GMailSet", "Pas", ""), "")
+            Host = AppIni.GetString("GMailSet", "smtp", "smtp.Gmail.Com")
+            Port = AppIni.GetString("GMailSet", "smtpport", "587")
             ' A stored integer becomes a Boolean here: 0 gives False and any other value gives
             ' True. If the key is missing, the default 1 gives True.
-            UnicodeSMS = MainDb.Ini.GetInteger("EmailServ", "EnableSsl", 1)
+            UnicodeSMS = AppIni.GetInteger("GMailSet", "SSLChekd", 1)
             ' A sender under 9 characters or a password under 5 opens the setup wizard, and
             ' nothing is sent.
             If user.Length < 9 Or pass.Length < 5 Then
-                MainDb.ShowTopMessage("لم يتم ضبط اعدادات ارسال الايميل", False, False, My.Resources.Resources.Warning, Color.Blue)
+                ShowMessage("لم يتم ضبط اعدادات ارسال الايميل", False, False, My.Resources.Resources.Warning, Color.Blue)
                 Dim frm As New WizrdEmail
                 frm.ShowDialog()
                 Exit Sub
@@ -127,7 +127,7 @@ Public Class AppEmil
             ' Clearing first hides the label. It also lets a second identical result raise
             ' TextChanged again, because assigning the same text raises no event.
             ErrTx.Text = ""
-            MainDb.IsSending = True
+            IsSending = True
             ' The sender reports only through FMsgError. That field is read once the wait dialog
             ' has closed.
             Using frm As New WaitForm(AddressOf SendEmliNoLimit)
@@ -139,7 +139,7 @@ Public Class AppEmil
 
 
             btnSendSMS.Enabled = True
-            MainDb.IsSending = False
+            IsSending = False
             PicBox.Visible = False
 
         Catch ex As System.Threading.ThreadStateException
@@ -148,25 +148,25 @@ Public Class AppEmil
     End Sub
     Private Sub AppEmil_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
-            Select Case MainDb.EmailMode
+            Select Case EmailMode
                 Case "ارسال الفنادق"
                     EmailTo.Text = ""
-                    TxtMsg.Text = MainDb.EmailBody
+                    TxtMsg.Text = EmailBody
                     SubjectMsg.Text = "حجز قاعة في فندقكم"
 
                 Case "رد الايميل"
-                    TxtMsg.Text = MainDb.EmailBody
+                    TxtMsg.Text = EmailBody
                     SubjectMsg.Text = ""
 
                 Case "ارسال القاعات"
                     EmailTo.Text = ""
-                    TxtMsg.Text = MainDb.EmailBody
+                    TxtMsg.Text = EmailBody
                     SubjectMsg.Text = ""
             End Select
             Timer2.Enabled = True
-            MsgPriority.Text = MainDb.Ini.GetString("EmailServ", "MsgPriority", "عادي")
+            MsgPriority.Text = AppIni.GetString("EmailServ", "MsgPriority", "عادي")
             ' A stored value of 0 leaves plain text selected; any other value selects HTML.
-            MsgBodyHtml.Checked = MainDb.Ini.GetInteger("EmailServ", "MsgBodyHtml", 0)
+            MsgBodyHtml.Checked = AppIni.GetInteger("EmailServ", "MsgBodyHtml", 0)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
@@ -358,7 +358,7 @@ Public Class AppEmil
             EncodingMsg.DataSource = SysZones
             EncodingMsg.DisplayMember = "DisplayName"
             EncodingMsg.ValueMember = "CodePage"
-            EncodingMsg.SelectedValue = MainDb.Ini.GetInteger("EmailServ", "EncodingMsg", 65001)
+            EncodingMsg.SelectedValue = AppIni.GetInteger("GMailSet", "Codpg", 65001)
             Timer2.Enabled = False
         Catch ex As Exception
             ErrTx.Text = ex.Message
@@ -371,7 +371,7 @@ Public Class AppEmil
     ''' </summary>
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Dim frm As New ListEmail
-        frm.RadioButton2.Text = "الايميلات"
+        frm.RadioButton2.Text = "البريد الالكتروني"
         If frm.ShowDialog = DialogResult.OK Then
             EmailTo.Text = EmailTo.Text & frm.AllContact
 
@@ -382,7 +382,7 @@ Public Class AppEmil
     ''' </summary>
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button5.Click
         Dim frm As New ListEmail
-        frm.RadioButton2.Text = "الايميلات"
+        frm.RadioButton2.Text = "البريد الالكتروني"
         If frm.ShowDialog = DialogResult.OK Then
             EmailCC.Text = EmailCC.Text & frm.AllContact
         End If
@@ -393,7 +393,7 @@ Public Class AppEmil
     ''' </summary>
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button8.Click
         Dim frm As New ListEmail
-        frm.RadioButton2.Text = "الايميلات"
+        frm.RadioButton2.Text = "البريد الالكتروني"
         If frm.ShowDialog = DialogResult.OK Then
             EmailBCC.Text = EmailBCC.Text & frm.AllContact
         End If

@@ -22,6 +22,7 @@ Public Class AqarOfer
         End Try
     End Sub
     Dim RefType As String
+    Dim Multqa, Buldq, ParamsSender, itsql As String
     ''' <summary>
     ''' Builds a field list where the category text itself is the separator between names, with
     ''' itsql spliced in and RefType last. For example, "ورش" gives "Amerورش" &amp; "AmerCountورش"…
@@ -169,50 +170,50 @@ Public Class AqarOfer
         Try
             ' The title's "شاشة اضافة" is swapped for ReportName and single quotes are doubled
             ' before going into the Like literal. datein is matched to today's date formatted with
-            ' Dateform.
-            FrmRepV.GetRptDataSet.SelectCommand.CommandText =
+            ' DateFmt.
+            FrmRepV.ReportTA.SelectCommand.CommandText =
                 "Select * from RptAqar WHERE ("" & Multqa & "" Like ""*"" +Multqa+""*"") and (datein=#" &
-                Now.ToString(Dateform) & "#) and (DateOut " &
-                DateBet(Now, Dateform) & ") and (Mnt_ID Like '" & Replace(Replace(FormTitle, "شاشة اضافة", ReportName), "'", "''") & "')" &
+                Now.ToString(DateFmt) & "#) and (DateOut " &
+                ToHijri(Now, DateFmt) & ") and (Mnt_ID Like '" & Replace(Replace(FormTitle, "شاشة اضافة", ReportName), "'", "''") & "')" &
                 itsql
 
             ' The caption reads e.g. "تقرير (ورش)" when aft is empty.
-            ReportParameters(""" & Multqa & """ & ReportName, 0, TitleNme,
-                             "تقرير (" & TitleNme & aft & ")",
-                             Multqa, dt, "DAqar", True, Buldq, Nothing)
+            ShowReport("تقرير (" & TitleNme & aft & ")", 0, dt.TableName,
+                             """ & Multqa & """ & ReportName,
+                             FrmRepV.ReportTA.SelectCommand.CommandText, dt, "DAqar", True, Buldq, Nothing)
         Catch ex As Exception
-            ShowError(ex.Message)
+            ShowReportError(ex.Message)
         End Try
     End Sub
 
     Private Sub BPrnt_Click(sender As Object, e As EventArgs) Handles BPrnt.Click
         Try
             If ParamsSender = "1" Then
-                Report("عمارة", "عمارة", FrmRepV.AqarDataSet.Amaer, "")
+                Report("عمارة", "عمارة", FrmRepV.AqareDS.Amaer, "")
             ElseIf ParamsSender = "2" Then
-                Report("شقة", "شقة", FrmRepV.AqarDataSet.Shaqaqe, "")
+                Report("شقة", "شقة", FrmRepV.AqareDS.Shaqaqe, "")
             ElseIf ParamsSender = "12" Then
-                Report("روم", "روم", FrmRepV.AqarDataSet.Room, "")
+                Report("روم", "روم", FrmRepV.AqareDS.Room, "")
             ElseIf ParamsSender = "11" Then
-                Report("محلات", "محلات", FrmRepV.AqarDataSet.Mahal, "")
+                Report("محلات", "محلات", FrmRepV.AqareDS.Mahal, "")
             ElseIf ParamsSender = "9" Then
-                Report("مراكز", "مراكز", FrmRepV.AqarDataSet.Mrakez, "")
+                Report("مراكز", "مراكز", FrmRepV.AqareDS.Mrakez, "")
             ElseIf ParamsSender = "10" Then
                 ' ReportName uses the button text while the title uses the GetText key; the two
                 ' differ only for this category.
-                Report("مرادفات", "مرازع", FrmRepV.AqarDataSet.Mard, "")
+                Report("مرادفات", "مرازع", FrmRepV.AqareDS.Mard, "")
             ElseIf ParamsSender = "3" Then
-                Report("فيلات", "فيلات", FrmRepV.AqarDataSet.Vailge, "")
+                Report("فيلات", "فيلات", FrmRepV.AqareDS.Vailge, "")
             ElseIf ParamsSender = "4" Then
-                Report("استراحات", "استراحات", FrmRepV.AqarDataSet.Estrha, "")
+                Report("استراحات", "استراحات", FrmRepV.AqareDS.Estrha, "")
             ElseIf ParamsSender = "5" Then
-                Report("مزرعة", "مزرعة", FrmRepV.AqarDataSet.Mathra, "")
+                Report("مزرعة", "مزرعة", FrmRepV.AqareDS.Mathra, "")
             ElseIf ParamsSender = "6" Then
-                Report("اراضى", "اراضى", FrmRepV.AqarDataSet.Arady, "")
+                Report("اراضى", "اراضى", FrmRepV.AqareDS.Arady, "")
             ElseIf ParamsSender = "7" Then
-                Report("ورش", "ورش", FrmRepV.AqarDataSet.Warsh, "")
+                Report("ورش", "ورش", FrmRepV.AqareDS.Warsh, "")
             ElseIf ParamsSender = "8" Then
-                Report("مخازن ومستودعات", "مخازن ومستودعات", FrmRepV.AqarDataSet.Mostodat, "")
+                Report("مخازن ومستودعات", "مخازن ومستودعات", FrmRepV.AqareDS.Mostodat, "")
             Else
                 Beep()
             End If

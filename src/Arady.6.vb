@@ -75,11 +75,11 @@ Partial Public Class Arady
 
     Private Sub RB_Mosafat_Click(sender As Object, e As EventArgs) Handles RB_Mosafat.Click
         Try
-            FrmRepV.CompanyAdapter.SelectCommand.CommandText = SqlString(140308) + Now.ToString(DateFmt) + SqlString(140366) + ToHijri(Now, DateFmt) + SqlString(187024) + CStr(WorkYear)
+            FrmRepV.ComTA.SelectCommand.CommandText = SqlString(140308) + Now.ToString(DateFmt) + SqlString(140366) + ToHijri(Now, DateFmt) + SqlString(187024) + CStr(WorkYear)
 
             Dim MSTAGR As String = SqlString(187160) + CStr(WorkYear)
 
-            ShowReport(SqlString(187788), CStr(0), SqlString(272), SqlString(187820), MSTAGR, FrmRepV.ReportDataSet.Arady,
+            ShowReport(SqlString(187788), CStr(0), SqlString(272), SqlString(187820), MSTAGR, FrmRepV.AqareDS.Arady,
                                             SqlString(141010), True, "", Nothing)
 
         Catch ex As Exception

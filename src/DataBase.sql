@@ -13,7 +13,10 @@ CREATE TABLE [Album] (
     [SubSernum] INT,
     [NamFile] TEXT,
     [PicFile] TEXT,
-    [ID] INTEGER PRIMARY KEY AUTOINCREMENT
+    [ID] INTEGER PRIMARY KEY AUTOINCREMENT,
+    [ImgNo] TEXT,
+    [Typ] TEXT,
+    [AqarID] INT
 );
 CREATE TABLE [Amaer] (
     [AqarID] INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -95,7 +98,41 @@ CREATE TABLE [Amaer] (
     [IdBaiaa] TEXT,
     [ID_AQAR] INT,
     [Del] TEXT,
-    [ListNo] TEXT
+    [ListNo] TEXT,
+    [AqarNameA] TEXT,
+    [MalkNameA] TEXT,
+    [PricEgar] DECIMAL(18,4),
+    [Adres] TEXT,
+    [CityName] TEXT,
+    [Country] TEXT,
+    [amarName] TEXT,
+    [MalkName] TEXT,
+    [AqarPricm] DECIMAL(18,4),
+    [WKDAK] TEXT,
+    [RakmMelkiatAr] TEXT,
+    [RakmTot] TEXT,
+    [RakmSt3] TEXT,
+    [RakmSf] TEXT,
+    [AqarGhrdt] TEXT,
+    [رقم_المالك] TEXT,
+    [المالك] TEXT,
+    [العقار] TEXT,
+    [اسم_المالك] TEXT,
+    [الرقم] TEXT,
+    [صندوق_بريد] TEXT,
+    [تلفون_عمل] TEXT,
+    [تلفون_محمول] TEXT,
+    [المساحة] TEXT,
+    [بطاقة] TEXT,
+    [تاريخ_انتهاء_الهوية] TEXT,
+    [تاريخ_اصدار_الهوية] TEXT,
+    [رقم_الهوية] TEXT,
+    [ملاحظات] TEXT,
+    [مصادر_اخرى] BIT,
+    [موقع_التسليم] TEXT,
+    [عنوان] TEXT,
+    [مدينة_دولة] TEXT,
+    [غرض_التكليف] TEXT
 );
 CREATE TABLE [Arady] (
     [AqarID] INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -165,7 +202,20 @@ CREATE TABLE [Arady] (
     [AqarLock] TEXT,
     [AmountNum] INT,
     [AmountLetter] DECIMAL(18,4),
-    [NumberV] TEXT
+    [NumberV] TEXT,
+    [idardy] TEXT,
+    [codeAqar] TEXT,
+    [NamAqar] TEXT,
+    [MalkName] TEXT,
+    [priceeegar] DECIMAL(18,4),
+    [Price] DECIMAL(18,4),
+    [msaha] TEXT,
+    [azqa] TEXT,
+    [sharqtol] TEXT,
+    [gharbtol] TEXT,
+    [kharaba] TEXT,
+    [ma] TEXT,
+    [aasfalt] TEXT
 );
 CREATE TABLE [Branch] (
     [ID] INT,
@@ -218,7 +268,25 @@ CREATE TABLE [Cities] (
     [City] TEXT,
     [namC] TEXT,
     [namB] TEXT,
-    [Country_Kod] INT
+    [Country_Kod] INT,
+    [City_Name] TEXT,
+    [Code] TEXT,
+    [City_Str] TEXT,
+    [Tel_Code] TEXT,
+    [Money_Name] TEXT,
+    [CountrY_ID] INT,
+    [District] TEXT,
+    [KhTar_Add] TEXT,
+    [CityName] TEXT,
+    [Kafel] TEXT,
+    [NAM] TEXT,
+    [Emlak] TEXT,
+    [Name] TEXT,
+    [NameA] TEXT,
+    [GrMoasas] TEXT,
+    [Mk] TEXT,
+    [Descs] TEXT,
+    [الاسم] TEXT
 );
 CREATE TABLE [Countries] (
     [ID] INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -227,7 +295,29 @@ CREATE TABLE [Countries] (
     [Nation] TEXT,
     [Name] TEXT,
     [namC] TEXT,
-    [Country_Kod] INT
+    [Country_Kod] INT,
+    [City_Name] TEXT,
+    [Code] TEXT,
+    [City_Str] TEXT,
+    [City] TEXT,
+    [AName] TEXT,
+    [Tel_Code] TEXT,
+    [CountrY_NamE] TEXT,
+    [Money_Name] TEXT,
+    [CountrY_ID] INT,
+    [District] TEXT,
+    [KhTar_Add] TEXT,
+    [CountryName] TEXT,
+    [Kafel] TEXT,
+    [Nationality] TEXT,
+    [NAM] TEXT,
+    [Emlak] TEXT,
+    [NameA] TEXT,
+    [GrMoasas] TEXT,
+    [Mk] TEXT,
+    [Descs] TEXT,
+    [FrgName] TEXT,
+    [الاسم] TEXT
 );
 CREATE TABLE [Customers] (
     [AmelID] INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -381,11 +471,29 @@ CREATE TABLE [Dofat] (
     [Canced] TEXT,
     [Cus1ID] INT,
     [Type] TEXT,
-    [ID] INT
+    [ID] INT,
+    [CanceldDate] DATETIME
 );
 CREATE TABLE [DofatTble] (
     [ID] INTEGER PRIMARY KEY AUTOINCREMENT,
-    [DofatID] INT
+    [DofatID] INT,
+    [DofatNo] INT,
+    [Monte] DECIMAL(18,4),
+    [DatMnTx] TEXT,
+    [DatToTx] TEXT,
+    [SandNo] TEXT,
+    [Wsf] TEXT,
+    [Msdd] BIT,
+    [VatTax] DECIMAL(18,4),
+    [MontNonVat] DECIMAL(18,4),
+    [TblID] INT,
+    [DatMn] DATETIME,
+    [SandID] INT,
+    [DatTo] DATETIME,
+    [Emil] INT,
+    [Smss] INT,
+    [Srch] TEXT,
+    [BillNo] TEXT
 );
 CREATE TABLE [Eshar] (
     [EsharID] INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -500,7 +608,11 @@ CREATE TABLE [Estrha] (
     [City_Id] INT,
     [Agar] TEXT,
     [CDate] DATETIME,
-    [NumberV] TEXT
+    [NumberV] TEXT,
+    [AqarNam] TEXT,
+    [MalkNam] TEXT,
+    [PricEgar] DECIMAL(18,4),
+    [RomAdd] TEXT
 );
 CREATE TABLE [Mahal] (
     [AqarID] INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -545,7 +657,11 @@ CREATE TABLE [Mahal] (
     [SomPrice] DECIMAL(18,4),
     [ChTakif] TEXT,
     [Akd] TEXT,
-    [CustId] INT
+    [CustId] INT,
+    [IqarID] INT,
+    [IqarNo] TEXT,
+    [MalkNam] TEXT,
+    [PricEgar] DECIMAL(18,4)
 );
 CREATE TABLE [Malak] (
     [MalkID] INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -625,7 +741,9 @@ CREATE TABLE [Malak] (
     [DoUpdate] DATETIME,
     [BarCode] INT,
     [Malak_Kod] INT,
-    [Malak_Onoa] TEXT
+    [Malak_Onoa] TEXT,
+    [Code] TEXT,
+    [idmalk] TEXT
 );
 CREATE TABLE [Mard] (
     [AqarID] INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -675,7 +793,9 @@ CREATE TABLE [Mard] (
     [Moa] TEXT,
     [Dayen] TEXT,
     [Laf] TEXT,
-    [MDesc] TEXT
+    [MDesc] TEXT,
+    [MalkNam] TEXT,
+    [PricEgar] DECIMAL(18,4)
 );
 CREATE TABLE [Mathra] (
     [AqarID] INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -733,7 +853,9 @@ CREATE TABLE [Mathra] (
     [الايجاربشكل_نسبه] TEXT,
     [نسبه_الايجار] TEXT,
     [مره_لكل_فترة] TEXT,
-    [رقم_التسلسل] TEXT
+    [رقم_التسلسل] TEXT,
+    [MalkName] TEXT,
+    [PricEgar] DECIMAL(18,4)
 );
 CREATE TABLE [Mkhatat] (
     [BranchID] INT,
@@ -816,7 +938,9 @@ CREATE TABLE [Mostodat] (
     [SomEgar] TEXT,
     [Malk] TEXT,
     [Ageg] TEXT,
-    [Agod] TEXT
+    [Agod] TEXT,
+    [MostNam] TEXT,
+    [Fatermob] TEXT
 );
 CREATE TABLE [Motakhrat] (
     [ID] INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -929,7 +1053,23 @@ CREATE TABLE [Mrakez] (
     [Aqar_ID] INT,
     [Akd_No] TEXT,
     [Using_Mokarar] TEXT,
-    [Mrakez] TEXT
+    [Mrakez] TEXT,
+    [IDAqar] TEXT,
+    [AmarNam] TEXT,
+    [AmarNo] TEXT,
+    [MalkNam] TEXT,
+    [Dowr3] TEXT,
+    [Dowr2] TEXT,
+    [Dowr1] TEXT,
+    [Qota] TEXT,
+    [TashtebAmmar] TEXT,
+    [MosahEmlak] TEXT,
+    [GrdEmlak] TEXT,
+    [Loction] TEXT,
+    [City] TEXT,
+    [Country] TEXT,
+    [AqarNam] TEXT,
+    [PricEgar] DECIMAL(18,4)
 );
 CREATE TABLE [Nashat] (
     [ID] INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -1030,7 +1170,17 @@ CREATE TABLE [Room] (
     [AmelNo] TEXT,
     [AmelNamA] TEXT,
     [AqarNam] TEXT,
-    [CustId] INT
+    [CustId] INT,
+    [idrom] TEXT,
+    [malknam] TEXT,
+    [prica] DECIMAL(18,4),
+    [iegar] TEXT,
+    [takhtib] TEXT,
+    [asaspasr] TEXT,
+    [tabaqa] TEXT,
+    [deacount] TEXT,
+    [gaz] TEXT,
+    [matbakh] TEXT
 );
 CREATE TABLE [Servc_Fil] (
     [BranchID] INT,
@@ -1098,7 +1248,35 @@ CREATE TABLE [Shaqaqe] (
     [YrCode] INT,
     [Shaqa_ID] INT,
     [Company_ID] INT,
-    [SakKerok] INT
+    [SakKerok] INT,
+    [نوع_التسجيل] TEXT,
+    [نوع_الملحق] DECIMAL(18,4),
+    [عدد_الملحق] BIT,
+    [عداد_الملحقات] DECIMAL(18,4),
+    [مغاسل] DECIMAL(18,4),
+    [مطبخ] DECIMAL(18,4),
+    [حمامات] DECIMAL(18,4),
+    [شرفات] DECIMAL(18,4),
+    [معيشة] DECIMAL(18,4),
+    [غرف_النوم] DECIMAL(18,4),
+    [غاز] BIT,
+    [حالة_العقار] TEXT,
+    [نوع_التشطيب] TEXT,
+    [الضريبة] TEXT,
+    [سعر_الشراء] TEXT,
+    [واجهة_العمارة] TEXT,
+    [واجهات_إضافية] TEXT,
+    [ملاحظات] TEXT,
+    [السعر_المطلوب] TEXT,
+    [تكييف] BIT,
+    [المساحة] TEXT,
+    [العقار] TEXT,
+    [مؤجرة] BIT,
+    [مهندس] TEXT,
+    [العمارة] TEXT,
+    [العقد] TEXT,
+    [PricE] DECIMAL(18,4),
+    [PricS] DECIMAL(18,4)
 );
 CREATE TABLE [Shrot] (
     [BranchID] INT,
@@ -1108,7 +1286,9 @@ CREATE TABLE [Shrot] (
     [Arg] TEXT,
     [Nme] TEXT,
     [Bayan] TEXT,
-    [ID] INTEGER PRIMARY KEY AUTOINCREMENT
+    [ID] INTEGER PRIMARY KEY AUTOINCREMENT,
+    [ShrotNo] TEXT,
+    [Typ] TEXT
 );
 CREATE TABLE [Snd_Kabd] (
     [SandID] INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -1145,7 +1325,24 @@ CREATE TABLE [Snd_Kabd] (
     [PersonNamA] TEXT,
     [ID] INT,
     [Moqabl] TEXT,
-    [MontLabl] DECIMAL(18,4)
+    [MontLabl] DECIMAL(18,4),
+    [Sand_No] TEXT,
+    [ReiptDat] DATETIME,
+    [PayMtNum] TEXT,
+    [PayCheqDat] DATETIME,
+    [SheqDatTx] TEXT,
+    [PayDsc] TEXT,
+    [AKDDsc] TEXT,
+    [AmelNameA] TEXT,
+    [MalkNameA] TEXT,
+    [AqarNameA] TEXT,
+    [Noted] TEXT,
+    [Bnk1] TEXT,
+    [MountPy] DECIMAL(18,4),
+    [ID_On] TEXT,
+    [Type] TEXT,
+    [Dofat_ID_Multi] TEXT,
+    [Aqar_ID_Multi] TEXT
 );
 CREATE TABLE [Snd_Sarf] (
     [SandID] INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -1189,11 +1386,22 @@ CREATE TABLE [Snd_Sarf] (
     [PwsntID] INT,
     [Snd_FirstRe] TEXT,
     [Snd_Rkm] TEXT,
-    [Yer] TEXT
+    [Yer] TEXT,
+    [No] TEXT,
+    [Moassa_Broas2] TEXT,
+    [Moqabl] TEXT,
+    [qtaah] TEXT,
+    [qtaat] TEXT,
+    [Mblg] DECIMAL(18,4),
+    [TypMdat] TEXT,
+    [SheqDatTx] TEXT,
+    [Banks] TEXT,
+    [med] TEXT
 );
 CREATE TABLE [Syana] (
     [BranchID] INT,
-    [ID] INTEGER PRIMARY KEY AUTOINCREMENT
+    [ID] INTEGER PRIMARY KEY AUTOINCREMENT,
+    [Name] TEXT
 );
 CREATE TABLE [User_Pw] (
     [UserID] INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -1295,7 +1503,12 @@ CREATE TABLE [Vailge] (
     [Employeid] INT,
     [ID] INT,
     [alaaServiceNam] TEXT,
-    [slaMahls] TEXT
+    [slaMahls] TEXT,
+    [AqarNam] TEXT,
+    [MalkNam] TEXT,
+    [PricEgar] DECIMAL(18,4),
+    [CarStop] TEXT,
+    [Masad] TEXT
 );
 CREATE TABLE [Warsh] (
     [AqarID] INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -1338,7 +1551,9 @@ CREATE TABLE [Warsh] (
     [AmelNo] TEXT,
     [AmelNamA] TEXT,
     [AqarDId] INT,
-    [WarshId] INT
+    [WarshId] INT,
+    [MalkNam] TEXT,
+    [PricEgar] DECIMAL(18,4)
 );
 CREATE TABLE [Bros] (
     [MalkID] INT,
@@ -1348,7 +1563,10 @@ CREATE TABLE [Bros] (
     [Serch] TEXT,
     [BrosID] INTEGER PRIMARY KEY AUTOINCREMENT,
     [EgarPric] DECIMAL(18,4),
-    [VatTax] DECIMAL(18,4)
+    [VatTax] DECIMAL(18,4),
+    [Type] TEXT,
+    [ShortGroub] TEXT,
+    [ID] INT
 );
 CREATE TABLE [Company] (
     [Vat] DECIMAL(18,4),
@@ -1458,7 +1676,10 @@ CREATE TABLE [Company] (
     [Txt_23] TEXT,
     [Txt_24] TEXT,
     [Txt_25] TEXT,
-    [Txt_26] TEXT
+    [Txt_26] TEXT,
+    [ImgHeader] BLOB,
+    [ImgFooter] BLOB,
+    [ImgQR] BLOB
 );
 CREATE TABLE [CanclCustmer] (
     [AqarID] INT,
@@ -1543,7 +1764,12 @@ CREATE TABLE [Bank] (
     [Description] TEXT,
     [Bnk_ID] INT,
     [Bnk_Bank] TEXT,
-    [Name] TEXT
+    [Name] TEXT,
+    [Money_Name] TEXT,
+    [NAM] TEXT,
+    [Bank_T] TEXT,
+    [NamA] TEXT,
+    [BankName] TEXT
 );
 CREATE TABLE [Mydany] (
     [ID] INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -1577,7 +1803,8 @@ CREATE TABLE [ActionsMv] (
     [UserID] INT,
     [ActDate] DATETIME,
     [FrmNam] TEXT,
-    [DoName] TEXT
+    [DoName] TEXT,
+    [DataTxt] TEXT
 );
 CREATE TABLE [Akds] (
     [id] INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -1673,7 +1900,18 @@ CREATE TABLE [AqarEsharView] (
     [Malk] TEXT,
     [ModdaTx] TEXT,
     [Ekd_NO] TEXT,
-    [Ekd_Typ] TEXT
+    [Ekd_Typ] TEXT,
+    [Date] TEXT,
+    [Amel_No] TEXT,
+    [AmelNam] TEXT,
+    [Malk_No] TEXT,
+    [MalkNam] TEXT,
+    [Aqar_No] TEXT,
+    [Eshar_Typ] TEXT,
+    [Aqar_Earn] TEXT,
+    [EsharMon] TEXT,
+    [Ekd_Ref] TEXT,
+    [Ekd_period] TEXT
 );
 CREATE TABLE [Aqarmas] (
     [property1] TEXT,
@@ -1796,10 +2034,28 @@ CREATE TABLE [D002Mahal] (
     [Domain] TEXT
 );
 CREATE TABLE [DofatEgr] (
-    [JoBno] TEXT
+    [JoBno] TEXT,
+    [Aqar_IDDE] INT
 );
 CREATE TABLE [DofatTbles] (
-    [DofatID] INT
+    [TblID] INTEGER PRIMARY KEY AUTOINCREMENT,
+    [DofatID] INT,
+    [DofatNo] INT,
+    [DatMn] DATETIME,
+    [DatTo] DATETIME,
+    [DatMnTx] TEXT,
+    [DatToTx] TEXT,
+    [Wsf] TEXT,
+    [MontNonVat] DECIMAL(18,4),
+    [VatTax] DECIMAL(18,4),
+    [Monte] DECIMAL(18,4),
+    [Msdd] BIT,
+    [SandID] INT,
+    [SandNo] TEXT,
+    [BillNo] TEXT,
+    [Emil] INT,
+    [Smss] INT,
+    [Srch] TEXT
 );
 CREATE TABLE [EG_Egazat] (
     [EgarID] INT,
@@ -1920,7 +2176,14 @@ CREATE TABLE [Hop_Rd] (
     [HopTabl] TEXT
 );
 CREATE TABLE [ImportPhoto] (
-    [ID] INTEGER PRIMARY KEY AUTOINCREMENT
+    [RowID] INT,
+    [MalkID] INT,
+    [UserID] INT,
+    [BranchID] INT,
+    [DateRegister] INT,
+    [RowNo] INT,
+    [Photo] TEXT,
+    [TablNam] TEXT
 );
 CREATE TABLE [InvVaues] (
     [Aqar_Name] TEXT
@@ -2179,7 +2442,21 @@ CREATE TABLE [VillShapeWrsh] (
     [NumberV] TEXT
 );
 CREATE TABLE [vw_dofat] (
-    [ID] INTEGER PRIMARY KEY AUTOINCREMENT
+    [ID] INTEGER PRIMARY KEY AUTOINCREMENT,
+    [Amar] TEXT,
+    [Shaqaq] TEXT,
+    [Grf] TEXT,
+    [Mahal] TEXT,
+    [MardName] TEXT,
+    [Villname] TEXT,
+    [rent_name] TEXT,
+    [ShowningType] TEXT,
+    [lisences_type] TEXT,
+    [admin_name] TEXT,
+    [form_typ] TEXT,
+    [Mrakez] TEXT,
+    [form_master_name] TEXT,
+    [AkrarIradaSup] TEXT
 );
 CREATE TABLE [vw_wodat] (
     [rent_id] INT,
@@ -2203,6 +2480,14 @@ CREATE TABLE [ZenmeRix_TfkytEgar] (
 
 -- The stored procedures that the program executes (EXEC name arg, arg, ...). Each body is run with the
 -- arguments bound, in order, to the parameters that Params lists.
+CREATE TABLE [userActivity] (
+    [nem_do_3] TEXT,
+    [nem_do_4] TEXT,
+    [Date_do] TEXT,
+    [Name_Form_do] TEXT,
+    [ckqyRtbaEjar] TEXT,
+    [Katag] TEXT
+);
 CREATE TABLE [SysProcedures] (
     [Name] TEXT PRIMARY KEY,
     [Params] TEXT,
@@ -2220,6 +2505,6 @@ INSERT INTO [SysProcedures] ([Name], [Params], [Body]) VALUES ('Coa_NewShkNO', '
 INSERT INTO [SysProcedures] ([Name], [Params], [Body]) VALUES ('CoOwner35_GetRowById', '@DofatID', 'SELECT [AmelID] AS [intgr], [AmelNo] AS [Cust_No], [AmelNamA] AS [CusANam], [MalkID] AS [BrosID], [MalkNo] AS [Bros_No], [MalkNamA] AS [BrosANam], [AqarID] AS [Prop_No], [AqarNo] AS [PrpNo], [AqarNamA] AS [PrpBrosANam], [Typ] AS [TypID] FROM [Dofat] WHERE [DofatID] = @DofatID');
 
 -- The first account. Usrs keeps the password as GMD5 (lower-case hex MD5) of "admin"; User_Pw as typed.
-INSERT INTO [Usrs] ([UserID], [UserCod], [InvTemp_Sh], [UsrNam], [Passw], [BrNchCode], [PersonNam], [PermissionTx], [NoActive]) VALUES (1, 1, 1, 'admin', '21232f297a57a5a743894a0e4a801fc3', '', 'admin', 'HOME:1,CALL:1,MAPB:1', 0);
-INSERT INTO [User_Pw] ([UserID], [UserNam], [UserName], [Code], [UserCod], [PassWrd], [PersonNamA], [Permission], [NoActive], [ErrLogin]) VALUES (1, 'admin', 'admin', 1, 1, 'admin', 'admin', 'HOME:1,CALL:1,MAPB:1', 0, 0);
+INSERT INTO [Usrs] ([UserID], [UserCod], [InvTemp_Sh], [UsrNam], [Passw], [BrNchCode], [PersonNam], [PermissionTx], [NoActive]) VALUES (1, 1, 1, 'admin', '21232f297a57a5a743894a0e4a801fc3', '', 'admin', 'HOME:1,CALL:1,MAPB:1,0000,0001,0002,1,4,1033,1041,1056,1087,1094,112,113,114,115,116,117,118,120,122,123,125,1848,1849,1850,1851,1852,1853,1PrntCustAmawl,3,4,51,52,53,531,532,533,534,535,536,54,55,56,98,Add,Akd,Akod,BDelt,BEdt,BFind,BNew,BPrnt,BackClose,Branchs,CoD,CoI,CoN,CoU,Customers,Delete,Delt,EOkh,Edit,EmailApp,Eshar,FileMang,Find,ImportExl,MKHATAT_ATTACH,MKHATAT_DELETE,MKHATAT_EDIT,MKHATAT_FIND,MKHATAT_NEW,MKHATAT_OPEN,MKHATAT_PRINT,Malak,MalakDel,MalakEdit,MalakNew,MalakPrint,MalakSearch,MapsSho,Mkhatat,MnAq_Amaer,MnAq_Arady,MnAq_Estrha,MnAq_Graf,MnAq_Mahlat,MnAq_Mard,MnAq_Markaz,MnAq_Mathra,MnAq_Mstoda,MnAq_Shaqq,MnAq_Villa,MnAq_Warsh,New,OhOk,Prnt,ReqAqar,SandK,Sandr,Sms,Srch,Syana,SysOP,TGdadAqar,TGdaddirct,USERS''EDIT,USERS''LIST,UserPro,View,ViowRowLbl,صناديق الزوار', 0);
+INSERT INTO [User_Pw] ([UserID], [UserNam], [UserName], [Code], [UserCod], [PassWrd], [PersonNamA], [Permission], [NoActive], [ErrLogin]) VALUES (1, 'admin', 'admin', 1, 1, 'admin', 'admin', 'HOME:1,CALL:1,MAPB:1,0000,0001,0002,1,4,1033,1041,1056,1087,1094,112,113,114,115,116,117,118,120,122,123,125,1848,1849,1850,1851,1852,1853,1PrntCustAmawl,3,4,51,52,53,531,532,533,534,535,536,54,55,56,98,Add,Akd,Akod,BDelt,BEdt,BFind,BNew,BPrnt,BackClose,Branchs,CoD,CoI,CoN,CoU,Customers,Delete,Delt,EOkh,Edit,EmailApp,Eshar,FileMang,Find,ImportExl,MKHATAT_ATTACH,MKHATAT_DELETE,MKHATAT_EDIT,MKHATAT_FIND,MKHATAT_NEW,MKHATAT_OPEN,MKHATAT_PRINT,Malak,MalakDel,MalakEdit,MalakNew,MalakPrint,MalakSearch,MapsSho,Mkhatat,MnAq_Amaer,MnAq_Arady,MnAq_Estrha,MnAq_Graf,MnAq_Mahlat,MnAq_Mard,MnAq_Markaz,MnAq_Mathra,MnAq_Mstoda,MnAq_Shaqq,MnAq_Villa,MnAq_Warsh,New,OhOk,Prnt,ReqAqar,SandK,Sandr,Sms,Srch,Syana,SysOP,TGdadAqar,TGdaddirct,USERS''EDIT,USERS''LIST,UserPro,View,ViowRowLbl,صناديق الزوار', 0, 0);
 INSERT INTO [Branch] ([Branch_ID], [ID], [Brnch_No], [Brnch_BosNam]) VALUES (1, 1, '1', 'admin');

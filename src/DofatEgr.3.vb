@@ -11,21 +11,21 @@ Partial Public Class DofatEgr
         Try
             ' Close does not leave this method, so the remaining lines still run on the closing
             ' form.
-            If Not Class1.UserTypeID.Contains("4") Then
+            If Not SettForm.SignAqar.Contains("4") Then
                 Me.Close()
             End If
-            If Class1.UserTypeID.Contains("3") Then
+            If SettForm.SignAqar.Contains("3") Then
                 SpltDofat.Enabled = DataEnbld
             End If
             ' Contains looks for the exact text "1,4", not for either digit, so a value of "4"
             ' alone leaves these buttons as they are.
-            If Class1.UserTypeID.Contains("1,4") Then
+            If SettForm.SignAqar.Contains("1,4") Then
                 BEdt.Enabled = BtnEnbld
             End If
-            If Class1.UserTypeID.Contains("1,4") Then
+            If SettForm.SignAqar.Contains("1,4") Then
                 BDelt.Enabled = BtnEnbld
             End If
-            If Class1.UserTypeID.Contains("1,4") Then
+            If SettForm.SignAqar.Contains("1,4") Then
                 BPrnt.Enabled = BtnEnbld
             End If
             BSav.Enabled = DataEnbld
@@ -37,11 +37,11 @@ Partial Public Class DofatEgr
             End_egarTx.Visible = BtnEnbld
             ' This reads BSav.Enabled, so it must stay after the line that sets it from DataEnbld.
             If BSav.Enabled = True Then
-                BExt.Text = "خـــروج"
-                EgarDofatBS.Sort = ""
-            Else
                 BExt.Text = "إلغـــاء"
-                EgarDofatBS.Sort = "NOTname"
+                DofatTbleBS.Sort = ""
+            Else
+                BExt.Text = "خـــروج"
+                DofatTbleBS.Sort = "DofatNo"
             End If
             DofatTbleDGV.AllowUserToAddRows = DataEnbld
             DofatTbleDGV.AllowUserToDeleteRows = DataEnbld
@@ -49,8 +49,8 @@ Partial Public Class DofatEgr
                 ' Moving to 1 and back to 0 raises a position change even if the current row was
                 ' already 0. With fewer than two rows, the position is clamped and does not
                 ' change.
-                EgarDofatBS.Position = 1
-                EgarDofatBS.Position = 0
+                DofatTbleBS.Position = 1
+                DofatTbleBS.Position = 0
             End If
             If PanelEdt.Visible Then PanelEdt.Visible = False
         Catch ex As Exception

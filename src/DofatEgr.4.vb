@@ -5,17 +5,17 @@ Partial Public Class DofatEgr
 
     Private Sub CreateNewDofat(ByVal e As String, ByVal n As Integer)
         Try
-            If ValDbl(MonteTx.Text) = 0 Then
-                ShowMsg(GlobStm(138924), False, False, MSG_INFO, Color.Blue)
+            If ToDbl(MonteTx.Text) = 0 Then
+                ShowMessage(GlobStm(138924), False, False, My.Resources.MsgInfo, Color.Blue)
                 MonteTx.Focus()
                 Exit Sub
             End If
             If Me.StartEgarTx.Value > Me.EndEgarTx.Value Then
-                ShowMsg(GlobStm(138980), False, False, MSG_INFO, Color.Blue)
+                ShowMessage(GlobStm(138980), False, False, My.Resources.MsgInfo, Color.Blue)
                 Exit Sub
             End If
-            If ValInt(MsddDG.Text, 0) > 0 Then
-                ShowMsg(GlobStm(139066), False, False, MSG_INFO, Color.Blue)
+            If ToInt(MsddDG.Text, 0) > 0 Then
+                ShowMessage(GlobStm(139066), False, False, My.Resources.MsgInfo, Color.Blue)
                 Exit Sub
             End If
             If (Me.PanelEdt.Visible) Then Me.PanelEdt.Visible = False
@@ -38,7 +38,7 @@ Partial Public Class DofatEgr
             Dim EgarMonte As Object = Fix(CalcMonte)
             Dim VatTaxx As Object = Me.VatTaxTx.Text / CountEg
             Dim CalcVat As Object = Fix(VatTaxx)
-            ' GrdTot holds the instalment without VAT: the VAT-inclusive amount minus its VAT
+            ' MontNonVat holds the instalment without VAT: the VAT-inclusive amount minus its VAT
             ' share.
             Dim AddNoVat As Object = EgarMonte - CalcVat
             Dim RemSpce As Integer = 0
@@ -46,31 +46,31 @@ Partial Public Class DofatEgr
             ' Positive values are appended to ELGEPA_TXT_RAPORT on every call.
             For Each Rw As DataGridViewRow In DofatTbleDGV.Rows
                 If Not Rw.IsNewRow Then
-                    Dim KeepVal As Integer = ValInt(DofatTbleDGV.Item(GlobStm(45356), RemSpce).Value.ToString, 0)
+                    Dim KeepVal As Integer = ToInt(DofatTbleDGV.Item(GlobStm(45356), RemSpce).Value.ToString, 0)
                     If KeepVal > 0 Then
                         ELGEPA_TXT_RAPORT &= ", " & KeepVal
                     End If
                     RemSpce += 1
                 End If
             Next
-            Me.DofatDS.DofatTble.Rows.Clear()
+            Me.AqareDS.DofatTble.Rows.Clear()
             For Osh As Object = 0 To CountEg - 1
-                Me.CreateDofatTbleBS.AddNew()
+                Me.DofatTbleBS.AddNew()
                 DofatTbleDGV.Item("DofatNo", Osh).Value = Osh + 1
                 ' Instalment i starts n × i intervals after the contract start.
-                DofatTbleDGV.Item(GlobStm(45428), Osh).Value = DateAdd(e, n * Osh, Me.StartEgarTx.Value).ToString(FancDite)
+                DofatTbleDGV.Item(GlobStm(45428), Osh).Value = DateAdd(e, n * Osh, Me.StartEgarTx.Value).ToString(DateFmt)
                 If Me.AkdTyplb.Text = "يومى" Then
                     ' For daily contracts, each instalment ends the day before the next one
                     ' starts.
-                    DofatTbleDGV.Item(GlobStm(45446), Osh).Value = DateAdd(e, n * (Osh + 1), Me.StartEgarTx.Value).AddDays(-1).ToString(FancDite)
+                    DofatTbleDGV.Item(GlobStm(45446), Osh).Value = DateAdd(e, n * (Osh + 1), Me.StartEgarTx.Value).AddDays(-1).ToString(DateFmt)
                 End If
                 DofatTbleDGV.Item("Monte", Osh).Value = EgarMonte
                 DofatTbleDGV.Item("VatTax", Osh).Value = CalcVat
-                DofatTbleDGV.Item("GrdTot", Osh).Value = AddNoVat
+                DofatTbleDGV.Item("MontNonVat", Osh).Value = AddNoVat
             Next
             If Me.AkdTyplb.Text = "يومى" Then
                 ' The last daily instalment always ends on the contract end date.
-                DofatTbleDGV.Item(GlobStm(45446), CountEg - 1).Value = EndEgarTx.Value.ToString(FancDite)
+                DofatTbleDGV.Item(GlobStm(45446), CountEg - 1).Value = EndEgarTx.Value.ToString(DateFmt)
             End If
             ' The last instalment takes what truncation dropped from every instalment: the
             ' fraction times CountEg, added to the base. For example, 1000 over 3 gives 333.33
@@ -78,11 +78,11 @@ Partial Public Class DofatEgr
             ' to 1000, apart from floating-point rounding.
             DofatTbleDGV.Item("Monte", CountEg - 1).Value = ((CalcMonte - EgarMonte) * CountEg) + EgarMonte
             DofatTbleDGV.Item("VatTax", CountEg - 1).Value = ((VatTaxx - CalcVat) * CountEg) + CalcVat
-            DofatTbleDGV.Item("GrdTot", CountEg - 1).Value = (((CalcMonte - EgarMonte) * CountEg) + EgarMonte) - (((VatTaxx - CalcVat) * CountEg) + CalcVat)
+            DofatTbleDGV.Item("MontNonVat", CountEg - 1).Value = (((CalcMonte - EgarMonte) * CountEg) + EgarMonte) - (((VatTaxx - CalcVat) * CountEg) + CalcVat)
 
-            If DofatTbleDGV.RowCount <= 2 Then Me.CreateDofatTbleBS.AddNew() : Me.DofatTbleDGV.Item("DofatNo", 1).Value = 1 : Me.CreateDofatTbleBS.RemoveCurrent()
-            Me.CreateDofatTbleBS.MoveFirst()
-            MntSum1()
+            If DofatTbleDGV.RowCount <= 2 Then Me.DofatTbleBS.AddNew() : Me.DofatTbleDGV.Item("DofatNo", 1).Value = 1 : Me.DofatTbleBS.RemoveCurrent()
+            Me.DofatTbleBS.MoveFirst()
+            CalcDofatSums()
             ' The beep signals that the total did not divide evenly, so the last instalment
             ' differs from the others.
             If CalcMonte <> EgarMonte Then Beep()
@@ -91,7 +91,7 @@ Partial Public Class DofatEgr
         End Try
     End Sub
 
-    Private Sub BoradKeyD_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+    Private Sub BoradKeyD_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
         On Error Resume Next
         Select Case e.KeyCode
             Case Keys.Enter : e.SuppressKeyPress = True : SendKeys.Send(GlobStm(132770))
@@ -104,31 +104,31 @@ Partial Public Class DofatEgr
         End Select
     End Sub
 
-    Private Sub DofatEgr_Load(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub DofatEgr_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         Try
-            Me.DofatDS.Dofat.Rows.Clear()
-            Me.DofatDS.DofatTble.Rows.Clear()
-            Me.DofatTa.SelectCommand.Connection = _ConDb
-            Me.DofatTbles.SelectCommand.Connection = _ConDb
+            Me.AqareDS.Dofat.Rows.Clear()
+            Me.AqareDS.DofatTble.Rows.Clear()
+            Me.DofatTa.SelectCommand.Connection = Conn
+            Me.DofatTbleTA.SelectCommand.Connection = Conn
             ' dofat_feltr must be set before the form loads, because it is appended directly to
             ' the query text.
-            Me.DofatTa.SelectCommand.CommandText = GlobStm(139276) & GlobalID & dofat_feltr
+            Me.DofatTa.SelectCommand.CommandText = GlobStm(139276) & WorkYear & dofat_feltr
             Me.SpltDofat.Enabled = False
             Me.BEdt.Enabled = False
             Me.BDelt.Enabled = False
             Me.BPrnt.Enabled = False
-            NewShowBtn(True, False)
-            Me.DofatTa.Fill(Me.DofatDS.Dofat)
+            BtnCtrl(True, False)
+            Me.DofatTa.Fill(Me.AqareDS.Dofat)
             ' Val turns non-numeric text into 0, so the query always receives a number.
-            Me.DofatTbles.SelectCommand.CommandText = "SELECT * FROM DofatTbles WHERE DofatID = " & Val(Me.DofatIDTx.Text)
-            Me.DofatTbles.Fill(Me.DofatDS.DofatTble)
-            MntSum1()
-            Me.TaxEgarLb.Text = "نسبة الضريبة  : " & VatTaxTaType & "% ضمن قيمة الايجار."
+            Me.DofatTbleTA.SelectCommand.CommandText = "SELECT * FROM DofatTbles WHERE DofatID = " & Val(Me.DofatIDTx.Text)
+            Me.DofatTbleTA.Fill(Me.AqareDS.DofatTble)
+            CalcDofatSums()
+            Me.TaxEgarLb.Text = "نسبة الضريبة  : " & VatPercent & "% ضمن قيمة الايجار."
             ' The values are reformatted after the Fills so that the loaded values get two
             ' decimals.
-            MonteTx.Text = FormatNumber(ValDbl(MonteTx.Text), 2)
-            VatTaxTx.Text = FormatNumber(ValDbl(VatTaxTx.Text), 2)
-            EgarNoTaxTx.Text = FormatNumber(ValDbl(EgarNoTaxTx.Text), 2)
+            MonteTx.Text = FormatNumber(ToDbl(MonteTx.Text), 2)
+            VatTaxTx.Text = FormatNumber(ToDbl(VatTaxTx.Text), 2)
+            EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text), 2)
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight Or MsgBoxStyle.Information, MainAqar.Text)
@@ -139,7 +139,7 @@ Partial Public Class DofatEgr
         Try
             ' If TypTx matches none of the four types, Typ stays empty and DateDiff fails inside
             ' CreateNewDofat.
-            If ValInt(RqmTx.Text, 0) < 1 Or TypTx.Text = "" Then
+            If ToInt(RqmTx.Text, 0) < 1 Or TypTx.Text = "" Then
                 Beep()
                 Exit Sub
             End If
@@ -172,9 +172,9 @@ Partial Public Class DofatEgr
             ' In this state the button discards unsaved instalment rows by refilling them from the
             ' database, instead of closing the form.
             If Me.BExt.Text = GlobStm(132728) Then
-                Me.DofatDS.DofatTble.Rows.Clear()
-                Me.DofatTbles.Fill(Me.DofatDS.DofatTble)
-                NewShowBtn(True, False)
+                Me.AqareDS.DofatTble.Rows.Clear()
+                Me.DofatTbleTA.Fill(Me.AqareDS.DofatTble)
+                BtnCtrl(True, False)
             Else
                 Me.Close()
             End If
@@ -183,12 +183,12 @@ Partial Public Class DofatEgr
         End Try
     End Sub
 
-    Private Sub SearchDofat_CurrentChanged(sender As Object, e As EventArgs)
+    Private Sub SearchDofat_CurrentChanged(sender As Object, e As EventArgs) Handles DofatTbleBS.CurrentChanged
         Try
             ' Fields are copied only while saving is enabled. The Catch resets them, for example
             ' when there is no current row.
             If Me.BSav.Enabled = True Then
-                Me.DofatNoTx.Text = ValInt(CreateDofatTbleBS.Current("DofatNo").ToString, 0)
+                Me.DofatNoTx.Text = ToInt(DofatTbleBS.Current("DofatNo").ToString, 0)
                 If IsDate(DatMen.Text) Then
                     Me.DatMnP.Value = CDate(DatMen.Text).ToShortDateString
                 Else : Me.DatMnP.Value = Today
@@ -197,10 +197,10 @@ Partial Public Class DofatEgr
                     Me.DatToP.Value = CDate(DatToo.Text).ToShortDateString
                 Else : Me.DatToP.Value = Today
                 End If
-                Me.MontNonVatTx.Text = ValDbl(CreateDofatTbleBS.Current("GrdTot").ToString)
-                Me.VatTaxDofTx.Text = ValDbl(CreateDofatTbleBS.Current("VatTax").ToString)
-                Me.MonteTxDof.Text = ValDbl(CreateDofatTbleBS.Current("Monte").ToString)
-                Me.WsfTx.Text = CreateDofatTbleBS.Current("Wsf").ToString
+                Me.MontNonVatTx.Text = ToDbl(DofatTbleBS.Current("MontNonVat").ToString)
+                Me.VatTaxDofTx.Text = ToDbl(DofatTbleBS.Current("VatTax").ToString)
+                Me.MonteTxDof.Text = ToDbl(DofatTbleBS.Current("Monte").ToString)
+                Me.WsfTx.Text = DofatTbleBS.Current("Wsf").ToString
             End If
         Catch ex As Exception
             Me.DofatNoTx.Text = 0

@@ -3,19 +3,19 @@ Option Explicit On
 Partial Public Class DofatEgr
     Inherits System.Windows.Forms.Form
 
-    Private ReadOnly SandQyery As ClssQyery
+    Private ReadOnly SandQyery As New ClssQyery
     Private RslQyery As String
     Private IndxSlctdRo As Integer
     Private ReadOnly ValSdsgl As Boolean
 
     Private Sub YER1_Click(sender As Object, e As EventArgs) Handles YER1.Click
-        OscioNo("28638", 12)
+        CreateNewDofat("m", 12)
     End Sub
     Private Sub DofatTbleDGV_CellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles DofatTbleDGV.CellMouseClick
         Try
             If BSav.Enabled Then
                 ' The edit panel opens only for unpaid rows while saving is enabled.
-                If DofatTbleDGV.Item("DofatCheks", e.RowIndex).Value = False Then
+                If DofatTbleDGV.Item("Msdd", e.RowIndex).Value = False Then
                     PanelEdt.Visible = True
                     ' Assumes 28-pixel rows starting at y 142, so a selected index of 3 puts the
                     ' panel at y 226. The panel is moved only while it stays at least one row
@@ -26,7 +26,7 @@ Partial Public Class DofatEgr
                     If e.RowIndex = DofatTbleDGV.NewRowIndex Then
                         ' A new row's installment number is its index plus one.
                         DofatNoTx.Text = e.RowIndex + 1
-                        DofatBS.MoveNext()
+                        DofatTbleBS.MoveNext()
                     End If
                 Else
                     PanelEdt.Visible = False
@@ -40,24 +40,24 @@ Partial Public Class DofatEgr
             RslQyery = "0"
             ' Deletion needs at least one counted installment. The 0.01 threshold treats amounts
             ' that round to zero at two decimals as zero.
-            If ValNmbr(ContDG.Text, 0) < 0.01 Then
-                MB("لا يوجد فواتير لحزفها", False, False, My.Resources.InfoImg, Color.Blue)
+            If ToDbl(ContDG.Text) < 0.01 Then
+                ShowMessage("لا يوجد فواتير لحزفها", False, False, My.Resources.InfoImg, Color.Blue)
                 Exit Sub
             End If
             ' A schedule can be deleted only while nothing has been paid on it.
-            If ValNmbr(MsddDG.Text, 0) > 0.01 Then
-                MB("لا يمكن الحذف بسبب وجود ارصده على العميل", False, False, My.Resources.InfoImg, Color.Blue)
+            If ToDbl(MsddDG.Text) > 0.01 Then
+                ShowMessage("لا يمكن الحذف بسبب وجود ارصده على العميل", False, False, My.Resources.InfoImg, Color.Blue)
                 Exit Sub
             End If
-            MB("هل تريد حذف حساب العميل ", False, True, My.Resources.WarnImg, Color.Red)
+            ShowMessage("هل تريد حذف حساب العميل ", False, True, My.Resources.WarnImg, Color.Red)
             If DialogMsg.DialogResult = DialogResult.OK Then
                 ' Val turns non-numeric id text into 0, so the statement always gets a numeric
                 ' key.
                 RslQyery = SandQyery.RunDml("Delete DofatEgr WHERE Aqar_IDDE=" + CStr(Val(DofatIDTx.Text)), False)
-                ' "0" from RunDml means success. Only then are local rows cleared; any other
+                ' "Record(s) Updated" from RunDml means success. Only then are local rows cleared; any other
                 ' result is shown as the message.
-                If RslQyery = "0" Then
-                    DataSetAqar.DofatTble.Rows.Clear()
+                If RslQyery = "Record(s) Updated" Then
+                    AqareDS.DofatTble.Rows.Clear()
                 Else
                     MsgBox(RslQyery, vbInformation + vbMsgBoxRight, MainAqar.Text)
                 End If
@@ -71,40 +71,40 @@ Partial Public Class DofatEgr
         Try
             ' Each text field doubles its single quotes so the value stays inside its SQL string
             ' literal.
-            FrmRepV.RepAqarCTMN.SelectCommand.CommandText = "SELECT  *, '" + Now.ToString(DtFrmt) + "' as HEader,'" + Fnd_Gregory_De(Now, DtFrmt) + "' as EndDt,'" + AqarNamATx.Text.Replace("'", "''") + "' as NameAlq,'" + MalkNamATx.Text.Replace("'", "''") + "' as NameOwn,'" + AmelNamATx.Text.Replace("'", "''") + "' as NameMwq,'" + Start_egarTx.Text.Replace("'", "''") + "' as OpDate,'" + End_egarTx.Text.Replace("'", "''") + "' as EnDate,'" + AkdNoTx.Text.Replace("'", "''") + "' as NoaSndt,'" + MonteTx.Text.Replace("'", "''") + "' as NetoDG,'" + MsddDG.Text.Replace("'", "''") + "' as MsdadDG,'" + BlncDG.Text.Replace("'", "''") + "' as BlncDG FROM DofatEgr WHERE JoBno=" + CStr(JoBno)
-            PrintTable("SalesBiller.rpt", DofatIDTx.Text, "", "DofatEgr", "" + DofatIDTx.Text, FrmRepV.DataSetAqar.DofatTble, "", False, "", Nothing)
+            FrmRepV.HeadrTA.SelectCommand.CommandText = "SELECT  *, '" + Now.ToString(DateFmt) + "' as HEader,'" + ToHijri(Now, DateFmt) + "' as EndDt,'" + AqarNamATx.Text.Replace("'", "''") + "' as NameAlq,'" + MalkNamATx.Text.Replace("'", "''") + "' as NameOwn,'" + AmelNamATx.Text.Replace("'", "''") + "' as NameMwq,'" + Start_egarTx.Text.Replace("'", "''") + "' as OpDate,'" + End_egarTx.Text.Replace("'", "''") + "' as EnDate,'" + AkdNoTx.Text.Replace("'", "''") + "' as NoaSndt,'" + MonteTx.Text.Replace("'", "''") + "' as NetoDG,'" + MsddDG.Text.Replace("'", "''") + "' as MsdadDG,'" + BlncDG.Text.Replace("'", "''") + "' as BlncDG FROM DofatEgr WHERE JoBno=" + CStr(WorkYear)
+            ShowReport("SalesBiller.rpt", DofatIDTx.Text, "", "DofatEgr", "" + DofatIDTx.Text, FrmRepV.AqareDS.DofatTble, "", False, "", Nothing)
         Catch ex As Exception
-            MyerorMssg(ex.Message)
+            ShowReportError(ex.Message)
         End Try
     End Sub
-    Private Sub ChkActv(sender As Object, e As EventArgs)
+    Private Sub ChkActv(sender As Object, e As EventArgs) Handles CheckTimer.Tick
         Try
-            Dim RowsNo As Integer = SandQyery.IntFn("" + CStr(JoBno), False)
-            If MainAqar.DemoVer.Text = "" And DemoFlag Then
-                If DateDiff("", Today, GetExpDate(False), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1) > 4 Or DateDiff("", GetSysDate(True), GetSysDate(False), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1) <> 0 Then
-                    ActvOk = False
-                    IniSet.WriteInteger("", "", 0)
-                    ShowFrm(New ActivPro)
+            Dim RowsNo As Integer = SandQyery.IntFn("" + CStr(WorkYear), False)
+            If MainAqar.DemoVer.Text = "" And SettForm.CheckOnline Then
+                If DateDiff("d", Today, SettForm.GetDateNet(False), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1) > 4 Or DateDiff("d", SettForm.UpToDateTimeNet(True), SettForm.UpToDateTimeNet(False), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1) <> 0 Then
+                    SettForm.ActiveOnline = False
+                    AppIni.WriteInteger("", "", 0)
+                    ShowControl(New ActivPro)
                     MainAqar.Panel1.Visible = False
                     MainAqar.HeadrBN.Visible = False
-                    MB("", False, False, My.Resources.WarnImg, Color.Red)
+                    ShowMessage("", False, False, My.Resources.WarnImg, Color.Red)
                     Exit Sub
                 End If
-                If DateDiff("", StrtDate, LstDate, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1) > 0 Then
-                    ActvOk = False
-                    IniSet.WriteInteger("", "", 0)
-                    ShowFrm(New ActivPro)
+                If DateDiff("d", ClsConst.ExpiredSign, ClsConst.TodaySign, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1) > 0 Then
+                    SettForm.ActiveOnline = False
+                    AppIni.WriteInteger("", "", 0)
+                    ShowControl(New ActivPro)
                     MainAqar.Panel1.Visible = False
                     MainAqar.HeadrBN.Visible = False
-                    MB("", False, False, My.Resources.WarnImg, Color.Red)
+                    ShowMessage("", False, False, My.Resources.WarnImg, Color.Red)
                 End If
             Else
                 ' Outside trial mode, the only limit checked is the row count against MaxRows.
                 If RowsNo > MaxRows Then
-                    ActvOk = False
-                    IniSet.WriteInteger("", "", 0)
-                    MB("", False, False, My.Resources.WarnImg, Color.Red)
-                    ShowFrm(New ActivPro)
+                    SettForm.ActiveOnline = False
+                    AppIni.WriteInteger("", "", 0)
+                    ShowMessage("", False, False, My.Resources.WarnImg, Color.Red)
+                    ShowControl(New ActivPro)
                     MainAqar.Panel1.Visible = False
                     MainAqar.HeadrBN.Visible = False
                 End If
@@ -118,9 +118,9 @@ Partial Public Class DofatEgr
 
         On Error Resume Next
         ' VAT is normalized to two decimals before being subtracted.
-        VatTaxTx.Text = FormatNumber(TxtValtoNmbr(VatTaxTx.Text), 2)
+        VatTaxTx.Text = FormatNumber(ToDbl(VatTaxTx.Text), 2)
         ' Amount without VAT is total minus VAT, so 1,150 with 150 VAT gives 1,000.00.
-        EgarNoTaxTx.Text = FormatNumber(TxtValtoNmbr(MonteTx.Text) - TxtValtoNmbr(VatTaxTx.Text), 2)
+        EgarNoTaxTx.Text = FormatNumber(ToDbl(MonteTx.Text) - ToDbl(VatTaxTx.Text), 2)
     End Sub
 
     Private Sub DofatTbleDGV_DataError(sender As Object, e As DataGridViewDataErrorEventArgs) Handles DofatTbleDGV.DataError
@@ -130,12 +130,12 @@ Partial Public Class DofatEgr
 
     Private Sub DofatTbleDGV_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles DofatTbleDGV.CellFormatting
         Try
-            If DofatTbleDGV.Columns(e.ColumnIndex).Name = "DofatCheks" Then
+            If DofatTbleDGV.Columns(e.ColumnIndex).Name = "Msdd" Then
                 If Not e.Value Is Nothing Then
                     If e.Value = True Then
                         ' Paid rows show their receipt cell in green.
-                        DofatTbleDGV.Rows(e.RowIndex).Cells("DofatExpnsTx").Style.BackColor = Color.LimeGreen
-                        DofatTbleDGV.Rows(e.RowIndex).Cells("DofatExpnsTx").Style.ForeColor = Color.White
+                        DofatTbleDGV.Rows(e.RowIndex).Cells("SandNo").Style.BackColor = Color.LimeGreen
+                        DofatTbleDGV.Rows(e.RowIndex).Cells("SandNo").Style.ForeColor = Color.White
                     End If
                 End If
             End If
@@ -180,17 +180,17 @@ Partial Public Class DofatEgr
             ' Column 12 holds the receipt id, and column 8 is the cell that opens it.
             Dim SNDidd As Integer = DofatTbleDGV.Item(12, e.RowIndex).Value
             If e.ColumnIndex = 8 And SNDidd >= 1 Then
-                SNDfrm.idsnd = "sunddt5id=" + CStr(ValNmbr(CStr(SNDidd), 0))
+                SNDfrm.idsnd = " AND Id=" + CStr(ToInt(CStr(SNDidd), 0))
                 SNDfrm.ShowDialog()
                 ' Once the receipt dialog closes, a receipt that no longer exists unmarks the row
                 ' as paid and totals are recomputed.
                 If SandQyery.IntFn("SELECT Sunddt5IDDH FROM SundDt5 WHERE Sunddt5IDDH=" + CStr(SNDidd), False) < 1 Then
-                    DofatBS.Current("DofatExpnsTx") = ""
-                    DofatBS.Current("DofatCheks") = 0
+                    DofatTbleBS.Current("SandNo") = ""
+                    DofatTbleBS.Current("Msdd") = 0
                     ' Clearing the receipt id stops the link from reopening it, since it needs an
                     ' id of at least 1.
-                    DofatBS.Current(12) = 0
-                    DofatBS.EndEdit()
+                    DofatTbleBS.Current("SandID") = 0
+                    DofatTbleBS.EndEdit()
                     CalcDofatSums()
                 End If
 
@@ -217,13 +217,13 @@ Partial Public Class DofatEgr
         ' loop.
         For Each row As DataGridViewRow In DofatTbleDGV.Rows
             If row.IsNewRow = False Then
-                If ValNmbr(DofatTbleDGV.Item(17, rowind).Value.ToString, 0) > 0 Then
+                If ToDbl(DofatTbleDGV.Item(17, rowind).Value.ToString) > 0 Then
                     rowscount += 1
-                    NonVatsetlSum += TxtValtoNmbr(DofatTbleDGV.Item(7, rowind).Value.ToString)
-                    VatTaxSum += TxtValtoNmbr(DofatTbleDGV.Item(5, rowind).Value.ToString)
-                    EgrSum += TxtValtoNmbr(DofatTbleDGV.Item(6, rowind).Value.ToString)
-                    If DofatTbleDGV.Item("DofatCheks", rowind).Value = True Then
-                        MsddDGSUM += TxtValtoNmbr(DofatTbleDGV.Item(6, rowind).Value.ToString)
+                    NonVatsetlSum += ToDbl(DofatTbleDGV.Item(7, rowind).Value.ToString)
+                    VatTaxSum += ToDbl(DofatTbleDGV.Item(5, rowind).Value.ToString)
+                    EgrSum += ToDbl(DofatTbleDGV.Item(6, rowind).Value.ToString)
+                    If DofatTbleDGV.Item("Msdd", rowind).Value = True Then
+                        MsddDGSUM += ToDbl(DofatTbleDGV.Item(6, rowind).Value.ToString)
 
                     End If
                 End If

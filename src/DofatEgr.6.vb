@@ -1,47 +1,47 @@
 Partial Public Class DofatEgr
     Inherits Form
 
-    Private ReadOnly BlkData As ClssQyery
+    Private ReadOnly BlkData As New ClssQyery
     Dim Mysql As String
     Dim Errr As String
     Dim ALLCom As String
     Private Sub OkBut_Click(sender As Object, e As EventArgs) Handles OkBut.Click
         Try
-            If ClDataBas.GetFormat(DofatNoTx.Text, 0) = 0 Then
-                ClDataBas.showTooltip("رقم الدفعة لازم يكون رقم غير صفري", False, False, "ﺏ", Color.Blue)
+            If ToInt(DofatNoTx.Text, 0) = 0 Then
+                ShowMessage("رقم الدفعة لازم يكون رقم غير صفري", False, False, My.Resources.MsgInfo, Color.Blue)
                 DofatNoTx.Focus()
                 Return
             End If
             ' A positive DateDiff means the start date is later than the end date.
             If DateDiff("d", DatToP.Value, DatMnP.Value) > 0 And AkdTyplb.Text = "فاتورة دفع" Then
-                ClDataBas.showTooltip("لا يمكن اختيار تاريخ نهايه التقسيط بعد 31-03-2022 ", False, False, "ﺏ", Color.Blue)
+                ShowMessage("لا يمكن اختيار تاريخ نهايه التقسيط بعد 31-03-2022 ", False, False, My.Resources.MsgInfo, Color.Blue)
                 Return
             End If
 
             ' For this type, the first row must start on the StartEgarTx date.
             If DofatTbleDGV.CurrentRow.Index = 0 And AkdTyplb.Text = "فاتورة دفع" And DateDiff("d", DatMnP.Value, StartEgarTx.Value) <> 0 Then
-                ClDataBas.showTooltip("من مصادره فاتورة القسط الاساسيه 2022-03-31 لازم يكون تاريخها", False, False, "ﺏ", Color.Blue)
+                ShowMessage("من مصادره فاتورة القسط الاساسيه 2022-03-31 لازم يكون تاريخها", False, False, My.Resources.MsgInfo, Color.Blue)
                 Return
 
             End If
 
 
             ' The check is on the derived total, so focus goes to the amount field that feeds it.
-            If ClDataBas.GetFormat(MonteTxDof.Text, 0) = 0 Then
-                ClDataBas.showTooltip("المبلغ لازم يكون رقم غير صفري", False, False, "ﺏ", Color.Blue)
+            If ToInt(MonteTxDof.Text, 0) = 0 Then
+                ShowMessage("المبلغ لازم يكون رقم غير صفري", False, False, My.Resources.MsgInfo, Color.Blue)
                 MontNonVatTx.Focus()
                 Return
             End If
 
             Dim i As Integer = DofatTbleDGV.CurrentRow.Index
-            DofatTbleDGV.Item("رقم_الدفعه", i).Value = ClDataBas.GetNumber(DofatNoTx.Text)
-            DofatTbleDGV.Item("تاريخ_بداية_الدفعه", i).Value = Format(DatMnP.Value, ClDataBas.DateFormat)
-            DofatTbleDGV.Item("تاريخ_نهايه_الدفعه", i).Value = Format(DatToP.Value, ClDataBas.DateFormat)
-            DofatTbleDGV.Item("مبلغ_الدفعه", i).Value = ClDataBas.GetNumber(MontNonVatTx.Text)
-            DofatTbleDGV.Item("نسبه_الضريبه_القيمه_المضافه", i).Value = ClDataBas.GetNumber(VatTaxDofTx.Text)
+            DofatTbleDGV.Item("DofatNo", i).Value = ToDbl(DofatNoTx.Text)
+            DofatTbleDGV.Item("DatMnTx", i).Value = Format(DatMnP.Value, DateFmt)
+            DofatTbleDGV.Item("DatToTx", i).Value = Format(DatToP.Value, DateFmt)
+            DofatTbleDGV.Item("MontNonVat", i).Value = ToDbl(MontNonVatTx.Text)
+            DofatTbleDGV.Item("VatTax", i).Value = ToDbl(VatTaxDofTx.Text)
             ' This column receives the total from MonteTxDof, not VatTaxDofTx.
-            DofatTbleDGV.Item("قيمه_الضريبه_القيمه_المضافه", i).Value = ClDataBas.GetNumber(MonteTxDof.Text)
-            DofatTbleDGV.Item("ملاحظات", i).Value = WsfTx.Text
+            DofatTbleDGV.Item("Monte", i).Value = ToDbl(MonteTxDof.Text)
+            DofatTbleDGV.Item("Wsf", i).Value = WsfTx.Text
             Dim i2 As Integer = 0
 
 
@@ -49,15 +49,15 @@ Partial Public Class DofatEgr
             ' zero. That row becomes current, so editing moves on to the next empty instalment.
             For Each row As DataGridViewRow In DofatTbleDGV.Rows
                 If Not row.IsNewRow Then
-                    If ClDataBas.GetFormat(DofatTbleDGV.Item("رقم_الدفعه", i2).Value.ToString, 0) = 0 Then Exit For
+                    If ToInt(DofatTbleDGV.Item("DofatNo", i2).Value.ToString, 0) = 0 Then Exit For
                     i2 = i2 + 1
                 End If
             Next
-            DofatSrc.Position = i2
+            DofatTbleBS.Position = i2
             ' When every real row is filled, only the new-row placeholder remains, so a fresh row
             ' is appended.
             If i2 = DofatTbleDGV.RowCount - 1 Then
-                DofatSrc.AddNew()
+                DofatTbleBS.AddNew()
             End If
             ' The panel moves only while it sits at least 56 px (two rows) above the grid's bottom
             ' edge.
@@ -65,7 +65,7 @@ Partial Public Class DofatEgr
                 ' Rows are 28 px high. For example, i2 = 2 places the panel at the grid's Y + 84.
                 PanelEdt.Location = New Point(25, DofatTbleDGV.Location.Y + (28 * (i2 + 1)))
             End If
-            بيانات()
+            CalcDofatSums()
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text)
@@ -76,34 +76,34 @@ Partial Public Class DofatEgr
             ' VAT = amount × VatRate / 100, shown to 2 decimals. For example, 1000 at 15 gives
             ' 150.00 and a total of 1,150.00. CDbl throws on empty or non-numeric text, and the
             ' Try then leaves both fields unchanged.
-            VatTaxDofTx.Text = FormatNumber(ClDataBas.GetNumber(CDbl(MontNonVatTx.Text) * (ClDataBas.VatRate / 100)), 2)
-            MonteTxDof.Text = FormatNumber(ClDataBas.GetNumber(MontNonVatTx.Text) + ClDataBas.GetNumber(VatTaxDofTx.Text), 2)
+            VatTaxDofTx.Text = FormatNumber(ToDbl(CDbl(MontNonVatTx.Text) * (VatPercent / 100)), 2)
+            MonteTxDof.Text = FormatNumber(ToDbl(MontNonVatTx.Text) + ToDbl(VatTaxDofTx.Text), 2)
         Catch ex As Exception
         End Try
     End Sub
     Private Sub MontNonVatTx_Validated(sender As Object, e As EventArgs) Handles MontNonVatTx.Validated
         On Error Resume Next
-        MontNonVatTx.Text = FormatNumber(ClDataBas.GetNumber(MontNonVatTx.Text), 2)
+        MontNonVatTx.Text = FormatNumber(ToDbl(MontNonVatTx.Text), 2)
     End Sub
     Private Sub VatTaxDofTx_TextChanged(sender As Object, e As EventArgs) Handles VatTaxDofTx.TextChanged
         Try
-            MonteTxDof.Text = FormatNumber(ClDataBas.GetNumber(MontNonVatTx.Text) + ClDataBas.GetNumber(VatTaxDofTx.Text), 2)
+            MonteTxDof.Text = FormatNumber(ToDbl(MontNonVatTx.Text) + ToDbl(VatTaxDofTx.Text), 2)
         Catch ex As Exception
         End Try
     End Sub
     Private Sub VatTaxDofTx_Validated(sender As Object, e As EventArgs) Handles VatTaxDofTx.Validated
         On Error Resume Next
-        VatTaxDofTx.Text = FormatNumber(ClDataBas.GetNumber(VatTaxDofTx.Text), 2)
+        VatTaxDofTx.Text = FormatNumber(ToDbl(VatTaxDofTx.Text), 2)
     End Sub
     Private Sub VatTaxTx_TextChanged(sender As Object, e As EventArgs) Handles VatTaxTx.TextChanged
         On Error Resume Next
         ' Amount before tax = total − VAT. For example, 1150 − 150 = 1,000.00.
-        EgarNoTaxTx.Text = FormatNumber(ClDataBas.GetNumber(MonteTx.Text) - ClDataBas.GetNumber(VatTaxTx.Text), 2)
+        EgarNoTaxTx.Text = FormatNumber(ToDbl(MonteTx.Text) - ToDbl(VatTaxTx.Text), 2)
     End Sub
 
     Private Sub DeltBut_Click(sender As Object, e As EventArgs) Handles DeltBut.Click
         Try
-            Dim IDNumber As Integer = ClDataBas.GetFormat(DofatSrc.Current("رقم_المعرف").ToString(), 0)
+            Dim IDNumber As Integer = ToInt(DofatTbleBS.Current("TblID").ToString(), 0)
             If IDNumber > 0 Then
                 ' Rows that already have a database id queue a DELETE in Errr. Rows with id 0 are
                 ' new and exist only in the grid, so they are just removed. Nothing is deleted in
@@ -111,11 +111,11 @@ Partial Public Class DofatEgr
                 Errr &= " DELETE FROM [dbo].[Dofat]  WHERE رقم_المعرف=" & IDNumber
             End If
             ' This removes the row from the binding source only.
-            DofatSrc.RemoveCurrent()
+            DofatTbleBS.RemoveCurrent()
             If PanelEdt.Location.Y <= DofatTbleDGV.Size.Height + DofatTbleDGV.Location.Y - 56 Then
                 PanelEdt.Location = New Point(25, DofatTbleDGV.Location.Y + (28 * (DofatTbleDGV.CurrentRow.Index + 1)))
             End If
-            بيانات()
+            CalcDofatSums()
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text)
@@ -140,39 +140,39 @@ Partial Public Class DofatEgr
                 If Not row.IsNewRow Then
                     ' Only rows whose محذوف value is False are written. The index still advances
                     ' for skipped rows, so it stays aligned with the grid.
-                    If DofatTbleDGV.Item("محذوف", i).Value = False Then
-                        Q = DofatTbleDGV.Item("رقم_الدفعه", i).Value.ToString
-                        MnP = DofatTbleDGV.Item("تاريخ_بداية_الدفعه", i).Value.ToString
+                    If DofatTbleDGV.Item("Msdd", i).Value = False Then
+                        Q = DofatTbleDGV.Item("DofatNo", i).Value.ToString
+                        MnP = DofatTbleDGV.Item("DatMnTx", i).Value.ToString
                         ' The end date is read from the grid only for this contract type. For
                         ' other types ToP stays Nothing.
-                        If AkdTyplb.Text = "فاتورة دفع" Then ToP = DofatTbleDGV.Item("تاريخ_نهايه_الدفعه", i).Value.ToString
-                        N3 = DofatTbleDGV.Item("ملاحظات", i).Value.ToString
-                        M = DofatTbleDGV.Item("قيمه_الضريبه_القيمه_المضافه", i).Value.ToString
-                        VatP = DofatTbleDGV.Item("نسبه_الضريبه_القيمه_المضافه", i).Value.ToString
+                        If AkdTyplb.Text = "فاتورة دفع" Then ToP = DofatTbleDGV.Item("DatToTx", i).Value.ToString
+                        N3 = DofatTbleDGV.Item("Wsf", i).Value.ToString
+                        M = DofatTbleDGV.Item("Monte", i).Value.ToString
+                        VatP = DofatTbleDGV.Item("VatTax", i).Value.ToString
 
                         ' An id above 0 means the row is already stored, so it gets an UPDATE. An
                         ' id of 0 or a non-numeric id gives an INSERT.
-                        Dim DID As Integer = ClDataBas.GetFormat(DofatTbleDGV.Item("رقم_المعرف", i).Value.ToString, 0)
+                        Dim DID As Integer = ToInt(DofatTbleDGV.Item("TblID", i).Value.ToString, 0)
                         If DID > 0 Then
-                            ALLCom &= " UPDATE [dbo].[Dofat] SET رقم_العقد = " & ClDataBas.GetFormat(DofatIDTx.Text, 0) &
-                                ", رقم_الدفعه = " & ClDataBas.GetFormat(Q, 0) &
-                                ", بداية_الدفعه = " & ClDataBas.SqlDate(MnP, "yyyy-MM-dd") &
-                                ", نهايه_الدفعه = " & ClDataBas.SqlDate(ToP, "yyyy-MM-dd") &
+                            ALLCom &= " UPDATE [dbo].[Dofat] SET رقم_العقد = " & ToInt(DofatIDTx.Text, 0) &
+                                ", رقم_الدفعه = " & ToInt(Q, 0) &
+                                ", بداية_الدفعه = " & FormatDate(MnP, "yyyy-MM-dd") &
+                                ", نهايه_الدفعه = " & FormatDate(ToP, "yyyy-MM-dd") &
                                 ", تاريخ_بداية_الدفعه = N'" & Replace(MnP, "'", "''") &
                                 "', تاريخ_نهايه_الدفعه = N'" & Replace(ToP, "'", "''") &
-                                "', قيمه_الضريبه_القيمه_المضافه = " & ClDataBas.GetNumber(M) &
-                                ", نسبه_الضريبه_القيمه_المضافه = " & ClDataBas.GetNumber(VatP) &
+                                "', قيمه_الضريبه_القيمه_المضافه = " & ToDbl(M) &
+                                ", نسبه_الضريبه_القيمه_المضافه = " & ToDbl(VatP) &
                                 ", ملاحظات = N'" & Replace(N3, "'", "''") &
                                 "' WHERE رقم_المعرف = " & DID
                         Else
-                            ALLCom &= " INSERT INTO Dofat (رقم_العقد ,رقم_الدفعه ,بداية_الدفعه ,نهايه_الدفعه ,تاريخ_بداية_الدفعه ,تاريخ_نهايه_الدفعه ,قيمه_الضريبه_القيمه_المضافه ,نسبه_الضريبه_القيمه_المضافه ,ملاحظات) VALUES (" & ClDataBas.GetFormat(DofatIDTx.Text, 0) &
-                                "," & ClDataBas.GetFormat(Q, 0) &
-                                "," & ClDataBas.SqlDate(MnP, "yyyy-MM-dd") &
-                                "," & ClDataBas.SqlDate(ToP, "yyyy-MM-dd") &
+                            ALLCom &= " INSERT INTO Dofat (رقم_العقد ,رقم_الدفعه ,بداية_الدفعه ,نهايه_الدفعه ,تاريخ_بداية_الدفعه ,تاريخ_نهايه_الدفعه ,قيمه_الضريبه_القيمه_المضافه ,نسبه_الضريبه_القيمه_المضافه ,ملاحظات) VALUES (" & ToInt(DofatIDTx.Text, 0) &
+                                "," & ToInt(Q, 0) &
+                                "," & FormatDate(MnP, "yyyy-MM-dd") &
+                                "," & FormatDate(ToP, "yyyy-MM-dd") &
                                 ",N'" & Replace(MnP, "'", "''") &
                                 "',N'" & Replace(ToP, "'", "''") &
-                                "'," & ClDataBas.GetNumber(M) &
-                                "," & ClDataBas.GetNumber(VatP) &
+                                "'," & ToDbl(M) &
+                                "," & ToDbl(VatP) &
                                 ",N'" & Replace(N3, "'", "''") &
                                 "')"
                         End If
@@ -197,14 +197,14 @@ Partial Public Class DofatEgr
     Private Sub AkdTyplb_TextChanged(sender As Object, e As EventArgs) Handles AkdTyplb.TextChanged
         On Error Resume Next
         If AkdTyplb.Text = "فاتورة دفع" Then
-            DofatTbleDGV.Columns("تاريخ_نهايه_الدفعه").Visible = True
+            DofatTbleDGV.Columns("DatToTx").Visible = True
             DatToP.Visible = True
-            DofatTbleDGV.Columns("ملاحظات").Visible = False
+            DofatTbleDGV.Columns("Wsf").Visible = False
             WsfTx.Visible = False
         Else
-            DofatTbleDGV.Columns("تاريخ_نهايه_الدفعه").Visible = False
+            DofatTbleDGV.Columns("DatToTx").Visible = False
             DatToP.Visible = False
-            DofatTbleDGV.Columns("ملاحظات").Visible = True
+            DofatTbleDGV.Columns("Wsf").Visible = True
             WsfTx.Visible = True
         End If
     End Sub
@@ -213,9 +213,9 @@ Partial Public Class DofatEgr
             ' The menu opens only for a left click while BSav is disabled, on columns 1 to 6.
             If e.Button = System.Windows.Forms.MouseButtons.Left And BSav.Enabled = False Then
                 If e.RowIndex >= 0 And e.ColumnIndex > 0 And e.ColumnIndex < 7 Then
-                    If DofatTbleDGV.Item("محذوف", e.RowIndex).Value = "لا" Then SadadF.Visible = False Else SadadF.Visible = True
-                    PrintCntxtMnu.Show(DofatTbleDGV, e.Location)
-                    PrintCntxtMnu.Show(Cursor.Position)
+                    If DofatTbleDGV.Item("Msdd", e.RowIndex).Value = True Then SadadF.Visible = False Else SadadF.Visible = True
+                    CM_Sadad.Show(DofatTbleDGV, e.Location)
+                    CM_Sadad.Show(Cursor.Position)
                 End If
             End If
         Catch ex As Exception
@@ -225,7 +225,7 @@ Partial Public Class DofatEgr
     Private Sub Bill_Click(sender As Object, e As EventArgs) Handles Bill.Click
         Try
             ' A non-numeric invoice number on the current AtfSrc row becomes 0.
-            ClDataBas.BillshweBeele(DofatTbleDGV, AqarNamATx.Text, AkdNoTx.Text, ClDataBas.GetFormat(CStr(AtfSrc.Current("رقم_الفاتوره")), 0), MalkNamATx.Text, False)
+            PrintSelectedReceipts(DofatTbleDGV, AqarNamATx.Text, AkdNoTx.Text, ToInt(CStr(DofatTbleBS.Current("BillNo")), 0), MalkNamATx.Text, False)
         Catch ex As Exception
 
             MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text)

@@ -3,26 +3,26 @@ Imports System.Data.SqlClient
 Partial Public Class DofatEgr
     Inherits System.Windows.Forms.Form
 
-    Private ReadOnly LDD9fTKBPQ As ClssQyery
+    Private ReadOnly LDD9fTKBPQ As New ClssQyery
     Dim DnI9ldkXV5 As String
 
     Private Sub SadadF_Click(e As Object, n As EventArgs) Handles SadadF.Click
         Try
-            KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.iQKITu1UCm4(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(142654), False, True, Ik9euk1VLTFsdKqwSJ.Dajg8cXjqtAQHnbFNw.xYrIRNQSbN(), Color.Blue)
+            ShowMessage(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(142654), False, True, My.Resources.MsgInfo, Color.Blue)
             ' The payment is recorded only when the user confirms the dialog.
             If My.Forms.DialogMsg.DialogResult = DialogResult.OK Then
 
-                KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.jiOIJFlakuE(CInt(CD9abHCyyXu().Current(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45356))), AmelNamATx.Text)
-                If KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.emQI7zx5RXd = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130146) Then
-                    CD9abHCyyXu().Current(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45506)) = KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.PHoI8Prh7MO
-                    CD9abHCyyXu().Current(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45478)) = 1
-                    CD9abHCyyXu().Current(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45490)) = LDD9fTKBPQ.IntFn(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(142718) & CStr(KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.ByEIJ2G4YE5) & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(142824) & KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.PHoI8Prh7MO & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(133862), False)
+                CreateContractBill(CInt(DofatTbleBS.Current(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45356))), AmelNamATx.Text)
+                If LastResult = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130146) Then
+                    DofatTbleBS.Current(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45506)) = NextDocNo
+                    DofatTbleBS.Current(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45478)) = 1
+                    DofatTbleBS.Current(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45490)) = LDD9fTKBPQ.IntFn(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(142718) & CStr(WorkYear) & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(142824) & NextDocNo & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(133862), False)
 
                     ' EndEdit commits the updated row to the binding source before YipgN06J5f
                     ' runs.
-                    CD9abHCyyXu().EndEdit()
+                    DofatTbleBS.EndEdit()
 
-                    YipgN06J5f()
+                    CalcDofatSums()
 
                 End If
             End If
@@ -35,14 +35,14 @@ Partial Public Class DofatEgr
     Private Sub BSav_Click(e As Object, n As EventArgs) Handles BSav.Click
         Dim i As Integer
         Try
-            If KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.l0OITBmKRam(CStr(DofatTbleDGV.RowCount), 0) < 1 Then
-                KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.iQKITu1UCm4(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(142854), False, False, Ik9euk1VLTFsdKqwSJ.Dajg8cXjqtAQHnbFNw.xYrIRNQSbN(), Color.Blue)
+            If ToInt(CStr(DofatTbleDGV.RowCount), 0) < 1 Then
+                ShowMessage(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(142854), False, False, My.Resources.MsgInfo, Color.Blue)
                 Exit Sub
             ElseIf CInt(SumDG.Text) > CInt(MonteTx.Text) Then
-                KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.iQKITu1UCm4(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(142908) & CDbl(SumDG.Text) - CDbl(MonteTx.Text) & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(142986) & MonteTx.Text & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(143020) & SumDG.Text & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(143062) & MsddDG.Text & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(143102) & BlncDG.Text, False, False, Ik9euk1VLTFsdKqwSJ.Dajg8cXjqtAQHnbFNw.xYrIRNQSbN(), Color.Blue)
+                ShowMessage(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(142908) & CDbl(SumDG.Text) - CDbl(MonteTx.Text) & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(142986) & MonteTx.Text & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(143020) & SumDG.Text & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(143062) & MsddDG.Text & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(143102) & BlncDG.Text, False, False, My.Resources.MsgInfo, Color.Blue)
                 Exit Sub
             ElseIf CInt(SumDG.Text) < CInt(MonteTx.Text) Then
-                KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.iQKITu1UCm4(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(143144) & CDbl(MonteTx.Text) - CDbl(SumDG.Text) & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(142986) & MonteTx.Text & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(143020) & SumDG.Text & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(143062) & MsddDG.Text & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(143102) & BlncDG.Text, False, False, Ik9euk1VLTFsdKqwSJ.Dajg8cXjqtAQHnbFNw.xYrIRNQSbN(), Color.Blue)
+                ShowMessage(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(143144) & CDbl(MonteTx.Text) - CDbl(SumDG.Text) & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(142986) & MonteTx.Text & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(143020) & SumDG.Text & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(143062) & MsddDG.Text & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(143102) & BlncDG.Text, False, False, My.Resources.MsgInfo, Color.Blue)
                 Exit Sub
             ElseIf PanelEdt.Visible = True Then
                 PanelEdt.Visible = False
@@ -53,8 +53,8 @@ Partial Public Class DofatEgr
             i = 0
             For Each row As DataGridViewRow In DofatTbleDGV.Rows
                 If Not row.IsNewRow Then
-                    If KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.l0OITBmKRam(DofatTbleDGV(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45382), i).Value.ToString, 0) = 0 Or KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.l0OITBmKRam(DofatTbleDGV(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45464), i).Value.ToString, 0) = 0 Or IsDate(DofatTbleDGV(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45428), i).Value.ToString) = False Then
-                        CD9abHCyyXu().RemoveAt(i)
+                    If ToInt(DofatTbleDGV(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45382), i).Value.ToString, 0) = 0 Or ToInt(DofatTbleDGV(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45464), i).Value.ToString, 0) = 0 Or IsDate(DofatTbleDGV(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45428), i).Value.ToString) = False Then
+                        DofatTbleBS.RemoveAt(i)
                     Else
                         i += 1
                     End If
@@ -66,8 +66,8 @@ Partial Public Class DofatEgr
             If AkdTyplb.Text = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(139262) Then
                 ' Both sides go through the same Format pattern, so the first installment's date
                 ' is compared with the lease start as formatted text.
-                If Format(DofatTbleDGV(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45428), 0).Value.ToString(), KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.UnHIJ0oCD5G) <> Format(StartEgarTx.Value.ToShortDateString(), KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.UnHIJ0oCD5G) Then
-                    KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.iQKITu1UCm4(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(141918), False, False, Ik9euk1VLTFsdKqwSJ.Dajg8cXjqtAQHnbFNw.xYrIRNQSbN(), Color.Blue)
+                If Format(DofatTbleDGV(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45428), 0).Value.ToString(), DateFmt) <> Format(StartEgarTx.Value.ToShortDateString(), DateFmt) Then
+                    ShowMessage(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(141918), False, False, My.Resources.MsgInfo, Color.Blue)
                     Exit Sub
                 Else
                     i = 0
@@ -78,15 +78,15 @@ Partial Public Class DofatEgr
                             ' second date is past the lease end.
                             If DateDiff(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(139178), CDate(DofatTbleDGV(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45446), i).Value.ToString), CDate(DofatTbleDGV(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45428), i).Value.ToString)) > 0 Then
 
-                                KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.iQKITu1UCm4(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(143226) & i + 1 & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(143280), False, False, Ik9euk1VLTFsdKqwSJ.Dajg8cXjqtAQHnbFNw.xYrIRNQSbN(), Color.Blue)
+                                ShowMessage(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(143226) & i + 1 & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(143280), False, False, My.Resources.MsgInfo, Color.Blue)
                                 ' Moving the binding position selects the failing row, whose
                                 ' 1-based number (i + 1) appears in the message.
-                                CD9abHCyyXu().Position = i
+                                DofatTbleBS.Position = i
                                 Exit Sub
                             ElseIf DateDiff(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(139178), CDate(DofatTbleDGV(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45446), i).Value.ToString), EndEgarTx.Value) < 0 Then
 
-                                KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.iQKITu1UCm4(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(143226) & i + 1 & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(143332), False, False, Ik9euk1VLTFsdKqwSJ.Dajg8cXjqtAQHnbFNw.xYrIRNQSbN(), Color.Blue)
-                                CD9abHCyyXu().Position = i
+                                ShowMessage(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(143226) & i + 1 & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(143332), False, False, My.Resources.MsgInfo, Color.Blue)
+                                DofatTbleBS.Position = i
                                 Exit Sub
 
                             End If
@@ -97,29 +97,29 @@ Partial Public Class DofatEgr
 
                 ' RowCount - 2 is the row just above the new-entry row. Its date must match the
                 ' lease end.
-                If Format(DofatTbleDGV(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45446), DofatTbleDGV.RowCount - 2).Value.ToString, KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.UnHIJ0oCD5G) <> Format(EndEgarTx.Value.ToShortDateString, KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.UnHIJ0oCD5G) Then
-                    KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.iQKITu1UCm4(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(143394), False, False, Ik9euk1VLTFsdKqwSJ.Dajg8cXjqtAQHnbFNw.xYrIRNQSbN(), Color.Blue)
+                If Format(DofatTbleDGV(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45446), DofatTbleDGV.RowCount - 2).Value.ToString, DateFmt) <> Format(EndEgarTx.Value.ToShortDateString, DateFmt) Then
+                    ShowMessage(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(143394), False, False, My.Resources.MsgInfo, Color.Blue)
                     Exit Sub
                 End If
             End If
             ' The dialog stays open while iHeghHeq32 runs. The result is left in DnI9ldkXV5 for
             ' the check below.
-            Using Wait As New WaitForm(AddressOf iHeghHeq32)
+            Using Wait As New WaitForm(AddressOf SaveDofat)
 
                 Wait.ShowDialog(Me)
             End Using
             ' Any value other than the success text is an error message and is shown to the user
             ' as is.
-            If DnI9ldkXV5 = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130146) Then
+            If Mysql = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130146) Then
 
-                NPWiJA5DyQ(True, False)
+                BtnCtrl(True, False)
                 ' Clearing before Fill reloads the saved schedule instead of adding to the rows
                 ' already shown.
-                uRFabLZUbe3().DofatTble.Rows.Clear()
-                q0oapNZogbR().Fill(uRFabLZUbe3().DofatTble)
+                AqareDS.DofatTble.Rows.Clear()
+                DofatTbleTA.Fill(AqareDS.DofatTble)
             Else
 
-                MsgBox(DnI9ldkXV5, vbInformation + vbMsgBoxRight, My.Forms.MainAqar.Text)
+                MsgBox(Mysql, vbInformation + vbMsgBoxRight, My.Forms.MainAqar.Text)
             End If
 
         Catch ex As Exception
@@ -129,7 +129,7 @@ Partial Public Class DofatEgr
     Private Sub BEdt_Click(e As Object, n As EventArgs) Handles BEdt.Click
         ' These flags are the reverse of the ones used after a successful save, so this call
         ' switches the schedule into edit mode.
-        NPWiJA5DyQ(False, True)
+        BtnCtrl(False, True)
 
     End Sub
 End Class

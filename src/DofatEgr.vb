@@ -55,13 +55,15 @@ Partial Public Class DofatEgr
     Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CM_Sadad As System.Windows.Forms.ContextMenuStrip
+    ''' <summary>Ticks the licence check (ChkActv) while the schedule is open.</summary>
+    Friend WithEvents CheckTimer As System.Windows.Forms.Timer
 
     ''' <summary>
     ''' A ReadOnly field can be assigned only where it is declared or in a constructor of this
     ''' class. Only the reference is fixed; the object it points to can still change state, such as
     ''' a connection being opened or closed.
     ''' </summary>
-    ReadOnly Wzi1 As ClssQyery
+    ReadOnly Wzi1 As New ClssQyery
     ''' <summary>
     ''' This SqlClient connection is separate from the OleDb adapters above, so a transaction on one
     ''' provider never covers work done through the other.

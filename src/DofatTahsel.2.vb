@@ -7,31 +7,31 @@ Partial Public Class DofatTahsel
     Inherits System.Windows.Forms.UserControl
 
     'OutRecpt
-    Private ReadOnly ClssQur As ClssQyery
+    Private ReadOnly ClssQur As New ClssQyery
     Private ErMsg$
     Private SendRes$
     Private RncName$
     Private EmlCont$
     Private Bodr$
     Private IsSub As Integer
-    Private Sub DofatTahsel_Load(sender As Object, e As EventArgs)
+    Private Sub DofatTahsel_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            SndCMS.Renderer = New ToolStripProfessionalRenderer(New ControlDarkCls())
-            If Not Perms.Contains("2293640") Then PrntTBtn.Enabled = False
-            If Perms.Contains("227418") Then TSandK.Enabled = True
-            SndTitl.Text = nof
+            MenuStrip.Renderer = New ToolStripProfessionalRenderer(New ControlDarkCls())
+            If Not SettForm.SignAqar.Contains("2293640") Then PrntTBtn.Enabled = False
+            If SettForm.SignAqar.Contains("227418") Then TSandK.Enabled = True
+            SndTitl.Text = FormTitle
             ' Clearing first keeps a reload from adding the same rows twice.
-            DofatDS.DofatTahsel.Rows.Clear()
-            DofatDA.SelectCommand.Connection = cn
-            DofatDA.SelectCommand.CommandText = Sel
-            DofatDA.Fill(DofatDS.DofatTahsel)
-            BillNoTx.Text = AppSet.GetString(PropSect, "NumBil", "")
-            NotsTx.Text = AppSet.GetString(PropSect, "NumPPill", "")
-            Cont.Text = CStr(ttlcont(DofatDS.DofatTahsel.Compute("SUM(contractorVal)", "").ToString, 0))
-            DofatS.Text = FormatNumber(ttled(DofatDS.DofatTahsel.Compute("SUM(dofaaS)", "").ToString), 2)
-            EgarS.Text = FormatNumber(ttled(DofatDS.DofatTahsel.Compute("SUM(Egar)", "").ToString), 2)
-            MadfoaS.Text = FormatNumber(ttled(DofatDS.DofatTahsel.Compute("SUM(paid)", "").ToString), 2)
-            BaqeyS.Text = FormatNumber(ttled(DofatDS.DofatTahsel.Compute("SUM(rest)", "").ToString), 2)
+            DatabaseDataSet.DofatTahsel.Rows.Clear()
+            aqarOleDbDataAdapter.SelectCommand.Connection = Conn
+            aqarOleDbDataAdapter.SelectCommand.CommandText = FormQuery
+            aqarOleDbDataAdapter.Fill(DatabaseDataSet.DofatTahsel)
+            BillNoTx.Text = AppIni.GetString(PropSect, "NumBil", "")
+            NotsTx.Text = AppIni.GetString(PropSect, "NumPPill", "")
+            Cont.Text = CStr(ToInt(DatabaseDataSet.DofatTahsel.Compute("SUM(contractorVal)", "").ToString, 0))
+            DofatS.Text = FormatNumber(ToDbl(DatabaseDataSet.DofatTahsel.Compute("SUM(dofaaS)", "").ToString), 2)
+            EgarS.Text = FormatNumber(ToDbl(DatabaseDataSet.DofatTahsel.Compute("SUM(Egar)", "").ToString), 2)
+            MadfoaS.Text = FormatNumber(ToDbl(DatabaseDataSet.DofatTahsel.Compute("SUM(paid)", "").ToString), 2)
+            BaqeyS.Text = FormatNumber(ToDbl(DatabaseDataSet.DofatTahsel.Compute("SUM(rest)", "").ToString), 2)
             SndDGV.ColumnHeadersDefaultCellStyle.Font = New Font("Segoe UI", 12)
             TypFld.SelectedIndex = 0
         Catch ex As Exception
@@ -43,7 +43,7 @@ Partial Public Class DofatTahsel
         Try
             If e.Button = MouseButtons.Left Then
                 ' The menu opens only on data rows past the fourth column.
-                If e.RowIndex >= 0 And e.ColumnIndex > 3 Then SndCMS.Show(Cursor.Position)
+                If e.RowIndex >= 0 And e.ColumnIndex > 3 Then MenuStrip.Show(Cursor.Position)
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
@@ -58,7 +58,7 @@ Partial Public Class DofatTahsel
             ErMsg = ""
             ' Any number longer than 9 characters is accepted. Shorter ones fail without sending.
             If Len(MobilTx.Text) > 9 Then
-                msg = AppSet.GetString(RegSms, "Txt", "")
+                msg = AppIni.GetString(RegSms, "Txt", "")
                 msg = Replace(msg, "#ၵ႒ႎხ", SndDGV.Item("contractorName", i).Value.ToString, 1, -1, CompareMethod.Binary)
                 ' This longer placeholder starts with the one on the next line, so it has to be
                 ' replaced first. Otherwise the shorter token would match inside it and leave a
@@ -67,27 +67,27 @@ Partial Public Class DofatTahsel
                 msg = Replace(msg, "#ᩣᬅᯬᬓᩘ", SndDGV.Item("dofaf", i).Value.ToString, 1, -1, CompareMethod.Binary)
                 ' In SMS text the amount has no decimals and is followed by a line break and the
                 ' currency.
-                msg = Replace(msg, "#ၻၞႝႋၳჀ", FormatNumber(SndDGV.Item("contractorVal", i).Value, 0) & vbCrLf & curr, 1, -1, CompareMethod.Binary)
-                msg = Replace(msg, "#ၝႉႎ", Format(SndDGV.Item("Datej", i).Value, FFF), 1, -1, CompareMethod.Binary)
-                msg = Replace(msg, "#ၗႎႃ", Format(SndDGV.Item("paidDate", i).Value, FFF), 1, -1, CompareMethod.Binary)
+                msg = Replace(msg, "#ၻၞႝႋၳჀ", FormatNumber(SndDGV.Item("contractorVal", i).Value, 0) & vbCrLf & Currency1, 1, -1, CompareMethod.Binary)
+                msg = Replace(msg, "#ၝႉႎ", Format(SndDGV.Item("Datej", i).Value, DateFmt), 1, -1, CompareMethod.Binary)
+                msg = Replace(msg, "#ၗႎႃ", Format(SndDGV.Item("paidDate", i).Value, DateFmt), 1, -1, CompareMethod.Binary)
                 If sel = "Smss" Then
                     ' From here on, sel holds the value of account, so the column updated below is
                     ' account rather than "Smss". The e-mail branch keeps the name that was passed
                     ' in.
                     sel = account
-                    SendRes = urll(MobilTx.Text, msg)
+                    SendRes = SendSms(MobilTx.Text, msg)
                 Else
-                    SendRes = Email(MobilTx.Text, msg)
+                    SendRes = SendSmsWeb(MobilTx.Text, msg)
                 End If
-                If SendRes = "Done" Then
+                If SendRes = "Sms Send Succefuly " Or SendRes = "1" Then
                     url = "تم ارسال الرسالة"
                     ' This runs only after a send returns "Done". The stored count is the grid
                     ' cell plus one, so a cell holding 3 is written back as '4'.
-                    ErMsg = ClssQur.RunDml(Sels & sel & "] SET sms='" & CStr(ttlcont(SndDGV.Item(sel, i).Value.ToString, 0) + 1) & "' WHERE id='" & Replace(SndDGV.Item("id", i).Value.ToString, "'", "''"), False)
+                    ErMsg = ClssQur.RunDml(Sels & sel & "] SET sms='" & CStr(ToInt(SndDGV.Item(sel, i).Value.ToString, 0) + 1) & "' WHERE id='" & Replace(SndDGV.Item("id", i).Value.ToString, "'", "''"), False)
                     ' When the update does not return "Done", the grid cell is left unchanged. The
                     ' Finally block still appends url to the update result.
-                    If ErMsg <> "Done" Then Return
-                    SndDGV.Item(sel, i).Value = ttlcont(SndDGV.Item(sel, i).Value.ToString, 0) + 1
+                    If ErMsg <> "Record(s) Updated" Then Return
+                    SndDGV.Item(sel, i).Value = ToInt(SndDGV.Item(sel, i).Value.ToString, 0) + 1
                 Else
                     url = SendRes
                 End If
@@ -107,7 +107,7 @@ Partial Public Class DofatTahsel
     Private Sub TSms_Click(sender As Object, e As EventArgs) Handles TSms.Click
         Try
             ErrTxt.Text = ""
-            If Sconctd() Then Return
+            If CheckSmsSettings() Then Return
             ' The send runs inside WaitForm. Its result comes back only through ErMsg, which is
             ' read after the dialog closes.
             Using frm As New WaitForm(AddressOf sendzbns)
@@ -127,14 +127,14 @@ Partial Public Class DofatTahsel
             ' The only check on the address is that it contains "@".
             If EmilCustTx.Text.Contains("@") Then
                 Dim fname$ = ""
-                RncName = AppSet.GetString(EmlTit, "Bdy", "")
-                EmlCont = AppSet.GetString(EmlTit, "Ctnt", "")
-                Bodr = AppSet.GetString(EmlTit, "Sub", "")
-                IsSub = AppSet.GetInteger(EmlTit, "IsSub", 1)
+                RncName = AppIni.GetString(EmlTit, "Bdy", "")
+                EmlCont = AppIni.GetString(EmlTit, "Ctnt", "")
+                Bodr = AppIni.GetString(EmlTit, "Sub", "")
+                IsSub = AppIni.GetInteger(EmlTit, "IsSub", 1)
                 EmlCont = Replace(EmlCont, "#ၣႋႝ", SndDGV.Item("dofaaS", i).Value.ToString, 1, -1, CompareMethod.Binary)
                 EmlCont = Replace(EmlCont, "#ᩣᬅᯬᬓᩘ", SndDGV.Item("dofaf", i).Value.ToString, 1, -1, CompareMethod.Binary)
-                EmlCont = Replace(EmlCont, "#ၝႉႎ", Format(SndDGV.Item("Datej", i).Value, FFF), 1, -1, CompareMethod.Binary)
-                EmlCont = Replace(EmlCont, "#ၗႎႃ", Format(SndDGV.Item("paidDate", i).Value, FFF), 1, -1, CompareMethod.Binary)
+                EmlCont = Replace(EmlCont, "#ၝႉႎ", Format(SndDGV.Item("Datej", i).Value, DateFmt), 1, -1, CompareMethod.Binary)
+                EmlCont = Replace(EmlCont, "#ၗႎႃ", Format(SndDGV.Item("paidDate", i).Value, DateFmt), 1, -1, CompareMethod.Binary)
                 ' IsSub defaults to 1, so the contract folder is passed unless the setting is 0.
                 If IsSub = 0 Then
                     fname = ""
@@ -145,7 +145,7 @@ Partial Public Class DofatTahsel
                 Dim fmulti$ = ""
                 ' With isMulti set, the name is stripped of the contract-detail heading, tabs and
                 ' line breaks, and the amount is not written in words.
-                If AppSet.GetInteger(EmlTit, "isMulti", 0) <> 0 Then
+                If AppIni.GetInteger(EmlTit, "isMulti", 0) <> 0 Then
                     tx = "عقود"
                     fmulti = Replace(SndDGV.Item("contractorName", i).Value.ToString, "تفصيل عقد رقم", "", 1, -1, CompareMethod.Binary)
                     fmulti = Replace(fmulti, vbTab, "", 1, -1, CompareMethod.Binary)
@@ -157,13 +157,13 @@ Partial Public Class DofatTahsel
                     EmlCont = Replace(EmlCont, "#ၻၞႝႋၳჀ", FormatNumber(SndDGV.Item("contractorVal", i).Value, 2) & " " & NumToWords(CDbl(SndDGV.Item("contractorVal", i).Value)), 1, -1, CompareMethod.Binary)
                 End If
                 ' Column 9 holds the e-mail count. efemail receives that count plus one.
-                If efemail(EmilCustTx.Text, RncName, SndDGV.Item("dofafid", i).Value.ToString, EmlCont, Bodr, fname, CStr(ttlcont(SndDGV.Item(9, i).Value.ToString, 0) + 1), tx) Then
+                If SendMail(EmilCustTx.Text, RncName, SndDGV.Item("dofafid", i).Value.ToString, EmlCont, Bodr, fname, CStr(ToInt(SndDGV.Item(9, i).Value.ToString, 0) + 1), tx) Then
                     ErMsg = "تم ارسال الرسالة"
                     Dim FRt$ = ""
-                    FRt = ClssQur.RunDml(Sels & "email] SET sms='" & CStr(ttlcont(SndDGV.Item(9, i).Value.ToString, 0) + 1) & "' WHERE id='" & Replace(SndDGV.Item("id", i).Value.ToString, "'", "''"), False)
+                    FRt = ClssQur.RunDml(Sels & "email] SET sms='" & CStr(ToInt(SndDGV.Item(9, i).Value.ToString, 0) + 1) & "' WHERE id='" & Replace(SndDGV.Item("id", i).Value.ToString, "'", "''"), False)
                     ' On a failed update the grid count stays as it was.
-                    If FRt <> "Done" Then Return
-                    SndDGV.Item(9, i).Value = ttlcont(SndDGV.Item(9, i).Value.ToString, 0) + 1
+                    If FRt <> "Record(s) Updated" Then Return
+                    SndDGV.Item(9, i).Value = ToInt(SndDGV.Item(9, i).Value.ToString, 0) + 1
                 Else
                     ErMsg = erem
                 End If
@@ -181,9 +181,9 @@ Partial Public Class DofatTahsel
         Try
             ' A short address or password opens the setup wizard and ends the send, so the user
             ' has to start again.
-            If AppSet.GetString(MailSetg, "email", "").Length < 9 _
-                                     Or AppSet.GetString(MailSetg, "password", "").Length < 5 Then
-                mysagr("البريد الاساسي أو الكود السري غير موجود", False, False, lnggMb, Color.Blue)
+            If AppIni.GetString(MailSetg, "email", "").Length < 9 _
+                                     Or AppIni.GetString(MailSetg, "password", "").Length < 5 Then
+                ShowMessage("البريد الاساسي أو الكود السري غير موجود", False, False, My.Resources.MsgInfo, Color.Blue)
                 Dim a As New WizrdEmail
                 a.ShowDialog()
                 Return

@@ -5,8 +5,8 @@ Imports ExcelDataReader
 Partial Public Class DofatTahsel
     Inherits UserControl
 
-    Private ReadOnly g6wI2vfmFJK As ClssQyery
-    Private ReadOnly QokI2kk2A9m As ClssQyery
+    Private ReadOnly g6wI2vfmFJK As New ClssQyery
+    Private ReadOnly QokI2kk2A9m As New ClssQyery
     Dim Ry3I2gH4Ew0 As String
 
     Private Sub PrntBill_Click(ByVal sender As Object, ByVal e As EventArgs) Handles PrntBill.Click
@@ -38,31 +38,31 @@ Partial Public Class DofatTahsel
             Dim ElTulTx As String = ""
             Dim WrlTx As String = ""
             Dim Idadd11 As String = ""
-            uRFabLZUbe3().HrktSndoq.Rows.Clear()
+            DatabaseDataSet.HrktSndoq.Rows.Clear()
             For i1 = 0 To SndDGV.RowCount - 1
                 If (SndDGV.Item(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(103106), i1).Value = True) Then
-                    aDVFTumh3l5.AddNew()
+                    TableDofatBindingSource.AddNew()
                     If iqrcode = "" Then
                         patientId = SndDGV.Item(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(25800), i1).Value.ToString
                         iqrcode = SndDGV.Item(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(8682), i1).Value.ToString
                         oqrcode = SndDGV.Item(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(8646), i1).Value.ToString
                     Else
                         If Not iqrcode = SndDGV.Item(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(8682), i1).Value.ToString Then
-                            KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.iQKITu1UCm4(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(285376), False, False, Ik9euk1VLTFsdKqwSJ.Dajg8cXjqtAQHnbFNw.xYrIRNQSbN, Color.Blue)
+                            ShowMessage(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(285376), False, False, My.Resources.MsgInfo, Color.Blue)
                             Exit Sub
                         End If
                     End If
                     KntNoTx = SndDGV.Item(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45356), i1).Value.ToString
-                    Ahily += KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QOmIT2SrgwF(SndDGV.Item(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45464), i1).Value.ToString)
-                    aDVFTumh3l5.Current(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(114242)) = KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QOmIT2SrgwF(SndDGV.Item(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45464), i1).Value.ToString)
-                    aDVFTumh3l5.Current(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(114230)) = KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QOmIT2SrgwF(SndDGV.Item(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(8600), i1).Value.ToString)
-                    aDVFTumh3l5.Current(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(114256)) = KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QOmIT2SrgwF(SndDGV.Item(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(44518), i1).Value.ToString)
-                    aDVFTumh3l5.Current(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(89274)) = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(284630) & SndDGV.Item(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45382), i1).Value.ToString & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(284666) & SndDGV.Item(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(7970), i1).Value.ToString & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(285458) & CDate(SndDGV.Item(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45400), i1).Value.ToString).ToShortDateString & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(284716) & CDate(SndDGV.Item(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45414), i1).Value.ToString).ToShortDateString & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(284730) & SndDGV.Item(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(8616), i1).Value.ToString
+                    Ahily += ToDbl(SndDGV.Item(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45464), i1).Value.ToString)
+                    TableDofatBindingSource.Current(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(114242)) = ToDbl(SndDGV.Item(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45464), i1).Value.ToString)
+                    TableDofatBindingSource.Current(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(114230)) = ToDbl(SndDGV.Item(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(8600), i1).Value.ToString)
+                    TableDofatBindingSource.Current(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(114256)) = ToDbl(SndDGV.Item(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(44518), i1).Value.ToString)
+                    TableDofatBindingSource.Current(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(89274)) = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(284630) & SndDGV.Item(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45382), i1).Value.ToString & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(284666) & SndDGV.Item(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(7970), i1).Value.ToString & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(285458) & CDate(SndDGV.Item(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45400), i1).Value.ToString).ToShortDateString & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(284716) & CDate(SndDGV.Item(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45414), i1).Value.ToString).ToShortDateString & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(284730) & SndDGV.Item(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(8616), i1).Value.ToString
                 End If
             Next
-            aDVFTumh3l5.EndEdit()
-            If aDVFTumh3l5.Count < 1 Then KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.iQKITu1UCm4(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(285488), False, False, Ik9euk1VLTFsdKqwSJ.Dajg8cXjqtAQHnbFNw.xYrIRNQSbN, Color.Blue) : Exit Sub
-            RmzText = wQfLa4c0Ec0Lf2Fd8H.Brt9TO2Ei6wsRcEZCo.r4T1hGcL95r(KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QOmIT2SrgwF(CType(Ahily, String)))
+            TableDofatBindingSource.EndEdit()
+            If TableDofatBindingSource.Count < 1 Then ShowMessage(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(285488), False, False, My.Resources.MsgInfo, Color.Blue) : Exit Sub
+            RmzText = NumToWords(ToDbl(CType(Ahily, String)))
             WaslItm = NotsTx.Text
             If BillNoTx.Text.Length < 1 Then
                 LongTxt = KntNoTx
@@ -81,7 +81,7 @@ Partial Public Class DofatTahsel
                 Idadd11 = fRow.Item(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(26040)).ToString
                 WrlTx = fRow.Item(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(8236)).ToString
             End If
-            WrlKrd = g6wI2vfmFJK.RunQuery(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(285670) & KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.l0OITBmKRam(CType(patientId, String), 0), False)
+            WrlKrd = g6wI2vfmFJK.RunQuery(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(285670) & ToInt(CType(patientId, String), 0), False)
             If Not WrlKrd.Rows.Count < 1 Then
                 CustRow = WrlKrd.Rows(0)
                 BayanItm = CustRow.Item(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(26002)).ToString
@@ -90,16 +90,16 @@ Partial Public Class DofatTahsel
                 MobileNo = CustRow.Item(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(26040)).ToString
                 lLongTxt = CustRow.Item(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(25912)).ToString
             End If
-            W9xmTDjSHXcd6d0Kwu.GFghVUAGXw21dEcZup.x9wycgM4i.FrmRepV.QTuFsJ7iCM6.SelectCommand.CommandText = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(285770) & Now.ToString(KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.UnHIJ0oCD5G) & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(140366) & KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.mXqITtGKXhl(Now, KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.UnHIJ0oCD5G) & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(285860) & LongTxt & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(285906) & iqrcode & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(285938) & KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.WsFI7Auq0Ld & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(285988) & KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.WsFI7Auq0Ld & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(140510) & RmzText & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(286064) & WaslItm & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(286096) & BayanItm & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(286128) & lLongTxt & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(286160) & KntrktRkm & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(286192) & KhdmaTx & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(286224) & MobileNo & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(286258) & PhoneItm & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(286292) & AjrKamil & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(286326) & KamilAddrs & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(286360) & KntrktAddrs & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(286394) & AjrListTx & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(286428) & ElTulTx & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(286462) & Idadd11 & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(286496) & WrlTx & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(286530) & KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.ByEIJ2G4YE5
-            j3yIW3k7dZy(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(286616), AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(3112), AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(286632), uRFabLZUbe3().HrktSndoq, AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(141010), False, "")
+            My.Forms.FrmRepV.ComTA.SelectCommand.CommandText = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(285770) & Now.ToString(DateFmt) & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(140366) & ToHijri(Now, DateFmt) & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(285860) & LongTxt & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(285906) & iqrcode & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(285938) & VatPercent & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(285988) & VatPercent & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(140510) & RmzText & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(286064) & WaslItm & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(286096) & BayanItm & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(286128) & lLongTxt & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(286160) & KntrktRkm & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(286192) & KhdmaTx & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(286224) & MobileNo & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(286258) & PhoneItm & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(286292) & AjrKamil & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(286326) & KamilAddrs & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(286360) & KntrktAddrs & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(286394) & AjrListTx & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(286428) & ElTulTx & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(286462) & Idadd11 & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(286496) & WrlTx & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(286530) & WorkYear
+            CallReport(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(286616), AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(3112), AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(286632), DatabaseDataSet.HrktSndoq, AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(141010), False, "")
         Catch ex As Exception
-            KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.dEQIT5RDK3l((ex.Message))
+            ShowReportError((ex.Message))
         End Try
     End Sub
 
     Private Sub Ok_but_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Ok_but.Click
-        KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.aP4IJMm0OkN.WriteString(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(141166), AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45522), BillNoTx.Text)
-        KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.aP4IJMm0OkN.WriteString(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(141166), AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(284016), NotsTx.Text)
+        AppIni.WriteString(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(141166), AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45522), BillNoTx.Text)
+        AppIni.WriteString(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(141166), AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(284016), NotsTx.Text)
         PnlEdt.Visible = False
     End Sub
 
@@ -110,15 +110,15 @@ Partial Public Class DofatTahsel
     Private Sub ButSort_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButSort.Click
         Try
             TypSerch.Checked = False
-            BillNoTx.Text = KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.aP4IJMm0OkN.GetString(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(141166), AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45522), "")
-            NotsTx.Text = KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.aP4IJMm0OkN.GetString(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(141166), AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(284016), "")
+            BillNoTx.Text = AppIni.GetString(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(141166), AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45522), "")
+            NotsTx.Text = AppIni.GetString(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(141166), AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(284016), "")
             If PnlEdt.Visible = False Then
                 PnlEdt.Visible = True
             Else
                 PnlEdt.Visible = False
             End If
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, W9xmTDjSHXcd6d0Kwu.GFghVUAGXw21dEcZup.x9wycgM4i.MainAqar.Text)
+            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, My.Forms.MainAqar.Text)
         End Try
     End Sub
 
@@ -147,24 +147,24 @@ Partial Public Class DofatTahsel
     End Sub
 
     Private Sub BillNoTx_Validated(ByVal sender As Object, ByVal e As EventArgs) Handles BillNoTx.Validated
-        KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.aP4IJMm0OkN.WriteString(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(141166), AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45522), BillNoTx.Text)
+        AppIni.WriteString(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(141166), AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45522), BillNoTx.Text)
     End Sub
 
     Private Sub NotsTx_Validated(ByVal sender As Object, ByVal e As EventArgs) Handles NotsTx.Validated
-        KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.aP4IJMm0OkN.WriteString(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(141166), AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(284016), NotsTx.Text)
+        AppIni.WriteString(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(141166), AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(284016), NotsTx.Text)
     End Sub
 
     Private Sub Bill_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Bill.Click
         Try
-            KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.lmrIJAneALP(SndDGV, "", "", 0, "", True)
+            PrintSelectedReceipts(SndDGV, "", "", 0, "", True)
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, W9xmTDjSHXcd6d0Kwu.GFghVUAGXw21dEcZup.x9wycgM4i.MainAqar.Text)
+            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, My.Forms.MainAqar.Text)
         End Try
     End Sub
 
-    Private Sub ShowNoteTip(ByVal sender As Object, ByVal e As CancelEventArgs)
+    Private Sub ShowNoteTip(ByVal sender As Object, ByVal e As CancelEventArgs) Handles MenuStrip.Opening
         On Error Resume Next
-        aYZFITedhxL.SetToolTip(Y3JaWEDSKR8, SndDGV.Item(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(8224), SndDGV.CurrentRow.Index).Value.ToString)
+        ToolTip1.SetToolTip(SndDGV, SndDGV.Item(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(8224), SndDGV.CurrentRow.Index).Value.ToString)
     End Sub
 
     Private Sub TNote_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TNote.Click
@@ -177,7 +177,7 @@ Partial Public Class DofatTahsel
                 SndDGV.CurrentRow.DefaultCellStyle.Font = New Font(SndDGV.Rows(SndDGV.CurrentRow.Index).DefaultCellStyle.Font, FontStyle.Regular)
             End If
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, W9xmTDjSHXcd6d0Kwu.GFghVUAGXw21dEcZup.x9wycgM4i.MainAqar.Text)
+            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, My.Forms.MainAqar.Text)
         End Try
     End Sub
 
@@ -196,25 +196,25 @@ Partial Public Class DofatTahsel
             End If
             SerchTx.Text = ""
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, W9xmTDjSHXcd6d0Kwu.GFghVUAGXw21dEcZup.x9wycgM4i.MainAqar.Text)
+            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, My.Forms.MainAqar.Text)
         End Try
     End Sub
 
     Private Sub SerchTx_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles SerchTx.TextChanged
         Try
             If IsDBNull(TypFld.Text) Then Exit Sub
-            If SerchTx.Text = "" Then YIAayY7HJLq.Filter = ""
-            YIAayY7HJLq.Filter = Ry3I2gH4Ew0 & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(167264) & SerchTx.Text & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(136018)
+            If SerchTx.Text = "" Then SndDGVBindingSource.Filter = ""
+            SndDGVBindingSource.Filter = Ry3I2gH4Ew0 & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(167264) & SerchTx.Text & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(136018)
         Catch ex As Exception
-            YIAayY7HJLq.Filter = ""
+            SndDGVBindingSource.Filter = ""
         End Try
     End Sub
 
     Private Sub TWa_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TWa.Click
         Try
-            LZDIWMI9j93(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(2380))
+            sendzbns(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(2380))
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, W9xmTDjSHXcd6d0Kwu.GFghVUAGXw21dEcZup.x9wycgM4i.MainAqar.Text)
+            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, My.Forms.MainAqar.Text)
         End Try
     End Sub
 End Class

@@ -12,17 +12,17 @@ Partial Public Class DofatTahsel
     ''' WithEvents lets handlers declared with Handles follow the field, so assigning a new instance
     ''' here detaches them from the old object and attaches them to the new one.
     ''' </summary>
-    Friend WithEvents FormBS As System.Windows.Forms.BindingSource
-    Friend WithEvents AqareDS As ZenmeRixDataSet
-    Friend WithEvents OleDbSelectCommand1 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbInsertCommand1 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbUpdateCommand1 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbDeleteCommand1 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents FormTA As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents SndDGVBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DatabaseDataSet As ZenmeRixDataSet
+    Friend WithEvents aqarOleDbSelectCommand As System.Data.OleDb.OleDbCommand
+    Friend WithEvents aqarOleDbInsertCommand As System.Data.OleDb.OleDbCommand
+    Friend WithEvents aqarOleDbUpdateCommand As System.Data.OleDb.OleDbCommand
+    Friend WithEvents aqarOleDbDeleteCommand As System.Data.OleDb.OleDbCommand
+    Friend WithEvents aqarOleDbDataAdapter As System.Data.OleDb.OleDbDataAdapter
     Friend WithEvents AmelNamADataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents CMStrip As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents Snd_KabdBS As System.Windows.Forms.BindingSource
-    Friend WithEvents HrktSndoqBS As System.Windows.Forms.BindingSource
+    Friend WithEvents MenuStrip As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents DofatTbl6BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TableDofatBindingSource As System.Windows.Forms.BindingSource
 
     ''' <summary>
     ''' ReadOnly fixes only the reference after construction; the query object's own state can still

@@ -199,10 +199,10 @@ Partial Public Class Estrha
 
     Private Sub RB_Mosafat_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RB_Mosafat.Click
         Try
-            FrmRepV.CompanyAdapter.SelectCommand.CommandText = "select * FROM Rep_QryB WHERE  DaysQry0>=0 " & Now.ToString(DateFmt) & "and ShowDate=" & ToHijri(Now, DateFmt) & " and StatCod=" & CStr(WorkYear)
+            FrmRepV.ComTA.SelectCommand.CommandText = "select * FROM Rep_QryB WHERE  DaysQry0>=0 " & Now.ToString(DateFmt) & "and ShowDate=" & ToHijri(Now, DateFmt) & " and StatCod=" & CStr(WorkYear)
             ' Selects rows where any of the three day counts lies between 1 and 89.
             Dim WhereQ As String = "((DaysQry0<90 AndAlso DaysQry0>0) OrElse (DaysQry30<90 AndAlso DaysQry30>0) OrElse (DaysQry60<90 AndAlso DaysQry60>0))" & CStr(SelectedCustId)
-            ShowReport("((DaysQry0<90 AndAlso DaysQry0>0) OrElse (DaysQry30<90 AndAlso DaysQry30>0) OrElse (DaysQry60<90 AndAlso DaysQry60>0))", 0, "AqarTb", "ElecRepQryRep_ID", WhereQ, FrmRepV.ReportDataSet.Estrha,
+            ShowReport("((DaysQry0<90 AndAlso DaysQry0>0) OrElse (DaysQry30<90 AndAlso DaysQry30>0) OrElse (DaysQry60<90 AndAlso DaysQry60>0))", 0, "AqarTb", "ElecRepQryRep_ID", WhereQ, FrmRepV.AqareDS.Estrha,
             "تقرير الإنتهاء", True)
         Catch ex As Exception
             ShowReportError(ex.Message)

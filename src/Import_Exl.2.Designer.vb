@@ -37,11 +37,11 @@ Partial Class Import_Exl
     Friend WithEvents Panel3 As Windows.Forms.Panel
     Private WithEvents DGVCont As Windows.Forms.Label
     Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
-    Friend WithEvents ZenmeRixDataSet1 As ZenmeRixDataSet
+    Friend WithEvents ZenmeRixDataSet As ZenmeRixDataSet
     Friend WithEvents OleDbSelectCommand1 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbInsertCommand1 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbUpdateCommand1 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbDeleteCommand1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents DelteCust As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbDataAdapter1 As System.Data.OleDb.OleDbDataAdapter
     Friend WithEvents FildTyp As Windows.Forms.DataGridViewTextBoxColumn
 End Class

@@ -1,6 +1,9 @@
 Partial Public Class Import_Exl
     Inherits System.Windows.Forms.UserControl
 
+    ''' <summary>The chosen column's import mode.</summary>
+    Private iImp As Integer
+
     ''' <summary>
     ''' Maps the table name shown in TablDBCb to the database column list and import mode the import
     ''' will use. Matching is on the displayed text, not the index, so the order of list items has

@@ -1,28 +1,28 @@
 Partial Public Class Import_Exl
     Inherits UserControl
 
-    Private ReadOnly mySqlConnect As ClssQyery
+    Private ReadOnly mySqlConnect As New ClssQyery
     Dim ReturnVal As String
     Dim FilterTxt As String
-    Dim SourcelTxt As String
+    Dim sCategoriesTblColumns_db As String
     Dim FromDG As String
     Dim EelName As String
     Dim DelKey As String
     Private Sub ButAdd_Click(sender As Object, e As EventArgs) Handles ButAdd.Click
         Try
             If TablDBCb.Text = "" Or ExelCb.Text = "" Then
-                FrmMssgBox("mrg", False, False, ICO_Form_Error, Color.Blue)
+                ShowMessage("mrg", False, False, My.Resources.Msg_Err, Color.Blue)
             Else
-                Dim D1 As Integer = DGVDBIndx().Find("ITNM2", TablDBCb.Text)
+                Dim D1 As Integer = BindingSource1.Find("ITNM2", TablDBCb.Text)
                 If D1 >= 0 Then
                     Beep()
                 Else
-                    DGVDBIndx.AddNew()
-                    RelationDGV("ITNM1", DGVDBIndx.Position).Value = FromDG
-                    RelationDGV("SoursNM", DGVDBIndx.Position).Value = SourcelTxt
-                    RelationDGV("ITNM2", DGVDBIndx.Position).Value = TablDBCb.Text
-                    RelationDGV("ITNM3", DGVDBIndx.Position).Value = ExelCb.Text
-                    DGVDBIndx.EndEdit()
+                    BindingSource1.AddNew()
+                    RelationDGV("ITNM1", BindingSource1.Position).Value = FromDG
+                    RelationDGV("SoursNM", BindingSource1.Position).Value = sCategoriesTblColumns_db
+                    RelationDGV("ITNM2", BindingSource1.Position).Value = TablDBCb.Text
+                    RelationDGV("ITNM3", BindingSource1.Position).Value = ExelCb.Text
+                    BindingSource1.EndEdit()
                 End If
             End If
         Catch ex As Exception
@@ -38,12 +38,12 @@ Partial Public Class Import_Exl
             Dim rowData As Integer = 0
             Dim FilterSt As String = ""
             Dim IndexFilt As Integer
-            Dim AnyRowFind As Integer = mySqlConnect.IntFn("select count(" & DelKey & ") from " & EelName & " where UserID=" & UserID, False)
+            Dim AnyRowFind As Integer = mySqlConnect.IntFn("select count(" & DelKey & ") from " & EelName & " where UserID=" & DataModule.LoginUserNo, False)
             For X = 0 To ExlDGV.RowCount - 1
                 Dim ReplaceStr As String = ""
                 Dim ReplaceStrM As String = ""
                 Dim ReplaceStrFiter As String = ""
-                If ExlDGV.Item("slctexel", X).Value = True Then
+                If ExlDGV.Item("Selct", X).Value = True Then
                     For i As Integer = 0 To RelationDGV.RowCount - 1
                         Dim SelectColType As String = RelationDGV.Item("ITNM1", i).Value.ToString
                         Select Case SelectColType
@@ -54,12 +54,12 @@ Partial Public Class Import_Exl
                             Case "Number"
                                 ReplaceStr = ReplaceStr & RelationDGV.Item("SoursNM", i).Value.ToString & ","
                                 ReplaceStrM = RelationDGV.Item("ITNM3", i).Value.ToString
-                                ReplaceStrFiter = ReplaceStrFiter & ValNum(ExlDGV(ReplaceStrM, X).Value.ToString, 0) & ","
+                                ReplaceStrFiter = ReplaceStrFiter & ToInt(ExlDGV(ReplaceStrM, X).Value.ToString, 0) & ","
                             Case "Date"
                                 ReplaceStr = ReplaceStr & RelationDGV.Item("SoursNM", i).Value.ToString & ","
                                 ReplaceStr = ReplaceStr & RelationDGV.Item("SoursNM", i).Value.ToString & "_Hour" & ","
                                 ReplaceStrM = RelationDGV.Item("ITNM3", i).Value.ToString
-                                ReplaceStrFiter = ReplaceStrFiter & DateSql(ExlDGV(ReplaceStrM, X).Value.ToString, "yyyy-MM-dd") & ","
+                                ReplaceStrFiter = ReplaceStrFiter & FormatDate(ExlDGV(ReplaceStrM, X).Value.ToString, "yyyy-MM-dd") & ","
                                 ReplaceStrFiter = ReplaceStrFiter & "'" & Mid(ExlDGV(ReplaceStrM, X).Value.ToString, 1, 10).Replace("'", "''") & "',"
                         End Select
                         Dim STMPhoto As String = RelationDGV.Item("SoursNM", i).Value.ToString
@@ -73,20 +73,20 @@ Partial Public Class Import_Exl
                     AnyRowFind += 1
                     Select Case FilterTxt
                         Case "idTxFeildPersnt", "idTxFeildPersntShiow"
-                            SqlInstr = "insert into  " & EelName & "(" & DelKey & "," & ReplaceStr & ") values (" & AnyRowFind & "," & ReplaceStrFiter & ValNum(UserID, 0) & "," & ValNum(BranchID, 0) & ")"
+                            SqlInstr = "insert into  " & EelName & "(" & DelKey & "," & ReplaceStr & ") values (" & AnyRowFind & "," & ReplaceStrFiter & ToInt(DataModule.LoginUserNo, 0) & "," & ToInt(BranchID, 0) & ")"
                             ReturnVal = mySqlConnect.RunDml(SqlInstr, False)
-                            If ReturnVal = "Complet" Then
+                            If ReturnVal = "Record(s) Updated" Then
                                 RowEfect += 1
                             End If
                         Case "Duplex", "Unit", "Apartment", "Villa", "Land", "Shop", "Building", "Office"
-                            SqlInstr = "insert into  " & EelName & "(" & DelKey & "," & ReplaceStr & ") values (" & AnyRowFind & "," & ReplaceStrFiter & ValNum(MalkIDTx.Text, 0) & "," & ValNum(UserID, 0) & "," & ValNum(BranchID, 0) & ")"
+                            SqlInstr = "insert into  " & EelName & "(" & DelKey & "," & ReplaceStr & ") values (" & AnyRowFind & "," & ReplaceStrFiter & ToInt(MalkIDTx.Text, 0) & "," & ToInt(DataModule.LoginUserNo, 0) & "," & ToInt(BranchID, 0) & ")"
                             ReturnVal = mySqlConnect.RunDml(SqlInstr, False)
-                            If ReturnVal = "Complet" Then
+                            If ReturnVal = "Record(s) Updated" Then
                                 RowEfect += 1
-                                rowData = mySqlConnect.IntFn("select ID from " & EelName & " where UserID=" & UserID & " and RowNo=" & AnyRowFind, False)
-                                SqlInstr = "insert into ImportPhoto values (" & ValNum(rowData, 0) & "," & ValNum(MalkIDTx.Text, 0) & "," & ValNum(UserID, 0) & "," & ValNum(BranchID, 0) & "," & ValNum(IndexFilt, 0) & "," & ValNum(AnyRowFind, 0) & ",'" & FilterSt.Replace("'", "''") & "','" & EelName & "')"
+                                rowData = mySqlConnect.IntFn("select ID from " & EelName & " where UserID=" & DataModule.LoginUserNo & " and RowNo=" & AnyRowFind, False)
+                                SqlInstr = "insert into ImportPhoto values (" & ToInt(rowData, 0) & "," & ToInt(MalkIDTx.Text, 0) & "," & ToInt(DataModule.LoginUserNo, 0) & "," & ToInt(BranchID, 0) & "," & ToInt(IndexFilt, 0) & "," & ToInt(AnyRowFind, 0) & ",'" & FilterSt.Replace("'", "''") & "','" & EelName & "')"
                                 ReturnVal = mySqlConnect.RunDml(SqlInstr, False)
-                                If ReturnVal = "Complet" Then
+                                If ReturnVal = "Record(s) Updated" Then
                                     RowEfect += 1
                                 End If
                             End If

@@ -12,23 +12,23 @@ Partial Public Class Import_Exl
             Dim ind As Integer = -1
 
             ' Nothing is imported unless the sheet yielded at least one row.
-            If readr().Count = 0 Then Msgs("لطفا قبل از ذخیره فایل نمونه اکسل را انتخاب کنید", False, False, layout(), Color.Blue) : Exit Sub
+            If BindingSource1.Count = 0 Then ShowMessage("لطفا قبل از ذخیره فایل نمونه اکسل را انتخاب کنید", False, False, My.Resources.Msg_Info, Color.Blue) : Exit Sub
 
             Select Case TablTypCB.Text
                 Case Rah.rah(162504)
-                    ind = readr().Find(Rah.rah(9654), Rah.rah(8646))
-                    If ind < 0 Then Msgs("کد مشترک یافت نشد", False, False, layout(), Color.Blue) : Exit Sub
+                    ind = BindingSource1.Find(Rah.rah(9654), Rah.rah(8646))
+                    If ind < 0 Then ShowMessage("کد مشترک یافت نشد", False, False, My.Resources.Msg_Info, Color.Blue) : Exit Sub
                 Case Rah.rah(162520)
-                    ind = readr().Find(Rah.rah(9654), Rah.rah(8682))
-                    If ind < 0 Then Msgs("کد کارمند یافت نشد", False, False, layout(), Color.Blue) : Exit Sub
+                    ind = BindingSource1.Find(Rah.rah(9654), Rah.rah(8682))
+                    If ind < 0 Then ShowMessage("کد کارمند یافت نشد", False, False, My.Resources.Msg_Info, Color.Blue) : Exit Sub
                 Case Rah.rah(147422), Rah.rah(162538), Rah.rah(162574), Rah.rah(162588),
                         Rah.rah(147762), Rah.rah(147802), Rah.rah(147840), Rah.rah(147880)
-                    ind = readr().Find(Rah.rah(9654), Rah.rah(7970))
-                    If ind < 0 Then Msgs("کد خودرو یافت نشد", False, False, layout(), Color.Blue) : Exit Sub
+                    ind = BindingSource1.Find(Rah.rah(9654), Rah.rah(7970))
+                    If ind < 0 Then ShowMessage("کد خودرو یافت نشد", False, False, My.Resources.Msg_Info, Color.Blue) : Exit Sub
                     ' A zero owner id means none is chosen: the owner picker opens and the import
                     ' stops, so the button must be pressed again.
-                    If ToStrNN(MalkIDTx.Text, 0) = 0 Then
-                        Msgs("لطفا برای درج خودروها قبل از خروجی اکسل یک مشترک ثبت کنید", False, False, layout(), Color.Blue)
+                    If ToInt(MalkIDTx.Text, 0) = 0 Then
+                        ShowMessage("لطفا برای درج خودروها قبل از خروجی اکسل یک مشترک ثبت کنید", False, False, My.Resources.Msg_Info, Color.Blue)
                         Malk_Botn.PerformClick()
                         Exit Sub
                     End If
@@ -37,19 +37,19 @@ Partial Public Class Import_Exl
             dtType = TablTypCB.Text
             SndTitl.Text = Rah.rah(164054)
 
-            ' Tit is read only after the modal dialog closes.
-            Using frm As New WaitForm(AddressOf ReadExcel)
+            ' ReturnVal is read only after the modal dialog closes.
+            Using frm As New WaitForm(AddressOf StartInstr)
                 frm.ShowDialog(Me)
             End Using
-            SndTitl.Text = Tit
+            SndTitl.Text = ReturnVal
             ' Green only when the result contains the marker text, otherwise red.
-            If Tit.Contains(Rah.rah(166616)) = True Then
+            If ReturnVal.Contains(Rah.rah(166616)) = True Then
                 SndTitl.BackColor = Color.Green
             Else
                 SndTitl.BackColor = Color.Red
             End If
             SndTitl.ForeColor = Color.White
-            ajzatt()
+            ExlDGV.Refresh()
         Catch ex As Exception
             ' Errors only beep.
             Beep()

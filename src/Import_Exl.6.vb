@@ -20,7 +20,7 @@ Partial Public Class Import_Exl
             ' Empties the Branch table of the data set on every type change, so nothing in it
             ' survives a switch of target table. An exception here skips every step below, leaving
             ' the column list empty.
-            GetDataSet().Branch.Clear()
+            ZenmeRixDataSet.Branch.Clear()
             ' Matching is on the shown text, so these literals must equal the items of TablTypCB
             ' exactly. Renaming an item there without changing it here means no case matches. With
             ' no match, txt_search_table and Sectn keep their earlier values and the column list
@@ -29,8 +29,8 @@ Partial Public Class Import_Exl
                 Case "TableType1"
                     ' Each case sets the same three things: table name, section and column list. A
                     ' new table type needs all three.
-                    txt_search_table = "Table1"
-                    Sectn = "Section1"
+                    EelName = "Table1"
+                    FilterTxt = "Section1"
                     ' The order of each list is the order shown to the user, and its first entry
                     ' becomes the preselected column; here that is Column1.
                     TablDBCb.Items.AddRange({"Column1",
@@ -53,8 +53,8 @@ Partial Public Class Import_Exl
                                              "Column18",
                                              "Column19"})
                 Case "TableType2"
-                    txt_search_table = "Table2"
-                    Sectn = "Section2"
+                    EelName = "Table2"
+                    FilterTxt = "Section2"
                     ' Starts with four columns of its own, then repeats Column2 through Column19
                     ' from TableType1 in the same order. It leaves out Column1 and ends with six
                     ' more. The preselected column is Column20.
@@ -87,8 +87,8 @@ Partial Public Class Import_Exl
                                              "Column28",
                                              "Column29"})
                 Case "TableType3"
-                    txt_search_table = "Table3"
-                    Sectn = "Section3"
+                    EelName = "Table3"
+                    FilterTxt = "Section3"
                     ' All lists from here on start with Column30 through Column35, so Column30 is
                     ' always their preselected column. They all end with Column12, Column44
                     ' through Column50 and Column19. A change to that shared head or tail has to
@@ -117,10 +117,10 @@ Partial Public Class Import_Exl
                                              "Column50",
                                              "Column19"})
                 Case "TableType4"
-                    txt_search_table = "Table4"
+                    EelName = "Table4"
                     ' TableType4 through TableType10 all use Section3, like TableType3. Only the
                     ' table name and the middle of the column list tell them apart.
-                    Sectn = "Section3"
+                    FilterTxt = "Section3"
                     ' Same as TableType3, except that Column40, Column41 and Column42 are replaced
                     ' by Column51 and Column52. That gives 22 columns instead of 23.
                     TablDBCb.Items.AddRange({"Column30",
@@ -146,8 +146,8 @@ Partial Public Class Import_Exl
                                              "Column50",
                                              "Column19"})
                 Case "TableType5"
-                    txt_search_table = "Table5"
-                    Sectn = "Section3"
+                    EelName = "Table5"
+                    FilterTxt = "Section3"
                     ' Column53 here and Column60 in TableType6 take the same position, between
                     ' Column35 and Column36.
                     TablDBCb.Items.AddRange({"Column30",
@@ -176,8 +176,8 @@ Partial Public Class Import_Exl
                                              "Column50",
                                              "Column19"})
                 Case "TableType6"
-                    txt_search_table = "Table6"
-                    Sectn = "Section3"
+                    EelName = "Table6"
+                    FilterTxt = "Section3"
                     TablDBCb.Items.AddRange({"Column30",
                                              "Column31",
                                              "Column32",
@@ -204,8 +204,8 @@ Partial Public Class Import_Exl
                                              "Column50",
                                              "Column19"})
                 Case "TableType7"
-                    txt_search_table = "Table7"
-                    Sectn = "Section3"
+                    EelName = "Table7"
+                    FilterTxt = "Section3"
                     TablDBCb.Items.AddRange({"Column30",
                                              "Column31",
                                              "Column32",
@@ -227,8 +227,8 @@ Partial Public Class Import_Exl
                                              "Column50",
                                              "Column19"})
                 Case "TableType8"
-                    txt_search_table = "Table8"
-                    Sectn = "Section3"
+                    EelName = "Table8"
+                    FilterTxt = "Section3"
                     TablDBCb.Items.AddRange({"Column30",
                                              "Column31",
                                              "Column32",
@@ -249,8 +249,8 @@ Partial Public Class Import_Exl
                                              "Column50",
                                              "Column19"})
                 Case "TableType9"
-                    txt_search_table = "Table9"
-                    Sectn = "Section3"
+                    EelName = "Table9"
+                    FilterTxt = "Section3"
                     TablDBCb.Items.AddRange({"Column30",
                                              "Column31",
                                              "Column32",
@@ -272,8 +272,8 @@ Partial Public Class Import_Exl
                                              "Column50",
                                              "Column19"})
                 Case "TableType10"
-                    txt_search_table = "Table10"
-                    Sectn = "Section3"
+                    EelName = "Table10"
+                    FilterTxt = "Section3"
                     ' Same column list as TableType9; only the table name differs.
                     TablDBCb.Items.AddRange({"Column30",
                                              "Column31",

@@ -5,7 +5,7 @@ Imports ExcelDataReader
 Partial Public Class Import_Exl
     Inherits System.Windows.Forms.UserControl
 
-    Private Sub Import_Exl_Load(sender As Object, e As EventArgs)
+    Private Sub Import_Exl_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Items(0) throws if the combo box has no items.
         TablTypCB.Text = TablTypCB.Items(0)
         FltrCB.Text = FltrCB.Items(0)
@@ -31,10 +31,10 @@ Partial Public Class Import_Exl
 
     Private Sub Malk_Botn_Click(sender As Object, e As EventArgs) Handles Malk_Botn.Click
         Try
-            AppData.Globals.OpenBrowse(TextStore.TextTable.Read(166630) & AppData.Globals.CompanyId, TextStore.TextTable.Read(154712), TextStore.TextTable.Read(154730))
+            ShowBrowse(TextStore.TextTable.Read(166630) & WorkYear, TextStore.TextTable.Read(154712), TextStore.TextTable.Read(154730))
             ' The result is read from the CustBros default instance after OpenBrowse returns.
             If My.Forms.CustBros.DialogResult = Windows.Forms.DialogResult.OK Then
-                MalkIDTx.Text = AppData.Globals.SelectedId
+                MalkIDTx.Text = SelectedCustId
                 MalkNamATx.Text = My.Forms.CustBros.BrosNam.Text
             End If
         Catch ex As Exception
@@ -47,7 +47,7 @@ Partial Public Class Import_Exl
             ' RemoveCurrent drops the binding source's current item, not the row given by
             ' e.RowIndex. Errors are swallowed.
             If e.ColumnIndex = 4 Then
-                RelationBindingSource.RemoveCurrent()
+                BindingSource1.RemoveCurrent()
             End If
         Catch ex As Exception
         End Try
@@ -99,7 +99,7 @@ Partial Public Class Import_Exl
                         Next
 
                 End Select
-                AppData.Globals.RefreshSelection()
+                ExlDGV.Refresh()
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, My.Forms.MainAqar.Text)

@@ -93,7 +93,7 @@ Partial Class Import_Exl
         '
         'TableLayoutPanel1
         '
-        Me.TableLayoutPanel1.BackColor = Global.ZenmeRix.Jadwal_Functions.MainBackColor
+        Me.TableLayoutPanel1.BackColor = NavBCol
         Me.TableLayoutPanel1.CellBorderStyle = System.Windows.Forms.TableLayoutPanelCellBorderStyle.[Single]
         Me.TableLayoutPanel1.ColumnCount = 2
         Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
@@ -116,7 +116,7 @@ Partial Class Import_Exl
         '
         Me.ExlDGV.AllowUserToAddRows = False
         Me.ExlDGV.AllowUserToDeleteRows = False
-        DataGridViewCellStyle12.BackColor = Global.ZenmeRix.Jadwal_Functions.AltRowColor
+        DataGridViewCellStyle12.BackColor = WinBCol
         Me.ExlDGV.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle12
         Me.ExlDGV.BackgroundColor = System.Drawing.Color.White
         DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -171,10 +171,10 @@ Partial Class Import_Exl
         'Malk_Botn
         '
         Me.Malk_Botn.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Malk_Botn.BackColor = Global.ZenmeRix.Jadwal_Functions.MainBackColor
+        Me.Malk_Botn.BackColor = NavBCol
         Me.Malk_Botn.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Malk_Botn.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!)
-        Me.Malk_Botn.ForeColor = Global.ZenmeRix.Jadwal_Functions.MainForeColor
+        Me.Malk_Botn.ForeColor = NavFCol
         Me.Malk_Botn.Image = Global.ZenmeRix.My.Resources.Resources.Bros
         Me.Malk_Botn.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Malk_Botn.Location = New System.Drawing.Point(319, 381)
@@ -223,10 +223,10 @@ Partial Class Import_Exl
         'Button1
         '
         Me.Button1.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Button1.BackColor = Global.ZenmeRix.Jadwal_Functions.MainBackColor
+        Me.Button1.BackColor = NavBCol
         Me.Button1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Button1.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!)
-        Me.Button1.ForeColor = Global.ZenmeRix.Jadwal_Functions.MainForeColor
+        Me.Button1.ForeColor = NavFCol
         Me.Button1.Image = Global.ZenmeRix.My.Resources.Resources.Attach__1_
         Me.Button1.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.Button1.Location = New System.Drawing.Point(5, 377)
@@ -250,7 +250,7 @@ Partial Class Import_Exl
         '
         'PagExlCB
         '
-        Me.PagExlCB.BackColor = Global.ZenmeRix.Jadwal_Functions.AltRowColor
+        Me.PagExlCB.BackColor = WinBCol
         Me.PagExlCB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.PagExlCB.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.PagExlCB.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!)
@@ -287,10 +287,10 @@ Partial Class Import_Exl
         '
         'ButImport
         '
-        Me.ButImport.BackColor = Global.ZenmeRix.Jadwal_Functions.MainBackColor
+        Me.ButImport.BackColor = NavBCol
         Me.ButImport.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.ButImport.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
-        Me.ButImport.ForeColor = Global.ZenmeRix.Jadwal_Functions.MainForeColor
+        Me.ButImport.ForeColor = NavFCol
         Me.ButImport.Image = Global.ZenmeRix.My.Resources.Resources.uploads_1
         Me.ButImport.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.ButImport.Location = New System.Drawing.Point(249, 15)
@@ -325,10 +325,10 @@ Partial Class Import_Exl
         '
         'ButAdd
         '
-        Me.ButAdd.BackColor = Global.ZenmeRix.Jadwal_Functions.MainBackColor
+        Me.ButAdd.BackColor = NavBCol
         Me.ButAdd.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.ButAdd.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
-        Me.ButAdd.ForeColor = Global.ZenmeRix.Jadwal_Functions.MainForeColor
+        Me.ButAdd.ForeColor = NavFCol
         Me.ButAdd.Image = Global.ZenmeRix.My.Resources.Resources.Addition__1_
         Me.ButAdd.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.ButAdd.Location = New System.Drawing.Point(2, 99)
@@ -354,7 +354,7 @@ Partial Class Import_Exl
         '
         'ExelCb
         '
-        Me.ExelCb.BackColor = Global.ZenmeRix.Jadwal_Functions.AltRowColor
+        Me.ExelCb.BackColor = WinBCol
         Me.ExelCb.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ExelCb.Enabled = False
         Me.ExelCb.FlatStyle = System.Windows.Forms.FlatStyle.Popup
@@ -368,7 +368,7 @@ Partial Class Import_Exl
         '
         Me.RelationDGV.AllowUserToAddRows = False
         Me.RelationDGV.AllowUserToDeleteRows = False
-        DataGridViewCellStyle2.BackColor = Global.ZenmeRix.Jadwal_Functions.AltRowColor
+        DataGridViewCellStyle2.BackColor = WinBCol
         Me.RelationDGV.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle2
         Me.RelationDGV.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
@@ -638,7 +638,7 @@ Partial Class Import_Exl
         '
         'SelctCust
         '
-        Me.SelctCust.BackColor = Global.ZenmeRix.Jadwal_Functions.MainBackColor
+        Me.SelctCust.BackColor = NavBCol
         Me.SelctCust.Dock = System.Windows.Forms.DockStyle.Left
         Me.SelctCust.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.SelctCust.Image = Global.ZenmeRix.My.Resources.Resources.wrench_screwdriver
@@ -659,7 +659,7 @@ Partial Class Import_Exl
         '
         'ExelCb1
         '
-        Me.ExelCb1.BackColor = Global.ZenmeRix.Jadwal_Functions.AltRowColor
+        Me.ExelCb1.BackColor = WinBCol
         Me.ExelCb1.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.ExelCb1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ExelCb1.Enabled = False
@@ -682,7 +682,7 @@ Partial Class Import_Exl
         '
         'FltrCB
         '
-        Me.FltrCB.BackColor = Global.ZenmeRix.Jadwal_Functions.AltRowColor
+        Me.FltrCB.BackColor = WinBCol
         Me.FltrCB.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.FltrCB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.FltrCB.FlatStyle = System.Windows.Forms.FlatStyle.Popup
@@ -708,12 +708,12 @@ Partial Class Import_Exl
         '
         'MiniMz
         '
-        Me.MiniMz.BackColor = Global.ZenmeRix.Jadwal_Functions.MainBackColor
+        Me.MiniMz.BackColor = NavBCol
         Me.MiniMz.Dock = System.Windows.Forms.DockStyle.Fill
         Me.MiniMz.FlatAppearance.BorderSize = 0
         Me.MiniMz.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.MiniMz.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!, System.Drawing.FontStyle.Bold)
-        Me.MiniMz.ForeColor = Global.ZenmeRix.Jadwal_Functions.MainForeColor
+        Me.MiniMz.ForeColor = NavFCol
         Me.MiniMz.Image = Global.ZenmeRix.My.Resources.Resources.P
         Me.MiniMz.Location = New System.Drawing.Point(675, 4)
         Me.MiniMz.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
@@ -738,9 +738,9 @@ Partial Class Import_Exl
         '
         Me.DGVCont.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.DGVCont.AutoSize = True
-        Me.DGVCont.BackColor = Global.ZenmeRix.Jadwal_Functions.MainBackColor
+        Me.DGVCont.BackColor = NavBCol
         Me.DGVCont.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!)
-        Me.DGVCont.ForeColor = Global.ZenmeRix.Jadwal_Functions.MainForeColor
+        Me.DGVCont.ForeColor = NavFCol
         Me.DGVCont.Location = New System.Drawing.Point(22, 415)
         Me.DGVCont.Name = "DGVCont"
         Me.DGVCont.Size = New System.Drawing.Size(0, 17)
@@ -751,10 +751,10 @@ Partial Class Import_Exl
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
-        Me.BackColor = Global.ZenmeRix.Jadwal_Functions.MainBackColor
+        Me.BackColor = NavBCol
         Me.Controls.Add(Me.DGVCont)
         Me.Controls.Add(Me.TableLayoutPanel1)
-        Me.ForeColor = Global.ZenmeRix.Jadwal_Functions.MainForeColor
+        Me.ForeColor = NavFCol
         Me.Name = "Import_Exl"
         Me.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.Size = New System.Drawing.Size(1105, 453)

@@ -83,11 +83,11 @@ Partial Class ListEmail
         'Cancel_Button
         '
         Me.Cancel_Button.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.Cancel_Button.BackColor = Comon.BtnBackColor
+        Me.Cancel_Button.BackColor = NavBCol
         Me.Cancel_Button.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.Cancel_Button.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Cancel_Button.Font = New System.Drawing.Font("Calibri", 10.0!, System.Drawing.FontStyle.Bold)
-        Me.Cancel_Button.ForeColor = Comon.BtnForeColor
+        Me.Cancel_Button.ForeColor = NavFCol
         Me.Cancel_Button.Location = New System.Drawing.Point(212, 4)
         Me.Cancel_Button.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Cancel_Button.Name = "Cancel_Button"
@@ -99,10 +99,10 @@ Partial Class ListEmail
         'OK_Button
         '
         Me.OK_Button.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.OK_Button.BackColor = Comon.BtnBackColor
+        Me.OK_Button.BackColor = NavBCol
         Me.OK_Button.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.OK_Button.Font = New System.Drawing.Font("Calibri", 10.0!, System.Drawing.FontStyle.Bold)
-        Me.OK_Button.ForeColor = Comon.BtnForeColor
+        Me.OK_Button.ForeColor = NavFCol
         Me.OK_Button.Location = New System.Drawing.Point(299, 4)
         Me.OK_Button.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.OK_Button.Name = "OK_Button"

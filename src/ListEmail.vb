@@ -5,6 +5,12 @@ Imports System.Data.OleDb
 ''' </summary>
 Public Class ListEmail
     Public AllContact As String = ""
+    ''' <summary>The group chosen in ContactTel, as the SQL text value that Saken.SkType is compared with.</summary>
+    Private ReadOnly Property ISakType As String
+        Get
+            Return "'" & ContactTel.Text.Replace("'", "''") & "'"
+        End Get
+    End Property
 
     Private Sub OK_Button_Click(sender As System.Object, e As System.EventArgs) Handles OK_Button.Click
         Try
@@ -93,7 +99,7 @@ Public Class ListEmail
             ' after Fill.
             ZenmeRixDS.Customers.Rows.Clear()
 
-            FormTA.SelectCommand.Connection = Comon.Conn
+            FormTA.SelectCommand.Connection = Conn
 
             ' DISTINCT covers Saken too, so a person linked to two units appears twice and can be
             ' added to AllContact twice. If the text matches no item, the previous CommandText is
@@ -105,7 +111,7 @@ Public Class ListEmail
             ElseIf ContactTel.Text = "101-KH" Then
                 FormTA.SelectCommand.CommandText = "SELECT DISTINCT Saken.Saken, Customers.Naam, Customers.ID, Customers.Mobil, Customers.Mail, Customers.Naam2 FROM (Saken INNER JOIN Customers ON Saken.Onor = Customers.ID) ORDER BY Saken.Saken"
             ElseIf ContactTel.Text = "102-KH" Then
-                ' ISakType is joined into the SQL as a bare number.
+                ' ISakType is the chosen group as a quoted SQL text value (Saken.SkType holds the group).
                 FormTA.SelectCommand.CommandText = "SELECT DISTINCT Saken.Saken, Customers.Naam, Customers.ID, Customers.Mobil, Customers.Mail, Customers.Naam2 FROM (Saken INNER JOIN Customers ON Saken.Onor = Customers.ID) WHERE Saken.SkType =" & ISakType
             ElseIf ContactTel.Text = "103-KH" Then
                 FormTA.SelectCommand.CommandText = "SELECT DISTINCT Saken.Saken, Customers.Naam, Customers.ID, Customers.Mobil, Customers.Mail, Customers.Naam2 FROM (Saken INNER JOIN Customers ON Saken.Onor = Customers.ID) WHERE Saken.SkType =" & ISakType

@@ -76,11 +76,11 @@ Partial Class ListEmailExel
         'Cancel_Button
         '
         Me.Cancel_Button.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.Cancel_Button.BackColor = DidrikksBlaa
+        Me.Cancel_Button.BackColor = NavBCol
         Me.Cancel_Button.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.Cancel_Button.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Cancel_Button.Font = New System.Drawing.Font("Tahoma", 10.0!, System.Drawing.FontStyle.Bold)
-        Me.Cancel_Button.ForeColor = Hvit
+        Me.Cancel_Button.ForeColor = NavFCol
         Me.Cancel_Button.Location = New System.Drawing.Point(199, 4)
         Me.Cancel_Button.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Cancel_Button.Name = "Cancel_Button"
@@ -92,10 +92,10 @@ Partial Class ListEmailExel
         'OK_Button
         '
         Me.OK_Button.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.OK_Button.BackColor = DidrikksBlaa
+        Me.OK_Button.BackColor = NavBCol
         Me.OK_Button.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.OK_Button.Font = New System.Drawing.Font("Tahoma", 10.0!, System.Drawing.FontStyle.Bold)
-        Me.OK_Button.ForeColor = Hvit
+        Me.OK_Button.ForeColor = NavFCol
         Me.OK_Button.Location = New System.Drawing.Point(289, 4)
         Me.OK_Button.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.OK_Button.Name = "OK_Button"
@@ -136,7 +136,7 @@ Partial Class ListEmailExel
         '
         Me.ExlDGV.AllowUserToAddRows = False
         Me.ExlDGV.AllowUserToDeleteRows = False
-        DataGridViewCellStyle1.BackColor = LysGraa
+        DataGridViewCellStyle1.BackColor = WinBCol
         Me.ExlDGV.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle1
         Me.ExlDGV.BackgroundColor = System.Drawing.Color.White
         DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
@@ -229,7 +229,7 @@ Partial Class ListEmailExel
         '
         'ExelCb
         '
-        Me.ExelCb.BackColor = LysGraa
+        Me.ExelCb.BackColor = WinBCol
         Me.ExelCb.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ExelCb.Enabled = False
         Me.ExelCb.FlatStyle = System.Windows.Forms.FlatStyle.Popup
@@ -283,7 +283,7 @@ Partial Class ListEmailExel
         '
         'groupBox1
         '
-        Me.groupBox1.BackColor = LysGraa
+        Me.groupBox1.BackColor = WinBCol
         Me.groupBox1.Controls.Add(Me.ContactTyp)
         Me.groupBox1.Controls.Add(Me.rbHeaderYes)
         Me.groupBox1.Controls.Add(Me.ButImport)
@@ -319,10 +319,10 @@ Partial Class ListEmailExel
         '
         'ButImport
         '
-        Me.ButImport.BackColor = DidrikksBlaa
+        Me.ButImport.BackColor = NavBCol
         Me.ButImport.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.ButImport.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
-        Me.ButImport.ForeColor = Hvit
+        Me.ButImport.ForeColor = NavFCol
         Me.ButImport.Image = Global.ZenmeRix.My.Resources.Resources.download
         Me.ButImport.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.ButImport.Location = New System.Drawing.Point(396, 7)

@@ -12,13 +12,13 @@ Public Class ListEmailExel
     Private Sub OK_Button_Click(sender As Object, e As EventArgs) Handles OK_Button.Click
         Try
             If Trim(ExelCb.Text) = "" Then
-                MyMsgBox("عليك إدخال العمود الذي تريد إرسال له إلكتروني", False, False, My.Resources.Vigtig, Color.Blue)
+                ShowMessage("عليك إدخال العمود الذي تريد إرسال له إلكتروني", False, False, My.Resources.Vigtig, Color.Blue)
                 ExelCb.Focus()
                 Exit Sub
             End If
-            ' ContactTyp is blank in the designer and is not set here. With any other text no
+            ' ContactTyp is set by the caller (AppEmil passes "الايميلات"). With any other text no
             ' contact is collected, and OK still closes with AllContact unchanged.
-            If ContactTyp.Text = "إيميل" Then
+            If ContactTyp.Text = "الايميلات" Then
                 For i = 0 To ExlDGV.RowCount - 1
                     If ExlDGV.Item("Selct", i).Value = True And ExlDGV.Item(ExelCb.Text, i).Value.ToString.Contains("@") Then
                         AllContact &= ExlDGV.Item(ExelCb.Text, i).Value.ToString & ";"

@@ -152,7 +152,7 @@ Partial Public Class MainAqar
         Invoke(New MethodInvoker(AddressOf EsharViow))
         Invoke(New MethodInvoker(AddressOf StartUpdateCheck))
     End Sub
-    Private Sub HoveOver(Frm As UserControl, Btn As ToolStripButton)
+    Private Sub HoveOver(Frm As UserControl, Btn As ToolStripItem)
         Try
             ' A white background marks the active section. Returning here stops repeated hovers
             ' from rebuilding its control.
@@ -175,6 +175,9 @@ Partial Public Class MainAqar
             MSeting.BackColor = NavBCol
             MSeting.Image = My.Resources.home
             MSeting.ForeColor = NavFCol
+            MReport.BackColor = NavBCol
+            MReport.Image = My.Resources.home
+            MReport.ForeColor = NavFCol
             Frm.Dock = DockStyle.Fill
             ' Panel1 holds at most one section control, so the current one is removed before the
             ' new one is added.
@@ -215,7 +218,7 @@ Partial Public Class MainAqar
         HoveOver(New MnThsel, MEgar)
     End Sub
     Private Sub ReportBtn_Click(sender As System.Object, e As System.EventArgs) Handles MReport.Click
-
+        HoveOver(New MnReport, MReport)
     End Sub
     Private Sub MSand_HoverMouse(sender As System.Object, e As System.EventArgs) Handles MSand.Click, MSand.MouseHover
         HoveOver(New MnAccont, MSand)

@@ -171,19 +171,19 @@ Partial Public Class MainAqar
             ExecuteSaved("update sal1 set state = 'True'  where custompropertycat=" & CStr(ProjectCat), "نجاح الاضافة ", 2)
             ' The report is built only when CustBros closed with OK.
             If My.Forms.CustBros.DialogResult = DialogResult.OK Then
-                My.Forms.FrmRepV.MrakezAdapter.SelectCommand.CommandText = "select distinct property1 FROM Aqarmas WHERE Custompropertycat  =" & CStr(ProjectName)
+                My.Forms.FrmRepV.ReportTA.SelectCommand.CommandText = "select distinct property1 FROM Aqarmas WHERE Custompropertycat  =" & CStr(ProjectName)
 
                 ' Rows are cleared before Fill so repeated clicks do not pile up duplicate project
                 ' rows.
-                My.Forms.FrmRepV.DsAqare.Mrakez.Rows.Clear()
-                My.Forms.FrmRepV.MrakezAdapter.SelectCommand.Connection = Conn
-                My.Forms.FrmRepV.MrakezSource.DataMember = "Mrakez"
-                My.Forms.FrmRepV.MrakezAdapter.Fill(My.Forms.FrmRepV.DsAqare.Mrakez)
+                My.Forms.FrmRepV.AqareDS.Mrakez.Rows.Clear()
+                My.Forms.FrmRepV.ReportTA.SelectCommand.Connection = Conn
+                My.Forms.FrmRepV.ReportBS.DataMember = "Mrakez"
+                My.Forms.FrmRepV.ReportTA.Fill(My.Forms.FrmRepV.AqareDS.Mrakez)
                 ' Today's date is matched twice, as a #date# literal on startdate and as formatted
                 ' text on pub_Developer, and only sales with state 0 are listed.
-                My.Forms.FrmRepV.SalesAdapter.SelectCommand.CommandText = "SELECT aqarmas.pub_Developer,aqarmas.Custompropertycat,Aqaresales.PlanProp, aqarmas.AqarType,Aqaresales.*, Aqarmas.AqarName As Pr1,Aqarmas.UNITPROJECT Mrc FROM Aqaresales INNER JOIN (Aqarmas INNER JOIN Aqarsub ON Aqarmas.AqarSubId = Aqarsub.SUBID) ON Aqaresales.AqardDiff =Aqarmas.id WHERE ((Aqaresales.startdate) = #" & Now.ToString(DateFmt) & "#) AND aqarmas.pub_Developer= '" & FormatDate(Now, DateFmt) & "' AND ((Aqaresales.state)=0 and aqarsub.SUBName like '%%')  AND (aqarmas.Custompropertycat)=" & CStr(ProjectCat)
+                My.Forms.FrmRepV.ComTA.SelectCommand.CommandText = "SELECT aqarmas.pub_Developer,aqarmas.Custompropertycat,Aqaresales.PlanProp, aqarmas.AqarType,Aqaresales.*, Aqarmas.AqarName As Pr1,Aqarmas.UNITPROJECT Mrc FROM Aqaresales INNER JOIN (Aqarmas INNER JOIN Aqarsub ON Aqarmas.AqarSubId = Aqarsub.SUBID) ON Aqaresales.AqardDiff =Aqarmas.id WHERE ((Aqaresales.startdate) = #" & Now.ToString(DateFmt) & "#) AND aqarmas.pub_Developer= '" & FormatDate(Now, DateFmt) & "' AND ((Aqaresales.state)=0 and aqarsub.SUBName like '%%')  AND (aqarmas.Custompropertycat)=" & CStr(ProjectCat)
 
-                ShowReport("مبيعـات ", CStr(ProjectName), "Mard", "RepMard.rdlc", "مبيعـات لكل مشروع خلال اليوم" & CStr(ProjectName), My.Forms.FrmRepV.DsAqare.Mard, "dsAqare_dataset", True, "", Nothing)
+                ShowReport("مبيعـات ", CStr(ProjectName), "Mard", "RepMard.rdlc", "مبيعـات لكل مشروع خلال اليوم" & CStr(ProjectName), My.Forms.FrmRepV.AqareDS.Mard, "dsAqare_dataset", True, "", Nothing)
 
             End If
         Catch ex As Exception
@@ -194,9 +194,9 @@ Partial Public Class MainAqar
         Try
 
             ' Villas are AqarType 1; the workshop report is the same query with AqarType 0.
-            My.Forms.FrmRepV.SalesAdapter.SelectCommand.CommandText = "SELECT aqarmas.pub_Developer,aqarmas.Custompropertycat,Aqaresales.PlanProp, aqarmas.AqarType,Aqaresales.*, Aqarmas.AqarName As Pr1,Aqarmas.UNITPROJECT Mrc FROM Aqaresales INNER JOIN (Aqarmas INNER JOIN Aqarsub ON Aqarmas.AqarSubId = Aqarsub.SUBID) ON Aqaresales.AqardDiff =Aqarmas.id WHERE ((Aqaresales.startdate) = #" & Now.ToString(DateFmt) & "#) AND aqarmas.pub_Developer= '" & FormatDate(Now, DateFmt) & "' AND ((Aqaresales.state)=0 and aqarsub.SUBName like '%%') And aqarmas.AqarType=1 AND (aqarmas.Custompropertycat)=" & CStr(ProjectCat)
+            My.Forms.FrmRepV.ComTA.SelectCommand.CommandText = "SELECT aqarmas.pub_Developer,aqarmas.Custompropertycat,Aqaresales.PlanProp, aqarmas.AqarType,Aqaresales.*, Aqarmas.AqarName As Pr1,Aqarmas.UNITPROJECT Mrc FROM Aqaresales INNER JOIN (Aqarmas INNER JOIN Aqarsub ON Aqarmas.AqarSubId = Aqarsub.SUBID) ON Aqaresales.AqardDiff =Aqarmas.id WHERE ((Aqaresales.startdate) = #" & Now.ToString(DateFmt) & "#) AND aqarmas.pub_Developer= '" & FormatDate(Now, DateFmt) & "' AND ((Aqaresales.state)=0 and aqarsub.SUBName like '%%') And aqarmas.AqarType=1 AND (aqarmas.Custompropertycat)=" & CStr(ProjectCat)
 
-            ShowReport("مبيعـات", "0", "Vailge", "RepVilla.rdlc", "مبيعـات لكل مشروع خلال اليوم" & CStr(ProjectName), My.Forms.FrmRepV.DsAqare.Vailge, "dsAqare_dataset", True, "", Nothing)
+            ShowReport("مبيعـات", "0", "Vailge", "RepVilla.rdlc", "مبيعـات لكل مشروع خلال اليوم" & CStr(ProjectName), My.Forms.FrmRepV.AqareDS.Vailge, "dsAqare_dataset", True, "", Nothing)
         Catch ex As Exception
             ShowReportError(ex.Message)
         End Try
@@ -206,9 +206,9 @@ Partial Public Class MainAqar
     Private Sub AaeWarsh(sender As Object, e As EventArgs) Handles RB_MosafatWrsh.Click
         Try
 
-            My.Forms.FrmRepV.SalesAdapter.SelectCommand.CommandText = "SELECT aqarmas.pub_Developer,aqarmas.Custompropertycat,Aqaresales.PlanProp, aqarmas.AqarType,Aqaresales.*, Aqarmas.AqarName As Pr1,Aqarmas.UNITPROJECT Mrc FROM Aqaresales INNER JOIN (Aqarmas INNER JOIN Aqarsub ON Aqarmas.AqarSubId = Aqarsub.SUBID) ON Aqaresales.AqardDiff =Aqarmas.id WHERE ((Aqaresales.startdate) = #" & Now.ToString(DateFmt) & "#) AND aqarmas.pub_Developer= '" & FormatDate(Now, DateFmt) & "' AND ((Aqaresales.state)=0 and aqarsub.SUBName like '%%') AND aqarmas.AqarType=0 AND (aqarmas.Custompropertycat)=" & CStr(ProjectCat)
+            My.Forms.FrmRepV.ComTA.SelectCommand.CommandText = "SELECT aqarmas.pub_Developer,aqarmas.Custompropertycat,Aqaresales.PlanProp, aqarmas.AqarType,Aqaresales.*, Aqarmas.AqarName As Pr1,Aqarmas.UNITPROJECT Mrc FROM Aqaresales INNER JOIN (Aqarmas INNER JOIN Aqarsub ON Aqarmas.AqarSubId = Aqarsub.SUBID) ON Aqaresales.AqardDiff =Aqarmas.id WHERE ((Aqaresales.startdate) = #" & Now.ToString(DateFmt) & "#) AND aqarmas.pub_Developer= '" & FormatDate(Now, DateFmt) & "' AND ((Aqaresales.state)=0 and aqarsub.SUBName like '%%') AND aqarmas.AqarType=0 AND (aqarmas.Custompropertycat)=" & CStr(ProjectCat)
 
-            ShowReport("مبيعـات", "0", "Warsh", "RepWarsh.rdlc", "مبيعـات لكل مشروع خلال اليوم" & CStr(ProjectName), My.Forms.FrmRepV.DsAqare.Warsh, "dsAqare_dataset", True, "", Nothing)
+            ShowReport("مبيعـات", "0", "Warsh", "RepWarsh.rdlc", "مبيعـات لكل مشروع خلال اليوم" & CStr(ProjectName), My.Forms.FrmRepV.AqareDS.Warsh, "dsAqare_dataset", True, "", Nothing)
         Catch ex As Exception
             ShowReportError(ex.Message)
         End Try

@@ -7,14 +7,14 @@ Partial Public Class MainAqar
             ' two bounds built from the same Now. The range covers just today only if DateFmt
             ' drops the time part. The query is assigned before OpenReportFrom is called, so the
             ' report opened next uses this filter.
-            My.Forms.FrmRepV.GetTblForms.SelectCommand.CommandText = "Select Number,BarCode,NameArabic AS 'العقار'," _
+            My.Forms.FrmRepV.ComTA.SelectCommand.CommandText = "Select Number,BarCode,NameArabic AS 'العقار'," _
             & " CDate AS 'تاريخ الاضافة',ADDate AS 'تاريخ الادخال',Mosafa AS 'مصدر الاضافة' From VillInfo " _
             & " Where CDate Between '" & Now.ToString(DateFmt) & "' And '" & FormatDate(Now, DateFmt) _
             & "' And MO_Nam=" & DataModule.LoginUserNo
             Dim TitlRep As String = "تقرير عقارات مستدركة بتاريخ اليوم : " & DataModule.LoginUserNo
             ' The title and the DsRep table passed here are what tell this report apart from the
             ' sibling handlers below.
-            ShowReport("", 0, "", "", TitlRep, My.Forms.FrmRepV.DsRep.Mostodat, "", True, "", Nothing)
+            ShowReport("", 0, "", "", TitlRep, My.Forms.FrmRepV.AqareDS.Mostodat, "", True, "", Nothing)
         Catch ex As Exception
             ' A failure in building or opening the report is shown to the user, and the main form
             ' stays usable.
@@ -28,12 +28,12 @@ Partial Public Class MainAqar
     ''' </summary>
     Private Sub RB_MosafatMathra_Click(e As Object, n As EventArgs) Handles RB_MosafatMathra.Click
         Try
-            My.Forms.FrmRepV.GetTblForms.SelectCommand.CommandText = "Select Number,BarCode,NameArabic AS 'العقار'," _
+            My.Forms.FrmRepV.ComTA.SelectCommand.CommandText = "Select Number,BarCode,NameArabic AS 'العقار'," _
               & " CDate AS 'تاريخ الاضافة',ADDate AS 'تاريخ الادخال',Mosafa AS 'مصدر الاضافة' From VillInfo " _
               & " Where CDate Between '" & Now.ToString(DateFmt) & "' And '" & FormatDate(Now, DateFmt) _
               & "' And MO_Nam=" & DataModule.LoginUserNo
             Dim TitlRep As String = "تقرير عقارات مسجلة بتاريخ اليوم : " & DataModule.LoginUserNo
-            ShowReport("", 0, "", "", TitlRep, My.Forms.FrmRepV.DsRep.Mathra, "", True, "", Nothing)
+            ShowReport("", 0, "", "", TitlRep, My.Forms.FrmRepV.AqareDS.Mathra, "", True, "", Nothing)
         Catch ex As Exception
             ShowReportError(ex.Message)
         End Try
@@ -45,12 +45,12 @@ Partial Public Class MainAqar
     ''' </summary>
     Private Sub RB_MosafatArady_Click(e As Object, n As EventArgs) Handles RB_MosafatArady.Click
         Try
-            My.Forms.FrmRepV.GetTblForms.SelectCommand.CommandText = "Select Number,BarCode,NameArabic AS 'العقار'," _
+            My.Forms.FrmRepV.ComTA.SelectCommand.CommandText = "Select Number,BarCode,NameArabic AS 'العقار'," _
              & " CDate AS 'تاريخ الاضافة',ADDate AS 'تاريخ الادخال',Mosafa AS 'مصدر الاضافة' From VillInfo " _
              & " Where CDate Between '" & Now.ToString(DateFmt) & "' And '" & FormatDate(Now, DateFmt) _
              & "' And MO_Nam=" & DataModule.LoginUserNo
             Dim TitlRep As String = "تقرير عقارات لارصدة اول المدة بتاريخ اليوم : " & DataModule.LoginUserNo
-            ShowReport("", 0, "", "", TitlRep, My.Forms.FrmRepV.DsRep.Arady, "", True, "", Nothing)
+            ShowReport("", 0, "", "", TitlRep, My.Forms.FrmRepV.AqareDS.Arady, "", True, "", Nothing)
         Catch ex As Exception
             ShowReportError(ex.Message)
         End Try
@@ -58,12 +58,12 @@ Partial Public Class MainAqar
 
     Private Sub RB_MosafatEstrha_Click(e As Object, n As EventArgs) Handles RB_MosafatEstrha.Click
         Try
-            My.Forms.FrmRepV.GetTblForms.SelectCommand.CommandText = "Select Number,BarCode,NameArabic AS 'العقار'," _
+            My.Forms.FrmRepV.ComTA.SelectCommand.CommandText = "Select Number,BarCode,NameArabic AS 'العقار'," _
            & " CDate AS 'تاريخ الاضافة',ADDate AS 'تاريخ الادخال',Mosafa AS 'مصدر الاضافة' From VillInfo " _
            & " Where CDate Between '" & Now.ToString(DateFmt) & "' And '" & FormatDate(Now, DateFmt) _
            & "' And MO_Nam=" & DataModule.LoginUserNo
             Dim TitlRep As String = "تقرير اقتراحات بتاريخ اليوم : " & DataModule.LoginUserNo
-            ShowReport("", 0, "", "", TitlRep, My.Forms.FrmRepV.DsRep.Estrha, "", True, "", Nothing)
+            ShowReport("", 0, "", "", TitlRep, My.Forms.FrmRepV.AqareDS.Estrha, "", True, "", Nothing)
         Catch ex As Exception
             ShowReportError(ex.Message)
         End Try
@@ -73,24 +73,24 @@ Partial Public Class MainAqar
     ''' </summary>
     Private Sub RB_MosafatAmaer_Click(e As Object, n As EventArgs) Handles RB_MosafatAmaer.Click
         Try
-            My.Forms.FrmRepV.GetTblForms.SelectCommand.CommandText = "Select Number,BarCode,NameArabic AS 'العقار'," _
+            My.Forms.FrmRepV.ComTA.SelectCommand.CommandText = "Select Number,BarCode,NameArabic AS 'العقار'," _
            & " CDate AS 'تاريخ الاضافة',ADDate AS 'تاريخ الادخال',Mosafa AS 'مصدر الاضافة' From VillInfo " _
            & " Where CDate Between '" & Now.ToString(DateFmt) & "' And '" & FormatDate(Now, DateFmt) _
            & "' And MO_Nam=" & DataModule.LoginUserNo
             Dim TitlRep As String = "تقرير اعمار بتاريخ اليوم : " & DataModule.LoginUserNo
-            ShowReport("", 0, "", "", TitlRep, My.Forms.FrmRepV.DsRep.Amaer, "", True, "", Nothing)
+            ShowReport("", 0, "", "", TitlRep, My.Forms.FrmRepV.AqareDS.Amaer, "", True, "", Nothing)
         Catch ex As Exception
             ShowReportError(ex.Message)
         End Try
     End Sub
     Private Sub RB_MosafatMrakez_Click(e As Object, n As EventArgs) Handles RB_MosafatMrakez.Click
         Try
-            My.Forms.FrmRepV.GetTblForms.SelectCommand.CommandText = "Select Number,BarCode,NameArabic AS 'العقار'," _
+            My.Forms.FrmRepV.ComTA.SelectCommand.CommandText = "Select Number,BarCode,NameArabic AS 'العقار'," _
              & " CDate AS 'تاريخ الاضافة',ADDate AS 'تاريخ الادخال',Mosafa AS 'مصدر الاضافة' From VillInfo " _
              & " Where CDate Between '" & Now.ToString(DateFmt) & "' And '" & FormatDate(Now, DateFmt) _
              & "' And MO_Nam=" & DataModule.LoginUserNo
             Dim TitlRep As String = "تقرير تلقائي للعقارات بتاريخ اليوم : " & DataModule.LoginUserNo
-            ShowReport("", 0, "", "", TitlRep, My.Forms.FrmRepV.DsRep.Mrakez, "", True, "", Nothing)
+            ShowReport("", 0, "", "", TitlRep, My.Forms.FrmRepV.AqareDS.Mrakez, "", True, "", Nothing)
         Catch ex As Exception
             ShowReportError(ex.Message)
         End Try

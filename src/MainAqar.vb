@@ -61,6 +61,7 @@ Partial Public Class MainAqar
     Dim clm As Integer
     Dim TmpTmkel As String
     Dim WSF As String
+    Public Block_Openning_Form As Boolean
     ''' <summary>
     ''' rowdVal and dtb stay Nothing until assigned. Reading rows or columns before that throws
     ''' NullReferenceException.

@@ -23,18 +23,18 @@ Partial Public Class Mard
             ' unchanged.
             If CustBros.DialogResult = DialogResult.OK Then
 
-                FrmRepV.ReportAdapter.SelectCommand.CommandText = "SELECT [MID],[DID],[Details],[Moa],[Dayen],[Laf] from Mard where MDesc=?"
+                FrmRepV.ReportTA.SelectCommand.CommandText = "SELECT [MID],[DID],[Details],[Moa],[Dayen],[Laf] from Mard where MDesc=?"
                 ' Parameters stay on the command between clicks, so clearing first leaves exactly
                 ' one value for the single positional ? placeholder.
-                FrmRepV.ReportAdapter.SelectCommand.Parameters.Clear()
-                FrmRepV.ReportAdapter.SelectCommand.Parameters.AddWithValue("?", SelectedCustId)
+                FrmRepV.ReportTA.SelectCommand.Parameters.Clear()
+                FrmRepV.ReportTA.SelectCommand.Parameters.AddWithValue("?", SelectedCustId)
                 ' Fill adds rows to the table, so clearing first keeps an earlier account's
                 ' entries out of this list.
                 FrmRepV.AqareDS.Mrakez.Rows.Clear()
-                FrmRepV.ReportAdapter.SelectCommand.Connection = Conn
+                FrmRepV.ReportTA.SelectCommand.Connection = Conn
                 FrmRepV.ReportBS.DataMember = "MID"
-                FrmRepV.ReportAdapter.Fill(FrmRepV.AqareDS.Mrakez)
-                FrmRepV.CompanyAdapter.SelectCommand.CommandText = "SELECT Top 60 [MoveID],[DocNo],[MDate],[Moa],[Dayen],[MoveDpin] from Move where MDesc='" & Now.ToString(DateFmt) & _
+                FrmRepV.ReportTA.Fill(FrmRepV.AqareDS.Mrakez)
+                FrmRepV.ComTA.SelectCommand.CommandText = "SELECT Top 60 [MoveID],[DocNo],[MDate],[Moa],[Dayen],[MoveDpin] from Move where MDesc='" & Now.ToString(DateFmt) & _
                 "' AND MoveID='" & ToHijri(Now, DateFmt) & "" & WorkYear
                 ShowReport("No Results Matched", CStr(SelectedCustId), "99", "", "" & SelectedCustId, FrmRepV.AqareDS.Mard, "Mard", True, "", Nothing)
             End If

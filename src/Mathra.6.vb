@@ -160,11 +160,11 @@ Partial Public Class Mathra
 
 
         Try
-            FrmRepV.CompanyAdapter.SelectCommand.CommandText = "Select * from [Aqar] where [MoSafatTx] like '%مقفولة بأمر الرقابة%'" & $" and end_date>#{Date.Now.ToString(DateFmt)}#" & ToHijri(Date.Now, DateFmt) & $" and is_transfared <> {WorkYear}"
+            FrmRepV.ComTA.SelectCommand.CommandText = "Select * from [Aqar] where [MoSafatTx] like '%مقفولة بأمر الرقابة%'" & $" and end_date>#{Date.Now.ToString(DateFmt)}#" & ToHijri(Date.Now, DateFmt) & $" and is_transfared <> {WorkYear}"
             Dim SttTx = "مساوىء ايجار لعربية النقل برقم " & SelectedCustId
             ' The row query and the count query use the same MoSafatTx filter, so the count
             ' matches the rows.
-            ShowReport("Select [aqar_id] AS[رقم العقار],[aqar_not] AS [ت],[aqar_num] AS [كود],[aqar_name] as [اسم العقار], [shaks_name] as [اسم المستأجر] from [Aqar]  where [MoSafatTx] like '%مقفولة بأمر الرقابة%'", CStr(0), "Mathra", "select count(*) from [Aqar] where [MoSafatTx] like '%مقفولة بأمر الرقابة%'", SttTx, FrmRepV.ReportDataSet.Mathra, "[aqar_id]", True, "", Nothing)
+            ShowReport("Select [aqar_id] AS[رقم العقار],[aqar_not] AS [ت],[aqar_num] AS [كود],[aqar_name] as [اسم العقار], [shaks_name] as [اسم المستأجر] from [Aqar]  where [MoSafatTx] like '%مقفولة بأمر الرقابة%'", CStr(0), "Mathra", "select count(*) from [Aqar] where [MoSafatTx] like '%مقفولة بأمر الرقابة%'", SttTx, FrmRepV.AqareDS.Mathra, "[aqar_id]", True, "", Nothing)
         Catch ex As Exception
             ShowReportError(ex.Message)
         End Try

@@ -5,29 +5,29 @@ Partial Public Class MnThsel
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    Friend WithEvents FormBS As System.Windows.Forms.BindingSource
-    Friend WithEvents FormDS As Global.ZenmeRix.ZenmeRixDataSet
-    Friend WithEvents OleDbSelectCommand1 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbInsertCommand1 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbUpdateCommand1 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbDeleteCommand1 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents FormTA As System.Data.OleDb.OleDbDataAdapter
-    Friend WithEvents MalkBS As System.Windows.Forms.BindingSource
+    Friend WithEvents GetKashfHsabEntryBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ZenmeRixDataSet1 As Global.ZenmeRix.ZenmeRixDataSet
+    Friend WithEvents GetSQLTbetTableAdapter As System.Data.OleDb.OleDbCommand
+    Friend WithEvents GetAqarDyehTableAdapter As System.Data.OleDb.OleDbCommand
+    Friend WithEvents LastNumTableAdapter As System.Data.OleDb.OleDbCommand
+    Friend WithEvents LastNo2TableAdapter2 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbDataAdapter1 As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents KaymaKashfhsabBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents OleDbCommand3 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents MalkTA As System.Data.OleDb.OleDbDataAdapter
-    Friend WithEvents OleDbCommand4 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents AqarBS As System.Windows.Forms.BindingSource
-    Friend WithEvents OleDbCommand5 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbCommand6 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbCommand7 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents AqarTA As System.Data.OleDb.OleDbDataAdapter
-    Friend WithEvents OleDbCommand8 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents GetShahrTableAdapter As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents GetAqarTypeTableAdapter As System.Data.OleDb.OleDbCommand
+    Friend WithEvents GetAqarTypeBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents GetMalekTableAdapter As System.Data.OleDb.OleDbCommand
+    Friend WithEvents GetDalelFromSrfTableAdapter As System.Data.OleDb.OleDbCommand
+    Friend WithEvents LastNo2TableAdapter As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbDataAdapter2 As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents GetInMalCommand As System.Data.OleDb.OleDbCommand
     Friend WithEvents ZenmeRixDS As ZenmeRixDataSet
-    Friend WithEvents CustBS As System.Windows.Forms.BindingSource
-    Friend WithEvents CMmore As ContextMenuStrip
+    Friend WithEvents GetUpdateSumMylakBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents BCMStrip As ContextMenuStrip
     Friend WithEvents BStatMentAmel As ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As ToolStripSeparator
-    Friend WithEvents CMprnt As ContextMenuStrip
+    Friend WithEvents MAWCStrip As ContextMenuStrip
     Friend WithEvents BStatMentBalnc As ToolStripMenuItem
     Friend WithEvents BStatMentDiatls As ToolStripMenuItem
     Friend WithEvents ToolStripSeparator2 As ToolStripSeparator
@@ -39,7 +39,7 @@ Partial Public Class MnThsel
     Friend WithEvents AqrNoTx As TextBox
     Friend WithEvents AqrTypTx As TextBox
 
-    Private ReadOnly QueryObj As ClssQyery
+    Private ReadOnly Tanfezat As New ClssQyery
     Private Str1 As String
     Private Str2 As String
     Private IntVal As Integer

@@ -136,14 +136,14 @@ Public Class Mkhatat
                 SqlCmd = QR.RunDml("INSERT INTO Mkhatat ([Khatat_Nw1]
                     ,[Mkhatat_upuid]
                     ,[Mkhatat_Kod])VALUES     ('" & ToInt(DataModule.LoginUserNo, 0) & "'
-                    ,'" & ToInt(BranchID, 0) & "'
+                    ,'" & ToInt(DataModule.LoginUserNo, 0) & "'
                     ,'" & SqlStr(MkhtatNoTx.Text) & "')", False)
                 If SqlCmd <> "Record(s) Updated" Then Exit Sub
                 IDTx.Text = QR.IntFn("SELECT MAX([ID]) FROM Mkhatat WHERE [Khatat_Nw1]='" & ToInt(DataModule.LoginUserNo, 0) & "' AND [Mkhatat_Kod]='" & SqlStr(MkhtatNoTx.Text) & "'", False)
             End If
             StrSql = "UPDATE Mkhatat SET " _
                 & "[Khatat_Nw1]='" & ToInt(DataModule.LoginUserNo, 0) & "', " _
-                & "[Mkhatat_upuid]='" & ToInt(BranchID, 0) & "', " _
+                & "[Mkhatat_upuid]='" & ToInt(DataModule.LoginUserNo, 0) & "', " _
                 & "[Mkhatat_Kod]='" & SqlStr(MkhtatNoTx.Text) & "', " _
                 & "[ownerName]='" & SqlStr(NamArTx.Text) & "', " _
                 & "[Mkhatat_Shmal_vl]='" & ToDbl(ShmalTolTx.Text) & "', " _

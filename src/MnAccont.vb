@@ -5,10 +5,10 @@
 ''' </summary>
 Public Class MnAccont
     ''' <summary>
-    ''' These hold the last shown report's name and its start and end dates as text in the frmat
+    ''' These hold the last shown report's name and its start and end dates as text in the DateFmt
     ''' pattern, for the print command.
     ''' </summary>
-    Private repname, sdatMen, sdatTo As String
+    Private repname, sdatMen, sdatTo, FixVbl As String
     ReadOnly qe As New ClssQyery
     Private cofirname As String = _KabdQry
     Private cosarfname As String = _SarfQry
@@ -18,20 +18,20 @@ Public Class MnAccont
         Try
             ' A negative day difference means the end date is before the start date. Equal dates
             ' pass and give a one-day report.
-            If DateDiff(IntvDay, SndKMn.Value, SndKTo.Value) < 0 Then
-                msg(_DatToErr, False, False, My.Resources.ErrImg, Color.Blue)
+            If DateDiff(DateInterval.Day, SndKMn.Value, SndKTo.Value) < 0 Then
+                ShowMessage(_DatToErr, False, False, My.Resources.ErrImg, Color.Blue)
                 SndKTo.Focus() : Exit Sub
             End If
-            Dim vardeb As String = _DatCond + CoQty(_CrdDat, SndKMn, SndKTo, False)
+            Dim vardeb As String = _DatCond + DateRangeFilter(_CrdDat, SndKMn, SndKTo, False)
 
-            sTitle = Crpmsg.r0338 + String.Format(r0005 + frmat + r0006 + frmat + r0007, SndKMn.Value, SndKTo.Value)
+            RepTitle = Crpmsg.r0338 + String.Format(r0005 + DateFmt + r0006 + DateFmt + r0007, SndKMn.Value, SndKTo.Value)
             repname = repSandKabd
 
-            sdatMen = SndKMn.Value.ToString(frmat) : sdatTo = SndKTo.Value.ToString(frmat)
-            condstr = "" : conname = cofirname + airway + CStr(ByEYA) + vardeb
+            sdatMen = SndKMn.Value.ToString(DateFmt) : sdatTo = SndKTo.Value.ToString(DateFmt)
+            RepSubSql = "" : RepSql = cofirname + airway + CStr(WorkYear) + vardeb
             ' FixVbl is set only after OpenRep returns, so a failed view leaves the print buttons
             ' tied to the earlier report.
-            OpenRep(New SndRep()) : FixVbl = "SandKabd"
+            RepReady = True : ShowControl(New SndRep()) : FixVbl = "SandKabd"
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text)
         End Try
@@ -39,15 +39,15 @@ Public Class MnAccont
 
     Private Sub RB_BahsSandKabd_Click(sender As Object, e As EventArgs) Handles RB_BahsSandKabd.Click
         Try
-            DefFind(qyfrm, r0008, sdatb, " Union all select num,[from]-[too] ,frmnam,crddat ,banknom,bankname from sndepayrec", sdatOrd, True, False, False)
-            sTitle = Crpmsg.r0338 + String.Format(r0005 + frmat + r0006 + frmat + r0007, SndSerch.DatMen.Value, SndSerch.DatTo.Value)
-            repname = repSandKabd : sdatMen = SndSerch.DatMen.Value.ToString(frmat) : sdatTo = SndSerch.DatTo.Value.ToString(frmat)
-            conname = cofirname + airway + CStr(ByEYA) + condFind
-            MainAqar.TextBox1.Text = conname
+            BuildSearchFilter(qyfrm, r0008, sdatb, " Union all select num,[from]-[too] ,frmnam,crddat ,banknom,bankname from sndepayrec", sdatOrd, True, False, False)
+            RepTitle = Crpmsg.r0338 + String.Format(r0005 + DateFmt + r0006 + DateFmt + r0007, SndSerch.DatMen.Value, SndSerch.DatTo.Value)
+            repname = repSandKabd : sdatMen = SndSerch.DatMen.Value.ToString(DateFmt) : sdatTo = SndSerch.DatTo.Value.ToString(DateFmt)
+            RepSql = cofirname + airway + CStr(WorkYear) + SearchFilter
+            MainAqar.TextBox1.Text = RepSql
             ' The title, dates and condition above are read from SndSerch whatever the dialog
             ' result. The report opens and FixVbl changes only on OK.
             If (SndSerch.DialogResult = DialogResult.OK) Then
-                condstr = "" : OpenRep(New SndRep()) : FixVbl = "SandKabd"
+                RepSubSql = "" : RepReady = True : ShowControl(New SndRep()) : FixVbl = "SandKabd"
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text)
@@ -56,18 +56,18 @@ Public Class MnAccont
 
     Private Sub RB_ArdSandS_Click(sender As Object, e As EventArgs) Handles RB_ArdSandS.Click
         Try
-            If DateDiff(IntvDay, SndSMn.Value, SndSTo.Value) < 0 Then
-                msg(_DatToErr, False, False, My.Resources.ErrImg, Color.Blue)
+            If DateDiff(DateInterval.Day, SndSMn.Value, SndSTo.Value) < 0 Then
+                ShowMessage(_DatToErr, False, False, My.Resources.ErrImg, Color.Blue)
                 SndSTo.Focus() : Exit Sub
             End If
-            Dim vardeb As String = _DatCond + CoQty(_CrdDat, SndSMn, SndSTo, False)
+            Dim vardeb As String = _DatCond + DateRangeFilter(_CrdDat, SndSMn, SndSTo, False)
 
-            sTitle = _SandSTitl + String.Format(r0005 + frmat + r0006 + frmat + r0007, SndSMn.Value, SndSTo.Value)
+            RepTitle = _SandSTitl + String.Format(r0005 + DateFmt + r0006 + DateFmt + r0007, SndSMn.Value, SndSTo.Value)
             repname = repSandSarf
 
-            sdatMen = SndSMn.Value.ToString(frmat) : sdatTo = SndSTo.Value.ToString(frmat)
+            sdatMen = SndSMn.Value.ToString(DateFmt) : sdatTo = SndSTo.Value.ToString(DateFmt)
 
-            condstr = "" : conname = cosarfname + airway + CStr(ByEYA) + vardeb : OpenRep(New SndRep()) : FixVbl = "SandrSarf"
+            RepSubSql = "" : RepSql = cosarfname + airway + CStr(WorkYear) + vardeb : RepReady = True : ShowControl(New SndRep()) : FixVbl = "SandrSarf"
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text)
         End Try
@@ -75,13 +75,13 @@ Public Class MnAccont
 
     Private Sub RB_BahsSandS_Click(sender As Object, e As EventArgs) Handles RB_BahsSandS.Click
         Try
-            DefFind(qyfrm, r0008, sdatb, " Union all select num,[from]-[too] ,frmnam,crddat ,banknom,bankname from sndepayrec", sdatOrd, True, False, False)
-            sTitle = _SandSTitl + String.Format(r0005 + frmat + r0006 + frmat + r0007, SndSerch.DatMen.Value, SndSerch.DatTo.Value)
-            repname = repSandSarf : sdatMen = SndSerch.DatMen.Value.ToString(frmat)
-            sdatTo = SndSerch.DatTo.Value.ToString(frmat) : conname = cosarfname + airway + CStr(ByEYA) + condFind
-            MainAqar.TextBox1.Text = conname
+            BuildSearchFilter(qyfrm, r0008, sdatb, " Union all select num,[from]-[too] ,frmnam,crddat ,banknom,bankname from sndepayrec", sdatOrd, True, False, False)
+            RepTitle = _SandSTitl + String.Format(r0005 + DateFmt + r0006 + DateFmt + r0007, SndSerch.DatMen.Value, SndSerch.DatTo.Value)
+            repname = repSandSarf : sdatMen = SndSerch.DatMen.Value.ToString(DateFmt)
+            sdatTo = SndSerch.DatTo.Value.ToString(DateFmt) : RepSql = cosarfname + airway + CStr(WorkYear) + SearchFilter
+            MainAqar.TextBox1.Text = RepSql
             If (SndSerch.DialogResult = DialogResult.OK) Then
-                condstr = "" : OpenRep(New SndRep()) : FixVbl = "SandrSarf"
+                RepSubSql = "" : RepReady = True : ShowControl(New SndRep()) : FixVbl = "SandrSarf"
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text)
@@ -108,37 +108,37 @@ Public Class MnAccont
             ' Printing goes ahead only when the last report shown was the receipts report.
             ' Otherwise it beeps, because the shared fields would belong to another report.
             If FixVbl = "SandKabd" Then
-                FrmRepV.SndAdapter.SelectCommand.CommandText = trcSND_sndepay + Now.ToString(frmat) + trcSND_nxtsndpay + cryp(Now, frmat) + trcSND_dinidb2v + repname + trcSND_dinidb3v + sdatMen + trcSND_dinidb4v + sdatTo + trcSND_kabd + CStr(ByEYA)
-                PrintRep("الصندوق", CStr(0), SndR, repSnd, conname, FrmRepV.RepSet.Snd_Kabd, rptDir, True, condstr, Nothing)
+                FrmRepV.ComTA.SelectCommand.CommandText = trcSND_sndepay + Now.ToString(DateFmt) + trcSND_nxtsndpay + ToHijri(Now, DateFmt) + trcSND_dinidb2v + repname + trcSND_dinidb3v + sdatMen + trcSND_dinidb4v + sdatTo + trcSND_kabd + CStr(WorkYear)
+                ShowReport("الصندوق", CStr(0), SndR, repSnd, RepSql, FrmRepV.AqareDS.Snd_Kabd, rptDir, True, RepSubSql, Nothing)
             Else : Beep()
             End If
         Catch ex As Exception
-            cnMsg(ex.Message)
+            ShowReportError(ex.Message)
         End Try
     End Sub
 
     Private Sub RB_PrentSandS_Click(sender As Object, e As EventArgs) Handles RB_PrentSandS.Click
         Try
             If FixVbl = "SandrSarf" Then
-                FrmRepV.SndAdapter.SelectCommand.CommandText = trcSND_sndepay + Now.ToString(frmat) + trcSND_nxtsndpay + cryp(Now, frmat) + trcSND_dinidb2v + repname + trcSND_dinidb3v + sdatMen + trcSND_dinidb4v + sdatTo + trcSND_sarf + CStr(ByEYA)
-                PrintRep("الصندوق", CStr(0), SndR, repSnd, conname, FrmRepV.RepSet.Snd_Kabd, rptDir, True, condstr, Nothing)
+                FrmRepV.ComTA.SelectCommand.CommandText = trcSND_sndepay + Now.ToString(DateFmt) + trcSND_nxtsndpay + ToHijri(Now, DateFmt) + trcSND_dinidb2v + repname + trcSND_dinidb3v + sdatMen + trcSND_dinidb4v + sdatTo + trcSND_sarf + CStr(WorkYear)
+                ShowReport("الصندوق", CStr(0), SndR, repSnd, RepSql, FrmRepV.AqareDS.Snd_Kabd, rptDir, True, RepSubSql, Nothing)
             Else : Beep()
             End If
         Catch ex As Exception
-            cnMsg(ex.Message)
+            ShowReportError(ex.Message)
         End Try
     End Sub
 
     Private Sub RB_PrentHarktSandoq_Click(sender As Object, e As EventArgs) Handles RB_PrentHarktSandoq.Click
         Try
             If FixVbl = "HrktSndoq" Then
-                FrmRepV.SndAdapter.SelectCommand.CommandText = trcSND_sndepay + Now.ToString(frmat) + trcSND_nxtsndpay + cryp(Now, frmat) + trcSND_dinidb2v + repname + trcSND_dinidb3v + sdatMen + trcSND_dinidb4v + sdatTo + trcSND_hrkt + CStr(ByEYA)
-                PrintRep(repname, CStr(0), SndF, repHrkt, conname,
-                    FrmRepV.RepSet.HrktSndoq, rptDir, False, condstr, Nothing)
+                FrmRepV.ComTA.SelectCommand.CommandText = trcSND_sndepay + Now.ToString(DateFmt) + trcSND_nxtsndpay + ToHijri(Now, DateFmt) + trcSND_dinidb2v + repname + trcSND_dinidb3v + sdatMen + trcSND_dinidb4v + sdatTo + trcSND_hrkt + CStr(WorkYear)
+                ShowReport(repname, CStr(0), SndF, repHrkt, RepSql,
+                    FrmRepV.AqareDS.HrktSndoq, rptDir, False, RepSubSql, Nothing)
             Else : Beep()
             End If
         Catch ex As Exception
-            cnMsg(ex.Message)
+            ShowReportError(ex.Message)
         End Try
     End Sub
 
@@ -149,8 +149,8 @@ Public Class MnAccont
 
         FixVbl = ""
         ' Buttons whose right code is not in elecrights are disabled, not hidden.
-        If elecrights.Contains(xcrdkt) = False Then RB_SandKabd1.Enabled = False
-        If elecrights.Contains(xcrdks) = False Then RB_SandSarf1.Enabled = False
+        If SettForm.SignAqar.Contains(xcrdkt) = False Then RB_SandKabd1.Enabled = False
+        If SettForm.SignAqar.Contains(xcrdks) = False Then RB_SandSarf1.Enabled = False
         ' Start pickers default to the first day of the current month. End pickers keep their
         ' default value.
         Dim fdatm As New DateTime(Today.Year, Today.Month, 1)
@@ -161,37 +161,37 @@ Public Class MnAccont
 
     Private Sub RB_ArdHarktSandoq_Click(sender As Object, e As EventArgs) Handles RB_ArdHarktSandoq.Click
         Try
-            If DateDiff(IntvDay, SndoqMn.Value, SndoqTo.Value) < 0 Then
-                msg(_DatToErr2, False, False, My.Resources.ErrImg, Color.Blue)
+            If DateDiff(DateInterval.Day, SndoqMn.Value, SndoqTo.Value) < 0 Then
+                ShowMessage(_DatToErr2, False, False, My.Resources.ErrImg, Color.Blue)
                 SndoqTo.Focus() : Exit Sub
             End If
-            Dim vardeb As String = _DatCond + CoQty(_CrdDat, SndoqMn, SndoqTo, False)
+            Dim vardeb As String = _DatCond + DateRangeFilter(_CrdDat, SndoqMn, SndoqTo, False)
             ' This condition covers only the start date, with the last argument True. It feeds the
             ' opening-balance figures below.
-            Dim vardeb1 As String = _DatCond + CoQty(_CrdDat, SndoqMn, SndoqMn, True)
+            Dim vardeb1 As String = _DatCond + DateRangeFilter(_CrdDat, SndoqMn, SndoqMn, True)
             ' The opening balance is the first query result minus the second. For example, 500
             ' minus 350 gives 150.
-            Dim sysll As Integer = qe.IntFn(_ZerofrstrL + CStr(ByEYA) + vardeb1, False) - qe.IntFn(_ZerofrstrL2 + CStr(ByEYA) + vardeb1, False)
+            Dim sysll As Integer = qe.IntFn(_ZerofrstrL + CStr(WorkYear) + vardeb1, False) - qe.IntFn(_ZerofrstrL2 + CStr(WorkYear) + vardeb1, False)
             Dim sysl, null As Integer
             ' A positive result fills sysl and leaves null at 0. A negative result goes to null,
             ' with noqut removed from its text, and sysl is 0.
-            If NumVal(CStr(sysll), 0) >= 0 Then sysl = sysll : null = 0 Else null = CInt(Replace(CStr(sysll), noqut, "")) : sysl = 0
+            If ToInt(CStr(sysll), 0) >= 0 Then sysl = sysll : null = 0 Else null = CInt(Replace(CStr(sysll), noqut, "")) : sysl = 0
             Dim noqut1 As String
             ' Start dates before year 1900 use _ZeroPrv instead of a formatted day-before date.
             If Year(SndoqMn.Value) < 1900 Then noqut1 = _ZeroPrv Else noqut1 = String.Format(Qut + _DatToyr, SndoqMn.Value.AddDays(-1))
             ' The opening row is dated the day before the start date. A start on the first of a
             ' month gives the last day of the previous month.
-            noqut1 = "(" + noqut1 + ",'" + SndoqMn.Value.AddDays(-1).ToString(frmat) + "'" + "," + CStr(sysl) + "," + CStr(null) + ")"
+            noqut1 = "(" + noqut1 + ",'" + SndoqMn.Value.AddDays(-1).ToString(DateFmt) + "'" + "," + CStr(sysl) + "," + CStr(null) + ")"
             ' A zero balance drops the opening row entirely.
-            If NumVal(CStr(sysll), 0) = 0 Then noqut1 = ""
-            sTitle = r0033 + String.Format(r0005 + frmat + r0006 + frmat + r0007, SndoqMn.Value, SndoqTo.Value)
+            If ToInt(CStr(sysll), 0) = 0 Then noqut1 = ""
+            RepTitle = r0033 + String.Format(r0005 + DateFmt + r0006 + DateFmt + r0007, SndoqMn.Value, SndoqTo.Value)
             repname = "حرك سند صرف"
-            sdatMen = SndoqMn.Value.ToString(frmat) : sdatTo = SndoqTo.Value.ToString(frmat)
+            sdatMen = SndoqMn.Value.ToString(DateFmt) : sdatTo = SndoqTo.Value.ToString(DateFmt)
             ' The same range condition is appended after both halrat and halrat2.
-            condstr = "" : conname = noqut1 + halrat + CStr(ByEYA) + vardeb + halrat2 + CStr(ByEYA) + vardeb
+            RepSubSql = "" : RepSql = noqut1 + halrat + CStr(WorkYear) + vardeb + halrat2 + CStr(WorkYear) + vardeb
 
 
-            OpenRep(New HrktSndoq()) : FixVbl = "HrktSndoq"
+            ShowControl(New HrktSndoq()) : FixVbl = "HrktSndoq"
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text)
         End Try
@@ -207,17 +207,17 @@ Public Class MnAccont
                 Dim gsm As String = frm.DatSt_Str, gsm1 As String = frm.DatPrv_Str
                 ' The opening balance uses the dialog's prior-date condition with the same pay-way
                 ' and bank filters as the range, so both parts of the report are filtered alike.
-                Dim sysll As Integer = qe.IntFn(_ZerofrstrL + CStr(ByEYA) + gsm1 + frm.PayWay_Str + frm.Bank_Str, False) - qe.IntFn(_ZerofrstrL2 + CStr(ByEYA) + gsm1 + frm.PayWay_Str + frm.Bank_Str, False)
+                Dim sysll As Integer = qe.IntFn(_ZerofrstrL + CStr(WorkYear) + gsm1 + frm.PayWay_Str + frm.Bank_Str, False) - qe.IntFn(_ZerofrstrL2 + CStr(WorkYear) + gsm1 + frm.PayWay_Str + frm.Bank_Str, False)
                 Dim sysl, null As Integer
-                If NumVal(CStr(sysll), 0) >= 0 Then sysl = sysll : null = 0 Else null = CInt(Replace(CStr(sysll), noqut, "")) : sysl = 0
+                If ToInt(CStr(sysll), 0) >= 0 Then sysl = sysll : null = 0 Else null = CInt(Replace(CStr(sysll), noqut, "")) : sysl = 0
                 Dim noqut1 As String
                 If Year(frm.DatMen.Value) < 1900 Then noqut1 = _ZeroPrv Else noqut1 = String.Format(Qut + _DatToyr, frm.DatMen.Value.AddDays(-1))
-                noqut1 = "(" + noqut1 + ",'" + frm.DatMen.Value.AddDays(-1).ToString(frmat) + "'" + "," + CStr(sysl) + "," + CStr(null) + ")"
-                If NumVal(CStr(sysll), 0) = 0 Then noqut1 = ""
-                sTitle = frm.FormTitl_Str + String.Format(r0005 + frmat + r0006 + frmat + r0007, frm.DatMen.Value, frm.DatTo.Value)
-                repname = frm.RepNam_Str : sdatMen = frm.DatMen.Value.ToString(frmat)
-                sdatTo = frm.DatTo.Value.ToString(frmat) : condstr = "" : conname = noqut1 + halrat + CStr(ByEYA) + gsm + frm.PayWay_Str + frm.Bank_Str + halrat2 + CStr(ByEYA) + gsm + frm.PayWay_Str + frm.Bank_Str
-                OpenRep(New HrktSndoq()) : FixVbl = "HrktSndoq"
+                noqut1 = "(" + noqut1 + ",'" + frm.DatMen.Value.AddDays(-1).ToString(DateFmt) + "'" + "," + CStr(sysl) + "," + CStr(null) + ")"
+                If ToInt(CStr(sysll), 0) = 0 Then noqut1 = ""
+                RepTitle = frm.FormTitl_Str + String.Format(r0005 + DateFmt + r0006 + DateFmt + r0007, frm.DatMen.Value, frm.DatTo.Value)
+                repname = frm.RepNam_Str : sdatMen = frm.DatMen.Value.ToString(DateFmt)
+                sdatTo = frm.DatTo.Value.ToString(DateFmt) : RepSubSql = "" : RepSql = noqut1 + halrat + CStr(WorkYear) + gsm + frm.PayWay_Str + frm.Bank_Str + halrat2 + CStr(WorkYear) + gsm + frm.PayWay_Str + frm.Bank_Str
+                ShowControl(New HrktSndoq()) : FixVbl = "HrktSndoq"
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text)

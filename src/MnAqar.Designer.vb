@@ -58,7 +58,7 @@ Partial Class MnAqar
         '
         'TLAHom
         '
-        Me.TLAHom.BackColor = Global.ZenmeRix.clsColorTheme.ThemeBackColor
+        Me.TLAHom.BackColor = NavBCol
         Me.TLAHom.ColumnCount = 7
         Me.TLAHom.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 30.0!))
         Me.TLAHom.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
@@ -74,7 +74,7 @@ Partial Class MnAqar
         Me.TLAHom.Controls.Add(Me.Panl3, 4, 0)
         Me.TLAHom.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TLAHom.Font = New System.Drawing.Font("Arabic Typesetting", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
-        Me.TLAHom.ForeColor = Global.ZenmeRix.clsColorTheme.ThemeForeColor
+        Me.TLAHom.ForeColor = NavFCol
         Me.TLAHom.Location = New System.Drawing.Point(0, 0)
         Me.TLAHom.Name = "TLAHom"
         Me.TLAHom.RowCount = 1

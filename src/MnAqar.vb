@@ -73,44 +73,44 @@ Public Class MnAqar
     ''' missing from UserBDA.
     ''' </summary>
     Private Sub MnAqar_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        clsColorTheme.FirstAdress = ""
+        StateText = ""
         ' A new button needs both a handler and a check here, or it stays enabled for every user.
-        If Not clsColorTheme.UserBDA.Contains("MnAq_Amaer") Then
+        If Not SettForm.SignAqar.Contains("MnAq_Amaer") Then
             RB_Amaer.Enabled = False
         End If
-        If Not clsColorTheme.UserBDA.Contains("MnAq_Arady") Then
+        If Not SettForm.SignAqar.Contains("MnAq_Arady") Then
             RB_Arady.Enabled = False
         End If
-        If Not clsColorTheme.UserBDA.Contains("MnAq_Estrha") Then
+        If Not SettForm.SignAqar.Contains("MnAq_Estrha") Then
             RB_Estrha.Enabled = False
         End If
-        If Not clsColorTheme.UserBDA.Contains("MnAq_Mahlat") Then
+        If Not SettForm.SignAqar.Contains("MnAq_Mahlat") Then
             RB_Mahlat.Enabled = False
         End If
-        If Not clsColorTheme.UserBDA.Contains("MnAq_Mard") Then
+        If Not SettForm.SignAqar.Contains("MnAq_Mard") Then
             RB_Mard.Enabled = False
         End If
-        If Not clsColorTheme.UserBDA.Contains("MnAq_Mathra") Then
+        If Not SettForm.SignAqar.Contains("MnAq_Mathra") Then
             RB_Mathra.Enabled = False
         End If
-        If Not clsColorTheme.UserBDA.Contains("MnAq_Mstoda") Then
+        If Not SettForm.SignAqar.Contains("MnAq_Mstoda") Then
             RB_Mstoda.Enabled = False
         End If
         ' Key names do not always match button names: RB_Markz uses "MnAq_Markaz" and RB_Vill uses
         ' "MnAq_Villa".
-        If Not clsColorTheme.UserBDA.Contains("MnAq_Markaz") Then
+        If Not SettForm.SignAqar.Contains("MnAq_Markaz") Then
             RB_Markz.Enabled = False
         End If
-        If Not clsColorTheme.UserBDA.Contains("MnAq_Graf") Then
+        If Not SettForm.SignAqar.Contains("MnAq_Graf") Then
             RB_Graf.Enabled = False
         End If
-        If Not clsColorTheme.UserBDA.Contains("MnAq_Shaqq") Then
+        If Not SettForm.SignAqar.Contains("MnAq_Shaqq") Then
             RB_Shaqq.Enabled = False
         End If
-        If Not clsColorTheme.UserBDA.Contains("MnAq_Villa") Then
+        If Not SettForm.SignAqar.Contains("MnAq_Villa") Then
             RB_Vill.Enabled = False
         End If
-        If Not clsColorTheme.UserBDA.Contains("MnAq_Warsh") Then
+        If Not SettForm.SignAqar.Contains("MnAq_Warsh") Then
             RB_Warsh.Enabled = False
         End If
 

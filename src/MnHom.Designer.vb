@@ -70,7 +70,7 @@ Partial Class MnHom
         '
         'TLAHom
         '
-        Me.TLAHom.BackColor = Glob.BacCo
+        Me.TLAHom.BackColor = NavBCol
         Me.TLAHom.ColumnCount = 9
         Me.TLAHom.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 14.0!))
         Me.TLAHom.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
@@ -92,7 +92,7 @@ Partial Class MnHom
         Me.TLAHom.Controls.Add(Me.Panel2, 4, 0)
         Me.TLAHom.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TLAHom.Font = New System.Drawing.Font("Segoe UI", 12.0!)
-        Me.TLAHom.ForeColor = Glob.ForCo
+        Me.TLAHom.ForeColor = NavFCol
         Me.TLAHom.Location = New System.Drawing.Point(0, 0)
         Me.TLAHom.Name = "TLAHom"
         Me.TLAHom.RowCount = 1

@@ -47,18 +47,18 @@ Public Class MnHom
         frm.ShowDialog()
     End Sub
     Private Sub RB_AqaratRrent_Click(sender As Object, e As EventArgs) Handles RB_AqaratRrent.Click
-        ' Glob.Type is assigned before the new AqarOfer is created and passed to Glob.OpInTab. The
+        ' FormTitle is assigned before the new AqarOfer is created and passed to ShowControl. The
         ' three listing buttons differ only in this value ("Ag", "Ber", "Int").
-        Glob.Type = "Ag"
-        Call Glob.OpInTab(New AqarOfer)
+        FormTitle = "Ag"
+        Call ShowControl(New AqarOfer)
     End Sub
     Private Sub RB_AqaratSales_Click(sender As Object, e As EventArgs) Handles RB_AqaratSales.Click
-        Glob.Type = "Ber"
-        Call Glob.OpInTab(New AqarOfer)
+        FormTitle = "Ber"
+        Call ShowControl(New AqarOfer)
     End Sub
     Private Sub RB_Aqaratinvist_Click(sender As Object, e As EventArgs) Handles RB_Aqaratinvist.Click
-        Glob.Type = "Int"
-        Call Glob.OpInTab(New AqarOfer)
+        FormTitle = "Int"
+        Call ShowControl(New AqarOfer)
     End Sub
 
     Private Sub RB_TsgelTalbat_Click(sender As Object, e As EventArgs) Handles RB_TsgelTalbat.Click
@@ -71,41 +71,41 @@ Public Class MnHom
     End Sub
 
     Private Sub MnHom_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Glob.TempText = ""
+        StateText = ""
 
-        ' A button stays enabled only when Glob.UseFor contains its key, written exactly as shown.
+        ' A button stays enabled only when SettForm.SignAqar contains its key, written exactly as shown.
         ' The three listing buttons and Button1 have no check here, so they are always enabled.
-        If Not Glob.UseFor.Contains("Malak") Then
+        If Not SettForm.SignAqar.Contains("Malak") Then
             RB_Malak.Enabled = False
         End If
-        If Not Glob.UseFor.Contains("Customers") Then
+        If Not SettForm.SignAqar.Contains("Customers") Then
             RB_Mstagren.Enabled = False
         End If
-        If Not Glob.UseFor.Contains("SandK") Then
+        If Not SettForm.SignAqar.Contains("SandK") Then
             RB_SandKabd.Enabled = False
         End If
-        If Not Glob.UseFor.Contains("Sandr") Then
+        If Not SettForm.SignAqar.Contains("Sandr") Then
             RB_SandSarf.Enabled = False
         End If
-        If Not Glob.UseFor.Contains("ReqAqar") Then
+        If Not SettForm.SignAqar.Contains("ReqAqar") Then
             RB_TsgelTalbat.Enabled = False
         End If
-        If Not Glob.UseFor.Contains("OhOk") Then
+        If Not SettForm.SignAqar.Contains("OhOk") Then
             RB_KhadmatOkhra.Enabled = False
         End If
-        If Not Glob.UseFor.Contains("Eshar") Then
+        If Not SettForm.SignAqar.Contains("Eshar") Then
             RB_Eshare.Enabled = False
         End If
-        If Not Glob.UseFor.Contains("EOkh") Then
+        If Not SettForm.SignAqar.Contains("EOkh") Then
             RB_EgaratOkhra.Enabled = False
         End If
-        If Not Glob.UseFor.Contains("Syana") Then
+        If Not SettForm.SignAqar.Contains("Syana") Then
             RB_GhatSarf.Enabled = False
         End If
-        If Not Glob.UseFor.Contains("Mkhatat") Then
+        If Not SettForm.SignAqar.Contains("Mkhatat") Then
             RB_Mokhatat.Enabled = False
         End If
-        If Not Glob.UseFor.Contains("Akod") Then
+        If Not SettForm.SignAqar.Contains("Akod") Then
             RB_Akd.Enabled = False
         End If
     End Sub

@@ -125,7 +125,7 @@ Partial Class MnReport
         '
         'TLAHom
         '
-        Me.TLAHom.BackColor = Class1.UpperColor
+        Me.TLAHom.BackColor = NavBCol
         Me.TLAHom.ColumnCount = 15
         Me.TLAHom.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 29.47412!))
         Me.TLAHom.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
@@ -159,7 +159,7 @@ Partial Class MnReport
         Me.TLAHom.Controls.Add(Me.Panel14, 10, 0)
         Me.TLAHom.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TLAHom.Font = New System.Drawing.Font("Times New Roman", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
-        Me.TLAHom.ForeColor = Class1.LowerColor
+        Me.TLAHom.ForeColor = NavFCol
         Me.TLAHom.Location = New System.Drawing.Point(0, 0)
         Me.TLAHom.Name = "TLAHom"
         Me.TLAHom.RowCount = 1

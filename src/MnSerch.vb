@@ -6,6 +6,7 @@
 Public Class MnSerch
     'Declar
     Dim SPType As String = "03"
+    Dim RepForm As String = ""
     ''' <summary>
     ''' Rebuilds the WaghahCB list. All=True gives the four designer items with no "الكل". False
     ''' gives three items starting with "الكل". Clearing drops the current choice, so WaghahCB.Text
@@ -141,82 +142,82 @@ Public Class MnSerch
 
             ' Only positive codes add a country or city clause, so an empty or zero selection
             ' means any.
-            If IsNum(CountryCb.SelectedValue, 0) > 0 Then spCountry = " AND Mta.ls=" & spMnSerch & " AND Mta.Cod=" & CountryCb.SelectedValue
-            If IsNum(CityCb.SelectedValue, 0) > 0 Then spCity = " AND Mta.ls=" & spMnSerch & " AND Mta.Mdn=" & CityCb.SelectedValue
+            If ToInt(CountryCb.SelectedValue, 0) > 0 Then spCountry = " AND Mta.ls=" & spMnSerch & " AND Mta.Cod=" & CountryCb.SelectedValue
+            If ToInt(CityCb.SelectedValue, 0) > 0 Then spCity = " AND Mta.ls=" & spMnSerch & " AND Mta.Mdn=" & CityCb.SelectedValue
 
             ' The count clause needs all three: non-empty text, an enabled box and numeric text.
             If AqarGhrdTx.Text <> "" And AqarGhrdTx.Enabled = True And IsNumeric(AqarGhrdTx.Text) Then
                 spAqarGhrd = " AND Mta.ls=" & spMnSerch & " AND Mta." & GetFCurr(AqarGhrdCB.Text) & AqarGhrdTx.Text & ""
             End If
 
-            If IsNum(PricEgarTx.Text, 0) > 0 And IsNumeric(PricEgarTx.Text) Then spPrice = " AND Mta.ls=" & spMnSerch & " AND Mta." & GetFCurr(PricEgarCB.Text) & PricEgarTx.Text
+            If ToInt(PricEgarTx.Text, 0) > 0 And IsNumeric(PricEgarTx.Text) Then spPrice = " AND Mta.ls=" & spMnSerch & " AND Mta." & GetFCurr(PricEgarCB.Text) & PricEgarTx.Text
 
-            If IsNum(TawabkTx.Value, 0) > 0 And TawabkTx.Enabled = True Then spWrtih = " AND Mta.ls=" & spMnSerch & " AND Mta." & GetFCurr(TawabkCB.Text) & TawabkTx.Value
+            If ToInt(TawabkTx.Value, 0) > 0 And TawabkTx.Enabled = True Then spWrtih = " AND Mta.ls=" & spMnSerch & " AND Mta." & GetFCurr(TawabkCB.Text) & TawabkTx.Value
             If ToDbl(MesahTx.Text) > 0 And MesahTx.Enabled = True And IsNumeric(MesahTx.Text) Then spMesahSpace = " AND Mta.ls=" & spMnSerch & " AND Mta." & GetFCurr(MesahCB.Text) & MesahTx.Text
 
-            If IsNum(ShaqTx.Value, 0) > 0 And ShaqTx.Enabled = True Then spCurPrice = " AND Mta.ls=" & spMnSerch & " AND Mta." & GetFCurr(ShaqCB.Text) & ShaqTx.Value
+            If ToInt(ShaqTx.Value, 0) > 0 And ShaqTx.Enabled = True Then spCurPrice = " AND Mta.ls=" & spMnSerch & " AND Mta." & GetFCurr(ShaqCB.Text) & ShaqTx.Value
             ' The owner clause is dropped when the first list entry is selected, so index 0 also
             ' means no owner filter.
             Dim spCurWrtih2 As String = "AND Ma.ShraProcessesID=" & MalkCB.SelectedValue
-            If IsNum(MalkCB.SelectedIndex, 0) = 0 Then spCurWrtih2 = ""
+            If ToInt(MalkCB.SelectedIndex, 0) = 0 Then spCurWrtih2 = ""
             ' Default floor band is 5 to 7 for whole numbers. Any type other than the first list
             ' item switches to 2, or 4 to 7. The band only takes effect when GrfTX is above zero.
             Dim spCurMesahSpace2 As String = "And (Mta.Adore>4 And Mta.Adore<8)"
-            If IsNum(AqarTypCb.SelectedIndex, 0) > 0 Then spCurMesahSpace2 = "And Mta.ls=3 And ((Mta.Adore=2) OR (Mta.Adore>3 And Mta.Adore<8))"
-            If IsNum(GrfTX.Value, 0) > 0 And GrfTX.Enabled = True Then spCurMesahSpace = " AND Mta.ls=" & spMnSerch & spCurMesahSpace2 & GetFCurr(GrfCB.Text) & GrfTX.Value
-            If IsNum(MahlatTX.Value, 0) > 0 And MahlatTX.Enabled = True Then spCurWrtih = " AND Mta.ls=" & spMnSerch & " AND Mta." & GetFCurr(MahlatCB.Text) & MahlatTX.Value
+            If ToInt(AqarTypCb.SelectedIndex, 0) > 0 Then spCurMesahSpace2 = "And Mta.ls=3 And ((Mta.Adore=2) OR (Mta.Adore>3 And Mta.Adore<8))"
+            If ToInt(GrfTX.Value, 0) > 0 And GrfTX.Enabled = True Then spCurMesahSpace = " AND Mta.ls=" & spMnSerch & spCurMesahSpace2 & GetFCurr(GrfCB.Text) & GrfTX.Value
+            If ToInt(MahlatTX.Value, 0) > 0 And MahlatTX.Enabled = True Then spCurWrtih = " AND Mta.ls=" & spMnSerch & " AND Mta." & GetFCurr(MahlatCB.Text) & MahlatTX.Value
 
             ' Cleared so printing never reuses a sub-query from an earlier search.
             RepSubSql = ""
             RepSql = "Select Mta.Cod,A.Type as AqarTyp,Mta.Dat,Mta.MCode,Mta.Adore as Adore,Mta.mhlat as Mhlat,Mta.Mjmo3 as Mjmo3,MTwnA  as MalakName,M.MTwnA as CoName,waghah.Type as Waghah,CityCb.NameA as Shaqa,Mta.Twabk as Twabk,Mta.LmsaA as LmsaA,Mta.Price as Price From Mta,Malak,Agnas as A,M,waghah,Cities as CityCb Where Mta.MCode=Malak.Code And Mta.Jhh=M.Code_M and Mta.waghah=waghah.Code
-            And Mta.Sh1D=A.Sh6D and A.PType='" & spMnSerch & "'" & spMnSerch & "" & spMnSerch & "" & spMnSerch & "" & UserID & spAqarStat & spMalak & spWaghah & spCountry & spCity & spAqarGhrd & spPrice & spWrtih & spMesahSpace & spCurPrice & spCurMesahSpace & spCurWrtih
+            And Mta.Sh1D=A.Sh6D and A.PType='" & spMnSerch & "'" & spMnSerch & "" & spMnSerch & "" & spMnSerch & "" & DataModule.LoginUserNo & spAqarStat & spMalak & spWaghah & spCountry & spCity & spAqarGhrd & spPrice & spWrtih & spMesahSpace & spCurPrice & spCurMesahSpace & spCurWrtih
 
             ' Picks the grid and report name per type code. RepForm is not cleared here, so when
             ' no case matches it keeps the value from the previous search.
             Select Case spMnSerch
                 Case "2516"
-                    ShowGrid(New AmaerDGV())
+                    ShowControl(New AmaerDGV())
                     RepForm = "FrmRepV_Amaer"
                 Case "2914"
                     RepSql = "Select Mta.Cod,A.Type as AqarTyp,Mta.Dat,Mta.MCode,Mta.Adore as Adore,Mta.mhlat as Mhlat,Mta.Mjmo3 as Mjmo3,MTwnA  as MalakName,M.MTwnA as CoName,waghah.Type as Waghah,CityCb.NameA as Shaqa,Mta.Twabk as Twabk,Mta.LmsaA as LmsaA,Mta.Price as Price From Mta,Malak,Agnas as A,M,waghah,Cities as CityCb Where Mta.MCode=Malak.Code And Mta.Jhh=M.Code_M and Mta.waghah=waghah.Code
-            And Mta.Sh1D=A.Sh6D and A.PType='" & spMnSerch & "'" & spMnSerch & "" & spMnSerch & "" & spMnSerch & "" & spMnSerch & "" & spMnSerch & "" & UserID & spAqarStat & spCurWrtih2 & spWaghah & spCountry & spCity & spAqarGhrd & spPrice & spWrtih & spMesahSpace & spCurPrice & spCurMesahSpace & spCurWrtih
+            And Mta.Sh1D=A.Sh6D and A.PType='" & spMnSerch & "'" & spMnSerch & "" & spMnSerch & "" & spMnSerch & "" & spMnSerch & "" & spMnSerch & "" & DataModule.LoginUserNo & spAqarStat & spCurWrtih2 & spWaghah & spCountry & spCity & spAqarGhrd & spPrice & spWrtih & spMesahSpace & spCurPrice & spCurMesahSpace & spCurWrtih
                     Clipboard.SetText(RepSql)
-                    ShowGrid(New ShaqaqeDGV())
+                    ShowControl(New ShaqaqeDGV())
                     RepForm = "FrmRepV_Shaqaqe"
                 Case "2880"
                     RepSql = "Select Mta.Cod,A.Type as AqarTyp,Mta.Dat,Mta.MCode,Mta.Adore as Adore,Mta.mhlat as Mhlat,Mta.Mjmo3 as Mjmo3,MTwnA  as MalakName,M.MTwnA as CoName,waghah.Type as Waghah,CityCb.NameA as Shaqa,Mta.Twabk as Twabk,Mta.LmsaA as LmsaA,Mta.Price as Price From Mta,Malak,Agnas as A,M,waghah,Cities as CityCb Where Mta.MCode=Malak.Code And Mta.Jhh=M.Code_M and Mta.waghah=waghah.Code
-            And Mta.Sh1D=A.Sh6D and A.PType='" & spMnSerch & "'" & spMnSerch & "" & spMnSerch & "" & spMnSerch & "" & spMnSerch & "" & spMnSerch & "" & UserID & spAqarStat & spCurWrtih2 & spWaghah & spCountry & spCity & spAqarGhrd & spPrice & spWrtih & spMesahSpace & spCurPrice & spCurMesahSpace & spCurWrtih
-                    ShowGrid(New RoomDGV())
+            And Mta.Sh1D=A.Sh6D and A.PType='" & spMnSerch & "'" & spMnSerch & "" & spMnSerch & "" & spMnSerch & "" & spMnSerch & "" & spMnSerch & "" & DataModule.LoginUserNo & spAqarStat & spCurWrtih2 & spWaghah & spCountry & spCity & spAqarGhrd & spPrice & spWrtih & spMesahSpace & spCurPrice & spCurMesahSpace & spCurWrtih
+                    ShowControl(New RoomDGV())
                     RepForm = "FrmRepV_Room"
                 Case "2690"
                     RepSql = "Select Mta.Cod,A.Type as AqarTyp,Mta.Dat,Mta.MCode,Mta.Adore as Adore,Mta.mhlat as Mhlat,Mta.Mjmo3 as Mjmo3,MTwnA  as MalakName,M.MTwnA as CoName,waghah.Type as Waghah,CityCb.NameA as Shaqa,Mta.Twabk as Twabk,Mta.LmsaA as LmsaA,Mta.Price as Price From Mta,Malak,Agnas as A,M,waghah,Cities as CityCb Where Mta.MCode=Malak.Code And Mta.Jhh=M.Code_M and Mta.waghah=waghah.Code
-            And Mta.Sh1D=A.Sh6D and A.PType='" & spMnSerch & "'" & spMnSerch & "" & spMnSerch & "" & spMnSerch & "" & spMnSerch & "" & spMnSerch & "" & UserID & spAqarStat & spCurWrtih2 & spWaghah & spCountry & spCity & spAqarGhrd & spPrice & spWrtih & spMesahSpace & spCurPrice & spCurMesahSpace & spCurWrtih
-                    ShowGrid(New MahalDGV())
+            And Mta.Sh1D=A.Sh6D and A.PType='" & spMnSerch & "'" & spMnSerch & "" & spMnSerch & "" & spMnSerch & "" & spMnSerch & "" & spMnSerch & "" & DataModule.LoginUserNo & spAqarStat & spCurWrtih2 & spWaghah & spCountry & spCity & spAqarGhrd & spPrice & spWrtih & spMesahSpace & spCurPrice & spCurMesahSpace & spCurWrtih
+                    ShowControl(New MahalDGV())
                     RepForm = "FrmRepV_Mahal"
                 Case "2830"
-                    ShowGrid(New MrakezDGV())
+                    ShowControl(New MrakezDGV())
                     RepForm = "FrmRepV_Mrakez"
                 Case "2718"
-                    RepSql = "" & spMnSerch & "" & spMnSerch & "" & spMnSerch & "" & UserID & spAqarStat & "" & MalkCB.SelectedValue & spWaghah & spCountry & spCity & spAqarGhrd & spPrice & spWrtih & spMesahSpace & spCurPrice & spCurMesahSpace & spCurWrtih
-                    ShowGrid(New MardDGV())
+                    RepSql = "" & spMnSerch & "" & spMnSerch & "" & spMnSerch & "" & DataModule.LoginUserNo & spAqarStat & "" & MalkCB.SelectedValue & spWaghah & spCountry & spCity & spAqarGhrd & spPrice & spWrtih & spMesahSpace & spCurPrice & spCurMesahSpace & spCurWrtih
+                    ShowControl(New MardDGV())
                     RepForm = "FrmRepV_Mard"
                 Case "3018"
-                    ShowGrid(New VailgeDGV())
+                    ShowControl(New VailgeDGV())
                     RepForm = "FrmRepV_Vailge"
                 Case "2674"
-                    ShowGrid(New EstrhaDGV())
+                    ShowControl(New EstrhaDGV())
                     RepForm = "FrmRepV_Estrha"
                 Case "2730"
-                    ShowGrid(New MathraDGV())
+                    ShowControl(New MathraDGV())
                     RepForm = "FrmRepV_Mathra"
                 Case "272"
-                    ShowGrid(New AradyDGV())
+                    ShowControl(New AradyDGV())
                     RepForm = "FrmRepV_Arady"
                 Case "3034"
-                    ShowGrid(New WarshDGV())
+                    ShowControl(New WarshDGV())
                     RepForm = "FrmRepV_Warsh"
                 Case "2788"
-                    ShowGrid(New MostodatDGV())
+                    ShowControl(New MostodatDGV())
                     RepForm = "FrmRepV_Mostodat"
             End Select
         Catch ex As Exception
@@ -250,11 +251,11 @@ Public Class MnSerch
     End Sub
 
     Private Sub PricEgarTx_KeyPress(sender As Object, e As KeyPressEventArgs) Handles PricEgarTx.KeyPress
-        OnlyNum(e, ".")
+        DigitsOnly(e, ".")
     End Sub
 
     Private Sub MesahTx_KeyPress(sender As Object, e As KeyPressEventArgs) Handles MesahTx.KeyPress
-        OnlyNum(e, "")
+        DigitsOnly(e, "")
     End Sub
 
     Private Sub ShaqTx_ValueChanged(sender As Object, e As EventArgs) Handles ShaqTx.ValueChanged
@@ -279,27 +280,25 @@ Public Class MnSerch
 
     ''' <summary>
     ''' Runs once, 200 ms after Load, to fill the lookup lists after the control is up. The timer is
-    ''' disabled only after every step succeeds; if one throws, the tick repeats every 200 ms, with
-    ''' a message box each time.
+    ''' disabled first, so a step that throws shows its message once.
     ''' </summary>
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         Try
+            Timer1.Enabled = False
             AqarTypCb.Text = "تجاري"
-            MalkTA.SelectCommand.CommandText = "" & UserID & ""
+            MalkTA.SelectCommand.CommandText = "" & DataModule.LoginUserNo & ""
             ' Owner rows are cleared before filling so a repeated load does not duplicate them.
             AqareDS.Malak.Rows.Clear()
-            MalkTA.SelectCommand.Connection = CN
+            MalkTA.SelectCommand.Connection = Conn
             MalkTA.Fill(AqareDS.Malak)
-            CountriesTA.SelectCommand.Connection = CN
-            CitiesTA.SelectCommand.Connection = CN
+            CountriesTA.SelectCommand.Connection = Conn
+            CitiesTA.SelectCommand.Connection = Conn
             CitiesTA.SelectCommand.CommandText = "
             Select Cities.Code,Cities.Cod,Cities.Mdn as NameE,Cities.MTwn as NameA from Cities order by Mdn"
             CountriesTA.SelectCommand.CommandText = "
             Select Countries.Code,Countries.Mhl as NameE,Countries.MTwn1 as NameA from Countries order by Mhl"
             CountriesTA.Fill(AqareDS.Countries)
             CitiesTA.Fill(AqareDS.Cities)
-            ''''''''''''''''''Timer Enable false'''''''''''
-            Timer1.Enabled = False
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text)
         End Try
@@ -319,10 +318,10 @@ Public Class MnSerch
     ''' </summary>
     Private Sub RepViw(Tp As String, Table As String, MainDt As DataTable, Optional addq As String = "")
         Try
-            FrmRepV.RepTA.SelectCommand.CommandText = "" & Now.ToString(DateFormat) & "" & SqlDate(Now, DateFormat) & "" & Tp & "" & UserID
+            FrmRepV.ComTA.SelectCommand.CommandText = "" & Now.ToString(DateFmt) & "" & ToHijri(Now, DateFmt) & "" & Tp & "" & DataModule.LoginUserNo
             ShowReport("repFrm" & Tp, 0, Table, "addnomap" & Table & addq & "2", RepSql, MainDt, "", True, RepSubSql, Nothing)
         Catch ex As Exception
-            ErrMsg(ex.Message)
+            ShowReportError(ex.Message)
         End Try
     End Sub
     ''' <summary>

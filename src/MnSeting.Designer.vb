@@ -47,7 +47,7 @@ Partial Class MnSeting
         '
         'TLAHom
         '
-        Me.TLAHom.BackColor = FF46.BakColo
+        Me.TLAHom.BackColor = NavBCol
         Me.TLAHom.ColumnCount = 1
         Me.TLAHom.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
         Me.TLAHom.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 20.0!))
@@ -59,7 +59,7 @@ Partial Class MnSeting
         Me.TLAHom.Controls.Add(Me.Panl4, 0, 0)
         Me.TLAHom.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TLAHom.Font = New System.Drawing.Font("", 8.0!)
-        Me.TLAHom.ForeColor = FF46.ForColo
+        Me.TLAHom.ForeColor = NavFCol
         Me.TLAHom.Location = New System.Drawing.Point(0, 0)
         Me.TLAHom.Name = "TLAHom"
         Me.TLAHom.RowCount = 1

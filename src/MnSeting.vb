@@ -39,16 +39,16 @@ Public Class MnSeting
     End Sub
 
     Private Sub RB_Sms_Click(sender As Object, e As EventArgs) Handles RB_Sms.Click
-        MainAl.APPSMS.ShowDialog()
+        APPSMS.ShowDialog()
     End Sub
 
     Private Sub RB_Emil_Click(sender As Object, e As EventArgs) Handles RB_Emil.Click
 
         ' The email form is opened before the account check, so it appears whether or not the
         ' wizard follows.
-        FF46.ChildForms(New AppEmil)
-        Dim Chck1 As String = FF46.Instin.GetString("EmailLogg", "EmailLogg", "")
-        Dim Chck2 As String = FF46.Dcrpyt(FF46.Instin.GetString("EmailLogg", "EmailPassw", ""), "")
+        ShowControl(New AppEmil)
+        Dim Chck1 As String = AppIni.GetString("EmailLogg", "EmailLogg", "")
+        Dim Chck2 As String = Decrypt(AppIni.GetString("EmailLogg", "EmailPassw", ""), "")
 
         ' The wizard opens only when both stored values are short: login under 7 characters and
         ' decrypted password under 4. If either one is long enough, the wizard does not open.
@@ -60,7 +60,7 @@ Public Class MnSeting
 
     Private Sub RB_Map_Click(sender As Object, e As EventArgs) Handles RB_Map.Click
 
-        MainAl.MainAqar.MapGogl.PerformClick()
+        MainAqar.MapGogl.PerformClick()
 
     End Sub
 
@@ -76,43 +76,43 @@ Public Class MnSeting
     ''' </summary>
     Private Sub MnSeting_Load(sender As Object, e As EventArgs) Handles Me.Load
 
-        FF46.DbaKh = ""
-        If Not FF46.Prmshn.Contains("SysOP") Then
+        StateText = ""
+        If Not SettForm.SignAqar.Contains("SysOP") Then
 
             RB_SysOP.Enabled = False
 
         End If
-        If Not FF46.Prmshn.Contains("UserPro") Then
+        If Not SettForm.SignAqar.Contains("UserPro") Then
             RB_Users.Enabled = False
         End If
-        If Not FF46.Prmshn.Contains("Branchs") Then
+        If Not SettForm.SignAqar.Contains("Branchs") Then
 
             RB_Brnch.Enabled = False
 
         End If
         ' One permission gates both buttons because both open FileMang; only the start page
         ' differs.
-        If Not FF46.Prmshn.Contains("FileMang") Then
+        If Not SettForm.SignAqar.Contains("FileMang") Then
             RB_FileMang.Enabled = False
             RB_Backup.Enabled = False
         End If
-        If Not FF46.Prmshn.Contains("Sms") Then
+        If Not SettForm.SignAqar.Contains("Sms") Then
             RB_Sms.Enabled = False
         End If
 
-        If Not FF46.Prmshn.Contains("MapsSho") Then
+        If Not SettForm.SignAqar.Contains("MapsSho") Then
             RB_Map.Enabled = False
         End If
 
-        If Not FF46.Prmshn.Contains("EmailApp") Then
+        If Not SettForm.SignAqar.Contains("EmailApp") Then
             RB_Emil.Enabled = False
         End If
 
-        If Not FF46.Prmshn.Contains("Akd") Then
+        If Not SettForm.SignAqar.Contains("Akd") Then
             RB_Akd.Enabled = False
         End If
 
-        If Not FF46.Prmshn.Contains("ImportExl") Then
+        If Not SettForm.SignAqar.Contains("ImportExl") Then
             RB_Import.Enabled = False
         End If
 
@@ -120,7 +120,7 @@ Public Class MnSeting
 
     Private Sub RB_Import_Click(sender As Object, e As EventArgs) Handles RB_Import.Click
 
-        FF46.ChildForms(New Import_Exl)
+        ShowControl(New Import_Exl)
 
     End Sub
 

@@ -17,9 +17,9 @@ Partial Public Class MnThsel
                 ' installment start-date column, otherwise the end-date column.
                 If TahselSerch.DatCB.Checked = True Then
                     If TahselSerch.StartDofa.Checked = True Then
-                        A = ReportQuery.DofatTecket & Main.DateFilter(ReportQuery.DofatTecketSt, TahselSerch.DatMen, TahselSerch.DatTo, False)
+                        A = ReportQuery.DofatTecket & DateRangeFilter(ReportQuery.DofatTecketSt, TahselSerch.DatMen, TahselSerch.DatTo, False)
                     Else
-                        A = ReportQuery.DofatTecket & Main.DateFilter(ReportQuery.DofatTecketEt, TahselSerch.DatMen, TahselSerch.DatTo, False)
+                        A = ReportQuery.DofatTecket & DateRangeFilter(ReportQuery.DofatTecketEt, TahselSerch.DatMen, TahselSerch.DatTo, False)
                     End If
                 End If
                 If TahselSerch.AqarTypCb.Text <> ReportQuery.Aq311 Then
@@ -35,16 +35,16 @@ Partial Public Class MnThsel
                 If IsNumeric(TahselSerch.AmelIDTx.Text) Then
                     AmelT = ReportQuery.Aml132 & TahselSerch.AmelIDTx.Text
                 End If
-                Main.Qur = A & AqarTp & MalkT & AmelT
-                Main.Hlh = ReportQuery.Dtdt & String.Format(ReportQuery.DateAndTimeCodeSt & Main.DateFormatSave & ReportQuery.AndaaData & Main.DateFormatSave & ReportQuery.DateAndTimeCodeEt, TahselSerch.DatMen.Value, TahselSerch.DatTo.Value)
+                Qur = A & AqarTp & MalkT & AmelT
+                FormTitle = ReportQuery.Dtdt & String.Format(ReportQuery.DateAndTimeCodeSt & DateFmt & ReportQuery.AndaaData & DateFmt & ReportQuery.DateAndTimeCodeEt, TahselSerch.DatMen.Value, TahselSerch.DatTo.Value)
                 RepTyp = ReportQuery.Dtdt
-                RepStType = TahselSerch.DatMen.Value.ToString(Main.DateFormatSave)
-                RepEtType = TahselSerch.DatTo.Value.ToString(Main.DateFormatSave)
-                Main.fhtr = ""
+                RepStType = TahselSerch.DatMen.Value.ToString(DateFmt)
+                RepEtType = TahselSerch.DatTo.Value.ToString(DateFmt)
+                fhtr = ""
                 ' Qur must be assembled before this line, since C1 embeds it.
-                Main.C1 = ReportQuery.fZr & Main.ResUserFullName & ReportQuery.fZrQur & Main.Qur
-                Main.AllReport(New DofatTahsel)
-                Main.C11 = ReportQuery.DofatC11
+                FormQuery = ReportQuery.fZr & DataModule.LoginUser & ReportQuery.fZrQur & Qur
+                ShowControl(New DofatTahsel)
+                C11 = ReportQuery.DofatC11
             End If
         Catch ex As Exception
             MsgBox(ex.Message, vbInformation + vbMsgBoxRight, MainAqar.Text)
@@ -55,7 +55,7 @@ Partial Public Class MnThsel
     ''' Both option buttons raise CheckedChanged on a switch, so the list may reload twice.
     ''' </summary>
     Private Sub yYI113aaD5A(e As Object, n As EventArgs) Handles RB_KH_Malak.CheckedChanged, RB_KH_Mstagren.CheckedChanged
-        BrowseFile()
+        LoadDofatMaa_tkarer()
     End Sub
 
 

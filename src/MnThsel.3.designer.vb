@@ -26,7 +26,7 @@ Partial Class MnThsel
     Friend WithEvents AqarTypCb As ComboBox
     Friend WithEvents Button2 As Button
     Friend WithEvents TypTx As TextBox
-    Friend WithEvents Timer1 As Timer
+    Friend WithEvents GetTimer As Timer
     Friend WithEvents Panel9 As Panel
     Friend WithEvents Ch_Box As CheckBox
     Friend WithEvents TableLayoutPanel5 As TableLayoutPanel

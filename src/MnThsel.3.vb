@@ -14,9 +14,9 @@ Partial Public Class MnThsel
 
             Dim KashfPar1, KashfPar2, ElkashfHMn As Double
             Dim KashfHMn2S, KashfHTo2S As String
-            Dim KashfHMn1S As String = "" & Ltrs("Select ACCST,ACCA,ACCD from KASHF WHERE ", KashfHMn, KashfHMn, True)
-            KashfHMn2S = "" & LtrsBetween("Select ACCST,ACCA,ACCD from KASHF WHERE ", KashfHMn, KashfHTo)
-            KashfHTo2S = "" & Ltrs("Select ACCST,ACCA,ACCD from KASHF WHERE ", KashfHMn, KashfHTo, False)
+            Dim KashfHMn1S As String = "" & DateRangeFilter("Select ACCST,ACCA,ACCD from KASHF WHERE ", KashfHMn, KashfHMn, True)
+            KashfHMn2S = "" & DateUpToFilter("Select ACCST,ACCA,ACCD from KASHF WHERE ", KashfHMn, KashfHTo)
+            KashfHTo2S = "" & DateRangeFilter("Select ACCST,ACCA,ACCD from KASHF WHERE ", KashfHMn, KashfHTo, False)
 
             KashfDatde = TypTx.Text
             Dim ParStr, Str2, Str1, ss As String
@@ -36,45 +36,45 @@ Partial Public Class MnThsel
                 ss1 = ""
             End If
 
-            Str1 = "" & ss1 & "" & CompID & KashfHMn2S & "" & n & ss
+            Str1 = "" & ss1 & "" & WorkYear & KashfHMn2S & "" & n & ss
 
-            Str2 = "" & ss1 & "" & CompID & KashfHTo2S & "" & n & ss
+            Str2 = "" & ss1 & "" & WorkYear & KashfHTo2S & "" & n & ss
 
             ' With the box checked, type "3" appends three extra blocks to each query and type "4"
             ' appends one. Each block carries the selected property value.
             If Ch_Box.Checked And TypTx.Text = "3" Then
                 Str1 += "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 &
-                    "" & CompID & "" & LtrsBetween(ss1 & "", KashfHMn, KashfHTo) & "" & ss1 & "" & n & "" &
+                    "" & WorkYear & "" & DateUpToFilter(ss1 & "", KashfHMn, KashfHTo) & "" & ss1 & "" & n & "" &
                     CBAqarID.SelectedValue & "" & ss1 & "" &
                     "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 &
-                    "" & CompID & "" & LtrsBetween(ss1 & "", KashfHMn, KashfHTo) & "" & ss1 & "" & n & "" &
+                    "" & WorkYear & "" & DateUpToFilter(ss1 & "", KashfHMn, KashfHTo) & "" & ss1 & "" & n & "" &
                     CBAqarID.SelectedValue & "" & ss1 & "" &
                     "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 &
-                    "" & CompID & "" & LtrsBetween(ss1 & "", KashfHMn, KashfHTo) & "" & ss1 & "" & n & "" &
+                    "" & WorkYear & "" & DateUpToFilter(ss1 & "", KashfHMn, KashfHTo) & "" & ss1 & "" & n & "" &
                     CBAqarID.SelectedValue & "" & ss1 & ""
                 Str2 += "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 &
-                    "" & CompID & "" & Ltrs(ss1 & "", KashfHMn, KashfHTo, False) & "" & ss1 & "" & n & "" &
+                    "" & WorkYear & "" & DateRangeFilter(ss1 & "", KashfHMn, KashfHTo, False) & "" & ss1 & "" & n & "" &
                     CBAqarID.SelectedValue & "" & ss1 & "" &
                     "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 &
-                    "" & CompID & "" & Ltrs(ss1 & "", KashfHMn, KashfHTo, False) & "" & ss1 & "" & n & "" &
+                    "" & WorkYear & "" & DateRangeFilter(ss1 & "", KashfHMn, KashfHTo, False) & "" & ss1 & "" & n & "" &
                     CBAqarID.SelectedValue & "" & ss1 & "" &
                     "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 &
-                    "" & CompID & "" & Ltrs(ss1 & "", KashfHMn, KashfHTo, False) & "" & ss1 & "" & n & "" &
+                    "" & WorkYear & "" & DateRangeFilter(ss1 & "", KashfHMn, KashfHTo, False) & "" & ss1 & "" & n & "" &
                     CBAqarID.SelectedValue & "" & ss1 & ""
             ElseIf Ch_Box.Checked And TypTx.Text = "4" Then
                 Str1 += "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 &
-                    "" & CompID & "" & LtrsBetween(ss1 & "", KashfHMn, KashfHTo) & "" & ss1 & "" & n & "" &
+                    "" & WorkYear & "" & DateUpToFilter(ss1 & "", KashfHMn, KashfHTo) & "" & ss1 & "" & n & "" &
                     CBAqarID.SelectedValue & "" & ss1 & ""
                 Str2 += "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 & "" & ss1 &
-                    "" & CompID & "" & Ltrs(ss1 & "", KashfHMn, KashfHTo, False) & "" & ss1 & "" & n & "" &
+                    "" & WorkYear & "" & DateRangeFilter(ss1 & "", KashfHMn, KashfHTo, False) & "" & ss1 & "" & n & "" &
                     CBAqarID.SelectedValue & "" & ss1 & ""
             End If
             ' Each figure is the Str1 total minus the Str2 total. For example, ACCD sums of 500
             ' and 300 give KashfPar1 = 200.
-            KashfPar1 = Tafree(Tanfezat.RunQuery(Str1, False).Compute("SUM(ACCD)", "").ToString) - Tafree(Tanfezat.RunQuery(Str2, False).Compute("SUM(ACCD)", "").ToString)
-            KashfPar2 = Tafree(Tanfezat.RunQuery(Str1, False).Compute("SUM(ACCA)", "").ToString) - Tafree(Tanfezat.RunQuery(Str2, False).Compute("SUM(ACCA)", "").ToString)
+            KashfPar1 = ToDbl(Tanfezat.RunQuery(Str1, False).Compute("SUM(ACCD)", "").ToString) - ToDbl(Tanfezat.RunQuery(Str2, False).Compute("SUM(ACCD)", "").ToString)
+            KashfPar2 = ToDbl(Tanfezat.RunQuery(Str1, False).Compute("SUM(ACCA)", "").ToString) - ToDbl(Tanfezat.RunQuery(Str2, False).Compute("SUM(ACCA)", "").ToString)
 
-            ElkashfHMn = Tafree(Tanfezat.RunQuery(Str2, False).Compute("SUM(ACCST)", "").ToString)
+            ElkashfHMn = ToDbl(Tanfezat.RunQuery(Str2, False).Compute("SUM(ACCST)", "").ToString)
             Dim frmtxt, MnMtlb As String
             ' A start year before 1900 counts as no start date: a fixed label is used and the date
             ' text is left blank. Otherwise the day before the start date is shown.
@@ -83,18 +83,18 @@ Partial Public Class MnThsel
                 frmtxt = "اول المدة"
             Else
                 frmtxt = String.Format("", KashfHMn.Value.AddDays(-1))
-                MnMtlb = KashfHMn.Value.AddDays(-1).ToString(Metnshkl)
+                MnMtlb = KashfHMn.Value.AddDays(-1).ToString(DateFmt)
             End If
 
             ParStr = "من رصيد قديم في " & frmtxt & " حتى " & MnMtlb & ": " & KashfPar1 & " شيكل " & KashfPar2 & ""
             ' The opening-balance line is dropped only when all three totals are zero.
-            If Tafree(CStr(KashfPar1)) = 0 And Tafree(CStr(KashfPar2)) = 0 And Tafree(CStr(ElkashfHMn)) = 0 Then ParStr = ""
+            If ToDbl(CStr(KashfPar1)) = 0 And ToDbl(CStr(KashfPar2)) = 0 And ToDbl(CStr(ElkashfHMn)) = 0 Then ParStr = ""
 
             EplayDatds = ""
             MnttStr = ParStr & Str2
             ' Everything is reset before new values are computed, so a later failure leaves blanks
             ' rather than the previous statement's figures.
-            SetLastEStm(New StatMent())
+            ShowControl(New StatMent())
             BalanceStr = ""
             DebitStr = ""
             DebitLbl = ""
@@ -108,8 +108,8 @@ Partial Public Class MnThsel
             Note3Str = ""
             ' From here on, KashfPar1 and KashfPar2 hold the Str1 totals alone, not the
             ' differences used in ParStr.
-            KashfPar1 = Tafree(Tanfezat.RunQuery(Str1, False).Compute("SUM(ACCD)", "").ToString)
-            KashfPar2 = Tafree(Tanfezat.RunQuery(Str1, False).Compute("SUM(ACCA)", "").ToString)
+            KashfPar1 = ToDbl(Tanfezat.RunQuery(Str1, False).Compute("SUM(ACCD)", "").ToString)
+            KashfPar2 = ToDbl(Tanfezat.RunQuery(Str1, False).Compute("SUM(ACCA)", "").ToString)
             BalanceStr = FormatNumber(ElkashfHMn, 2)
 
             If e = "" Then
@@ -117,21 +117,21 @@ Partial Public Class MnThsel
                 CreditLbl = ""
                 ' When the setting is 0, the credit comes from the Str2 ACCA sum instead of the
                 ' balance.
-                If IniSet.GetInteger("", "", 0) = 0 Then
-                    CreditStr = FormatNumber(Tafree(Tanfezat.RunQuery(Str2, False).Compute("SUM(ACCA)", "").ToString), 2)
+                If AppIni.GetInteger("", "", 0) = 0 Then
+                    CreditStr = FormatNumber(ToDbl(Tanfezat.RunQuery(Str2, False).Compute("SUM(ACCA)", "").ToString), 2)
                     CreditLbl = "" & CreditStr
                 End If
-                If Tafree(CreditStr) = 0 Then
+                If ToDbl(CreditStr) = 0 Then
                     CreditLbl = ""
                     CreditStr = ""
                 End If
 
-                Dim Percent As Double = Tafree(Tanfezat.TxtFn("" & e & "" & n, False))
+                Dim Percent As Double = ToDbl(Tanfezat.TxtFn("" & e & "" & n, False))
                 ' A discount applies only when the percent is positive and the credit is nonzero.
                 ' For example, 10 on 1,200.00 gives 120.00 off, leaving 1,080.00.
-                If Percent > 0 And Not (Tafree(CreditStr) = 0) Then
-                    DiscountStr = FormatNumber(Percent / 100 * Tafree(CreditStr), 2)
-                    DiscountLbl = "" & Percent & "" & DiscountStr & "" & FormatNumber(Tafree(CreditStr) - Tafree(DiscountStr), 2)
+                If Percent > 0 And Not (ToDbl(CreditStr) = 0) Then
+                    DiscountStr = FormatNumber(Percent / 100 * ToDbl(CreditStr), 2)
+                    DiscountLbl = "" & Percent & "" & DiscountStr & "" & FormatNumber(ToDbl(CreditStr) - ToDbl(DiscountStr), 2)
                 Else
                     DiscountLbl = ""
                     DiscountStr = 0
@@ -139,18 +139,18 @@ Partial Public Class MnThsel
 
                 DebitStr = FormatNumber(KashfPar1, 2)
                 DebitLbl = ""
-                NetStr = FormatNumber(Tafree(BalanceStr) - Tafree(DebitStr), 2)
+                NetStr = FormatNumber(ToDbl(BalanceStr) - ToDbl(DebitStr), 2)
 
                 DiscountVal = 0
                 NetVal = 0
                 MalkIdVal = 0
                 MlkNoVal = 0
                 MalkNameVal = ""
-                DiscountVal = FormatNumber(Tafree(DiscountStr), 2)
+                DiscountVal = FormatNumber(ToDbl(DiscountStr), 2)
                 ' Credits minus debits minus discount. For example, 1000 - 400 - 60 = 540.
-                NetVal = FormatNumber(Tafree(CStr(KashfPar2 - KashfPar1)) - Tafree(DiscountStr), 2)
-                MalkIdVal = ToIntDef(CStr(CBMalkIDK.SelectedValue), 0)
-                MlkNoVal = ToIntDef(MlkNoTx.Text, 0)
+                NetVal = FormatNumber(ToDbl(CStr(KashfPar2 - KashfPar1)) - ToDbl(DiscountStr), 2)
+                MalkIdVal = ToInt(CStr(CBMalkIDK.SelectedValue), 0)
+                MlkNoVal = ToInt(MlkNoTx.Text, 0)
                 MalkNameVal = CBMalkIDK.Text
                 ' This repeats the no-property test used for the filter, so the property fields
                 ' are zero or blank exactly when the query has no property filter.
@@ -160,8 +160,8 @@ Partial Public Class MnThsel
                     AqrTypVal = ""
                     AqarNameVal = ""
                 Else
-                    AqarIdVal = ToIntDef(CStr(CBAqarID.SelectedValue), 0)
-                    AqrNoVal = ToIntDef(AqrNoTx.Text, 0)
+                    AqarIdVal = ToInt(CStr(CBAqarID.SelectedValue), 0)
+                    AqrNoVal = ToInt(AqrNoTx.Text, 0)
                     AqrTypVal = AqrTypTx.Text
                     AqarNameVal = CBAqarID.Text
                 End If
@@ -173,10 +173,10 @@ Partial Public Class MnThsel
                 Note3Str = Tanfezat.TxtFn("" & e & "" & n, False)
                 If Note3Str <> "" Then Note3Str = "" & Note3Str
             Else
-                Dim QryStr As String = "" & CompID & "" & n & "" & LtrsBetween("", KashfHMn, KashfHTo)
+                Dim QryStr As String = "" & WorkYear & "" & n & "" & DateUpToFilter("", KashfHMn, KashfHTo)
                 Clipboard.SetText(QryStr)
                 DiscountLbl = ""
-                CreditStr = FormatNumber(Tafree(Tanfezat.RunQuery(QryStr, False).Compute("", "").ToString), 2)
+                CreditStr = FormatNumber(ToDbl(Tanfezat.RunQuery(QryStr, False).Compute("", "").ToString), 2)
                 CreditLbl = "" & KashfHTo.Value.ToShortDateString & "" & CreditStr
             End If
 

@@ -31,7 +31,7 @@ Partial Public Class MnThsel
             ' OrderNum is a day offset from now. The one caller passes 0, so the month comes from
             ' today's date.
             dtFatora.Value = Now().AddDays(OrderNum)
-            Return ", تم تجهيز فاتورة شهر " & MainCda.CreatYMDate(InolatDate, dtFatora, dtFatora, True)
+            Return ", تم تجهيز فاتورة شهر " & DateRangeFilter(InolatDate, dtFatora, dtFatora, True)
         Catch ex As Exception
             ' On any failure the month part is left out and the report title is built without it.
             Return ""
@@ -70,19 +70,19 @@ Partial Public Class MnThsel
             If CodMalak > 0 Then
                 MlkIdS = "برقم " & "" & CodMalak & ""
                 DpoId = "إيداع خاص بالعقار / " & "" & MalkIDTx.Text & ""
-                MainCda.MyCr1 = "تقرير حجز عقار للمالك - المستخدم " & MainCda.AdminId & DdafaaDate & strAqarNam & MlkIdS & " ."
+                FormTitle = "تقرير حجز عقار للمالك - المستخدم " & DataModule.LoginUserNo & DdafaaDate & strAqarNam & MlkIdS & " ."
                 AqarBooked = False
             Else
-                MainCda.MyCr1 = "تقرير حجز عقار بدون مالك - المستخدم " & MainCda.AdminId & DdafaaDate & strAqarNam & MlkIdS & " ."
+                FormTitle = "تقرير حجز عقار بدون مالك - المستخدم " & DataModule.LoginUserNo & DdafaaDate & strAqarNam & MlkIdS & " ."
                 AqarBooked = True
             End If
             SanadId = ""
-            MainCda.StrDtTy = "إستلام " & DpoId & "  / " & SngleAqarTxt
+            StrDtTy = "إستلام " & DpoId & "  / " & SngleAqarTxt
             SanadDisc = "إستلام " & DpoId & " " & SngleAqarTxt
-            MainCda.pOpen(New Mstagreen())
+            ShowControl(New Mstagreen())
             ' ControlNam changes only after pOpen returns, so anything that reads it during the
             ' pOpen call still sees the earlier value.
-            MainCda.ControlNam = "ReBK"
+            ControlNam = "ReBK"
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text)
@@ -130,11 +130,11 @@ Partial Public Class MnThsel
 
     Private Sub Button2_Click(ByVal e As Object, ByVal n As EventArgs) Handles Button2.Click
         Try
-            MainCda.OpenCustBros("Select * From Customers Where ByAdmin = " & MainCda.AdminId, "ShowAll", "Ø§Ø®ØªØ± ØµØ§Ø­Ø¨ Ø§Ù„Ø­Ø³Ø§Ø¨ Ù…Ù† Ù‚Ø§Ù…ÙˆØ³ Ø§Ù„Ø²Ø¨Ø§Ø¦Ù†...")
+            ShowBrowse("Select * From Customers Where ByAdmin = " & DataModule.LoginUserNo, "ShowAll", "Ø§Ø®ØªØ± ØµØ§Ø­Ø¨ Ø§Ù„Ø­Ø³Ø§Ø¨ Ù…Ù† Ù‚Ø§Ù…ÙˆØ³ Ø§Ù„Ø²Ø¨Ø§Ø¦Ù†...")
 
             ' Any result other than OK or Cancel keeps the previously chosen owner.
             If CustBros.DialogResult = DialogResult.OK Then
-                CodMalak = MainCda.CustId
+                CodMalak = SelectedCustId
                 MalkIDTx.Text = CustBros.BrosNam.Text
             ElseIf CustBros.DialogResult = DialogResult.Cancel Then
                 CodMalak = -1
@@ -149,49 +149,49 @@ Partial Public Class MnThsel
 
 #Region "ToolStripMenu Events"
 
-    Private Sub MnThsel_Load(ByVal e As Object, ByVal n As EventArgs)
+    Private Sub MnThsel_Load(ByVal e As Object, ByVal n As EventArgs) Handles MyBase.Load
         ' Every step below still runs even if an earlier one fails.
         On Error Resume Next
         CodMalak = 0
         strAqarNam = ""
         AqarIdTx = ""
         AqarTypCb.Text = "إختر نوع الحساب"
-        MainCda.ControlNam = ""
-        Me.ThselPanel.Enabled = True
-        Me.ToolStrip1.Renderer = New System.Windows.Forms.ToolStripProfessionalRenderer(New ControlDarkCls())
-        Me.ToolStrip2.Renderer = New System.Windows.Forms.ToolStripProfessionalRenderer(New ControlDarkCls())
+        ControlNam = ""
+        Me.TablAqar.Enabled = True
+        Me.BCMStrip.Renderer = New System.Windows.Forms.ToolStripProfessionalRenderer(New ControlDarkCls())
+        Me.MAWCStrip.Renderer = New System.Windows.Forms.ToolStripProfessionalRenderer(New ControlDarkCls())
         ' Falls back to 1 January of the current year when no stored date exists.
-        KashfHMn.Value = MainCda.Config_XML_File_AutoNo.GetString("Dates", "DafaaMny", New DateTime(Today.Year, 1, 1))
+        KashfHMn.Value = AppIni.GetString("Dates", "DafaaMny", New DateTime(Today.Year, 1, 1))
         DfatMn.Value = New DateTime(Today.Year, 1, 1)
     End Sub
 
     Private Sub RB_AqwdMlgah_Click(ByVal e As Object, ByVal n As EventArgs) Handles RB_AqwdMlgah.Click
         Try
             SanadId = ""
-            MainCda.MyCr1 = "تقرير العقود الملغاة - المستخدم " & MainCda.AdminId
+            FormTitle = "تقرير العقود الملغاة - المستخدم " & DataModule.LoginUserNo
             AqarBooked = True
-            MainCda.StrDtTy = "Øªsm"
-            MainCda.pOpen(New Mstagreen())
-            MainCda.ControlNam = "RebkAqar"
+            StrDtTy = "Øªsm"
+            ShowControl(New Mstagreen())
+            ControlNam = "RebkAqar"
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text)
         End Try
     End Sub
 
-    Private Sub ResetThselPanel(ByVal e As Object, ByVal n As EventArgs)
+    Private Sub ResetThselPanel(ByVal e As Object, ByVal n As EventArgs) Handles itemCancl.Click, ToolStripMenuItem4.Click
         RB_KH_Malak.Focus()
-        Me.ThselPanel.Enabled = False
+        Me.TablAqar.Enabled = False
     End Sub
 
     Private Sub Button3_Click(ByVal e As Object, ByVal n As EventArgs) Handles Button3.Click
         Try
-            MainCda.StrDtTy = "ghst"
+            StrDtTy = "ghst"
             SanadDisc = "ghst"
             SanadId = ""
-            MainCda.MyCr1 = "تقرير الأقساط المستحقة"
-            MainCda.pOpen(New EsharDisc())
-            MainCda.ControlNam = "ghst" & "Aqar"
+            FormTitle = "تقرير الأقساط المستحقة"
+            ShowControl(New EsharDisc())
+            ControlNam = "ghst" & "Aqar"
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text)
@@ -203,11 +203,11 @@ Partial Public Class MnThsel
             ' Printing runs only when ControlNam is "Rent_Aqar". This control itself sets
             ' ControlNam only to "ReBK", "RebkAqar" or "ghstAqar", and Load clears it, so another
             ' screen must set it first or the user just hears a beep.
-            If MainCda.ControlNam = "Rent_Aqar" Then
+            If ControlNam = "Rent_Aqar" Then
                 ' The text fields go through SqlLiteralText, and SanadDisc, ThabtOrMstagerId and
                 ' AqarTypText all have to match for a row to print.
-                FrmRepV.ThselAdapter.SelectCommand.CommandText = "Select * From DofatTahsel Where DofaaDate Between '" & Now.ToString(MainCda.DateFormat) & "' And '" & MainCda.FormatEndDate(Now, MainCda.DateFormat) & "' And SanadDisc = '" & SqlLiteralText(SanadDisc) & "' And MlkId = '" & SqlLiteralText(ThabtOrMstagerId) & "' And AqarTyp = '" & SqlLiteralText(AqarTypText) & "' And ByAdmin = " & MainCda.AdminId
-                MainCda.ShowReport("WelcPleas", 0, "00", "RepDofatTahsel", MainCda.MyCr1, FrmRepV.ThselDataSet.DofatTahsel, "أهلا وسهلا", True, SanadId, Nothing)
+                FrmRepV.ComTA.SelectCommand.CommandText = "Select * From DofatTahsel Where DofaaDate Between '" & Now.ToString(DateFmt) & "' And '" & ToHijri(Now, DateFmt) & "' And SanadDisc = '" & SqlLiteralText(SanadDisc) & "' And MlkId = '" & SqlLiteralText(ThabtOrMstagerId) & "' And AqarTyp = '" & SqlLiteralText(AqarTypText) & "' And ByAdmin = " & DataModule.LoginUserNo
+                ShowReport("WelcPleas", 0, "00", "RepDofatTahsel", FormTitle, FrmRepV.AqareDS.DofatTahsel, "أهلا وسهلا", True, SanadId, Nothing)
             Else
                 Beep()
             End If

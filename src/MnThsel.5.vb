@@ -21,16 +21,16 @@ Partial Public Class MnThsel
         Try
             Dim cond As String = ""
 
-            If GLB.Ftext = "AddNed" Then
-                If GLB.BackUpSubName.Contains("[Amakin].[Aqar_ID]") Then
-                    cond = Replace(GLB.AqarDB.GetString("", "", ""), "", AqarID & "" & SqlTools.SqlNum(GLB.S(AqarID, 0)))
+            If Ftext = "AddNed" Then
+                If BackUpSubName.Contains("[Amakin].[Aqar_ID]") Then
+                    cond = Replace(AppIni.GetString("", "", ""), "", AqarID & "" & CStr(ToInt(AqarID, 0)))
                 Else
-                    cond = Replace(GLB.AqarDB.GetString("", "", ""), "", AqarID & "" & SqlTools.SqlNum(GLB.S(AqarID, 0)))
+                    cond = Replace(AppIni.GetString("", "", ""), "", AqarID & "" & CStr(ToInt(AqarID, 0)))
                 End If
-                FrmRepV.Tadkik.SelectCommand.CommandText = "" & Now.ToString(GLB.DTFo) & "" & GLB.ServerDateTim(Now, GLB.DTFo) & "" & KashfTitle & "" & DateFrom & "" & DateTo & "" & SqlPart1 & "" & SqlPart2 & "" & SqlPart3 & "" & AqarID & "" & SqlPart4 & "" & SqlPart5 & "" & SqlPart6 & "" & cond & "" & SqlPart7 & "" & SqlPart8 & "" & SqlPart9 & "" & SqlPart10 & "" & GLB.UserID
-                GLB.ExecteSqlQuryOnServer("", 0, "", "", GLB.RepFilter, FrmRepV.SearchFileQuery.HrktSndoq, "", True, GLB.RepCompany, Nothing)
-            ElseIf GLB.Ftext = "EditNed" Then
-                RB_PrentKashfHsab.BackColor = SystemColors.ControlDarkDark : PRo1.Show(RB_PrentKashfHsab, RB_PrentKashfHsab.Size.Width, RB_PrentKashfHsab.Size.Height)
+                FrmRepV.ComTA.SelectCommand.CommandText = "" & Now.ToString(DateFmt) & "" & ToHijri(Now, DateFmt) & "" & KashfTitle & "" & DateFrom & "" & DateTo & "" & SqlPart1 & "" & SqlPart2 & "" & SqlPart3 & "" & AqarID & "" & SqlPart4 & "" & SqlPart5 & "" & SqlPart6 & "" & cond & "" & SqlPart7 & "" & SqlPart8 & "" & SqlPart9 & "" & SqlPart10 & "" & DataModule.LoginUserNo
+                ShowReport("", 0, "", "", RepSql, FrmRepV.AqareDS.HrktSndoq, "", True, RepSubSql, Nothing)
+            ElseIf Ftext = "EditNed" Then
+                RB_PrentKashfHsab.BackColor = SystemColors.ControlDarkDark : MAWCStrip.Show(RB_PrentKashfHsab, RB_PrentKashfHsab.Size.Width, RB_PrentKashfHsab.Size.Height)
             Else
                 Beep()
             End If
@@ -41,9 +41,9 @@ Partial Public Class MnThsel
 
     Private Sub RB_PrintMostagry_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB_PrintMostagry.Click
         Try
-            If GLB.Ftext = "" Then
-                FrmRepV.Tadkik.SelectCommand.CommandText = "" & Now.ToString(GLB.DTFo) & "" & GLB.ServerDateTim(Now, GLB.DTFo) & "" & KashfTitle & "" & GLB.UserID
-                GLB.ExecteSqlQuryOnServer("", 0, "", "", GLB.RepFilter, FrmRepV.SearchFileQuery.Dofat, "", False, GLB.RepCompany, Nothing)
+            If Ftext = "" Then
+                FrmRepV.ComTA.SelectCommand.CommandText = "" & Now.ToString(DateFmt) & "" & ToHijri(Now, DateFmt) & "" & KashfTitle & "" & DataModule.LoginUserNo
+                ShowReport("", 0, "", "", RepSql, FrmRepV.AqareDS.Dofat, "", False, RepSubSql, Nothing)
             Else
                 Beep()
             End If
@@ -54,9 +54,9 @@ Partial Public Class MnThsel
 
     Private Sub PrintAradKashfHsab(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
-            If GLB.Ftext = "" Then
-                FrmRepV.Tadkik.SelectCommand.CommandText = "" & Now.ToString(GLB.DTFo) & "" & GLB.ServerDateTim(Now, GLB.DTFo) & "" & GLB.BackUpSubName & "" & GLB.UserID
-                GLB.ExecteSqlQuryOnServer("", 0, "", "", GLB.RepFilter, FrmRepV.SearchFileQuery.Dofat, "", False, GLB.RepCompany, Nothing)
+            If Ftext = "" Then
+                FrmRepV.ComTA.SelectCommand.CommandText = "" & Now.ToString(DateFmt) & "" & ToHijri(Now, DateFmt) & "" & BackUpSubName & "" & DataModule.LoginUserNo
+                ShowReport("", 0, "", "", RepSql, FrmRepV.AqareDS.Dofat, "", False, RepSubSql, Nothing)
             Else
                 Beep()
             End If
@@ -72,43 +72,43 @@ Partial Public Class MnThsel
     Private Sub RB_ArdKashfHsab_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB_ArdKashfHsab.Click
         Try
             RB_ArdKashfHsab.BackColor = SystemColors.ControlDarkDark
-            PRo.Show(RB_ArdKashfHsab, RB_ArdKashfHsab.Size.Width, RB_ArdKashfHsab.Size.Height)
+            BCMStrip.Show(RB_ArdKashfHsab, RB_ArdKashfHsab.Size.Width, RB_ArdKashfHsab.Size.Height)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
     End Sub
 
-    Private Sub PRo_Closed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripDropDownClosedEventArgs)
-        RB_ArdKashfHsab.BackColor = GLB.BtnColor
+    Private Sub PRo_Closed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripDropDownClosedEventArgs) Handles BCMStrip.Closed
+        RB_ArdKashfHsab.BackColor = HeaderColor
     End Sub
-    Private Sub PRo1_Closed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripDropDownClosedEventArgs)
-        RB_PrentKashfHsab.BackColor = GLB.BtnColor
+    Private Sub PRo1_Closed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripDropDownClosedEventArgs) Handles MAWCStrip.Closed
+        RB_PrentKashfHsab.BackColor = HeaderColor
     End Sub
 
 
     Private Sub BStatMent_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BStatMent.Click
         Try
-            If DateDiff("", KashfHMn.Value, KashfHTo.Value) < 0 Then GLB.MLB("", False, False, My.Resources.Info, Color.Blue) : KashfHTo.Focus() : Exit Sub
+            If DateDiff("", KashfHMn.Value, KashfHTo.Value) < 0 Then ShowMessage("", False, False, My.Resources.Info, Color.Blue) : KashfHTo.Focus() : Exit Sub
 
             Dim AqarName As String
             If CBAqarID.SelectedValue = -1 Or CBAqarID.Text = "" Then AqarName = "" Else AqarName = CBAqarID.Text
 
             If RB_KH_Malak.Checked Then
-                GLB.BackUpSubName = "" & CBMalkIDK.Text & String.Format("" & GLB.DTFo & "" & GLB.DTFo & "", KashfHMn.Value, KashfHTo.Value) & "" & AqarName
+                BackUpSubName = "" & CBMalkIDK.Text & String.Format("" & DateFmt & "" & DateFmt & "", KashfHMn.Value, KashfHTo.Value) & "" & AqarName
                 KashfTitle = "" & CBMalkIDK.Text & "" & AqarName
-                DateFrom = KashfHMn.Value.ToString(GLB.DTFo)
-                DateTo = KashfHTo.Value.ToString(GLB.DTFo)
-                DskFld("", "" & GLB.S(CBMalkIDK.SelectedValue, 0))
+                DateFrom = KashfHMn.Value.ToString(DateFmt)
+                DateTo = KashfHTo.Value.ToString(DateFmt)
+                BasAcc("", "" & ToInt(CBMalkIDK.SelectedValue, 0))
 
             ElseIf RB_KH_Mstagren.Checked Then
-                GLB.BackUpSubName = "" & CBMalkIDK.Text & String.Format("" & GLB.DTFo & "" & GLB.DTFo & "", KashfHMn.Value, KashfHTo.Value) & "" & AqarName
+                BackUpSubName = "" & CBMalkIDK.Text & String.Format("" & DateFmt & "" & DateFmt & "", KashfHMn.Value, KashfHTo.Value) & "" & AqarName
                 KashfTitle = "" & CBMalkIDK.Text & "" & AqarName
-                DateFrom = KashfHMn.Value.ToString(GLB.DTFo)
-                DateTo = KashfHTo.Value.ToString(GLB.DTFo)
-                DskFld("", "" & GLB.S(CBMalkIDK.SelectedValue, 0))
+                DateFrom = KashfHMn.Value.ToString(DateFmt)
+                DateTo = KashfHTo.Value.ToString(DateFmt)
+                BasAcc("", "" & ToInt(CBMalkIDK.SelectedValue, 0))
 
             End If
-            GLB.AqarDB.WriteString("Stat_Rep_Sck", "Start", DateFrom) : GLB.AqarDB.WriteString("Stat_Rep_Sck", "End", DateTo)
+            AppIni.WriteString("Stat_Rep_Sck", "Start", DateFrom) : AppIni.WriteString("Stat_Rep_Sck", "End", DateTo)
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
@@ -116,8 +116,8 @@ Partial Public Class MnThsel
     End Sub
     Private Sub BStatMentAmel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BStatMentAmel.Click
         Try
-            GLB.BackUpSubName = "" : KashfTitle = "" : GLB.RepFilter = "" & GLB.UserID & ""
-            ShowMaskType(New StatMentBalnc) : GLB.Ftext = "EditNed"
+            BackUpSubName = "" : KashfTitle = "" : RepSql = "" & DataModule.LoginUserNo & ""
+            ShowControl(New HrktSndoq) : Ftext = "EditNed"
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try

@@ -8,47 +8,50 @@ Partial Public Class MnThsel
     Private Fgm1Z2L0eb8 As String
     Private F5m1ZTHhE1Z As String
     Private MHq1ZJDCT6g As String
+    Private BalacWhereCls, ClintKodmncsbtarpms, RprtNmHnKYu, SanadId, Ftext, BackUpSubName As String
+    Private Qur, fhtr, C11, ControlNam, StrDtTy, grid_Other, Head_Statment As String
+    Private AqarBooked As Boolean
 
     Private Sub LoadDofatMaa_tkarer()
 
         Try
             If RB_KH_Malak.Checked Then
-                SqlDataAdapter_Dofat_Nsm.SelectCommand.CommandText = " SELECT  " & "  Dofat.*,Agaz.Nsbt, Agaz.Nsbt as 'Agaz_name'  " &
+                OleDbDataAdapter1.SelectCommand.CommandText = " SELECT  " & "  Dofat.*,Agaz.Nsbt, Agaz.Nsbt as 'Agaz_name'  " &
   " FROM    Dofat,Agaz where   Agaz.AgzKod=Dofat.AgzKod and   " & _
-               "   Clint_Kod = '0000000'  or  Clint_Kod = '" & Human_Kod & "'"
-                MyDataSet.Dofat.Rows.Clear()
-                SqlDataAdapter_Dofat_Nsm.SelectCommand.Connection = Human_Balnc
-                SqlDataAdapter_Dofat_Nsm.Fill(MyDataSet.Dofat)
+               "   Clint_Kod = '0000000'  or  Clint_Kod = '" & DataModule.LoginUserNo & "'"
+                ZenmeRixDataSet.Dofat.Rows.Clear()
+                OleDbDataAdapter1.SelectCommand.Connection = Conn
+                OleDbDataAdapter1.Fill(ZenmeRixDataSet.Dofat)
 
                 'Display customers with invoices
-                SqlDataAdapter_Clints.SelectCommand.CommandText = " SELECT Malak.* FROM Malak where   Malak_Kod = '0000000'  or  Malak_Kod = '" & Human_Kod & "' "
-                MyDataSet.Malak.Rows.Clear()
-                SqlDataAdapter_Clints.SelectCommand.Connection = Human_Balnc
-                SqlDataAdapter_Clints.Fill(MyDataSet.Malak)
+                OleDbDataAdapter2.SelectCommand.CommandText = " SELECT Malak.* FROM Malak where   Malak_Kod = '0000000'  or  Malak_Kod = '" & DataModule.LoginUserNo & "' "
+                ZenmeRixDataSet.Malak.Rows.Clear()
+                OleDbDataAdapter2.SelectCommand.Connection = Conn
+                OleDbDataAdapter2.Fill(ZenmeRixDataSet.Malak)
 
-                Me.CBMalkIDK.DataSource = malk
+                Me.CBMalkIDK.DataSource = ZenmeRixDataSet.Malak
                 CBMalkIDK.DisplayMember = "Malak_Nsm"
                 CBMalkIDK.ValueMember = "Malak_Kod"
-                BindingSource_Dofat_Nsm.Filter = "Kod_Clint='" & CBMalkIDK.SelectedValue
+                GetKashfHsabEntryBindingSource.Filter = "Kod_Clint='" & CBMalkIDK.SelectedValue
                 Label5.Text = "المالك :-"
             Else
-                SqlDataAdapter_Dofat_Nsm.SelectCommand.CommandText = " SELECT  " & "  Dofat.*,Agaz.Nsbt, Agaz.Nsbt as 'Agaz_name'  " &
+                OleDbDataAdapter1.SelectCommand.CommandText = " SELECT  " & "  Dofat.*,Agaz.Nsbt, Agaz.Nsbt as 'Agaz_name'  " &
   " FROM    Dofat,Agaz where   Agaz.AgzKod=Dofat.AgzKod and   " & _
-               "   Clint_Kod = '0000000'  or  Clint_Kod = '" & Human_Kod & "'"
-                MyDataSet.Dofat.Rows.Clear()
-                SqlDataAdapter_Dofat_Nsm.SelectCommand.Connection = Human_Balnc
-                SqlDataAdapter_Dofat_Nsm.Fill(MyDataSet.Dofat)
+               "   Clint_Kod = '0000000'  or  Clint_Kod = '" & DataModule.LoginUserNo & "'"
+                ZenmeRixDataSet.Dofat.Rows.Clear()
+                OleDbDataAdapter1.SelectCommand.Connection = Conn
+                OleDbDataAdapter1.Fill(ZenmeRixDataSet.Dofat)
 
                 'Display customers with invoices
-                SqlDataAdapter_Clints.SelectCommand.CommandText = "SELECT Customers.* FROM      Customers where   Kod_Clints = '0000000'  or  Kod_Clints = '" & Human_Kod & "'"
-                MyDataSet.Customers.Rows.Clear()
-                SqlDataAdapter_Clints.SelectCommand.Connection = Human_Balnc
-                SqlDataAdapter_Clints.Fill(MyDataSet.Customers)
+                OleDbDataAdapter2.SelectCommand.CommandText = "SELECT Customers.* FROM      Customers where   Kod_Clints = '0000000'  or  Kod_Clints = '" & DataModule.LoginUserNo & "'"
+                ZenmeRixDataSet.Customers.Rows.Clear()
+                OleDbDataAdapter2.SelectCommand.Connection = Conn
+                OleDbDataAdapter2.Fill(ZenmeRixDataSet.Customers)
 
-                Me.CBMalkIDK.DataSource = customers
+                Me.CBMalkIDK.DataSource = ZenmeRixDataSet.Customers
                 CBMalkIDK.DisplayMember = "Nsm_Clints"
                 CBMalkIDK.ValueMember = "Kod_Clints"
-                BindingSource_Dofat_Nsm.Filter = "Kod_Clint='" & CBMalkIDK.SelectedValue
+                GetKashfHsabEntryBindingSource.Filter = "Kod_Clint='" & CBMalkIDK.SelectedValue
                 Label5.Text = "المستاجر :-"
             End If
         Catch ex As Exception
@@ -60,9 +63,9 @@ Partial Public Class MnThsel
         Try
 
             If RB_KH_Malak.Checked Then
-                BindingSource_Dofat_Nsm.Filter = ("Kod_Clint='" & CBMalkIDK.SelectedValue)
+                GetKashfHsabEntryBindingSource.Filter = ("Kod_Clint='" & CBMalkIDK.SelectedValue)
             Else
-                BindingSource_Dofat_Nsm.Filter = ("Kod_Clint='" & CBMalkIDK.SelectedValue)
+                GetKashfHsabEntryBindingSource.Filter = ("Kod_Clint='" & CBMalkIDK.SelectedValue)
 
             End If
             TablAqar.Visible = True
@@ -77,13 +80,13 @@ Partial Public Class MnThsel
         Try
 
             If Not RB_KH_Malak.Checked And Not RB_KH_Mstagren.Checked Then RB_KH_Malak.Focus()
-            If RB_KH_Malak.Checked Then AlertOfWrng("select top 1 Malak_Kod from Malak where Malak_Kod like @str and Malak_Onoa like @str1 " & Human_Kod, "0000000", "0000000") Else AlertOfWrng("select top 1 Malak_Kod from Tenant where Malak_Kod like @str and Malak_Onoa like @str1 " & Human_Kod, "0000000", "0000000")
+            If RB_KH_Malak.Checked Then ShowBrowse("select top 1 Malak_Kod from Malak where Malak_Kod like @str and Malak_Onoa like @str1 " & DataModule.LoginUserNo, "0000000", "0000000") Else ShowBrowse("select top 1 Malak_Kod from Tenant where Malak_Kod like @str and Malak_Onoa like @str1 " & DataModule.LoginUserNo, "0000000", "0000000")
             If CustBros.DialogResult = Windows.Forms.DialogResult.OK Then
-                CBMalkIDK.SelectedValue = SelectedKod
+                CBMalkIDK.SelectedValue = SelectedCustId
                 If RB_KH_Malak.Checked Then
-                    BindingSource_Dofat_Nsm.Filter = ("Kod_Clint='" & CBMalkIDK.SelectedValue)
+                    GetKashfHsabEntryBindingSource.Filter = ("Kod_Clint='" & CBMalkIDK.SelectedValue)
                 Else
-                    BindingSource_Dofat_Nsm.Filter = ("Kod_Clint='" & CBMalkIDK.SelectedValue)
+                    GetKashfHsabEntryBindingSource.Filter = ("Kod_Clint='" & CBMalkIDK.SelectedValue)
                 End If
             End If
         Catch ex As Exception
@@ -95,23 +98,23 @@ Partial Public Class MnThsel
     Private Sub RB_ArdDofat_Click(sender As Object, e As EventArgs) Handles RB_ArdDofat.Click
 
         Try
-            If DateDiff(DateInterval.Day, DfatMn.Value, DfatTo.Value) < 0 Then CusMsgbox("تاريخ النهاية يجب ان يكون اكبر من البداية", False, False, , Color.Blue) : DfatTo.Focus() : Exit Sub
+            If DateDiff(DateInterval.Day, DfatMn.Value, DfatTo.Value) < 0 Then ShowMessage("تاريخ النهاية يجب ان يكون اكبر من البداية", False, False, My.Resources.MsgInfo, Color.Blue) : DfatTo.Focus() : Exit Sub
 
             Dim cnd5 As String
-            If StartDofa.Checked Then cnd5 = " and " & DateRangeCnd("Dofat.Frm_tarykh", DfatMn, DfatTo, False) Else cnd5 = " and " & DateRangeCnd("Dofat.Tarykh", DfatMn, DfatTo, False)
+            If StartDofa.Checked Then cnd5 = " and " & DateRangeFilter("Dofat.Frm_tarykh", DfatMn, DfatTo, False) Else cnd5 = " and " & DateRangeFilter("Dofat.Tarykh", DfatMn, DfatTo, False)
 
-            BalacWhereCls = "MinValu1=" & String.Format("{0:" & DtFm & "}&MaxValu1={1:" & DtFm & "}", DfatMn.Value, DfatTo.Value)
+            BalacWhereCls = "MinValu1=" & String.Format("{0:" & DateFmt & "}&MaxValu1={1:" & DateFmt & "}", DfatMn.Value, DfatTo.Value)
 
             Fgm1Z2L0eb8 = "MinValu1="
 
-            F5m1ZTHhE1Z = DfatMn.Value.ToString(DtFm)
-            MHq1ZJDCT6g = DfatTo.Value.ToString(DtFm)
+            F5m1ZTHhE1Z = DfatMn.Value.ToString(DateFmt)
+            MHq1ZJDCT6g = DfatTo.Value.ToString(DateFmt)
 
             ClintKodmncsbtarpms = ""
 
-            DofatWhere = " where Dofat.Clint_Kod = '" & Human_Kod & "' " & cnd5
+            FormQuery = " where Dofat.Clint_Kod = '" & DataModule.LoginUserNo & "' " & cnd5
 
-            CallMDI_Cls(New DofatTahsel) : RprtNmHnKYu = "MantklaDofat"
+            ShowControl(New DofatTahsel) : RprtNmHnKYu = "MantklaDofat"
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information Or MsgBoxStyle.MsgBoxRight, MainAqar.Text)

@@ -85,7 +85,7 @@ Partial Public Class Mostodat
                 AqarIDTx.Text = WftI9KDZD1B.IntFn(My.Resources.AddMandob & BranchId & My.Resources.AddMandobNo & AqarNoTx.Text & My.Resources.AddMandobEnd, False)
             End If
             DW8I9OXrkbs = My.Resources.EdtMostadat & ToInt(MalkIDTx.Text) & My.Resources.lg2 & ToInt(BranchId) & My.Resources.lg3 & ToInt(DataModule.LoginUserNo) & My.Resources.SetAqarNo & AqarNoTx.Text _
-                     & My.Resources.SetAqarName & AqarNamATx.Text & My.Resources.setDT & SakNoTx.Text & My.Resources.Sakdate & FormatDate(DatTx.Text, SQLdataT) _
+                     & My.Resources.SetAqarName & AqarNamATx.Text & My.Resources.setDT & SakNoTx.Text & My.Resources.Sakdate & FormatDate(DatTx.Text, DateFmt) _
                      & My.Resources.comma & DatTx.Text & My.Resources.AqarStat & AqarStatCB.Text & My.Resources.Waghh & WaghhCB.Text & My.Resources.SomPric & ToDbl(SomPricTx.Text) & My.Resources.EgarPrice & ToDbl(EgarPricTx.Text) & My.Resources.VatTax & ToDbl(VatTaxTx.Text) & My.Resources.ShmlTol & ToDbl(ShmalTolTx.Text) & My.Resources.GnoobTol & ToDbl(GnobTolTx.Text) & My.Resources.ShraqTol & ToDbl(ShrqTolTx.Text) & My.Resources.GrbTol & ToDbl(GrbTolTx.Text) & My.Resources.masahh & ToDbl(MesahTx.Text)
             DW8I9OXrkbs = DW8I9OXrkbs & My.Resources.notes & NotsTx.Text & My.Resources.adress & AdresATx.Text & My.Resources.ResC & ToInt(CountryCb.SelectedValue) & My.Resources.Ahyia & ToInt(CityCb.SelectedValue) _
                              & My.Resources.gnsAgara & AqarAgeTx.Text & My.Resources.mqs_no & LoctionTx.Text & My.Resources.tashotyb & TashtebTypCB.Text & My.Resources.TakeefKahrba & BoolToInt(TakeefCB.Checked) _

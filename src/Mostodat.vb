@@ -109,7 +109,7 @@ Partial Class Mostodat
         ' Rows are cleared first so the grid holds only the rows this query returns.
         ZenmeRixDataSet.Mostodat.Rows.Clear()
         OleDbDataAdapter_Moste.SelectCommand.Connection = Conn
-        OleDbDataAdapter_Moste.SelectCommand.CommandText = sldwy & CCodec(TypAqar) & valAND & tawly & BranchId & idmost
+        OleDbDataAdapter_Moste.SelectCommand.CommandText = sldwy & PrintSelect(TypAqar) & valAND & tawly & BranchId & idmost
         Me.OleDbDataAdapter_Moste.Fill(Me.ZenmeRixDataSet.Mostodat)
     End Sub
 

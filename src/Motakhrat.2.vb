@@ -21,7 +21,7 @@ Partial Public Class Motakhrat
 #End Region
 
     Public Sub New()
-        jPFIKnef5mS()
+        InitializeComponent()
     End Sub
 
     <DebuggerNonUserCode()>
@@ -29,8 +29,8 @@ Partial Public Class Motakhrat
         ' The Finally makes sure the base form is disposed even if disposing the container throws.
         Try
             ' The container is released only on an explicit Dispose, not during finalization.
-            If disposing AndAlso MkoIL3yQNIG IsNot Nothing Then
-                MkoIL3yQNIG.Dispose()
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
             End If
         Finally
             MyBase.Dispose(disposing)

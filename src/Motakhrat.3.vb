@@ -8,16 +8,16 @@ Partial Public Class Motakhrat
         Try
             ' Without the base role the form closes. The role-gated buttons below are only ever
             ' enabled, never reset, so a button whose role is missing keeps its state from Load.
-            If Not UserRole.Contains(Siawi(229718)) Then Me.Close()
+            If Not SettForm.SignAqar.Contains(Siawi(229718)) Then Me.Close()
 
-            If UserRole.Contains(Siawi(229750)) Then Me.BNew.Enabled = B
-            If UserRole.Contains(Siawi(229780)) Then Me.BEdt.Enabled = B
-            If UserRole.Contains(Siawi(229810)) Then Me.BDelt.Enabled = B
-            If UserRole.Contains(Siawi(229840)) Then
+            If SettForm.SignAqar.Contains(Siawi(229750)) Then Me.BNew.Enabled = B
+            If SettForm.SignAqar.Contains(Siawi(229780)) Then Me.BEdt.Enabled = B
+            If SettForm.SignAqar.Contains(Siawi(229810)) Then Me.BDelt.Enabled = B
+            If SettForm.SignAqar.Contains(Siawi(229840)) Then
                 Me.BFind.Enabled = B
                 Me.Tnql.Enabled = B
             End If
-            If UserRole.Contains(Siawi(229874)) Then Me.BPrnt.Enabled = B
+            If SettForm.SignAqar.Contains(Siawi(229874)) Then Me.BPrnt.Enabled = B
 
             ' BPay and the edit controls below follow the mode flags with no role check.
             Me.BPay.Enabled = B
@@ -58,17 +58,17 @@ Partial Public Class Motakhrat
 
         ' Fill appends to existing rows, so clearing first keeps a reload from duplicating
         ' arrears.
-        DatAppDs().Motakhrat.Rows.Clear()
+        ZenmeRixDataSet.Motakhrat.Rows.Clear()
 
-        AdptAppt().SelectCommand.Connection = Conn
-        AdptAppt().SelectCommand.CommandText = Siawi(169264) & WhereAqarStr(Siawi(2808)) & Siawi(338490) & SqlSuffix
-        AdptAppt().Fill(DatAppDs().Motakhrat)
+        OleDbDataAdapter8.SelectCommand.Connection = Conn
+        OleDbDataAdapter8.SelectCommand.CommandText = Siawi(169264) & PrintSelect(Siawi(2808)) & Siawi(338490) & WorkYear
+        OleDbDataAdapter8.Fill(ZenmeRixDataSet.Motakhrat)
 
     End Sub
 
-    Private Sub Motakhrat_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Motakhrat_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            TLSP1().Renderer = New ToolStripProfessionalRenderer(New ControlDarkCls)
+            TolBtn.Renderer = New ToolStripProfessionalRenderer(New ControlDarkCls)
 
             ' These start disabled because BtnChk only enables the buttons whose roles the user
             ' holds.
@@ -78,7 +78,7 @@ Partial Public Class Motakhrat
             Me.BFind.Enabled = False
             Me.Tnql.Enabled = False
             Me.BPrnt.Enabled = False
-            Me.ViowRowLbl.Text = ViewRowText(Siawi(2808))
+            Me.ViowRowLbl.Text = PrintValue(Siawi(2808))
 
             ConSum()
 
@@ -92,7 +92,7 @@ Partial Public Class Motakhrat
     Private Sub BNew_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BNew.Click
         Try
             BtnChk(False, True)
-            BSorc().AddNew()
+            MotakhratBindingSource.AddNew()
             ' This is set after BtnChk because BtnChk clears Add_New.Text.
             Me.Add_New.Text = Siawi(134290)
             Me.DatSand.Value = Today
@@ -106,24 +106,24 @@ Partial Public Class Motakhrat
         Try
             ' CDbl throws on empty or non-numeric text, and the handler then resets the amount to
             ' 0, so a cleared box reads as zero.
-            Me.MontTX.Text = NumberToText(CDbl(Me.MountTx.Text))
+            Me.MontTX.Text = NumToWords(CDbl(Me.MountTx.Text))
             ' Reformatting to two decimals happens only while browsing, so typing is not disturbed
             ' during edit.
-            If Not Me.BSav.Enabled Then Me.MountTx.Text = FormatNumber(CleanNumber(Me.MountTx.Text), 2)
+            If Not Me.BSav.Enabled Then Me.MountTx.Text = FormatNumber(ToDbl(Me.MountTx.Text), 2)
 
         Catch ex As Exception
             Me.MountTx.Text = 0
         End Try
     End Sub
 
-    Private Sub Tnql_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Tnql_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MotakhratBindingSource.ListChanged
         Try
-            If BSorc().Filter = "" Then
+            If MotakhratBindingSource.Filter = "" Then
                 Me.BFind.Text = Siawi(147018)
-                Me.BFind.BackColor = FindColor
+                Me.BFind.BackColor = NavBCol
             Else
                 Me.BFind.Text = Siawi(171274)
-                Me.BFind.BackColor = FilterColor
+                Me.BFind.BackColor = WinBCol
             End If
         Catch ex As Exception
         End Try

@@ -7,10 +7,10 @@ Imports ZenmeRix.ClssQyery
 Partial Public Class Motakhrat
     Inherits System.Windows.Forms.Form
 
-    Private ReadOnly MainQry As ClssQyery
-    Private ReadOnly BnkQur1 As ClssQyery
+    Private ReadOnly MainQry As New ClssQyery
+    Private ReadOnly BnkQur1 As New ClssQyery
 
-    Private Sub M_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+    Private Sub M_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
         On Error Resume Next
         Select Case e.KeyCode
             Case Keys.Enter
@@ -40,18 +40,18 @@ Partial Public Class Motakhrat
                 MovFrst.PerformClick()
         End Select
     End Sub
-    Private Sub M_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+    Private Sub M_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles Me.KeyPress
         On Error Resume Next
         Select Case Me.ActiveControl.Name
             Case MkhassLst.Name, MardLst.Name, WrshLst.Name, AradyLst.Name, MazraLst.Name, EstrahaLst.Name, VillLst.Name, MostodaLst.Name, Mahal.Name, Shaqaq.Name, Grf.Name, BrosAmel.Name, Amar.Name
-                ClsWrk.vXKITmrFKCh(e, Ac001co02coNam.Name)
+                DigitsOnly(e)
         End Select
     End Sub
     Private Sub SheqDatDP_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles SheqDatDP.ValueChanged
-        SheqDatTx.Text = SheqDatDP.Value.ToString(ClsWrk.UnHIJ0oCD5G)
+        SheqDatTx.Text = SheqDatDP.Value.ToString(DateFmt)
     End Sub
     Private Sub MountTx_Validated(ByVal sender As Object, ByVal e As EventArgs) Handles MountTx.Validated
-        MountTx.Text = FormatNumber(ClsWrk.QOmIT2SrgwF(MountTx.Text), 2)
+        MountTx.Text = FormatNumber(ToDbl(MountTx.Text), 2)
     End Sub
     Private Sub NaqdyPanl_VisibleChanged(ByVal sender As Object, ByVal e As EventArgs) Handles NaqdyPanl.VisibleChanged
         If Me.NaqdyPanl.Visible = False Then
@@ -69,8 +69,8 @@ Partial Public Class Motakhrat
         Try
             Dim frm As New Bank
             frm.ShowDialog()
-            Me.AqarDataSet.Bank.Rows.Clear()
-            Me.CoBankTableAdapter10006.Fill(Me.AqarDataSet.Bank)
+            Me.ZenmeRixDataSet.Bank.Rows.Clear()
+            Me.OleDbDataAdapter2.Fill(Me.ZenmeRixDataSet.Bank)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information Or MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
@@ -89,19 +89,19 @@ Partial Public Class Motakhrat
     Private Sub BrosAmel_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BrosAmel.Click
         Try
             BrosAmel.BackColor = SystemColors.ControlDarkDark
-            BrosDropDown.Show(BrosAmel, 28, 24)
+            ContextMenuStrip1.Show(BrosAmel, 28, 24)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information Or MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
     End Sub
-    Private Sub BrosDropDown_Closed(ByVal sender As Object, ByVal e As ToolStripDropDownClosedEventArgs)
-        BrosAmel.BackColor = ClsWrk.CraIJERtZBY
+    Private Sub BrosDropDown_Closed(ByVal sender As Object, ByVal e As ToolStripDropDownClosedEventArgs) Handles ContextMenuStrip1.Closed
+        BrosAmel.BackColor = HeaderColor
     End Sub
     Private Sub ShowBrosRow()
         On Error Resume Next
         If CustBros.DialogResult = DialogResult.OK Then
-            If MainQry.IntFn("EXEC CoOwner35_GetRowById " & ClsWrk.gg7IJJ25XRh, False) = 1 Then
-                MainQry.RunQuery("EXEC CoOwner35_GetRowById " & ClsWrk.gg7IJJ25XRh, False)
+            If MainQry.IntFn("EXEC CoOwner35_GetRowById " & SelectedCustId, False) = 1 Then
+                MainQry.RunQuery("EXEC CoOwner35_GetRowById " & SelectedCustId, False)
                 Dim rowX = MainQry.Tbl.Rows(0)
                 AmelIDTx.Text = rowX("intgr").ToString
                 AmelNoTX.Text = rowX("Cust_No").ToString
@@ -120,18 +120,18 @@ Partial Public Class Motakhrat
 
     Private Sub SearchLookup(ByVal fieldName As String, ByVal colName As String, ByVal tblName As String)
         Try
-            ClsWrk.Yh6ITS3cTP9("Select * From CoOwner35_GetRowById WHERE " & fieldName & "=" & ClsWrk.ByEIJ2G4YE5, "BrosID", "BrosNam")
+            ShowBrowse("Select * From CoOwner35_GetRowById WHERE " & fieldName & "=" & WorkYear, "BrosID", "BrosNam")
             If CustBros.DialogResult = DialogResult.OK Then
-                If (MainQry.IntFn("Select * From CoOwner35_GetRowById " & ClsWrk.gg7IJJ25XRh & " WHERE " & fieldName & "=" & ClsWrk.ByEIJ2G4YE5, False)) > 1 Then
-                    ClsWrk.iQKITu1UCm4(MainQry.intgr & "====CustBros : " & CustBros.BrosNam.Text, False, False, Dajg8cXjqtAQHnbFNw.xYrIRNQSbN(), Color.Blue)
-                    ClsWrk.Yh6ITS3cTP9("Select * From CoOwner35_GetRowById " & ClsWrk.gg7IJJ25XRh & " WHERE " & fieldName & "=" & ClsWrk.ByEIJ2G4YE5, colName, tblName)
+                If (MainQry.IntFn("Select * From CoOwner35_GetRowById " & SelectedCustId & " WHERE " & fieldName & "=" & WorkYear, False)) > 1 Then
+                    ShowMessage(MainQry.intgr & "====CustBros : " & CustBros.BrosNam.Text, False, False, My.Resources.MsgInfo, Color.Blue)
+                    ShowBrowse("Select * From CoOwner35_GetRowById " & SelectedCustId & " WHERE " & fieldName & "=" & WorkYear, colName, tblName)
                     If CustBros.DialogResult = DialogResult.OK Then
                         If DialogMsg.DialogResult = DialogResult.OK Then
                             ShowBrosRow()
                         End If
                     End If
                 Else
-                    ClsWrk.gg7IJJ25XRh = MainQry.IntFn("Select * From CoOwner35_GetRowById " & ClsWrk.gg7IJJ25XRh & " WHERE " & fieldName & "=" & ClsWrk.ByEIJ2G4YE5, False)
+                    SelectedCustId = MainQry.IntFn("Select * From CoOwner35_GetRowById " & SelectedCustId & " WHERE " & fieldName & "=" & WorkYear, False)
                     ShowBrosRow()
                 End If
             End If
@@ -180,23 +180,23 @@ Partial Public Class Motakhrat
     End Sub
     Private Sub BPay_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BPay.Click
         Try
-            paymnt(False, True)
-            Dim RDorP As String = MainQry.TxtFn("Select * From PaySand Where  SandTyp " & "=" & ClsWrk.ByEIJ2G4YE5, False)
+            BtnChk(False, True)
+            Dim RDorP As String = MainQry.TxtFn("Select * From PaySand Where  SandTyp " & "=" & WorkYear, False)
             Add_New.Text = "دفع"
             NaqdyPanl.Visible = True
             DatDP.Value = Today
-            SandNoTx.Text = Replace(RDorP, ClsWrk.YnWIJPn8P91(RDorP), (ClsWrk.l0OITBmKRam(ClsWrk.YnWIJPn8P91(RDorP), 0) + 1))
+            SandNoTx.Text = Replace(RDorP, ExtractNumber(RDorP), (ToInt(ExtractNumber(RDorP), 0) + 1))
         Catch ex As Exception
             MalkNoTX.Text = 1
         End Try
     End Sub
     Private Sub MkhassLst_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MkhassLst.Click
         Try
-            ClsWrk.Yh6ITS3cTP9("Select * From Mkhass_No" & "=" & ClsWrk.ByEIJ2G4YE5, "BrosID", "BrosNam")
+            ShowBrowse("Select * From Mkhass_No" & "=" & WorkYear, "BrosID", "BrosNam")
             If CustBros.DialogResult = DialogResult.OK Then
-                BnkQur1.RunQuery("Select * From Mkhass_No" & "=" & ClsWrk.gg7IJJ25XRh, False)
+                BnkQur1.RunQuery("Select * From Mkhass_No" & "=" & SelectedCustId, False)
                 Dim row = BnkQur1.Tbl.Rows(0)
-                AmelIDTx.Text = ClsWrk.gg7IJJ25XRh
+                AmelIDTx.Text = SelectedCustId
                 AmelNoTX.Text = row("Cust_No").ToString
                 AmelNamATX.Text = row("CusANam").ToString
                 MalkIDTx.Text = ""
@@ -214,12 +214,12 @@ Partial Public Class Motakhrat
 
     Private Sub ShowRows(ByVal rowCount As Integer)
         Try
-            ClsWrk.aP4IJMm0OkN.WriteString("MotkhrRow", "Row", ClsWrk.l0OITBmKRam(CStr(rowCount), 0))
-            Using dialog As New WaitForm(AddressOf LoadMotkhrRows)
+            AppIni.WriteString("Printing", Siawi(2808), ToInt(CStr(rowCount), 0))
+            Using dialog As New WaitForm(AddressOf ConSum)
                 dialog.ShowDialog(Me)
             End Using
-            ViowRowLbl.Text = ClsWrk.dx2IJZkj7j5("Row")
-            MotkhrBindingSource.MoveLast()
+            ViowRowLbl.Text = PrintValue(Siawi(2808))
+            MotakhratBindingSource.MoveLast()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information Or MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try

@@ -573,7 +573,7 @@ Partial Class Motakhrat
         'SandNoTx
         '
         Me.SandNoTx.BackColor = System.Drawing.Color.White
-        Me.SandNoTx.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.MotakhratBindingSource, "SandNo", True))
+        Me.SandNoTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MotakhratBindingSource, "SandNo", True))
         Me.SandNoTx.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold)
         Me.SandNoTx.ForeColor = System.Drawing.Color.Red
         Me.SandNoTx.Location = New System.Drawing.Point(14, 7)
@@ -611,7 +611,7 @@ Partial Class Motakhrat
         'MountTx
         '
         Me.MountTx.BackColor = System.Drawing.Color.White
-        Me.MountTx.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.MotakhratBindingSource, "Mount", True))
+        Me.MountTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MotakhratBindingSource, "Mount", True))
         Me.MountTx.Location = New System.Drawing.Point(523, 4)
         Me.MountTx.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.MountTx.MaxLength = 12
@@ -623,7 +623,7 @@ Partial Class Motakhrat
         'MoqablTx
         '
         Me.MoqablTx.BackColor = System.Drawing.Color.White
-        Me.MoqablTx.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.MotakhratBindingSource, "Moqabl", True))
+        Me.MoqablTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MotakhratBindingSource, "Moqabl", True))
         Me.MoqablTx.Location = New System.Drawing.Point(11, 66)
         Me.MoqablTx.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.MoqablTx.MaxLength = 250
@@ -635,7 +635,7 @@ Partial Class Motakhrat
         'AmelNoTX
         '
         Me.AmelNoTX.BackColor = System.Drawing.Color.White
-        Me.AmelNoTX.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.MotakhratBindingSource, "AmelNo", True))
+        Me.AmelNoTX.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MotakhratBindingSource, "AmelNo", True))
         Me.AmelNoTX.Location = New System.Drawing.Point(550, 8)
         Me.AmelNoTX.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.AmelNoTX.Name = "AmelNoTX"
@@ -647,7 +647,7 @@ Partial Class Motakhrat
         'AmelNamATX
         '
         Me.AmelNamATX.BackColor = System.Drawing.Color.White
-        Me.AmelNamATX.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.MotakhratBindingSource, "AmelNa", True))
+        Me.AmelNamATX.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MotakhratBindingSource, "AmelNa", True))
         Me.AmelNamATX.Location = New System.Drawing.Point(41, 8)
         Me.AmelNamATX.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.AmelNamATX.Name = "AmelNamATX"
@@ -658,7 +658,7 @@ Partial Class Motakhrat
         'MalkNamATX
         '
         Me.MalkNamATX.BackColor = System.Drawing.Color.White
-        Me.MalkNamATX.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.MotakhratBindingSource, "MalkNa", True))
+        Me.MalkNamATX.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MotakhratBindingSource, "MalkNa", True))
         Me.MalkNamATX.Location = New System.Drawing.Point(11, 36)
         Me.MalkNamATX.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.MalkNamATX.Name = "MalkNamATX"
@@ -669,7 +669,7 @@ Partial Class Motakhrat
         'MalkNoTX
         '
         Me.MalkNoTX.BackColor = System.Drawing.Color.White
-        Me.MalkNoTX.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.MotakhratBindingSource, "MalkNo", True))
+        Me.MalkNoTX.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MotakhratBindingSource, "MalkNo", True))
         Me.MalkNoTX.Location = New System.Drawing.Point(550, 36)
         Me.MalkNoTX.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.MalkNoTX.Name = "MalkNoTX"
@@ -681,7 +681,7 @@ Partial Class Motakhrat
         'AqarNamATX
         '
         Me.AqarNamATX.BackColor = System.Drawing.Color.White
-        Me.AqarNamATX.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.MotakhratBindingSource, "AqarNa", True))
+        Me.AqarNamATX.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MotakhratBindingSource, "AqarNa", True))
         Me.AqarNamATX.Location = New System.Drawing.Point(11, 65)
         Me.AqarNamATX.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.AqarNamATX.Name = "AqarNamATX"
@@ -692,7 +692,7 @@ Partial Class Motakhrat
         'AqarNoTX
         '
         Me.AqarNoTX.BackColor = System.Drawing.Color.White
-        Me.AqarNoTX.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.MotakhratBindingSource, "AqarNo", True))
+        Me.AqarNoTX.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MotakhratBindingSource, "AqarNo", True))
         Me.AqarNoTX.Location = New System.Drawing.Point(550, 65)
         Me.AqarNoTX.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.AqarNoTX.Name = "AqarNoTX"
@@ -754,7 +754,7 @@ Partial Class Motakhrat
         '
         'IDTx
         '
-        Me.IDTx.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.MotakhratBindingSource, "ID", True))
+        Me.IDTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MotakhratBindingSource, "ID", True))
         Me.IDTx.Font = New System.Drawing.Font("Arial", 12.0!)
         Me.IDTx.ForeColor = System.Drawing.Color.Black
         Me.IDTx.Location = New System.Drawing.Point(781, 58)
@@ -765,7 +765,7 @@ Partial Class Motakhrat
         '
         'AmelIDTx
         '
-        Me.AmelIDTx.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.MotakhratBindingSource, "AmelID", True))
+        Me.AmelIDTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MotakhratBindingSource, "AmelID", True))
         Me.AmelIDTx.Font = New System.Drawing.Font("Arial", 5.0!)
         Me.AmelIDTx.ForeColor = System.Drawing.Color.Black
         Me.AmelIDTx.Location = New System.Drawing.Point(749, 76)
@@ -776,7 +776,7 @@ Partial Class Motakhrat
         '
         'MalkIDTx
         '
-        Me.MalkIDTx.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.MotakhratBindingSource, "MalkID", True))
+        Me.MalkIDTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MotakhratBindingSource, "MalkID", True))
         Me.MalkIDTx.Font = New System.Drawing.Font("Arial", 5.0!)
         Me.MalkIDTx.ForeColor = System.Drawing.Color.Black
         Me.MalkIDTx.Location = New System.Drawing.Point(749, 76)
@@ -787,7 +787,7 @@ Partial Class Motakhrat
         '
         'AqarIDTx
         '
-        Me.AqarIDTx.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.MotakhratBindingSource, "AqarID", True))
+        Me.AqarIDTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MotakhratBindingSource, "AqarID", True))
         Me.AqarIDTx.Font = New System.Drawing.Font("Arial", 5.0!)
         Me.AqarIDTx.ForeColor = System.Drawing.Color.Black
         Me.AqarIDTx.Location = New System.Drawing.Point(749, 76)
@@ -798,7 +798,7 @@ Partial Class Motakhrat
         '
         'TypTx
         '
-        Me.TypTx.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.MotakhratBindingSource, "Typ", True))
+        Me.TypTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MotakhratBindingSource, "Typ", True))
         Me.TypTx.Font = New System.Drawing.Font("Arial", 5.0!)
         Me.TypTx.ForeColor = System.Drawing.Color.Black
         Me.TypTx.Location = New System.Drawing.Point(749, 76)
@@ -809,7 +809,7 @@ Partial Class Motakhrat
         '
         'AqarIdMultiLb
         '
-        Me.AqarIdMultiLb.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.MotakhratBindingSource, "AqarIdMulti", True))
+        Me.AqarIdMultiLb.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MotakhratBindingSource, "AqarIdMulti", True))
         Me.AqarIdMultiLb.Font = New System.Drawing.Font("Arial", 5.0!)
         Me.AqarIdMultiLb.ForeColor = System.Drawing.Color.Black
         Me.AqarIdMultiLb.Location = New System.Drawing.Point(743, 44)
@@ -840,7 +840,7 @@ Partial Class Motakhrat
         '
         Me.DatSandTx.BackColor = System.Drawing.Color.White
         Me.DatSandTx.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.DatSandTx.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.MotakhratBindingSource, "DatSandTx", True))
+        Me.DatSandTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MotakhratBindingSource, "DatSandTx", True))
         Me.DatSandTx.Location = New System.Drawing.Point(47, 8)
         Me.DatSandTx.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.DatSandTx.Name = "DatSandTx"
@@ -957,7 +957,7 @@ Partial Class Motakhrat
         'SheqDatTx
         '
         Me.SheqDatTx.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.SheqDatTx.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.MotakhratBindingSource, "SheqDat", True))
+        Me.SheqDatTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MotakhratBindingSource, "SheqDat", True))
         Me.SheqDatTx.Location = New System.Drawing.Point(378, 11)
         Me.SheqDatTx.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.SheqDatTx.Name = "SheqDatTx"
@@ -1006,7 +1006,7 @@ Partial Class Motakhrat
         'SheqNoTx
         '
         Me.SheqNoTx.BackColor = System.Drawing.Color.White
-        Me.SheqNoTx.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.MotakhratBindingSource, "SheqNo", True))
+        Me.SheqNoTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MotakhratBindingSource, "SheqNo", True))
         Me.SheqNoTx.Location = New System.Drawing.Point(585, 7)
         Me.SheqNoTx.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.SheqNoTx.MaxLength = 12
@@ -1018,7 +1018,7 @@ Partial Class Motakhrat
         'BankTx
         '
         Me.BankTx.BackColor = System.Drawing.Color.FromArgb(CType(CType(219, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(246, Byte), Integer))
-        Me.BankTx.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.MotakhratBindingSource, "Bank", True))
+        Me.BankTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.MotakhratBindingSource, "Bank", True))
         Me.BankTx.DataSource = Me.MotakhratBindingSource1
         Me.BankTx.DisplayMember = "Bank_T"
         Me.BankTx.FlatStyle = System.Windows.Forms.FlatStyle.Popup

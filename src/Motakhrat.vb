@@ -5,25 +5,25 @@ Partial Public Class Motakhrat
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    Friend WithEvents FormBS As System.Windows.Forms.BindingSource
+    Friend WithEvents MotakhratBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents AqareDS As ZenmeRix.ZenmeRixDataSet
-    Friend WithEvents OleDbSelectCommand1 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbInsertCommand1 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbUpdateCommand1 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbDeleteCommand1 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents SelectCommand26 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents SelectCommand24 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbSelectCommand22 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents SelectCommand15 As System.Data.OleDb.OleDbCommand
     ''' <summary>
     ''' OleDbDataAdapter.Update sends each added, changed or deleted row through the insert, update
     ''' or delete command. Those commands' parameters must stay in step with the columns the select
     ''' command returns.
     ''' </summary>
-    Friend WithEvents FormTA As System.Data.OleDb.OleDbDataAdapter
-    Friend WithEvents BankBS As System.Windows.Forms.BindingSource
-    Friend WithEvents BankTA As System.Data.OleDb.OleDbDataAdapter
-    Friend WithEvents OleDbDeleteCommand4 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbInsertCommand4 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbSelectCommand4 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbUpdateCommand4 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents CMAmel As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents OleDbDataAdapter8 As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents MotakhratBindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents OleDbDataAdapter2 As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents DeleteCommand5 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents InsertCommand3 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents SetSelectCommand2 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents SelectCommand27 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
     ''' <summary>
     ''' This identifier is in Arabic script, which VB allows. Any Handles clause or code reference
     ''' must use exactly the same spelling.
@@ -52,8 +52,8 @@ Partial Public Class Motakhrat
     ''' ReadOnly fields can be assigned only in a declaration initializer or a constructor of this
     ''' class. Any later assignment fails to compile.
     ''' </summary>
-    Private ReadOnly MostodaObj As ClssQyery
-    Private ReadOnly MalkObj As ClssQyery
+    Private ReadOnly MostodaObj As New ClssQyery
+    Private ReadOnly MalkObj As New ClssQyery
     Private ReadOnly DataSource As String
     ''' <summary>
     ''' Unlike the ReadOnly fields above, these can change at any time. Both are Nothing until first

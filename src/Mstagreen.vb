@@ -123,7 +123,7 @@ Public Class Mstagreen
                     AfterMsg = Replace(AfterMsg, "{PrceEgar}", FormatNumber(SndDGV("PricEgar", Indx).Value.ToString, 2))
                 Else
                     AfterMsg = Replace(AfterMsg, "{AqarNamA}", SndDGV("AqarNamA", Indx).Value.ToString)
-                    AfterMsg = Replace(AfterMsg, "{PrceEgar}", FormatNumber(SndDGV("PricEgar", Indx).Value.ToString, 2) + " " + wQfLa4c0Ec0Lf2Fd8H.NumberWords.ToWords(CDbl(SndDGV("PricEgar", Indx).Value)))
+                    AfterMsg = Replace(AfterMsg, "{PrceEgar}", FormatNumber(SndDGV("PricEgar", Indx).Value.ToString, 2) + " " + NumToWords(CDbl(SndDGV("PricEgar", Indx).Value)))
                 End If
                 ' The count passed is the next send number: a row with Emil 2 sends as 3.
                 DDD = SendMail(EmilCustTx.Text, BeforMsg, SndDGV("AmelNamA", Indx).Value.ToString, AfterMsg, CustMsg, MSN, CStr(CDbl(SndDGV("Emil", Indx).Value.ToString) + 1), BeSbi)

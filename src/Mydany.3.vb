@@ -6,7 +6,7 @@ Imports System.Management
 Partial Public Class Mydany
     Inherits System.Windows.Forms.Form
 
-    Private ReadOnly CMD As ClssQyery
+    Private ReadOnly CMD As New ClssQyery
     Dim UpdQry As String
     Dim DelQry As String
     Dim InsrtQry As String
@@ -43,19 +43,19 @@ Partial Public Class Mydany
     End Sub
 
     Sub FillAutoSug()
-        KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.VkYIJkdmXxk(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(148540) & KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.ByEIJ2G4YE5)
-        MozfTx.AutoCompleteCustomSource() = KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.D8DI8ILpIMb
+        LoadAutoComplete(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(148540) & WorkYear)
+        MozfTx.AutoCompleteCustomSource() = AutoCompleteList
 
-        KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.VkYIJkdmXxk(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(148654) & KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.ByEIJ2G4YE5)
-        AdrssTx.AutoCompleteCustomSource() = KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.D8DI8ILpIMb
+        LoadAutoComplete(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(148654) & WorkYear)
+        AdrssTx.AutoCompleteCustomSource() = AutoCompleteList
 
-        KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.VkYIJkdmXxk(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(148770) & KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.ByEIJ2G4YE5)
-        Mob1Tx.AutoCompleteCustomSource() = KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.D8DI8ILpIMb
+        LoadAutoComplete(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(148770) & WorkYear)
+        Mob1Tx.AutoCompleteCustomSource() = AutoCompleteList
 
-        KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.VkYIJkdmXxk(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(148884) & KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.ByEIJ2G4YE5)
-        Mob2Tx.AutoCompleteCustomSource() = KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.D8DI8ILpIMb
+        LoadAutoComplete(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(148884) & WorkYear)
+        Mob2Tx.AutoCompleteCustomSource() = AutoCompleteList
     End Sub
-    Private Sub Mydany_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub Mydany_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         On Error Resume Next
         Select Case e.KeyCode
 
@@ -85,16 +85,16 @@ Partial Public Class Mydany
         End Select
     End Sub
     Private Sub FillMydanyD()
-        AqarDS.MydanyD.Rows.Clear()
-        MydanyDA.SelectCommand.Connection() = KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QFJIJGnBoBR
-        MydanyDA.SelectCommand.CommandText() = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(148998)
-        MydanyDA.Fill(AqarDS.MydanyD)
+        ZenmeRixDataSet.MydanyD.Rows.Clear()
+        OleDbDataAdapter2.SelectCommand.Connection() = Conn
+        OleDbDataAdapter2.SelectCommand.CommandText() = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(148998)
+        OleDbDataAdapter2.Fill(ZenmeRixDataSet.MydanyD)
     End Sub
-    Private Sub Mydany_Load(sender As Object, e As EventArgs)
+    Private Sub Mydany_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            AqarDS.Mydany.Rows.Clear()
-            MydanyTAD.SelectCommand.Connection() = KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.QFJIJGnBoBR
-            MydanyTAD.SelectCommand.CommandText() = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(149060) & KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.ByEIJ2G4YE5
+            ZenmeRixDataSet.Mydany.Rows.Clear()
+            OleDbDataAdapter1.SelectCommand.Connection() = Conn
+            OleDbDataAdapter1.SelectCommand.CommandText() = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(149060) & WorkYear
             BNew.Enabled() = False
             BEdt.Enabled() = False
             BDelt.Enabled() = False
@@ -102,7 +102,7 @@ Partial Public Class Mydany
             MYdanyEdit(True, False)
 
 
-            MydanyTAD.Fill(AqarDS.Mydany)
+            OleDbDataAdapter1.Fill(ZenmeRixDataSet.Mydany)
 
             FillMydanyD()
             If MydanyBS.Count() = 0 Then
@@ -137,9 +137,9 @@ Partial Public Class Mydany
     Private Sub BDelt_Click(sender As Object, e As EventArgs) Handles BDelt.Click
         Try
             UpdQry = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130146)
-            KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.iQKITu1UCm4(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(149610), False, True, Ik9euk1VLTFsdKqwSJ.Dajg8cXjqtAQHnbFNw.HjUIIH8t4R, Color.Red)
+            ShowMessage(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(149610), False, True, My.Resources.MsgError, Color.Red)
             If My.Forms.DialogMsg.DialogResult = DialogResult.OK Then
-                UpdQry = CMD.RunDml(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(149664) & KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.l0OITBmKRam(IDTx.Text, 0) & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(149726) & KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.l0OITBmKRam(IDTx.Text, 0), False)
+                UpdQry = CMD.RunDml(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(149664) & ToInt(IDTx.Text, 0) & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(149726) & ToInt(IDTx.Text, 0), False)
                 If UpdQry = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130146) Then
                     MydanyBS.RemoveCurrent()
                     If MydanyBS.Count() = 0 Then BNew.PerformClick()
@@ -154,10 +154,10 @@ Partial Public Class Mydany
 
     Private Sub BPrnt_Click(sender As Object, e As EventArgs) Handles BPrnt.Click
         Try
-            FrmRepV.MydanyRepDA.SelectCommand.CommandText() = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(140308) & Now.ToString(KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.UnHIJ0oCD5G) & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(140366) & KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.mXqITtGKXhl(Now, KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.UnHIJ0oCD5G) & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(140392) & AqarNamATx.Text.Replace("'", "''") & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(140420) & MalkTx.Text.Replace("'", "''") & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(140450) & AmelTx.Text.Replace("'", "''") & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(140480) & DatTx.Text.Replace("'", "''") & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(140510) & DatDB.Value.ToString(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(149798)) & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(140540) & N_oTx.Text.Replace("'", "''") & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(140568) & AdrssTx.Text.Replace("'", "''") & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(140598) & Mob1Tx.Text.Replace("'", "''") & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(140628) & Mob2Tx.Text.Replace("'", "''") & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(149810) & MozfTx.Text.Replace("'", "''") & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(149840) & AqarNoTx.Text.Replace("'", "''") & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(149872) & MountTx.Text.Replace("'", "''") & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(149904) & KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.ByEIJ2G4YE5
-            KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.gZEITpKuKO2(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(149988), IDTx.Text, AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(3188), AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(150012), AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(150048) & IDTx.Text, FrmRepV.AqarDS.MydanyD, AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(141010), False, "", Nothing)
+            FrmRepV.ComTA.SelectCommand.CommandText() = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(140308) & Now.ToString(DateFmt) & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(140366) & ToHijri(Now, DateFmt) & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(140392) & AqarNamATx.Text.Replace("'", "''") & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(140420) & MalkTx.Text.Replace("'", "''") & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(140450) & AmelTx.Text.Replace("'", "''") & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(140480) & DatTx.Text.Replace("'", "''") & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(140510) & DatDB.Value.ToString(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(149798)) & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(140540) & N_oTx.Text.Replace("'", "''") & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(140568) & AdrssTx.Text.Replace("'", "''") & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(140598) & Mob1Tx.Text.Replace("'", "''") & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(140628) & Mob2Tx.Text.Replace("'", "''") & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(149810) & MozfTx.Text.Replace("'", "''") & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(149840) & AqarNoTx.Text.Replace("'", "''") & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(149872) & MountTx.Text.Replace("'", "''") & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(149904) & WorkYear
+            ShowReport(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(149988), IDTx.Text, AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(3188), AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(150012), AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(150048) & IDTx.Text, FrmRepV.AqareDS.MydanyD, AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(141010), False, "", Nothing)
         Catch ex As Exception
-            KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj.dEQIT5RDK3l(ex.Message)
+            ShowReportError(ex.Message)
         End Try
     End Sub
 End Class

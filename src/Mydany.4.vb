@@ -1,8 +1,10 @@
 Partial Public Class Mydany
     Inherits Form
 
-    Private ReadOnly ClssQry As ClssQyery
+    Private ReadOnly ClssQry As New ClssQyery
     Private SaveRslt, strQuery, DetalTodel, MaxID As String
+    Private vType As String
+    Private Const String1 As String = "'"
     Private Sub Add_New_Click(sender As Object, e As EventArgs) Handles BNew.Click
         Try
             Dim MyNo As String = ClssQry.TxtFn("SELECT MAX(NEW_NO) as maxNo FROM Mydany WHERE vType=" & String1 & vType & String1, False)
@@ -10,8 +12,8 @@ Partial Public Class Mydany
             Dim Adress As String = AdrssTx.Text
             Dim Mob1 As String = Mob1Tx.Text
             Dim Mob2 As String = Mob2Tx.Text
-            MasterBS.AddNew()
-            DetailBS.AddNew()
+            MydanyBindingSource.AddNew()
+            MydanyDBindingSource.AddNew()
 
             MozfTx.Text = Moza
             AdrssTx.Text = Adress
@@ -20,14 +22,14 @@ Partial Public Class Mydany
             Add_New.Text = "اضافة جديد"
             MaxID = ""
             MozfTx.Focus()
-            HifeIt(False, True)
-            N_oTx.Text = Replace(MyNo, NumPart(MyNo), IntVal(NumPart(MyNo), 0) + 1, 1, -1)
+            MYdanyEdit(False, True)
+            N_oTx.Text = Replace(MyNo, ExtractNumber(MyNo), ToInt(ExtractNumber(MyNo), 0) + 1, 1, -1)
         Catch ex As Exception
             N_oTx.Text = 1
         End Try
     End Sub
     Private Sub BDel_Click(sender As Object, e As EventArgs) Handles DeltBut.Click
-        DetailBS.AddNew()
+        MydanyDBindingSource.AddNew()
         ByanTx.Focus()
     End Sub
 
@@ -36,11 +38,11 @@ Partial Public Class Mydany
     End Sub
     Private Sub BSDel_Click(sender As Object, e As EventArgs) Handles DeltBn.Click
         Try
-            Dim Moa50 As Integer = IntVal(DetailBS.Current("conID").ToString, 0)
+            Dim Moa50 As Integer = ToInt(MydanyDBindingSource.Current("ID").ToString, 0)
             If Moa50 > 0 Then
                 DetalTodel &= "," & Moa50
             End If
-            DetailBS.RemoveCurrent()
+            MydanyDBindingSource.RemoveCurrent()
         Catch ex As Exception
             MsgBox(ex.Message, vbInformation + vbMsgBoxRight, MainAqar.Text)
         End Try
@@ -49,7 +51,7 @@ Partial Public Class Mydany
         Try
             If e.Button = MouseButtons.Right And BSav.Enabled = True Then
                 If e.RowIndex >= 0 And e.ColumnIndex > 0 Then
-                    ConTMenS.Show(Cursor.Position)
+                    ContextMenuStrip1.Show(Cursor.Position)
                 End If
             End If
         Catch ex As Exception
@@ -58,18 +60,18 @@ Partial Public Class Mydany
     End Sub
     Private Sub PostThrUp()
         Try
-            SaveRslt = "Done"
-            strQuery = "UPDATE MysQoofa V SET vType=" & vType & ",sanaA=" & sanaA & ",No=" & Trim(N_oTx.Text) & ",Moza= " & Trim(MozfTx.Text) & ",MalkA=" & Trim(MalkTx.Text) & ",AmelAqr=" & Trim(AmelTx.Text) & ",AqarNo=" & Trim(AqarNoTx.Text) & ",AqarNamA=" & Trim(AqarNamATx.Text) & ",Address=" & Trim(AdrssTx.Text) & ",Mob1=" & Trim(Mob1Tx.Text) & ",Mob2=" & Trim(Mob2Tx.Text) & ",DateN=" & DateNum(DatTx.Text, "N") & ",DateB=" & DatTx.Text & ",Moeney=" & FloatVal(MountTx.Text) & ",DmjByn=" & IntVal(IDTx.Text, 0)
+            SaveRslt = "Record(s) Updated"
+            strQuery = "UPDATE MysQoofa V SET vType=" & vType & ",sanaA=" & WorkYear & ",No=" & Trim(N_oTx.Text) & ",Moza= " & Trim(MozfTx.Text) & ",MalkA=" & Trim(MalkTx.Text) & ",AmelAqr=" & Trim(AmelTx.Text) & ",AqarNo=" & Trim(AqarNoTx.Text) & ",AqarNamA=" & Trim(AqarNamATx.Text) & ",Address=" & Trim(AdrssTx.Text) & ",Mob1=" & Trim(Mob1Tx.Text) & ",Mob2=" & Trim(Mob2Tx.Text) & ",DateN=" & FormatDate(DatTx.Text) & ",DateB=" & DatTx.Text & ",Moeney=" & ToDbl(MountTx.Text) & ",DmjByn=" & ToInt(IDTx.Text, 0)
             strQuery &= DetalTodel
             Dim RowNo As Integer = 0
             For Each row As DataGridViewRow In MydanyDDGV.Rows
                 If row.IsNewRow = False Then
-                    Dim MoaBn As String = MydanyDDGV("MydanyTDit", RowNo).Value.ToString
-                    Dim DmjID As Integer = IntVal(MydanyDDGV("MydanyID", RowNo).Value.ToString, 0)
+                    Dim MoaBn As String = MydanyDDGV("Byan", RowNo).Value.ToString
+                    Dim DmjID As Integer = ToInt(MydanyDDGV("ID2", RowNo).Value.ToString, 0)
                     If DmjID > 0 Then
                         strQuery &= "UPDATE queofa SET Byan=" & MoaBn & " WHERE MsID=" & DmjID
                     Else
-                        strQuery &= "INSERT INTO queofa(MsofaMs,Byan) VALUES(" & IntVal(IDTx.Text, 0) & "," & MoaBn & ")"
+                        strQuery &= "INSERT INTO queofa(MsofaMs,Byan) VALUES(" & ToInt(IDTx.Text, 0) & "," & MoaBn & ")"
                     End If
                     RowNo += 1
                 End If
@@ -82,40 +84,40 @@ Partial Public Class Mydany
     Private Sub BSav_Click(sender As Object, e As EventArgs) Handles BSav.Click
         Try
             If Trim(N_oTx.Text).Length < 1 Then
-                MsgDialog("برجاء ادخال رقم اشعار", False, False, My.Resources.Success, Color.Blue)
+                ShowMessage("برجاء ادخال رقم اشعار", False, False, My.Resources.Success, Color.Blue)
                 N_oTx.Focus()
                 Exit Sub
             End If
             If Trim(MozfTx.Text).Length < 1 Or Trim(AqarNamATx.Text).Length < 1 Or Trim(MalkTx.Text).Length < 1 Or Trim(AmelTx.Text).Length < 1 Or Trim(AdrssTx.Text).Length < 1 Or Trim(Mob1Tx.Text).Length < 1 Or Trim(Mob2Tx.Text).Length < 1 Then
-                MsgDialog("هل انت متاكد من ترك بعض الخانات", True, False, My.Resources.Success, Color.Blue)
+                ShowMessage("هل انت متاكد من ترك بعض الخانات", True, False, My.Resources.Success, Color.Blue)
                 If DialogMsg.DialogResult <> DialogResult.OK Then
                     Exit Sub
                 End If
             End If
-            If N_oTx.Text <> MaxID Then strQuery = "SELECT MsofaM From MysQoofa WHERE No=" & Trim(N_oTx.Text) & ";" : If Not ClssQry.IntFn(strQuery, False) < 1 Then MsgDialog("تم استخدام الرقم من قبل !!", False, False, My.Resources.Success, Color.Blue) : Exit Sub
+            If N_oTx.Text <> MaxID Then strQuery = "SELECT MsofaM From MysQoofa WHERE No=" & Trim(N_oTx.Text) & ";" : If Not ClssQry.IntFn(strQuery, False) < 1 Then ShowMessage("تم استخدام الرقم من قبل !!", False, False, My.Resources.Success, Color.Blue) : Exit Sub
             DatTx.Text = DatDB.Value.ToString(DateFmt)
             Dim Rowid As Integer = 0
             For Each row As DataGridViewRow In MydanyDDGV.Rows
                 If row.IsNewRow = False Then
-                    If Trim(MydanyDDGV("MydanyTDit", Rowid).Value.ToString).Length < 1 Then
+                    If Trim(MydanyDDGV("Byan", Rowid).Value.ToString).Length < 1 Then
                         MydanyDDGV.Rows.RemoveAt(Rowid)
                     End If
                     Rowid += 1
                 End If
             Next
-            If IntVal(IDTx.Text, 0) < 1 Then
+            If ToInt(IDTx.Text, 0) < 1 Then
                 SaveRslt = ClssQry.RunDml("SELECT MsofaMs from MysQoofa WHERE No=" & Trim(N_oTx.Text) & ";", False)
-                If SaveRslt = "Done" Then IDTx.Text = ClssQry.IntFn("Select MAX(MsofaMs) as maxID From MysQoofa Where No=" & Trim(N_oTx.Text) & ";", False) Else Exit Sub
+                If SaveRslt = "Record(s) Updated" Then IDTx.Text = ClssQry.IntFn("Select MAX(MsofaMs) as maxID From MysQoofa Where No=" & Trim(N_oTx.Text) & ";", False) Else Exit Sub
             End If
             Using wait As New WaitForm(AddressOf PostThrUp)
                 wait.ShowDialog(Me)
             End Using
-            If SaveRslt = "Done" Then
-                MasterBS.Current("1") = N_oTx.Text & "," & AddComma(MozfTx.Text) & AddComma(MalkTx.Text) & AddComma(AmelTx.Text) & AddComma(AqarNoTx.Text) & AddComma(AqarNamATx.Text) & AddComma(AdrssTx.Text) & AddComma(Mob1Tx.Text) & AddComma(Mob2Tx.Text)
-                MasterBS.EndEdit()
-                HifeIt(True, False)
-                OpnGrd()
-                CpyCtrl()
+            If SaveRslt = "Record(s) Updated" Then
+                MydanyBindingSource.Current("1") = N_oTx.Text & "," & AddComma(MozfTx.Text) & AddComma(MalkTx.Text) & AddComma(AmelTx.Text) & AddComma(AqarNoTx.Text) & AddComma(AqarNamATx.Text) & AddComma(AdrssTx.Text) & AddComma(Mob1Tx.Text) & AddComma(Mob2Tx.Text)
+                MydanyBindingSource.EndEdit()
+                MYdanyEdit(True, False)
+                FillMydanyD()
+                FillAutoSug()
             Else
                 MsgBox(SaveRslt, vbInformation + vbMsgBoxRight, MainAqar.Text)
             End If
@@ -131,7 +133,7 @@ Partial Public Class Mydany
     Private Sub BEdit_Click(sender As Object, e As EventArgs) Handles BEdt.Click
         Try
             MaxID = N_oTx.Text
-            HifeIt(False, True)
+            MYdanyEdit(False, True)
             Add_New.Text = "جديد"
         Catch ex As Exception
             MsgBox(ex.Message, vbInformation + vbMsgBoxRight, MainAqar.Text)
@@ -140,12 +142,12 @@ Partial Public Class Mydany
     Private Sub BSearch_Click(sender As Object, e As EventArgs) Handles Bros1.Click
         Try
             Bros1.BackColor = SystemColors.ControlDarkDark
-            BByC.Show(Bros1, 28, 24)
+            ContextMenuStrip2.Show(Bros1, 28, 24)
         Catch ex As Exception
             MsgBox(ex.Message, vbInformation + vbMsgBoxRight, MainAqar.Text)
         End Try
     End Sub
-    Private Sub BByC_Closed(sender As Object, e As ToolStripDropDownClosedEventArgs)
-        Bros1.BackColor = DefBackClr
+    Private Sub BByC_Closed(sender As Object, e As ToolStripDropDownClosedEventArgs) Handles ContextMenuStrip2.Closed
+        Bros1.BackColor = HeaderColor
     End Sub
 End Class

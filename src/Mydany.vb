@@ -8,7 +8,7 @@ Partial Public Class Mydany
 
     Friend WithEvents AqareDS As ZenmeRixDataSet
     Friend WithEvents MydanyBS As BindingSource
-    Friend WithEvents MydanyDBS As BindingSource
+    Friend WithEvents MydanyDBindingSource As BindingSource
     Friend WithEvents OleDbSelectCommand1 As OleDb.OleDbCommand
     Friend WithEvents OleDbInsertCommand1 As OleDb.OleDbCommand
     Friend WithEvents OleDbUpdateCommand1 As OleDb.OleDbCommand
@@ -18,12 +18,12 @@ Partial Public Class Mydany
     Friend WithEvents OleDbInsertCommand2 As OleDb.OleDbCommand
     Friend WithEvents OleDbUpdateCommand2 As OleDb.OleDbCommand
     Friend WithEvents OleDbDeleteCommand2 As OleDb.OleDbCommand
-    Friend WithEvents MydanyDTA As OleDb.OleDbDataAdapter
-    Friend WithEvents CM_Delt As ContextMenuStrip
+    Friend WithEvents OleDbDataAdapter2 As OleDb.OleDbDataAdapter
+    Friend WithEvents ContextMenuStrip1 As ContextMenuStrip
     Friend WithEvents CMAqare As ContextMenuStrip
     Friend WithEvents SerchTx As TextBox
     Friend WithEvents DGV2 As DataGridView
-    Friend WithEvents CM_viw As ContextMenuStrip
+    Friend WithEvents ContextMenuStrip3 As ContextMenuStrip
     Friend WithEvents BViw As ToolStripMenuItem
     Friend WithEvents ToolStripSeparator9 As ToolStripSeparator
     Friend WithEvents BFind As ToolStripButton
@@ -43,8 +43,8 @@ Partial Public Class Mydany
     ''' ReadOnly means these two can only be set in a constructor or field initializer of this
     ''' class; later code can use the instances but never replace them.
     ''' </summary>
-    Private ReadOnly MsorMydany As ClssQyery
-    Private ReadOnly MsorAqr As ClssQyery
+    Private ReadOnly MsorMydany As New ClssQyery
+    Private ReadOnly MsorAqr As New ClssQyery
     ''' <summary>
     ''' These strings start as Nothing, not an empty string, until something assigns them, so
     ''' members called on them before then throw NullReferenceException.

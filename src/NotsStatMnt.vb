@@ -70,3 +70,11 @@ Public Class NotsStatMnt
         End Try
     End Sub
 End Class
+
+''' <summary>Layout helper the statement-notes form calls: centres its panel in the form.</summary>
+Module FormCls
+    Public Sub JustationControls(frm As Form, pnl As Control)
+        pnl.Left = Math.Max(0, (frm.ClientSize.Width - pnl.Width) \ 2)
+        pnl.Top = Math.Max(0, (frm.ClientSize.Height - pnl.Height) \ 2)
+    End Sub
+End Module

@@ -7,7 +7,7 @@ Partial Public Class OptionSys
     Dim ST As String
     Private ReadOnly DataQuery As New ClssQyery
     Dim MSG As String
-    Private ReadOnly Conn As New SqlConnection(ConSTRInt())
+    Private ReadOnly Conn As New SqlConnection(SqlConnString)
     Private ReadOnly FBD As FolderBrowserDialog = New FolderBrowserDialog
 
 
@@ -22,21 +22,21 @@ Partial Public Class OptionSys
         InitializeComponent()
         ' Add any initialization after the InitializeComponent() call.
 
-        FrmName = methodName
-        FrmSise = size
-        FrmLokation = location
-        FrmSt = formStartPosition
+        FormName = methodName
+        FormSize = size
+        FormLocation = location
+        FormStartPos = formStartPosition
 
     End Sub
     Private Sub SaveCompanyData()
         Try
-            If ValInt(IDTx.Text, 0) < 1 Then
-                ST = "" & CStr(CompanyID) & "" & ComNamATx.Text & "" & AdresTx.Text & "" & Tel1Tx.Text & "" & Tel2Tx.Text & "" & BoxTx.Text & "" & PBoxTx.Text & "" & MobilTx.Text & "" & QR_Tx.Text & ""
-                MSG = RunQuery(ST)
+            If ToInt(IDTx.Text, 0) < 1 Then
+                ST = "" & CStr(WorkYear) & "" & ComNamATx.Text & "" & AdresTx.Text & "" & Tel1Tx.Text & "" & Tel2Tx.Text & "" & BoxTx.Text & "" & PBoxTx.Text & "" & MobilTx.Text & "" & QR_Tx.Text & ""
+                MSG = InsertLink(ST)
                 If MSG <> "" Then Exit Sub
             Else
-                ST = "" & CStr(CompanyID) & "" & ComNamATx.Text & "" & AdresTx.Text & "" & Tel1Tx.Text & "" & Tel2Tx.Text & "" & BoxTx.Text & "" & PBoxTx.Text & "" & MobilTx.Text & "" & QR_Tx.Text & "" & IDTx.Text
-                MSG = RunQuery(ST)
+                ST = "" & CStr(WorkYear) & "" & ComNamATx.Text & "" & AdresTx.Text & "" & Tel1Tx.Text & "" & Tel2Tx.Text & "" & BoxTx.Text & "" & PBoxTx.Text & "" & MobilTx.Text & "" & QR_Tx.Text & "" & IDTx.Text
+                MSG = InsertLink(ST)
                 If MSG <> "" Then Exit Sub
             End If
         Catch ex As Exception

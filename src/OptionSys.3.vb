@@ -8,61 +8,62 @@ Partial Public Class OptionSys
 
     Private ReadOnly skVK1bCcXL As System.Windows.Forms.OpenFileDialog
 
-    Private Sub OptionSys_Load(sender As Object, e As EventArgs)
+    Private Sub OptionSys_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            If Not fpIIJTjADdb.Contains("98") Then
+            Me.KeyPreview = True
+            If Not SettForm.SignAqar.Contains("98") Then
                 Me.Close()
             End If
             ' Old rows are cleared first so that Fill does not append to rows from an earlier
             ' load.
-            uRFabLZUbe3().Company.Rows.Clear()
-            Dl6aypaPfqK().SelectCommand.Connection = QFJIJGnBoBR
-            Dl6aypaPfqK().SelectCommand.CommandText = "SELECT * FROM " & ByEIJ2G4YE5
+            ZenmeRixDataSet.Company.Rows.Clear()
+            OleDbDataAdapter1.SelectCommand.Connection = Module2.Conn
+            OleDbDataAdapter1.SelectCommand.CommandText = "SELECT * FROM " & WorkYear
             ' Clearing the name stops the dialog from opening with the last chosen file.
-            skVK1bCcXL.FileName = ""
-            Dl6aypaPfqK().Fill(uRFabLZUbe3().Company)
+            ODG.FileName = ""
+            OleDbDataAdapter1.Fill(ZenmeRixDataSet.Company)
             ' GetInteger returns a number, and any nonzero value turns the box on. With a default
             ' of 0, a missing key leaves the box unchecked.
-            AkodRolerCB.Checked = aP4IJMm0OkN.GetInteger("Opt", "Agd_Add", 0)
-            SandRolerCB.Checked = aP4IJMm0OkN.GetInteger("Mng_Add", "Agd_Add", 0)
-            CodD.Text = t3vI7QnHNvy
-            NumM.Value = zEZI75Gfh4N
-            SecWaTx.Value = DqqI77T2uZH
-            Currency1.Text = eoSIJYP6kRT
-            Currency2.Text = na4IJqs52mA
+            AkodRolerCB.Checked = AppIni.GetInteger("Opt", "Agd_Add", 0)
+            SandRolerCB.Checked = AppIni.GetInteger("Mng_Add", "Agd_Add", 0)
+            CodD.Text = CompCode
+            NumM.Value = Module2.Ramz
+            SecWaTx.Value = SandPrice
+            Currency1.Text = Module2.Currency1
+            Currency2.Text = Module2.Currency2
 
-            MySubCb.Checked = LeCIJeYoXyP
-            AkodEndCB.Checked = aP4IJMm0OkN.GetInteger("ElecSys", "Akap_End", 0)
-            AkodEndInt.Value = S22I7k9JFWL
-            DofatCB.Checked = aP4IJMm0OkN.GetInteger("ElecSys", "Rkab_End", 0)
-            DofatInt.Value = YqxI7v1txvR
-            DataComCB.Checked = aP4IJMm0OkN.GetInteger("ElecSys", "Data_FullCom", 0)
-            MalkSandCB.Checked = aP4IJMm0OkN.GetInteger("ElecSys", "Mlk_Sand", 0)
-            HigryRB.Checked = gFSI7FULrNw
-            DatFormatCB.Text = aP4IJMm0OkN.GetString("ElecSys", "Data_Format", UnHIJ0oCD5G)
-            BuckpCB.Checked = aP4IJMm0OkN.GetInteger("ElecSys", "Buckp", 0)
-            PirodCopy.Value = aP4IJMm0OkN.GetInteger("ElecSys", "Prt", 1)
-            PatchBukbTx.Text = aP4IJMm0OkN.GetString("PathSubs", "SubDir", "")
-            path_album.Text = aP4IJMm0OkN.GetString("Path", "AlbumPath", My.Application.Info.DirectoryPath & "\Album\")
-            SoundCB.Checked = aP4IJMm0OkN.GetInteger("ElecSys", "PlySound", 0)
-            PatchSound.Text = aP4IJMm0OkN.GetString("ElecSys", "Sound", "")
-            AskClose.Checked = aP4IJMm0OkN.GetInteger("ElecSys", "ExitAsk", 0)
-            Response_no.Checked = aP4IJMm0OkN.GetInteger("ElecSys", "ResndSnd", 0)
-            UpdateAppCB.Checked = aP4IJMm0OkN.GetInteger("ElecSys", "CekUpdate", 1)
-            EsalTitlTx.Text = aP4IJMm0OkN.GetString("Mng_Add", "Esl_Title", "")
-            EsalNoteTx.Text = aP4IJMm0OkN.GetString("Mng_Add", "Esl_Note", "")
+            MySubCb.Checked = SubPrint
+            AkodEndCB.Checked = AppIni.GetInteger("ElecSys", "Akap_End", 0)
+            AkodEndInt.Value = AkodDays
+            DofatCB.Checked = AppIni.GetInteger("ElecSys", "Rkab_End", 0)
+            DofatInt.Value = DofatDays
+            DataComCB.Checked = AppIni.GetInteger("ElecSys", "Data_FullCom", 0)
+            MalkSandCB.Checked = AppIni.GetInteger("ElecSys", "Mlk_Sand", 0)
+            HigryRB.Checked = HijriDates
+            DatFormatCB.Text = AppIni.GetString("ElecSys", "Data_Format", DateFmt)
+            BuckpCB.Checked = AppIni.GetInteger("ElecSys", "Buckp", 0)
+            PirodCopy.Value = AppIni.GetInteger("ElecSys", "Prt", 1)
+            PatchBukbTx.Text = AppIni.GetString("PathSubs", "SubDir", "")
+            path_album.Text = AppIni.GetString("Path", "AlbumPath", My.Application.Info.DirectoryPath & "\Album\")
+            SoundCB.Checked = AppIni.GetInteger("ElecSys", "PlySound", 0)
+            PatchSound.Text = AppIni.GetString("ElecSys", "Sound", "")
+            AskClose.Checked = AppIni.GetInteger("ElecSys", "ExitAsk", 0)
+            Response_no.Checked = AppIni.GetInteger("ElecSys", "ResndSnd", 0)
+            UpdateAppCB.Checked = AppIni.GetInteger("ElecSys", "CekUpdate", 1)
+            EsalTitlTx.Text = AppIni.GetString("Mng_Add", "Esl_Title", "")
+            EsalNoteTx.Text = AppIni.GetString("Mng_Add", "Esl_Note", "")
 
-            TaxTx.Value = QOmIT2SrgwF(WsFI7Auq0Ld)
+            TaxTx.Value = ToDbl(VatPercent)
             ' A default of 10 is nonzero, so a missing key shows the box checked.
-            Comssion.Checked = aP4IJMm0OkN.GetInteger("ElecSys", "Comssion", 10)
-            QR_Sa.Checked = aP4IJMm0OkN.GetInteger("ElecSys", "QR_Sa", 1)
-            CurCbox.SelectedIndex = aP4IJMm0OkN.GetInteger("ElecSys", "CurCbox", 0)
+            Comssion.Checked = AppIni.GetInteger("ElecSys", "Comssion", 10)
+            QR_Sa.Checked = AppIni.GetInteger("ElecSys", "QR_Sa", 1)
+            CurCbox.SelectedIndex = AppIni.GetInteger("ElecSys", "CurCbox", 0)
 
             ' The handler is attached only after the saved index is set, so loading the form does
             ' not run pyFYCu0ccA.
-            AddHandler CurCbox.SelectedIndexChanged, AddressOf pyFYCu0ccA
+            AddHandler CurCbox.SelectedIndexChanged, AddressOf CmbClick
 
-            Dim source As Object = GetObject("Scripting.FileSystemObject")
+            Dim source As Object = CreateObject("Scripting.FileSystemObject")
             Dim list As Object = source.drives("Drives", 1)
 
             PrintAkodCB.Items.Clear()
@@ -83,9 +84,9 @@ Partial Public Class OptionSys
             list = Nothing
             source = Nothing
 
-            Dim s1 As String = aP4IJMm0OkN.GetString("Opt", "Name", "")
-            Dim s2 As String = aP4IJMm0OkN.GetString("Mng_Add", "Name", "")
-            Dim s3 As String = aP4IJMm0OkN.GetString("Path", "Name", "")
+            Dim s1 As String = AppIni.GetString("Opt", "Name", "")
+            Dim s2 As String = AppIni.GetString("Mng_Add", "Name", "")
+            Dim s3 As String = AppIni.GetString("Path", "Name", "")
             ' An empty saved name leaves the combo blank, and ButPrinterAkod then uses
             ' mYWITHuJWw6() instead.
             If s1 = "" Then
@@ -104,9 +105,9 @@ Partial Public Class OptionSys
                 PrintReportCB.Text = s3
             End If
 
-            header_img.Image = OYbqF3K3j4(YIAayY7HJLq().Current("ImgHeader"))
-            footer_img.Image = OYbqF3K3j4(YIAayY7HJLq().Current("ImgFooter"))
-            QR_Img.Image = OYbqF3K3j4(YIAayY7HJLq().Current("ImgQR"))
+            header_img.Image = ByteArrayToImage(IddB1BindingSource.Current("ImgHeader"))
+            footer_img.Image = ByteArrayToImage(IddB1BindingSource.Current("ImgFooter"))
+            QR_Img.Image = ByteArrayToImage(IddB1BindingSource.Current("ImgQR"))
 
         Catch ex As Exception
             ' Any failure in the Try block ends up here. It clears all three images, but fields
@@ -121,9 +122,9 @@ Partial Public Class OptionSys
     Private Sub uplod_header_Click(sender As Object, e As EventArgs) Handles uplod_header.Click
         Try
             ' Only the .jpeg extension is listed, so files named .jpg do not appear.
-            skVK1bCcXL.Filter = "Images (*.jpeg)|*.jpeg"
-            skVK1bCcXL.Title = "Select Image"
-            If skVK1bCcXL.ShowDialog = Windows.Forms.DialogResult.OK Then
+            ODG.Filter = "Images (*.jpeg)|*.jpeg"
+            ODG.Title = "Select Image"
+            If ODG.ShowDialog = Windows.Forms.DialogResult.OK Then
                 ' The old image is disposed before it is replaced so its GDI+ resources are
                 ' released right away.
                 If Not header_img.Image Is Nothing Then
@@ -131,7 +132,7 @@ Partial Public Class OptionSys
                     header_img.Image = Nothing
                 End If
                 ' Image.FromFile keeps the file locked for as long as the image lives.
-                header_img.Image = Image.FromFile(skVK1bCcXL.FileName)
+                header_img.Image = Image.FromFile(ODG.FileName)
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + vbInformation, MainAqar.Text)
@@ -146,26 +147,26 @@ Partial Public Class OptionSys
     Private Sub ButPrinterAkod_Click(sender As Object, e As EventArgs) Handles ButPrinterAkod.Click
         Try
             If PrintAkodCB.Text = "" Then
-                PagSetup.PrntNam_setup = mYWITHuJWw6()
+                PagSetup.PrntNam_setup = DefaultPrinterName()
             Else
                 PagSetup.PrntNam_setup = PrintAkodCB.Text
             End If
             ' The "Opt" section is shared with the Agd_Add and Name keys read in OptionSys_Load.
             PagSetup.PrintrTyp = "Opt"
             If PagSetup.ShowDialog = Windows.Forms.DialogResult.OK Then
-                aP4IJMm0OkN.WriteString(PagSetup.PrintrTyp, "Top", PagSetup.TopND.Value)
-                aP4IJMm0OkN.WriteString(PagSetup.PrintrTyp, "Left", PagSetup.LeftND.Value)
-                aP4IJMm0OkN.WriteString(PagSetup.PrintrTyp, "Right", PagSetup.ReghtND.Value)
-                aP4IJMm0OkN.WriteString(PagSetup.PrintrTyp, "Button", PagSetup.ButonND.Value)
+                AppIni.WriteString(PagSetup.PrintrTyp, "Top", PagSetup.TopND.Value)
+                AppIni.WriteString(PagSetup.PrintrTyp, "Left", PagSetup.LeftND.Value)
+                AppIni.WriteString(PagSetup.PrintrTyp, "Right", PagSetup.ReghtND.Value)
+                AppIni.WriteString(PagSetup.PrintrTyp, "Button", PagSetup.ButonND.Value)
                 ' A checked box is stored as -1 (True converts to -1) and unchecked as 0. The form
                 ' reads it back as nonzero = checked.
-                aP4IJMm0OkN.WriteInteger(PagSetup.PrintrTyp, "Center", PagSetup.HrozintlPag.Checked)
-                aP4IJMm0OkN.WriteInteger(PagSetup.PrintrTyp, "Copy", PagSetup.CopyAddND.Value)
-                aP4IJMm0OkN.WriteInteger(PagSetup.PrintrTyp, "PagSorc", l0OITBmKRam(PagSetup.PaperSourc.SelectedValue, 0))
-                aP4IJMm0OkN.WriteInteger(PagSetup.PrintrTyp, "PagSiz", l0OITBmKRam(PagSetup.PaperSizCB.SelectedValue, 0))
-                aP4IJMm0OkN.WriteInteger(PagSetup.PrintrTyp, "SelectPagSourc", l0OITBmKRam(PagSetup.PaperSourc.SelectedIndex, 0))
-                aP4IJMm0OkN.WriteInteger(PagSetup.PrintrTyp, "SelectPagSize", l0OITBmKRam(PagSetup.PaperSizCB.SelectedIndex, 0))
-                aP4IJMm0OkN.WriteInteger(PagSetup.PrintrTyp, "Default", PagSetup.PaperSizDeflt.Checked)
+                AppIni.WriteInteger(PagSetup.PrintrTyp, "Center", PagSetup.HrozintlPag.Checked)
+                AppIni.WriteInteger(PagSetup.PrintrTyp, "Copy", PagSetup.CopyAddND.Value)
+                AppIni.WriteInteger(PagSetup.PrintrTyp, "PagSorc", ToInt(PagSetup.PaperSourc.SelectedValue, 0))
+                AppIni.WriteInteger(PagSetup.PrintrTyp, "PagSiz", ToInt(PagSetup.PaperSizCB.SelectedValue, 0))
+                AppIni.WriteInteger(PagSetup.PrintrTyp, "SelectPagSourc", ToInt(PagSetup.PaperSourc.SelectedIndex, 0))
+                AppIni.WriteInteger(PagSetup.PrintrTyp, "SelectPagSize", ToInt(PagSetup.PaperSizCB.SelectedIndex, 0))
+                AppIni.WriteInteger(PagSetup.PrintrTyp, "Default", PagSetup.PaperSizDeflt.Checked)
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + vbInformation, MainAqar.Text)

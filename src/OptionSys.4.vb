@@ -7,13 +7,16 @@ Partial Public Class OptionSys
     Private ReadOnly JUWKN6xb3m As SqlConnection
     Private UDEKAjLBUP As SqlCommand
     Private ReadOnly BBaKF6rmDB As FolderBrowserDialog
+    ''' <summary>The mini-product print style, and its text when it is on.</summary>
+    Private MiniProductStyl As Boolean
+    Private Stl_PrintMiniPrjct As String = ""
 
     Private Sub PrintSandLb_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButPrinterSand.Click
         Try
             ' This text in the combo selects the printer returned by GetSetup() rather than a
             ' printer named by the combo.
             If PrintSandCB.Text = LangStrShwDtls(989273) Then
-                PagSetup.PrntNam_setup = GetSetup()
+                PagSetup.PrntNam_setup = DefaultPrinterName()
             Else
                 PagSetup.PrntNam_setup = PrintSandCB.Text
             End If
@@ -21,20 +24,20 @@ Partial Public Class OptionSys
             ' report settings apart.
             PagSetup.PrintrTyp = LangStrShwDtls(989563)
             If PagSetup.ShowDialog() = DialogResult.OK Then
-                V_option.WriteString(PagSetup.PrintrTyp, "Top", PagSetup.TopND.Value)
-                V_option.WriteString(PagSetup.PrintrTyp, "Left", PagSetup.LeftND.Value)
-                V_option.WriteString(PagSetup.PrintrTyp, "Regt", PagSetup.ReghtND.Value)
-                V_option.WriteString(PagSetup.PrintrTyp, "Buton", PagSetup.ButonND.Value)
+                AppIni.WriteString(PagSetup.PrintrTyp, "Top", PagSetup.TopND.Value)
+                AppIni.WriteString(PagSetup.PrintrTyp, "Left", PagSetup.LeftND.Value)
+                AppIni.WriteString(PagSetup.PrintrTyp, "Right", PagSetup.ReghtND.Value)
+                AppIni.WriteString(PagSetup.PrintrTyp, "Button", PagSetup.ButonND.Value)
                 ' CInt on a Boolean gives -1 for True, so a checked box is stored as -1 and an
                 ' unchecked one as 0.
-                V_option.WriteInteger(PagSetup.PrintrTyp, "Default_print", CInt(PagSetup.HrozintlPag.Checked))
-                V_option.WriteInteger(PagSetup.PrintrTyp, "copy", PagSetup.CopyAddND.Value)
-                V_option.WriteInteger(PagSetup.PrintrTyp, "Paper_Source", CLAPK(PagSetup.PaperSourc.SelectedValue, 0))
-                V_option.WriteInteger(PagSetup.PrintrTyp, "Paper_Style", CLAPK(PagSetup.PaperSizCB.SelectedValue, 0))
+                AppIni.WriteInteger(PagSetup.PrintrTyp, "Center", CInt(PagSetup.HrozintlPag.Checked))
+                AppIni.WriteInteger(PagSetup.PrintrTyp, "Copy", PagSetup.CopyAddND.Value)
+                AppIni.WriteInteger(PagSetup.PrintrTyp, "PagSorc", ToInt(PagSetup.PaperSourc.SelectedValue, 0))
+                AppIni.WriteInteger(PagSetup.PrintrTyp, "PagSiz", ToInt(PagSetup.PaperSizCB.SelectedValue, 0))
                 ' The list positions of both combos are stored alongside their selected values.
-                V_option.WriteInteger(PagSetup.PrintrTyp, "Paper_StyleCombo", CLAPK(PagSetup.PaperSourc.SelectedIndex, 0))
-                V_option.WriteInteger(PagSetup.PrintrTyp, "Paper_StyleCombo_Size", CLAPK(PagSetup.PaperSizCB.SelectedIndex, 0))
-                V_option.WriteInteger(PagSetup.PrintrTyp, "Paper_SizeDeflt", CInt(PagSetup.PaperSizDeflt.Checked))
+                AppIni.WriteInteger(PagSetup.PrintrTyp, "SelectPagSourc", ToInt(PagSetup.PaperSourc.SelectedIndex, 0))
+                AppIni.WriteInteger(PagSetup.PrintrTyp, "SelectPagSize", ToInt(PagSetup.PaperSizCB.SelectedIndex, 0))
+                AppIni.WriteInteger(PagSetup.PrintrTyp, "Default", CInt(PagSetup.PaperSizDeflt.Checked))
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
@@ -43,7 +46,7 @@ Partial Public Class OptionSys
     Private Sub PrintReportLbl_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButPrinterReports.Click
         Try
             If PrintReportCB.Text = LangStrShwDtls(989273) Then
-                PagSetup.PrntNam_setup = GetSetup()
+                PagSetup.PrntNam_setup = DefaultPrinterName()
             Else
                 PagSetup.PrntNam_setup = PrintReportCB.Text
             End If
@@ -52,17 +55,17 @@ Partial Public Class OptionSys
             ' reports dialog and turned back on afterwards so the receipts dialog still sees it.
             PagSetup.GroupBox4.Enabled = False
             If PagSetup.ShowDialog() = DialogResult.OK Then
-                V_option.WriteString(PagSetup.PrintrTyp, "Top", PagSetup.TopND.Value)
-                V_option.WriteString(PagSetup.PrintrTyp, "Left", PagSetup.LeftND.Value)
-                V_option.WriteString(PagSetup.PrintrTyp, "Regt", PagSetup.ReghtND.Value)
-                V_option.WriteString(PagSetup.PrintrTyp, "Buton", PagSetup.ButonND.Value)
-                V_option.WriteInteger(PagSetup.PrintrTyp, "Default_print", CInt(PagSetup.HrozintlPag.Checked))
-                V_option.WriteInteger(PagSetup.PrintrTyp, "copy", PagSetup.CopyAddND.Value)
-                V_option.WriteInteger(PagSetup.PrintrTyp, "Paper_Source", CLAPK(PagSetup.PaperSourc.SelectedValue, 0))
-                V_option.WriteInteger(PagSetup.PrintrTyp, "Paper_Style", CLAPK(PagSetup.PaperSizCB.SelectedValue, 0))
-                V_option.WriteInteger(PagSetup.PrintrTyp, "Paper_StyleCombo", CLAPK(PagSetup.PaperSourc.SelectedIndex, 0))
-                V_option.WriteInteger(PagSetup.PrintrTyp, "Paper_StyleCombo_Size", CLAPK(PagSetup.PaperSizCB.SelectedIndex, 0))
-                V_option.WriteInteger(PagSetup.PrintrTyp, "Paper_SizeDeflt", CInt(PagSetup.PaperSizDeflt.Checked))
+                AppIni.WriteString(PagSetup.PrintrTyp, "Top", PagSetup.TopND.Value)
+                AppIni.WriteString(PagSetup.PrintrTyp, "Left", PagSetup.LeftND.Value)
+                AppIni.WriteString(PagSetup.PrintrTyp, "Right", PagSetup.ReghtND.Value)
+                AppIni.WriteString(PagSetup.PrintrTyp, "Button", PagSetup.ButonND.Value)
+                AppIni.WriteInteger(PagSetup.PrintrTyp, "Center", CInt(PagSetup.HrozintlPag.Checked))
+                AppIni.WriteInteger(PagSetup.PrintrTyp, "Copy", PagSetup.CopyAddND.Value)
+                AppIni.WriteInteger(PagSetup.PrintrTyp, "PagSorc", ToInt(PagSetup.PaperSourc.SelectedValue, 0))
+                AppIni.WriteInteger(PagSetup.PrintrTyp, "PagSiz", ToInt(PagSetup.PaperSizCB.SelectedValue, 0))
+                AppIni.WriteInteger(PagSetup.PrintrTyp, "SelectPagSourc", ToInt(PagSetup.PaperSourc.SelectedIndex, 0))
+                AppIni.WriteInteger(PagSetup.PrintrTyp, "SelectPagSize", ToInt(PagSetup.PaperSizCB.SelectedIndex, 0))
+                AppIni.WriteInteger(PagSetup.PrintrTyp, "Default", CInt(PagSetup.PaperSizDeflt.Checked))
             End If
             PagSetup.GroupBox4.Enabled = True
         Catch ex As Exception
@@ -97,9 +100,9 @@ Partial Public Class OptionSys
 
     Private Sub aq_rasm_bar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles uplod_footer.Click
         Try
-            skVK1bCcXL.Filter = LangStrShwDtls(989003)
-            skVK1bCcXL.Title = LangStrShwDtls(989212)
-            If skVK1bCcXL.ShowDialog() = DialogResult.OK Then
+            ODG.Filter = LangStrShwDtls(989003)
+            ODG.Title = LangStrShwDtls(989212)
+            If ODG.ShowDialog() = DialogResult.OK Then
                 ' The old image is disposed before the new one is loaded. Image.FromFile keeps its
                 ' source file locked while the image lives, so disposing releases the previous
                 ' file and its GDI+ handle.
@@ -107,7 +110,7 @@ Partial Public Class OptionSys
                     footer_img.Image.Dispose()
                     footer_img.Image = Nothing
                 End If
-                footer_img.Image = Drawing.Image.FromFile(skVK1bCcXL.FileName)
+                footer_img.Image = Drawing.Image.FromFile(ODG.FileName)
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
@@ -146,7 +149,7 @@ Partial Public Class OptionSys
 
     Private Function PrintMiniProductStyl() As String
         If MiniProductStyl = False Then
-            Return LangStrShwDtls(989829) & GetString(V_option.GetString("Name", LangStrShwDtls(989857), ""), "") & LangStrShwDtls(989881) & V_option.GetString("Name", LangStrShwDtls(989905), LangStrShwDtls(990007)) & LangStrShwDtls(989867)
+            Return LangStrShwDtls(989829) & Decrypt(AppIni.GetString("Name", LangStrShwDtls(989857), ""), "") & LangStrShwDtls(989881) & AppIni.GetString("Name", LangStrShwDtls(989905), LangStrShwDtls(990007)) & LangStrShwDtls(989867)
         Else
             Return Replace(Stl_PrintMiniPrjct, LangStrShwDtls(989885), "")
         End If
@@ -155,21 +158,21 @@ Partial Public Class OptionSys
     Private Function InsertLink(ByVal q As String) As String
         Dim done As String = ""
         Try
-            JUWKN6xb3m.Open()
-            UDEKAjLBUP = New SqlClient.SqlCommand(q, JUWKN6xb3m)
+            Conn.Open()
+            UDEKAjLBUP = New SqlClient.SqlCommand(q, Conn)
             UDEKAjLBUP.Prepare()
             ' When an image cannot be converted, If() sends the matching column from the current
             ' row of TB_IslmTBL instead. The parameter is therefore never given a Nothing from the
             ' conversion.
-            Dim PrmCol() As SqlClient.SqlParameter = {New SqlClient.SqlParameter(LangStrShwDtls(989917), If(ImageToByteArray(header_img.Image), TB_IslmTBL.Current(LangStrShwDtls(105492)))),
-                                                      New SqlClient.SqlParameter(LangStrShwDtls(989937), If(ImageToByteArray(footer_img.Image), TB_IslmTBL.Current(LangStrShwDtls(105504)))),
-                                                      New SqlClient.SqlParameter(LangStrShwDtls(989967), If(ImageToByteArray(QR_Img.Image), TB_IslmTBL.Current(LangStrShwDtls(106232))))}
+            Dim PrmCol() As SqlClient.SqlParameter = {New SqlClient.SqlParameter(LangStrShwDtls(989917), If(ImageToByteArray(header_img.Image), IddB1BindingSource.Current(LangStrShwDtls(105492)))),
+                                                      New SqlClient.SqlParameter(LangStrShwDtls(989937), If(ImageToByteArray(footer_img.Image), IddB1BindingSource.Current(LangStrShwDtls(105504)))),
+                                                      New SqlClient.SqlParameter(LangStrShwDtls(989967), If(ImageToByteArray(QR_Img.Image), IddB1BindingSource.Current(LangStrShwDtls(106232))))}
 
             UDEKAjLBUP.Parameters.AddRange(PrmCol)
             ' Success text is returned only when exactly one row is affected. Zero or several rows
             ' return an empty string, and an exception returns its message.
             If (UDEKAjLBUP.ExecuteNonQuery = 1) Then done = LangStrShwDtls(990047)
-            ConInfLb.Close()
+            Conn.Close()
         Catch ex As Exception
             done = ex.Message
         End Try
@@ -178,12 +181,12 @@ Partial Public Class OptionSys
 
     Private Sub file_zip_Click(sender As Object, e As EventArgs) Handles bros_album.Click
         Try
-            If BBaKF6rmDB.ShowDialog() = DialogResult.OK Then
-                path_album.Text = BBaKF6rmDB.SelectedPath
+            If FBD.ShowDialog() = DialogResult.OK Then
+                path_album.Text = FBD.SelectedPath
             End If
             ' This folder is created whether or not a new folder was picked in the dialog.
-            If Not Directory.Exists(PathAlbum_Img) Then
-                Directory.CreateDirectory(PathAlbum_Img)
+            If Not Directory.Exists(path_album.Text) Then
+                Directory.CreateDirectory(path_album.Text)
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)

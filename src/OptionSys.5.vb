@@ -63,92 +63,92 @@ Partial Public Class OptionSys
         Me.DialogResult = DialogResult.OK
 
         ' هنا تم وضع التحويل للقيم المطلوبة ضبطها لتمريرها الى المودول العام لكي لا يؤثر على الاداء
-        MySettings.Comp = CodD.Text
+        CompCode = CodD.Text
         ' Values are converted once here and put in the shared settings, so other code does not
         ' re-read the controls.
-        MySettings.Ramz = Convert.ToInt32(NumM.Value)
-        MySettings.SandPrice = Convert.ToDouble(SecWaTx.Value)
-        MySettings.Tax = Convert.ToDouble(TaxTx.Value)
-        MySettings.Dofat = Convert.ToInt32(DofatInt.Value)
-        MySettings.Akod = Convert.ToInt32(AkodEndInt.Value)
+        Module2.Ramz = Convert.ToInt32(NumM.Value)
+        SandPrice = Convert.ToDouble(SecWaTx.Value)
+        VatPercent = Convert.ToDouble(TaxTx.Value)
+        DofatDays = Convert.ToInt32(DofatInt.Value)
+        AkodDays = Convert.ToInt32(AkodEndInt.Value)
         ' select currency 1 as letter or sympol
-        MySettings.Currency1 = Currency1.Text
+        Module2.Currency1 = Currency1.Text
         ' select currency 2 as letter or sympol
-        MySettings.Currency2 = Currency2.Text
+        Module2.Currency2 = Currency2.Text
         ' this for print akod or sand
-        MySettings.SubPrint = CInt(MySubCb.Checked)
+        SubPrint = CInt(MySubCb.Checked)
 
         'Print Akod
         If PrintAkodCB.Text <> Ln(212006) Then
-            MySettings.iniFile.WriteString(Ln(211080), Ln(212046), PrintAkodCB.Text)
+            AppIni.WriteString(Ln(211080), Ln(212046), PrintAkodCB.Text)
         Else
-            MySettings.iniFile.WriteString(Ln(211080), Ln(212046), "")
+            AppIni.WriteString(Ln(211080), Ln(212046), "")
         End If
         'print Sand
         If PrintSandCB.Text <> Ln(212006) Then
-            MySettings.iniFile.WriteString(Ln(211126), Ln(212046), PrintSandCB.Text)
+            AppIni.WriteString(Ln(211126), Ln(212046), PrintSandCB.Text)
         Else
-            MySettings.iniFile.WriteString(Ln(211126), Ln(212046), "")
+            AppIni.WriteString(Ln(211126), Ln(212046), "")
         End If
         'print report
         If PrintReportCB.Text <> Ln(212006) Then
-            MySettings.iniFile.WriteString(Ln(141010), Ln(212046), PrintReportCB.Text)
+            AppIni.WriteString(Ln(141010), Ln(212046), PrintReportCB.Text)
         Else
-            MySettings.iniFile.WriteString(Ln(141010), Ln(212046), "")
+            AppIni.WriteString(Ln(141010), Ln(212046), "")
         End If
 
         'print roler for akod and sand: Akod conisl Sand Conisl
-        MySettings.iniFile.WriteBoolean(Ln(211080), Ln(211106), AkodRolerCB.Checked)
-        MySettings.iniFile.WriteBoolean(Ln(211126), Ln(211152), SandRolerCB.Checked)
+        AppIni.WriteBoolean(Ln(211080), Ln(211106), AkodRolerCB.Checked)
+        AppIni.WriteBoolean(Ln(211126), Ln(211152), SandRolerCB.Checked)
 
         'save the currencies
-        MySettings.iniFile.WriteString(Ln(141166), Ln(208288), MySettings.Currency2)
-        MySettings.iniFile.WriteString(Ln(141166), Ln(208380), MySettings.Currency1)
+        AppIni.WriteString(Ln(141166), Ln(208288), Module2.Currency2)
+        AppIni.WriteString(Ln(141166), Ln(208380), Module2.Currency1)
 
         'this settings for style print
-        MySettings.iniFile.WriteInteger(Ln(141166), Ln(212920), MySettings.SubPrint)
-        MySettings.iniFile.WriteBoolean(Ln(141166), Ln(211172), AkodEndCB.Checked)
-        MySettings.iniFile.WriteInteger(Ln(141166), Ln(212940), MySettings.Akod)
-        MySettings.iniFile.WriteBoolean(Ln(141166), Ln(211200), DofatCB.Checked)
-        MySettings.iniFile.WriteInteger(Ln(141166), Ln(207488), MySettings.Dofat)
+        AppIni.WriteInteger(Ln(141166), Ln(212920), SubPrint)
+        AppIni.WriteBoolean(Ln(141166), Ln(211172), AkodEndCB.Checked)
+        AppIni.WriteInteger(Ln(141166), Ln(212940), AkodDays)
+        AppIni.WriteBoolean(Ln(141166), Ln(211200), DofatCB.Checked)
+        AppIni.WriteInteger(Ln(141166), Ln(207488), DofatDays)
         'this show data comiso when print sand
-        MySettings.iniFile.WriteBoolean(Ln(141166), Ln(211224), DataComCB.Checked)
-        MySettings.iniFile.WriteBoolean(Ln(141166), Ln(211250), MalkSandCB.Checked)
+        AppIni.WriteBoolean(Ln(141166), Ln(211224), DataComCB.Checked)
+        AppIni.WriteBoolean(Ln(141166), Ln(211250), MalkSandCB.Checked)
         ' The key carries the current language number, so each language keeps its own Hijri
         ' choice.
-        MySettings.iniFile.WriteBoolean(Ln(141166), Ln(212958) & CStr(MySettings.NumLang), HigryRB.Checked)
-        MySettings.iniFile.WriteString(Ln(141166), Ln(211278), DatFormatCB.Text)
-        MySettings.iniFile.WriteBoolean(Ln(141166), Ln(211302), BuckpCB.Checked)
-        MySettings.iniFile.WriteString(Ln(141166), Ln(208788), CStr(PirodCopy.Value))
-        MySettings.iniFile.WriteString(Ln(211324), Ln(197562), PatchBukbTx.Text)
+        AppIni.WriteBoolean(Ln(141166), Ln(212958) & CStr(LangNo), HigryRB.Checked)
+        AppIni.WriteString(Ln(141166), Ln(211278), DatFormatCB.Text)
+        AppIni.WriteBoolean(Ln(141166), Ln(211302), BuckpCB.Checked)
+        AppIni.WriteString(Ln(141166), Ln(208788), CStr(PirodCopy.Value))
+        AppIni.WriteString(Ln(211324), Ln(197562), PatchBukbTx.Text)
 
         'these settings for save in sand table
-        MySettings.iniFile.WriteString(Ln(141166), Ln(207706) & CStr(MySettings.NumLang), CStr(TaxTx.Value))
-        MySettings.iniFile.WriteBoolean(Ln(141166), Ln(211368), SoundCB.Checked)
-        MySettings.iniFile.WriteString(Ln(141166), Ln(208042), PatchSound.Text)
-        MySettings.iniFile.WriteBoolean(Ln(141166), Ln(141198), AskClose.Checked)
+        AppIni.WriteString(Ln(141166), Ln(207706) & CStr(LangNo), CStr(TaxTx.Value))
+        AppIni.WriteBoolean(Ln(141166), Ln(211368), SoundCB.Checked)
+        AppIni.WriteString(Ln(141166), Ln(208042), PatchSound.Text)
+        AppIni.WriteBoolean(Ln(141166), Ln(141198), AskClose.Checked)
 
-        MySettings.iniFile.WriteBoolean(Ln(141166), Ln(211392), Response_no.Checked)
-        MySettings.iniFile.WriteBoolean(Ln(141166), Ln(211416), UpdateAppCB.Checked)
+        AppIni.WriteBoolean(Ln(141166), Ln(211392), Response_no.Checked)
+        AppIni.WriteBoolean(Ln(141166), Ln(211416), UpdateAppCB.Checked)
 
 
         'this settings for sand note and title
-        MySettings.iniFile.WriteString(Ln(211126), Ln(211438), EsalTitlTx.Text)
+        AppIni.WriteString(Ln(211126), Ln(211438), EsalTitlTx.Text)
         'add album
-        MySettings.AddAlbum = path_album.Text
-        MySettings.iniFile.WriteString(Ln(2502), Ln(211344), MySettings.AddAlbum)
+        AlbumPath = path_album.Text
+        AppIni.WriteString(Ln(2502), Ln(211344), AlbumPath)
 
-        MySettings.iniFile.WriteString(Ln(211126), Ln(211484), EsalNoteTx.Text)
-        MySettings.iniFile.WriteBoolean(Ln(141166), Ln(208140), Comssion.Checked)
-        MySettings.iniFile.WriteString(Ln(212980), Ln(213000), CStr(MySettings.SandPrice))
-        MySettings.iniFile.WriteString(Ln(141166), Ln(195118), MySettings.Comp)
-        MySettings.iniFile.WriteInteger(Ln(141166), Ln(195140), MySettings.Ramz)
-        MySettings.iniFile.WriteBoolean(Ln(141166), Ln(206852), QR_Sa.Checked)
+        AppIni.WriteString(Ln(211126), Ln(211484), EsalNoteTx.Text)
+        AppIni.WriteBoolean(Ln(141166), Ln(208140), Comssion.Checked)
+        AppIni.WriteString(Ln(212980), Ln(213000), CStr(SandPrice))
+        AppIni.WriteString(Ln(141166), Ln(195118), CompCode)
+        AppIni.WriteInteger(Ln(141166), Ln(195140), Module2.Ramz)
+        AppIni.WriteBoolean(Ln(141166), Ln(206852), QR_Sa.Checked)
         ' SelectedIndex is -1 when no currency is chosen, and that value is stored as it is.
-        MySettings.iniFile.WriteInteger(Ln(141166), Ln(208714), CurCbox.SelectedIndex)
+        AppIni.WriteInteger(Ln(141166), Ln(208714), CurCbox.SelectedIndex)
 
         'Save data changed by user
-        Using myLoadForm = New WaitForm(AddressOf myRegFormat)
+        Using myLoadForm = New WaitForm(AddressOf SaveCompanyData)
             ' ShowDialog blocks until the wait form finishes, so the registry writes below run
             ' only after it.
             myLoadForm.ShowDialog(Me)
@@ -170,7 +170,7 @@ Partial Public Class OptionSys
         My.Computer.Registry.SetValue(Ln(213050), Ln(213164), nsetdatef)
         My.Computer.Registry.SetValue(Ln(213194), Ln(213302), nsetdatem)
         My.Computer.Registry.SetValue(Ln(213050), Ln(213322), DatFormatCB.Text)
-        MySettings.DatB = DatFormatCB.Text
+        DateFmt = DatFormatCB.Text
         If MsgError <> "No Error" Then
             MsgBox(MsgError, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         Else
@@ -183,7 +183,7 @@ Partial Public Class OptionSys
 
 #Region "Tab Key To Change Focus"
 
-    Private Sub EnterAsTab_KeyDown(e As Object, n As KeyEventArgs)
+    Private Sub EnterAsTab_KeyDown(e As Object, n As KeyEventArgs) Handles Me.KeyDown
         On Error Resume Next
         Select Case n.KeyCode
             Case Keys.Enter

@@ -10,7 +10,7 @@ Partial Public Class OptionSys
     Private components As System.ComponentModel.IContainer
 
     Friend WithEvents AqareDS As ZenmeRixDataSet
-    Friend WithEvents FormBS As BindingSource
+    Friend WithEvents IddB1BindingSource As BindingSource
     Friend WithEvents PrintDoc As PrintDocument
     Friend WithEvents OleDbSelectCommand1 As OleDbCommand
     Friend WithEvents OleDbInsertCommand1 As OleDbCommand

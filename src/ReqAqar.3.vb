@@ -5,7 +5,8 @@ Imports QRCoder
 Partial Public Class ReqAqar
     Inherits System.Windows.Forms.Form
 
-    Private ReadOnly Qury As ClssQyery
+    Private ReadOnly Qury As New ClssQyery
+    Private ReadOnly ImgOpnDlg As New OpenFileDialog
     ''' <summary>
     ''' Nw is True for browsing and False while adding or editing; Dm is its opposite. A button
     ''' changes only if the user holds its permission code, so buttons without one keep the state
@@ -15,15 +16,15 @@ Partial Public Class ReqAqar
         Try
             ' Close does not leave this method, so the remaining lines still run for a user
             ' without this code.
-            If UserPrmsn.Contains("229554") = False Then Me.Close()
-            If UserPrmsn.Contains("229582") = True Then BNew.Enabled = Nw
-            If UserPrmsn.Contains("229608") = True Then BEdt.Enabled = Nw
-            If UserPrmsn.Contains("229634") = True Then BDelt.Enabled = Nw
-            If UserPrmsn.Contains("229660") = True Then
+            If SettForm.SignAqar.Contains("229554") = False Then Me.Close()
+            If SettForm.SignAqar.Contains("229582") = True Then BNew.Enabled = Nw
+            If SettForm.SignAqar.Contains("229608") = True Then BEdt.Enabled = Nw
+            If SettForm.SignAqar.Contains("229634") = True Then BDelt.Enabled = Nw
+            If SettForm.SignAqar.Contains("229660") = True Then
                 BFind.Enabled = Nw
                 Tnql.Enabled = Nw
             End If
-            If UserPrmsn.Contains("229690") = True Then BPrnt.Enabled = Nw
+            If SettForm.SignAqar.Contains("229690") = True Then BPrnt.Enabled = Nw
             BSav.Enabled = Dm
             OrderNoTx.ReadOnly = Nw
             NamArTx.ReadOnly = Nw
@@ -58,7 +59,7 @@ Partial Public Class ReqAqar
             If Nw Then
                 ImgOpnDlg.Filter = ""
             Else
-                ImgOpnDlg.Filter = "ملفات الصور|*" & CStr(ToNum(CStr(CountryCb.SelectedValue), 0)) & ""
+                ImgOpnDlg.Filter = "ملفات الصور|*" & CStr(ToInt(CStr(CountryCb.SelectedValue), 0)) & ""
             End If
             CityCb.SelectedValue = SelectedCityId
 
@@ -107,23 +108,23 @@ Partial Public Class ReqAqar
     End Sub
     Private Sub ShowHide()
         ' The table is cleared first so rows deleted since the last fill do not stay in the list.
-        ATHnwDS1.ReqAqar.Rows.Clear()
-        ATHrQygReq.SelectCommand.Connection = ConOne
+        ZenmeRixDataSet.ReqAqar.Rows.Clear()
+        AqarInfoDataAdapter.SelectCommand.Connection = Conn
         ' Only requests of the current branch are loaded. The ViewRowsSql text goes straight after
         ' SELECT.
-        ATHrQygReq.SelectCommand.CommandText = "SELECT " & ViewRowsSql("Br") & " ReqAqr.NumId, ReqAqr.NationId, ATHr2pNatn.Natiar, ReqAqr.OrderNo, ReqAqr.OrderDate, ReqAqr.ContAR, ReqAqr.Mobile, ReqAqr.Email, ReqAqr.ContCount, ReqAqr.ContCity," &
+        AqarInfoDataAdapter.SelectCommand.CommandText = "SELECT " & PrintSelect("Br") & " ReqAqr.NumId, ReqAqr.NationId, ATHr2pNatn.Natiar, ReqAqr.OrderNo, ReqAqr.OrderDate, ReqAqr.ContAR, ReqAqr.Mobile, ReqAqr.Email, ReqAqr.ContCount, ReqAqr.ContCity," &
             " ReqAqr.ContTyp, ReqAqr.ContStat, ReqAqr.T," &
             " ReqAqr.Price, ReqAqr.Rmad, ReqAqr.RmadObject, ReqAqr.Mesah, ReqAqr.Wsf, ReqAqr.NtYear, ReqAqr.Msrum FROM  ReqAqr LEFT OUTER JOIN" &
-            " ATHr2pNatn ON ReqAqr.NationId = ATHr2pNatn.Nid where ReqAqr.Br = " & BranchNo
-        ATHrQygReq.Fill(ATHnwDS1.ReqAqar)
+            " ATHr2pNatn ON ReqAqr.NationId = ATHr2pNatn.Nid where ReqAqr.Br = " & BranchId
+        AqarInfoDataAdapter.Fill(ZenmeRixDataSet.ReqAqar)
 
     End Sub
-    Private Sub ReqAqar_Load(sender As Object, e As EventArgs)
+    Private Sub ReqAqar_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            ATHrQygNat.SelectCommand.Connection = ConOne
-            ATHrQygCit.SelectCommand.Connection = ConOne
-            ATHrQygCit.SelectCommand.CommandText = "SELECT CityRemrk, GId, CountId, CityArName FROM ATHr2pCity"
-            ATHrQygNat.SelectCommand.CommandText = "SELECT Nid, Natiar FROM  ATHr2pNatn"
+            ZenmeRixDataAdapter.SelectCommand.Connection = Conn
+            SqlDataAdapter1.SelectCommand.Connection = Conn
+            SqlDataAdapter1.SelectCommand.CommandText = "SELECT CityRemrk, GId, CountId, CityArName FROM ATHr2pCity"
+            ZenmeRixDataAdapter.SelectCommand.CommandText = "SELECT Nid, Natiar FROM  ATHr2pNatn"
             ' All actions start disabled, so FormOpt turns on only those the user is permitted.
             BNew.Enabled = False
             BEdt.Enabled = False
@@ -132,16 +133,16 @@ Partial Public Class ReqAqar
             Tnql.Enabled = False
             BPrnt.Enabled = False
 
-            ViowRowLbl.Text = ViewRowsTxt("Br")
+            ViowRowLbl.Text = PrintValue("Br")
 
             ShowHide()
 
-            ATHrQygNat.Fill(ATHnwDS1.Countries)
-            ATHrQygCit.Fill(ATHnwDS1.Cities)
+            ZenmeRixDataAdapter.Fill(ZenmeRixDataSet.Countries)
+            SqlDataAdapter1.Fill(ZenmeRixDataSet.Cities)
             FormOpt(True, False)
             FunctAqarTyp()
             ' With no request in this branch, the form opens straight into a new record.
-            If ReqAqrBS.Count = 0 Then BNew.PerformClick()
+            If ReqAqarInfoBindingSource.Count = 0 Then BNew.PerformClick()
         Catch EX As Exception
             MsgBox(EX.Message, vbInformation + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
@@ -149,8 +150,8 @@ Partial Public Class ReqAqar
     Private Sub BNew_Click(sender As Object, e As EventArgs) Handles BNew.Click
         Try
             ' This takes the highest order number already used in this branch.
-            Dim NewNum As String = Qury.TxtFn("SELECT OrderNo from ReqAqr where Br = " & BranchNo & " order by OrderNo " & "DESC", False)
-            ReqAqrBS.AddNew()
+            Dim NewNum As String = Qury.TxtFn("SELECT OrderNo from ReqAqr where Br = " & BranchId & " order by OrderNo " & "DESC", False)
+            ReqAqarInfoBindingSource.AddNew()
             DatDP.Checked = False
             Add_New.Text = "إضافة سجل جديد"
             ' An empty EditOrderNo marks an added record. BEdt_Click stores the number shown
@@ -160,7 +161,7 @@ Partial Public Class ReqAqar
             FormOpt(False, True)
             ' Only the numeric part is incremented and the surrounding text is kept. For example,
             ' if NumPart yields 41 from A41, the new number is A42.
-            OrderNoTx.Text = Replace(NewNum, NumPart(NewNum), CStr(ToNum(NumPart(NewNum), 0) + 1))
+            OrderNoTx.Text = Replace(NewNum, ExtractNumber(NewNum), CStr(ToInt(ExtractNumber(NewNum), 0) + 1))
         Catch ex As Exception
             ' Any failure while deriving the number starts it at 1.
             OrderNoTx.Text = 1

@@ -1,7 +1,7 @@
 Partial Public Class ReqAqar
     Inherits System.Windows.Forms.Form
 
-    Private ReadOnly Qr As ClssQyery
+    Private ReadOnly Qr As New ClssQyery
     Dim OrderNo, qryIns, Ordr As String
 
     ''' <summary>
@@ -14,19 +14,19 @@ Partial Public Class ReqAqar
 
     Private Sub BSav_Click(sender As Object, e As EventArgs) Handles BSav.Click
         Try
-            Ordr = "Done"
+            Ordr = "Record(s) Updated"
             ' The picker value is copied into DatTx first because the same text is saved both as
             ' Dat1 through FrmtDat and as Dat2.
-            DatTx.Text = DatDP.Value.ToString(Frmt)
-            If OrderNoTx.Text.Length < 1 Then clsFn.MsgDataReq("برجاء ادخال رقم الطلب", False, False, My.Resources.InfoImg, Color.Blue) : OrderNoTx.Focus() : Exit Sub
-            If NamArTx.Text.Length < 3 Then clsFn.MsgDataReq("برجاء ادخال الاسم", False, False, My.Resources.InfoImg, Color.Blue) : NamArTx.Focus() : Exit Sub
+            DatTx.Text = DatDP.Value.ToString(DateFmt)
+            If OrderNoTx.Text.Length < 1 Then ShowMessage("برجاء ادخال رقم الطلب", False, False, My.Resources.InfoImg, Color.Blue) : OrderNoTx.Focus() : Exit Sub
+            If NamArTx.Text.Length < 3 Then ShowMessage("برجاء ادخال الاسم", False, False, My.Resources.InfoImg, Color.Blue) : NamArTx.Focus() : Exit Sub
             ' The duplicate check runs only when the order number differs from the loaded OrderNo,
             ' so re-saving a record never counts its own row. Duplicates are counted within the
             ' same NtcID.
-            If OrderNoTx.Text <> OrderNo Then
+            If OrderNoTx.Text <> EditOrderNo Then
                 If Qr.IntFn("SELECT COUNT(*) FROM ReqAqar WHERE T1='" & SqlTx(OrderNoTx.Text) &
-                            "' AND NtcID=" & NtcID, False) >= 1 Then
-                    clsFn.MsgDataReq("رقم الطلب مسجل بالفعل", False, False, My.Resources.InfoImg, Color.Blue)
+                            "' AND NtcID=" & WorkYear, False) >= 1 Then
+                    ShowMessage("رقم الطلب مسجل بالفعل", False, False, My.Resources.InfoImg, Color.Blue)
                     Exit Sub
                 End If
             End If
@@ -34,11 +34,11 @@ Partial Public Class ReqAqar
             ' back as MAX(ID) for that NtcID and order number. The UPDATE below fills every other
             ' column. If the insert fails, the Else Exit Sub stops the save, so no UPDATE runs
             ' with ID 0.
-            If clsFn.nV(IDTx.Text, 0) < 1 Then Ordr = Qr.RunDml("INSERT INTO ReqAqar (NtcID,BrnchID,T1) VALUES (" & clsFn.nV(NtcID, 0) & "," & clsFn.nV(BrnchID, 0) & ",'" & SqlTx(OrderNoTx.Text) & "')", False) : If Ordr = "Done" Then IDTx.Text = Qr.IntFn("SELECT MAX(ID) FROM ReqAqar WHERE NtcID=" & NtcID & " AND T1='" & SqlTx(OrderNoTx.Text) & "'", False) Else Exit Sub
-            qryIns = "UPDATE ReqAqar SET NtcID=" & clsFn.nV(NtcID, 0) & ",BrnchID=" & clsFn.nV(BrnchID, 0) & ",T1='" & SqlTx(OrderNoTx.Text) & "',T2='" & SqlTx(NamArTx.Text) & "',N1=" & clsFn.nV(NationCb.SelectedValue, 0) & ",Dat1=" & clsFn.FrmtDat(DatTx.Text, "yyyy/MM/dd") & ",Dat2='" & SqlTx(DatTx.Text) & "',T3='" & SqlTx(MobilTx.Text) & "',T4='" & SqlTx(EmilTx.Text) & "',N2=" & clsFn.nV(CountryCb.SelectedValue, 0) & ",N3=" & clsFn.nV(CityCb.SelectedValue, 0) & ",T5='" & SqlTx(TypTx.Text) & "',T6='" & SqlTx(AqarGhrdTx.Text) & "',T7='" & SqlTx(AqarStatCB.Text) & "',T8='" & SqlTx(WaghhCB.Text) & "',T9=" & clsFn.QtFn(EgarPricTx.Text) & ",N4=" & clsFn.nV(RomAddTx.Value, 0) & ",T16=" & clsFn.QtFn(MesahTx.Text) & ",T17='" & SqlTx(WsfTx.Text) & "' WHERE ID=" & clsFn.nV(IDTx.Text, 0)
+            If ToInt(IDTx.Text, 0) < 1 Then Ordr = Qr.RunDml("INSERT INTO ReqAqar (NtcID,BrnchID,T1) VALUES (" & ToInt(WorkYear, 0) & "," & ToInt(BranchId, 0) & ",'" & SqlTx(OrderNoTx.Text) & "')", False) : If Ordr = "Record(s) Updated" Then IDTx.Text = Qr.IntFn("SELECT MAX(ID) FROM ReqAqar WHERE NtcID=" & WorkYear & " AND T1='" & SqlTx(OrderNoTx.Text) & "'", False) Else Exit Sub
+            qryIns = "UPDATE ReqAqar SET NtcID=" & ToInt(WorkYear, 0) & ",BrnchID=" & ToInt(BranchId, 0) & ",T1='" & SqlTx(OrderNoTx.Text) & "',T2='" & SqlTx(NamArTx.Text) & "',N1=" & ToInt(NationCb.SelectedValue, 0) & ",Dat1=" & FormatDate(DatTx.Text, "yyyy/MM/dd") & ",Dat2='" & SqlTx(DatTx.Text) & "',T3='" & SqlTx(MobilTx.Text) & "',T4='" & SqlTx(EmilTx.Text) & "',N2=" & ToInt(CountryCb.SelectedValue, 0) & ",N3=" & ToInt(CityCb.SelectedValue, 0) & ",T5='" & SqlTx(TypTx.Text) & "',T6='" & SqlTx(AqarGhrdTx.Text) & "',T7='" & SqlTx(AqarStatCB.Text) & "',T8='" & SqlTx(WaghhCB.Text) & "',T9=" & ToDbl(EgarPricTx.Text) & ",N4=" & ToInt(RomAddTx.Value, 0) & ",T16=" & ToDbl(MesahTx.Text) & ",T17='" & SqlTx(WsfTx.Text) & "' WHERE ID=" & ToInt(IDTx.Text, 0)
             Ordr = Qr.RunDml(qryIns, False)
-            If Ordr = "Done" Then
-                tabCtrlUpdt(True, False) : BS.EndEdit()
+            If Ordr = "Record(s) Updated" Then
+                FormOpt(True, False) : ReqAqarInfoBindingSource.EndEdit()
             Else
                 MsgBox(Ordr, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
             End If
@@ -51,7 +51,7 @@ Partial Public Class ReqAqar
         Try
             ' Exit Sub binds to the inner If. A cancelled edit keeps the form open unless no
             ' records are left.
-            If BExt.Text = "إعاده" Then BS.CancelEdit() : tabCtrlUpdt(True, False) : If BS.Count = 0 Then Me.Close() Else Exit Sub
+            If BExt.Text = "إعاده" Then ReqAqarInfoBindingSource.CancelEdit() : FormOpt(True, False) : If ReqAqarInfoBindingSource.Count = 0 Then Me.Close() Else Exit Sub
             Me.Close()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
@@ -60,14 +60,14 @@ Partial Public Class ReqAqar
 
     Private Sub BDelt_Click(sender As Object, e As EventArgs) Handles BDelt.Click
         Try
-            Ordr = "Done"
-            clsFn.MsgDataReq("هل تريد حذف " & NamArTx.Text & " ؟", False, True, My.Resources.DeleteImg, Color.Red)
+            Ordr = "Record(s) Updated"
+            ShowMessage("هل تريد حذف " & NamArTx.Text & " ؟", False, True, My.Resources.DeleteImg, Color.Red)
             If DialogMsg.DialogResult = DialogResult.OK Then
-                Ordr = Qr.RunDml("DELETE FROM ReqAqar WHERE ID=" & clsFn.nV(IDTx.Text, 0), False)
-                If Ordr = "Done" Then
-                    BS.RemoveCurrent()
+                Ordr = Qr.RunDml("DELETE FROM ReqAqar WHERE ID=" & ToInt(IDTx.Text, 0), False)
+                If Ordr = "Record(s) Updated" Then
+                    ReqAqarInfoBindingSource.RemoveCurrent()
                     ' After the last row is deleted, a new blank record starts.
-                    If BS.Count = 0 Then BNew.PerformClick()
+                    If ReqAqarInfoBindingSource.Count = 0 Then BNew.PerformClick()
                 Else
                     MsgBox(Ordr, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
                 End If
@@ -81,7 +81,7 @@ Partial Public Class ReqAqar
         Try
             ' The button caption decides whether to open search or close it. Closing clears the
             ' filter.
-            If BFind.Text = "ماتريكس" Then Panel5.Visible = True : TypFld.SelectedIndex = 1 : SerchTx.Focus() Else SerchTx.Text = "" : Panel5.Visible = False : BS.Filter = ""
+            If BFind.Text = "ماتريكس" Then Panel5.Visible = True : TypFld.SelectedIndex = 1 : SerchTx.Focus() Else SerchTx.Text = "" : Panel5.Visible = False : ReqAqarInfoBindingSource.Filter = ""
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
@@ -90,18 +90,18 @@ Partial Public Class ReqAqar
     Private Sub BPrnt_Click(sender As Object, e As EventArgs) Handles BPrnt.Click
         Try
             Dim Rfr As String = ""
-            ' Limits the report to rows whose Dat1 falls from Now, formatted with Frmt, up to the
-            ' value clsFn.NxtDat returns, within this NtcID. The report file name also ends in
+            ' Limits the report to rows whose Dat1 falls from Now, formatted with DateFmt, up to the
+            ' next day, within this NtcID (WorkYear). The report file name also ends in
             ' NtcID.
-            FrmRepV.DtCmRe.SelectCommand.CommandText = "SELECT * FROM ReqAqar WHERE Dat1>='" & Now.ToString(Frmt) & "' AND Dat1<'" & clsFn.NxtDat(Now, Frmt) & "' AND NtcID=" & NtcID
-            Rfr = "Rpt\RepReqAqar" & NtcID
-            SendToPrintData("0", 0, "", "", Rfr, FrmRepV.AqarDS.ReqAqar, "1174", True, "", Nothing)
+            FrmRepV.ReportTA.SelectCommand.CommandText = "SELECT * FROM ReqAqar WHERE Dat1>='" & Now.ToString(DateFmt) & "' AND Dat1<'" & Now.AddDays(1).ToString(DateFmt) & "' AND NtcID=" & WorkYear
+            Rfr = "Rpt\RepReqAqar" & WorkYear
+            ShowReport("0", 0, "ReqAqar", Rfr, FrmRepV.ReportTA.SelectCommand.CommandText, FrmRepV.AqareDS.ReqAqar, "1174", True, "", Nothing)
         Catch ex As Exception
-            clsFn.EvntLognfo(ex.Message)
+            ShowReportError(ex.Message)
         End Try
     End Sub
 
-    Private Sub ReqAqar_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub ReqAqar_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         On Error Resume Next
         Select Case e.KeyCode
             Case Keys.Enter
@@ -133,11 +133,11 @@ Partial Public Class ReqAqar
         End Select
     End Sub
 
-    Private Sub ReqAqar_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub ReqAqar_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
         Try
             Select Case Me.ActiveControl.Name
-                Case "MobilTx" : clsFn.KyPrsInt(e, "Mob")
-                Case "DatTx", "DatDP" : clsFn.KyPrsInt(e, "Dat")
+                Case "MobilTx" : DigitsOnly(e, "Mob")
+                Case "DatTx", "DatDP" : DigitsOnly(e, "Dat")
             End Select
         Catch ex As Exception
         End Try
@@ -150,11 +150,11 @@ Partial Public Class ReqAqar
             ' form's current position. The city list is then filtered by the chosen country.
             If CountryCb.SelectedValue = -1 Then
                 FrmCt.ShowDialog()
-                AqarDS.Countries.Rows.Clear()
-                CountriesTA.Fill(AqarDS.Countries)
-                CountryCb.SelectedValue = FrmCt.LstBx("ID", FrmCt.BS.Position).Value
+                ZenmeRixDataSet.Countries.Rows.Clear()
+                ZenmeRixDataAdapter.Fill(ZenmeRixDataSet.Countries)
+                CountryCb.SelectedValue = FrmCt.LstBx("ID", FrmCt.FormBS.Position).Value
             End If
-            CitiesBS.Filter = "N4 =" & CountryCb.SelectedValue & ""
+            ReqAqarInfoTableBindingSource.Filter = "N4 =" & CountryCb.SelectedValue & ""
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
@@ -164,7 +164,7 @@ Partial Public Class ReqAqar
         Try
             Dim FrmCt As New Cities
             ' The Cities form is pre-filtered to the current country before it is shown.
-            If CityCb.SelectedValue = -1 Then FrmCt.BS.Filter = "N11=" & CountryCb.SelectedValue : FrmCt.ShowDialog() : AqarDS.Cities.Rows.Clear() : CitiesTA.Fill(AqarDS.Cities) : CityCb.SelectedValue = FrmCt.LstBx("ID", FrmCt.BS.Position).Value
+            If CityCb.SelectedValue = -1 Then FrmCt.FormBS.Filter = "N11=" & CountryCb.SelectedValue : FrmCt.ShowDialog() : ZenmeRixDataSet.Cities.Rows.Clear() : SqlDataAdapter1.Fill(ZenmeRixDataSet.Cities) : CityCb.SelectedValue = FrmCt.LstBx("ID", FrmCt.FormBS.Position).Value
         Catch ex As Exception
         End Try
     End Sub
@@ -172,7 +172,7 @@ Partial Public Class ReqAqar
     Private Sub Panel5_VisibleChanged(sender As Object, e As EventArgs) Handles Panel5.VisibleChanged
         Try
             ' The form grows from 500 to 543 pixels high while the search panel shows.
-            If Panel5.Visible = False Then FRec.Visible = False : BFind.Text = "ماتريكس" : BFind.BackColor = clBk : ClientSize = New System.Drawing.Size(826, 500) Else FRec.Visible = True : BFind.Text = "اخفاء" : BFind.BackColor = VScol : ClientSize = New System.Drawing.Size(826, 543)
+            If Panel5.Visible = False Then FRec.Visible = False : BFind.Text = "ماتريكس" : BFind.BackColor = NavBCol : ClientSize = New System.Drawing.Size(826, 500) Else FRec.Visible = True : BFind.Text = "اخفاء" : BFind.BackColor = WinBCol : ClientSize = New System.Drawing.Size(826, 543)
         Catch ex As Exception
         End Try
     End Sub

@@ -51,7 +51,7 @@ Partial Public Class ReqAqar
         Try
             If IsDBNull(TypFld.Text) Then Exit Sub
             If SerchTx.Text = "" Then
-                CustomersBS.Filter = ""
+                ReqAqarInfoBindingSource.Filter = ""
             End If
             ' Until a field has been picked, mCurrent_Type is Nothing. The filter starts with "
             ' Like", which is invalid, so the Catch clears the filter.
@@ -59,24 +59,24 @@ Partial Public Class ReqAqar
                 ' Code search is always an exact match. Apostrophes are doubled so a quote in the
                 ' input cannot end the filter's string literal. Exit Sub skips the record-count
                 ' label.
-                CustomersBS.Filter = "CustCode = '" & SerchTx.Text.Replace("'", "''") & "'"
+                ReqAqarInfoBindingSource.Filter = "CustCode = '" & SerchTx.Text.Replace("'", "''") & "'"
                 Exit Sub
             Else
                 If TypSerch.Checked = True Then
                     ' When checked, the text may appear anywhere in the field, so "ab" matches
                     ' "xaby". When unchecked, the field must start with the text.
-                    CustomersBS.Filter = mCurrent_Type & " Like '%" & SerchTx.Text.Replace("'", "''") & "%'"
+                    ReqAqarInfoBindingSource.Filter = mCurrent_Type & " Like '%" & SerchTx.Text.Replace("'", "''") & "%'"
                 Else
-                    CustomersBS.Filter = mCurrent_Type & " Like '" & SerchTx.Text.Replace("'", "''") & "%'"
+                    ReqAqarInfoBindingSource.Filter = mCurrent_Type & " Like '" & SerchTx.Text.Replace("'", "''") & "%'"
                 End If
             End If
             If SerchTx.Text = "" Then
                 FRec.Text = ""
             Else
-                FRec.Text = "سجلات تم جلبها " & CustomersBS.Count
+                FRec.Text = "سجلات تم جلبها " & ReqAqarInfoBindingSource.Count
             End If
         Catch ex As Exception
-            CustomersBS.Filter = ""
+            ReqAqarInfoBindingSource.Filter = ""
         End Try
     End Sub
 
@@ -88,9 +88,9 @@ Partial Public Class ReqAqar
             ' cannot be selected.
             If NationCb.SelectedValue = -1 Then
                 CustFrm.ShowDialog()
-                Me.NADataSet.Countries.Rows.Clear()
-                CountriesTA.Fill(NADataSet.Countries)
-                NationCb.SelectedValue = CustFrm.LstBx.Item("CountryID", CustFrm.CustomersBS.Position).Value
+                Me.ZenmeRixDataSet.Countries.Rows.Clear()
+                ZenmeRixDataAdapter.Fill(ZenmeRixDataSet.Countries)
+                NationCb.SelectedValue = CustFrm.LstBx.Item("CountryID", CustFrm.FormBS.Position).Value
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
@@ -157,11 +157,11 @@ Partial Public Class ReqAqar
 
 
     Private Sub NDataBut_Click(sender As Object, e As EventArgs)
-        ShowNatData()
+        NationCb_SelectionChangeCommitted(sender, e)
     End Sub
 
     Private Sub ButDiale1_Click(sender As Object, e As EventArgs) Handles ButDiale1.Click
-        PhoneDialer.Dial(MobilTx.Text, True, "", "")
+        DialNumber.Dial(MobilTx.Text, True, "", "")
     End Sub
 
 
@@ -170,14 +170,14 @@ Partial Public Class ReqAqar
             ' The record count is saved, encoded, under "Printing" before the wait form runs
             ' PrintCustomers, because that call receives no arguments. A count of 0 means all
             ' records.
-            userSitting.WriteString("SETTINGS_KEY_PLACEHOLDER", "Printing", CStr(EncodeValue(CStr(Sall), 0)))
-            Using frm As New WaitForm(AddressOf PrintCustomers)
+            AppIni.WriteString("Printing", "Br", CStr(ToInt(CStr(Sall), 0)))
+            Using frm As New WaitForm(AddressOf ShowHide)
                 frm.ShowDialog(Me)
             End Using
 
             ' This reads back the same "Printing" setting to show it after printing.
-            ViowRowLbl.Text = ReadString("Printing")
-            CustomersBS.MoveLast()
+            ViowRowLbl.Text = PrintValue("Br")
+            ReqAqarInfoBindingSource.MoveLast()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try

@@ -295,7 +295,7 @@ Partial Class ReqAqar
         '
         Me.TolBtn.AddNewItem = Nothing
         Me.TolBtn.AutoSize = False
-        Me.TolBtn.BackColor = ToolsBackColor
+        Me.TolBtn.BackColor = NavBCol
         Me.TolBtn.CountItem = Nothing
         Me.TolBtn.DeleteItem = Nothing
         Me.TolBtn.Dock = System.Windows.Forms.DockStyle.Fill
@@ -318,7 +318,7 @@ Partial Class ReqAqar
         'BNew
         '
         Me.BNew.Enabled = False
-        Me.BNew.ForeColor = ToolsForeColor
+        Me.BNew.ForeColor = NavFCol
         Me.BNew.Image = CType(resources.GetObject("BNew.Image"), System.Drawing.Image)
         Me.BNew.Name = "BNew"
         Me.BNew.RightToLeftAutoMirrorImage = True
@@ -333,7 +333,7 @@ Partial Class ReqAqar
         'BSav
         '
         Me.BSav.Enabled = False
-        Me.BSav.ForeColor = ToolsForeColor
+        Me.BSav.ForeColor = NavFCol
         Me.BSav.Image = CType(resources.GetObject("BSav.Image"), System.Drawing.Image)
         Me.BSav.Name = "BSav"
         Me.BSav.Size = New System.Drawing.Size(82, 48)
@@ -347,7 +347,7 @@ Partial Class ReqAqar
         'BEdt
         '
         Me.BEdt.Enabled = False
-        Me.BEdt.ForeColor = ToolsForeColor
+        Me.BEdt.ForeColor = NavFCol
         Me.BEdt.Image = CType(resources.GetObject("BEdt.Image"), System.Drawing.Image)
         Me.BEdt.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.BEdt.Name = "BEdt"
@@ -362,7 +362,7 @@ Partial Class ReqAqar
         'BDelt
         '
         Me.BDelt.Enabled = False
-        Me.BDelt.ForeColor = ToolsForeColor
+        Me.BDelt.ForeColor = NavFCol
         Me.BDelt.Image = CType(resources.GetObject("BDelt.Image"), System.Drawing.Image)
         Me.BDelt.Name = "BDelt"
         Me.BDelt.RightToLeftAutoMirrorImage = True
@@ -377,7 +377,7 @@ Partial Class ReqAqar
         'BFind
         '
         Me.BFind.Enabled = False
-        Me.BFind.ForeColor = ToolsForeColor
+        Me.BFind.ForeColor = NavFCol
         Me.BFind.Image = CType(resources.GetObject("BFind.Image"), System.Drawing.Image)
         Me.BFind.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.BFind.Name = "BFind"
@@ -392,7 +392,7 @@ Partial Class ReqAqar
         'BPrnt
         '
         Me.BPrnt.Enabled = False
-        Me.BPrnt.ForeColor = ToolsForeColor
+        Me.BPrnt.ForeColor = NavFCol
         Me.BPrnt.Image = CType(resources.GetObject("BPrnt.Image"), System.Drawing.Image)
         Me.BPrnt.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.BPrnt.Name = "BPrnt"
@@ -402,7 +402,7 @@ Partial Class ReqAqar
         'BExt
         '
         Me.BExt.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
-        Me.BExt.ForeColor = ToolsForeColor
+        Me.BExt.ForeColor = NavFCol
         Me.BExt.Image = CType(resources.GetObject("BExt.Image"), System.Drawing.Image)
         Me.BExt.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.BExt.Name = "BExt"
@@ -418,7 +418,7 @@ Partial Class ReqAqar
         'Tnql
         '
         Me.Tnql.AddNewItem = Nothing
-        Me.Tnql.BackColor = ToolsBackColor
+        Me.Tnql.BackColor = NavBCol
         Me.Tnql.BindingSource = Me.ReqAqarInfoBindingSource
         Me.Tnql.CountItem = Me.ToolStripLabel1
         Me.Tnql.CountItemFormat = "مــن"
@@ -453,7 +453,7 @@ Partial Class ReqAqar
         'ToolStripLabel1
         '
         Me.ToolStripLabel1.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ToolStripLabel1.ForeColor = ToolsForeColor
+        Me.ToolStripLabel1.ForeColor = NavFCol
         Me.ToolStripLabel1.Name = "ToolStripLabel1"
         Me.ToolStripLabel1.Size = New System.Drawing.Size(49, 22)
         Me.ToolStripLabel1.Text = "مــن"
@@ -494,10 +494,10 @@ Partial Class ReqAqar
         'ToolStripTextBox1
         '
         Me.ToolStripTextBox1.AccessibleName = "ترقيم السجلات"
-        Me.ToolStripTextBox1.BackColor = ToolsBackColor
+        Me.ToolStripTextBox1.BackColor = NavBCol
         Me.ToolStripTextBox1.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.ToolStripTextBox1.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold)
-        Me.ToolStripTextBox1.ForeColor = ToolsForeColor
+        Me.ToolStripTextBox1.ForeColor = NavFCol
         Me.ToolStripTextBox1.Name = "ToolStripTextBox1"
         Me.ToolStripTextBox1.Size = New System.Drawing.Size(114, 25)
         Me.ToolStripTextBox1.Text = "0"
@@ -529,7 +529,7 @@ Partial Class ReqAqar
         '
         'ToolStripLabel2
         '
-        Me.ToolStripLabel2.ForeColor = ToolsForeColor
+        Me.ToolStripLabel2.ForeColor = NavFCol
         Me.ToolStripLabel2.Name = "ToolStripLabel2"
         Me.ToolStripLabel2.Size = New System.Drawing.Size(84, 22)
         Me.ToolStripLabel2.Text = "عدد السجلات/صفحه"
@@ -538,7 +538,7 @@ Partial Class ReqAqar
         '
         Me.TSDViowRow.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
         Me.TSDViowRow.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TSMAll, Me.TSM1000, Me.TSM500, Me.TSM100, Me.TSM50, Me.TSM25, Me.TSM10, Me.TSM5, Me.TSM1})
-        Me.TSDViowRow.ForeColor = ToolsForeColor
+        Me.TSDViowRow.ForeColor = NavFCol
         Me.TSDViowRow.Image = CType(resources.GetObject("TSDViowRow.Image"), System.Drawing.Image)
         Me.TSDViowRow.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.TSDViowRow.Name = "TSDViowRow"
@@ -602,7 +602,7 @@ Partial Class ReqAqar
         '
         'ViowRowLbl
         '
-        Me.ViowRowLbl.ForeColor = ToolsForeColor
+        Me.ViowRowLbl.ForeColor = NavFCol
         Me.ViowRowLbl.Name = "ViowRowLbl"
         Me.ViowRowLbl.Size = New System.Drawing.Size(16, 22)
         Me.ViowRowLbl.Text = "0"
@@ -620,12 +620,12 @@ Partial Class ReqAqar
         '
         'ReqAqarInfoTableBindingSource
         '
-        Me.ReqAqarInfoTableBindingSource.DataMember = "AqarInfoTable"
+        Me.ReqAqarInfoTableBindingSource.DataMember = "Cities"
         Me.ReqAqarInfoTableBindingSource.DataSource = Me.ZenmeRixDataSet
         '
         'ReqAqarInfoTable1BindingSource
         '
-        Me.ReqAqarInfoTable1BindingSource.DataMember = "NationTable"
+        Me.ReqAqarInfoTable1BindingSource.DataMember = "Countries"
         Me.ReqAqarInfoTable1BindingSource.DataSource = Me.ZenmeRixDataSet
         '
         'SqlDataAdapter1
@@ -653,7 +653,7 @@ Partial Class ReqAqar
         '
         Me.Panel4.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Panel4.BackColor = PanelsBackColor
+        Me.Panel4.BackColor = WinBCol
         Me.Panel4.Controls.Add(Me.Label4)
         Me.Panel4.Location = New System.Drawing.Point(14, 168)
         Me.Panel4.Name = "Panel4"
@@ -786,7 +786,7 @@ Partial Class ReqAqar
         '
         'AqarStatCB
         '
-        Me.AqarStatCB.BackColor = PanelsBackColor
+        Me.AqarStatCB.BackColor = WinBCol
         Me.AqarStatCB.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ReqAqarInfoBindingSource, "aqarstate", True))
         Me.AqarStatCB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.AqarStatCB.FlatStyle = System.Windows.Forms.FlatStyle.Popup
@@ -799,7 +799,7 @@ Partial Class ReqAqar
         '
         'WaghhCB
         '
-        Me.WaghhCB.BackColor = PanelsBackColor
+        Me.WaghhCB.BackColor = WinBCol
         Me.WaghhCB.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ReqAqarInfoBindingSource, "Wagh", True))
         Me.WaghhCB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.WaghhCB.FlatStyle = System.Windows.Forms.FlatStyle.Popup
@@ -834,7 +834,7 @@ Partial Class ReqAqar
         '
         'AqarTypCb
         '
-        Me.AqarTypCb.BackColor = PanelsBackColor
+        Me.AqarTypCb.BackColor = WinBCol
         Me.AqarTypCb.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.AqarTypCb.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.AqarTypCb.FormattingEnabled = True
@@ -856,7 +856,7 @@ Partial Class ReqAqar
         '
         'NationCb
         '
-        Me.NationCb.BackColor = PanelsBackColor
+        Me.NationCb.BackColor = WinBCol
         Me.NationCb.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ReqAqarInfoBindingSource, "Personalityy", True))
         Me.NationCb.DataSource = Me.NationTableBindingSource
         Me.NationCb.DisplayMember = "FrgName"
@@ -871,12 +871,12 @@ Partial Class ReqAqar
         '
         'NationTableBindingSource
         '
-        Me.NationTableBindingSource.DataMember = "NationTable"
+        Me.NationTableBindingSource.DataMember = "Countries"
         Me.NationTableBindingSource.DataSource = Me.ZenmeRixDataSet
         '
         'ButDiale1
         '
-        Me.ButDiale1.BackColor = ToolsBackColor
+        Me.ButDiale1.BackColor = NavBCol
         Me.ButDiale1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.ButDiale1.Font = New System.Drawing.Font("Tahoma", 10.0!, System.Drawing.FontStyle.Bold)
         Me.ButDiale1.Image = Global.ZenmeRix.My.Resources.Resources.clients
@@ -889,7 +889,7 @@ Partial Class ReqAqar
         '
         'Panel3
         '
-        Me.Panel3.BackColor = PanelsBackColor
+        Me.Panel3.BackColor = WinBCol
         Me.Panel3.Controls.Add(Me.Label3)
         Me.Panel3.Location = New System.Drawing.Point(14, 46)
         Me.Panel3.Name = "Panel3"
@@ -909,7 +909,7 @@ Partial Class ReqAqar
         '
         'CityCb
         '
-        Me.CityCb.BackColor = PanelsBackColor
+        Me.CityCb.BackColor = WinBCol
         Me.CityCb.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ReqAqarInfoBindingSource, "CurAddrss", True))
         Me.CityCb.DataSource = Me.ReqAqarInfoTableBindingSource
         Me.CityCb.DisplayMember = "Descs"
@@ -924,7 +924,7 @@ Partial Class ReqAqar
         '
         'CountryCb
         '
-        Me.CountryCb.BackColor = PanelsBackColor
+        Me.CountryCb.BackColor = WinBCol
         Me.CountryCb.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ReqAqarInfoBindingSource, "OwnersInfo", True))
         Me.CountryCb.DataSource = Me.ReqAqarInfoTable1BindingSource
         Me.CountryCb.DisplayMember = "Descs"
@@ -1018,7 +1018,7 @@ Partial Class ReqAqar
         '
         'Panel5
         '
-        Me.Panel5.BackColor = PanelsBackColor
+        Me.Panel5.BackColor = WinBCol
         Me.Panel5.Controls.Add(FrgName3Label)
         Me.Panel5.Controls.Add(Me.TypSerch)
         Me.Panel5.Controls.Add(Me.SerchTx)
@@ -1053,7 +1053,7 @@ Partial Class ReqAqar
         '
         'TypFld
         '
-        Me.TypFld.BackColor = PanelsBackColor
+        Me.TypFld.BackColor = WinBCol
         Me.TypFld.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.TypFld.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.TypFld.FormattingEnabled = True
@@ -1111,6 +1111,7 @@ Partial Class ReqAqar
         Me.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.MaximizeBox = False
         Me.MinimizeBox = False
+        Me.KeyPreview = True
         Me.Name = "ReqAqar"
         Me.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.RightToLeftLayout = True

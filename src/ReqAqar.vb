@@ -6,17 +6,21 @@ Partial Public Class ReqAqar
     Private components As System.ComponentModel.IContainer
 
     Friend WithEvents AqareDS As ZenmeRixDataSet
-    Friend WithEvents FormBS As System.Windows.Forms.BindingSource
-    Friend WithEvents FormTA As System.Data.OleDb.OleDbDataAdapter
-    Friend WithEvents CountriesBS As System.Windows.Forms.BindingSource
-    Friend WithEvents CitiesBS As System.Windows.Forms.BindingSource
-    Friend WithEvents CitiesTA As System.Data.OleDb.OleDbDataAdapter
-    Friend WithEvents OleDbSelectCommand3 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbInsertCommand3 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbUpdateCommand3 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbDeleteCommand3 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents CountriesTA As System.Data.OleDb.OleDbDataAdapter
-    Friend WithEvents NationBS As System.Windows.Forms.BindingSource
+    Friend WithEvents ReqAqarInfoBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents AqarInfoDataAdapter As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents ReqAqarInfoTable1BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ReqAqarInfoTableBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents SqlDataAdapter1 As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents SqlSelectCommand5 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents SqlSelectCommand6 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents SqlInsertCommand5 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents SqlInsertCommand6 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents SqlUpdateCommand5 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents SqlUpdateCommand6 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents SqlDeleteCommand5 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents SqlDeleteCommand6 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents ZenmeRixDataAdapter As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents NationTableBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents TSM25 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TSM10 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TSM5 As System.Windows.Forms.ToolStripMenuItem

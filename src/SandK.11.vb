@@ -60,11 +60,11 @@ Partial Public Class SandK
    FrmRepV.ComTA.SelectCommand.Connection = Conn
    FrmRepV.ComTA.Fill(FrmRepV.AqareDS.Company)
    If AppIni.GetInteger("ReportOpts", "AllRowsInOnePage", 1) = 0 Or ToInt(MalkIDTx.Text, 0) < 1 Then
-    QrSellerName = FrmRepV.HeadrBS.Current("MalkVillage")
-    QrVatNo = FrmRepV.HeadrBS.Current("MalkVillage_id")
-    FrmRepV.HeadrBS.Current("Billid") = FrmRepV.HeadrBS.Current("SndNote")
-    FrmRepV.HeadrBS.Current("SndNote") = FrmRepV.HeadrBS.Current("Bill")
-    FrmRepV.HeadrBS.EndEdit()
+    QrSellerName = FrmRepV.ReportBS.Current("MalkVillage")
+    QrVatNo = FrmRepV.ReportBS.Current("MalkVillage_id")
+    FrmRepV.ReportBS.Current("Billid") = FrmRepV.ReportBS.Current("SndNote")
+    FrmRepV.ReportBS.Current("SndNote") = FrmRepV.ReportBS.Current("Bill")
+    FrmRepV.ReportBS.EndEdit()
 
    End If
 
@@ -72,11 +72,11 @@ Partial Public Class SandK
     Dim m As New InvSaQR
     ' These values are refreshed at the block above only when its condition holds. Otherwise they
     ' keep whatever they held before.
-    FrmRepV.HeadrBS.Current("BillDate") = QrSellerName
-    FrmRepV.HeadrBS.Current("CustomerName") = QrVatNo
+    FrmRepV.ReportBS.Current("BillDate") = QrSellerName
+    FrmRepV.ReportBS.Current("CustomerName") = QrVatNo
     ' Amounts go to the QR code with two decimals, for example 115 becomes "115.00".
-    FrmRepV.HeadrBS.Current("QRCodePic") = m.getQRbyt(QrSellerName, QrVatNo, QrDateTime, SumTotal.ToString("0.00"), SumVat.ToString("0.00"))
-    FrmRepV.HeadrBS.EndEdit()
+    FrmRepV.ReportBS.Current("QRCodePic") = m.getQRbyt(QrSellerName, QrVatNo, QrDateTime, SumTotal.ToString("0.00"), SumVat.ToString("0.00"))
+    FrmRepV.ReportBS.EndEdit()
    End If
    FrmRepV.ReportV.RefreshReport()
    FrmRepV.Show()
@@ -88,7 +88,7 @@ Partial Public Class SandK
 
  Private Sub MyPrint(ByVal copies As Integer)
   Try
-   AppIni.WriteString("ReportOpts", "PrintedCopy_", ToInt(copies, 0))
+   AppIni.WriteString("Printing", "PrintedCopy_", ToInt(copies, 0))
    Using oFrmProg As New WaitForm(AddressOf SndKabdTblAdpFill)
     oFrmProg.ShowDialog(Me)
    End Using

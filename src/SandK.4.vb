@@ -116,7 +116,7 @@ Partial Public Class SandK
         ' The table is cleared first because Fill adds to the rows already there.
         ZenmeRixDataSet.Snd_Kabd.Rows.Clear()
         OleDbDataAdapter1.SelectCommand.Connection = Conn
-        OleDbDataAdapter1.SelectCommand.CommandText = "Select * From dbo.TblKabd AS B
+        OleDbDataAdapter1.SelectCommand.CommandText = "Select " & PrintSelect("PrintedCopy_") & "* From dbo.TblKabd AS B
          Where B.Typ=4 and B." & FldNam("CmpId") & " = " & WorkYear & idsnd & " Order By Id"
         OleDbDataAdapter1.Fill(ZenmeRixDataSet.Snd_Kabd)
     End Sub
@@ -139,7 +139,7 @@ Partial Public Class SandK
             Else
                 Fun_Visble(True)
             End If
-            ViowRowLbl.Text = PrintValue("Id")
+            ViowRowLbl.Text = PrintValue("PrintedCopy_")
             SndKabdTblAdpFill()
             Fun_Enable(True, False)
             If BindingSource1.Count = 0 Then

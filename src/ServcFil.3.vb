@@ -176,9 +176,9 @@ Partial Public Class ServcFil
 #Region " Print "
     Private Sub PrintFrm(ByVal sender As Object, ByVal e As EventArgs) Handles BPrnt.Click
         Try
-            FrmRepV.CompanyAdapter.SelectCommand.CommandText = TextStore.GetText(140308) & Date.Now.ToString(DateFmt) & TextStore.GetText(140366) & ToHijri(Date.Now, DateFmt) & TextStore.GetText(170690) & BranchId
+            FrmRepV.ComTA.SelectCommand.CommandText = TextStore.GetText(140308) & Date.Now.ToString(DateFmt) & TextStore.GetText(140366) & ToHijri(Date.Now, DateFmt) & TextStore.GetText(170690) & BranchId
             Dim Filtr As String = TextStore.GetText(330528) & BranchId
-            ShowReport(TextStore.GetText(331244), CStr(0), TextStore.GetText(2892), TextStore.GetText(331276), Filtr, FrmRepV.ReportDataSet.Servc_Fil, TextStore.GetText(141010), True, "", Nothing)
+            ShowReport(TextStore.GetText(331244), CStr(0), TextStore.GetText(2892), TextStore.GetText(331276), Filtr, FrmRepV.AqareDS.Servc_Fil, TextStore.GetText(141010), True, "", Nothing)
         Catch ex As Exception
             ShowReportError(ex.Message)
         End Try

@@ -25,7 +25,7 @@ Partial Class UsersPro
     Friend WithEvents MovNxt As System.Windows.Forms.ToolStripButton
  
     Friend WithEvents MovLast As System.Windows.Forms.ToolStripButton
-    Friend WithEvents UsersBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents UsersProBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents UserCodTX As System.Windows.Forms.TextBox
 
     Friend WithEvents ZenmeRixDataSet As ZenmeRix.ZenmeRixDataSet
@@ -38,11 +38,11 @@ Partial Class UsersPro
     Friend WithEvents ToolStripTextBox1 As System.Windows.Forms.ToolStripTextBox
  
  
-    Friend WithEvents OleDbCommand1 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbCommand2 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbCommand3 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbCommand4 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents UsersDataAdapter As System.Data.OleDb.OleDbDataAdapter
+    Friend WithEvents SelectCommand4 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents SelectCommand5 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents SelectCommand6 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents SelectCommand7 As System.Data.OleDb.OleDbCommand
+    Friend WithEvents OleDbDataAdapter2 As System.Data.OleDb.OleDbDataAdapter
     Friend WithEvents Tab1 As System.Windows.Forms.TabControl
     Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
     Friend WithEvents TabPage2 As System.Windows.Forms.TabPage

@@ -3,10 +3,13 @@ Imports System.Data.OleDb
 Partial Public Class UsersPro
     Inherits System.Windows.Forms.Form
 
-    Private ReadOnly DataManager As ClssQyery
+    Private ReadOnly DataManager As New ClssQyery
     Private ID As Integer
     Private oldUserNam As String
     Private Permissiones As String
+    ''' <summary>When set, ComunCode is a condition that limits the users and branches listed.</summary>
+    Private Comuity As Boolean
+    Private ComunCode As String = ""
 #Region "Events"
 
     Private Sub CheckChilde(ByVal Phase As TreeNode, ByVal olds As Boolean)
@@ -69,7 +72,7 @@ Partial Public Class UsersPro
                 parent = n.Nodes.Add(Key, Txt)
             End If
             ' Needs ConnSq already open; the load handler opens it just before the first call.
-            Dt = New OleDbCommand(sql, ConnSq)
+            Dt = New OleDbCommand(sql, Conn)
             Dt.Parameters.AddWithValue("@Parent", If(Key, ""))
 
             dr = Dt.ExecuteReader
@@ -145,7 +148,7 @@ Partial Public Class UsersPro
 #End Region
     Private Sub EneblTxt(ByVal Eneabl As Boolean, ByVal Save As Boolean)
         Try
-            If Not Permi.Contains("USERS'LIST") Then
+            If Not SettForm.SignAqar.Contains("USERS'LIST") Then
                 Me.Close()
             End If
 
@@ -153,7 +156,7 @@ Partial Public Class UsersPro
             Import_P.Enabled = Save
             Button2.Enabled = Save
 
-            If Permi.Contains("USERS'EDIT") Then
+            If SettForm.SignAqar.Contains("USERS'EDIT") Then
                 BEdt.Enabled = Eneabl
             End If
             BNew.Enabled = Eneabl
@@ -214,11 +217,11 @@ Partial Public Class UsersPro
             Me.Close()
         End Try
     End Sub
-    Private Sub UsersPro_Load(sender As Object, e As EventArgs)
+    Private Sub UsersPro_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
 
-            Me.DS.User_Pw.Rows.Clear()
-            DA_User_PW.SelectCommand.Connection = ConnSq
+            Me.ZenmeRixDataSet.User_Pw.Rows.Clear()
+            OleDbDataAdapter2.SelectCommand.Connection = Conn
             Dim sql As String
             If Comuity Then
                 sql = "SELECT * FROM [User_PW] where " & ComunCode
@@ -226,21 +229,21 @@ Partial Public Class UsersPro
                 sql = "SELECT * FROM [User_PW] order by [UserName]"
             End If
 
-            DA_User_PW.SelectCommand.CommandText = sql
+            OleDbDataAdapter2.SelectCommand.CommandText = sql
             BEdt.Enabled = False
             EneblTxt(True, False)
             ' Opened only around FillTree; the data adapter's Fill opens and closes a closed
             ' connection by itself.
-            ConnSq.Open()
+            Conn.Open()
             TreViwBrnch.Nodes.Clear()
             FillTree("0000", "FC", Nothing)
-            ConnSq.Close()
+            Conn.Close()
             TreViwSalhiat.Nodes.Item(0).Expand()
             TreViwBrnch.Nodes.Item(0).Expand()
-            DA_User_PW.Fill(DS.User_Pw)
-            PassWrdTX.Text = UnCrypto(PassWrdTX.Text, "")
+            OleDbDataAdapter2.Fill(ZenmeRixDataSet.User_Pw)
+            PassWrdTX.Text = Decrypt(PassWrdTX.Text, "")
             ' With no users at all the form starts a new record straight away.
-            If user_pwBindingSource.Count = 0 Then
+            If UsersProBindingSource.Count = 0 Then
                 BNew.PerformClick()
             End If
         Catch ex As Exception
@@ -251,7 +254,7 @@ Partial Public Class UsersPro
     Private Sub BNew_Click(sender As Object, e As EventArgs) Handles BNew.Click
         Try
 
-            user_pwBindingSource.AddNew()
+            UsersProBindingSource.AddNew()
             EneblTxt(False, True)
 
             Add_New.Text = "ADD NEW"
@@ -268,7 +271,7 @@ Partial Public Class UsersPro
 
     Private Sub BEdt_Click(sender As Object, e As EventArgs) Handles BEdt.Click
         Try
-            ID = ValInt(UserCodTX.Text, 0)
+            ID = ToInt(UserCodTX.Text, 0)
             oldUserNam = UserNamTx.Text
             EneblTxt(False, True)
             Add_New.Text = "EDIT"

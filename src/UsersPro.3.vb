@@ -1,11 +1,13 @@
 Partial Public Class UsersPro
     Inherits System.Windows.Forms.Form
 
-  Private ReadOnly dbMNgr As ClssQyery
+  Private ReadOnly dbMNgr As New ClssQyery
   Private UsrCodOld As Integer
   Private RVPYIDold As String
   Dim DMLQuery As String
   Dim DMLExcut As String
+  ''' <summary>Stricter rules for names and passwords (6 and 8 characters) and searches within the branch.</summary>
+  Private Act_User As Boolean
 
   Private Function SqlTx(ByVal Txt As String) As String
     Return Replace(Txt, "'", "''")
@@ -24,28 +26,28 @@ Partial Public Class UsersPro
         Len1s = 4
         Len2s = 1
       End If
-      If BasRS_T.ValNumic(UserCodTX.Text, 0) = 0 Then
+      If ToInt(UserCodTX.Text, 0) = 0 Then
 
-        BasRS_T.Notification(GetResString.GetResStr(84515), False, False, NoteImagPic(), Color.Blue) '  "لابد من كود المستخدم")
+        ShowMessage(GetResString.GetResStr(84515), False, False, My.Resources.Msg_Info, Color.Blue) '  "لابد من كود المستخدم")
         UserCodTX.Focus()
         Exit Sub
       End If
       If Trim(UserNamTx.Text).Length < Len1s Then
 
-        BasRS_T.Notification("لابد ان يكون اسم المستخدم " & Len1s & " حروف", False, False, NoteImagPic(), Color.Blue) '  "لابد    من اسم المستخدم")
+        ShowMessage("لابد ان يكون اسم المستخدم " & Len1s & " حروف", False, False, My.Resources.Msg_Info, Color.Blue) '  "لابد    من اسم المستخدم")
         UserNamTx.Focus()
         Exit Sub
       End If
       If Trim(PassWrdTX.Text).Length < Len2s Then
 
-        BasRS_T.Notification("كلمة السر لا يمكن أن تقل عن  " & Len2s & " حروف", False, False, NoteImagPic(), Color.Blue) '  "لابد   من تحديد كلمة السر")
+        ShowMessage("كلمة السر لا يمكن أن تقل عن  " & Len2s & " حروف", False, False, My.Resources.Msg_Info, Color.Blue) '  "لابد   من تحديد كلمة السر")
         PassWrdTX.Focus()
         Exit Sub
       End If
-      If BasRS_T.ValNumic(UserCodTX.Text, 0) <> UsrCodOld Then
-        If dbMNgr.IntFn("SELECT 1 FROM Usrs Where UserID = " & BasRS_T.ValNumic(UserCodTX.Text, 0), False) >= 1 Then
+      If ToInt(UserCodTX.Text, 0) <> UsrCodOld Then
+        If dbMNgr.IntFn("SELECT 1 FROM Usrs Where UserID = " & ToInt(UserCodTX.Text, 0), False) >= 1 Then
           '  "كود المستخدم موجود مسبقا")
-          BasRS_T.Notification(GetResString.GetResStr(20457), False, False, NoteImagPic(), Color.Blue)
+          ShowMessage(GetResString.GetResStr(20457), False, False, My.Resources.Msg_Info, Color.Blue)
           UserCodTX.Text = CStr(dbMNgr.IntFn("SELECT MAX(UserCod) FROM Usrs", False) + 1)
         End If
       End If
@@ -53,14 +55,14 @@ Partial Public Class UsersPro
       If Trim(UserNamTx.Text) <> Trim(RVPYIDold) Then
         If dbMNgr.IntFn("SELECT 1 FROM Usrs Where Trim(UsrNam) = '" & SqlTx(Trim(UserNamTx.Text)) & "'", False) >= 1 Then
           '  "اسم المستخدم موجود مسبقا")
-          BasRS_T.Notification(GetResString.GetResStr(20452), False, False, NoteImagPic(), Color.Blue)
+          ShowMessage(GetResString.GetResStr(20452), False, False, My.Resources.Msg_Info, Color.Blue)
 
           Exit Sub
         End If
       End If
       If Trim(GMD5(PassWrdTX.Text, "")) <> Trim(GMD5(PassWrd2TX.Text, "")) Then
         '  "رقم السر لا يتوافق")
-        BasRS_T.Notification(GetResString.GetResStr(20454), False, False, NoteImagPic(), Color.Blue)
+        ShowMessage(GetResString.GetResStr(20454), False, False, My.Resources.Msg_Info, Color.Blue)
         PassWrd2TX.Focus()
         Exit Sub
       End If
@@ -68,8 +70,8 @@ Partial Public Class UsersPro
       'كود الفرع
       BrNchCode = ""
       PermissionTx.Text = ""
-      Brno(PermissionTx, TreViwSalhiat.Nodes, "") 'تكوين قيمة الصلاحيات
-      Brno(PermissionTx, TreViwBrnch.Nodes, "Br") 'تكوين قيمة الفروع
+      GetFolders(PermissionTx, TreViwSalhiat.Nodes, "") 'تكوين قيمة الصلاحيات
+      GetFolders(PermissionTx, TreViwBrnch.Nodes, "Br") 'تكوين قيمة الفروع
       If Act_User Then
         BrNchCode = PassWrdTX.Text
         Dim TxTyer As String = Replace(PermissionTx.Text, " , ", "")
@@ -77,28 +79,28 @@ Partial Public Class UsersPro
         TxTyer = Replace(TxTyer, " ", "") : TxTyer = Replace(TxTyer, "", "")
         PermissionTx.Text = TxTyer
       End If
-      If BasRS_T.ValNumic(UserIDTx.Text, 0) < 1 Then 'ترقيم تلقائي
-        DMLExcut = dbMNgr.RunDml("INSERT INTO Usrs(InvTemp_Sh,UserCod,UsrNam) Values(" & SelctedBrnch & "," & BasRS_T.ValNumic(UserCodTX.Text, 0) & ",'" & SqlTx(UserNamTx.Text) & "')", False)
-        If DMLExcut <> " " Then
+      If ToInt(UserIDTx.Text, 0) < 1 Then 'ترقيم تلقائي
+        DMLExcut = dbMNgr.RunDml("INSERT INTO Usrs(InvTemp_Sh,UserCod,UsrNam) Values(" & BranchId & "," & ToInt(UserCodTX.Text, 0) & ",'" & SqlTx(UserNamTx.Text) & "')", False)
+        If DMLExcut <> "Record(s) Updated" Then
           Exit Sub
         Else
-          UserIDTx.Text = dbMNgr.IntFn("Select Max(UserID) from Usrs				Where InvTemp_Sh = " & SelctedBrnch & " AND UsrNam = '" & SqlTx(UserNamTx.Text) & "'", False)
+          UserIDTx.Text = dbMNgr.IntFn("Select Max(UserID) from Usrs				Where InvTemp_Sh = " & BranchId & " AND UsrNam = '" & SqlTx(UserNamTx.Text) & "'", False)
         End If
       End If
-      DMLQuery = "Update Usrs Set InvTemp_Sh = " & SelctedBrnch & ", UserCod = " & BasRS_T.ValNumic(UserCodTX.Text, 0) & ", UsrNam = N'" & SqlTx(UserNamTx.Text) & _
+      DMLQuery = "Update Usrs Set InvTemp_Sh = " & BranchId & ", UserCod = " & ToInt(UserCodTX.Text, 0) & ", UsrNam = N'" & SqlTx(UserNamTx.Text) & _
       "', Passw = '" & GMD5(PassWrdTX.Text, "") & "', BrNchCode = '" & SqlTx(BrNchCode) & _
       "', PersonNam = N'" & SqlTx(PersonNamATX.Text) & "', PermissionTx = N'" & SqlTx(PermissionTx.Text) & _
-      "', NoActive = " & BasRS_T.ValChkBox(NoActiveCB.Checked) & _
+      "', NoActive = " & BoolToInt(NoActiveCB.Checked) & _
       ", Moble = '" & SqlTx(MobilTx.Text) & "', Email = '" & SqlTx(EmilTx.Text) & "', Notes = N'" & SqlTx(NotsTx.Text) & _
-      "' Where UserID = " & BasRS_T.ValNumic(UserIDTx.Text, 0)
+      "' Where UserID = " & ToInt(UserIDTx.Text, 0)
       DMLQuery += " Insert Into ActionsMv(InvTemp_Sh,BRSlctd,UserID,ActDate,FrmNam," & _
-      "DataTxt,DoName) values (" & SelctedBrnch & "," & Usr_ID & "," & BasRS_T.ValNumic(UserIDTx.Text, 0) & _
+      "DataTxt,DoName) values (" & BranchId & "," & DataModule.LoginUserNo & "," & ToInt(UserIDTx.Text, 0) & _
       ",'" & Now & "','" & Me.Text & "','" & SqlTx(UserCodTX.Text) & ", " & SqlTx(UserNamTx.Text) & ", " & SqlTx(PersonNamATX.Text) & ", " & SqlTx(MobilTx.Text) & _
       ", " & SqlTx(EmilTx.Text) & "','" & Add_New.Text & "')"
       DMLExcut = dbMNgr.RunDml(DMLQuery, False)
-      If DMLExcut = " " Then
+      If DMLExcut = "Record(s) Updated" Then
 
-        If CDbl(UserIDTx.Text) = Usr_ID Then
+        If CDbl(UserIDTx.Text) = DataModule.LoginUserNo Then
           If Trim(PersonNamATX.Text).Length < 3 Then
             MainAqar.UsrNamTx.Text = UserNamTx.Text
           Else
@@ -107,11 +109,11 @@ Partial Public Class UsersPro
         End If
 
 
-        If Usr_ID = CDbl(UserIDTx.Text) Then
-          Brocher = PermissionTx.Text
+        If DataModule.LoginUserNo = CDbl(UserIDTx.Text) Then
+          SettForm.SignAqar = PermissionTx.Text
         End If
-        Movement(True, False)
-        EdtItm.EndEdit()
+        EneblTxt(True, False)
+        UsersProBindingSource.EndEdit()
       Else
         MsgBox(DMLExcut, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text)
       End If
@@ -124,9 +126,9 @@ Partial Public Class UsersPro
     Try
       If BExt.Text = GetResString.GetResStr(14655) Then
         'ها هي دائرة الإلغاء -  تم الضغط على زر إلغاء التعديل وليس ZzExitDt 
-        EdtItm.CancelEdit() 'هنا ينفذ حدث الإلغاء
-        Movement(True, False)
-        If EdtItm.Count = 0 Then
+        UsersProBindingSource.CancelEdit() 'هنا ينفذ حدث الإلغاء
+        EneblTxt(True, False)
+        If UsersProBindingSource.Count = 0 Then
           Me.Close()
         End If
       Else
@@ -140,22 +142,22 @@ Partial Public Class UsersPro
   Private Sub SubDeltClick(ByVal e As Object, ByVal n As EventArgs) Handles BDelt.Click
     Try
       DMLExcut = " "
-      If CDbl(UserIDTx.Text) = Usr_ID Then
-        BasRS_T.Notification(GetResString.GetResStr(80824), False, False, NoteImagPic(), Color.Blue) '  "لا يمكن حذفا المستخدم الحالي")
+      If CDbl(UserIDTx.Text) = DataModule.LoginUserNo Then
+        ShowMessage(GetResString.GetResStr(80824), False, False, My.Resources.Msg_Info, Color.Blue) '  "لا يمكن حذفا المستخدم الحالي")
         UserCodTX.Focus()
         Exit Sub
       End If
-      BasRS_T.Notification(GetResString.GetResStr(35281), False, True, HldNoteImagPic(), Color.Red)
+      ShowMessage(GetResString.GetResStr(35281), False, True, My.Resources.Msg_Err, Color.Red)
       If DialogMsg.DialogResult = Windows.Forms.DialogResult.OK Then
-        DMLQuery = "Delete from Usrs Where UserID = " & BasRS_T.ValNumic(UserIDTx.Text, 0)
+        DMLQuery = "Delete from Usrs Where UserID = " & ToInt(UserIDTx.Text, 0)
         DMLQuery += " Insert Into ActionsMv(InvTemp_Sh,BRSlctd,UserID,ActDate,FrmNam," & _
-                      "DataTxt,DoName) values (" & SelctedBrnch & "," & Usr_ID & "," & BasRS_T.ValNumic(UserIDTx.Text, 0) & _
+                      "DataTxt,DoName) values (" & BranchId & "," & DataModule.LoginUserNo & "," & ToInt(UserIDTx.Text, 0) & _
                       ",'" & Now & "','" & Me.Text & "','" & SqlTx(UserCodTX.Text) & ", " & SqlTx(UserNamTx.Text) & ", " & SqlTx(PersonNamATX.Text) & ", " & SqlTx(MobilTx.Text) & _
                       ", " & SqlTx(EmilTx.Text) & "','" & Add_New.Text & "')"
         DMLExcut = dbMNgr.RunDml(DMLQuery, False)
-        If DMLExcut = " " Then
-          EdtItm.RemoveCurrent()
-          If EdtItm.Count = 0 Then
+        If DMLExcut = "Record(s) Updated" Then
+          UsersProBindingSource.RemoveCurrent()
+          If UsersProBindingSource.Count = 0 Then
             BNew.PerformClick()
           End If
         Else
@@ -171,22 +173,22 @@ Partial Public Class UsersPro
     Try
       Dim FindItems As String
       If Act_User Then
-        FindItems = "where InvTemp_Sh = " & SelctedBrnch
+        FindItems = "where InvTemp_Sh = " & BranchId
       Else
         FindItems = ""
       End If
-      GetWindow(FindItems, "UsRs", "UsRsID")
+      ShowBrowse(FindItems, "UsRs", "UsRsID")
       If CustBros.DialogResult = Windows.Forms.DialogResult.OK Then
         Dim RecNo As Integer
-        RecNo = EdtItm.Find("UserID", FindRetVal)
-        EdtItm.Position = RecNo
+        RecNo = UsersProBindingSource.Find("UserID", SelectedCustId)
+        UsersProBindingSource.Position = RecNo
       End If
     Catch ex As Exception
       MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text) 'تنبيه لوقوع خطأ
       Exit Sub
     End Try
   End Sub
-  Private Sub generalKeyDown(ByVal e As Object, ByVal n As KeyEventArgs)
+  Private Sub generalKeyDown(ByVal e As Object, ByVal n As KeyEventArgs) Handles Me.KeyDown
     On Error Resume Next
     Select Case n.KeyCode
       Case Keys.Enter
@@ -207,18 +209,18 @@ Partial Public Class UsersPro
         MovFrst.PerformClick()
     End Select
   End Sub
-  Private Sub generalKeyPress(ByVal e As Object, ByVal n As KeyPressEventArgs)
+  Private Sub generalKeyPress(ByVal e As Object, ByVal n As KeyPressEventArgs) Handles Me.KeyPress
     On Error Resume Next
     Select Case (Me.ActiveControl.Name)
-      Case "RichBuscTX" : FildDo(n)
-      Case "TreViwSalhiat", "TreViwBrnch" : FildDo(n)
-      Case Else : FildDo(n, "#")
+      Case "RichBuscTX" : DigitsOnly(n)
+      Case "TreViwSalhiat", "TreViwBrnch" : DigitsOnly(n)
+      Case Else : DigitsOnly(n, "#")
     End Select
   End Sub
   Private Sub TreViwSalhiatAfterCheck(ByVal e As Object, ByVal n As System.Windows.Forms.TreeViewEventArgs) Handles TreViwSalhiat.AfterCheck
     Try
       Dim NoChked As Boolean
-      If n.Action <> TreeViewAction.Unknown Then UncheckTest(n.Node, n.Node.Checked)
+      If n.Action <> TreeViewAction.Unknown Then CheckChilde(n.Node, n.Node.Checked)
       NoChked = False
       If n.Node.Parent IsNot Nothing Then
         For Each Deta As TreeNode In n.Node.Parent.Nodes

@@ -2,6 +2,17 @@ Partial Public Class UsersPro
     Inherits System.Windows.Forms.Form
 
     Private pwid As String
+    ''' <summary>The User_Pw columns the code reads by name.</summary>
+    Private Enum HeadColum
+        UserIDPK
+        UserRU
+        UserIDdefaltSystem
+    End Enum
+    ''' <summary>The list Import_P opens: the user's own list for an administrator, else the main one.</summary>
+    Private Admin As Boolean
+    Private PatheMainUser As String = ""
+    Private UNumber As String = ""
+    Private PatheMainPic As String = ""
 
     Private Sub TreViwSalhiat_AfterExpand(sender As Object, e As TreeViewEventArgs) Handles TreViwSalhiat.AfterExpand
         Try
@@ -23,7 +34,7 @@ Partial Public Class UsersPro
             ' Only user clicks cascade to children. Programmatic check changes raise this event
             ' with Action Unknown, so they do not push the state back down.
             If e.Action <> TreeViewAction.Unknown Then
-                CheckAllChildNodes(e.Node, e.Node.Checked)
+                CheckChilde(e.Node, e.Node.Checked)
             End If
 
             ''Check ParentNode When All its ChildNodes is Checked
@@ -49,14 +60,14 @@ Partial Public Class UsersPro
 
     Private Sub UserIDTx_TextChanged(sender As Object, e As EventArgs) Handles UserIDTx.TextChanged
         Try
-            Dim UserPwRow As DataRow = Me.GetDBCon().User_Pw.Rows.Find(S(UserIDTx.Text, 0))
+            Dim UserPwRow As DataRow = Me.ZenmeRixDataSet.User_Pw.Rows.Find(ToInt(UserIDTx.Text, 0))
             ' No matching row leaves the trees, the delete button and the password unchanged.
             If UserPwRow IsNot Nothing Then
                 pwid = UserPwRow.Item(HeadColum.UserIDPK.ToString).ToString
-                LoadUserPermissions(TreViwSalhiat.Nodes)
-                LoadUserBranches(TreViwBrnch.Nodes)
+                CheckChildeTwo(TreViwSalhiat.Nodes)
+                CheckChildeThree(TreViwBrnch.Nodes)
                 '*حذف یوزر اضافه شده که دیفالت و نابلا لاگین
-                If Trim(UserPwRow.Item(HeadColum.UserRU.ToString).ToString) = "fa" And S(UserPwRow.Item(HeadColum.UserIDdefaltSystem.ToString).ToString, 0) = 1 And BSav.Enabled = False Then
+                If Trim(UserPwRow.Item(HeadColum.UserRU.ToString).ToString) = "fa" And ToInt(UserPwRow.Item(HeadColum.UserIDdefaltSystem.ToString).ToString, 0) = 1 And BSav.Enabled = False Then
                     ' The default system account cannot be deleted while a saved record is shown.
                     BDelt.Enabled = False
                 Else
@@ -66,7 +77,7 @@ Partial Public Class UsersPro
                 ' BSav disabled means a saved record is shown. The box then holds the stored
                 ' value, which is shown decrypted and copied into the confirm box so both match.
                 If BSav.Enabled = False Then
-                    PassWrdTX.Text = Dec(PassWrdTX.Text, "")
+                    PassWrdTX.Text = Decrypt(PassWrdTX.Text, "")
                     PassWrd2TX.Text = PassWrdTX.Text
                 End If
             End If
@@ -106,16 +117,16 @@ Partial Public Class UsersPro
                 _PatheMain = PatheMainPic
             End If
 
-            InsPic(_PatheMain, "400", "Select Picture User")
+            ShowBrowse(_PatheMain, "400", "Select Picture User")
             ' The trees reload only when the picture dialog is confirmed.
             If CustBros.DialogResult = Windows.Forms.DialogResult.OK Then
-                Dim UserPwRow As DataRow = Me.GetDBCon().User_Pw.Rows.Find(UserIDP0K)
+                Dim UserPwRow As DataRow = Me.ZenmeRixDataSet.User_Pw.Rows.Find(SelectedCustId)
                 If UserPwRow IsNot Nothing Then
                     pwid = UserPwRow.Item(HeadColum.UserIDPK.ToString).ToString
 
                 End If
-                LoadUserPermissions(TreViwSalhiat.Nodes)
-                LoadUserBranches(TreViwBrnch.Nodes)
+                CheckChildeTwo(TreViwSalhiat.Nodes)
+                CheckChildeThree(TreViwBrnch.Nodes)
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)

@@ -61,7 +61,7 @@ Public Class WizrdCretDB
             AppIni.WriteString(UtilityForms.core_url, UtilityForms.athr, Encrypt(UtilityForms.Master_ConAsn_Str, ""))
             AppIni.WriteString(UtilityForms.core_url, UtilityForms.auth, AuthsComb)
             AppIni.WriteBoolean(UtilityForms.core_url, UtilityForms.upatch, False)
-            Save_Start_Db(AuthsComb)
+            If AuthsComb <> "" Then Save_Start_Db(AuthsComb)
             ' Set only after every registry write succeeds. Timer1_Tick treats it as the success
             ' flag.
             Qry_Rsul = True
@@ -161,7 +161,7 @@ Public Class WizrdCretDB
                 End If
                 SqlScalar("select TOP 1 name  from [sys].[databases] where name like '%%' ORDER BY (name) ")
                 If ScalarResult <> "" Then StrName = Replace(ScalarResult, "[", "") + Replace(DbNamCom, "'", "''")
-                Restor_Qry = "Restore Database [] From  Disk='Dev-obp.win_" + My.Application.Info.DirectoryPath + "\.bak' WITH  REPLACE"
+                Restor_Qry = "Restore Database [" + Replace(DbNamCom, "]", "]]") + "] From  Disk='" + My.Application.Info.DirectoryPath + "\DataBase.bak' WITH  REPLACE"
                 Restor_Qry = Restor_Qry + ", MOVE N'" + Replace(DbNamCom, "'", "''") + "' TO N'Dev-obp.win_" + My.Application.Info.DirectoryPath + "\" + StrName + ".MDF', MOVE N'" + StrName + "_Log'  TO  N'Dev-obp.win_\_Log.LDF'"
                 SqlExecute(Restor_Qry)
             End If
@@ -504,13 +504,13 @@ Public Class WizrdCretDB
                 ShowMessage("يجب تفعيل اضافه الاتصال اليدوى ", False, False, My.Resources.Msg_Info, Color.Blue)
                 Exit Sub
             Else
-                ' WaitForm runs Dasta_Open. ResltStrg_Qur must equal "Done" for the success
+                ' WaitForm runs Dasta_Open. ResltStrg_Qur must equal "Record(s) Updated" for the success
                 ' branch.
                 Using pallwain = New WaitForm(AddressOf Dasta_Open)
                     pallwain.ShowDialog(Me)
                 End Using
 
-                If ResltStrg_Qur <> "Done" Then
+                If ResltStrg_Qur <> "Record(s) Updated" Then
                     MsgBox(ResltStrg_Qur, MsgBoxStyle.Information Or MsgBoxStyle.MsgBoxRight, MainAqar.Text)
                 Else
                     ' On success, upatch is set to True, and the last server and auth values are

@@ -116,11 +116,11 @@ Partial Class WizrdEmail
         'ButNext
         '
         Me.ButNext.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.ButNext.BackColor = myClr
+        Me.ButNext.BackColor = NavBCol
         Me.ButNext.Enabled = False
         Me.ButNext.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.ButNext.Font = New System.Drawing.Font("Calibri", 12.0!)
-        Me.ButNext.ForeColor = myCaptClr
+        Me.ButNext.ForeColor = NavFCol
         Me.ButNext.Location = New System.Drawing.Point(222, 3)
         Me.ButNext.Name = "ButNext"
         Me.ButNext.Size = New System.Drawing.Size(211, 31)
@@ -131,10 +131,10 @@ Partial Class WizrdEmail
         'But_delt
         '
         Me.But_delt.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.But_delt.BackColor = myClr
+        Me.But_delt.BackColor = NavBCol
         Me.But_delt.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.But_delt.Font = New System.Drawing.Font("Calibri", 12.0!)
-        Me.But_delt.ForeColor = myCaptClr
+        Me.But_delt.ForeColor = NavFCol
         Me.But_delt.Location = New System.Drawing.Point(77, 3)
         Me.But_delt.Name = "But_delt"
         Me.But_delt.Size = New System.Drawing.Size(139, 31)
@@ -145,11 +145,11 @@ Partial Class WizrdEmail
         'Cancel_But
         '
         Me.Cancel_But.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.Cancel_But.BackColor = myClr
+        Me.Cancel_But.BackColor = NavBCol
         Me.Cancel_But.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.Cancel_But.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Cancel_But.Font = New System.Drawing.Font("Calibri", 12.0!)
-        Me.Cancel_But.ForeColor = myCaptClr
+        Me.Cancel_But.ForeColor = NavFCol
         Me.Cancel_But.Location = New System.Drawing.Point(3, 3)
         Me.Cancel_But.Name = "Cancel_But"
         Me.Cancel_But.Size = New System.Drawing.Size(68, 31)
@@ -174,11 +174,11 @@ Partial Class WizrdEmail
         '
         'Label3
         '
-        Me.Label3.BackColor = myClr
+        Me.Label3.BackColor = NavBCol
         Me.Label3.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Label3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Label3.Font = New System.Drawing.Font("Calibri", 14.0!)
-        Me.Label3.ForeColor = myCaptClr
+        Me.Label3.ForeColor = NavFCol
         Me.Label3.Location = New System.Drawing.Point(3, 0)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(439, 50)
@@ -351,7 +351,7 @@ Partial Class WizrdEmail
         'cboPortName
         '
         Me.cboPortName.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.cboPortName.BackColor = myBackBK
+        Me.cboPortName.BackColor = WinBCol
         Me.cboPortName.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0!, System.Drawing.FontStyle.Bold)
         Me.cboPortName.ForeColor = System.Drawing.Color.Black
         Me.cboPortName.FormattingEnabled = True
@@ -401,7 +401,7 @@ Partial Class WizrdEmail
         'EMailFrom
         '
         Me.EMailFrom.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.EMailFrom.BackColor = myBackBK
+        Me.EMailFrom.BackColor = WinBCol
         Me.EMailFrom.Location = New System.Drawing.Point(53, 206)
         Me.EMailFrom.MaxLength = 100
         Me.EMailFrom.Name = "EMailFrom"
@@ -546,9 +546,9 @@ Partial Class WizrdEmail
         'Butcopy
         '
         Me.Butcopy.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.Butcopy.BackColor = myClr
+        Me.Butcopy.BackColor = NavBCol
         Me.Butcopy.Font = New System.Drawing.Font("Calibri", 12.0!)
-        Me.Butcopy.ForeColor = myCaptClr
+        Me.Butcopy.ForeColor = NavFCol
         Me.Butcopy.Location = New System.Drawing.Point(8, 192)
         Me.Butcopy.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Butcopy.Name = "Butcopy"
@@ -589,9 +589,9 @@ Partial Class WizrdEmail
         'Butsav
         '
         Me.Butsav.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.Butsav.BackColor = myClr
+        Me.Butsav.BackColor = NavBCol
         Me.Butsav.Font = New System.Drawing.Font("Calibri", 12.0!)
-        Me.Butsav.ForeColor = myCaptClr
+        Me.Butsav.ForeColor = NavFCol
         Me.Butsav.Location = New System.Drawing.Point(357, 325)
         Me.Butsav.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Butsav.Name = "Butsav"
@@ -602,7 +602,7 @@ Partial Class WizrdEmail
         '
         'EmilContinDof
         '
-        Me.EmilContinDof.BackColor = myBackBK
+        Me.EmilContinDof.BackColor = WinBCol
         Me.EmilContinDof.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!)
         Me.EmilContinDof.Location = New System.Drawing.Point(154, 59)
         Me.EmilContinDof.MaxLength = 2048
@@ -695,9 +695,9 @@ Partial Class WizrdEmail
         'ButcopyAkd
         '
         Me.ButcopyAkd.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.ButcopyAkd.BackColor = myClr
+        Me.ButcopyAkd.BackColor = NavBCol
         Me.ButcopyAkd.Font = New System.Drawing.Font("Calibri", 12.0!)
-        Me.ButcopyAkd.ForeColor = myCaptClr
+        Me.ButcopyAkd.ForeColor = NavFCol
         Me.ButcopyAkd.Location = New System.Drawing.Point(6, 190)
         Me.ButcopyAkd.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.ButcopyAkd.Name = "ButcopyAkd"
@@ -738,9 +738,9 @@ Partial Class WizrdEmail
         'ButsavAkd
         '
         Me.ButsavAkd.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.ButsavAkd.BackColor = myClr
+        Me.ButsavAkd.BackColor = NavBCol
         Me.ButsavAkd.Font = New System.Drawing.Font("Calibri", 12.0!)
-        Me.ButsavAkd.ForeColor = myCaptClr
+        Me.ButsavAkd.ForeColor = NavFCol
         Me.ButsavAkd.Location = New System.Drawing.Point(355, 325)
         Me.ButsavAkd.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.ButsavAkd.Name = "ButsavAkd"
@@ -751,7 +751,7 @@ Partial Class WizrdEmail
         '
         'EmilContinAkd
         '
-        Me.EmilContinAkd.BackColor = myBackBK
+        Me.EmilContinAkd.BackColor = WinBCol
         Me.EmilContinAkd.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!)
         Me.EmilContinAkd.Location = New System.Drawing.Point(152, 65)
         Me.EmilContinAkd.MaxLength = 2048

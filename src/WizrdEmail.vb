@@ -9,15 +9,15 @@ Public Class WizrdEmail
 
     Private Sub SetEmailInfo()
         Try
-            ServerPath.WriteString("ÇáÈÑíÏ ÇáÅáßÊÑæäí", "ÇÓã ÇáãÑÓá", myUserName)
-            ServerPath.WriteString("ÇáÈÑíÏ ÇáÅáßÊÑæäí", "EMailFrom", myFromAddress)
-            ' The password is written through myEncDcrString and read back through myDcrEncString
+            AppIni.WriteString("GMailSet", "AccName", myUserName)
+            AppIni.WriteString("GMailSet", "Account", myFromAddress)
+            ' The password is written through Encrypt and read back through Decrypt
             ' in Load, so the two must stay paired.
-            ServerPath.WriteString("ÇáÈÑíÏ ÇáÅáßÊÑæäí", "EmailPass", myEncDcrString(myPassword, ""))
-            ServerPath.WriteString("ÇáÈÑíÏ ÇáÅáßÊÑæäí", "cboPortName", Me.cboPortName.Text)
-            ServerPath.WriteString("ÇáÈÑíÏ ÇáÅáßÊÑæäí", "ProtocolSTMP", myServer)
-            ServerPath.WriteString("ÇáÈÑíÏ ÇáÅáßÊÑæäí", "SMTPPortTx", CStr(myport))
-            ServerPath.WriteBoolean("ÇáÈÑíÏ ÇáÅáßÊÑæäí", "SSLChekd", Me.SSLChekd.Checked)
+            AppIni.WriteString("GMailSet", "Pas", Encrypt(myPassword, ""))
+            AppIni.WriteString("GMailSet", "cboPortName", Me.cboPortName.Text)
+            AppIni.WriteString("GMailSet", "smtp", myServer)
+            AppIni.WriteString("GMailSet", "smtpport", CStr(myport))
+            AppIni.WriteBoolean("GMailSet", "SSLChekd", Me.SSLChekd.Checked)
 
         Catch ex As Exception
             MsgBox(ex.Message, vbOKOnly + MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
@@ -101,9 +101,9 @@ Public Class WizrdEmail
             myFromAddress = Trim(Me.EMailFrom.Text)
             myPassword = Trim(EmailPass.Text)
             myServer = Trim(ProtocolSTMP.Text)
-            ' CInt throws if GetDigits returns text that is not a number. Only
+            ' CInt throws if ExtractDigits returns text that is not a number. Only
             ' ThreadStateException is caught below, so that error is not handled in this method.
-            myport = CInt(GetDigits(SMTPPortTx.Text))
+            myport = CInt(ExtractDigits(SMTPPortTx.Text))
 
             Using frmWait As New WaitForm(AddressOf sendEml)
                 frmWait.ShowDialog(Me)
@@ -120,11 +120,11 @@ Public Class WizrdEmail
                 ' Index 1 is TabPage2 only while both template pages are present in this order.
                 ' TCopy_Click relies on the same indexes.
                 Me.tabSMSapplication.SelectedIndex = 1
-                ShowNotice("ÊãÊ ÚãáíÉ ÇáÅÑÓÇá ÈäÌÇÍ", False, False, BackFHTh, Color.Green)
+                ShowMessage("ÊãÊ ÚãáíÉ ÇáÅÑÓÇá ÈäÌÇÍ", False, False, My.Resources.MsgInfo, Color.Green)
 
             Else
 
-                ShowNotice("ÞÇä ÈÍÇæáÉ ÇáÅÑÓÇá ÈÑÌÇÁ ÇáÊÃßÏ áã íÊã ÇáÅÑÓÇá ÈäÌÇÍ", False, False, ErrFHTh, Color.Red)
+                ShowMessage("ÞÇä ÈÍÇæáÉ ÇáÅÑÓÇá ÈÑÌÇÁ ÇáÊÃßÏ áã íÊã ÇáÅÑÓÇá ÈäÌÇÍ", False, False, My.Resources.MsgError, Color.Red)
 
             End If
         Catch ex As System.Threading.ThreadStateException
@@ -134,30 +134,30 @@ Public Class WizrdEmail
     End Sub
     Private Sub WizrdEmail_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
-            Me.TextName.Text = ServerPath.GetString("ÇáÈÑíÏ ÇáÅáßÊÑæäí", "ÇÓã ÇáãÑÓá", "")
-            Me.EMailFrom.Text = ServerPath.GetString("ÇáÈÑíÏ ÇáÅáßÊÑæäí", "EMailFrom", "")
-            Me.EmailPass.Text = myDcrEncString(ServerPath.GetString("ÇáÈÑíÏ ÇáÅáßÊÑæäí", "EmailPass", ""), "")
+            Me.TextName.Text = AppIni.GetString("GMailSet", "AccName", "")
+            Me.EMailFrom.Text = AppIni.GetString("GMailSet", "Account", "")
+            Me.EmailPass.Text = Decrypt(AppIni.GetString("GMailSet", "Pas", ""), "")
             ' Setting this text can raise SelectedIndexChanged, which overwrites the server and
             ' port. Those two are loaded afterwards, so the stored values win. Keep this order.
-            Me.cboPortName.Text = ServerPath.GetString("ÇáÈÑíÏ ÇáÅáßÊÑæäí", "cboPortName", "Hotmail.com")
-            Me.ProtocolSTMP.Text = ServerPath.GetString("ÇáÈÑíÏ ÇáÅáßÊÑæäí", "ProtocolSTMP", "smtp.gmail.com")
-            Me.SMTPPortTx.Text = ServerPath.GetString("ÇáÈÑíÏ ÇáÅáßÊÑæäí", "SMTPPortTx", "587")
+            Me.cboPortName.Text = AppIni.GetString("GMailSet", "cboPortName", "Hotmail.com")
+            Me.ProtocolSTMP.Text = AppIni.GetString("GMailSet", "smtp", "smtp.gmail.com")
+            Me.SMTPPortTx.Text = AppIni.GetString("GMailSet", "smtpport", "587")
             ' The flag is read back as an integer, where any nonzero value means checked. A
             ' missing key leaves SSL checked.
-            Me.SSLChekd.Checked = ServerPath.GetInteger("ÇáÈÑíÏ ÇáÅáßÊÑæäí", "SSLChekd", 1) <> 0
+            Me.SSLChekd.Checked = AppIni.GetInteger("GMailSet", "SSLChekd", 1) <> 0
 
-            Me.EmilSubDof.Text = ServerPath.GetString("ÑÓÇáÉ ãÛáÞÉ ááÇÏÎÇá", "EmilSubDof", "")
-            Me.EmilContinDof.Text = ServerPath.GetString("ÑÓÇáÉ ãÛáÞÉ ááÇÏÎÇá", "EmilContinDof", "")
-            Me.EmilEndDof.Text = ServerPath.GetString("ÑÓÇáÉ ãÛáÞÉ ááÇÏÎÇá", "EmilEndDof", "")
-            Me.EmilMalkDof.Checked = ServerPath.GetInteger("ÑÓÇáÉ ãÛáÞÉ ááÇÏÎÇá", "EmilMalkDof", 1) <> 0
-            Me.EmilLangDof.Checked = ServerPath.GetInteger("ÑÓÇáÉ ãÛáÞÉ ááÇÏÎÇá", "EmilLangDof", 0) <> 0
+            Me.EmilSubDof.Text = AppIni.GetString("ÑÓÇáÉ ãÛáÞÉ ááÇÏÎÇá", "EmilSubDof", "")
+            Me.EmilContinDof.Text = AppIni.GetString("ÑÓÇáÉ ãÛáÞÉ ááÇÏÎÇá", "EmilContinDof", "")
+            Me.EmilEndDof.Text = AppIni.GetString("ÑÓÇáÉ ãÛáÞÉ ááÇÏÎÇá", "EmilEndDof", "")
+            Me.EmilMalkDof.Checked = AppIni.GetInteger("ÑÓÇáÉ ãÛáÞÉ ááÇÏÎÇá", "EmilMalkDof", 1) <> 0
+            Me.EmilLangDof.Checked = AppIni.GetInteger("ÑÓÇáÉ ãÛáÞÉ ááÇÏÎÇá", "EmilLangDof", 0) <> 0
             '
-            Me.EmilSubAkd.Text = ServerPath.GetString("ÑÓÇáÉ ãÛáÞÉ ááÇÏÎÇá", "EmilSubAkd", "")
+            Me.EmilSubAkd.Text = AppIni.GetString("ÑÓÇáÉ ãÛáÞÉ ááÇÏÎÇá", "EmilSubAkd", "")
             ' Both templates use the same section, so their key names must stay distinct.
-            Me.EmilContinAkd.Text = ServerPath.GetString("ÑÓÇáÉ ãÛáÞÉ ááÇÏÎÇá", "EmilContinAkd", "")
-            Me.EmilEndAkd.Text = ServerPath.GetString("ÑÓÇáÉ ãÛáÞÉ ááÇÏÎÇá", "EmilEndAkd", "")
-            Me.EmilMalkAkd.Checked = ServerPath.GetInteger("ÑÓÇáÉ ãÛáÞÉ ááÇÏÎÇá", "EmilMalkAkd", 1) <> 0
-            Me.EmilLangAkd.Checked = ServerPath.GetInteger("ÑÓÇáÉ ãÛáÞÉ ááÇÏÎÇá", "EmilLangAkd", 0) <> 0
+            Me.EmilContinAkd.Text = AppIni.GetString("ÑÓÇáÉ ãÛáÞÉ ááÇÏÎÇá", "EmilContinAkd", "")
+            Me.EmilEndAkd.Text = AppIni.GetString("ÑÓÇáÉ ãÛáÞÉ ááÇÏÎÇá", "EmilEndAkd", "")
+            Me.EmilMalkAkd.Checked = AppIni.GetInteger("ÑÓÇáÉ ãÛáÞÉ ááÇÏÎÇá", "EmilMalkAkd", 1) <> 0
+            Me.EmilLangAkd.Checked = AppIni.GetInteger("ÑÓÇáÉ ãÛáÞÉ ááÇÏÎÇá", "EmilLangAkd", 0) <> 0
 
 
             ' The login hint is shown only for the first list entry, which matches index 0 in the
@@ -178,8 +178,8 @@ Public Class WizrdEmail
             EMailFrom.Text = ""
             EmailPass.Text = ""
 
-            ServerPath.WriteString("ÇáÈÑíÏ ÇáÅáßÊÑæäí", "EMailFrom", "")
-            ServerPath.WriteString("ÇáÈÑíÏ ÇáÅáßÊÑæäí", "EmailPass", "")
+            AppIni.WriteString("GMailSet", "Account", "")
+            AppIni.WriteString("GMailSet", "Pas", "")
             Me.tabSMSapplication.TabPages.Remove(TabPage2)
             Me.tabSMSapplication.TabPages.Remove(TabPage3)
         Catch ex As Exception
@@ -263,11 +263,11 @@ Public Class WizrdEmail
         Try
 
 
-            ServerPath.WriteString("ÑÓÇáÉ ãÛáÞÉ ááÇÏÎÇá", "EmilSubDof", Me.EmilSubDof.Text)
-            ServerPath.WriteString("ÑÓÇáÉ ãÛáÞÉ ááÇÏÎÇá", "EmilContinDof", Me.EmilContinDof.Text)
-            ServerPath.WriteString("ÑÓÇáÉ ãÛáÞÉ ááÇÏÎÇá", "EmilEndDof", Me.EmilEndDof.Text)
-            ServerPath.WriteBoolean("ÑÓÇáÉ ãÛáÞÉ ááÇÏÎÇá", "EmilMalkDof", Me.EmilMalkDof.Checked)
-            ServerPath.WriteBoolean("ÑÓÇáÉ ãÛáÞÉ ááÇÏÎÇá", "EmilLangDof", Me.EmilLangDof.Checked)
+            AppIni.WriteString("ÑÓÇáÉ ãÛáÞÉ ááÇÏÎÇá", "EmilSubDof", Me.EmilSubDof.Text)
+            AppIni.WriteString("ÑÓÇáÉ ãÛáÞÉ ááÇÏÎÇá", "EmilContinDof", Me.EmilContinDof.Text)
+            AppIni.WriteString("ÑÓÇáÉ ãÛáÞÉ ááÇÏÎÇá", "EmilEndDof", Me.EmilEndDof.Text)
+            AppIni.WriteBoolean("ÑÓÇáÉ ãÛáÞÉ ááÇÏÎÇá", "EmilMalkDof", Me.EmilMalkDof.Checked)
+            AppIni.WriteBoolean("ÑÓÇáÉ ãÛáÞÉ ááÇÏÎÇá", "EmilLangDof", Me.EmilLangDof.Checked)
             ClearAllFile()
         Catch ex As Exception
             MsgBox(ex.Message, vbOKOnly + MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
@@ -276,15 +276,24 @@ Public Class WizrdEmail
 
     Private Sub ButsavAkd_Click(sender As Object, e As EventArgs) Handles ButsavAkd.Click
         Try
-            ServerPath.WriteString("ÑÓÇáÉ ãÛáÞÉ ááÇÏÎÇá", "EmilSubAkd", Me.EmilSubAkd.Text)
-            ServerPath.WriteString("ÑÓÇáÉ ãÛáÞÉ ááÇÏÎÇá", "EmilContinAkd", Me.EmilContinAkd.Text)
-            ServerPath.WriteString("ÑÓÇáÉ ãÛáÞÉ ááÇÏÎÇá", "EmilEndAkd", Me.EmilEndAkd.Text)
-            ServerPath.WriteBoolean("ÑÓÇáÉ ãÛáÞÉ ááÇÏÎÇá", "EmilMalkAkd", Me.EmilMalkAkd.Checked)
-            ServerPath.WriteBoolean("ÑÓÇáÉ ãÛáÞÉ ááÇÏÎÇá", "EmilLangAkd", Me.EmilLangAkd.Checked)
+            AppIni.WriteString("ÑÓÇáÉ ãÛáÞÉ ááÇÏÎÇá", "EmilSubAkd", Me.EmilSubAkd.Text)
+            AppIni.WriteString("ÑÓÇáÉ ãÛáÞÉ ááÇÏÎÇá", "EmilContinAkd", Me.EmilContinAkd.Text)
+            AppIni.WriteString("ÑÓÇáÉ ãÛáÞÉ ááÇÏÎÇá", "EmilEndAkd", Me.EmilEndAkd.Text)
+            AppIni.WriteBoolean("ÑÓÇáÉ ãÛáÞÉ ááÇÏÎÇá", "EmilMalkAkd", Me.EmilMalkAkd.Checked)
+            AppIni.WriteBoolean("ÑÓÇáÉ ãÛáÞÉ ááÇÏÎÇá", "EmilLangAkd", Me.EmilLangAkd.Checked)
             ClearAllFile()
         Catch ex As Exception
             MsgBox(ex.Message, vbOKOnly + MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' After a template is saved, empties the template fields of both tabs; Load reads them back.
+    ''' </summary>
+    Private Sub ClearAllFile()
+        For Each box As TextBox In {EmilSubDof, EmilContinDof, EmilEndDof, EmilSubAkd, EmilContinAkd, EmilEndAkd}
+            box.Clear()
+        Next
     End Sub
 
     Private Sub WizrdEmail_Shown(sender As Object, e As EventArgs) Handles Me.Shown
@@ -292,8 +301,8 @@ Public Class WizrdEmail
             ' These lengths are measured on the stored values. The password length is that of the
             ' encoded form written by SetEmailInfo, not the typed text. This runs in Shown, after
             ' Load has filled the fields.
-            If ServerPath.GetString("ÇáÈÑíÏ ÇáÅáßÊÑæäí", "EMailFrom", "").Length < 9 Or
-                ServerPath.GetString("ÇáÈÑíÏ ÇáÅáßÊÑæäí", "EmailPass", "").Length < 5 Then
+            If AppIni.GetString("GMailSet", "Account", "").Length < 9 Or
+                AppIni.GetString("GMailSet", "Pas", "").Length < 5 Then
                 Me.tabSMSapplication.TabPages.Remove(TabPage2)
                 Me.tabSMSapplication.TabPages.Remove(TabPage3)
             End If

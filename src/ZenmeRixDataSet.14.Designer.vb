@@ -170,8 +170,15 @@ Partial Public Class ZenmeRixDataSet
             Me.columnMalkNamA = MyBase.Columns(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(8646))
             Me.columnAmelNo = MyBase.Columns(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(8666))
             Me.columnAmelNamA = MyBase.Columns(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(8682))
+            Me.columnM_IDm = MyBase.Columns("M_IDm")
+            Me.columnID = MyBase.Columns("ID")
+            Me.columnMalkNamA_Mo = MyBase.Columns("MalkNamA_Mo")
         End Sub
         
+        Private columnM_IDm As Global.System.Data.DataColumn
+        Private columnID As Global.System.Data.DataColumn
+        Private columnMalkNamA_Mo As Global.System.Data.DataColumn
+
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
@@ -233,6 +240,12 @@ Partial Public Class ZenmeRixDataSet
             Me.columnMalkNamA.MaxLength = 60
             Me.columnAmelNo.MaxLength = 20
             Me.columnAmelNamA.MaxLength = 60
+            Me.columnM_IDm = New Global.System.Data.DataColumn("M_IDm", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnM_IDm)
+            Me.columnID = New Global.System.Data.DataColumn("ID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnID)
+            Me.columnMalkNamA_Mo = New Global.System.Data.DataColumn("MalkNamA_Mo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMalkNamA_Mo)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -305,6 +305,14 @@ Partial Public Class ZenmeRixDataSet
             Me.columnMalkNamA = MyBase.Columns(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(8646))
             Me.columnAmelNo = MyBase.Columns(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(8666))
             Me.columnAmelNamA = MyBase.Columns(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(8682))
+            Me.columnLoction = MyBase.Columns("Loction")
+            Me.columnDistrict = MyBase.Columns("District")
+            Me.columnBeld = MyBase.Columns("Beld")
+            Me.columnValTax = MyBase.Columns("ValTax")
+            Me.columnAqarNam = MyBase.Columns("AqarNam")
+            Me.columnMalkNam = MyBase.Columns("MalkNam")
+            Me.columnPricEgar = MyBase.Columns("PricEgar")
+            Me.columnRomAdd = MyBase.Columns("RomAdd")
         End Sub
         
     End Class

@@ -112,8 +112,37 @@ Partial Public Class ZenmeRixDataSet
             Me.columnAmelNo = MyBase.Columns("AmelNo")
             Me.columnAmelNamA = MyBase.Columns("AmelNamA")
             Me.columnAqarNam = MyBase.Columns("AqarNam")
+            Me.columnTypTshtib = MyBase.Columns("TypTshtib")
+            Me.columnNshatMahalR = MyBase.Columns("NshatMahalR")
+            Me.columnWaghah = MyBase.Columns("Waghah")
+            Me.columnVatktax = MyBase.Columns("Vatktax")
+            Me.columnEgar = MyBase.Columns("Egar")
+            Me.columnKhardAdd = MyBase.Columns("KhardAdd")
+            Me.columnNotes = MyBase.Columns("Notes")
+            Me.columnSomPrice = MyBase.Columns("SomPrice")
+            Me.columnChTakif = MyBase.Columns("ChTakif")
+            Me.columnAkd = MyBase.Columns("Akd")
+            Me.columnIqarID = MyBase.Columns("IqarID")
+            Me.columnIqarNo = MyBase.Columns("IqarNo")
+            Me.columnMalkNam = MyBase.Columns("MalkNam")
+            Me.columnPricEgar = MyBase.Columns("PricEgar")
         End Sub
         
+        Private columnTypTshtib As Global.System.Data.DataColumn
+        Private columnNshatMahalR As Global.System.Data.DataColumn
+        Private columnWaghah As Global.System.Data.DataColumn
+        Private columnVatktax As Global.System.Data.DataColumn
+        Private columnEgar As Global.System.Data.DataColumn
+        Private columnKhardAdd As Global.System.Data.DataColumn
+        Private columnNotes As Global.System.Data.DataColumn
+        Private columnSomPrice As Global.System.Data.DataColumn
+        Private columnChTakif As Global.System.Data.DataColumn
+        Private columnAkd As Global.System.Data.DataColumn
+        Private columnIqarID As Global.System.Data.DataColumn
+        Private columnIqarNo As Global.System.Data.DataColumn
+        Private columnMalkNam As Global.System.Data.DataColumn
+        Private columnPricEgar As Global.System.Data.DataColumn
+
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
@@ -206,6 +235,34 @@ Partial Public Class ZenmeRixDataSet
             Me.columnAmelNo.MaxLength = 20
             Me.columnAmelNamA.MaxLength = 60
             Me.columnAqarNam.MaxLength = 60
+            Me.columnTypTshtib = New Global.System.Data.DataColumn("TypTshtib", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTypTshtib)
+            Me.columnNshatMahalR = New Global.System.Data.DataColumn("NshatMahalR", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNshatMahalR)
+            Me.columnWaghah = New Global.System.Data.DataColumn("Waghah", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWaghah)
+            Me.columnVatktax = New Global.System.Data.DataColumn("Vatktax", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVatktax)
+            Me.columnEgar = New Global.System.Data.DataColumn("Egar", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEgar)
+            Me.columnKhardAdd = New Global.System.Data.DataColumn("KhardAdd", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKhardAdd)
+            Me.columnNotes = New Global.System.Data.DataColumn("Notes", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNotes)
+            Me.columnSomPrice = New Global.System.Data.DataColumn("SomPrice", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSomPrice)
+            Me.columnChTakif = New Global.System.Data.DataColumn("ChTakif", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnChTakif)
+            Me.columnAkd = New Global.System.Data.DataColumn("Akd", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAkd)
+            Me.columnIqarID = New Global.System.Data.DataColumn("IqarID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIqarID)
+            Me.columnIqarNo = New Global.System.Data.DataColumn("IqarNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIqarNo)
+            Me.columnMalkNam = New Global.System.Data.DataColumn("MalkNam", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMalkNam)
+            Me.columnPricEgar = New Global.System.Data.DataColumn("PricEgar", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPricEgar)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -85,8 +85,31 @@ Partial Public Class ZenmeRixDataSet
             Me.columnNots = MyBase.Columns("Nots")
             Me.columnDat_Now = MyBase.Columns("Dat_Now")
             Me.columnIDTyp = MyBase.Columns("IDTyp")
+            Me.columnPaywayactive = MyBase.Columns("Paywayactive")
+            Me.columnBankName = MyBase.Columns("BankName")
+            Me.columnNationID = MyBase.Columns("NationID")
+            Me.columnBirthCity = MyBase.Columns("BirthCity")
+            Me.columnBirthCountry = MyBase.Columns("BirthCountry")
+            Me.columnRegistration_NO = MyBase.Columns("Registration_NO")
+            Me.columnTitle = MyBase.Columns("Title")
+            Me.columnBirthDate = MyBase.Columns("BirthDate")
+            Me.columnAdress = MyBase.Columns("Adress")
+            Me.columnName = MyBase.Columns("Name")
+            Me.columnCode = MyBase.Columns("Code")
         End Sub
         
+        Private columnPaywayactive As Global.System.Data.DataColumn
+        Private columnBankName As Global.System.Data.DataColumn
+        Private columnNationID As Global.System.Data.DataColumn
+        Private columnBirthCity As Global.System.Data.DataColumn
+        Private columnBirthCountry As Global.System.Data.DataColumn
+        Private columnRegistration_NO As Global.System.Data.DataColumn
+        Private columnTitle As Global.System.Data.DataColumn
+        Private columnBirthDate As Global.System.Data.DataColumn
+        Private columnAdress As Global.System.Data.DataColumn
+        Private columnName As Global.System.Data.DataColumn
+        Private columnCode As Global.System.Data.DataColumn
+
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
@@ -187,6 +210,28 @@ Partial Public Class ZenmeRixDataSet
             Me.columnComision_total.DefaultValue = false
             Me.columnNots.MaxLength = 255
             Me.columnIDTyp.MaxLength = 50
+            Me.columnPaywayactive = New Global.System.Data.DataColumn("Paywayactive", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPaywayactive)
+            Me.columnBankName = New Global.System.Data.DataColumn("BankName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBankName)
+            Me.columnNationID = New Global.System.Data.DataColumn("NationID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNationID)
+            Me.columnBirthCity = New Global.System.Data.DataColumn("BirthCity", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBirthCity)
+            Me.columnBirthCountry = New Global.System.Data.DataColumn("BirthCountry", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBirthCountry)
+            Me.columnRegistration_NO = New Global.System.Data.DataColumn("Registration_NO", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRegistration_NO)
+            Me.columnTitle = New Global.System.Data.DataColumn("Title", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTitle)
+            Me.columnBirthDate = New Global.System.Data.DataColumn("BirthDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBirthDate)
+            Me.columnAdress = New Global.System.Data.DataColumn("Adress", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAdress)
+            Me.columnName = New Global.System.Data.DataColumn("Name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnName)
+            Me.columnCode = New Global.System.Data.DataColumn("Code", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCode)
         End Sub
         
     End Class

@@ -196,6 +196,14 @@ Partial Public Class ZenmeRixDataSet
             Me.O1k1BLgw9Lc = MyBase.Columns(Global.AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(8666))
             Me.fd91BOcwOtS = MyBase.Columns(Global.AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(8682))
             Me.Qhe1BRRqHM9 = MyBase.Columns(Global.AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(52344))
+            Me.columnHaka = MyBase.Columns("Haka")
+            Me.columnKahrbaa = MyBase.Columns("Kahrbaa")
+            Me.columnIsTakeef = MyBase.Columns("IsTakeef")
+            Me.columnAmarNo = MyBase.Columns("AmarNo")
+            Me.columnMarakez = MyBase.Columns("Marakez")
+            Me.columnIsMoagrah = MyBase.Columns("IsMoagrah")
+            Me.columnMalkNam = MyBase.Columns("MalkNam")
+            Me.columnPricEgar = MyBase.Columns("PricEgar")
         End Sub
         
     End Class

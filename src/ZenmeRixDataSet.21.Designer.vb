@@ -175,6 +175,11 @@ Partial Public Class ZenmeRixDataSet
             Me.columnMalkNamA = MyBase.Columns(Global.StringProtection.StringDecoder.Decode(8646))
             Me.columnAmelNo = MyBase.Columns(Global.StringProtection.StringDecoder.Decode(8666))
             Me.columnAmelNamA = MyBase.Columns(Global.StringProtection.StringDecoder.Decode(8682))
+            Me.columnLoction = MyBase.Columns("Loction")
+            Me.columnCity = MyBase.Columns("City")
+            Me.columnCountry = MyBase.Columns("Country")
+            Me.columnMalkName = MyBase.Columns("MalkName")
+            Me.columnPricEgar = MyBase.Columns("PricEgar")
         End Sub
         
     End Class

@@ -100,8 +100,17 @@ Partial Public Class ZenmeRixDataSet
             Me.columnText13 = MyBase.Columns(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(8666))
             Me.columnText14 = MyBase.Columns(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(8682))
             Me.columnText15 = MyBase.Columns(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(44420))
+            Me.columnMoqabl = MyBase.Columns("Moqabl")
+            Me.columnAmelNa = MyBase.Columns("AmelNa")
+            Me.columnMalkNa = MyBase.Columns("MalkNa")
+            Me.columnAqarNa = MyBase.Columns("AqarNa")
         End Sub
         
+        Private columnMoqabl As Global.System.Data.DataColumn
+        Private columnAmelNa As Global.System.Data.DataColumn
+        Private columnMalkNa As Global.System.Data.DataColumn
+        Private columnAqarNa As Global.System.Data.DataColumn
+
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
@@ -180,6 +189,14 @@ Partial Public Class ZenmeRixDataSet
             Me.columnText13.MaxLength = 20
             Me.columnText14.MaxLength = 60
             Me.columnText15.MaxLength = 255
+            Me.columnMoqabl = New Global.System.Data.DataColumn("Moqabl", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMoqabl)
+            Me.columnAmelNa = New Global.System.Data.DataColumn("AmelNa", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAmelNa)
+            Me.columnMalkNa = New Global.System.Data.DataColumn("MalkNa", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMalkNa)
+            Me.columnAqarNa = New Global.System.Data.DataColumn("AqarNa", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAqarNa)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

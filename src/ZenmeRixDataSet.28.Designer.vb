@@ -37,8 +37,39 @@ Partial Public Class ZenmeRixDataSet
             Me.columnDate2 = MyBase.Columns(StringTable.GetString(4858))
             Me.columnText15 = MyBase.Columns(StringTable.GetString(7954))
             Me.columnText16 = MyBase.Columns(StringTable.GetString(7970))
+            Me.columnOrderNo = MyBase.Columns("OrderNo")
+            Me.columnaqardat = MyBase.Columns("aqardat")
+            Me.columnaqarGhr = MyBase.Columns("aqarGhr")
+            Me.columnaqarstate = MyBase.Columns("aqarstate")
+            Me.columnWagh = MyBase.Columns("Wagh")
+            Me.columnaqarmesah = MyBase.Columns("aqarmesah")
+            Me.columnRomad = MyBase.Columns("Romad")
+            Me.columnPersonalityy = MyBase.Columns("Personalityy")
+            Me.columnCurAddrss = MyBase.Columns("CurAddrss")
+            Me.columnOwnersInfo = MyBase.Columns("OwnersInfo")
+            Me.columnCellphone = MyBase.Columns("Cellphone")
+            Me.columndescribtionAqar = MyBase.Columns("describtionAqar")
+            Me.columnEMAIL = MyBase.Columns("EMAIL")
+            Me.columnCusName = MyBase.Columns("CusName")
+            Me.columndocement_type = MyBase.Columns("docement_type")
         End Sub
         
+        Private columnOrderNo As Global.System.Data.DataColumn
+        Private columnaqardat As Global.System.Data.DataColumn
+        Private columnaqarGhr As Global.System.Data.DataColumn
+        Private columnaqarstate As Global.System.Data.DataColumn
+        Private columnWagh As Global.System.Data.DataColumn
+        Private columnaqarmesah As Global.System.Data.DataColumn
+        Private columnRomad As Global.System.Data.DataColumn
+        Private columnPersonalityy As Global.System.Data.DataColumn
+        Private columnCurAddrss As Global.System.Data.DataColumn
+        Private columnOwnersInfo As Global.System.Data.DataColumn
+        Private columnCellphone As Global.System.Data.DataColumn
+        Private columndescribtionAqar As Global.System.Data.DataColumn
+        Private columnEMAIL As Global.System.Data.DataColumn
+        Private columnCusName As Global.System.Data.DataColumn
+        Private columndocement_type As Global.System.Data.DataColumn
+
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.Runtime.CompilerServices.MethodImplAttribute(Global.System.Runtime.CompilerServices.MethodImplOptions.NoInlining)>  _
@@ -119,6 +150,36 @@ Partial Public Class ZenmeRixDataSet
             Me.columnText14.MaxLength = 20
             Me.columnText15.MaxLength = 255
             Me.columnText16.MaxLength = 255
+            Me.columnOrderNo = New Global.System.Data.DataColumn("OrderNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnOrderNo)
+            Me.columnaqardat = New Global.System.Data.DataColumn("aqardat", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnaqardat)
+            Me.columnaqarGhr = New Global.System.Data.DataColumn("aqarGhr", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnaqarGhr)
+            Me.columnaqarstate = New Global.System.Data.DataColumn("aqarstate", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnaqarstate)
+            Me.columnWagh = New Global.System.Data.DataColumn("Wagh", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWagh)
+            Me.columnaqarmesah = New Global.System.Data.DataColumn("aqarmesah", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnaqarmesah)
+            Me.columnRomad = New Global.System.Data.DataColumn("Romad", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRomad)
+            Me.columnPersonalityy = New Global.System.Data.DataColumn("Personalityy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPersonalityy)
+            Me.columnCurAddrss = New Global.System.Data.DataColumn("CurAddrss", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCurAddrss)
+            Me.columnOwnersInfo = New Global.System.Data.DataColumn("OwnersInfo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnOwnersInfo)
+            Me.columnCellphone = New Global.System.Data.DataColumn("Cellphone", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCellphone)
+            Me.columndescribtionAqar = New Global.System.Data.DataColumn("describtionAqar", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndescribtionAqar)
+            Me.columnEMAIL = New Global.System.Data.DataColumn("EMAIL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEMAIL)
+            Me.columnCusName = New Global.System.Data.DataColumn("CusName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCusName)
+            Me.columndocement_type = New Global.System.Data.DataColumn("docement_type", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndocement_type)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -115,8 +115,31 @@ Partial Public Class ZenmeRixDataSet
             Me.columnText16 = MyBase.Columns(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(8666))
             Me.columnText17 = MyBase.Columns(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(8682))
             Me.columnText18 = MyBase.Columns(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(52344))
+            Me.columnidrom = MyBase.Columns("idrom")
+            Me.columnAqarNam = MyBase.Columns("AqarNam")
+            Me.columnmalknam = MyBase.Columns("malknam")
+            Me.columnprica = MyBase.Columns("prica")
+            Me.columniegar = MyBase.Columns("iegar")
+            Me.columntakhtib = MyBase.Columns("takhtib")
+            Me.columnasaspasr = MyBase.Columns("asaspasr")
+            Me.columntabaqa = MyBase.Columns("tabaqa")
+            Me.columndeacount = MyBase.Columns("deacount")
+            Me.columngaz = MyBase.Columns("gaz")
+            Me.columnmatbakh = MyBase.Columns("matbakh")
         End Sub
         
+        Private columnidrom As Global.System.Data.DataColumn
+        Private columnAqarNam As Global.System.Data.DataColumn
+        Private columnmalknam As Global.System.Data.DataColumn
+        Private columnprica As Global.System.Data.DataColumn
+        Private columniegar As Global.System.Data.DataColumn
+        Private columntakhtib As Global.System.Data.DataColumn
+        Private columnasaspasr As Global.System.Data.DataColumn
+        Private columntabaqa As Global.System.Data.DataColumn
+        Private columndeacount As Global.System.Data.DataColumn
+        Private columngaz As Global.System.Data.DataColumn
+        Private columnmatbakh As Global.System.Data.DataColumn
+
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
@@ -224,6 +247,28 @@ Partial Public Class ZenmeRixDataSet
             Me.columnText16.MaxLength = 20
             Me.columnText17.MaxLength = 60
             Me.columnText18.MaxLength = 60
+            Me.columnidrom = New Global.System.Data.DataColumn("idrom", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnidrom)
+            Me.columnAqarNam = New Global.System.Data.DataColumn("AqarNam", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAqarNam)
+            Me.columnmalknam = New Global.System.Data.DataColumn("malknam", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnmalknam)
+            Me.columnprica = New Global.System.Data.DataColumn("prica", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnprica)
+            Me.columniegar = New Global.System.Data.DataColumn("iegar", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columniegar)
+            Me.columntakhtib = New Global.System.Data.DataColumn("takhtib", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntakhtib)
+            Me.columnasaspasr = New Global.System.Data.DataColumn("asaspasr", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnasaspasr)
+            Me.columntabaqa = New Global.System.Data.DataColumn("tabaqa", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntabaqa)
+            Me.columndeacount = New Global.System.Data.DataColumn("deacount", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndeacount)
+            Me.columngaz = New Global.System.Data.DataColumn("gaz", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columngaz)
+            Me.columnmatbakh = New Global.System.Data.DataColumn("matbakh", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnmatbakh)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

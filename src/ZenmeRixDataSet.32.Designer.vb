@@ -92,6 +92,26 @@ Partial Public Class ZenmeRixDataSet
         
         Public Event Snd_KabdRowDeleting As Snd_KabdRowChangeEventHandler
         
+        Private columnMoqabl As Global.System.Data.DataColumn
+        Private columnSand_No As Global.System.Data.DataColumn
+        Private columnReiptDat As Global.System.Data.DataColumn
+        Private columnPayMtNum As Global.System.Data.DataColumn
+        Private columnPayCheqDat As Global.System.Data.DataColumn
+        Private columnSheqDatTx As Global.System.Data.DataColumn
+        Private columnPayDsc As Global.System.Data.DataColumn
+        Private columnAKDDsc As Global.System.Data.DataColumn
+        Private columnAmelNameA As Global.System.Data.DataColumn
+        Private columnMalkNameA As Global.System.Data.DataColumn
+        Private columnAqarNameA As Global.System.Data.DataColumn
+        Private columnNoted As Global.System.Data.DataColumn
+        Private columnBnk1 As Global.System.Data.DataColumn
+        Private columnMountPy As Global.System.Data.DataColumn
+        Private columnID_On As Global.System.Data.DataColumn
+        Private columnType As Global.System.Data.DataColumn
+        Private columnDofat_ID_Multi As Global.System.Data.DataColumn
+        Private columnAqar_ID_Multi As Global.System.Data.DataColumn
+        Private columnMontLabl As Global.System.Data.DataColumn
+
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
@@ -212,6 +232,44 @@ Partial Public Class ZenmeRixDataSet
             Me.xvq1jPlWmLf.MaxLength = 255
             Me.UFh1jIlWJZO.ReadOnly = true
             Me.UFh1jIlWJZO.MaxLength = 255
+            Me.columnMoqabl = New Global.System.Data.DataColumn("Moqabl", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMoqabl)
+            Me.columnSand_No = New Global.System.Data.DataColumn("Sand_No", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSand_No)
+            Me.columnReiptDat = New Global.System.Data.DataColumn("ReiptDat", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnReiptDat)
+            Me.columnPayMtNum = New Global.System.Data.DataColumn("PayMtNum", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPayMtNum)
+            Me.columnPayCheqDat = New Global.System.Data.DataColumn("PayCheqDat", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPayCheqDat)
+            Me.columnSheqDatTx = New Global.System.Data.DataColumn("SheqDatTx", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSheqDatTx)
+            Me.columnPayDsc = New Global.System.Data.DataColumn("PayDsc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPayDsc)
+            Me.columnAKDDsc = New Global.System.Data.DataColumn("AKDDsc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAKDDsc)
+            Me.columnAmelNameA = New Global.System.Data.DataColumn("AmelNameA", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAmelNameA)
+            Me.columnMalkNameA = New Global.System.Data.DataColumn("MalkNameA", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMalkNameA)
+            Me.columnAqarNameA = New Global.System.Data.DataColumn("AqarNameA", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAqarNameA)
+            Me.columnNoted = New Global.System.Data.DataColumn("Noted", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNoted)
+            Me.columnBnk1 = New Global.System.Data.DataColumn("Bnk1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBnk1)
+            Me.columnMountPy = New Global.System.Data.DataColumn("MountPy", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMountPy)
+            Me.columnID_On = New Global.System.Data.DataColumn("ID_On", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnID_On)
+            Me.columnType = New Global.System.Data.DataColumn("Type", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnType)
+            Me.columnDofat_ID_Multi = New Global.System.Data.DataColumn("Dofat_ID_Multi", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDofat_ID_Multi)
+            Me.columnAqar_ID_Multi = New Global.System.Data.DataColumn("Aqar_ID_Multi", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAqar_ID_Multi)
+            Me.columnMontLabl = New Global.System.Data.DataColumn("MontLabl", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMontLabl)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

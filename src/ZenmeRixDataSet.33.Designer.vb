@@ -112,8 +112,29 @@ Partial Public Class ZenmeRixDataSet
             Me.columnText28 = MyBase.Columns(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(44420))
             Me.columnText29 = MyBase.Columns(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(8666))
             Me.columnText30 = MyBase.Columns(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(8682))
+            Me.columnNo = MyBase.Columns("No")
+            Me.columnMoassa_Broas2 = MyBase.Columns("Moassa_Broas2")
+            Me.columnMoqabl = MyBase.Columns("Moqabl")
+            Me.columnqtaah = MyBase.Columns("qtaah")
+            Me.columnqtaat = MyBase.Columns("qtaat")
+            Me.columnMblg = MyBase.Columns("Mblg")
+            Me.columnTypMdat = MyBase.Columns("TypMdat")
+            Me.columnSheqDatTx = MyBase.Columns("SheqDatTx")
+            Me.columnBanks = MyBase.Columns("Banks")
+            Me.columnmed = MyBase.Columns("med")
         End Sub
         
+        Private columnNo As Global.System.Data.DataColumn
+        Private columnMoassa_Broas2 As Global.System.Data.DataColumn
+        Private columnMoqabl As Global.System.Data.DataColumn
+        Private columnqtaah As Global.System.Data.DataColumn
+        Private columnqtaat As Global.System.Data.DataColumn
+        Private columnMblg As Global.System.Data.DataColumn
+        Private columnTypMdat As Global.System.Data.DataColumn
+        Private columnSheqDatTx As Global.System.Data.DataColumn
+        Private columnBanks As Global.System.Data.DataColumn
+        Private columnmed As Global.System.Data.DataColumn
+
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
@@ -201,6 +222,26 @@ Partial Public Class ZenmeRixDataSet
             Me.columnText28.MaxLength = 255
             Me.columnText29.MaxLength = 20
             Me.columnText30.MaxLength = 60
+            Me.columnNo = New Global.System.Data.DataColumn("No", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNo)
+            Me.columnMoassa_Broas2 = New Global.System.Data.DataColumn("Moassa_Broas2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMoassa_Broas2)
+            Me.columnMoqabl = New Global.System.Data.DataColumn("Moqabl", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMoqabl)
+            Me.columnqtaah = New Global.System.Data.DataColumn("qtaah", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqtaah)
+            Me.columnqtaat = New Global.System.Data.DataColumn("qtaat", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqtaat)
+            Me.columnMblg = New Global.System.Data.DataColumn("Mblg", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMblg)
+            Me.columnTypMdat = New Global.System.Data.DataColumn("TypMdat", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTypMdat)
+            Me.columnSheqDatTx = New Global.System.Data.DataColumn("SheqDatTx", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSheqDatTx)
+            Me.columnBanks = New Global.System.Data.DataColumn("Banks", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBanks)
+            Me.columnmed = New Global.System.Data.DataColumn("med", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnmed)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

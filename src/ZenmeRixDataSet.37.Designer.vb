@@ -169,6 +169,8 @@ Partial Public Class ZenmeRixDataSet
             gW81nPngU2U = Me.Columns(36)
             vQa1nI4gqUd = Me.Columns(37)
             zKH1n11qmJQ = Me.Columns(38)
+            Me.columnMalkNam = MyBase.Columns("MalkNam")
+            Me.columnPricEgar = MyBase.Columns("PricEgar")
         End Sub
 
     End Class

@@ -4,6 +4,9 @@ Partial Public Class ZenmeRixDataSet
     Partial Public Class WarshDataTable
         Inherits Global.System.Data.TypedTableBase(Of WarshRow)
         
+        Private columnMalkNam As Global.System.Data.DataColumn
+        Private columnPricEgar As Global.System.Data.DataColumn
+
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
@@ -112,6 +115,10 @@ Partial Public Class ZenmeRixDataSet
             Me.gW81nPngU2U.MaxLength = 60
             Me.vQa1nI4gqUd.MaxLength = 20
             Me.zKH1n11qmJQ.MaxLength = 60
+            Me.columnMalkNam = New Global.System.Data.DataColumn("MalkNam", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMalkNam)
+            Me.columnPricEgar = New Global.System.Data.DataColumn("PricEgar", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPricEgar)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

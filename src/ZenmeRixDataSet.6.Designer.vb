@@ -111,6 +111,75 @@ Partial Public Class ZenmeRixDataSet
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Event AmaerRowDeleted As AmaerRowChangeEventHandler
         
+        Private columnEgar_No As Global.System.Data.DataColumn
+        Private columnMalk_Id As Global.System.Data.DataColumn
+        Private columnEgar_Status As Global.System.Data.DataColumn
+        Private columnnasab3 As Global.System.Data.DataColumn
+        Private columnSoa3 As Global.System.Data.DataColumn
+        Private columnEgar_Price As Global.System.Data.DataColumn
+        Private columnEgar_col As Global.System.Data.DataColumn
+        Private columnRas_Mal_Ramz_Rkam As Global.System.Data.DataColumn
+        Private columnEgar_age As Global.System.Data.DataColumn
+        Private columnEgar_Date As Global.System.Data.DataColumn
+        Private columnEgar_sakn As Global.System.Data.DataColumn
+        Private columnTaht7yd_type As Global.System.Data.DataColumn
+        Private columnMalk_No As Global.System.Data.DataColumn
+        Private columnMalk_Name As Global.System.Data.DataColumn
+        Private columnZmza As Global.System.Data.DataColumn
+        Private columnCity_Id As Global.System.Data.DataColumn
+        Private columnAqar_Address As Global.System.Data.DataColumn
+        Private columnEgar_Name As Global.System.Data.DataColumn
+        Private columnEgar_No_eng As Global.System.Data.DataColumn
+        Private columnsha2a_raqam As Global.System.Data.DataColumn
+        Private columnEgar_NO_2 As Global.System.Data.DataColumn
+        Private columnMahl_NO As Global.System.Data.DataColumn
+        Private columnGnob_gba2s As Global.System.Data.DataColumn
+        Private columnTakeefKahrba2y As Global.System.Data.DataColumn
+        Private columnsharq As Global.System.Data.DataColumn
+        Private columnServce As Global.System.Data.DataColumn
+        Private columnShmal_gba2s As Global.System.Data.DataColumn
+        Private columnTawb_raqam As Global.System.Data.DataColumn
+        Private columnGrb_gba2s As Global.System.Data.DataColumn
+        Private columnMesahh As Global.System.Data.DataColumn
+        Private columnNotes As Global.System.Data.DataColumn
+        Private columnloction As Global.System.Data.DataColumn
+        Private columnAnother_Desc_Egar As Global.System.Data.DataColumn
+        Private columnAkd_No As Global.System.Data.DataColumn
+        Private columnAqarNameA As Global.System.Data.DataColumn
+        Private columnMalkNameA As Global.System.Data.DataColumn
+        Private columnPricEgar As Global.System.Data.DataColumn
+        Private columnAdres As Global.System.Data.DataColumn
+        Private columnCityName As Global.System.Data.DataColumn
+        Private columnCountry As Global.System.Data.DataColumn
+        Private columnamarName As Global.System.Data.DataColumn
+        Private columnMalkName As Global.System.Data.DataColumn
+        Private columnAqarPricm As Global.System.Data.DataColumn
+        Private columnWKDAK As Global.System.Data.DataColumn
+        Private columnRakmMelkiatAr As Global.System.Data.DataColumn
+        Private columnRakmTot As Global.System.Data.DataColumn
+        Private columnRakmSt3 As Global.System.Data.DataColumn
+        Private columnRakmSf As Global.System.Data.DataColumn
+        Private columnAqarGhrdt As Global.System.Data.DataColumn
+        Private columnرقم_المالك As Global.System.Data.DataColumn
+        Private columnالمالك As Global.System.Data.DataColumn
+        Private columnالعقار As Global.System.Data.DataColumn
+        Private columnاسم_المالك As Global.System.Data.DataColumn
+        Private columnالرقم As Global.System.Data.DataColumn
+        Private columnصندوق_بريد As Global.System.Data.DataColumn
+        Private columnتلفون_عمل As Global.System.Data.DataColumn
+        Private columnتلفون_محمول As Global.System.Data.DataColumn
+        Private columnالمساحة As Global.System.Data.DataColumn
+        Private columnبطاقة As Global.System.Data.DataColumn
+        Private columnتاريخ_انتهاء_الهوية As Global.System.Data.DataColumn
+        Private columnتاريخ_اصدار_الهوية As Global.System.Data.DataColumn
+        Private columnرقم_الهوية As Global.System.Data.DataColumn
+        Private columnملاحظات As Global.System.Data.DataColumn
+        Private columnمصادر_اخرى As Global.System.Data.DataColumn
+        Private columnموقع_التسليم As Global.System.Data.DataColumn
+        Private columnعنوان As Global.System.Data.DataColumn
+        Private columnمدينة_دولة As Global.System.Data.DataColumn
+        Private columnغرض_التكليف As Global.System.Data.DataColumn
+
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
@@ -235,6 +304,142 @@ Partial Public Class ZenmeRixDataSet
             Me.qwe1umTOEyq.MaxLength = 60
             Me.N6M1ujRuOYo.MaxLength = 20
             Me.ULu1u6Bj39C.MaxLength = 60
+            Me.columnEgar_No = New Global.System.Data.DataColumn("Egar_No", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEgar_No)
+            Me.columnMalk_Id = New Global.System.Data.DataColumn("Malk_Id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMalk_Id)
+            Me.columnEgar_Status = New Global.System.Data.DataColumn("Egar_Status", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEgar_Status)
+            Me.columnnasab3 = New Global.System.Data.DataColumn("nasab3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnnasab3)
+            Me.columnSoa3 = New Global.System.Data.DataColumn("Soa3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSoa3)
+            Me.columnEgar_Price = New Global.System.Data.DataColumn("Egar_Price", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEgar_Price)
+            Me.columnEgar_col = New Global.System.Data.DataColumn("Egar_col", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEgar_col)
+            Me.columnRas_Mal_Ramz_Rkam = New Global.System.Data.DataColumn("Ras_Mal_Ramz_Rkam", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRas_Mal_Ramz_Rkam)
+            Me.columnEgar_age = New Global.System.Data.DataColumn("Egar_age", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEgar_age)
+            Me.columnEgar_Date = New Global.System.Data.DataColumn("Egar_Date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEgar_Date)
+            Me.columnEgar_sakn = New Global.System.Data.DataColumn("Egar_sakn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEgar_sakn)
+            Me.columnTaht7yd_type = New Global.System.Data.DataColumn("Taht7yd_type", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTaht7yd_type)
+            Me.columnMalk_No = New Global.System.Data.DataColumn("Malk_No", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMalk_No)
+            Me.columnMalk_Name = New Global.System.Data.DataColumn("Malk_Name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMalk_Name)
+            Me.columnZmza = New Global.System.Data.DataColumn("Zmza", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnZmza)
+            Me.columnCity_Id = New Global.System.Data.DataColumn("City_Id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCity_Id)
+            Me.columnAqar_Address = New Global.System.Data.DataColumn("Aqar_Address", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAqar_Address)
+            Me.columnEgar_Name = New Global.System.Data.DataColumn("Egar_Name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEgar_Name)
+            Me.columnEgar_No_eng = New Global.System.Data.DataColumn("Egar_No_eng", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEgar_No_eng)
+            Me.columnsha2a_raqam = New Global.System.Data.DataColumn("sha2a_raqam", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnsha2a_raqam)
+            Me.columnEgar_NO_2 = New Global.System.Data.DataColumn("Egar_NO_2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEgar_NO_2)
+            Me.columnMahl_NO = New Global.System.Data.DataColumn("Mahl_NO", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMahl_NO)
+            Me.columnGnob_gba2s = New Global.System.Data.DataColumn("Gnob_gba2s", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGnob_gba2s)
+            Me.columnTakeefKahrba2y = New Global.System.Data.DataColumn("TakeefKahrba2y", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTakeefKahrba2y)
+            Me.columnsharq = New Global.System.Data.DataColumn("sharq", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnsharq)
+            Me.columnServce = New Global.System.Data.DataColumn("Servce", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnServce)
+            Me.columnShmal_gba2s = New Global.System.Data.DataColumn("Shmal_gba2s", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShmal_gba2s)
+            Me.columnTawb_raqam = New Global.System.Data.DataColumn("Tawb_raqam", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTawb_raqam)
+            Me.columnGrb_gba2s = New Global.System.Data.DataColumn("Grb_gba2s", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGrb_gba2s)
+            Me.columnMesahh = New Global.System.Data.DataColumn("Mesahh", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMesahh)
+            Me.columnNotes = New Global.System.Data.DataColumn("Notes", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNotes)
+            Me.columnloction = New Global.System.Data.DataColumn("loction", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnloction)
+            Me.columnAnother_Desc_Egar = New Global.System.Data.DataColumn("Another_Desc_Egar", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAnother_Desc_Egar)
+            Me.columnAkd_No = New Global.System.Data.DataColumn("Akd_No", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAkd_No)
+            Me.columnAqarNameA = New Global.System.Data.DataColumn("AqarNameA", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAqarNameA)
+            Me.columnMalkNameA = New Global.System.Data.DataColumn("MalkNameA", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMalkNameA)
+            Me.columnPricEgar = New Global.System.Data.DataColumn("PricEgar", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPricEgar)
+            Me.columnAdres = New Global.System.Data.DataColumn("Adres", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAdres)
+            Me.columnCityName = New Global.System.Data.DataColumn("CityName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCityName)
+            Me.columnCountry = New Global.System.Data.DataColumn("Country", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCountry)
+            Me.columnamarName = New Global.System.Data.DataColumn("amarName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnamarName)
+            Me.columnMalkName = New Global.System.Data.DataColumn("MalkName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMalkName)
+            Me.columnAqarPricm = New Global.System.Data.DataColumn("AqarPricm", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAqarPricm)
+            Me.columnWKDAK = New Global.System.Data.DataColumn("WKDAK", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWKDAK)
+            Me.columnRakmMelkiatAr = New Global.System.Data.DataColumn("RakmMelkiatAr", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRakmMelkiatAr)
+            Me.columnRakmTot = New Global.System.Data.DataColumn("RakmTot", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRakmTot)
+            Me.columnRakmSt3 = New Global.System.Data.DataColumn("RakmSt3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRakmSt3)
+            Me.columnRakmSf = New Global.System.Data.DataColumn("RakmSf", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRakmSf)
+            Me.columnAqarGhrdt = New Global.System.Data.DataColumn("AqarGhrdt", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAqarGhrdt)
+            Me.columnرقم_المالك = New Global.System.Data.DataColumn("رقم_المالك", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnرقم_المالك)
+            Me.columnالمالك = New Global.System.Data.DataColumn("المالك", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnالمالك)
+            Me.columnالعقار = New Global.System.Data.DataColumn("العقار", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnالعقار)
+            Me.columnاسم_المالك = New Global.System.Data.DataColumn("اسم_المالك", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnاسم_المالك)
+            Me.columnالرقم = New Global.System.Data.DataColumn("الرقم", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnالرقم)
+            Me.columnصندوق_بريد = New Global.System.Data.DataColumn("صندوق_بريد", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnصندوق_بريد)
+            Me.columnتلفون_عمل = New Global.System.Data.DataColumn("تلفون_عمل", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnتلفون_عمل)
+            Me.columnتلفون_محمول = New Global.System.Data.DataColumn("تلفون_محمول", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnتلفون_محمول)
+            Me.columnالمساحة = New Global.System.Data.DataColumn("المساحة", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnالمساحة)
+            Me.columnبطاقة = New Global.System.Data.DataColumn("بطاقة", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnبطاقة)
+            Me.columnتاريخ_انتهاء_الهوية = New Global.System.Data.DataColumn("تاريخ_انتهاء_الهوية", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnتاريخ_انتهاء_الهوية)
+            Me.columnتاريخ_اصدار_الهوية = New Global.System.Data.DataColumn("تاريخ_اصدار_الهوية", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnتاريخ_اصدار_الهوية)
+            Me.columnرقم_الهوية = New Global.System.Data.DataColumn("رقم_الهوية", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnرقم_الهوية)
+            Me.columnملاحظات = New Global.System.Data.DataColumn("ملاحظات", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnملاحظات)
+            Me.columnمصادر_اخرى = New Global.System.Data.DataColumn("مصادر_اخرى", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnمصادر_اخرى)
+            Me.columnموقع_التسليم = New Global.System.Data.DataColumn("موقع_التسليم", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnموقع_التسليم)
+            Me.columnعنوان = New Global.System.Data.DataColumn("عنوان", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnعنوان)
+            Me.columnمدينة_دولة = New Global.System.Data.DataColumn("مدينة_دولة", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnمدينة_دولة)
+            Me.columnغرض_التكليف = New Global.System.Data.DataColumn("غرض_التكليف", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnغرض_التكليف)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -115,7 +115,14 @@ Partial Public Class ZenmeRixDataSet
             Me.columnNamFile = MyBase.Columns("NamFile")
             Me.columnPicFile = MyBase.Columns("PicFile")
             Me.columnID = MyBase.Columns("ID")
+            Me.columnImgNo = MyBase.Columns("ImgNo")
+            Me.columnTyp = MyBase.Columns("Typ")
+            Me.columnAqarID = MyBase.Columns("AqarID")
         End Sub
+
+        Private columnImgNo As Global.System.Data.DataColumn
+        Private columnTyp As Global.System.Data.DataColumn
+        Private columnAqarID As Global.System.Data.DataColumn
 
         Private Sub InitClass()
             Me.columnBranchID = New Global.System.Data.DataColumn("BranchID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
@@ -144,6 +151,12 @@ Partial Public Class ZenmeRixDataSet
             Me.columnID.AutoIncrementStep = -1
             Me.columnID.AllowDBNull = false
             Me.columnID.Unique = true
+            Me.columnImgNo = New Global.System.Data.DataColumn("ImgNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnImgNo)
+            Me.columnTyp = New Global.System.Data.DataColumn("Typ", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTyp)
+            Me.columnAqarID = New Global.System.Data.DataColumn("AqarID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAqarID)
         End Sub
 
         Public Function NewAlbumRow() As AlbumRow

@@ -249,6 +249,45 @@ Partial Public Class ZenmeRixDataSet
 
         Public Event AradyRowChanging As AradyRowChangeEventHandler
 
+        Private columnHojratStra As Global.System.Data.DataColumn
+        Private columnMro_O_Tx As Global.System.Data.DataColumn
+        Private columnAslfl As Global.System.Data.DataColumn
+        Private columnTsrf As Global.System.Data.DataColumn
+        Private columnMapTx As Global.System.Data.DataColumn
+        Private columnNotes As Global.System.Data.DataColumn
+        Private columnMsah As Global.System.Data.DataColumn
+        Private columnAqar_Sartage As Global.System.Data.DataColumn
+        Private columnShmal As Global.System.Data.DataColumn
+        Private columnShrq As Global.System.Data.DataColumn
+        Private columnGnob As Global.System.Data.DataColumn
+        Private columnAqarNoS As Global.System.Data.DataColumn
+        Private columnAqarAddTafsel As Global.System.Data.DataColumn
+        Private columnCity As Global.System.Data.DataColumn
+        Private columnCountry As Global.System.Data.DataColumn
+        Private columnMlkName_NS As Global.System.Data.DataColumn
+        Private columnMlkNoN As Global.System.Data.DataColumn
+        Private columnSakDate As Global.System.Data.DataColumn
+        Private columnWaghhdhNo As Global.System.Data.DataColumn
+        Private columnVatAqar As Global.System.Data.DataColumn
+        Private columnEgarAqar As Global.System.Data.DataColumn
+        Private columnsomPriceAqar As Global.System.Data.DataColumn
+        Private columnMlkNo As Global.System.Data.DataColumn
+        Private columnContractNo As Global.System.Data.DataColumn
+        Private columnAqarLock As Global.System.Data.DataColumn
+        Private columnidardy As Global.System.Data.DataColumn
+        Private columncodeAqar As Global.System.Data.DataColumn
+        Private columnNamAqar As Global.System.Data.DataColumn
+        Private columnMalkName As Global.System.Data.DataColumn
+        Private columnpriceeegar As Global.System.Data.DataColumn
+        Private columnPrice As Global.System.Data.DataColumn
+        Private columnmsaha As Global.System.Data.DataColumn
+        Private columnazqa As Global.System.Data.DataColumn
+        Private columnsharqtol As Global.System.Data.DataColumn
+        Private columngharbtol As Global.System.Data.DataColumn
+        Private columnkharaba As Global.System.Data.DataColumn
+        Private columnma As Global.System.Data.DataColumn
+        Private columnaasfalt As Global.System.Data.DataColumn
+
         Private Sub InitClass()
             Me.columnAqarID = New Global.System.Data.DataColumn(StringTable.Strings.GetString(4758), GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAqarID)
@@ -354,6 +393,82 @@ Partial Public Class ZenmeRixDataSet
             Me.columnMalkNamA.MaxLength = 60
             Me.columnAmelNo.MaxLength = 20
             Me.columnAmelNamA.MaxLength = 60
+            Me.columnHojratStra = New Global.System.Data.DataColumn("HojratStra", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHojratStra)
+            Me.columnMro_O_Tx = New Global.System.Data.DataColumn("Mro_O_Tx", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMro_O_Tx)
+            Me.columnAslfl = New Global.System.Data.DataColumn("Aslfl", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAslfl)
+            Me.columnTsrf = New Global.System.Data.DataColumn("Tsrf", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTsrf)
+            Me.columnMapTx = New Global.System.Data.DataColumn("MapTx", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMapTx)
+            Me.columnNotes = New Global.System.Data.DataColumn("Notes", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNotes)
+            Me.columnMsah = New Global.System.Data.DataColumn("Msah", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMsah)
+            Me.columnAqar_Sartage = New Global.System.Data.DataColumn("Aqar_Sartage", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAqar_Sartage)
+            Me.columnShmal = New Global.System.Data.DataColumn("Shmal", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShmal)
+            Me.columnShrq = New Global.System.Data.DataColumn("Shrq", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShrq)
+            Me.columnGnob = New Global.System.Data.DataColumn("Gnob", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGnob)
+            Me.columnAqarNoS = New Global.System.Data.DataColumn("AqarNoS", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAqarNoS)
+            Me.columnAqarAddTafsel = New Global.System.Data.DataColumn("AqarAddTafsel", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAqarAddTafsel)
+            Me.columnCity = New Global.System.Data.DataColumn("City", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCity)
+            Me.columnCountry = New Global.System.Data.DataColumn("Country", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCountry)
+            Me.columnMlkName_NS = New Global.System.Data.DataColumn("MlkName_NS", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMlkName_NS)
+            Me.columnMlkNoN = New Global.System.Data.DataColumn("MlkNoN", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMlkNoN)
+            Me.columnSakDate = New Global.System.Data.DataColumn("SakDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSakDate)
+            Me.columnWaghhdhNo = New Global.System.Data.DataColumn("WaghhdhNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWaghhdhNo)
+            Me.columnVatAqar = New Global.System.Data.DataColumn("VatAqar", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVatAqar)
+            Me.columnEgarAqar = New Global.System.Data.DataColumn("EgarAqar", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEgarAqar)
+            Me.columnsomPriceAqar = New Global.System.Data.DataColumn("somPriceAqar", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnsomPriceAqar)
+            Me.columnMlkNo = New Global.System.Data.DataColumn("MlkNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMlkNo)
+            Me.columnContractNo = New Global.System.Data.DataColumn("ContractNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnContractNo)
+            Me.columnAqarLock = New Global.System.Data.DataColumn("AqarLock", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAqarLock)
+            Me.columnidardy = New Global.System.Data.DataColumn("idardy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnidardy)
+            Me.columncodeAqar = New Global.System.Data.DataColumn("codeAqar", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncodeAqar)
+            Me.columnNamAqar = New Global.System.Data.DataColumn("NamAqar", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNamAqar)
+            Me.columnMalkName = New Global.System.Data.DataColumn("MalkName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMalkName)
+            Me.columnpriceeegar = New Global.System.Data.DataColumn("priceeegar", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnpriceeegar)
+            Me.columnPrice = New Global.System.Data.DataColumn("Price", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPrice)
+            Me.columnmsaha = New Global.System.Data.DataColumn("msaha", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnmsaha)
+            Me.columnazqa = New Global.System.Data.DataColumn("azqa", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnazqa)
+            Me.columnsharqtol = New Global.System.Data.DataColumn("sharqtol", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnsharqtol)
+            Me.columngharbtol = New Global.System.Data.DataColumn("gharbtol", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columngharbtol)
+            Me.columnkharaba = New Global.System.Data.DataColumn("kharaba", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnkharaba)
+            Me.columnma = New Global.System.Data.DataColumn("ma", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnma)
+            Me.columnaasfalt = New Global.System.Data.DataColumn("aasfalt", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnaasfalt)
         End Sub
 
         Public Function NewAradyRow() As AradyRow

@@ -87,7 +87,18 @@ Partial Public Class ZenmeRixDataSet
             Me.columnBnk_ID = MyBase.Columns("Bnk_ID")
             Me.columnBnk_Bank = MyBase.Columns("Bnk_Bank")
             Me.columnName = MyBase.Columns("Name")
+            Me.columnMoney_Name = MyBase.Columns("Money_Name")
+            Me.columnNAM = MyBase.Columns("NAM")
+            Me.columnBank_T = MyBase.Columns("Bank_T")
+            Me.columnNamA = MyBase.Columns("NamA")
+            Me.columnBankName = MyBase.Columns("BankName")
         End Sub
+
+        Private columnMoney_Name As Global.System.Data.DataColumn
+        Private columnNAM As Global.System.Data.DataColumn
+        Private columnBank_T As Global.System.Data.DataColumn
+        Private columnNamA As Global.System.Data.DataColumn
+        Private columnBankName As Global.System.Data.DataColumn
 
         Private Sub InitClass()
             Me.columnSec_Key = New Global.System.Data.DataColumn("Sec_Key", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
@@ -106,6 +117,16 @@ Partial Public Class ZenmeRixDataSet
             Me.columnSec_Key.AutoIncrementStep = -1
             Me.columnSec_Key.AllowDBNull = false
             Me.columnSec_Key.Unique = true
+            Me.columnMoney_Name = New Global.System.Data.DataColumn("Money_Name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMoney_Name)
+            Me.columnNAM = New Global.System.Data.DataColumn("NAM", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNAM)
+            Me.columnBank_T = New Global.System.Data.DataColumn("Bank_T", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBank_T)
+            Me.columnNamA = New Global.System.Data.DataColumn("NamA", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNamA)
+            Me.columnBankName = New Global.System.Data.DataColumn("BankName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBankName)
         End Sub
 
         Public Function NewBankRow() As BankRow

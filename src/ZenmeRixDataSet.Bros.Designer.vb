@@ -100,7 +100,14 @@ Partial Public Class ZenmeRixDataSet
             Me.column6 = MyBase.Columns("MalkID")
             Me.column7 = MyBase.Columns("EgarPric")
             Me.column8 = MyBase.Columns("VatTax")
+            Me.columnType = MyBase.Columns("Type")
+            Me.columnShortGroub = MyBase.Columns("ShortGroub")
+            Me.columnID = MyBase.Columns("ID")
         End Sub
+
+        Private columnType As Global.System.Data.DataColumn
+        Private columnShortGroub As Global.System.Data.DataColumn
+        Private columnID As Global.System.Data.DataColumn
 
         Private Sub InitClass()
             Me.column1 = New Global.System.Data.DataColumn("Selct", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
@@ -119,6 +126,12 @@ Partial Public Class ZenmeRixDataSet
             MyBase.Columns.Add(Me.column7)
             Me.column8 = New Global.System.Data.DataColumn("VatTax", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.column8)
+            Me.columnType = New Global.System.Data.DataColumn("Type", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnType)
+            Me.columnShortGroub = New Global.System.Data.DataColumn("ShortGroub", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShortGroub)
+            Me.columnID = New Global.System.Data.DataColumn("ID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnID)
         End Sub
 
         Public Function NewBrosRow() As BrosRow

@@ -107,7 +107,44 @@ Partial Public Class ZenmeRixDataSet
             Me.columnnamC = MyBase.Columns("namC")
             Me.columnnamB = MyBase.Columns("namB")
             Me.columnCountry_Kod = MyBase.Columns("Country_Kod")
+            Me.columnCity_Name = MyBase.Columns("City_Name")
+            Me.columnCode = MyBase.Columns("Code")
+            Me.columnCity_Str = MyBase.Columns("City_Str")
+            Me.columnTel_Code = MyBase.Columns("Tel_Code")
+            Me.columnMoney_Name = MyBase.Columns("Money_Name")
+            Me.columnCountrY_ID = MyBase.Columns("CountrY_ID")
+            Me.columnDistrict = MyBase.Columns("District")
+            Me.columnKhTar_Add = MyBase.Columns("KhTar_Add")
+            Me.columnCityName = MyBase.Columns("CityName")
+            Me.columnKafel = MyBase.Columns("Kafel")
+            Me.columnNAM = MyBase.Columns("NAM")
+            Me.columnEmlak = MyBase.Columns("Emlak")
+            Me.columnName = MyBase.Columns("Name")
+            Me.columnNameA = MyBase.Columns("NameA")
+            Me.columnGrMoasas = MyBase.Columns("GrMoasas")
+            Me.columnMk = MyBase.Columns("Mk")
+            Me.columnDescs = MyBase.Columns("Descs")
+            Me.columnالاسم = MyBase.Columns("الاسم")
         End Sub
+
+        Private columnCity_Name As Global.System.Data.DataColumn
+        Private columnCode As Global.System.Data.DataColumn
+        Private columnCity_Str As Global.System.Data.DataColumn
+        Private columnTel_Code As Global.System.Data.DataColumn
+        Private columnMoney_Name As Global.System.Data.DataColumn
+        Private columnCountrY_ID As Global.System.Data.DataColumn
+        Private columnDistrict As Global.System.Data.DataColumn
+        Private columnKhTar_Add As Global.System.Data.DataColumn
+        Private columnCityName As Global.System.Data.DataColumn
+        Private columnKafel As Global.System.Data.DataColumn
+        Private columnNAM As Global.System.Data.DataColumn
+        Private columnEmlak As Global.System.Data.DataColumn
+        Private columnName As Global.System.Data.DataColumn
+        Private columnNameA As Global.System.Data.DataColumn
+        Private columnGrMoasas As Global.System.Data.DataColumn
+        Private columnMk As Global.System.Data.DataColumn
+        Private columnDescs As Global.System.Data.DataColumn
+        Private columnالاسم As Global.System.Data.DataColumn
 
         Private Sub InitClass()
             Me.columnCountryID = New Global.System.Data.DataColumn("CountryID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
@@ -134,6 +171,42 @@ Partial Public Class ZenmeRixDataSet
             Me.columnID.AutoIncrementStep = -1
             Me.columnID.AllowDBNull = false
             Me.columnID.Unique = true
+            Me.columnCity_Name = New Global.System.Data.DataColumn("City_Name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCity_Name)
+            Me.columnCode = New Global.System.Data.DataColumn("Code", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCode)
+            Me.columnCity_Str = New Global.System.Data.DataColumn("City_Str", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCity_Str)
+            Me.columnTel_Code = New Global.System.Data.DataColumn("Tel_Code", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTel_Code)
+            Me.columnMoney_Name = New Global.System.Data.DataColumn("Money_Name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMoney_Name)
+            Me.columnCountrY_ID = New Global.System.Data.DataColumn("CountrY_ID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCountrY_ID)
+            Me.columnDistrict = New Global.System.Data.DataColumn("District", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDistrict)
+            Me.columnKhTar_Add = New Global.System.Data.DataColumn("KhTar_Add", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKhTar_Add)
+            Me.columnCityName = New Global.System.Data.DataColumn("CityName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCityName)
+            Me.columnKafel = New Global.System.Data.DataColumn("Kafel", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKafel)
+            Me.columnNAM = New Global.System.Data.DataColumn("NAM", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNAM)
+            Me.columnEmlak = New Global.System.Data.DataColumn("Emlak", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEmlak)
+            Me.columnName = New Global.System.Data.DataColumn("Name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnName)
+            Me.columnNameA = New Global.System.Data.DataColumn("NameA", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNameA)
+            Me.columnGrMoasas = New Global.System.Data.DataColumn("GrMoasas", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGrMoasas)
+            Me.columnMk = New Global.System.Data.DataColumn("Mk", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMk)
+            Me.columnDescs = New Global.System.Data.DataColumn("Descs", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescs)
+            Me.columnالاسم = New Global.System.Data.DataColumn("الاسم", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnالاسم)
         End Sub
 
         Public Function NewCitiesRow() As CitiesRow

@@ -103,7 +103,52 @@ Partial Public Class ZenmeRixDataSet
             Me.columnName = MyBase.Columns("Name")
             Me.columnnamC = MyBase.Columns("namC")
             Me.columnCountry_Kod = MyBase.Columns("Country_Kod")
+            Me.columnCity_Name = MyBase.Columns("City_Name")
+            Me.columnCode = MyBase.Columns("Code")
+            Me.columnCity_Str = MyBase.Columns("City_Str")
+            Me.columnCity = MyBase.Columns("City")
+            Me.columnAName = MyBase.Columns("AName")
+            Me.columnTel_Code = MyBase.Columns("Tel_Code")
+            Me.columnCountrY_NamE = MyBase.Columns("CountrY_NamE")
+            Me.columnMoney_Name = MyBase.Columns("Money_Name")
+            Me.columnCountrY_ID = MyBase.Columns("CountrY_ID")
+            Me.columnDistrict = MyBase.Columns("District")
+            Me.columnKhTar_Add = MyBase.Columns("KhTar_Add")
+            Me.columnCountryName = MyBase.Columns("CountryName")
+            Me.columnKafel = MyBase.Columns("Kafel")
+            Me.columnNationality = MyBase.Columns("Nationality")
+            Me.columnNAM = MyBase.Columns("NAM")
+            Me.columnEmlak = MyBase.Columns("Emlak")
+            Me.columnNameA = MyBase.Columns("NameA")
+            Me.columnGrMoasas = MyBase.Columns("GrMoasas")
+            Me.columnMk = MyBase.Columns("Mk")
+            Me.columnDescs = MyBase.Columns("Descs")
+            Me.columnFrgName = MyBase.Columns("FrgName")
+            Me.columnالاسم = MyBase.Columns("الاسم")
         End Sub
+
+        Private columnCity_Name As Global.System.Data.DataColumn
+        Private columnCode As Global.System.Data.DataColumn
+        Private columnCity_Str As Global.System.Data.DataColumn
+        Private columnCity As Global.System.Data.DataColumn
+        Private columnAName As Global.System.Data.DataColumn
+        Private columnTel_Code As Global.System.Data.DataColumn
+        Private columnCountrY_NamE As Global.System.Data.DataColumn
+        Private columnMoney_Name As Global.System.Data.DataColumn
+        Private columnCountrY_ID As Global.System.Data.DataColumn
+        Private columnDistrict As Global.System.Data.DataColumn
+        Private columnKhTar_Add As Global.System.Data.DataColumn
+        Private columnCountryName As Global.System.Data.DataColumn
+        Private columnKafel As Global.System.Data.DataColumn
+        Private columnNationality As Global.System.Data.DataColumn
+        Private columnNAM As Global.System.Data.DataColumn
+        Private columnEmlak As Global.System.Data.DataColumn
+        Private columnNameA As Global.System.Data.DataColumn
+        Private columnGrMoasas As Global.System.Data.DataColumn
+        Private columnMk As Global.System.Data.DataColumn
+        Private columnDescs As Global.System.Data.DataColumn
+        Private columnFrgName As Global.System.Data.DataColumn
+        Private columnالاسم As Global.System.Data.DataColumn
 
         Private Sub InitClass()
             Me.columnID = New Global.System.Data.DataColumn("ID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
@@ -126,6 +171,50 @@ Partial Public Class ZenmeRixDataSet
             Me.columnID.AutoIncrementStep = -1
             Me.columnID.AllowDBNull = false
             Me.columnID.Unique = true
+            Me.columnCity_Name = New Global.System.Data.DataColumn("City_Name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCity_Name)
+            Me.columnCode = New Global.System.Data.DataColumn("Code", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCode)
+            Me.columnCity_Str = New Global.System.Data.DataColumn("City_Str", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCity_Str)
+            Me.columnCity = New Global.System.Data.DataColumn("City", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCity)
+            Me.columnAName = New Global.System.Data.DataColumn("AName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAName)
+            Me.columnTel_Code = New Global.System.Data.DataColumn("Tel_Code", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTel_Code)
+            Me.columnCountrY_NamE = New Global.System.Data.DataColumn("CountrY_NamE", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCountrY_NamE)
+            Me.columnMoney_Name = New Global.System.Data.DataColumn("Money_Name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMoney_Name)
+            Me.columnCountrY_ID = New Global.System.Data.DataColumn("CountrY_ID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCountrY_ID)
+            Me.columnDistrict = New Global.System.Data.DataColumn("District", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDistrict)
+            Me.columnKhTar_Add = New Global.System.Data.DataColumn("KhTar_Add", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKhTar_Add)
+            Me.columnCountryName = New Global.System.Data.DataColumn("CountryName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCountryName)
+            Me.columnKafel = New Global.System.Data.DataColumn("Kafel", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKafel)
+            Me.columnNationality = New Global.System.Data.DataColumn("Nationality", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNationality)
+            Me.columnNAM = New Global.System.Data.DataColumn("NAM", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNAM)
+            Me.columnEmlak = New Global.System.Data.DataColumn("Emlak", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEmlak)
+            Me.columnNameA = New Global.System.Data.DataColumn("NameA", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNameA)
+            Me.columnGrMoasas = New Global.System.Data.DataColumn("GrMoasas", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGrMoasas)
+            Me.columnMk = New Global.System.Data.DataColumn("Mk", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMk)
+            Me.columnDescs = New Global.System.Data.DataColumn("Descs", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescs)
+            Me.columnFrgName = New Global.System.Data.DataColumn("FrgName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFrgName)
+            Me.columnالاسم = New Global.System.Data.DataColumn("الاسم", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnالاسم)
         End Sub
 
         Public Function NewCountriesRow() As CountriesRow

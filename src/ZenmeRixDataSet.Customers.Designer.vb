@@ -229,6 +229,36 @@ Partial Public Class ZenmeRixDataSet
             End Get
         End Property
 
+        Private columnCustomers_Nationality_ID As Global.System.Data.DataColumn
+        Private columnCustomers_Name_A As Global.System.Data.DataColumn
+        Private columnCustomers_ID_Copy As Global.System.Data.DataColumn
+        Private columnCustomers_IDType As Global.System.Data.DataColumn
+        Private columnCustomers_Type As Global.System.Data.DataColumn
+        Private columnCustomers_City_ID As Global.System.Data.DataColumn
+        Private columnMobile As Global.System.Data.DataColumn
+        Private columnAdres As Global.System.Data.DataColumn
+        Private columnTel4 As Global.System.Data.DataColumn
+        Private columnTel3 As Global.System.Data.DataColumn
+        Private columnEmail As Global.System.Data.DataColumn
+        Private columnFax_No As Global.System.Data.DataColumn
+        Private columnKafel_Masdr As Global.System.Data.DataColumn
+        Private columnKafil_Mobile As Global.System.Data.DataColumn
+        Private columnKafil_Adres_Amel As Global.System.Data.DataColumn
+        Private columnKafel_Name_A As Global.System.Data.DataColumn
+        Private columnKafel_No As Global.System.Data.DataColumn
+        Private columnKafil_Nationalty_ID As Global.System.Data.DataColumn
+        Private columnKafel_Dat As Global.System.Data.DataColumn
+        Private columnTitle As Global.System.Data.DataColumn
+        Private columnBank_Name As Global.System.Data.DataColumn
+        Private columnbank_acc_no As Global.System.Data.DataColumn
+        Private columnIqama_No As Global.System.Data.DataColumn
+        Private columnKafel_Pox_NO As Global.System.Data.DataColumn
+        Private columnCustomers_IDS As Global.System.Data.DataColumn
+        Private columnBox_No As Global.System.Data.DataColumn
+        Private columnNaam As Global.System.Data.DataColumn
+        Private columnMail As Global.System.Data.DataColumn
+        Private columnClintTyp As Global.System.Data.DataColumn
+
         Private Sub InitClass()
             Me.columnAmelID = New Global.System.Data.DataColumn(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(25800), GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAmelID)
@@ -338,6 +368,64 @@ Partial Public Class ZenmeRixDataSet
             Me.columnAmelID.AutoIncrementStep = -1
             Me.columnAmelID.AllowDBNull = false
             Me.columnAmelID.Unique = true
+            Me.columnCustomers_Nationality_ID = New Global.System.Data.DataColumn("Customers_Nationality_ID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCustomers_Nationality_ID)
+            Me.columnCustomers_Name_A = New Global.System.Data.DataColumn("Customers_Name_A", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCustomers_Name_A)
+            Me.columnCustomers_ID_Copy = New Global.System.Data.DataColumn("Customers_ID_Copy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCustomers_ID_Copy)
+            Me.columnCustomers_IDType = New Global.System.Data.DataColumn("Customers_IDType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCustomers_IDType)
+            Me.columnCustomers_Type = New Global.System.Data.DataColumn("Customers_Type", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCustomers_Type)
+            Me.columnCustomers_City_ID = New Global.System.Data.DataColumn("Customers_City_ID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCustomers_City_ID)
+            Me.columnMobile = New Global.System.Data.DataColumn("Mobile", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMobile)
+            Me.columnAdres = New Global.System.Data.DataColumn("Adres", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAdres)
+            Me.columnTel4 = New Global.System.Data.DataColumn("Tel4", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTel4)
+            Me.columnTel3 = New Global.System.Data.DataColumn("Tel3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTel3)
+            Me.columnEmail = New Global.System.Data.DataColumn("Email", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEmail)
+            Me.columnFax_No = New Global.System.Data.DataColumn("Fax_No", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFax_No)
+            Me.columnKafel_Masdr = New Global.System.Data.DataColumn("Kafel_Masdr", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKafel_Masdr)
+            Me.columnKafil_Mobile = New Global.System.Data.DataColumn("Kafil_Mobile", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKafil_Mobile)
+            Me.columnKafil_Adres_Amel = New Global.System.Data.DataColumn("Kafil_Adres_Amel", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKafil_Adres_Amel)
+            Me.columnKafel_Name_A = New Global.System.Data.DataColumn("Kafel_Name_A", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKafel_Name_A)
+            Me.columnKafel_No = New Global.System.Data.DataColumn("Kafel_No", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKafel_No)
+            Me.columnKafil_Nationalty_ID = New Global.System.Data.DataColumn("Kafil_Nationalty_ID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKafil_Nationalty_ID)
+            Me.columnKafel_Dat = New Global.System.Data.DataColumn("Kafel_Dat", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKafel_Dat)
+            Me.columnTitle = New Global.System.Data.DataColumn("Title", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTitle)
+            Me.columnBank_Name = New Global.System.Data.DataColumn("Bank_Name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBank_Name)
+            Me.columnbank_acc_no = New Global.System.Data.DataColumn("bank_acc_no", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnbank_acc_no)
+            Me.columnIqama_No = New Global.System.Data.DataColumn("Iqama_No", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIqama_No)
+            Me.columnKafel_Pox_NO = New Global.System.Data.DataColumn("Kafel_Pox_NO", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKafel_Pox_NO)
+            Me.columnCustomers_IDS = New Global.System.Data.DataColumn("Customers_IDS", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCustomers_IDS)
+            Me.columnBox_No = New Global.System.Data.DataColumn("Box_No", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBox_No)
+            Me.columnNaam = New Global.System.Data.DataColumn("Naam", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNaam)
+            Me.columnMail = New Global.System.Data.DataColumn("Mail", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMail)
+            Me.columnClintTyp = New Global.System.Data.DataColumn("ClintTyp", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnClintTyp)
         End Sub
 
         Public Function NewCustomersRow() As CustomersRow

@@ -93,7 +93,42 @@ Partial Public Class ZenmeRixDataSet
         Friend Sub InitVars()
             Me.columnID = MyBase.Columns("ID")
             Me.columnDofatID = MyBase.Columns("DofatID")
+            Me.columnDofatNo = MyBase.Columns("DofatNo")
+            Me.columnMonte = MyBase.Columns("Monte")
+            Me.columnDatMnTx = MyBase.Columns("DatMnTx")
+            Me.columnDatToTx = MyBase.Columns("DatToTx")
+            Me.columnSandNo = MyBase.Columns("SandNo")
+            Me.columnWsf = MyBase.Columns("Wsf")
+            Me.columnMsdd = MyBase.Columns("Msdd")
+            Me.columnVatTax = MyBase.Columns("VatTax")
+            Me.columnMontNonVat = MyBase.Columns("MontNonVat")
+            Me.columnTblID = MyBase.Columns("TblID")
+            Me.columnDatMn = MyBase.Columns("DatMn")
+            Me.columnSandID = MyBase.Columns("SandID")
+            Me.columnDatTo = MyBase.Columns("DatTo")
+            Me.columnEmil = MyBase.Columns("Emil")
+            Me.columnSmss = MyBase.Columns("Smss")
+            Me.columnSrch = MyBase.Columns("Srch")
+            Me.columnBillNo = MyBase.Columns("BillNo")
         End Sub
+
+        Private columnDofatNo As Global.System.Data.DataColumn
+        Private columnMonte As Global.System.Data.DataColumn
+        Private columnDatMnTx As Global.System.Data.DataColumn
+        Private columnDatToTx As Global.System.Data.DataColumn
+        Private columnSandNo As Global.System.Data.DataColumn
+        Private columnWsf As Global.System.Data.DataColumn
+        Private columnMsdd As Global.System.Data.DataColumn
+        Private columnVatTax As Global.System.Data.DataColumn
+        Private columnMontNonVat As Global.System.Data.DataColumn
+        Private columnTblID As Global.System.Data.DataColumn
+        Private columnDatMn As Global.System.Data.DataColumn
+        Private columnSandID As Global.System.Data.DataColumn
+        Private columnDatTo As Global.System.Data.DataColumn
+        Private columnEmil As Global.System.Data.DataColumn
+        Private columnSmss As Global.System.Data.DataColumn
+        Private columnSrch As Global.System.Data.DataColumn
+        Private columnBillNo As Global.System.Data.DataColumn
 
         Private Sub InitClass()
             Me.columnID = New Global.System.Data.DataColumn("ID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
@@ -106,6 +141,40 @@ Partial Public Class ZenmeRixDataSet
             Me.columnID.AutoIncrementStep = -1
             Me.columnID.AllowDBNull = false
             Me.columnID.Unique = true
+            Me.columnDofatNo = New Global.System.Data.DataColumn("DofatNo", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDofatNo)
+            Me.columnMonte = New Global.System.Data.DataColumn("Monte", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMonte)
+            Me.columnDatMnTx = New Global.System.Data.DataColumn("DatMnTx", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDatMnTx)
+            Me.columnDatToTx = New Global.System.Data.DataColumn("DatToTx", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDatToTx)
+            Me.columnSandNo = New Global.System.Data.DataColumn("SandNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSandNo)
+            Me.columnWsf = New Global.System.Data.DataColumn("Wsf", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWsf)
+            Me.columnMsdd = New Global.System.Data.DataColumn("Msdd", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMsdd)
+            Me.columnVatTax = New Global.System.Data.DataColumn("VatTax", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVatTax)
+            Me.columnMontNonVat = New Global.System.Data.DataColumn("MontNonVat", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMontNonVat)
+            Me.columnTblID = New Global.System.Data.DataColumn("TblID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTblID)
+            Me.columnDatMn = New Global.System.Data.DataColumn("DatMn", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDatMn)
+            Me.columnSandID = New Global.System.Data.DataColumn("SandID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSandID)
+            Me.columnDatTo = New Global.System.Data.DataColumn("DatTo", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDatTo)
+            Me.columnEmil = New Global.System.Data.DataColumn("Emil", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEmil)
+            Me.columnSmss = New Global.System.Data.DataColumn("Smss", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSmss)
+            Me.columnSrch = New Global.System.Data.DataColumn("Srch", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSrch)
+            Me.columnBillNo = New Global.System.Data.DataColumn("BillNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBillNo)
         End Sub
 
         Public Function NewDofatTbleRow() As DofatTbleRow

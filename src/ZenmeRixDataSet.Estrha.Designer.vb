@@ -289,6 +289,15 @@ Partial Public Class ZenmeRixDataSet
             End Get
         End Property
 
+        Private columnLoction As Global.System.Data.DataColumn
+        Private columnDistrict As Global.System.Data.DataColumn
+        Private columnBeld As Global.System.Data.DataColumn
+        Private columnValTax As Global.System.Data.DataColumn
+        Private columnAqarNam As Global.System.Data.DataColumn
+        Private columnMalkNam As Global.System.Data.DataColumn
+        Private columnPricEgar As Global.System.Data.DataColumn
+        Private columnRomAdd As Global.System.Data.DataColumn
+
         Private Sub InitClass()
             Me.columnAqarID = New Global.System.Data.DataColumn(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(4758), GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAqarID)
@@ -416,6 +425,22 @@ Partial Public Class ZenmeRixDataSet
             Me.columnMalkNamA.MaxLength = 60
             Me.columnAmelNo.MaxLength = 20
             Me.columnAmelNamA.MaxLength = 60
+            Me.columnLoction = New Global.System.Data.DataColumn("Loction", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLoction)
+            Me.columnDistrict = New Global.System.Data.DataColumn("District", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDistrict)
+            Me.columnBeld = New Global.System.Data.DataColumn("Beld", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBeld)
+            Me.columnValTax = New Global.System.Data.DataColumn("ValTax", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnValTax)
+            Me.columnAqarNam = New Global.System.Data.DataColumn("AqarNam", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAqarNam)
+            Me.columnMalkNam = New Global.System.Data.DataColumn("MalkNam", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMalkNam)
+            Me.columnPricEgar = New Global.System.Data.DataColumn("PricEgar", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPricEgar)
+            Me.columnRomAdd = New Global.System.Data.DataColumn("RomAdd", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRomAdd)
         End Sub
 
         Public Function NewEstrhaRow() As EstrhaRow

@@ -235,6 +235,15 @@ Partial Public Class ZenmeRixDataSet
             End Get
         End Property
 
+        Private columnHaka As Global.System.Data.DataColumn
+        Private columnKahrbaa As Global.System.Data.DataColumn
+        Private columnIsTakeef As Global.System.Data.DataColumn
+        Private columnAmarNo As Global.System.Data.DataColumn
+        Private columnMarakez As Global.System.Data.DataColumn
+        Private columnIsMoagrah As Global.System.Data.DataColumn
+        Private columnMalkNam As Global.System.Data.DataColumn
+        Private columnPricEgar As Global.System.Data.DataColumn
+
         Private Sub InitClass()
             Me.Y0c1BDh3GsC = New Global.System.Data.DataColumn(Global.AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(4758), GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.Y0c1BDh3GsC)
@@ -327,6 +336,22 @@ Partial Public Class ZenmeRixDataSet
             Me.O1k1BLgw9Lc.MaxLength = 20
             Me.fd91BOcwOtS.MaxLength = 60
             Me.Qhe1BRRqHM9.MaxLength = 60
+            Me.columnHaka = New Global.System.Data.DataColumn("Haka", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHaka)
+            Me.columnKahrbaa = New Global.System.Data.DataColumn("Kahrbaa", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKahrbaa)
+            Me.columnIsTakeef = New Global.System.Data.DataColumn("IsTakeef", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsTakeef)
+            Me.columnAmarNo = New Global.System.Data.DataColumn("AmarNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAmarNo)
+            Me.columnMarakez = New Global.System.Data.DataColumn("Marakez", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMarakez)
+            Me.columnIsMoagrah = New Global.System.Data.DataColumn("IsMoagrah", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsMoagrah)
+            Me.columnMalkNam = New Global.System.Data.DataColumn("MalkNam", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMalkNam)
+            Me.columnPricEgar = New Global.System.Data.DataColumn("PricEgar", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPricEgar)
         End Sub
 
         Public Function NewMardRow() As MardRow

@@ -279,6 +279,12 @@ Partial Public Class ZenmeRixDataSet
 
         Public Event MathraRowDeleted As MathraRowChangeEventHandler
 
+        Private columnLoction As Global.System.Data.DataColumn
+        Private columnCity As Global.System.Data.DataColumn
+        Private columnCountry As Global.System.Data.DataColumn
+        Private columnMalkName As Global.System.Data.DataColumn
+        Private columnPricEgar As Global.System.Data.DataColumn
+
         Private Sub InitClass()
             Me.columnAqarID = New Global.System.Data.DataColumn(Global.StringProtection.StringDecoder.Decode(4758), GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAqarID)
@@ -391,6 +397,16 @@ Partial Public Class ZenmeRixDataSet
             Me.columnMalkNamA.MaxLength = 60
             Me.columnAmelNo.MaxLength = 20
             Me.columnAmelNamA.MaxLength = 60
+            Me.columnLoction = New Global.System.Data.DataColumn("Loction", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLoction)
+            Me.columnCity = New Global.System.Data.DataColumn("City", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCity)
+            Me.columnCountry = New Global.System.Data.DataColumn("Country", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCountry)
+            Me.columnMalkName = New Global.System.Data.DataColumn("MalkName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMalkName)
+            Me.columnPricEgar = New Global.System.Data.DataColumn("PricEgar", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPricEgar)
         End Sub
 
         Public Function NewMathraRow() As MathraRow

@@ -285,6 +285,29 @@ Partial Public Class ZenmeRixDataSet
 
         Public Event MostodatRowChanging As MostodatRowChangeEventHandler
 
+        Private columnh As Global.System.Data.DataColumn
+        Private columnr As Global.System.Data.DataColumn
+        Private columnt As Global.System.Data.DataColumn
+        Private columnAqargh As Global.System.Data.DataColumn
+        Private columnLctn As Global.System.Data.DataColumn
+        Private columnAqarMsh As Global.System.Data.DataColumn
+        Private columnAqarGrb As Global.System.Data.DataColumn
+        Private columnAqarShmal As Global.System.Data.DataColumn
+        Private columnAqarShrq As Global.System.Data.DataColumn
+        Private columnAqarGnob As Global.System.Data.DataColumn
+        Private columnAqarAdresA As Global.System.Data.DataColumn
+        Private columnCty As Global.System.Data.DataColumn
+        Private columnCnt As Global.System.Data.DataColumn
+        Private columnMalkNam As Global.System.Data.DataColumn
+        Private columnTashTyp As Global.System.Data.DataColumn
+        Private columnWaggh As Global.System.Data.DataColumn
+        Private columnSomEgar As Global.System.Data.DataColumn
+        Private columnMalk As Global.System.Data.DataColumn
+        Private columnAgeg As Global.System.Data.DataColumn
+        Private columnAgod As Global.System.Data.DataColumn
+        Private columnMostNam As Global.System.Data.DataColumn
+        Private columnFatermob As Global.System.Data.DataColumn
+
         Private Sub InitClass()
             Me.columnAqarID = New Global.System.Data.DataColumn(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(4758), GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAqarID)
@@ -389,6 +412,50 @@ Partial Public Class ZenmeRixDataSet
             Me.columnMalkNamA.MaxLength = 60
             Me.columnAmelNo.MaxLength = 20
             Me.columnAmelNamA.MaxLength = 60
+            Me.columnh = New Global.System.Data.DataColumn("h", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnh)
+            Me.columnr = New Global.System.Data.DataColumn("r", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnr)
+            Me.columnt = New Global.System.Data.DataColumn("t", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnt)
+            Me.columnAqargh = New Global.System.Data.DataColumn("Aqargh", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAqargh)
+            Me.columnLctn = New Global.System.Data.DataColumn("Lctn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLctn)
+            Me.columnAqarMsh = New Global.System.Data.DataColumn("AqarMsh", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAqarMsh)
+            Me.columnAqarGrb = New Global.System.Data.DataColumn("AqarGrb", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAqarGrb)
+            Me.columnAqarShmal = New Global.System.Data.DataColumn("AqarShmal", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAqarShmal)
+            Me.columnAqarShrq = New Global.System.Data.DataColumn("AqarShrq", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAqarShrq)
+            Me.columnAqarGnob = New Global.System.Data.DataColumn("AqarGnob", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAqarGnob)
+            Me.columnAqarAdresA = New Global.System.Data.DataColumn("AqarAdresA", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAqarAdresA)
+            Me.columnCty = New Global.System.Data.DataColumn("Cty", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCty)
+            Me.columnCnt = New Global.System.Data.DataColumn("Cnt", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCnt)
+            Me.columnMalkNam = New Global.System.Data.DataColumn("MalkNam", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMalkNam)
+            Me.columnTashTyp = New Global.System.Data.DataColumn("TashTyp", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTashTyp)
+            Me.columnWaggh = New Global.System.Data.DataColumn("Waggh", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWaggh)
+            Me.columnSomEgar = New Global.System.Data.DataColumn("SomEgar", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSomEgar)
+            Me.columnMalk = New Global.System.Data.DataColumn("Malk", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMalk)
+            Me.columnAgeg = New Global.System.Data.DataColumn("Ageg", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAgeg)
+            Me.columnAgod = New Global.System.Data.DataColumn("Agod", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAgod)
+            Me.columnMostNam = New Global.System.Data.DataColumn("MostNam", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMostNam)
+            Me.columnFatermob = New Global.System.Data.DataColumn("Fatermob", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFatermob)
         End Sub
 
         Public Function NewMostodatRow() As MostodatRow

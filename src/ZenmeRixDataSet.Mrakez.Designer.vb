@@ -287,6 +287,55 @@ Partial Public Class ZenmeRixDataSet
 
         Public Event MrakezRowChanged As MrakezRowChangeEventHandler
 
+        Private columnIDAqar As Global.System.Data.DataColumn
+        Private columnAmarNam As Global.System.Data.DataColumn
+        Private columnAmarNo As Global.System.Data.DataColumn
+        Private columnMalkNam As Global.System.Data.DataColumn
+        Private columnDowr3 As Global.System.Data.DataColumn
+        Private columnDowr2 As Global.System.Data.DataColumn
+        Private columnDowr1 As Global.System.Data.DataColumn
+        Private columnQota As Global.System.Data.DataColumn
+        Private columnTashtebAmmar As Global.System.Data.DataColumn
+        Private columnMosahEmlak As Global.System.Data.DataColumn
+        Private columnGrdEmlak As Global.System.Data.DataColumn
+        Private columnLoction As Global.System.Data.DataColumn
+        Private columnCity As Global.System.Data.DataColumn
+        Private columnCountry As Global.System.Data.DataColumn
+        Private columnMard_Add As Global.System.Data.DataColumn
+        Private columnBetal_Add As Global.System.Data.DataColumn
+        Private columnMol_Add As Global.System.Data.DataColumn
+        Private columnNet_Egar_Bdon_vat As Global.System.Data.DataColumn
+        Private columnprk_gthl As Global.System.Data.DataColumn
+        Private columnNotes As Global.System.Data.DataColumn
+        Private columnMesah_wald As Global.System.Data.DataColumn
+        Private columnKhars_wald As Global.System.Data.DataColumn
+        Private columnShmal_wald As Global.System.Data.DataColumn
+        Private columnSharq_wald As Global.System.Data.DataColumn
+        Private columnGanob_wald As Global.System.Data.DataColumn
+        Private columnAqar_No As Global.System.Data.DataColumn
+        Private columnAqar_Name As Global.System.Data.DataColumn
+        Private columnAddress As Global.System.Data.DataColumn
+        Private columnAdd_date As Global.System.Data.DataColumn
+        Private columnMdina As Global.System.Data.DataColumn
+        Private columnKyan As Global.System.Data.DataColumn
+        Private columnاسم_المالك As Global.System.Data.DataColumn
+        Private columnتعريفه As Global.System.Data.DataColumn
+        Private columnNw_Tshteb As Global.System.Data.DataColumn
+        Private columnSak_No As Global.System.Data.DataColumn
+        Private columndat_nhayt_sanad As Global.System.Data.DataColumn
+        Private columnAqar_Age As Global.System.Data.DataColumn
+        Private columnMwaky_Syaraat As Global.System.Data.DataColumn
+        Private columnVat_Tax_NoEgar As Global.System.Data.DataColumn
+        Private columnNet_Egar_With_vat As Global.System.Data.DataColumn
+        Private columnNet_Egar As Global.System.Data.DataColumn
+        Private columnMostawa_Aqar As Global.System.Data.DataColumn
+        Private columnMalk_ID As Global.System.Data.DataColumn
+        Private columnAqar_ID As Global.System.Data.DataColumn
+        Private columnAkd_No As Global.System.Data.DataColumn
+        Private columnUsing_Mokarar As Global.System.Data.DataColumn
+        Private columnAqarNam As Global.System.Data.DataColumn
+        Private columnPricEgar As Global.System.Data.DataColumn
+
         Private Sub InitClass()
             Me.columnAqarID = New Global.System.Data.DataColumn(StringDecoder.Table.GetString(4758), GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAqarID)
@@ -382,6 +431,102 @@ Partial Public Class ZenmeRixDataSet
             Me.columnAqarID.AutoIncrementStep = -1
             Me.columnAqarID.AllowDBNull = false
             Me.columnAqarID.Unique = true
+            Me.columnIDAqar = New Global.System.Data.DataColumn("IDAqar", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIDAqar)
+            Me.columnAmarNam = New Global.System.Data.DataColumn("AmarNam", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAmarNam)
+            Me.columnAmarNo = New Global.System.Data.DataColumn("AmarNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAmarNo)
+            Me.columnMalkNam = New Global.System.Data.DataColumn("MalkNam", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMalkNam)
+            Me.columnDowr3 = New Global.System.Data.DataColumn("Dowr3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDowr3)
+            Me.columnDowr2 = New Global.System.Data.DataColumn("Dowr2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDowr2)
+            Me.columnDowr1 = New Global.System.Data.DataColumn("Dowr1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDowr1)
+            Me.columnQota = New Global.System.Data.DataColumn("Qota", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQota)
+            Me.columnTashtebAmmar = New Global.System.Data.DataColumn("TashtebAmmar", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTashtebAmmar)
+            Me.columnMosahEmlak = New Global.System.Data.DataColumn("MosahEmlak", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMosahEmlak)
+            Me.columnGrdEmlak = New Global.System.Data.DataColumn("GrdEmlak", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGrdEmlak)
+            Me.columnLoction = New Global.System.Data.DataColumn("Loction", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLoction)
+            Me.columnCity = New Global.System.Data.DataColumn("City", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCity)
+            Me.columnCountry = New Global.System.Data.DataColumn("Country", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCountry)
+            Me.columnMard_Add = New Global.System.Data.DataColumn("Mard_Add", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMard_Add)
+            Me.columnBetal_Add = New Global.System.Data.DataColumn("Betal_Add", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBetal_Add)
+            Me.columnMol_Add = New Global.System.Data.DataColumn("Mol_Add", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMol_Add)
+            Me.columnNet_Egar_Bdon_vat = New Global.System.Data.DataColumn("Net_Egar_Bdon_vat", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNet_Egar_Bdon_vat)
+            Me.columnprk_gthl = New Global.System.Data.DataColumn("prk_gthl", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnprk_gthl)
+            Me.columnNotes = New Global.System.Data.DataColumn("Notes", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNotes)
+            Me.columnMesah_wald = New Global.System.Data.DataColumn("Mesah_wald", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMesah_wald)
+            Me.columnKhars_wald = New Global.System.Data.DataColumn("Khars_wald", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKhars_wald)
+            Me.columnShmal_wald = New Global.System.Data.DataColumn("Shmal_wald", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShmal_wald)
+            Me.columnSharq_wald = New Global.System.Data.DataColumn("Sharq_wald", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSharq_wald)
+            Me.columnGanob_wald = New Global.System.Data.DataColumn("Ganob_wald", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGanob_wald)
+            Me.columnAqar_No = New Global.System.Data.DataColumn("Aqar_No", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAqar_No)
+            Me.columnAqar_Name = New Global.System.Data.DataColumn("Aqar_Name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAqar_Name)
+            Me.columnAddress = New Global.System.Data.DataColumn("Address", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAddress)
+            Me.columnAdd_date = New Global.System.Data.DataColumn("Add_date", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAdd_date)
+            Me.columnMdina = New Global.System.Data.DataColumn("Mdina", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMdina)
+            Me.columnKyan = New Global.System.Data.DataColumn("Kyan", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKyan)
+            Me.columnاسم_المالك = New Global.System.Data.DataColumn("اسم المالك", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnاسم_المالك)
+            Me.columnتعريفه = New Global.System.Data.DataColumn("تعريفه", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnتعريفه)
+            Me.columnNw_Tshteb = New Global.System.Data.DataColumn("Nw_Tshteb", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNw_Tshteb)
+            Me.columnSak_No = New Global.System.Data.DataColumn("Sak_No", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSak_No)
+            Me.columndat_nhayt_sanad = New Global.System.Data.DataColumn("dat_nhayt_sanad", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndat_nhayt_sanad)
+            Me.columnAqar_Age = New Global.System.Data.DataColumn("Aqar_Age", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAqar_Age)
+            Me.columnMwaky_Syaraat = New Global.System.Data.DataColumn("Mwaky_Syaraat", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMwaky_Syaraat)
+            Me.columnVat_Tax_NoEgar = New Global.System.Data.DataColumn("Vat_Tax_NoEgar", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVat_Tax_NoEgar)
+            Me.columnNet_Egar_With_vat = New Global.System.Data.DataColumn("Net_Egar_With_vat", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNet_Egar_With_vat)
+            Me.columnNet_Egar = New Global.System.Data.DataColumn("Net_Egar", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNet_Egar)
+            Me.columnMostawa_Aqar = New Global.System.Data.DataColumn("Mostawa_Aqar", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMostawa_Aqar)
+            Me.columnMalk_ID = New Global.System.Data.DataColumn("Malk_ID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMalk_ID)
+            Me.columnAqar_ID = New Global.System.Data.DataColumn("Aqar_ID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAqar_ID)
+            Me.columnAkd_No = New Global.System.Data.DataColumn("Akd_No", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAkd_No)
+            Me.columnUsing_Mokarar = New Global.System.Data.DataColumn("Using_Mokarar", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUsing_Mokarar)
+            Me.columnAqarNam = New Global.System.Data.DataColumn("AqarNam", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAqarNam)
+            Me.columnPricEgar = New Global.System.Data.DataColumn("PricEgar", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPricEgar)
         End Sub
 
         Public Function NewMrakezRow() As MrakezRow

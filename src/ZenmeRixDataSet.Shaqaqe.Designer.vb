@@ -302,7 +302,66 @@ Partial Public Class ZenmeRixDataSet
             Me.column39 = MyBase.Columns(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(8666))
             Me.column40 = MyBase.Columns(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(8682))
             Me.column41 = MyBase.Columns(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(52344))
+            Me.columnنوع_التسجيل = MyBase.Columns("نوع_التسجيل")
+            Me.columnنوع_الملحق = MyBase.Columns("نوع_الملحق")
+            Me.columnعدد_الملحق = MyBase.Columns("عدد_الملحق")
+            Me.columnعداد_الملحقات = MyBase.Columns("عداد_الملحقات")
+            Me.columnمغاسل = MyBase.Columns("مغاسل")
+            Me.columnمطبخ = MyBase.Columns("مطبخ")
+            Me.columnحمامات = MyBase.Columns("حمامات")
+            Me.columnشرفات = MyBase.Columns("شرفات")
+            Me.columnمعيشة = MyBase.Columns("معيشة")
+            Me.columnغرف_النوم = MyBase.Columns("غرف_النوم")
+            Me.columnغاز = MyBase.Columns("غاز")
+            Me.columnحالة_العقار = MyBase.Columns("حالة_العقار")
+            Me.columnنوع_التشطيب = MyBase.Columns("نوع_التشطيب")
+            Me.columnالضريبة = MyBase.Columns("الضريبة")
+            Me.columnسعر_الشراء = MyBase.Columns("سعر_الشراء")
+            Me.columnواجهة_العمارة = MyBase.Columns("واجهة_العمارة")
+            Me.columnواجهات_إضافية = MyBase.Columns("واجهات_إضافية")
+            Me.columnملاحظات = MyBase.Columns("ملاحظات")
+            Me.columnالسعر_المطلوب = MyBase.Columns("السعر_المطلوب")
+            Me.columnتكييف = MyBase.Columns("تكييف")
+            Me.columnالمساحة = MyBase.Columns("المساحة")
+            Me.columnالعقار = MyBase.Columns("العقار")
+            Me.columnمؤجرة = MyBase.Columns("مؤجرة")
+            Me.columnمهندس = MyBase.Columns("مهندس")
+            Me.columnالعمارة = MyBase.Columns("العمارة")
+            Me.columnالعقد = MyBase.Columns("العقد")
+            Me.columnAqarNam = MyBase.Columns("AqarNam")
+            Me.columnPricE = MyBase.Columns("PricE")
+            Me.columnPricS = MyBase.Columns("PricS")
         End Sub
+
+        Private columnنوع_التسجيل As Global.System.Data.DataColumn
+        Private columnنوع_الملحق As Global.System.Data.DataColumn
+        Private columnعدد_الملحق As Global.System.Data.DataColumn
+        Private columnعداد_الملحقات As Global.System.Data.DataColumn
+        Private columnمغاسل As Global.System.Data.DataColumn
+        Private columnمطبخ As Global.System.Data.DataColumn
+        Private columnحمامات As Global.System.Data.DataColumn
+        Private columnشرفات As Global.System.Data.DataColumn
+        Private columnمعيشة As Global.System.Data.DataColumn
+        Private columnغرف_النوم As Global.System.Data.DataColumn
+        Private columnغاز As Global.System.Data.DataColumn
+        Private columnحالة_العقار As Global.System.Data.DataColumn
+        Private columnنوع_التشطيب As Global.System.Data.DataColumn
+        Private columnالضريبة As Global.System.Data.DataColumn
+        Private columnسعر_الشراء As Global.System.Data.DataColumn
+        Private columnواجهة_العمارة As Global.System.Data.DataColumn
+        Private columnواجهات_إضافية As Global.System.Data.DataColumn
+        Private columnملاحظات As Global.System.Data.DataColumn
+        Private columnالسعر_المطلوب As Global.System.Data.DataColumn
+        Private columnتكييف As Global.System.Data.DataColumn
+        Private columnالمساحة As Global.System.Data.DataColumn
+        Private columnالعقار As Global.System.Data.DataColumn
+        Private columnمؤجرة As Global.System.Data.DataColumn
+        Private columnمهندس As Global.System.Data.DataColumn
+        Private columnالعمارة As Global.System.Data.DataColumn
+        Private columnالعقد As Global.System.Data.DataColumn
+        Private columnAqarNam As Global.System.Data.DataColumn
+        Private columnPricE As Global.System.Data.DataColumn
+        Private columnPricS As Global.System.Data.DataColumn
 
         Private Sub InitClass()
             Me.columnAqarID = New Global.System.Data.DataColumn(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(4758), GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
@@ -411,6 +470,64 @@ Partial Public Class ZenmeRixDataSet
             Me.column39.MaxLength = 20
             Me.column40.MaxLength = 60
             Me.column41.MaxLength = 60
+            Me.columnنوع_التسجيل = New Global.System.Data.DataColumn("نوع_التسجيل", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnنوع_التسجيل)
+            Me.columnنوع_الملحق = New Global.System.Data.DataColumn("نوع_الملحق", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnنوع_الملحق)
+            Me.columnعدد_الملحق = New Global.System.Data.DataColumn("عدد_الملحق", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnعدد_الملحق)
+            Me.columnعداد_الملحقات = New Global.System.Data.DataColumn("عداد_الملحقات", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnعداد_الملحقات)
+            Me.columnمغاسل = New Global.System.Data.DataColumn("مغاسل", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnمغاسل)
+            Me.columnمطبخ = New Global.System.Data.DataColumn("مطبخ", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnمطبخ)
+            Me.columnحمامات = New Global.System.Data.DataColumn("حمامات", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnحمامات)
+            Me.columnشرفات = New Global.System.Data.DataColumn("شرفات", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnشرفات)
+            Me.columnمعيشة = New Global.System.Data.DataColumn("معيشة", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnمعيشة)
+            Me.columnغرف_النوم = New Global.System.Data.DataColumn("غرف_النوم", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnغرف_النوم)
+            Me.columnغاز = New Global.System.Data.DataColumn("غاز", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnغاز)
+            Me.columnحالة_العقار = New Global.System.Data.DataColumn("حالة_العقار", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnحالة_العقار)
+            Me.columnنوع_التشطيب = New Global.System.Data.DataColumn("نوع_التشطيب", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnنوع_التشطيب)
+            Me.columnالضريبة = New Global.System.Data.DataColumn("الضريبة", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnالضريبة)
+            Me.columnسعر_الشراء = New Global.System.Data.DataColumn("سعر_الشراء", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnسعر_الشراء)
+            Me.columnواجهة_العمارة = New Global.System.Data.DataColumn("واجهة_العمارة", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnواجهة_العمارة)
+            Me.columnواجهات_إضافية = New Global.System.Data.DataColumn("واجهات_إضافية", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnواجهات_إضافية)
+            Me.columnملاحظات = New Global.System.Data.DataColumn("ملاحظات", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnملاحظات)
+            Me.columnالسعر_المطلوب = New Global.System.Data.DataColumn("السعر_المطلوب", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnالسعر_المطلوب)
+            Me.columnتكييف = New Global.System.Data.DataColumn("تكييف", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnتكييف)
+            Me.columnالمساحة = New Global.System.Data.DataColumn("المساحة", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnالمساحة)
+            Me.columnالعقار = New Global.System.Data.DataColumn("العقار", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnالعقار)
+            Me.columnمؤجرة = New Global.System.Data.DataColumn("مؤجرة", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnمؤجرة)
+            Me.columnمهندس = New Global.System.Data.DataColumn("مهندس", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnمهندس)
+            Me.columnالعمارة = New Global.System.Data.DataColumn("العمارة", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnالعمارة)
+            Me.columnالعقد = New Global.System.Data.DataColumn("العقد", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnالعقد)
+            Me.columnAqarNam = New Global.System.Data.DataColumn("AqarNam", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAqarNam)
+            Me.columnPricE = New Global.System.Data.DataColumn("PricE", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPricE)
+            Me.columnPricS = New Global.System.Data.DataColumn("PricS", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPricS)
         End Sub
 
         Public Function NewShaqaqeRow() As ShaqaqeRow

@@ -111,7 +111,12 @@ Partial Public Class ZenmeRixDataSet
             Me.columnNme = MyBase.Columns("Nme")
             Me.columnBayan = MyBase.Columns("Bayan")
             Me.columnID = MyBase.Columns("ID")
+            Me.columnShrotNo = MyBase.Columns("ShrotNo")
+            Me.columnTyp = MyBase.Columns("Typ")
         End Sub
+
+        Private columnShrotNo As Global.System.Data.DataColumn
+        Private columnTyp As Global.System.Data.DataColumn
 
         Private Sub InitClass()
             Me.columnBranchID = New Global.System.Data.DataColumn("BranchID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
@@ -136,6 +141,10 @@ Partial Public Class ZenmeRixDataSet
             Me.columnID.AutoIncrementStep = -1
             Me.columnID.AllowDBNull = false
             Me.columnID.Unique = true
+            Me.columnShrotNo = New Global.System.Data.DataColumn("ShrotNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShrotNo)
+            Me.columnTyp = New Global.System.Data.DataColumn("Typ", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTyp)
         End Sub
 
         Public Function NewShrotRow() As ShrotRow

@@ -93,7 +93,10 @@ Partial Public Class ZenmeRixDataSet
         Friend Sub InitVars()
             Me.columnBranchID = MyBase.Columns("BranchID")
             Me.columnID = MyBase.Columns("ID")
+            Me.columnName = MyBase.Columns("Name")
         End Sub
+
+        Private columnName As Global.System.Data.DataColumn
 
         Private Sub InitClass()
             Me.columnBranchID = New Global.System.Data.DataColumn("BranchID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
@@ -106,6 +109,8 @@ Partial Public Class ZenmeRixDataSet
             Me.columnID.AutoIncrementStep = -1
             Me.columnID.AllowDBNull = false
             Me.columnID.Unique = true
+            Me.columnName = New Global.System.Data.DataColumn("Name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnName)
         End Sub
 
         Public Function NewSyanaRow() As SyanaRow

@@ -325,6 +325,42 @@ Partial Public Class ZenmeRixDataSet
             End Get
         End Property
 
+        Private columnghraf_sakn As Global.System.Data.DataColumn
+        Private columnguraf_Mbany As Global.System.Data.DataColumn
+        Private columnAlwarq_distace As Global.System.Data.DataColumn
+        Private columnmoaddl_Alsahm As Global.System.Data.DataColumn
+        Private columnsanh_altgary As Global.System.Data.DataColumn
+        Private columnMbanyMsnaa As Global.System.Data.DataColumn
+        Private columnScurtyFloor As Global.System.Data.DataColumn
+        Private columnTakeeFDawla As Global.System.Data.DataColumn
+        Private columnaqarGhard As Global.System.Data.DataColumn
+        Private columnAqarLoction As Global.System.Data.DataColumn
+        Private columnLoction As Global.System.Data.DataColumn
+        Private columnAqar_Daf3Al_Oly As Global.System.Data.DataColumn
+        Private columnMahlat_Grb As Global.System.Data.DataColumn
+        Private columnMahlat_Shmal As Global.System.Data.DataColumn
+        Private columnMahlat_Sharq As Global.System.Data.DataColumn
+        Private columnMahlat_Gnob As Global.System.Data.DataColumn
+        Private columnstaat As Global.System.Data.DataColumn
+        Private columnnom_shqa As Global.System.Data.DataColumn
+        Private columnalaaMdaName As Global.System.Data.DataColumn
+        Private columnalaaMdaId As Global.System.Data.DataColumn
+        Private columnnmt_tshtib As Global.System.Data.DataColumn
+        Private columnEGaratId As Global.System.Data.DataColumn
+        Private columndate_Anthaa As Global.System.Data.DataColumn
+        Private columnEgar_bldon_tax As Global.System.Data.DataColumn
+        Private columnED_Alaagd As Global.System.Data.DataColumn
+        Private columnsalary As Global.System.Data.DataColumn
+        Private columnEmployeid As Global.System.Data.DataColumn
+        Private columnID As Global.System.Data.DataColumn
+        Private columnalaaServiceNam As Global.System.Data.DataColumn
+        Private columnslaMahls As Global.System.Data.DataColumn
+        Private columnAqarNam As Global.System.Data.DataColumn
+        Private columnMalkNam As Global.System.Data.DataColumn
+        Private columnPricEgar As Global.System.Data.DataColumn
+        Private columnCarStop As Global.System.Data.DataColumn
+        Private columnMasad As Global.System.Data.DataColumn
+
         Private Sub InitClass()
             Me.tE216oN9Pct = New Global.System.Data.DataColumn(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(4758), GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.tE216oN9Pct)
@@ -436,6 +472,76 @@ Partial Public Class ZenmeRixDataSet
             Me.tE216oN9Pct.AutoIncrementStep = -1
             Me.tE216oN9Pct.AllowDBNull = false
             Me.tE216oN9Pct.Unique = true
+            Me.columnghraf_sakn = New Global.System.Data.DataColumn("ghraf_sakn", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnghraf_sakn)
+            Me.columnguraf_Mbany = New Global.System.Data.DataColumn("guraf_Mbany", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnguraf_Mbany)
+            Me.columnAlwarq_distace = New Global.System.Data.DataColumn("Alwarq_distace", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAlwarq_distace)
+            Me.columnmoaddl_Alsahm = New Global.System.Data.DataColumn("moaddl_Alsahm", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnmoaddl_Alsahm)
+            Me.columnsanh_altgary = New Global.System.Data.DataColumn("sanh_altgary", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnsanh_altgary)
+            Me.columnMbanyMsnaa = New Global.System.Data.DataColumn("MbanyMsnaa", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMbanyMsnaa)
+            Me.columnScurtyFloor = New Global.System.Data.DataColumn("ScurtyFloor", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnScurtyFloor)
+            Me.columnTakeeFDawla = New Global.System.Data.DataColumn("TakeeFDawla", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTakeeFDawla)
+            Me.columnaqarGhard = New Global.System.Data.DataColumn("aqarGhard", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnaqarGhard)
+            Me.columnAqarLoction = New Global.System.Data.DataColumn("AqarLoction", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAqarLoction)
+            Me.columnLoction = New Global.System.Data.DataColumn("Loction", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLoction)
+            Me.columnAqar_Daf3Al_Oly = New Global.System.Data.DataColumn("Aqar_Daf3Al_Oly", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAqar_Daf3Al_Oly)
+            Me.columnMahlat_Grb = New Global.System.Data.DataColumn("Mahlat_Grb", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMahlat_Grb)
+            Me.columnMahlat_Shmal = New Global.System.Data.DataColumn("Mahlat_Shmal", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMahlat_Shmal)
+            Me.columnMahlat_Sharq = New Global.System.Data.DataColumn("Mahlat_Sharq", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMahlat_Sharq)
+            Me.columnMahlat_Gnob = New Global.System.Data.DataColumn("Mahlat_Gnob", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMahlat_Gnob)
+            Me.columnstaat = New Global.System.Data.DataColumn("staat", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnstaat)
+            Me.columnnom_shqa = New Global.System.Data.DataColumn("nom_shqa", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnnom_shqa)
+            Me.columnalaaMdaName = New Global.System.Data.DataColumn("alaaMdaName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnalaaMdaName)
+            Me.columnalaaMdaId = New Global.System.Data.DataColumn("alaaMdaId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnalaaMdaId)
+            Me.columnnmt_tshtib = New Global.System.Data.DataColumn("nmt_tshtib", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnnmt_tshtib)
+            Me.columnEGaratId = New Global.System.Data.DataColumn("EGaratId", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEGaratId)
+            Me.columndate_Anthaa = New Global.System.Data.DataColumn("date_Anthaa", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndate_Anthaa)
+            Me.columnEgar_bldon_tax = New Global.System.Data.DataColumn("Egar_bldon_tax", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEgar_bldon_tax)
+            Me.columnED_Alaagd = New Global.System.Data.DataColumn("ED_Alaagd", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnED_Alaagd)
+            Me.columnsalary = New Global.System.Data.DataColumn("salary", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnsalary)
+            Me.columnEmployeid = New Global.System.Data.DataColumn("Employeid", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEmployeid)
+            Me.columnID = New Global.System.Data.DataColumn("ID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnID)
+            Me.columnalaaServiceNam = New Global.System.Data.DataColumn("alaaServiceNam", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnalaaServiceNam)
+            Me.columnslaMahls = New Global.System.Data.DataColumn("slaMahls", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnslaMahls)
+            Me.columnAqarNam = New Global.System.Data.DataColumn("AqarNam", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAqarNam)
+            Me.columnMalkNam = New Global.System.Data.DataColumn("MalkNam", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMalkNam)
+            Me.columnPricEgar = New Global.System.Data.DataColumn("PricEgar", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPricEgar)
+            Me.columnCarStop = New Global.System.Data.DataColumn("CarStop", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCarStop)
+            Me.columnMasad = New Global.System.Data.DataColumn("Masad", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMasad)
         End Sub
 
         Public Function NewVailgeRow() As VailgeRow

@@ -148,6 +148,8 @@ Module Module2
     Public FormMethodName As String
     Public RepSql As String
     Public RepSubSql As String
+    Public RepTitle As String
+    Public RepReady As Boolean
     Public QrRobot As String '================== Qrcode Robot
     Public ResultList As New ListBox
     Public QrClearSymbols As String = " 20-30"
@@ -361,16 +363,16 @@ Module Module2
             Dim printerName As String = "" '====== Printer Name 
 
             FrmRepV.Text = title
-            FrmRepV.ReportBindingSource.DataMember = dataMember
-            FrmRepV.ReportBindingSource.Sort = sortText
+            FrmRepV.ReportBS.DataMember = dataMember
+            FrmRepV.ReportBS.Sort = sortText
             FrmRepV.RepNo.Text = reportNo
             table.Rows.Clear()
-            FrmRepV.ReportAdapter.SelectCommand.Connection = Conn
-            FrmRepV.ReportAdapter.SelectCommand.CommandText = query
+            FrmRepV.ReportTA.SelectCommand.Connection = Conn
+            FrmRepV.ReportTA.SelectCommand.CommandText = query
             If mergeTable Is Nothing Then
-                FrmRepV.ReportAdapter.Fill(table)
+                FrmRepV.ReportTA.Fill(table)
             Else
-                FrmRepV.ReportDataSet.Tables(dataMember).Merge(mergeTable)
+                FrmRepV.AqareDS.Tables(dataMember).Merge(mergeTable)
             End If
 
             '====  تحميل ملف التقرير 
@@ -411,38 +413,38 @@ Module Module2
 
 
             If AppIni.GetInteger("AqarSetings", "ComTyp", 0) = 0 Then
-                FrmRepV.CompanyAdapter.SelectCommand.CommandText = Replace(FrmRepV.CompanyAdapter.SelectCommand.CommandText, "Repl_mobil_Pont", "")
+                FrmRepV.ComTA.SelectCommand.CommandText = Replace(FrmRepV.ComTA.SelectCommand.CommandText, "Repl_mobil_Pont", "")
             End If
 
 
             If printSection = "LnksTxt" Then
-                FrmRepV.ReportDataSet.Shrot.Rows.Clear()
-                FrmRepV.ShrotAdapter.SelectCommand.Connection = Conn
-                FrmRepV.ShrotAdapter.Fill(FrmRepV.ReportDataSet.Shrot)
+                FrmRepV.AqareDS.Shrot.Rows.Clear()
+                FrmRepV.ShrotTA.SelectCommand.Connection = Conn
+                FrmRepV.ShrotTA.Fill(FrmRepV.AqareDS.Shrot)
             End If
 
-            FrmRepV.ReportDataSet.Company.Rows.Clear()
-            FrmRepV.CompanyAdapter.SelectCommand.Connection = Conn
-            FrmRepV.CompanyAdapter.Fill(FrmRepV.ReportDataSet.Company)
+            FrmRepV.AqareDS.Company.Rows.Clear()
+            FrmRepV.ComTA.SelectCommand.Connection = Conn
+            FrmRepV.ComTA.Fill(FrmRepV.AqareDS.Company)
 
             If reportFile = "vrCuzn0.rdlc" Or reportFile.StartsWith("wt3.rdlc") Then
 
 
                 If AppIni.GetInteger("AqarSetings", "PrnQrR", 1) = 0 Then
-                    QrSellerName = FrmRepV.InvoiceBindingSource.Current("Ref")
-                    QrVatNo = FrmRepV.InvoiceBindingSource.Current("VatRqm")
-                    FrmRepV.InvoiceBindingSource.Current("KID") = FrmRepV.InvoiceBindingSource.Current("DMen")
-                    FrmRepV.InvoiceBindingSource.Current("Cash") = FrmRepV.InvoiceBindingSource.Current("KidLEft")
-                    FrmRepV.InvoiceBindingSource.EndEdit()
+                    QrSellerName = FrmRepV.ReportBS.Current("Ref")
+                    QrVatNo = FrmRepV.ReportBS.Current("VatRqm")
+                    FrmRepV.ReportBS.Current("KID") = FrmRepV.ReportBS.Current("DMen")
+                    FrmRepV.ReportBS.Current("Cash") = FrmRepV.ReportBS.Current("KidLEft")
+                    FrmRepV.ReportBS.EndEdit()
 
                 End If
 
 
                 Dim qrMaker As New InvSaQR
-                FrmRepV.InvoiceBindingSource.Current("QrName") = QrSellerName
-                FrmRepV.InvoiceBindingSource.Current("QrVat") = QrVatNo
-                FrmRepV.InvoiceBindingSource.Current("QR") = qrMaker.getQRbyt(QrSellerName, QrVatNo, QrDateTime, SumTotal.ToString("0.00"), SumVat.ToString("0.00"))
-                FrmRepV.InvoiceBindingSource.EndEdit()
+                FrmRepV.ReportBS.Current("QrName") = QrSellerName
+                FrmRepV.ReportBS.Current("QrVat") = QrVatNo
+                FrmRepV.ReportBS.Current("QR") = qrMaker.getQRbyt(QrSellerName, QrVatNo, QrDateTime, SumTotal.ToString("0.00"), SumVat.ToString("0.00"))
+                FrmRepV.ReportBS.EndEdit()
 
 
             End If
@@ -562,11 +564,11 @@ Module Module2
     Public Sub FillBrowse(query As String)
 
         Try
-            CustBros.BrosDataSet.Bros.Rows.Clear()
+            CustBros.AEDataSet.Bros.Rows.Clear()
 
-            CustBros.Amaer.SelectCommand.Connection = Conn
-            CustBros.Amaer.SelectCommand.CommandText = query
-            CustBros.Amaer.Fill(CustBros.BrosDataSet.Bros)
+            CustBros.BrosDataTblA.SelectCommand.Connection = Conn
+            CustBros.BrosDataTblA.SelectCommand.CommandText = query
+            CustBros.BrosDataTblA.Fill(CustBros.AEDataSet.Bros)
 
         Catch ee As Exception    'operation aborted 
             MsgBox(ee.Message, MsgBoxStyle.Information + vbMsgBoxRight, MainAqar.Text)
@@ -1272,9 +1274,9 @@ stored = Decrypt(LocalIni.GetString("DBInfo", "DBPas", "KEY_END_DEFAULT"), "Dt")
                     End If
             End Select
 
-            FrmRepV.CompanyAdapter.SelectCommand.CommandText = "SELECT '" & Now.ToString(DateFmt) & "'as EsdarDat ,'" & ToHijri(Now, DateFmt) & "'  as EsdarHjr, '" & Replace(custName, "'", "''") & "' as BrosNam, Vat FROM Company WHERE Vat = " & CStr(WorkYear)
+            FrmRepV.ComTA.SelectCommand.CommandText = "SELECT '" & Now.ToString(DateFmt) & "'as EsdarDat ,'" & ToHijri(Now, DateFmt) & "'  as EsdarHjr, '" & Replace(custName, "'", "''") & "' as BrosNam, Vat FROM Company WHERE Vat = " & CStr(WorkYear)
             query = "SELECT * FROM Billd WHERE ( Billd.IsConnect = 1 ) " & custFilter & " AND ( Billd.BlockType = '" & SqlLiteral(reportKind) & "' ) " & custCond & " AND Billd.Vat = " & CStr(WorkYear)
-            ShowReport("Customer Bills", CStr(0), "Dofat", "CustBills.rdlc", query, FrmRepV.ReportDataSet.Dofat, "PrintActiev", True, "", Nothing)
+            ShowReport("Customer Bills", CStr(0), "Dofat", "CustBills.rdlc", query, FrmRepV.AqareDS.Dofat, "PrintActiev", True, "", Nothing)
 
         Catch ee As Exception    'operation aborted 
             ShowReportError(ee.Message)
@@ -1288,24 +1290,24 @@ stored = Decrypt(LocalIni.GetString("DBInfo", "DBPas", "KEY_END_DEFAULT"), "Dt")
 
             ShowBrowse("Select CustId,CustName,CustAdress,CustTyp From Customers Where vat = " & CStr(WorkYear), "CustName", "Customers")
             If CustBros.DialogResult = DialogResult.OK Then
-                FrmRepV.AmaerAdapter.SelectCommand.CommandText = "Select * From Mlak WHERE CustId = " & CStr(SelectedCustId)
-                FrmRepV.ReportDataSet.Amaer.Rows.Clear()
-                FrmRepV.AmaerAdapter.SelectCommand.Connection = Conn
-                FrmRepV.AmaerAdapter.Fill(FrmRepV.ReportDataSet.Amaer)
+                FrmRepV.ReportTA.SelectCommand.CommandText = "Select * From Mlak WHERE CustId = " & CStr(SelectedCustId)
+                FrmRepV.AqareDS.Amaer.Rows.Clear()
+                FrmRepV.ReportTA.SelectCommand.Connection = Conn
+                FrmRepV.ReportTA.Fill(FrmRepV.AqareDS.Amaer)
 
 
                 Select Case reportKind
                     Case "Shaqaqe"
-                        FrmRepV.CompanyAdapter.SelectCommand.CommandText = "SELECT '" & Now.ToString(DateFmt) & "'as EsdarDat ,'" & ToHijri(Now, DateFmt) & "' as EsdarHjr, 'Apartments' as RepTitle, Vat FROM Company WHERE Vat = " & CStr(WorkYear)
-                        ShowReport("Apartments", CStr(SelectedCustId), "Shaqaqe", "Shaqaqe.rdlc", "Select * From Shaqaqe Where CustId = " & CStr(SelectedCustId), FrmRepV.ReportDataSet.Shaqaqe, "PrintActiev", True, "", Nothing)
+                        FrmRepV.ComTA.SelectCommand.CommandText = "SELECT '" & Now.ToString(DateFmt) & "'as EsdarDat ,'" & ToHijri(Now, DateFmt) & "' as EsdarHjr, 'Apartments' as RepTitle, Vat FROM Company WHERE Vat = " & CStr(WorkYear)
+                        ShowReport("Apartments", CStr(SelectedCustId), "Shaqaqe", "Shaqaqe.rdlc", "Select * From Shaqaqe Where CustId = " & CStr(SelectedCustId), FrmRepV.AqareDS.Shaqaqe, "PrintActiev", True, "", Nothing)
 
                     Case "Room"
-                        FrmRepV.CompanyAdapter.SelectCommand.CommandText = "SELECT '" & Now.ToString(DateFmt) & "'as EsdarDat ,'" & ToHijri(Now, DateFmt) & "' as EsdarHjr, 'Rooms' as RepTitle, Vat FROM Company WHERE Vat = " & CStr(WorkYear)
-                        ShowReport("Rooms", CStr(SelectedCustId), "Room", "Room.rdlc", "Select * From Room Where CustId = " & CStr(SelectedCustId), FrmRepV.ReportDataSet.Room, "PrintActiev", True, "", Nothing)
+                        FrmRepV.ComTA.SelectCommand.CommandText = "SELECT '" & Now.ToString(DateFmt) & "'as EsdarDat ,'" & ToHijri(Now, DateFmt) & "' as EsdarHjr, 'Rooms' as RepTitle, Vat FROM Company WHERE Vat = " & CStr(WorkYear)
+                        ShowReport("Rooms", CStr(SelectedCustId), "Room", "Room.rdlc", "Select * From Room Where CustId = " & CStr(SelectedCustId), FrmRepV.AqareDS.Room, "PrintActiev", True, "", Nothing)
 
                     Case "Mahal"
-                        FrmRepV.CompanyAdapter.SelectCommand.CommandText = "SELECT '" & Now.ToString(DateFmt) & "'as EsdarDat ,'" & ToHijri(Now, DateFmt) & "' as EsdarHjr, 'Shops' as RepTitle, Vat FROM Company WHERE Vat = " & CStr(WorkYear)
-                        ShowReport("Shops", CStr(SelectedCustId), "Mahal", "Mahal.rdlc", "Select * From Mahal Where CustId = " & CStr(SelectedCustId), FrmRepV.ReportDataSet.Mahal, "PrintActiev", True, "", Nothing)
+                        FrmRepV.ComTA.SelectCommand.CommandText = "SELECT '" & Now.ToString(DateFmt) & "'as EsdarDat ,'" & ToHijri(Now, DateFmt) & "' as EsdarHjr, 'Shops' as RepTitle, Vat FROM Company WHERE Vat = " & CStr(WorkYear)
+                        ShowReport("Shops", CStr(SelectedCustId), "Mahal", "Mahal.rdlc", "Select * From Mahal Where CustId = " & CStr(SelectedCustId), FrmRepV.AqareDS.Mahal, "PrintActiev", True, "", Nothing)
 
                 End Select
 
@@ -1472,9 +1474,9 @@ stored = Decrypt(LocalIni.GetString("DBInfo", "DBPas", "KEY_END_DEFAULT"), "Dt")
 
             QrDateTime = Now.ToString("yyyy-MM-ddTHH:mm:ss")
 
-            FrmRepV.CompanyAdapter.SelectCommand.CommandText = "SELECT DISTINCT '" & QrDateTime & "'as EsdarDat ,'" & ToHijri(Now, DateFmt) & "' as EsdarHjr, '" & SqlLiteral(detailsText) & "' as DatailesTit, '" & SqlLiteral(custName) & "' as BrosNam, " & CStr(CountValue) & " as MlakCount, " & CStr(CountValue) & " as OlADCount, '" & SqlLiteral(amountWords) & "' as mblgHruf, '" & SqlLiteral(officeName) & "' as KateelOfs, '" & SqlLiteral(lawh) & "' as Lawh, '" & SqlLiteral(nsbBrawz) & "' as NsbBrawz, '" & SqlLiteral(custAddress) & "' as CustAddress, '" & SqlLiteral(custVat) & "' as CustVat, '" & SqlLiteral(custCr) & "' as CustCr, '" & SqlLiteral(sellerName) & "' as SellerName, '" & SqlLiteral(sellerVat) & "' as SellerVat, '" & SqlLiteral(sellerCr) & "' as SellerCr, '" & SqlLiteral(ltefe) & "' as Ltefe, '" & SqlLiteral(ttnz) & "' as Ttnz, '" & SqlLiteral(wkl) & "' as Wkl, '" & SqlLiteral(qqh) & "' as QQH, '" & SqlLiteral(sellerAddress) & "' as SellerAddress, Vat FROM Company WHERE Vat = " & CStr(WorkYear)
+            FrmRepV.ComTA.SelectCommand.CommandText = "SELECT DISTINCT '" & QrDateTime & "'as EsdarDat ,'" & ToHijri(Now, DateFmt) & "' as EsdarHjr, '" & SqlLiteral(detailsText) & "' as DatailesTit, '" & SqlLiteral(custName) & "' as BrosNam, " & CStr(CountValue) & " as MlakCount, " & CStr(CountValue) & " as OlADCount, '" & SqlLiteral(amountWords) & "' as mblgHruf, '" & SqlLiteral(officeName) & "' as KateelOfs, '" & SqlLiteral(lawh) & "' as Lawh, '" & SqlLiteral(nsbBrawz) & "' as NsbBrawz, '" & SqlLiteral(custAddress) & "' as CustAddress, '" & SqlLiteral(custVat) & "' as CustVat, '" & SqlLiteral(custCr) & "' as CustCr, '" & SqlLiteral(sellerName) & "' as SellerName, '" & SqlLiteral(sellerVat) & "' as SellerVat, '" & SqlLiteral(sellerCr) & "' as SellerCr, '" & SqlLiteral(ltefe) & "' as Ltefe, '" & SqlLiteral(ttnz) & "' as Ttnz, '" & SqlLiteral(wkl) & "' as Wkl, '" & SqlLiteral(qqh) & "' as QQH, '" & SqlLiteral(sellerAddress) & "' as SellerAddress, Vat FROM Company WHERE Vat = " & CStr(WorkYear)
 
-            ShowReport("Receipt Voucher", CStr(0), "HrktSndoq", "vrCuzn0.rdlc", "", FrmRepV.ReportDataSet.HrktSndoq, "PrintActiev", False, "", receiptData.HrktSndoq)
+            ShowReport("Receipt Voucher", CStr(0), "HrktSndoq", "vrCuzn0.rdlc", "", FrmRepV.AqareDS.HrktSndoq, "PrintActiev", False, "", receiptData.HrktSndoq)
 
         Catch ee As Exception    'operation aborted 
 
@@ -1546,7 +1548,7 @@ stored = Decrypt(LocalIni.GetString("DBInfo", "DBPas", "KEY_END_DEFAULT"), "Dt")
                     If DialogMsg.DialogResult = DialogResult.OK Then
 
                         Dim extraColumn As String = ""
-                        FrmRepV.CompanyAdapter.SelectCommand.CommandText = "SELECT * From ConvDownloade Where Vat = " & CStr(WorkYear)
+                        FrmRepV.ComTA.SelectCommand.CommandText = "SELECT * From ConvDownloade Where Vat = " & CStr(WorkYear)
 
                         If AppIni.GetInteger("AqarSetings", "DsplyEsOfono", 0) = 0 Then
                             extraColumn = ""
@@ -1558,9 +1560,9 @@ stored = Decrypt(LocalIni.GetString("DBInfo", "DBPas", "KEY_END_DEFAULT"), "Dt")
                         query = "SELECT Billd.* " & extraColumn & ", '" & SqlLiteral(contract.Rows(0)("BillClerId").ToString) & "' AS ClerId, '" & SqlLiteral(NumToWords(ToInt(contract.Rows(0)("CashMDino").ToString, 0))) & "' AS mblgHruf FROM Billd WHERE T_Id = " & billId
 
                         If AppIni.GetInteger("KabdPrint", "SmallPaper", 0) = 0 Then
-                            ShowReport("Contract Receipt", NextDocNo, "Snd_Kabd", "SndKabd.rdlc", query, FrmRepV.ReportDataSet.Snd_Kabd, "KabdPrint", False, "", Nothing)
+                            ShowReport("Contract Receipt", NextDocNo, "Snd_Kabd", "SndKabd.rdlc", query, FrmRepV.AqareDS.Snd_Kabd, "KabdPrint", False, "", Nothing)
                         Else
-                            ShowReport("Contract Receipt", NextDocNo, "Snd_Kabd", "SndKabdA5.rdlc", query, FrmRepV.ReportDataSet.Snd_Kabd, "KabdPrint", False, "", Nothing)
+                            ShowReport("Contract Receipt", NextDocNo, "Snd_Kabd", "SndKabdA5.rdlc", query, FrmRepV.AqareDS.Snd_Kabd, "KabdPrint", False, "", Nothing)
                         End If
 
                     End If
@@ -1705,6 +1707,35 @@ stored = Decrypt(LocalIni.GetString("DBInfo", "DBPas", "KEY_END_DEFAULT"), "Dt")
         End If
         Return String.Join(" و", parts)
     End Function
+
+    Public IsSending As Boolean '====== AppEmil: a send is running (set while its wait dialog sends)
+
+    Public FormName As String = "" '====== name a form was opened under (with FormSize, FormLocation, FormStartPos)
+    Public AlbumPath As String = "" '====== album folder, set when the options are saved
+    Public LangNo As Integer '====== number of the current language, part of some ini keys
+
+    Public DelName As String = "" '====== name of the record DeleteRecord removed
+
+    ' Deletes a due instalment (DofatTahsel) by its id. LastResult stays empty when it succeeds, else holds the error.
+    Public Sub DeleteRecord(id As Integer, name As String)
+        Try
+            Using cmd As New OleDbCommand("DELETE FROM DofatTahsel WHERE ID = ?", Conn)
+                cmd.Parameters.AddWithValue("@ID", id)
+                If Conn.State <> ConnectionState.Open Then Conn.Open()
+                cmd.ExecuteNonQuery()
+            End Using
+            LastResult = ""
+            DelName = name
+        Catch ex As Exception
+            LastResult = "Error" & ex.Message
+        Finally
+            Conn.Close()
+        End Try
+    End Sub
+    '====== account statement MnThsel's BasAcc works out, for the statement control (StatMent) that shows it
+    Public BalanceStr, DebitStr, DebitLbl, NetStr, CreditStr, CreditLbl, DiscountStr, DiscountLbl, Note1Str, Note2Str, Note3Str As String
+    Public MnttStr, EplayDatds, KashfDatde, FrmSndsThsel, MalkNameVal, AqrTypVal, AqarNameVal As String
+    Public DiscountVal, NetVal As Double, MalkIdVal, MlkNoVal, AqarIdVal, AqrNoVal As Integer
 
 End Module
 End Namespace

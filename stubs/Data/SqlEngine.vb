@@ -7,12 +7,14 @@
 '   "DataDirectory" value when set, else the program folder's Data subfolder; "master" is made on demand.
 ' - BACKUP DATABASE [x] TO DISK='f' copies the database file; RESTORE DATABASE [x] FROM DISK='f' copies a
 '   SQLite file or runs a file of SQL text into a new database.
-' - sys.databases and sys.master_files list the database files of the data folder.
+' - sys.databases and sys.master_files list the database files of the data folder: master is 1, the
+'   others are numbered from 5 (1-4 are SQL Server's system databases). DROP DATABASE [x] deletes x's file.
 ' - EXEC name args runs the body kept in the schema's table SysProcedures(Name, Params, Body): Params lists
 '   the body's @parameters in the order positional arguments fill them.
 ' - OLE DB parameters are positional, named placeholders (@name) included.
-' - SQL passes through, translated only for Jet #date# literals, TOP n, N'..', @@IDENTITY/SCOPE_IDENTITY()
-'   and a few Jet/T-SQL functions registered below.
+' - SQL passes through, translated only for Jet #date# literals, TOP n, N'..', @@IDENTITY/SCOPE_IDENTITY(),
+'   Jet's [Table.Field], T-SQL's CONVERT(type, ..), DECLARE/SET @variables, batches with no ";" between
+'   statements, and a few Jet/T-SQL functions registered below.
 Imports System.Data.Common
 Imports System.IO
 Imports System.Text.RegularExpressions
@@ -30,7 +32,7 @@ Namespace StandIn.Data
         End Class
 
         Shared Sub New()
-            For Each f In {GetType(FnNow), GetType(FnGetDate), GetType(FnIIf), GetType(FnIsNull1), GetType(FnIsNull2), GetType(FnYear), GetType(FnMonth), GetType(FnLen)}
+            For Each f In {GetType(FnNow), GetType(FnGetDate), GetType(FnIIf), GetType(FnIsNull1), GetType(FnIsNull2), GetType(FnYear), GetType(FnMonth), GetType(FnLen), GetType(FnConvert), GetType(FnFormat), GetType(FnCDate)}
                 SqliteFunction.RegisterFunction(f)
             Next
         End Sub
@@ -68,7 +70,7 @@ Namespace StandIn.Data
             Dim b As New DbConnectionStringBuilder()
             b.ConnectionString = connectionString
             Dim provider = Value(b, "Provider")
-            isServer = sqlClient OrElse provider.IndexOf("SQL", StringComparison.OrdinalIgnoreCase) >= 0
+            isServer = sqlClient OrElse provider.IndexOf("SQL", StringComparison.OrdinalIgnoreCase) >= 0 OrElse (provider = "" AndAlso Value(b, "Initial Catalog") <> "")
             If Not isServer Then
                 Dim source = Value(b, "Data Source")
                 If Not File.Exists(LocalPath(source)) Then Throw New FileNotFoundException("Could not find file '" & source & "'.")
@@ -98,11 +100,11 @@ Namespace StandIn.Data
             Return Db
         End Function
 
-        ''' <summary>SQL Server's sys.databases and sys.master_files: the databases in the data folder, master first.</summary>
+        ''' <summary>SQL Server's sys.databases and sys.master_files: the databases in the data folder, master first, the others from id 5.</summary>
         Private Sub Catalogs()
             Dim master = CatalogFile("master"), folder = Path.GetDirectoryName(master)
             If Not File.Exists(master) Then File.WriteAllBytes(master, {})
-            Dim names = Directory.GetFiles(folder).Where(Function(f) Path.GetExtension(f) = "").OrderBy(Function(f) If(Path.GetFileName(f).Equals("master", StringComparison.OrdinalIgnoreCase), "", Path.GetFileName(f))).ToList()
+            Dim names = Directory.GetFiles(folder).Where(Function(f) Path.GetExtension(f) = "" AndAlso Not Regex.IsMatch(f, "-(journal|wal|shm)$")).OrderBy(Function(f) If(Path.GetFileName(f).Equals("master", StringComparison.OrdinalIgnoreCase), "", Path.GetFileName(f))).ToList()
             Using c = Open().CreateCommand()
                 c.CommandText = "SELECT count(*) FROM pragma_database_list WHERE name = 'sys'"
                 If CInt(c.ExecuteScalar()) = 0 Then c.CommandText = "ATTACH DATABASE ':memory:' AS sys" : c.ExecuteNonQuery()
@@ -112,7 +114,7 @@ Namespace StandIn.Data
                     c.CommandText = "INSERT INTO sys.databases VALUES (@n, @i); INSERT INTO sys.master_files VALUES (@i, 1, @n, @f)"
                     c.Parameters.Clear()
                     c.Parameters.Add(New SqliteParameter("@n", Path.GetFileName(names(i))))
-                    c.Parameters.Add(New SqliteParameter("@i", i + 1))
+                    c.Parameters.Add(New SqliteParameter("@i", If(i = 0, 1, i + 4)))
                     c.Parameters.Add(New SqliteParameter("@f", names(i)))
                     c.ExecuteNonQuery()
                 Next
@@ -123,21 +125,33 @@ Namespace StandIn.Data
             If Db IsNot Nothing Then Db.Dispose() : Db = Nothing
         End Sub
 
-        Private Shared ReadOnly RestoreRx As New Regex("RESTORE\s+DATABASE\s+\[?([^\]\s]*)\]?\s+FROM\s+DISK\s*=\s*N?'((?:[^']|'')*)'", RegexOptions.IgnoreCase)
-        Private Shared ReadOnly BackupRx As New Regex("BACKUP\s+DATABASE\s+\[?([^\]\s]*)\]?\s+TO\s+DISK\s*=\s*N?'((?:[^']|'')*)'", RegexOptions.IgnoreCase)
+        Private Const NameRx As String = "(?:\[((?:[^\]]|\]\])*)\]|(\S*))"
+        Private Shared ReadOnly RestoreRx As New Regex("RESTORE\s+DATABASE\s+" & NameRx & "\s+FROM\s+DISK\s*=\s*N?'((?:[^']|'')*)'", RegexOptions.IgnoreCase)
+        Private Shared ReadOnly BackupRx As New Regex("BACKUP\s+DATABASE\s+" & NameRx & "\s+TO\s+DISK\s*=\s*N?'((?:[^']|'')*)'", RegexOptions.IgnoreCase)
+        Private Shared ReadOnly DropRx As New Regex("^\s*DROP\s+DATABASE\s+" & NameRx & "\s*;?\s*$", RegexOptions.IgnoreCase)
         Private Shared ReadOnly ExecRx As New Regex("^\s*EXEC(?:UTE)?\s+\[?([\w.]+)\]?\s*(.*)$", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
 
         ''' <summary>Runs a command's text; one thread at a time per database.</summary>
         Friend Function Execute(sql As String, args As IList(Of DbParameter), positional As Boolean, isServer As Boolean) As Result
             SyncLock Me
                 Dim m = RestoreRx.Match(sql)
-                If m.Success Then Return Restore(Target(m.Groups(1).Value, isServer), LocalPath(m.Groups(2).Value.Replace("''", "'")))
+                If m.Success Then Return Restore(Target(DbName(m), isServer), LocalPath(m.Groups(3).Value.Replace("''", "'")))
                 m = BackupRx.Match(sql)
                 If m.Success Then
-                    Dim source = Target(m.Groups(1).Value, isServer)
+                    Dim source = Target(DbName(m), isServer)
                     SyncLock source
                         source.Release()
-                        File.Copy(source.FilePath, LocalPath(m.Groups(2).Value.Replace("''", "'")), True)
+                        File.Copy(source.FilePath, LocalPath(m.Groups(3).Value.Replace("''", "'")), True)
+                    End SyncLock
+                    Return New Result
+                End If
+                m = DropRx.Match(sql)
+                If m.Success AndAlso isServer Then
+                    Dim gone = Target(DbName(m), isServer)
+                    If gone Is Me OrElse Not File.Exists(gone.FilePath) Then Throw New InvalidOperationException("Cannot drop database """ & DbName(m) & """ because it does not exist or is currently in use.")
+                    SyncLock gone
+                        gone.Release()
+                        File.Delete(gone.FilePath)
                     End SyncLock
                     Return New Result
                 End If
@@ -152,6 +166,11 @@ Namespace StandIn.Data
                 Run(sql, args, positional, res)
                 Return res
             End SyncLock
+        End Function
+
+        ''' <summary>A database name as the statement gives it: bracketed ([a]]b] is a]b) or bare.</summary>
+        Private Shared Function DbName(m As Match) As String
+            Return If(m.Groups(1).Success, m.Groups(1).Value.Replace("]]", "]"), m.Groups(2).Value)
         End Function
 
         Private Function Target(name As String, isServer As Boolean) As SqlEngine
@@ -272,10 +291,20 @@ Namespace StandIn.Data
 
         ''' <summary>The Jet and T-SQL forms SQLite lacks, changed outside string literals.</summary>
         Friend Shared Function Translate(sql As String, Optional positional As Boolean = False) As String
-            Dim parts = StringRx.Split(sql)
+            ' T-SQL variables: "DECLARE @v [AS] type [= value]" and "SET @v = value" give their value to each later @v.
+            Dim v = DeclareRx.Match(sql)
+            While v.Success
+                Dim name = v.Groups("name").Value, value = v.Groups("value").Value
+                sql = sql.Remove(v.Index, v.Length)
+                If value <> "" Then sql = sql.Substring(0, v.Index) & Regex.Replace(sql.Substring(v.Index), "(?<![\w@])" & name & "\b", "(" & value & ")")
+                v = DeclareRx.Match(sql)
+            End While
+            Dim parts = StringRx.Split(Batch(sql))
             For i = 0 To parts.Length - 1 Step 2
                 Dim s = parts(i)
                 s = Regex.Replace(s, "#([0-9/\-.: ]+(?:[AP]M)?)#", AddressOf JetDate, RegexOptions.IgnoreCase)
+                s = Regex.Replace(s, "\[(\w+)\.(\w+)\]", "[$1].[$2]")
+                s = Regex.Replace(s, "\bCONVERT\s*\(\s*(\w+)(?:\s*\(\s*\w+\s*\))?\s*,", "CONVERT('$1',", RegexOptions.IgnoreCase)
                 s = Regex.Replace(s, "@@IDENTITY|SCOPE_IDENTITY\s*\(\s*\)", "last_insert_rowid()", RegexOptions.IgnoreCase)
                 If positional Then s = Regex.Replace(s, "(?<![\w@])@\w+", "?")
                 If i + 1 < parts.Length Then s = Regex.Replace(s, "(?<![\w.])N$", "")
@@ -287,6 +316,48 @@ Namespace StandIn.Data
                 result = top.Groups(1).Value & result.Substring(top.Length).TrimEnd().TrimEnd(";"c) & " LIMIT " & top.Groups(2).Value
             End If
             Return result
+        End Function
+
+        Private Const ValueRx As String = "(?<value>\w+\s*\([^()]*\)|'(?:[^']|'')*'|[\w.@+-]+)"
+        Private Shared ReadOnly DeclareRx As New Regex("\b(?:DECLARE\s+(?<name>@\w+)\s+(?:AS\s+)?\w+(?:\s*\([^)]*\))?(?:\s*=\s*" & ValueRx & ")?|SET\s+(?<name>@\w+)\s*=\s*" & ValueRx & ")\s*;?", RegexOptions.IgnoreCase)
+        Private Shared ReadOnly StatementRx As New Regex("\G\w+")
+
+        ''' <summary>
+        ''' T-SQL runs a batch such as "UPDATE … WHERE ID = 1 INSERT INTO …" as two statements with no ";" between:
+        ''' in a batch that starts with INSERT, UPDATE or DELETE, a ";" goes before each INSERT, UPDATE or DELETE
+        ''' that starts a new statement outside quotes, brackets and parentheses, and before a SELECT that follows
+        ''' an UPDATE, a DELETE or an INSERT … VALUES (an INSERT … SELECT stays whole).
+        ''' </summary>
+        Private Shared Function Batch(sql As String) As String
+            Dim sb As New Text.StringBuilder, depth = 0, kind = "", values = False, quote As Char = Nothing, i = 0
+            While i < sql.Length
+                Dim ch = sql(i)
+                If quote <> Nothing Then
+                    If ch = quote Then quote = Nothing
+                ElseIf ch = "'"c OrElse ch = """"c Then
+                    quote = ch
+                ElseIf ch = "["c Then
+                    quote = "]"c
+                ElseIf ch = "("c OrElse ch = ")"c Then
+                    depth += If(ch = "("c, 1, -1)
+                ElseIf ch = ";"c Then
+                    kind = "" : values = False
+                ElseIf depth = 0 AndAlso Char.IsLetter(ch) AndAlso (i = 0 OrElse Not (Char.IsLetterOrDigit(sql(i - 1)) OrElse "_@.".Contains(sql(i - 1)))) Then
+                    Dim w = StatementRx.Match(sql, i).Value, u = w.ToUpperInvariant()
+                    Dim dml = kind = "INSERT" OrElse kind = "UPDATE" OrElse kind = "DELETE"
+                    If kind = "" Then
+                        kind = u
+                    ElseIf dml AndAlso (u = "INSERT" OrElse u = "UPDATE" OrElse u = "DELETE" OrElse (u = "SELECT" AndAlso (kind <> "INSERT" OrElse values))) Then
+                        sb.Append(";") : kind = u : values = False
+                    ElseIf u = "VALUES" Then
+                        values = True
+                    End If
+                    sb.Append(w) : i += w.Length
+                    Continue While
+                End If
+                sb.Append(ch) : i += 1
+            End While
+            Return sb.ToString()
         End Function
 
         Private Shared Function JetDate(m As Match) As String
@@ -361,6 +432,47 @@ Namespace StandIn.Data
         Inherits SqliteFunction
         Public Overrides Function Invoke(args() As Object) As Object
             Return If(TypeOf args(0) Is DBNull, CObj(DBNull.Value), Convert.ToString(args(0)).Length)
+        End Function
+    End Class
+
+    ''' <summary>T-SQL CONVERT(type, value[, style]); the type comes quoted from Translate. Styles 101 and 103 are mm/dd/yyyy and dd/mm/yyyy.</summary>
+    <SqliteFunction(Name:="CONVERT", Arguments:=-1, FuncType:=FunctionType.Scalar)>
+    Friend Class FnConvert
+        Inherits SqliteFunction
+        Public Overrides Function Invoke(args() As Object) As Object
+            Dim type = CStr(args(0)).ToLowerInvariant(), v = args(1), d As Date
+            If v Is Nothing OrElse TypeOf v Is DBNull Then Return DBNull.Value
+            If type.Contains("int") Then Return If(Trim(CStr(v)) = "", 0L, CLng(Decimal.Parse(CStr(v), Globalization.CultureInfo.InvariantCulture)))
+            If type.Contains("date") Then Return Date.Parse(CStr(v)).ToString("yyyy-MM-dd HH:mm:ss")
+            If args.Length > 2 AndAlso Date.TryParse(CStr(v), d) Then
+                Select Case Convert.ToInt32(args(2))
+                    Case 101 : Return d.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture)
+                    Case 103 : Return d.ToString("dd/MM/yyyy", Globalization.CultureInfo.InvariantCulture)
+                End Select
+            End If
+            Return Convert.ToString(v, Globalization.CultureInfo.InvariantCulture)
+        End Function
+    End Class
+
+    ''' <summary>T-SQL FORMAT(value, format): .NET formatting of a number or a date.</summary>
+    <SqliteFunction(Name:="FORMAT", Arguments:=2, FuncType:=FunctionType.Scalar)>
+    Friend Class FnFormat
+        Inherits SqliteFunction
+        Public Overrides Function Invoke(args() As Object) As Object
+            Dim v = args(0), d As Date
+            If v Is Nothing OrElse TypeOf v Is DBNull Then Return DBNull.Value
+            If TypeOf v Is String AndAlso Not IsNumeric(v) AndAlso Date.TryParse(CStr(v), d) Then Return d.ToString(CStr(args(1)))
+            Return Convert.ToDecimal(v).ToString(CStr(args(1)))
+        End Function
+    End Class
+
+    ''' <summary>Jet's CDate: the date a text or number holds, as the engine's date text so dates compare in order.</summary>
+    <SqliteFunction(Name:="CDATE", Arguments:=1, FuncType:=FunctionType.Scalar)>
+    Friend Class FnCDate
+        Inherits SqliteFunction
+        Public Overrides Function Invoke(args() As Object) As Object
+            If args(0) Is Nothing OrElse TypeOf args(0) Is DBNull Then Return DBNull.Value
+            Return CDate(args(0)).ToString("yyyy-MM-dd HH:mm:ss")
         End Function
     End Class
 End Namespace

@@ -67,9 +67,10 @@ Namespace Global.Microsoft.Reporting.WinForms
         Private ReadOnly _bar As New ToolStrip
         Private ReadOnly _printButton As New ToolStripButton("Print")
         Private ReadOnly _reportLabel As New ToolStripLabel
+        Private ReadOnly _statusLabel As New ToolStripLabel
         Private ReadOnly _tabs As New TabControl
         Private _pageSettings As PageSettings
-        Private _displayMode As DisplayMode = DisplayMode.Normal
+        Private _displayMode As DisplayMode = DisplayMode.Normal '====== kept; the tables have one layout
         Private _lines As List(Of String)
         Private _nextLine As Integer
 
@@ -78,6 +79,7 @@ Namespace Global.Microsoft.Reporting.WinForms
             _bar.Dock = DockStyle.Top
             _bar.Items.Add(_printButton)
             _bar.Items.Add(_reportLabel)
+            _bar.Items.Add(_statusLabel)
             Controls.Add(_tabs)
             Controls.Add(_bar)
             AddHandler _printButton.Click, AddressOf PrintButton_Click
@@ -106,6 +108,7 @@ Namespace Global.Microsoft.Reporting.WinForms
 
         Private Sub PrintButton_Click(sender As Object, e As EventArgs)
             Try
+                _statusLabel.Text = ""
                 Dim args As New ReportPrintEventArgs
                 RaiseEvent PrintingBegin(Me, args)
                 If args.Cancel Then Return
@@ -119,7 +122,8 @@ Namespace Global.Microsoft.Reporting.WinForms
                     document.Print()
                 End Using
             Catch ex As Exception
-                MessageBox.Show(ex.Message, Text)
+                ' Shown on the viewer's bar (as the viewer shows its errors), not in a modal box.
+                _statusLabel.Text = ex.Message
             End Try
         End Sub
 

@@ -18,7 +18,7 @@ Namespace Global.Microsoft.VisualBasic.Compatibility.VB6
                 Return Current
             End Get
             Set(value As String)
-                Dim folder = IO.Path.GetFullPath(value.Replace("\"c, IO.Path.DirectorySeparatorChar))
+                Dim folder = IO.Path.GetFullPath(LocalPath(value))
                 If Not Directory.Exists(folder) Then Throw New DirectoryNotFoundException("Path not found: " & value)
                 Items.Clear()
                 Dim parent = Directory.GetParent(folder)

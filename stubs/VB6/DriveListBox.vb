@@ -20,7 +20,7 @@ Namespace Global.Microsoft.VisualBasic.Compatibility.VB6
                 Return CStr(SelectedItem)
             End Get
             Set(value As String)
-                Dim root = Path.GetPathRoot(value.Replace("\"c, Path.DirectorySeparatorChar))
+                Dim root = Path.GetPathRoot(LocalPath(value))
                 If root = "" Then Throw New IOException("Device unavailable")
                 If Not Items.Contains(root) Then Items.Add(root)
                 SelectedItem = root

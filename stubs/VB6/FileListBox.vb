@@ -16,7 +16,7 @@ Namespace Global.Microsoft.VisualBasic.Compatibility.VB6
                 Return Folder
             End Get
             Set(value As String)
-                Dim f = IO.Path.GetFullPath(value.Replace("\"c, IO.Path.DirectorySeparatorChar))
+                Dim f = IO.Path.GetFullPath(LocalPath(value))
                 If Not Directory.Exists(f) Then Throw New DirectoryNotFoundException("Path not found: " & value)
                 Folder = f
                 Fill()

@@ -47,5 +47,26 @@ Public Class DataSetTests
         ' UsersPro lists the users from User_PW and writes them to Usrs.
         Assert.Equal("admin", Query.TxtFn("SELECT [UserNam] FROM [User_PW] order by [UserName]", False))
         Assert.Equal(1, Query.IntFn("SELECT count(*) FROM Usrs WHERE UsrNam = 'admin' AND NoActive = 0", False))
+        ' It holds the rights that the forms test with SettForm.SignAqar.Contains, quoted ones included.
+        Dim rights = Query.TxtFn("SELECT PermissionTx FROM Usrs WHERE UsrNam = 'admin'", False)
+        For Each token In {"HOME:1", "Customers", "MKHATAT_OPEN", "USERS'EDIT"}
+            Assert.Contains(token, rights)
+        Next
+    End Sub
+    <Fact>
+    Public Sub DofatEgrScheduleFillsTheTypedDofatTble()
+        ' DofatEgr's Load fills DofatTble from DofatTbles with SELECT *; its grid and fields bind these columns.
+        Assert.Equal("Record(s) Updated", Query.RunDml("INSERT INTO DofatTbles (DofatID, DofatNo, DatMn, DatMnTx, Monte, Msdd, SandNo) VALUES (7, 1, '2026-01-31', '2026/01/31', 1500.5, 1, 'S1')", False))
+        Dim ds As New ZenmeRixDataSet
+        ' The program's own OleDb adapter (the test also sees System.Data's type of that name).
+        Dim adapterType = GetType(DataModule).Assembly.GetType("System.Data.OleDb.OleDbDataAdapter")
+        Dim adapter = CType(Activator.CreateInstance(adapterType, "SELECT * FROM DofatTbles WHERE DofatID = 7", DataModule.Connection), Data.Common.DbDataAdapter)
+        Assert.Equal(1, adapter.Fill(ds.DofatTble))
+        Dim row As Data.DataRow = ds.DofatTble(0)
+        Assert.Equal(1500.5D, row("Monte"))
+        Assert.Equal(True, row("Msdd"))
+        Assert.Equal(New Date(2026, 1, 31), row("DatMn"))
+        Assert.Equal("S1", row("SandNo"))
+        Assert.IsType(Of Integer)(row("TblID"))
     End Sub
 End Class

@@ -70,4 +70,43 @@ Public Class DataTests
         Assert.Equal("Record(s) Updated", Query.RunDml("ALTER DATABASE [Shop] SET SINGLE_USER WITH ROLLBACK IMMEDIATE  RESTORE DATABASE [Shop] FROM DISK = '" & backup & "'  With CheckSum ", False))
         Assert.Equal("a", Query.TxtFn("select Name from Client where ID = 1", False))
     End Sub
+
+    <Fact>
+    Public Sub WizardRestoresTheTemplateThatFileMangListsOpensAndDrops()
+        AppDomain.CurrentDomain.SetData("DataDirectory", Dir)
+        Dim program = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c)
+        ' WizrdCretDB.Reterve_DB's restore of the program's template, on the server without a catalog.
+        DataModule.Connection.ConnectionString = "Provider=SQLOLEDB.1;Data Source=" & Environment.MachineName & "\;Integrated Security=SSPI;"
+        Dim Query As New ClssQyery
+        Assert.Equal("Record(s) Updated", Query.RunDml("Restore Database [Shop] From  Disk='" & program & "\DataBase.bak' WITH  REPLACE, MOVE N'Shop' TO N'" & program & "\Shop.MDF', MOVE N'Shop_Log'  TO  N'" & program & "\Shop_Log.LDF'", False))
+        ' FileMang.InstRestr lists the user databases alone; OpenFil opens one with no provider named.
+        Assert.Equal("Shop", Query.TxtFn("SELECT name FROM sys.databases WHERE database_id > 4 ORDER BY name", False))
+        DataModule.Connection.ConnectionString = "Data Source=" & Environment.MachineName & "\;Integrated Security=SSPI;Initial Catalog=Shop;"
+        Assert.Equal("admin", Query.TxtFn("SELECT [UserNam] FROM [User_PW]", False))
+        ' FileMang.gDeleteCreat drops it from master.
+        DataModule.Connection.ConnectionString = "Data Source=" & Environment.MachineName & "\;Integrated Security=SSPI;Initial Catalog=master;"
+        Assert.Equal("Record(s) Updated", Query.RunDml("DROP DATABASE [Shop];", False))
+        Assert.False(IO.File.Exists(Path.Combine(Dir, "Shop")))
+        Assert.Equal(0, Query.RunQuery("SELECT name FROM sys.databases WHERE database_id > 4 ORDER BY name", False).Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub TsqlAndJetFormsTheFormsSendRunAsWritten()
+        Dim Query = NewJetQuery()
+        Query.RunDml("create table Usrs (UserID Integer, UsrNam Text, MalkNo Text, Code Integer)", False)
+        Query.RunDml("create table ActionsMv (UserID Integer, DataTxt Text)", False)
+        Query.RunDml("insert into Usrs values (1, 'a', '9', 2); insert into Usrs values (2, 'b', '10', 1)", False)
+        ' UsersPro's save and delete: two statements with no ";" between; a quoted "insert" stays text.
+        Assert.Equal("Record(s) Updated", Query.RunDml("Update Usrs Set UsrNam = N'c' Where UserID = 1 Insert Into ActionsMv(UserID,DataTxt) values (1,'x insert, y')", False))
+        Assert.Equal("c", Query.TxtFn("select UsrNam from Usrs where UserID = 1", False))
+        Assert.Equal("x insert, y", Query.TxtFn("select DataTxt from ActionsMv", False))
+        Query.RunDml("Delete from Usrs Where UserID = 1 Insert Into ActionsMv(UserID,DataTxt) values (1,'d')", False)
+        ' An INSERT ... SELECT and a subquery stay one statement.
+        Query.RunDml("insert into ActionsMv (UserID, DataTxt) select UserID, UsrNam from Usrs where UserID in (select max(UserID) from Usrs)", False)
+        Assert.Equal(3, Query.IntFn("select count(*) from ActionsMv", False))
+        Query.RunDml("insert into Usrs values (3, 'e', '9', 3)", False)
+        ' Malak's new number counts the numbers, not their text; UsersPro.FillTree orders by Jet's [Table.Field].
+        Assert.Equal("10", Query.TxtFn("Select Max(Convert(int,MalkNo)) From Usrs Where UserID > 0", False))
+        Assert.Equal("b", Query.TxtFn("SELECT [UsrNam] FROM [Usrs] where ([UserID] > 0) order by [Usrs.Code]", False))
+    End Sub
 End Class
