@@ -135,6 +135,7 @@ Partial Class FrmRepV
         Me.ComTA.DeleteCommand = Me.OleDbCommand5
         Me.ComTA.InsertCommand = Me.OleDbCommand6
         Me.ComTA.SelectCommand = Me.OleDbCommand7
+        Me.OleDbCommand7.CommandText = "SELECT * FROM Company"
         Me.ComTA.UpdateCommand = Me.OleDbCommand8
         '
         'HeadrTA
@@ -146,6 +147,7 @@ Partial Class FrmRepV
         Me.ShrotTA.DeleteCommand = Me.OleDbCommand1
         Me.ShrotTA.InsertCommand = Me.OleDbCommand2
         Me.ShrotTA.SelectCommand = Me.OleDbCommand4
+        Me.OleDbCommand4.CommandText = "SELECT * FROM Shrot"
         Me.ShrotTA.UpdateCommand = Me.OleDbCommand9
         '
         'AqareDS

@@ -298,9 +298,9 @@ Partial Public Class Mahal
 
     Private Sub ViowPdf(e As Integer)
         Try
-            ' The chosen report number is stored under Reports/Mahal before the list reloads. The
-            ' menu items pass 1 or 5.
-            AppIni.WriteString("Reports", "Mahal", CStr(ToInt(CStr(e), 0)))
+            ' The chosen row count is stored under Printing/Mahal (where PrintSelect reads it) before
+            ' the list reloads.
+            AppIni.WriteString("Printing", "Mahal", CStr(ToInt(CStr(e), 0)))
             ' The reload runs behind a modal wait form owned by this form. After that, the row
             ' count is refreshed and the last row is selected.
             Using WaitForm As New WaitForm(AddressOf RefMahal)

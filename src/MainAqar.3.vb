@@ -78,13 +78,15 @@ Partial Public Class MainAqar
             VersionDev = Replace(My.Application.Info.Version.ToString, ".", "")
             ' Cancelling either dialog leaves before the permission, update and trial checks, so
             ' the alarm thread never starts.
+            ' A start that ended in the database wizard closes the window, as the wizard asks on
+            ' closing, once the modal dialogs are gone.
             If StartForm.ShowDialog() = DialogResult.OK Then
                 If SignIn.ShowDialog = DialogResult.OK Then
                     MHom.PerformClick()
                 Else
                     Exit Sub
                 End If
-            Else : Exit Sub
+            Else : BeginInvoke(New MethodInvoker(AddressOf Close)) : Exit Sub
             End If
             ' Permissions are substring flags in SignAqar. A control stays enabled only when its
             ' flag is present.

@@ -305,8 +305,8 @@ Partial Public Class Mard
 
     Private Sub HideWinDocOp(e As Integer)
         Try
-            ' The chosen row count is saved under ViewRows, key Mard, before the list is reloaded.
-            AppIni.WriteString("ViewRows", "Mard", ToInt(e, 0))
+            ' The chosen row count is saved under Printing, key Mard (where PrintSelect reads it), before the list is reloaded.
+            AppIni.WriteString("Printing", "Mard", ToInt(e, 0))
             Using waitForm As New WaitForm(New Action(AddressOf RefreshData))
                 waitForm.ShowDialog(Me)
 

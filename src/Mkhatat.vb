@@ -79,7 +79,7 @@ Public Class Mkhatat
     End Sub
     Private Sub BtAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BNew.Click
         Try
-            Dim MaxIDWh As String = QR.TxtFn("SELECT MAX(Khatat_Nw1) FROM Mkhatat WHERE Mkhatat_upuid ='" & DataModule.LoginUserNo & "'", False)
+            Dim MaxIDWh As String = QR.TxtFn("SELECT MAX(Mkhatat_Kod) FROM Mkhatat WHERE Mkhatat_upuid ='" & DataModule.LoginUserNo & "'", False)
             FormBS.AddNew()
             Add_New.Text = "جديد"
             Updating = ""

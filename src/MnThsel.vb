@@ -32,7 +32,7 @@ Partial Public Class MnThsel
                 Me.CBMalkIDK.DataSource = ZenmeRixDataSet.Malak
                 CBMalkIDK.DisplayMember = "Malak_Nsm"
                 CBMalkIDK.ValueMember = "Malak_Kod"
-                GetKashfHsabEntryBindingSource.Filter = "Kod_Clint='" & CBMalkIDK.SelectedValue
+                GetKashfHsabEntryBindingSource.Filter = "Kod_Clint='" & CBMalkIDK.SelectedValue & "'"
                 Label5.Text = "المالك :-"
             Else
                 OleDbDataAdapter1.SelectCommand.CommandText = " SELECT  " & "  Dofat.*,Agaz.Nsbt, Agaz.Nsbt as 'Agaz_name'  " &
@@ -51,7 +51,7 @@ Partial Public Class MnThsel
                 Me.CBMalkIDK.DataSource = ZenmeRixDataSet.Customers
                 CBMalkIDK.DisplayMember = "Nsm_Clints"
                 CBMalkIDK.ValueMember = "Kod_Clints"
-                GetKashfHsabEntryBindingSource.Filter = "Kod_Clint='" & CBMalkIDK.SelectedValue
+                GetKashfHsabEntryBindingSource.Filter = "Kod_Clint='" & CBMalkIDK.SelectedValue & "'"
                 Label5.Text = "المستاجر :-"
             End If
         Catch ex As Exception
@@ -63,9 +63,9 @@ Partial Public Class MnThsel
         Try
 
             If RB_KH_Malak.Checked Then
-                GetKashfHsabEntryBindingSource.Filter = ("Kod_Clint='" & CBMalkIDK.SelectedValue)
+                GetKashfHsabEntryBindingSource.Filter = ("Kod_Clint='" & CBMalkIDK.SelectedValue & "'")
             Else
-                GetKashfHsabEntryBindingSource.Filter = ("Kod_Clint='" & CBMalkIDK.SelectedValue)
+                GetKashfHsabEntryBindingSource.Filter = ("Kod_Clint='" & CBMalkIDK.SelectedValue & "'")
 
             End If
             TablAqar.Visible = True
@@ -84,9 +84,9 @@ Partial Public Class MnThsel
             If CustBros.DialogResult = Windows.Forms.DialogResult.OK Then
                 CBMalkIDK.SelectedValue = SelectedCustId
                 If RB_KH_Malak.Checked Then
-                    GetKashfHsabEntryBindingSource.Filter = ("Kod_Clint='" & CBMalkIDK.SelectedValue)
+                    GetKashfHsabEntryBindingSource.Filter = ("Kod_Clint='" & CBMalkIDK.SelectedValue & "'")
                 Else
-                    GetKashfHsabEntryBindingSource.Filter = ("Kod_Clint='" & CBMalkIDK.SelectedValue)
+                    GetKashfHsabEntryBindingSource.Filter = ("Kod_Clint='" & CBMalkIDK.SelectedValue & "'")
                 End If
             End If
         Catch ex As Exception

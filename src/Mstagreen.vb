@@ -60,7 +60,7 @@ Public Class Mstagreen
                     ' SndTyp now names both the Dofat column and the grid column, Emil or Smss.
                     ' The grid count goes up only when RunDml reports the update, so the grid never runs
                     ' ahead of what was stored.
-                    If Aqaryquery.RunDml("Update Dofat SET " + SndTyp + "=" + CStr(CDbl(SndDGV(SndTyp, Indx).Value.ToString) + 1) + " where IDs=" + SndDGV("DofatID", Indx).Value.ToString, False) = "Record(s) Updated" Then _
+                    If Aqaryquery.RunDml("Update Dofat SET " + SndTyp + "=" + CStr(CDbl(SndDGV(SndTyp, Indx).Value.ToString) + 1) + " where DofatID=" + SndDGV("DofatID", Indx).Value.ToString, False) = "Record(s) Updated" Then _
                         SndDGV(SndTyp, Indx).Value = ToInt(SndDGV(SndTyp, Indx).Value.ToString, 0) + 1
                 End If
             Else
@@ -128,7 +128,7 @@ Public Class Mstagreen
                 ' The count passed is the next send number: a row with Emil 2 sends as 3.
                 DDD = SendMail(EmilCustTx.Text, BeforMsg, SndDGV("AmelNamA", Indx).Value.ToString, AfterMsg, CustMsg, MSN, CStr(CDbl(SndDGV("Emil", Indx).Value.ToString) + 1), BeSbi)
                 If DDD Then
-                    If Aqaryquery.RunDml("Update Dofat SET Emil=" + CStr(CDbl(SndDGV("Emil", Indx).Value.ToString) + 1) + " where IDs=" + SndDGV("DofatID", Indx).Value.ToString, False) = "Record(s) Updated" Then _
+                    If Aqaryquery.RunDml("Update Dofat SET Emil=" + CStr(CDbl(SndDGV("Emil", Indx).Value.ToString) + 1) + " where DofatID=" + SndDGV("DofatID", Indx).Value.ToString, False) = "Record(s) Updated" Then _
                         SndDGV("Emil", Indx).Value = ToInt(SndDGV("Emil", Indx).Value.ToString, 0) + 1
                 End If
             End If
@@ -193,7 +193,7 @@ Public Class Mstagreen
             If DialogMsg.DialogResult = DialogResult.OK Then
                 ' A cancel only sets the Canced flag on the stored row. RemoveCurrent then takes
                 ' the row off this list.
-                SndTx = Aqaryquery.RunDml("Update Dofat SET Canced = -1 where IDs=" & SndDGV("DofatID", Indx).Value, False)
+                SndTx = Aqaryquery.RunDml("Update Dofat SET Canced = -1 where DofatID=" & SndDGV("DofatID", Indx).Value, False)
                 If SndTx = "Record(s) Updated" Then
                     FormBS.RemoveCurrent()
                 Else

@@ -100,11 +100,11 @@ Partial Public Class Shaqaqe
         Try
             ' The row count is saved before reloading, because the reload and the row label read
             ' it back; 0 means all rows.
-            AppIni.WriteString("BntTyp", "0", CStr(ToInt(CStr(i), 0)))
+            AppIni.WriteString("Printing", "Shaqaqe", CStr(ToInt(CStr(i), 0)))
             Using F As New WaitForm(AddressOf FillShaqaqe)
                 F.ShowDialog(Me)
             End Using
-            ViowRowLbl.Text = PrintValue("0")
+            ViowRowLbl.Text = PrintValue("Shaqaqe")
             ' After the reload, the last row is selected.
             TasgelAqarBindingSource.MoveLast()
         Catch ex As Exception

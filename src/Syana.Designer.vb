@@ -57,8 +57,7 @@ Partial Class Syana
         '
         'FormBS
         '
-        Me.FormBS.DataMember = "Syana"
-        Me.FormBS.DataSource = Me.ZenmeRixDS
+        Me.FormBS.DataSource = Me.ZenmeRixDS.Syana
         '
         'TolBtn
         '

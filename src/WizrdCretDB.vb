@@ -155,7 +155,7 @@ Public Class WizrdCretDB
                 SqlScalar("select name from [sys].databases where name='" + Replace(DbNamCom, "'", "''") + "' ")
                 ' If a database with the chosen name already exists, this exits before
                 ' Save_DB_ConAs. Nothing is written to the registry and Stat_Prog stays unchanged.
-                If CInt(ScalarResult) > 0 Then
+                If ScalarResult <> "" Then
                     Procss_Msg = "قاعدة البيانات موجوده بالفعل"
                     Exit Sub
                 End If

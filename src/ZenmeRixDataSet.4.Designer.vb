@@ -97,6 +97,10 @@ Partial Public Class ZenmeRixDataSet
         MyBase.Tables.Add(Me.tableMydany)
         Me.tableMydanyD = New MydanyDDataTable()
         MyBase.Tables.Add(Me.tableMydanyD)
+        ' The query tables that the collection menu (MnThsel) binds its owner, property and statement lists to.
+        MyBase.Tables.Add("GetMalekEntry").Columns.AddRange({New Global.System.Data.DataColumn("MalekID"), New Global.System.Data.DataColumn("MalekIDK")})
+        MyBase.Tables.Add("GetAqarTypE").Columns.AddRange({New Global.System.Data.DataColumn("AqarID"), New Global.System.Data.DataColumn("AqarTypeID"), New Global.System.Data.DataColumn("AqarCode"), New Global.System.Data.DataColumn("MultiAqar")})
+        MyBase.Tables.Add("GetKashfHsabEntry").Columns.Add("Kod_Clint")
         Me.relationFK_Album_Branch = New Global.System.Data.DataRelation(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(3206), New Global.System.Data.DataColumn() {Me.tableBranch.IDColumn}, New Global.System.Data.DataColumn() {Me.tableAlbum.BranchIDColumn}, false)
         Me.Relations.Add(Me.relationFK_Album_Branch)
         Me.relationFK_Cities_Countries = New Global.System.Data.DataRelation(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(3232), New Global.System.Data.DataColumn() {Me.tableCountries.IDColumn}, New Global.System.Data.DataColumn() {Me.tableCities.CountryIDColumn}, false)

@@ -674,7 +674,8 @@ Module Module2
 
             If DateAndTime.Year(value) > 1900 Then
                 culture = New System.Globalization.CultureInfo("ar-SA")
-                culture.DateTimeFormat.Calendar = New System.Globalization.HijriCalendar()
+                ' Where ar-SA offers no HijriCalendar (Mono offers only its Um Al-Qura Hijri calendar), its own calendar stays.
+                If culture.OptionalCalendars.Any(Function(c) TypeOf c Is System.Globalization.HijriCalendar) Then culture.DateTimeFormat.Calendar = New System.Globalization.HijriCalendar()
             Else
                 culture = New System.Globalization.CultureInfo("en-Us")
                 culture.DateTimeFormat.Calendar = New System.Globalization.GregorianCalendar()

@@ -42,6 +42,10 @@ Public MustInherit Class ProgramTest
 
     Public Sub Dispose() Implements IDisposable.Dispose
         If Answerer IsNot Nothing Then Answerer.Dispose()
+        ' The windows a test left open (and their timers) go with it, so none acts in the next test.
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            f.Dispose()
+        Next
         DataModule.Connection.Close()
         Directory.Delete(Dir, True)
     End Sub
