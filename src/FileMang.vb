@@ -477,9 +477,9 @@ Public Class FileMang
         If FilDialog.ShowDialog() = DialogResult.OK Then
             Me.PatchRestor.Text = FilDialog.FileName
             Me.DriveListRestor.Drive = Me.PatchRestor.Text
-            ' Removes the last "\file" segment to leave the folder. For example, "D:\Bk\a.bak"
+            ' Removes the last "\file" (or "/file") segment to leave the folder. For example, "D:\Bk\a.bak"
             ' gives "D:\Bk".
-            Me.DirListRestor.Path = Replace(Me.PatchRestor.Text, Me.PatchRestor.Text.Substring(Me.PatchRestor.Text.LastIndexOf("\")), "")
+            Me.DirListRestor.Path = Replace(Me.PatchRestor.Text, Me.PatchRestor.Text.Substring(Me.PatchRestor.Text.LastIndexOfAny({"\"c, "/"c})), "")
         End If
     End Sub
     ''' <summary>

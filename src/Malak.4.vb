@@ -12,7 +12,7 @@ Partial Public Class Malak
         Try
             Dim Optin As String = ""
             FrmRepV.ReportTA.SelectCommand.CommandText = "Select Id,Name,Surname,NickName,Tel,Mob,Fax,NatId,BirthDate,Country,Nationallity,BirthPlace,Sex,Condition,HusWifName,Job,Bank,BnkAcnt,HnAdress,HomeTele,WrkPlace,WorkTele,Emails,Website,Notes,DoInsert,DoUpdate,BarCode From Malak WHERE Malak.ID>=" & Now.ToString(DateFmt) & " AND Malak.ID<=" & FormatDate(Now, DateFmt) & " AND Malak.ID<=" & CStr(ToInt(MalkIDTx.Text, 0))
-            PrntTyp.MsgTxt.Text = "Ø·Ø¨Ø§Ø¹Ø© Ø¬Ù…ÙŠØ¹ Ø§Ù„Ù…Ù„Ø§Ù„ÙƒØŸ Ø¹Ù„Ù…Ø§Ù‹ Ø¨Ø£Ù† Ø¹Ø¯Ø¯ÙŽÙ‡Ù… "
+            PrntTyp.MsgTxt.Text = "طباعة جميع الملالك؟ علماً بأن عددَهم "
             ' With Cancel hidden, the dialog is expected to return OK or No. Any other result
             ' skips both branches and loads nothing.
             PrntTyp.Cancel_Button.Visible = False
@@ -113,9 +113,9 @@ Partial Public Class Malak
             If Panel5.Visible = False Then
                 ' The form is 45 px shorter when the search panel is hidden, because FRec is
                 ' hidden with it.
-                FRec.Visible = False : BFind.Text = "Ø±Ù‚Ù… Ø§Ù„Ù…Ù„Ø§Ù„Ùƒ" : BFind.BackColor = NavBCol : ClientSize = New System.Drawing.Size(890, 470)
+                FRec.Visible = False : BFind.Text = "رقم الملالك" : BFind.BackColor = NavBCol : ClientSize = New System.Drawing.Size(890, 470)
             Else
-                FRec.Visible = True : BFind.Text = "Ø§Ø³ØªÙ„Ø§Ù… Ø¨Ø­Ø«" : BFind.BackColor = WinBCol : ClientSize = New System.Drawing.Size(890, 515)
+                FRec.Visible = True : BFind.Text = "استلام بحث" : BFind.BackColor = WinBCol : ClientSize = New System.Drawing.Size(890, 515)
             End If
         Catch
         End Try
@@ -125,26 +125,26 @@ Partial Public Class Malak
         Try
             ' The first TypFld entry forces exact matching and disables the toggle. Two entries
             ' map to BirthDate. Text that matches no entry leaves SearchField unchanged.
-            If TypFld.Text = "Ø§Ù„ØªØ§Ø±ÙŠØ®" Then : TypSerch.Checked = False : TypSerch.Enabled = False : TypSerch.Text = "Ù…Ø´Ø§Ø¨Ù‡Ø©" : Else : TypSerch.Checked = True : TypSerch.Enabled = True : End If
-            If TypFld.Text = "Ø§Ù„ØªØ§Ø±ÙŠØ®" Then
+            If TypFld.Text = "التاريخ" Then : TypSerch.Checked = False : TypSerch.Enabled = False : TypSerch.Text = "مشابهة" : Else : TypSerch.Checked = True : TypSerch.Enabled = True : End If
+            If TypFld.Text = "التاريخ" Then
                 SearchField = "BirthDate"
-            ElseIf TypFld.Text = "Ø±Ù‚Ù… Ø§Ù„Ù‡ÙˆÙŠØ©" Then
+            ElseIf TypFld.Text = "رقم الهوية" Then
                 SearchField = "NatId"
-            ElseIf TypFld.Text = "Ø§Ù„Ø¨Ù„Ø¯" Then
+            ElseIf TypFld.Text = "البلد" Then
                 SearchField = "CitiesName"
-            ElseIf TypFld.Text = "Ø§Ù„Ø¨Ù†Ùƒ" Then
+            ElseIf TypFld.Text = "البنك" Then
                 SearchField = "Bank"
-            ElseIf TypFld.Text = "Ù†Ø·Ø§Ù‚ Ø§Ù„Ø¹Ù…Ù„" Then
+            ElseIf TypFld.Text = "نطاق العمل" Then
                 SearchField = "WrkPlace"
-            ElseIf TypFld.Text = "Ø§Ù„Ø§Ø³Ù…" Then
+            ElseIf TypFld.Text = "الاسم" Then
                 SearchField = "Name"
-            ElseIf TypFld.Text = "Ø¨Ø§Ø±ÙƒÙˆØ¯" Then
+            ElseIf TypFld.Text = "باركود" Then
                 SearchField = "BarCode"
-            ElseIf TypFld.Text = "ÙƒÙ†ÙŠØ© Ø§Ù„Ø²ÙˆØ¬Ø©" Then
+            ElseIf TypFld.Text = "كنية الزوجة" Then
                 SearchField = "HusWifName"
             ElseIf TypFld.Text = "Ø§Ù„Ù‡Ø§ØªÙ Ø§Ù„Ù…Ù†Ø²Ù„" Then
                 SearchField = "HomeTele"
-            ElseIf TypFld.Text = "ØªØ§Ø±ÙŠØ® Ø§Ù„Ù…ÙŠÙ„Ø§Ø¯" Then
+            ElseIf TypFld.Text = "تاريخ الميلاد" Then
                 SearchField = "BirthDate"
             ElseIf TypFld.Text = "" Then
                 SearchField = ""
@@ -155,7 +155,7 @@ Partial Public Class Malak
 
     Private Sub TypSerch_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TypSerch.CheckedChanged
         Try
-            If TypSerch.Checked = True Then TypSerch.Text = "Ù…Ø´Ø§Ø¨Ù‡Ø©" Else TypSerch.Text = "Ù…Ø·Ø§Ø¨Ù‚Ø©"
+            If TypSerch.Checked = True Then TypSerch.Text = "مشابهة" Else TypSerch.Text = "مطابقة"
         Catch ex As Exception
         End Try
     End Sub
@@ -174,7 +174,7 @@ Partial Public Class Malak
             If SerchTx.Text = "" Then
                 FRec.Text = ""
             Else
-                FRec.Text = "Ø¹Ø¯Ø¯ Ø§Ù„Ù…Ù„Ø§Ù„ÙƒØŸ " & CStr(MalakBindingSource.Count)
+                FRec.Text = "عدد الملالك؟ " & CStr(MalakBindingSource.Count)
             End If
         Catch ex As Exception
             ' An invalid filter expression, for example with an empty SearchField, throws here.

@@ -130,7 +130,7 @@ Partial Public Class MnThsel
 
     Private Sub Button2_Click(ByVal e As Object, ByVal n As EventArgs) Handles Button2.Click
         Try
-            ShowBrowse("Select * From Customers Where ByAdmin = " & DataModule.LoginUserNo, "ShowAll", "Ø§Ø®ØªØ± ØµØ§Ø­Ø¨ Ø§Ù„Ø­Ø³Ø§Ø¨ Ù…Ù† Ù‚Ø§Ù…ÙˆØ³ Ø§Ù„Ø²Ø¨Ø§Ø¦Ù†...")
+            ShowBrowse("Select * From Customers Where ByAdmin = " & DataModule.LoginUserNo, "ShowAll", "اختر صاحب الحساب من قاموس الزبائن...")
 
             ' Any result other than OK or Cancel keeps the previously chosen owner.
             If CustBros.DialogResult = DialogResult.OK Then

@@ -139,7 +139,7 @@ Partial Class WizrdEmail
         Me.But_delt.Name = "But_delt"
         Me.But_delt.Size = New System.Drawing.Size(139, 31)
         Me.But_delt.TabIndex = 9
-        Me.But_delt.Text = "ãÓÍ ÇáÈíÇäÇÊ"
+        Me.But_delt.Text = "مسح البيانات"
         Me.But_delt.UseVisualStyleBackColor = False
         '
         'Cancel_But
@@ -154,7 +154,7 @@ Partial Class WizrdEmail
         Me.Cancel_But.Name = "Cancel_But"
         Me.Cancel_But.Size = New System.Drawing.Size(68, 31)
         Me.Cancel_But.TabIndex = 10
-        Me.Cancel_But.Text = ">> ÅáÛÇÁ"
+        Me.Cancel_But.Text = ">> إلغاء"
         Me.Cancel_But.UseVisualStyleBackColor = False
         '
         'TLayoutP_Home
@@ -183,7 +183,7 @@ Partial Class WizrdEmail
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(439, 50)
         Me.Label3.TabIndex = 7
-        Me.Label3.Text = "ÞæÇÚÏ ÇáÈíÇäÇÊ"
+        Me.Label3.Text = "قواعد البيانات"
         Me.Label3.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'Panel1
@@ -233,7 +233,7 @@ Partial Class WizrdEmail
         Me.Label9.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.Label9.Size = New System.Drawing.Size(36, 13)
         Me.Label9.TabIndex = 167
-        Me.Label9.Text = "ÇáÇÓã"
+        Me.Label9.Text = "الاسم"
         Me.Label9.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'TextName
@@ -258,7 +258,7 @@ Partial Class WizrdEmail
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(126, 20)
         Me.Label8.TabIndex = 165
-        Me.Label8.Text = "ÈíÇäÇÊ ãÕÇÏÞÉ"
+        Me.Label8.Text = "بيانات مصادقة"
         Me.Label8.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'Label1
@@ -273,7 +273,7 @@ Partial Class WizrdEmail
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(82, 20)
         Me.Label1.TabIndex = 164
-        Me.Label1.Text = "ÈíÇäÇÊ ÇáÈÑíÏ"
+        Me.Label1.Text = "بيانات البريد"
         Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'SSLChekd
@@ -286,7 +286,7 @@ Partial Class WizrdEmail
         Me.SSLChekd.Name = "SSLChekd"
         Me.SSLChekd.Size = New System.Drawing.Size(175, 17)
         Me.SSLChekd.TabIndex = 4
-        Me.SSLChekd.Text = "ÇÊÕÇá ÞÅÆã ÈÇá(SSL Required)"
+        Me.SSLChekd.Text = "اتصال قإئم بال(SSL Required)"
         Me.SSLChekd.UseVisualStyleBackColor = True
         '
         'Label4
@@ -299,7 +299,7 @@ Partial Class WizrdEmail
         Me.Label4.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.Label4.Size = New System.Drawing.Size(100, 13)
         Me.Label4.TabIndex = 63
-        Me.Label4.Text = "ÇáãÊÑ ÇáãæÕá ÇáäåÇÆí"
+        Me.Label4.Text = "المتر الموصل النهائي"
         Me.Label4.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'Label5
@@ -312,7 +312,7 @@ Partial Class WizrdEmail
         Me.Label5.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.Label5.Size = New System.Drawing.Size(69, 13)
         Me.Label5.TabIndex = 62
-        Me.Label5.Text = "äæÚ ÇáÈÑÊæßæá"
+        Me.Label5.Text = "نوع البرتوكول"
         Me.Label5.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'Label7
@@ -325,7 +325,7 @@ Partial Class WizrdEmail
         Me.Label7.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.Label7.Size = New System.Drawing.Size(120, 13)
         Me.Label7.TabIndex = 61
-        Me.Label7.Text = "ÑÞã ÇáÈæÑÊ ááÈÑÊæßæá"
+        Me.Label7.Text = "رقم البورت للبرتوكول"
         Me.Label7.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'SMTPPortTx
@@ -372,7 +372,7 @@ Partial Class WizrdEmail
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(66, 13)
         Me.Label6.TabIndex = 56
-        Me.Label6.Text = "ßáãå ÇáÓÑ"
+        Me.Label6.Text = "كلمه السر"
         '
         'EmailPass
         '
@@ -396,7 +396,7 @@ Partial Class WizrdEmail
         Me.Label13.Name = "Label13"
         Me.Label13.Size = New System.Drawing.Size(88, 13)
         Me.Label13.TabIndex = 55
-        Me.Label13.Text = "ÇáÈÑíÏ ÇáÅáßÊÑæäí"
+        Me.Label13.Text = "البريد الإلكتروني"
         '
         'EMailFrom
         '
@@ -460,7 +460,7 @@ Partial Class WizrdEmail
         Me.TabPage1.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPage1.Size = New System.Drawing.Size(451, 367)
         Me.TabPage1.TabIndex = 0
-        Me.TabPage1.Text = "ãÚáæãÇÊ ÇáÈÑíÏ"
+        Me.TabPage1.Text = "معلومات البريد"
         Me.TabPage1.UseVisualStyleBackColor = True
         '
         'TabPage2
@@ -482,7 +482,7 @@ Partial Class WizrdEmail
         Me.TabPage2.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPage2.Size = New System.Drawing.Size(451, 367)
         Me.TabPage2.TabIndex = 1
-        Me.TabPage2.Text = "ÑÓÇáÉ ãÛáÞÉ ááÇÏÎÇá"
+        Me.TabPage2.Text = "رسالة مغلقة للادخال"
         Me.TabPage2.UseVisualStyleBackColor = True
         '
         'Label16
@@ -495,7 +495,7 @@ Partial Class WizrdEmail
         Me.Label16.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.Label16.Size = New System.Drawing.Size(83, 13)
         Me.Label16.TabIndex = 177
-        Me.Label16.Text = "ÚäæÇä ÇáÑÓÇáÉ"
+        Me.Label16.Text = "عنوان الرسالة"
         Me.Label16.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'EmilSubDof
@@ -517,7 +517,7 @@ Partial Class WizrdEmail
         Me.EmilMalkDof.Name = "EmilMalkDof"
         Me.EmilMalkDof.Size = New System.Drawing.Size(105, 17)
         Me.EmilMalkDof.TabIndex = 16
-        Me.EmilMalkDof.Text = "ÑÓÇáÉ ãáßíå"
+        Me.EmilMalkDof.Text = "رسالة ملكيه"
         Me.EmilMalkDof.UseVisualStyleBackColor = True
         '
         'Label15
@@ -530,7 +530,7 @@ Partial Class WizrdEmail
         Me.Label15.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.Label15.Size = New System.Drawing.Size(72, 13)
         Me.Label15.TabIndex = 174
-        Me.Label15.Text = "ãäÊåì ÇáÑÓÇáÉ"
+        Me.Label15.Text = "منتهى الرسالة"
         Me.Label15.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'EmilEndDof
@@ -554,7 +554,7 @@ Partial Class WizrdEmail
         Me.Butcopy.Name = "Butcopy"
         Me.Butcopy.Size = New System.Drawing.Size(140, 30)
         Me.Butcopy.TabIndex = 15
-        Me.Butcopy.Text = "äÓÎ"
+        Me.Butcopy.Text = "نسخ"
         Me.Butcopy.UseVisualStyleBackColor = False
         '
         'Label12
@@ -564,7 +564,7 @@ Partial Class WizrdEmail
         Me.Label12.Name = "Label12"
         Me.Label12.Size = New System.Drawing.Size(49, 13)
         Me.Label12.TabIndex = 51
-        Me.Label12.Text = "ÚäÕÑ ÎØ"
+        Me.Label12.Text = "عنصر خط"
         '
         'Label10
         '
@@ -573,14 +573,14 @@ Partial Class WizrdEmail
         Me.Label10.Name = "Label10"
         Me.Label10.Size = New System.Drawing.Size(83, 13)
         Me.Label10.TabIndex = 50
-        Me.Label10.Text = "ÚäæÇä ÇáÍÞá"
+        Me.Label10.Text = "عنوان الحقل"
         '
         'LstColm
         '
         Me.LstColm.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!)
         Me.LstColm.FormattingEnabled = True
         Me.LstColm.ItemHeight = 16
-        Me.LstColm.Items.AddRange(New Object() {"ÑÞã ÇáãËíá", "Çáß÷æÏ", "ÇÓã ÇáÚãíá ÇáË÷ÇÇÑ", "ÇÓã ÇáÚãíá ÇáÍÇáì", "ÇÓã ÇáÚãíá ÇáÕÇÏÑ", "ÑÞã ÇßÞæÏÉ Ïáíá ÇáÚãíá ÇáÍÇáì"})
+        Me.LstColm.Items.AddRange(New Object() {"رقم المثيل", "Çáß÷æÏ", "ÇÓã ÇáÚãíá ÇáË÷ÇÇÑ", "اسم العميل الحالى", "اسم العميل الصادر", "رقم اكقودة دليل العميل الحالى"})
         Me.LstColm.Location = New System.Drawing.Point(8, 59)
         Me.LstColm.Name = "LstColm"
         Me.LstColm.Size = New System.Drawing.Size(140, 132)
@@ -597,7 +597,7 @@ Partial Class WizrdEmail
         Me.Butsav.Name = "Butsav"
         Me.Butsav.Size = New System.Drawing.Size(86, 39)
         Me.Butsav.TabIndex = 17
-        Me.Butsav.Text = "ÍÝÙ"
+        Me.Butsav.Text = "حفظ"
         Me.Butsav.UseVisualStyleBackColor = False
         '
         'EmilContinDof
@@ -631,7 +631,7 @@ Partial Class WizrdEmail
         Me.TabPage3.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPage3.Size = New System.Drawing.Size(451, 367)
         Me.TabPage3.TabIndex = 2
-        Me.TabPage3.Text = "ÑÓÇáÉ ÊÃßíÏ ÇáÚãáíå"
+        Me.TabPage3.Text = "رسالة تأكيد العمليه"
         Me.TabPage3.UseVisualStyleBackColor = True
         '
         'EmilMalkAkd
@@ -644,7 +644,7 @@ Partial Class WizrdEmail
         Me.EmilMalkAkd.Name = "EmilMalkAkd"
         Me.EmilMalkAkd.Size = New System.Drawing.Size(105, 17)
         Me.EmilMalkAkd.TabIndex = 24
-        Me.EmilMalkAkd.Text = "ÑÓÇáÉ ãáßíå"
+        Me.EmilMalkAkd.Text = "رسالة ملكيه"
         Me.EmilMalkAkd.UseVisualStyleBackColor = True
         '
         'Label14
@@ -657,7 +657,7 @@ Partial Class WizrdEmail
         Me.Label14.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.Label14.Size = New System.Drawing.Size(72, 13)
         Me.Label14.TabIndex = 171
-        Me.Label14.Text = "ãäÊåì ÇáÑÓÇáÉ"
+        Me.Label14.Text = "منتهى الرسالة"
         Me.Label14.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'EmilEndAkd
@@ -680,7 +680,7 @@ Partial Class WizrdEmail
         Me.Label11.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.Label11.Size = New System.Drawing.Size(83, 13)
         Me.Label11.TabIndex = 169
-        Me.Label11.Text = "ÚäæÇä ÇáÑÓÇáÉ"
+        Me.Label11.Text = "عنوان الرسالة"
         Me.Label11.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'EmilSubAkd
@@ -703,7 +703,7 @@ Partial Class WizrdEmail
         Me.ButcopyAkd.Name = "ButcopyAkd"
         Me.ButcopyAkd.Size = New System.Drawing.Size(140, 30)
         Me.ButcopyAkd.TabIndex = 23
-        Me.ButcopyAkd.Text = "äÓÎ"
+        Me.ButcopyAkd.Text = "نسخ"
         Me.ButcopyAkd.UseVisualStyleBackColor = False
         '
         'Label21
@@ -713,7 +713,7 @@ Partial Class WizrdEmail
         Me.Label21.Name = "Label21"
         Me.Label21.Size = New System.Drawing.Size(49, 13)
         Me.Label21.TabIndex = 57
-        Me.Label21.Text = "ÚäÕÑ ÎØ"
+        Me.Label21.Text = "عنصر خط"
         '
         'Label22
         '
@@ -722,14 +722,14 @@ Partial Class WizrdEmail
         Me.Label22.Name = "Label22"
         Me.Label22.Size = New System.Drawing.Size(83, 13)
         Me.Label22.TabIndex = 56
-        Me.Label22.Text = "ÚäæÇä ÇáÍÞá"
+        Me.Label22.Text = "عنوان الحقل"
         '
         'LstColmAkd
         '
         Me.LstColmAkd.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!)
         Me.LstColmAkd.FormattingEnabled = True
         Me.LstColmAkd.ItemHeight = 16
-        Me.LstColmAkd.Items.AddRange(New Object() {"ÑÞã ÇáãËíá", "Çáß÷æÏ", "ÇÓã ÇáÚãíá ÇáË÷ÇÇÑ", "ÇÓã ÇáÚãíá ÇáÍÇáì", "ÑÞã ÇßÞæÏÉ Ïáíá ÇáÚãíá"})
+        Me.LstColmAkd.Items.AddRange(New Object() {"رقم المثيل", "Çáß÷æÏ", "ÇÓã ÇáÚãíá ÇáË÷ÇÇÑ", "اسم العميل الحالى", "رقم اكقودة دليل العميل"})
         Me.LstColmAkd.Location = New System.Drawing.Point(6, 65)
         Me.LstColmAkd.Name = "LstColmAkd"
         Me.LstColmAkd.Size = New System.Drawing.Size(140, 116)
@@ -746,7 +746,7 @@ Partial Class WizrdEmail
         Me.ButsavAkd.Name = "ButsavAkd"
         Me.ButsavAkd.Size = New System.Drawing.Size(93, 39)
         Me.ButsavAkd.TabIndex = 25
-        Me.ButsavAkd.Text = "ÊÎÒíä"
+        Me.ButsavAkd.Text = "تخزين"
         Me.ButsavAkd.UseVisualStyleBackColor = False
         '
         'EmilContinAkd
@@ -772,7 +772,7 @@ Partial Class WizrdEmail
         '
         Me.TCopy.Name = "TCopy"
         Me.TCopy.Size = New System.Drawing.Size(149, 22)
-        Me.TCopy.Text = "äÓÎ"
+        Me.TCopy.Text = "نسخ"
         '
         'ToolStripMenuItem1
         '
@@ -783,7 +783,7 @@ Partial Class WizrdEmail
         '
         Me.BCancl.Name = "BCancl"
         Me.BCancl.Size = New System.Drawing.Size(149, 22)
-        Me.BCancl.Text = "ÅáÛÇÁ ÇáÇãÑ"
+        Me.BCancl.Text = "إلغاء الامر"
         '
         'EmilLangDof
         '
@@ -793,7 +793,7 @@ Partial Class WizrdEmail
         Me.EmilLangDof.Name = "EmilLangDof"
         Me.EmilLangDof.Size = New System.Drawing.Size(136, 17)
         Me.EmilLangDof.TabIndex = 178
-        Me.EmilLangDof.Text = "ÑÓÇáÉ ÈÇááÛå ÇáÚÑÈíå"
+        Me.EmilLangDof.Text = "رسالة باللغه العربيه"
         Me.EmilLangDof.UseVisualStyleBackColor = True
         '
         'EmilLangAkd
@@ -804,7 +804,7 @@ Partial Class WizrdEmail
         Me.EmilLangAkd.Name = "EmilLangAkd"
         Me.EmilLangAkd.Size = New System.Drawing.Size(136, 17)
         Me.EmilLangAkd.TabIndex = 179
-        Me.EmilLangAkd.Text = "ÑÓÇáÉ ÈÇááÛå ÇáÚÑÈíå"
+        Me.EmilLangAkd.Text = "رسالة باللغه العربيه"
         Me.EmilLangAkd.UseVisualStyleBackColor = True
         '
         'WizrdEmail
@@ -824,7 +824,7 @@ Partial Class WizrdEmail
         Me.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.RightToLeftLayout = True
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
-        Me.Text = "ÇÓãíãíÑ ÇËäíäãæãÇÚíá ÈÇáÈÑíÏ ÇáÅáßÊÑæäí"
+        Me.Text = "اسميمير اثنينموماعيل بالبريد الإلكتروني"
         Me.TLPanl.ResumeLayout(False)
         Me.TLayoutP_Home.ResumeLayout(False)
         Me.Panel1.ResumeLayout(False)

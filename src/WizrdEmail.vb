@@ -38,13 +38,13 @@ Public Class WizrdEmail
 
     Private Sub cboPortName_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboPortName.SelectedIndexChanged
         Try
-            If Me.cboPortName.SelectedIndex = 0 Then
+            If Me.cboPortName.SelectedIndex = 1 Then
                 Me.ProtocolSTMP.Text = "smtp.gmail.com"
                 Me.SMTPPortTx.Text = "587"
                 Me.alow_login.Text = "https://accounts.google.com/b/0/DisplayUnlockCaptcha"
                 Me.alow_login.Visible = True
                 login_labl.Visible = True
-            ElseIf Me.cboPortName.SelectedIndex = 1 Then
+            ElseIf Me.cboPortName.SelectedIndex = 0 Then
                 Me.ProtocolSTMP.Text = "smtp-mail.outlook.com"
                 Me.SMTPPortTx.Text = "587"
                 alow_login.Visible = False
@@ -85,7 +85,7 @@ Public Class WizrdEmail
             mail.Body = "This is a test message to check the e-mail settings."
             smtp.EnableSsl = CStstls
             smtp.Send(mail)
-            tx2 = "ÊãÊ ÚãáíÉ ÇáÅÑÓÇá ÈäÌÇÍ"
+            tx2 = "تمت عملية الإرسال بنجاح"
         Catch ex As Exception
             Beep()
             tx2 = ex.Message
@@ -111,7 +111,7 @@ Public Class WizrdEmail
             ' Success is detected only by matching the exact text that sendEml stores on success.
             ' The two literals must stay identical, or every send counts as a failure. On failure,
             ' tx2 holds the exception message instead.
-            If tx2 = "ÊãÊ ÚãáíÉ ÇáÅÑÓÇá ÈäÌÇÍ" Then
+            If tx2 = "تمت عملية الإرسال بنجاح" Then
                 ' Settings are saved, and the template tabs are added back, only after a test send
                 ' succeeds.
                 SetEmailInfo()
@@ -120,11 +120,11 @@ Public Class WizrdEmail
                 ' Index 1 is TabPage2 only while both template pages are present in this order.
                 ' TCopy_Click relies on the same indexes.
                 Me.tabSMSapplication.SelectedIndex = 1
-                ShowMessage("ÊãÊ ÚãáíÉ ÇáÅÑÓÇá ÈäÌÇÍ", False, False, My.Resources.MsgInfo, Color.Green)
+                ShowMessage("تمت عملية الإرسال بنجاح", False, False, My.Resources.MsgInfo, Color.Green)
 
             Else
 
-                ShowMessage("ÞÇä ÈÍÇæáÉ ÇáÅÑÓÇá ÈÑÌÇÁ ÇáÊÃßÏ áã íÊã ÇáÅÑÓÇá ÈäÌÇÍ", False, False, My.Resources.MsgError, Color.Red)
+                ShowMessage("قان بحاولة الإرسال برجاء التأكد لم يتم الإرسال بنجاح", False, False, My.Resources.MsgError, Color.Red)
 
             End If
         Catch ex As System.Threading.ThreadStateException
@@ -160,9 +160,9 @@ Public Class WizrdEmail
             Me.EmilLangAkd.Checked = AppIni.GetInteger("ÑÓÇáÉ ãÛáÞÉ ááÇÏÎÇá", "EmilLangAkd", 0) <> 0
 
 
-            ' The login hint is shown only for the first list entry, which matches index 0 in the
+            ' The login hint is shown only for the Gmail entry, which matches index 1 in the
             ' selection handler.
-            If Me.cboPortName.Text = "Hotmail.com" Then
+            If Me.cboPortName.Text = "Gmail.com" Then
                 Me.alow_login.Visible = True
                 login_labl.Visible = True
             End If

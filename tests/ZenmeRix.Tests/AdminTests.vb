@@ -99,6 +99,19 @@ Public Class AdminTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub WizrdEmail_ChoosingGmail_SetsGmailsServer()
+        KeepingIni(
+            Sub()
+                AppIni.WriteString("GMailSet", "cboPortName", "Hotmail.com")
+                Dim f As New WizrdEmail
+                f.Show()
+                f.cboPortName.SelectedIndex = f.cboPortName.Items.IndexOf("Gmail.com")
+                Assert.Equal("smtp.gmail.com", f.ProtocolSTMP.Text)
+                f.Close()
+            End Sub)
+    End Sub
+
     ''' <summary>AppEmil as MnSeting's e-mail button shows it, with the account WizrdEmail stores.</summary>
     Private Function OpenAppEmil(port As Integer) As AppEmil
         AppIni.WriteString("GMailSet", "Account", "office@zenmerix.test")
@@ -203,6 +216,37 @@ Public Class AdminTests
                 f.Close()
                 Assert.Equal(folder, AppIni.GetString("Recovery", "LastPatch", ""))
                 Assert.Equal(backup, AppIni.GetString("Restore", "LastPatch", ""))
+                Assert.Equal("Saudi", Query.TxtFn("SELECT Nation FROM Countries WHERE CKey = 'SA'", False))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FileMang_BrosRestor_ListsAndRestoresThePickedBackup()
+        KeepingIni(
+            Sub()
+                Dim folder = Path.Combine(Dir, "backups")
+                Directory.CreateDirectory(folder)
+                Dim backup = Path.Combine(folder, "Aqar.01012024000000.bak")
+                Query.RunDml("INSERT INTO Countries (CKey, Nation) VALUES ('SA', 'Saudi')", False)
+                Query.RunDml("BACKUP DATABASE [Aqar] TO DISK = '" & backup & "'", False)
+                Query.RunDml("DELETE FROM Countries", False)
+                Dim f = OpenFileMang()
+                f.TabPag.SelectedTab = f.PagRestor
+                f.DataBasRestorCb.Text = "Aqar"
+                ' The file dialog opens on this path; Mono's dialog counts a close by DialogResult as Cancel, so its
+                ' Open button (AcceptButton) is clicked as a user would, and it hands back the path with "/".
+                f.PatchRestor.Text = backup
+                AnswerDialogs(DialogResult.None)
+                Using opener As New Timer With {.Interval = 50}
+                    AddHandler opener.Tick, Sub() Application.OpenForms.Cast(Of Form).Where(Function(d) d.Modal AndAlso d.Visible AndAlso d.AcceptButton IsNot Nothing).ToList().ForEach(Sub(d) d.AcceptButton.PerformClick())
+                    opener.Start()
+                    f.BrosRestor.PerformClick()
+                End Using
+                AnswerDialogs(DialogResult.OK)
+                Assert.Equal(folder, f.DirListRestor.Path)
+                Assert.Contains(Path.GetFileName(backup), f.FileListRestor.Items.Cast(Of String))
+                f.ButRestor.PerformClick()
+                f.Close()
                 Assert.Equal("Saudi", Query.TxtFn("SELECT Nation FROM Countries WHERE CKey = 'SA'", False))
             End Sub)
     End Sub

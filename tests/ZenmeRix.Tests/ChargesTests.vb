@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Issue 11's forms as MnHom and SandS open them. Motakhrat, ServcFil, ReqAqar, Mydany and DofatTahsel
 ''' bind to the typed DataSet's tables by their plain names, which are decode calls at run time, so
-''' they can't open here (TESTS.md, known limit).
+''' they can't open here (the README's "What can't run here").
 ''' </summary>
 Public Class ChargesTests
     Inherits ProgramTest

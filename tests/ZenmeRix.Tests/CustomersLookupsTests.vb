@@ -6,18 +6,6 @@
 Public Class CustomersLookupsTests
     Inherits ProgramTest
 
-    ''' <summary>Acts on the modal dialog of type T once the code shows it, as the user would.</summary>
-    Private Sub WhenShown(Of T As Form)(act As Action(Of T))
-        Dim tm As New Timer With {.Interval = 50}
-        AddHandler tm.Tick, Sub()
-                                Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault()
-                                If f Is Nothing OrElse Not f.Visible Then Return
-                                tm.Dispose()
-                                act(f)
-                            End Sub
-        tm.Start()
-    End Sub
-
     <Fact>
     Public Sub DialWritesTheDialCommandToThePortTheSettingNames()
         Dim port = Path.Combine(Dir, "modem")

@@ -30,18 +30,10 @@ Public Class MenuTests
         ExceptionDispatchInfo.Capture(e.Exception).Throw()
     End Sub
 
-    Private Shared Sub Ignore(sender As Object, e As Threading.ThreadExceptionEventArgs)
-    End Sub
-
-    ''' <summary>Closes the main window and lets the messages left for it pass before the next test.</summary>
+    ''' <summary>Closes the main window; what it opened goes with the test (ProgramTest.Dispose).</summary>
     Private Sub CloseMain()
         RemoveHandler Application.ThreadException, AddressOf Rethrow
-        AddHandler Application.ThreadException, AddressOf Ignore
         ZenmeRix.My.MyProject.Forms.MainAqar = Nothing
-        For i = 1 To 10
-            Application.DoEvents()
-        Next
-        RemoveHandler Application.ThreadException, AddressOf Ignore
     End Sub
 
     Private Shared Function Member(owner As Object, name As String) As Object
@@ -75,8 +67,8 @@ Public Class MenuTests
     ''' Each menu button and what it opens: "Form:" the modal form's name (the first window answered),
     ''' "Control:" the control ShowControl puts in Panel2, "Bind:" the column a binding of the opened form
     ''' names and "Sort:" a BindingSource Sort in its designer, where the known limit stops the form (the
-    ''' typed DataSet's tables and columns are named by decode keys at run time, TESTS.md).
-    ''' Skipped: the buttons whose form fails for another reason, named in /work/brief/MENU-RESULTS.md.
+    ''' typed DataSet's tables and columns are named by decode keys at run time: the README's "What can't run here").
+    ''' Skipped: the buttons whose form fails for another reason, given with each.
     ''' </summary>
     <Theory>
     <InlineData("MHom", "RB_AqaratRrent", "Control:AqarOfer")>

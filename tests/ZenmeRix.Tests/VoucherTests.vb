@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Issue 10's dialogs as MnAccont opens them. SandK, SandS and DofatEgr bind their controls to the
 ''' typed DataSet's tables by plain name (Snd_Kabd, Snd_Sarf, DofatTble), which are decode calls at run
-''' time, so under Mono their windows never map and they can't open here (TESTS.md, known limit).
+''' time, so under Mono their windows never map and they can't open here (the README's "What can't run here").
 ''' </summary>
 Public Class VoucherTests
     Inherits ProgramTest
@@ -63,17 +63,13 @@ Public Class VoucherTests
     <Fact>
     Public Sub VoucherSearchBuildsTheFilterFromTheNumberAndTheDates()
         Dim dlg = ZenmeRix.My.MyProject.Forms.SndSerch
-        Dim fill As New Timer With {.Interval = 50}
-        AddHandler fill.Tick, Sub()
-                                  If Not dlg.Visible Then Exit Sub
-                                  fill.Stop()
-                                  dlg.NoMenTx.Text = "15"
-                                  dlg.DatCB.Checked = True
-                                  dlg.DatMen.Value = March1
-                                  dlg.DatTo.Value = March31
-                                  dlg.OK_Button.PerformClick()
-                              End Sub
-        fill.Start()
+        WhenShown(Of SndSerch)(Sub(f)
+                                   f.NoMenTx.Text = "15"
+                                   f.DatCB.Checked = True
+                                   f.DatMen.Value = March1
+                                   f.DatTo.Value = March31
+                                   f.OK_Button.PerformClick()
+                               End Sub)
         BuildSearchFilter("No", "Name", "Snd_Kabd", "Moqabl", "SandNo", True, False, False)
         Assert.Equal(DialogResult.OK, dlg.DialogResult)
         Assert.Equal(" AND ( SandNo LIKE '%15%')  AND ( BillDat >= '03/01/2026' AND BillDat <= '03/31/2026' )", SearchFilter)
