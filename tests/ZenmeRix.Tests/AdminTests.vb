@@ -3,24 +3,9 @@ Imports System.Net.Sockets
 
 ''' <summary>
 ''' The settings and administration windows (MnSeting's buttons) and the mail senders.
-''' The settings live in the program's ini (AppIni), which each test puts back as it found it.
 ''' </summary>
 Public Class AdminTests
     Inherits ProgramTest
-
-    Private ReadOnly IniPath As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "/RS1bn1.ini"
-
-    ''' <summary>Runs a test body with the ini and the server connection string (FileMang sets it from the ini) restored afterwards.</summary>
-    Private Sub KeepingIni(body As Action)
-        Dim saved As String = If(File.Exists(IniPath), File.ReadAllText(IniPath), Nothing)
-        Dim connString = SqlConnString
-        Try
-            body()
-        Finally
-            SqlConnString = connString
-            If saved Is Nothing Then File.Delete(IniPath) Else File.WriteAllText(IniPath, saved)
-        End Try
-    End Sub
 
     ''' <summary>A mail server on this machine that takes every message; Messages holds each one's envelope and data.</summary>
     Private NotInheritable Class SmtpSink
@@ -75,41 +60,35 @@ Public Class AdminTests
 
     <Fact>
     Public Sub WizrdEmail_TestSend_StoresTheAccountWhereTheSendersReadIt()
-        KeepingIni(
-            Sub()
-                Using sink As New SmtpSink
-                    AnswerDialogs(DialogResult.OK)
-                    Dim f As New WizrdEmail
-                    f.Show()
-                    f.TextName.Text = "Office"
-                    f.EMailFrom.Text = "office@zenmerix.test"
-                    f.EmailPass.Text = "secret1"
-                    f.ProtocolSTMP.Text = "127.0.0.1"
-                    f.SMTPPortTx.Text = CStr(sink.Port)
-                    f.SSLChekd.Checked = False
-                    f.ButNext.PerformClick()
-                    f.Close()
-                    Assert.Single(sink.Messages)
-                    Assert.Contains("RCPT TO:<office@zenmerix.test>", sink.Messages.First())
-                    Assert.Equal("127.0.0.1", AppIni.GetString("GMailSet", "smtp", ""))
-                    Assert.Equal(CStr(sink.Port), AppIni.GetString("GMailSet", "smtpport", ""))
-                    Assert.Equal("office@zenmerix.test", AppIni.GetString("GMailSet", "Account", ""))
-                    Assert.Equal("secret1", Decrypt(AppIni.GetString("GMailSet", "Pas", ""), ""))
-                End Using
-            End Sub)
+        Using sink As New SmtpSink
+            AnswerDialogs(DialogResult.OK)
+            Dim f As New WizrdEmail
+            f.Show()
+            f.TextName.Text = "Office"
+            f.EMailFrom.Text = "office@zenmerix.test"
+            f.EmailPass.Text = "secret1"
+            f.ProtocolSTMP.Text = "127.0.0.1"
+            f.SMTPPortTx.Text = CStr(sink.Port)
+            f.SSLChekd.Checked = False
+            f.ButNext.PerformClick()
+            f.Close()
+            Assert.Single(sink.Messages)
+            Assert.Contains("RCPT TO:<office@zenmerix.test>", sink.Messages.First())
+            Assert.Equal("127.0.0.1", AppIni.GetString("GMailSet", "smtp", ""))
+            Assert.Equal(CStr(sink.Port), AppIni.GetString("GMailSet", "smtpport", ""))
+            Assert.Equal("office@zenmerix.test", AppIni.GetString("GMailSet", "Account", ""))
+            Assert.Equal("secret1", Decrypt(AppIni.GetString("GMailSet", "Pas", ""), ""))
+        End Using
     End Sub
 
     <Fact>
     Public Sub WizrdEmail_ChoosingGmail_SetsGmailsServer()
-        KeepingIni(
-            Sub()
-                AppIni.WriteString("GMailSet", "cboPortName", "Hotmail.com")
-                Dim f As New WizrdEmail
-                f.Show()
-                f.cboPortName.SelectedIndex = f.cboPortName.Items.IndexOf("Gmail.com")
-                Assert.Equal("smtp.gmail.com", f.ProtocolSTMP.Text)
-                f.Close()
-            End Sub)
+        AppIni.WriteString("GMailSet", "cboPortName", "Hotmail.com")
+        Dim f As New WizrdEmail
+        f.Show()
+        f.cboPortName.SelectedIndex = f.cboPortName.Items.IndexOf("Gmail.com")
+        Assert.Equal("smtp.gmail.com", f.ProtocolSTMP.Text)
+        f.Close()
     End Sub
 
     ''' <summary>AppEmil as MnSeting's e-mail button shows it, with the account WizrdEmail stores.</summary>
@@ -140,35 +119,29 @@ Public Class AdminTests
 
     <Fact>
     Public Sub AppEmil_Send_ReachesTheServerTheSettingsName()
-        KeepingIni(
-            Sub()
-                Using sink As New SmtpSink
-                    Dim c = OpenAppEmil(sink.Port)
-                    c.btnSendSMS.PerformClick()
-                    Assert.Equal("تم ارسال البريد بنجاح", c.ErrTx.Text)
-                    Dim m = sink.Messages.Single()
-                    Assert.Contains("RCPT TO:<tenant@zenmerix.test>", m)
-                    Assert.Contains("Subject: Rent", m)
-                End Using
-                ZenmeRix.My.MyProject.Forms.MainAqar = Nothing
-            End Sub)
+        Using sink As New SmtpSink
+            Dim c = OpenAppEmil(sink.Port)
+            c.btnSendSMS.PerformClick()
+            Assert.Equal("تم ارسال البريد بنجاح", c.ErrTx.Text)
+            Dim m = sink.Messages.Single()
+            Assert.Contains("RCPT TO:<tenant@zenmerix.test>", m)
+            Assert.Contains("Subject: Rent", m)
+        End Using
+        ZenmeRix.My.MyProject.Forms.MainAqar = Nothing
     End Sub
 
     <Fact>
     Public Sub AppEmil_Send_WithNoServer_IsReportedAsFailed()
-        KeepingIni(
-            Sub()
-                Dim closedPort As Integer
-                Using sink As New SmtpSink
-                    closedPort = sink.Port
-                End Using
-                Dim c = OpenAppEmil(closedPort)
-                c.btnSendSMS.PerformClick()
-                Assert.NotEqual("تم ارسال البريد بنجاح", c.ErrTx.Text)
-                Assert.NotEqual("", c.ErrTx.Text)
-                Assert.Equal(Color.Red, c.ErrTx.BackColor)
-                ZenmeRix.My.MyProject.Forms.MainAqar = Nothing
-            End Sub)
+        Dim closedPort As Integer
+        Using sink As New SmtpSink
+            closedPort = sink.Port
+        End Using
+        Dim c = OpenAppEmil(closedPort)
+        c.btnSendSMS.PerformClick()
+        Assert.NotEqual("تم ارسال البريد بنجاح", c.ErrTx.Text)
+        Assert.NotEqual("", c.ErrTx.Text)
+        Assert.Equal(Color.Red, c.ErrTx.BackColor)
+        ZenmeRix.My.MyProject.Forms.MainAqar = Nothing
     End Sub
     ''' <summary>FileMang as MnSeting's button opens it (shown here without its modal loop), the server that the connection page saved being this machine.</summary>
     Private Function OpenFileMang() As FileMang
@@ -183,72 +156,63 @@ Public Class AdminTests
 
     <Fact>
     Public Sub FileMang_RunSql_RunsEachStatementOnTheDatabase()
-        KeepingIni(
-            Sub()
-                Dim f = OpenFileMang()
-                f.text_query.Text = "INSERT INTO Countries (CKey, Nation) VALUES ('SA', 'Saudi')" & vbCr & "UPDATE Countries SET Nation = 'KSA' WHERE CKey = 'SA'"
-                f.TabPag.SelectedTab = f.PagSql
-                f.but_run_query.PerformClick()
-                f.Close()
-                Assert.Equal("KSA", Query.TxtFn("SELECT Nation FROM Countries WHERE CKey = 'SA'", False))
-            End Sub)
+        Dim f = OpenFileMang()
+        f.text_query.Text = "INSERT INTO Countries (CKey, Nation) VALUES ('SA', 'Saudi')" & vbCr & "UPDATE Countries SET Nation = 'KSA' WHERE CKey = 'SA'"
+        f.TabPag.SelectedTab = f.PagSql
+        f.but_run_query.PerformClick()
+        f.Close()
+        Assert.Equal("KSA", Query.TxtFn("SELECT Nation FROM Countries WHERE CKey = 'SA'", False))
     End Sub
 
     <Fact>
     Public Sub FileMang_BackUp_ListDelete_Restore()
-        KeepingIni(
-            Sub()
-                Dim folder = Path.Combine(Dir, "backups")
-                Directory.CreateDirectory(folder)
-                Query.RunDml("INSERT INTO Countries (CKey, Nation) VALUES ('SA', 'Saudi')", False)
-                Dim f = OpenFileMang()
-                Assert.Contains("Aqar", f.DataBasCopyCb.Items.Cast(Of Object).Select(Function(o) o.ToString()))
-                f.TabPag.SelectedTab = f.PagBackub
-                f.DataBasCopyCb.Text = "Aqar"
-                f.PatchBukbTx.Text = folder
-                f.ButCopy.PerformClick()
-                Dim backup = Directory.GetFiles(folder, "Aqar.*.bak").Single()
-                Query.RunDml("DELETE FROM Countries", False)
-                f.TabPag.SelectedTab = f.PagRestor
-                f.DataBasRestorCb.Text = "Aqar"
-                f.PatchRestor.Text = backup
-                f.ButRestor.PerformClick()
-                f.Close()
-                Assert.Equal(folder, AppIni.GetString("Recovery", "LastPatch", ""))
-                Assert.Equal(backup, AppIni.GetString("Restore", "LastPatch", ""))
-                Assert.Equal("Saudi", Query.TxtFn("SELECT Nation FROM Countries WHERE CKey = 'SA'", False))
-            End Sub)
+        Dim folder = Path.Combine(Dir, "backups")
+        Directory.CreateDirectory(folder)
+        Query.RunDml("INSERT INTO Countries (CKey, Nation) VALUES ('SA', 'Saudi')", False)
+        Dim f = OpenFileMang()
+        Assert.Contains("Aqar", f.DataBasCopyCb.Items.Cast(Of Object).Select(Function(o) o.ToString()))
+        f.TabPag.SelectedTab = f.PagBackub
+        f.DataBasCopyCb.Text = "Aqar"
+        f.PatchBukbTx.Text = folder
+        f.ButCopy.PerformClick()
+        Dim backup = Directory.GetFiles(folder, "Aqar.*.bak").Single()
+        Query.RunDml("DELETE FROM Countries", False)
+        f.TabPag.SelectedTab = f.PagRestor
+        f.DataBasRestorCb.Text = "Aqar"
+        f.PatchRestor.Text = backup
+        f.ButRestor.PerformClick()
+        f.Close()
+        Assert.Equal(folder, AppIni.GetString("Recovery", "LastPatch", ""))
+        Assert.Equal(backup, AppIni.GetString("Restore", "LastPatch", ""))
+        Assert.Equal("Saudi", Query.TxtFn("SELECT Nation FROM Countries WHERE CKey = 'SA'", False))
     End Sub
 
     <Fact>
     Public Sub FileMang_BrosRestor_ListsAndRestoresThePickedBackup()
-        KeepingIni(
-            Sub()
-                Dim folder = Path.Combine(Dir, "backups")
-                Directory.CreateDirectory(folder)
-                Dim backup = Path.Combine(folder, "Aqar.01012024000000.bak")
-                Query.RunDml("INSERT INTO Countries (CKey, Nation) VALUES ('SA', 'Saudi')", False)
-                Query.RunDml("BACKUP DATABASE [Aqar] TO DISK = '" & backup & "'", False)
-                Query.RunDml("DELETE FROM Countries", False)
-                Dim f = OpenFileMang()
-                f.TabPag.SelectedTab = f.PagRestor
-                f.DataBasRestorCb.Text = "Aqar"
-                ' The file dialog opens on this path; Mono's dialog counts a close by DialogResult as Cancel, so its
-                ' Open button (AcceptButton) is clicked as a user would, and it hands back the path with "/".
-                f.PatchRestor.Text = backup
-                AnswerDialogs(DialogResult.None)
-                Using opener As New Timer With {.Interval = 50}
-                    AddHandler opener.Tick, Sub() Application.OpenForms.Cast(Of Form).Where(Function(d) d.Modal AndAlso d.Visible AndAlso d.AcceptButton IsNot Nothing).ToList().ForEach(Sub(d) d.AcceptButton.PerformClick())
-                    opener.Start()
-                    f.BrosRestor.PerformClick()
-                End Using
-                AnswerDialogs(DialogResult.OK)
-                Assert.Equal(folder, f.DirListRestor.Path)
-                Assert.Contains(Path.GetFileName(backup), f.FileListRestor.Items.Cast(Of String))
-                f.ButRestor.PerformClick()
-                f.Close()
-                Assert.Equal("Saudi", Query.TxtFn("SELECT Nation FROM Countries WHERE CKey = 'SA'", False))
-            End Sub)
+        Dim folder = Path.Combine(Dir, "backups")
+        Directory.CreateDirectory(folder)
+        Dim backup = Path.Combine(folder, "Aqar.01012024000000.bak")
+        Query.RunDml("INSERT INTO Countries (CKey, Nation) VALUES ('SA', 'Saudi')", False)
+        Query.RunDml("BACKUP DATABASE [Aqar] TO DISK = '" & backup & "'", False)
+        Query.RunDml("DELETE FROM Countries", False)
+        Dim f = OpenFileMang()
+        f.TabPag.SelectedTab = f.PagRestor
+        f.DataBasRestorCb.Text = "Aqar"
+        ' The file dialog opens on this path; Mono's dialog counts a close by DialogResult as Cancel, so its
+        ' Open button (AcceptButton) is clicked as a user would, and it hands back the path with "/".
+        f.PatchRestor.Text = backup
+        AnswerDialogs(DialogResult.None)
+        Using opener As New Timer With {.Interval = 50}
+            AddHandler opener.Tick, Sub() Application.OpenForms.Cast(Of Form).Where(Function(d) d.Modal AndAlso d.Visible AndAlso d.AcceptButton IsNot Nothing).ToList().ForEach(Sub(d) d.AcceptButton.PerformClick())
+            opener.Start()
+            f.BrosRestor.PerformClick()
+        End Using
+        AnswerDialogs(DialogResult.OK)
+        Assert.Equal(folder, f.DirListRestor.Path)
+        Assert.Contains(Path.GetFileName(backup), f.FileListRestor.Items.Cast(Of String))
+        f.ButRestor.PerformClick()
+        f.Close()
+        Assert.Equal("Saudi", Query.TxtFn("SELECT Nation FROM Countries WHERE CKey = 'SA'", False))
     End Sub
 
     ''' <summary>
@@ -258,18 +222,15 @@ Public Class AdminTests
     ''' </summary>
     <Fact>
     Public Sub ShowReport_OnThePrinterTheSettingNames_ShowsTheReportData()
-        KeepingIni(
-            Sub()
-                Query.RunDml("INSERT INTO Room (AmaerID) VALUES (7)", False)
-                AppIni.WriteString("PrintActiev", "PrinterName", "PDF")
-                AnswerDialogs(DialogResult.OK)
-                Dim rep = ZenmeRix.My.MyProject.Forms.FrmRepV
-                ShowReport("Rooms", "0", rep.AqareDS.Room.TableName, "Room.rdlc", "Select * From Room", rep.AqareDS.Room, "PrintActiev", True, "", Nothing)
-                Assert.Empty(Answered)
-                Assert.True(rep.Visible)
-                Assert.Equal(1, rep.ReportBS.Count)
-                Assert.Equal("PDF", rep.ReportV.PrinterSettings.PrinterName)
-                rep.Close()
-            End Sub)
+        Query.RunDml("INSERT INTO Room (AmaerID) VALUES (7)", False)
+        AppIni.WriteString("PrintActiev", "PrinterName", "PDF")
+        AnswerDialogs(DialogResult.OK)
+        Dim rep = ZenmeRix.My.MyProject.Forms.FrmRepV
+        ShowReport("Rooms", "0", rep.AqareDS.Room.TableName, "Room.rdlc", "Select * From Room", rep.AqareDS.Room, "PrintActiev", True, "", Nothing)
+        Assert.Empty(Answered)
+        Assert.True(rep.Visible)
+        Assert.Equal(1, rep.ReportBS.Count)
+        Assert.Equal("PDF", rep.ReportV.PrinterSettings.PrinterName)
+        rep.Close()
     End Sub
 End Class

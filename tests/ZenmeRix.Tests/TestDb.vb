@@ -2,11 +2,12 @@ Imports System.Reflection
 
 ''' <summary>
 ''' Base of the tests that drive the program's forms: a fresh database restored from the shipped
-''' template (DataBase.bak) in a temporary folder, opened on the program's one connection, the
-''' program's ini (AppIni) a new file in that folder, and the template's first account (admin) signed
-''' in, as SignIn leaves it. Every modal window the code shows is answered (Cancel, until the test asks
-''' for another answer), and what an earlier test left (its windows and their timers) is gone before the
-''' test starts, so no test depends on another or waits for a window nobody answers.
+''' template (DataBase.bak) in a temporary folder, opened on the program's one connection; the program's
+''' ini (AppIni) a new file in that folder and no server connection string yet (FileMang and the wizard
+''' set it), as on a first start; the template's first account (admin) signed in, as SignIn leaves it.
+''' Every modal window the code shows is answered (Cancel, until the test asks for another answer), and
+''' what an earlier test left (its windows and their timers) is gone before the test starts, so no test
+''' depends on another or waits for a window nobody answers.
 ''' </summary>
 Public MustInherit Class ProgramTest
     Implements IDisposable
@@ -25,6 +26,7 @@ Public MustInherit Class ProgramTest
         Directory.CreateDirectory(Dir)
         AppDomain.CurrentDomain.SetData("DataDirectory", Dir)
         AppIni = New IniFile(Path.Combine(Dir, "RS1bn1.ini"))
+        SqlConnString = ""
         Dim template = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DataBase.bak")
         DataModule.Connection.ConnectionString = "Provider=SQLOLEDB.1;Data Source=.;Integrated Security=SSPI;Initial Catalog=master;"
         Assert.Equal("Record(s) Updated", Query.RunDml("RESTORE DATABASE [Aqar] FROM DISK = '" & template & "' WITH REPLACE", False))
