@@ -140,7 +140,7 @@ Public Class WizrdEmail
             ' Setting this text can raise SelectedIndexChanged, which overwrites the server and
             ' port. Those two are loaded afterwards, so the stored values win. Keep this order.
             Me.cboPortName.Text = AppIni.GetString("GMailSet", "cboPortName", "Hotmail.com")
-            Me.ProtocolSTMP.Text = AppIni.GetString("GMailSet", "smtp", "smtp.gmail.com")
+            Me.ProtocolSTMP.Text = AppIni.GetString("GMailSet", "smtp", "smtp-mail.outlook.com")
             Me.SMTPPortTx.Text = AppIni.GetString("GMailSet", "smtpport", "587")
             ' The flag is read back as an integer, where any nonzero value means checked. A
             ' missing key leaves SSL checked.

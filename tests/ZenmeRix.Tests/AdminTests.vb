@@ -91,6 +91,19 @@ Public Class AdminTests
         f.Close()
     End Sub
 
+    <Fact>
+    Public Sub WizrdEmail_FreshIni_ShowsTheServerOfTheProviderShown()
+        Dim f As New WizrdEmail
+        f.Show()
+        Dim provider = f.cboPortName.Text, server = f.ProtocolSTMP.Text
+        Dim index = f.cboPortName.Items.IndexOf(provider)
+        Assert.NotEqual(-1, index)
+        f.cboPortName.SelectedIndex = -1
+        f.cboPortName.SelectedIndex = index
+        Assert.Equal(f.ProtocolSTMP.Text, server)
+        f.Close()
+    End Sub
+
     ''' <summary>AppEmil as MnSeting's e-mail button shows it, with the account WizrdEmail stores.</summary>
     Private Function OpenAppEmil(port As Integer) As AppEmil
         AppIni.WriteString("GMailSet", "Account", "office@zenmerix.test")

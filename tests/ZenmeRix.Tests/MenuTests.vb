@@ -105,7 +105,7 @@ Public Class MenuTests
     <InlineData("MEgar", "RB_ArdMostagry", "", Skip:="Mstagreen: its constructor throws (BindingSource.Sort)")>
     <InlineData("MEgar", "RB_AqwdMlgah", "", Skip:="Mstagreen: its constructor throws (BindingSource.Sort)")>
     <InlineData("MEgar", "Button3", "", Skip:="EsharDisc: its constructor throws (BindingSource.Sort)")>
-    <InlineData("MEgar", "BStatMentBalnc", "", Skip:="Module2.ToHijri: Mono's ar-SA culture refuses the HijriCalendar")>
+    <InlineData("MEgar", "BStatMentBalnc", "", Skip:="MnThsel.BStatMentBalnc_Click: ComTA's UPDATE dbo.PR_SET_Table … WHERE LST_INST_DATE>'…'  0 (SqlCond, then WorkYear) is a syntax error near ""0""; ShowReport's own query, RepTitle, fails before it, so FrmRepV never opens")>
     <InlineData("MSand", "RB_ArdSandKabd", "Control:SndRep")>
     <InlineData("MSand", "RB_ArdSandS", "Control:SndRep")>
     <InlineData("MSand", "RB_BahsSandKabd", "Form:SndSerch")>
