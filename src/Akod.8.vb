@@ -100,10 +100,10 @@ Partial Public Class Akod
         ' Any error, such as a result outside the picker's allowed range, is skipped and the end
         ' date keeps its previous value.
         On Error Resume Next
-        ' The end date is the day before start plus n intervals of the given kind, so each term
+        ' The end date is start plus n intervals of the given kind, less one day, so each term
         ' covers whole periods ending one day short. A 1-year term starting on day 10 ends on day
         ' 9 of the same month a year later.
-        End_egarDP.Value = DateAdd(e, n, Start_egarDP.Value.AddDays(-1))
+        End_egarDP.Value = DateAdd(e, n, Start_egarDP.Value).AddDays(-1)
     End Sub
 
     Private Sub TM3m_Click(e As Object, n As EventArgs) Handles TM3m.Click
@@ -194,6 +194,7 @@ Partial Public Class Akod
         ' No result is read back, so a tenant added here is not put into the fields. It must still
         ' be chosen through AmelBros.
         C.ShowDialog()
+        C.Dispose()
 
     End Sub
 
