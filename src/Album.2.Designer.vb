@@ -268,7 +268,6 @@ Partial Class Album
         Me.PicturViw.ContextMenuStrip = Me.CntMnuImgList
         Me.PicturViw.Cursor = System.Windows.Forms.Cursors.Default
         Me.PicturViw.DataBindings.Add(New System.Windows.Forms.Binding("ImageLocation", Me.ImageBS, "PicFile", True))
-        Me.PicturViw.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.ImageBS, "PicFile", True))
         Me.PicturViw.Location = New System.Drawing.Point(0, 0)
         Me.PicturViw.Name = "PicturViw"
         Me.PicturViw.Size = New System.Drawing.Size(956, 321)
