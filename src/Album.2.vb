@@ -22,7 +22,9 @@ Partial Public Class Album
         Else
             SavePath = PicFileTx.Text
         End If
+        Dim OldImg As Image = PicturViw.Image
         PicturViw.Image = Image.FromFile(SavePath)
+        If Not OldImg Is Nothing AndAlso Not OldImg Is PicturViw.Image Then OldImg.Dispose()
         ' ChngerQhro holds a second reference to the image just shown.
         ChngerQhro = PicturViw.Image
         InitPicTools() : InitZoom()
@@ -157,8 +159,13 @@ Partial Public Class Album
                 If Not PicturViw.Image Is Nothing Then PicturViw.Image.Dispose() : PicturViw.Image = Nothing
                 Dim fs As System.IO.FileStream
                 fs = New System.IO.FileStream(PicPatch, IO.FileMode.Open, IO.FileAccess.Read)
-                PicturViw.Image = System.Drawing.Image.FromStream(fs)
-                fs.Close()
+                Try
+                    Using StrmImg As Image = System.Drawing.Image.FromStream(fs)
+                        PicturViw.Image = New System.Drawing.Bitmap(StrmImg)
+                    End Using
+                Finally
+                    fs.Close()
+                End Try
             End If
             ControlAtBtn(False, True)
         Catch ex As Exception
@@ -202,8 +209,8 @@ Partial Public Class Album
                 ' Reads back the new row's id by property, item and image number.
                 ItemIDTx.Text = QueryCLK.IntFn(StrBank.GetStr(135206) & ToInt(ItemID, 0) & StrBank.GetStr(133838) & TypID & StrBank.GetStr(135172) & ToInt(ImgNoTx.Text, 0), False)
             End If
-            ' When the source is unchanged the file is already in place, so no copy is made.
-            If Not CurImgPath = SavePath Then FileCopy(SavePath, SecPath)
+            ' When the source is already the target file, no copy is made.
+            If Not SavePath = SecPath Then FileCopy(SavePath, SecPath)
             Relatv()
             ControlAtBtn(True, False)
         Catch ex As Exception
