@@ -56,9 +56,11 @@ Partial Public Class Album
                             PicturViw.Image.Dispose()
                             PicturViw.Image = Nothing
                         End If
-                        Dim pictureStream As New FileStream(DeletedPath, FileMode.Open, FileAccess.Read)
-                        PicturViw.Image = System.Drawing.Image.FromStream(pictureStream)
-                        pictureStream.Close()
+                        Using pictureStream As New FileStream(DeletedPath, FileMode.Open, FileAccess.Read)
+                            Using loadedImage As System.Drawing.Image = System.Drawing.Image.FromStream(pictureStream)
+                                PicturViw.Image = New System.Drawing.Bitmap(loadedImage)
+                            End Using
+                        End Using
                     End If
                     ImageBS.RemoveCurrent()
                     Relatv()
