@@ -107,7 +107,7 @@ Public Class AlbumAll
             ' message lands in Result.
             Dim AlbumLink As String = AlbumFilesLink & "\" & TypID & ItemID & "_Pic_" & ToInt(PiccountTx.Text, 0) & Mid(PicFileTx.Text, PicFileTx.Text.LastIndexOf(".") + 1)
             If Add_New.Text = "تعديل" Then
-                Result = Query.RunDml("Update Album set MalkID = " & ToInt(MalkIDTx.Text, 0) & ",ItemID = " & ToInt(ItemID, 0) & ",SernumTx = " & ToInt(SernumTBL, 0) & ",SubSernum = " & ToInt(SubSernum, 0) & ",NamFile = '" & NamFileTx.Text.Replace("'", "''") & "',PicFile = " & SqlText(AlbumLink) & ",TypID = " & SqlText(TypID) & ",Piccount = " & ToInt(PiccountTx.Text, 0) & " where ItemID = " & ToInt(ItemIDTx.Text, 0), False)
+                Result = Query.RunDml("Update Album set MalkID = " & ToInt(MalkIDTx.Text, 0) & ",ItemID = " & ToInt(ItemID, 0) & ",SernumTx = " & ToInt(SernumTBL, 0) & ",SubSernum = " & ToInt(SubSernum, 0) & ",NamFile = '" & NamFileTx.Text.Replace("'", "''") & "',PicFile = " & SqlText(AlbumLink) & ",TypID = " & SqlText(TypID) & ",Piccount = " & ToInt(PiccountTx.Text, 0) & " where ItemID = " & ToInt(ItemIDTx.Text, 0) & " and TypID = " & SqlText(TypID) & " and Piccount = " & Piccount_Bak, False)
                 ' Any Result but "Record(s) Updated" is read as an error message and shown by BSav_Click.
                 If Result <> "Record(s) Updated" Then Exit Sub
                 ' The old picture is removed only after the update succeeded and only when another
@@ -117,9 +117,9 @@ Public Class AlbumAll
                 Result = Query.RunDml("Insert Into Album (MalkID,ItemID,SernumTx,SubSernum,NamFile,PicFile,TypID,Piccount) Values (" & ToInt(MalkID, 0) & "," & ToInt(ItemID, 0) & "," & ToInt(SernumTBL, 0) & "," & ToInt(SubSernum, 0) & ",'" & NamFileTx.Text.Replace("'", "''") & "'," & SqlText(AlbumLink) & "," & SqlText(TypID) & "," & ToInt(PiccountTx.Text, 0) & ")", False)
                 If Result <> "Record(s) Updated" Then Exit Sub
             End If
-            ' When the path is unchanged on edit, no copy is made. A new entry has an empty
+            ' When neither the picked file nor the stored path changes on edit, no copy is made. A new entry has an empty
             ' SavePath, so its file is always copied, overwriting any file of the same name.
-            If SavePath <> PicFileTx.Text Then IO.File.Copy(PicFileTx.Text, AlbumLink, True)
+            If SavePath <> PicFileTx.Text OrElse PicFileTx.Text <> AlbumLink Then IO.File.Copy(PicFileTx.Text, AlbumLink, True)
         Catch ex As Exception : Result = ex.Message
         End Try
     End Sub
@@ -162,7 +162,7 @@ Public Class AlbumAll
     '==================================================================== حذف ملف
     Private Sub Delete_Child()
         Try
-            Result = Query.RunDml("Delete From Album Where (ItemID = " & ToInt(ItemIDTx.Text, 0) & " and TypID = " & SqlText(TypTx.Text) & ")", False)
+            Result = Query.RunDml("Delete From Album Where (ItemID = " & ToInt(ItemIDTx.Text, 0) & " and TypID = " & SqlText(TypTx.Text) & " and Piccount = " & ToInt(PiccountTx.Text, 0) & ")", False)
             If Result <> "Record(s) Updated" Then Exit Sub
             ' The file is deleted only once the database delete has succeeded.
             IO.File.Delete(PicFileTx.Text)
