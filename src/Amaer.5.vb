@@ -45,6 +45,7 @@ Partial Public Class Amaer
             If ToInt(AqarIDTx.Text, 0) < 1 Then
                 Msg = Row.RunDml("Exec COA_NEWAQAR  " & ToInt(WorkYear, 0) & "," & ToInt(MalkIDTx.Text, 0) & ",'" & SqlTxt(AqarNoTx.Text) & "'", False)
                 If Msg <> K.Read(130146) Then
+                    MsgBox(Msg, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, My.Forms.MainAqar.Text)
                     Exit Sub
                 Else
                     AqarIDTx.Text = Row.IntFn("Select AqarID From Aqar Where  SakKerok=" & WorkYear & " And AqarNo='" & SqlTxt(AqarNoTx.Text) & "'", False)
