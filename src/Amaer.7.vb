@@ -72,6 +72,7 @@ Partial Public Class Amaer
                 Aqar.PricEgarAkod = ToDbl(EgarPricTx.Text)
             End If
             Aqar.ShowDialog()
+            Aqar.Dispose()
             ' The contract number is queried again after the dialog closes, however it closed, so
             ' the checkbox, captions and AkdNoTx match what was saved.
             Dim FNo = Qry.TxtFn(GetStr(186858) & WorkYear & GetStr(311858) & ToInt(AqarIDTx.Text, 0) & GetStr(187014), False)
