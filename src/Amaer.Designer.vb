@@ -692,7 +692,7 @@ Partial Class Amaer
         Me.Tnql.BackColor = Global.ZenmeRix.My.Resources.Resources.Tol_Bottnav_BackClr
         Me.Tnql.BindingSource = Me.Mst_BindingSource
         Me.Tnql.CountItem = Me.ToolStripLabel1
-        Me.Tnql.CountItemFormat = "سجل من"
+        Me.Tnql.CountItemFormat = "سجل من {0}"
         Me.Tnql.DeleteItem = Nothing
         Me.Tnql.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.Tnql.Enabled = False
