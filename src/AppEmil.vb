@@ -38,10 +38,10 @@ Public Class AppEmil
     ''' </summary>
     Private attachmentsms As String = ""
     Sub SendEmliNoLimit()
+        Dim Smtp_Server As SmtpClient = Nothing
+        Dim e_mail As MailMessage = Nothing
         Try
             FMsgError = ""
-            Dim Smtp_Server As SmtpClient
-            Dim e_mail As MailMessage
             Smtp_Server = New SmtpClient(Host, Port) With {.Credentials = New System.Net.NetworkCredential(user, pass)}
             e_mail = New MailMessage() With {.From = New MailAddress(user)}
             If EmailTo.Text <> "" Then
@@ -95,6 +95,9 @@ Public Class AppEmil
             Beep()
 
             FMsgError = ex.Message
+        Finally
+            If e_mail IsNot Nothing Then e_mail.Dispose()
+            If Smtp_Server IsNot Nothing Then Smtp_Server.Dispose()
         End Try
     End Sub
     Private Sub SendSmsToall(sender As Object, e As EventArgs) Handles btnSendSMS.Click
@@ -142,7 +145,7 @@ Public Class AppEmil
             IsSending = False
             PicBox.Visible = False
 
-        Catch ex As System.Threading.ThreadStateException
+        Catch ex As Exception
             ErrTx.Text = ex.Message
         End Try
     End Sub
