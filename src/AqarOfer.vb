@@ -9,7 +9,9 @@ Public Class AqarOfer
             ' Only the first child is removed, so Panel3 holds at most one hosted control as long
             ' as every add goes through here.
             If Panel3.Controls.Count >= 1 Then
+                Dim OldCtl As Control = Panel3.Controls(0)
                 Panel3.Controls.RemoveAt(0)
+                OldCtl.Dispose()
             End If
             Panel3.Controls.Add(Frm)
 
