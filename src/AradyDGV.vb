@@ -20,8 +20,10 @@ Public Class AradyDGV
                 FACT = New Arady
                 FACT.idardy = " AND AqarID=" & ToInt(CStr(ArodDGV("idardy", e.RowIndex).Value), 0)
                 FACT.ShowDialog()
+                FACT.Dispose()
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
     End Sub
 
