@@ -44,7 +44,18 @@ Public Class BackGrond
 
         Dim value As String = pFileNames(pCurrentImage)
 
-        BackGrondImg.Image = Bitmap.FromFile(pFileNames(pCurrentImage))
+        Dim loaded As Image = Bitmap.FromFile(pFileNames(pCurrentImage))
+        If loaded Is Nothing Then
+            Exit Sub
+        End If
+
+        Dim old As Image = BackGrondImg.Image
+        BackGrondImg.Image = New Bitmap(loaded)
+        loaded.Dispose()
+
+        If old IsNot Nothing AndAlso old IsNot BackGrondImg.Image Then
+            old.Dispose()
+        End If
 
     End Sub
 
@@ -181,8 +192,8 @@ Public Class BackGrond
     Private Sub auto_change_Click(sender As Object, e As EventArgs) Handles auto_change.Click
 
         Try
-            ' Only .png files in the folder are listed, and index 0 is shown first.
-            pFileNames = System.IO.Directory.GetFiles(USERbackgrond_path, "*.png")
+            ' Only picture files in the folder are listed, and index 0 is shown first.
+            pFileNames = Array.FindAll(System.IO.Directory.GetFiles(USERbackgrond_path), Function(f) Array.IndexOf(New String() {".png", ".jpeg", ".jpg", ".bmp", ".gif"}, Path.GetExtension(f).ToLowerInvariant()) >= 0)
             pCurrentImage = 0
 
             ShowCurrentImage()
