@@ -54,7 +54,7 @@ Public Class BrosMulti
                         ' it reads "B5 - B9 - ".
                         BrosIdMultiPub += TypBrosPub & BrosIdPub & " - "
                         AqarNoBrosPub += AqarNoX & BrosDGV.Item("BrosNo", RowIndx).Value.ToString
-                        AqarNamBrosPub += AqarNoX & BrosDGV.Item("BrosNam", RowIndx).Value.ToString
+                        AqarNamBrosPub += AqarNamX & BrosDGV.Item("BrosNam", RowIndx).Value.ToString
                         ' Rent and VAT add up across ticked units: rents 1000 and 1500 give 2500.
                         PricEgarPub += ToDbl(BrosDGV.Item("EgarPric", RowIndx).Value.ToString)
                         VatTaxPub += ToDbl(BrosDGV.Item("VatTax", RowIndx).Value.ToString)
