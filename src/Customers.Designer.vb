@@ -1699,7 +1699,7 @@ Partial Class Customers
         'TypFld
         '
         Me.TypFld.BackColor = System.Drawing.Color.SkyBlue
-        Me.TypFld.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.CustomersBindingSource, "Customers_Name_A", True))
+        Me.TypFld.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.CustomersBindingSource, "Customers_Name_A", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.TypFld.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.TypFld.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.TypFld.FormattingEnabled = True
