@@ -21,9 +21,22 @@ Public Class DofatBros
     Private Sub Serch_Tx_TextChanged(sender As Object, e As EventArgs) Handles Serch_Tx.TextChanged
         ' Doubling single quotes keeps a typed apostrophe from ending the string literal inside
         ' the filter expression.
-        DofatTbleBS.Filter = "Monte like '%" & Serch_Tx.Text.Replace("'", "''") & "%'"
+        DofatTbleBS.Filter = "Convert(Monte, 'System.String') like '%" & EscapeLikeChars(Serch_Tx.Text.Replace("'", "''")) & "%'"
         LstBx_Cont.Text = "Listt" & DofatTbleBS.Count
     End Sub
+    '========================================
+    Private Function EscapeLikeChars(value As String) As String
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In value
+            Select Case c
+                Case "*"c, "%"c, "["c, "]"c
+                    sb.Append("["c).Append(c).Append("]"c)
+                Case Else
+                    sb.Append(c)
+            End Select
+        Next
+        Return sb.ToString()
+    End Function
     '========================================
     Private Sub DofatBros_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         On Error Resume Next
