@@ -38,10 +38,10 @@ Partial Public Class DofatEgr
             If ToInt(CStr(DofatTbleDGV.RowCount), 0) < 1 Then
                 ShowMessage(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(142854), False, False, My.Resources.MsgInfo, Color.Blue)
                 Exit Sub
-            ElseIf CInt(SumDG.Text) > CInt(MonteTx.Text) Then
+            ElseIf CDbl(SumDG.Text) > CDbl(MonteTx.Text) Then
                 ShowMessage(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(142908) & CDbl(SumDG.Text) - CDbl(MonteTx.Text) & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(142986) & MonteTx.Text & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(143020) & SumDG.Text & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(143062) & MsddDG.Text & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(143102) & BlncDG.Text, False, False, My.Resources.MsgInfo, Color.Blue)
                 Exit Sub
-            ElseIf CInt(SumDG.Text) < CInt(MonteTx.Text) Then
+            ElseIf CDbl(SumDG.Text) < CDbl(MonteTx.Text) Then
                 ShowMessage(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(143144) & CDbl(MonteTx.Text) - CDbl(SumDG.Text) & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(142986) & MonteTx.Text & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(143020) & SumDG.Text & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(143062) & MsddDG.Text & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(143102) & BlncDG.Text, False, False, My.Resources.MsgInfo, Color.Blue)
                 Exit Sub
             ElseIf PanelEdt.Visible = True Then
@@ -51,16 +51,19 @@ Partial Public Class DofatEgr
             ' i is the row's position after earlier removals. It advances only when a row is kept,
             ' because RemoveAt shifts the next row into index i.
             i = 0
-            For Each row As DataGridViewRow In DofatTbleDGV.Rows
+            Do While i < DofatTbleDGV.RowCount
+                Dim row As DataGridViewRow = DofatTbleDGV.Rows(i)
                 If Not row.IsNewRow Then
                     If ToInt(DofatTbleDGV(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45382), i).Value.ToString, 0) = 0 Or ToInt(DofatTbleDGV(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45464), i).Value.ToString, 0) = 0 Or IsDate(DofatTbleDGV(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45428), i).Value.ToString) = False Then
                         DofatTbleBS.RemoveAt(i)
                     Else
                         i += 1
                     End If
+                Else
+                    Exit Do
                 End If
 
-            Next
+            Loop
             ' The date checks below apply only to this lease type. Other types skip straight to
             ' saving.
             If AkdTyplb.Text = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(139262) Then
