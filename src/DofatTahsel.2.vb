@@ -184,8 +184,9 @@ Partial Public Class DofatTahsel
             If AppIni.GetString(MailSetg, "email", "").Length < 9 _
                                      Or AppIni.GetString(MailSetg, "password", "").Length < 5 Then
                 ShowMessage("البريد الاساسي أو الكود السري غير موجود", False, False, My.Resources.MsgInfo, Color.Blue)
-                Dim a As New WizrdEmail
-                a.ShowDialog()
+                Using a As New WizrdEmail
+                    a.ShowDialog()
+                End Using
                 Return
             End If
             ErrTxt.Text = ""
