@@ -25,9 +25,11 @@ Public Class EstrhaDGV
                 id = ToInt(ArodDGV.Item("AqarID", e.RowIndex).Value, 0)
                 dlg.idestra = " AND AqarID=" & id
                 dlg.ShowDialog()
+                dlg.Dispose()
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message, vbDefaultButton1 + vbInformation + vbMsgBoxRight, MainAqar.Text)
         End Try
     End Sub
 
