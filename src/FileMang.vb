@@ -273,6 +273,10 @@ Public Class FileMang
             nErr = "تمت عملية الاستعادة بنجاح" & Chr(13) & Chr(10) & "لذا.. يجب غلق البرنامج ثم يعيد تشغيله"
         Catch ex As Exception
             nErr = ex.Message
+            Try
+                SqlExecute("ALTER DATABASE [" & Replace(rInOut, "]", "]]") & "] SET MULTI_USER")
+            Catch
+            End Try
         End Try
     End Sub
     Private Sub ButRestor_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButRestor.Click
@@ -498,6 +502,7 @@ Public Class FileMang
     ''' The data tabs stay hidden until a connection succeeds; DiaFil adds them back.
     ''' </summary>
     Private Sub FileMang_Load(ByVal Veturn As Object, ByVal NMagne As EventArgs) Handles MyBase.Load
+        If PagDeflt Is Nothing Then PagDeflt = PagConct
         Me.TabPag.TabPages.Remove(PagCreat)
         Me.TabPag.TabPages.Remove(PagBackub)
         Me.TabPag.TabPages.Remove(PagRestor)
@@ -593,6 +598,7 @@ Public Class FileMang
                 ' The counters are reset before each run so the summary covers only this batch.
                 iADDQery = 0
                 lABQly = 0
+                rstrgony = ""
                 Using frm As New WaitForm(AddressOf RunQueries)
                     frm.ShowDialog(Me)
                 End Using
