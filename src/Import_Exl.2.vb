@@ -14,8 +14,8 @@ Partial Public Class Import_Exl
             Dim j2 As DataSet
             Dim Op As New OpenFileDialog With {.Filter = My.Resources.File}
             Using Op
+                Op.Title = My.Resources.FileName
                 If Op.ShowDialog = DialogResult.OK Then
-                    Op.Title = My.Resources.FileName
                     Using stream = IO.File.Open(Op.FileName, IO.FileMode.Open, IO.FileAccess.Read)
                         Using reader As IExcelDataReader = ExcelReaderFactory.CreateReader(stream)
 
