@@ -51,8 +51,12 @@ Partial Public Class Import_Exl
             SndTitl.ForeColor = Color.White
             ExlDGV.Refresh()
         Catch ex As Exception
-            ' Errors only beep.
+            ' Errors beep, mark the status red and are shown to the user.
             Beep()
+            SndTitl.Text = ex.Message
+            SndTitl.BackColor = Color.Red
+            SndTitl.ForeColor = Color.White
+            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
     End Sub
 End Class
