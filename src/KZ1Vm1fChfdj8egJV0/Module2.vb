@@ -248,10 +248,10 @@ Module Module2
             If Trim(phone).Length >= 5 Then
 
                 If BrowserDelay = 0 Then
-                    Process.Start("https://cmp3.mobile.com.sa/SendMsg.aspx?to=" & FormatPhone(phone) & "&lang=1&msg=" & Replace(message, "", vbCrLf, , , vbBinaryCompare))
+                    Process.Start("https://cmp3.mobile.com.sa/SendMsg.aspx?to=" & FormatPhone(phone) & "&lang=1&msg=" & Uri.EscapeDataString(Replace(message, "", vbCrLf, , , vbBinaryCompare)))
                 Else
 
-                    browser.Navigate("http://www.kuwait-sms.com/SendSMS.aspx?user=SMS_USER&pass=SMS_PASSWORD&from=SENDER&to=" & FormatPhone(phone) & "&msg=" & message.Replace(" ", "%20") & "")
+                    browser.Navigate("http://www.kuwait-sms.com/SendSMS.aspx?user=SMS_USER&pass=SMS_PASSWORD&from=SENDER&to=" & FormatPhone(phone) & "&msg=" & Uri.EscapeDataString(message) & "")
                     If BrowserDelay > 0.5 Then
                         System.Threading.Thread.Sleep(1000 * BrowserDelay)
                         System.Windows.Forms.SendKeys.Send("{LEFT}")
@@ -494,6 +494,8 @@ Module Module2
 
                 If IsNumeric(SndSerch.AqarIDTx.Text) = True Then aqarFilter = " OR  AqarId = " & SndSerch.AqarIDTx.Text & " AND AqarTyp LIKE '%" & Replace(SndSerch.TypTx.Text, "'", "''") & "'"
 
+                If amelFilter <> "" Then aqarFilter = aqarFilter & " ) "
+
                 If Trim(SndSerch.MoqablTX.Text).Length > 0 Then moqablFilter = " AND ( " & moqablColumn & " LIKE '%" & Replace(SndSerch.MoqablTX.Text, "'", "''") & "%') "
 
                 MonthFilter = "Vat = " & CStr(WorkYear) & noFilter & dateFilter & esharFilter & khadmaFilter & amelFilter & malkFilter & aqarFilter & moqablFilter
@@ -548,6 +550,8 @@ Module Module2
 
                 If IsNumeric(SndSerch.AqarIDTx.Text) = True Then aqarFilter = " OR  AqarId = " & SndSerch.AqarIDTx.Text & " AND AqarTyp LIKE '%" & Replace(SndSerch.TypTx.Text, "'", "''") & "'"
 
+                If amelFilter <> "" Then aqarFilter = aqarFilter & " ) "
+
                 If SndSerch.MoqablTX.Text <> "" Then moqablFilter = " AND ( " & moqablColumn & " LIKE '%" & Replace(SndSerch.MoqablTX.Text, "'", "''") & "%') "
 
 
@@ -586,7 +590,7 @@ Module Module2
             ToInt = CInt(value)
 
         Catch ex As Exception
-            Return CInt(value)
+            Return defaultValue
 
         End Try
 
@@ -756,6 +760,7 @@ Module Module2
 
     Public Sub PlayClick()
 
+        On Error Resume Next
         My.Computer.Audio.Play(ClickSoundPath)
 
     End Sub
@@ -1270,7 +1275,7 @@ stored = Decrypt(LocalIni.GetString("DBInfo", "DBPas", "KEY_END_DEFAULT"), "Dt")
                     ShowBrowse("Select DISTINCT Customers.CustId, Customers.CustName, Customers.CustAdress, Customers.CustTyp From Customers INNER JOIN " & billTable & " ON Customers.CustId = " & billTable & ".CustId WHERE ( " & billTable & ".IsConnect = 1 ) AND ( " & billTable & ".IsDeleted <> 1 ) AND ( " & billTable & ".IsSpend = 0 ) AND " & billTable & ".Vat = " & CStr(WorkYear), "CustName", "Customers")
 
                     If CustBros.DialogResult = DialogResult.OK Then
-                        custCond = " AND ( " & reportKind & "Id > 0 ) AND " & billTable & ".CustId = " & CStr(SelectedCustId)
+                        custCond = " AND ( " & reportKind & "Id > 0 ) AND Billd.CustId = " & CStr(SelectedCustId)
                         custName = CustBros.BrosNam.Text
                     End If
             End Select
@@ -1510,7 +1515,7 @@ stored = Decrypt(LocalIni.GetString("DBInfo", "DBPas", "KEY_END_DEFAULT"), "Dt")
             Dim docNoLiteral As String
 
             If ToInt(ExtractNumber(lastNo), 0) = 0 Then
-                NextDocNo = lastNo & "Sms Send Succefuly "
+                NextDocNo = lastNo & "1"
             Else
                 NextDocNo = Replace(lastNo, ExtractNumber(lastNo), CStr(ToInt(ExtractNumber(lastNo), 0) + 1))
             End If
