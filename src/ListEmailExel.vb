@@ -77,8 +77,8 @@ Public Class ListEmailExel
         }
 
             Using openFileDialog
+                openFileDialog.Title = "اختار ملف اكسل لإستخراج إيميلات الاتصال"
                 If openFileDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-                    openFileDialog.Title = "اختار ملف اكسل لإستخراج إيميلات الاتصال"
                     'فتح الملف
                     Using stream As FileStream = File.Open(openFileDialog.FileName, FileMode.Open, FileAccess.Read)
                         Using reader As IExcelDataReader = ExcelReaderFactory.CreateReader(stream)
