@@ -32,7 +32,7 @@ Partial Public Class Mahal
     End Sub
 
     Private Sub RB_Mstagry_Click(sender As Object, e As EventArgs) Handles RB_Mstagry.Click
-        MessageBox.Show("", "این قسمت در ورژن 2024 فعال می شود")
+        MessageBox.Show("این قسمت در ورژن 2024 فعال می شود")
     End Sub
 
     Private Sub RB_Mosafat_Click(sender As Object, e As EventArgs) Handles RB_Mosafat.Click
