@@ -20,8 +20,10 @@ Public Class MahalDGV
                 Dim NewN As New Mahal
                 NewN.idmhl = " AND AqarID=" & ToInt(ArodDGV("IqarID", e.RowIndex).Value, 0)
                 NewN.ShowDialog()
+                NewN.Dispose()
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
 
         End Try
 
