@@ -158,7 +158,10 @@ Partial Public Class MainAqar
         Try
             ' A white background marks the active section. Returning here stops repeated hovers
             ' from rebuilding its control.
-            If Btn.BackColor = Color.White Then Return
+            If Btn.BackColor = Color.White Then
+                Frm.Dispose()
+                Return
+            End If
             MHom.BackColor = NavBCol
             MHom.Image = My.Resources.home
             MHom.ForeColor = NavFCol
@@ -183,7 +186,11 @@ Partial Public Class MainAqar
             Frm.Dock = DockStyle.Fill
             ' Panel1 holds at most one section control, so the current one is removed before the
             ' new one is added.
-            If Not Panel1.Controls.Count < 1 Then Panel1.Controls.RemoveAt(0)
+            If Not Panel1.Controls.Count < 1 Then
+                Dim OldFrm As Control = Panel1.Controls(0)
+                Panel1.Controls.RemoveAt(0)
+                OldFrm.Dispose()
+            End If
             Panel1.Controls.Add(Frm)
             Btn.BackColor = Color.White
             Btn.ForeColor = Color.Black
