@@ -112,7 +112,7 @@ Partial Public Class MainAqar
         ' The inner join drops properties with no VillShapeShaqqs rows. A property appears once
         ' for each matching shape row.
         OpenReport("Select Number,BarCode,NameArabic AS 'العقار'," _
-             & " CDate AS 'تاريخ الاضافة',ADDate AS 'تاريخ الادخال' ,VillShapeShaqqs.ShapeNum AS 'رقم الشكل'," _
+             & " VillInfo.CDate AS 'تاريخ الاضافة',ADDate AS 'تاريخ الادخال' ,VillShapeShaqqs.ShapeNum AS 'رقم الشكل'," _
              & " VillShapeShaqqs.CDate AS 'تاريخ الاضافة في الشقق',VillShapeShaqqs.SPC_No  AS 'رقم المواصفات',VillShapeShaqqs.AREA AS 'المساحة'" _
              & " From VillInfo Inner Join VillShapeShaqqs" _
              & " ON VillInfo.Number = VillShapeShaqqs.NumberV ", "")
@@ -126,19 +126,19 @@ Partial Public Class MainAqar
     End Sub
     Private Sub RB_MstagryMahlat_Click(e As Object, n As EventArgs) Handles RB_MstagryMahlat.Click
         OpenReport("Select Number,BarCode,NameArabic AS 'العقار'," _
-             & " CDate AS 'تاريخ الاضافة',ADDate AS 'تاريخ الادخال' ,VillShapeMahlts.ShapeNum AS 'رقم الشكل'," _
+             & " VillInfo.CDate AS 'تاريخ الاضافة',ADDate AS 'تاريخ الادخال' ,VillShapeMahlts.ShapeNum AS 'رقم الشكل'," _
              & " VillShapeMahlts.CDate AS 'تاريخ الاضافة في المحلات',VillShapeMahlts.SPC_No  AS 'رقم المواصفات',VillShapeMahlts.AREA AS 'المساحة'" _
              & " From VillInfo Inner Join VillShapeMahlts  ON VillInfo.Number = VillShapeMahlts.NumberV ", "")
     End Sub
     Private Sub RB_MstagryMard_Click(e As Object, n As EventArgs) Handles RB_MstagryMard.Click
         OpenReport("Select Number,BarCode,NameArabic AS 'العقار'," _
-             & " CDate AS 'تاريخ الاضافة',ADDate AS 'تاريخ الادخال',VillShapeMards.ShapeNum AS 'رقم الشكل'," _
+             & " VillInfo.CDate AS 'تاريخ الاضافة',ADDate AS 'تاريخ الادخال',VillShapeMards.ShapeNum AS 'رقم الشكل'," _
              & " VillShapeMards.CDate AS 'تاريخ الاضافة في المرافق',VillShapeMards.SPC_No  AS 'رقم المواصفات',VillShapeMards.AREA AS 'المساحة'" _
              & " From VillInfo Inner Join VillShapeMards ON VillInfo.Number = VillShapeMards.NumberV ", "")
     End Sub
     Private Sub RB_MstagryWrsh_Click(e As Object, n As EventArgs) Handles RB_MstagryWrsh.Click
         OpenReport("Select Number,BarCode,NameArabic AS 'العقار'," _
-            & " CDate AS 'تاريخ الاضافة',ADDate AS 'تاريخ الادخال',VillShapeWrsh.ShapeNum AS 'رقم الشكل'," _
+            & " VillInfo.CDate AS 'تاريخ الاضافة',ADDate AS 'تاريخ الادخال',VillShapeWrsh.ShapeNum AS 'رقم الشكل'," _
             & " VillShapeWrsh.CDate AS 'تاريخ الاضافة في الورش',VillShapeWrsh.SPC_No  AS 'رقم المواصفات',VillShapeWrsh.AREA AS 'المساحة'" _
             & " From VillInfo Inner Join VillShapeWrsh ON VillInfo.Number = VillShapeWrsh.NumberV ", "")
     End Sub
@@ -146,7 +146,7 @@ Partial Public Class MainAqar
     Private Sub RB_MstagryMstoda_Click(e As Object, n As EventArgs) Handles RB_MstagryMstoda.Click
         ' Only properties that have at least one Mstoda row are listed, once for each such row.
         OpenReport("Select Number,BarCode,NameArabic AS 'العقار'," _
-             & " CDate AS 'تاريخ الاضافة',ADDate AS 'تاريخ الادخال',Mstoda.CDate AS 'تاريخ الاضافة في المستودعات'" _
+             & " VillInfo.CDate AS 'تاريخ الاضافة',ADDate AS 'تاريخ الادخال',Mstoda.CDate AS 'تاريخ الاضافة في المستودعات'" _
              & "  From VillInfo Inner JOIN Mstoda ON VillInfo.Number = Mstoda.NumberV ", "")
     End Sub
     Private Sub RB_MstagryMathra_Click(e As Object, n As EventArgs) Handles RB_MstagryMathra.Click
@@ -156,7 +156,7 @@ Partial Public Class MainAqar
     Private Sub RB_MstagryEstrha_Click(e As Object, n As EventArgs) Handles RB_MstagryEstrha.Click
         ' Properties with no Estrha row are left out, and each suggestion adds its own row.
         OpenReport("Select Number,BarCode,NameArabic AS 'العقار'," _
-            & " CDate AS 'تاريخ الاضافة',ADDate AS 'تاريخ الادخال' ,Estrha.CDate AS 'تاريخ الاقتراح'" _
+            & " VillInfo.CDate AS 'تاريخ الاضافة',ADDate AS 'تاريخ الادخال' ,Estrha.CDate AS 'تاريخ الاقتراح'" _
             & " From VillInfo Inner JOIN Estrha ON VillInfo.Number = Estrha.NumberV ", "")
     End Sub
     Private Sub LinkLabel1_LinkClicked(e As Object, n As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
