@@ -716,14 +716,14 @@ Partial Class MainAqar
         Me.DimGray_.ForeColor = System.Drawing.Color.DimGray
         Me.DimGray_.Name = "DimGray_"
         Me.DimGray_.Size = New System.Drawing.Size(158, 22)
-        Me.DimGray_.Text = "الازرق"
+        Me.DimGray_.Text = "الرمادي الداكن"
         '
         'Black_
         '
         Me.Black_.ForeColor = System.Drawing.Color.Black
         Me.Black_.Name = "Black_"
         Me.Black_.Size = New System.Drawing.Size(158, 22)
-        Me.Black_.Text = "الازرق"
+        Me.Black_.Text = "الاسود"
         Me.Black_.ToolTipText = "Black"
         '
         'Brown_
@@ -731,7 +731,7 @@ Partial Class MainAqar
         Me.Brown_.ForeColor = System.Drawing.Color.Brown
         Me.Brown_.Name = "Brown_"
         Me.Brown_.Size = New System.Drawing.Size(158, 22)
-        Me.Brown_.Text = "الازرق"
+        Me.Brown_.Text = "البني"
         Me.Brown_.ToolTipText = "Brown"
         '
         'DarkOrange_
@@ -739,7 +739,7 @@ Partial Class MainAqar
         Me.DarkOrange_.ForeColor = System.Drawing.Color.DarkOrange
         Me.DarkOrange_.Name = "DarkOrange_"
         Me.DarkOrange_.Size = New System.Drawing.Size(158, 22)
-        Me.DarkOrange_.Text = "الازرق"
+        Me.DarkOrange_.Text = "البرتقالي الداكن"
         Me.DarkOrange_.ToolTipText = "DarkOrange"
         '
         'Olive_
@@ -747,7 +747,7 @@ Partial Class MainAqar
         Me.Olive_.ForeColor = System.Drawing.Color.Olive
         Me.Olive_.Name = "Olive_"
         Me.Olive_.Size = New System.Drawing.Size(158, 22)
-        Me.Olive_.Text = "الازرق"
+        Me.Olive_.Text = "الزيتوني"
         Me.Olive_.ToolTipText = "Olive"
         '
         'DarkSeaGreen_
@@ -755,7 +755,7 @@ Partial Class MainAqar
         Me.DarkSeaGreen_.ForeColor = System.Drawing.Color.DarkSeaGreen
         Me.DarkSeaGreen_.Name = "DarkSeaGreen_"
         Me.DarkSeaGreen_.Size = New System.Drawing.Size(158, 22)
-        Me.DarkSeaGreen_.Text = "الازرق"
+        Me.DarkSeaGreen_.Text = "الاخضر البحري الداكن"
         Me.DarkSeaGreen_.ToolTipText = "DarkSeaGreen"
         '
         'DarkOrchid_
@@ -763,7 +763,7 @@ Partial Class MainAqar
         Me.DarkOrchid_.ForeColor = System.Drawing.Color.DarkOrchid
         Me.DarkOrchid_.Name = "DarkOrchid_"
         Me.DarkOrchid_.Size = New System.Drawing.Size(158, 22)
-        Me.DarkOrchid_.Text = "الازرق"
+        Me.DarkOrchid_.Text = "الاوركيدي الداكن"
         Me.DarkOrchid_.ToolTipText = "DarkOrchid"
         '
         'Silver_
@@ -771,84 +771,84 @@ Partial Class MainAqar
         Me.Silver_.ForeColor = System.Drawing.Color.Silver
         Me.Silver_.Name = "Silver_"
         Me.Silver_.Size = New System.Drawing.Size(158, 22)
-        Me.Silver_.Text = "الازرق"
+        Me.Silver_.Text = "الفضي"
         '
         'Wheat_
         '
         Me.Wheat_.ForeColor = System.Drawing.Color.Wheat
         Me.Wheat_.Name = "Wheat_"
         Me.Wheat_.Size = New System.Drawing.Size(158, 22)
-        Me.Wheat_.Text = "الازرق"
+        Me.Wheat_.Text = "القمحي"
         '
         'Thistle_
         '
         Me.Thistle_.ForeColor = System.Drawing.Color.Thistle
         Me.Thistle_.Name = "Thistle_"
         Me.Thistle_.Size = New System.Drawing.Size(158, 22)
-        Me.Thistle_.Text = "الازرق"
+        Me.Thistle_.Text = "الارجواني الفاتح"
         '
         'Tan_
         '
         Me.Tan_.ForeColor = System.Drawing.Color.Tan
         Me.Tan_.Name = "Tan_"
         Me.Tan_.Size = New System.Drawing.Size(158, 22)
-        Me.Tan_.Text = "الازرق"
+        Me.Tan_.Text = "البني الفاتح"
         '
         'SkyBlue_
         '
         Me.SkyBlue_.ForeColor = System.Drawing.Color.SkyBlue
         Me.SkyBlue_.Name = "SkyBlue_"
         Me.SkyBlue_.Size = New System.Drawing.Size(158, 22)
-        Me.SkyBlue_.Text = "الازرق"
+        Me.SkyBlue_.Text = "السماوي"
         '
         'Crimson_
         '
         Me.Crimson_.ForeColor = System.Drawing.Color.Crimson
         Me.Crimson_.Name = "Crimson_"
         Me.Crimson_.Size = New System.Drawing.Size(158, 22)
-        Me.Crimson_.Text = "الازرق"
+        Me.Crimson_.Text = "القرمزي"
         '
         'ActiveCaption_
         '
         Me.ActiveCaption_.ForeColor = System.Drawing.SystemColors.ActiveCaption
         Me.ActiveCaption_.Name = "ActiveCaption_"
         Me.ActiveCaption_.Size = New System.Drawing.Size(158, 22)
-        Me.ActiveCaption_.Text = "الازرق"
+        Me.ActiveCaption_.Text = "لون العنوان النشط"
         '
         'DodgerBlue_
         '
         Me.DodgerBlue_.ForeColor = System.Drawing.Color.DodgerBlue
         Me.DodgerBlue_.Name = "DodgerBlue_"
         Me.DodgerBlue_.Size = New System.Drawing.Size(158, 22)
-        Me.DodgerBlue_.Text = "الازرق"
+        Me.DodgerBlue_.Text = "الازرق الزاهي"
         '
         'Purple_
         '
         Me.Purple_.ForeColor = System.Drawing.Color.Purple
         Me.Purple_.Name = "Purple_"
         Me.Purple_.Size = New System.Drawing.Size(158, 22)
-        Me.Purple_.Text = "الازرق"
+        Me.Purple_.Text = "البنفسجي"
         '
         'Khaki_
         '
         Me.Khaki_.ForeColor = System.Drawing.Color.Khaki
         Me.Khaki_.Name = "Khaki_"
         Me.Khaki_.Size = New System.Drawing.Size(158, 22)
-        Me.Khaki_.Text = "الازرق"
+        Me.Khaki_.Text = "الكاكي"
         '
         'DeepPink_
         '
         Me.DeepPink_.ForeColor = System.Drawing.Color.DeepPink
         Me.DeepPink_.Name = "DeepPink_"
         Me.DeepPink_.Size = New System.Drawing.Size(158, 22)
-        Me.DeepPink_.Text = "الازرق"
+        Me.DeepPink_.Text = "الوردي الغامق"
         '
         'DarkSlateGray_
         '
         Me.DarkSlateGray_.ForeColor = System.Drawing.Color.DarkSlateGray
         Me.DarkSlateGray_.Name = "DarkSlateGray_"
         Me.DarkSlateGray_.Size = New System.Drawing.Size(158, 22)
-        Me.DarkSlateGray_.Text = "الازرق"
+        Me.DarkSlateGray_.Text = "الرمادي الاردوازي الداكن"
         '
         'BarMinmaiz
         '
