@@ -575,7 +575,7 @@ Partial Class Malak
         Me.Tnql.BackColor = System.Drawing.SystemColors.HotTrack
         Me.Tnql.BindingSource = Me.MalakBindingSource
         Me.Tnql.CountItem = Me.ToolStripLabel1
-        Me.Tnql.CountItemFormat = "/ # كود"
+        Me.Tnql.CountItemFormat = "/ {0} كود"
         Me.Tnql.DeleteItem = Nothing
         Me.Tnql.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Tnql.Enabled = False
@@ -1412,7 +1412,7 @@ Partial Class Malak
         'TypFld
         '
         Me.TypFld.BackColor = System.Drawing.Color.SkyBlue
-        Me.TypFld.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.MalakBindingSource, "Masdrha", True))
+        Me.TypFld.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.MalakBindingSource, "Masdrha", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.TypFld.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.TypFld.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.TypFld.FormattingEnabled = True
