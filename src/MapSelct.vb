@@ -33,7 +33,11 @@ Public Class MapSelct
             End If
 
             Result = Result.Remove(0, YK + 1)
-            Dim TxX As String = Result.Substring(0, YK - 1)
+            Dim XK As Integer = 0
+            While XK < Result.Length AndAlso (Char.IsDigit(Result(XK)) OrElse Result(XK) = "."c OrElse Result(XK) = "-"c)
+                XK += 1
+            End While
+            Dim TxX As String = Result.Substring(0, XK)
             If TxX.Contains(".") Then
                 TxX += ".000000"
                 TxX = TxX.Replace(".", "")
