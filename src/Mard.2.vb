@@ -79,6 +79,7 @@ Partial Public Class Mard
 
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
     End Sub
     Private Sub BNew_Click(ByVal e As Object, ByVal n As EventArgs) Handles BNew.Click
@@ -94,11 +95,11 @@ Partial Public Class Mard
             oh8IZJfAqUu = ""
             AqarBindingSource.AddNew()
             Me.AqarStatCB.Text = Txt183522
-            Me.Add_New.Text = Txt134290
             ' An empty value marks an insert. BEdt keeps the unit number as it was before editing.
             SQL1168 = ""
             Me.AqarNoTx.Focus()
             ActButtons(False, True)
+            Me.Add_New.Text = Txt134290
             Me.MesahTx.Text = MesahL
             Me.EgarPricTx.Text = EgarPric
             Me.MrakezIDTx.Text = MrakzID
