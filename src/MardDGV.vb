@@ -19,8 +19,10 @@ Public Class MardDGV
             If e.ColumnIndex = 1 Or e.ColumnIndex = 2 Then
                 Dim fMard As New Mard With {.idmard = " AND AqarNum=" & CStr(ToInt(CStr(ArodDGV.Item("AqarID", e.RowIndex).Value), 0))}
                 fMard.ShowDialog()
+                fMard.Dispose()
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, vbInformation + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
     End Sub
 
