@@ -74,6 +74,7 @@ Partial Public Class Mathra
                 FrmPopAkod.PricEgarAkod = ToDbl(EgarPricTx.Text)
             End If
             FrmPopAkod.ShowDialog()
+            FrmPopAkod.Dispose()
             ' The record is read again after the dialog closes, because the dialog may have added
             ' or removed the contract.
             Dim TmpStr = pPUIgiuxGTN.TxtFn("SELECT  [DocNo] FROM [ZenmeRix_TfkytEgar] where typidx=" & WorkYear & " and AqarIdAkod=" & ToInt(AqarIDTx.Text, 0) & " order by [date]", False)
