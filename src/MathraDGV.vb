@@ -22,8 +22,10 @@ Public Class MathraDGV
                   .idmathra = " AND AqarID=" & ToInt(CStr(ArodDGV("AqarID", e.RowIndex).Value), 0)
                 }
                 fff.ShowDialog()
+                fff.Dispose()
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information + vbMsgBoxRight, MainAqar.Text)
         End Try
     End Sub
     Private Sub ArodDGV_Sorted(sender As Object, e As EventArgs) Handles ArodDGV.Sorted
