@@ -10,63 +10,75 @@ Public Class MnAqar
     Private Sub RB_Amaer_Click(sender As Object, e As EventArgs) Handles RB_Amaer.Click
         Dim Aimarats As New Amaer
         Aimarats.ShowDialog()
+        Aimarats.Dispose()
 
     End Sub
 
     Private Sub RB_Vill_Click(sender As Object, e As EventArgs) Handles RB_Vill.Click
         Dim Villas As New Vailge
         Villas.ShowDialog()
+        Villas.Dispose()
 
     End Sub
 
     Private Sub RB_Warsh_Click(sender As Object, e As EventArgs) Handles RB_Warsh.Click
         Dim Warsh As New Warsh
         Warsh.ShowDialog()
+        Warsh.Dispose()
     End Sub
 
     Private Sub RB_Mstoda_Click(sender As Object, e As EventArgs) Handles RB_Mstoda.Click
         Dim Moste As New Mostodat
         Moste.ShowDialog()
+        Moste.Dispose()
     End Sub
 
     Private Sub RB_Mathra_Click(sender As Object, e As EventArgs) Handles RB_Mathra.Click
         Dim Mathra As New Mathra
         Mathra.ShowDialog()
+        Mathra.Dispose()
     End Sub
 
     Private Sub RB_Estrha_Click(sender As Object, e As EventArgs) Handles RB_Estrha.Click
         Dim Estrha As New Estrha
         Estrha.ShowDialog()
+        Estrha.Dispose()
     End Sub
 
     Private Sub RB_Arady_Click(sender As Object, e As EventArgs) Handles RB_Arady.Click
         Dim Arady As New Arady
         Arady.ShowDialog()
+        Arady.Dispose()
     End Sub
 
     Private Sub RB_Shaqq_Click(sender As Object, e As EventArgs) Handles RB_Shaqq.Click
         Dim Shaqqa As New Shaqaqe
         Shaqqa.ShowDialog()
+        Shaqqa.Dispose()
     End Sub
 
     Private Sub RB_Graf_Click(sender As Object, e As EventArgs) Handles RB_Graf.Click
         Dim Grafat As New Room
         Grafat.ShowDialog()
+        Grafat.Dispose()
     End Sub
 
     Private Sub RB_Mahlat_Click(sender As Object, e As EventArgs) Handles RB_Mahlat.Click
         Dim Mahal As New Mahal
         Mahal.ShowDialog()
+        Mahal.Dispose()
     End Sub
 
     Private Sub RB_Markz_Click(sender As Object, e As EventArgs) Handles RB_Markz.Click
         Dim Markaz As New Mrakez
         Markaz.ShowDialog()
+        Markaz.Dispose()
     End Sub
 
     Private Sub RB_Mard_Click(sender As Object, e As EventArgs) Handles RB_Mard.Click
         Dim Mard As New Mard
         Mard.ShowDialog()
+        Mard.Dispose()
     End Sub
     ''' <summary>
     ''' Runs on load. Each check only ever disables, so a button stays enabled unless its key is
