@@ -174,7 +174,7 @@ Partial Public Class MnThsel
                 If Note3Str <> "" Then Note3Str = "" & Note3Str
             Else
                 Dim QryStr As String = "" & WorkYear & "" & n & "" & DateUpToFilter("", KashfHMn, KashfHTo)
-                Clipboard.SetText(QryStr)
+                System.Diagnostics.Debug.WriteLine(QryStr)
                 DiscountLbl = ""
                 CreditStr = FormatNumber(ToDbl(Tanfezat.RunQuery(QryStr, False).Compute("", "").ToString), 2)
                 CreditLbl = "" & KashfHTo.Value.ToShortDateString & "" & CreditStr
