@@ -21,9 +21,10 @@ Public Class MrakezDGV
                         .idmrkz = " AND AqarID=" & CStr(ToInt(CStr(ArodDGV.Item("AqarID", e.RowIndex).Value), 0))
                     }
                 frmbaqa.ShowDialog()
+                frmbaqa.Dispose()
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, My.Forms.MainAqar.Text)
         End Try
     End Sub
     Private Sub ArodDGV_Sorted(sender As Object, e As EventArgs) Handles ArodDGV.Sorted
