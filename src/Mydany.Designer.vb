@@ -826,7 +826,7 @@ Partial Class Mydany
         Me.Tnql.BackColor = System.Drawing.Color.Silver
         Me.Tnql.BindingSource = Me.MydanyBindingSource
         Me.Tnql.CountItem = Me.ToolStripLabel1
-        Me.Tnql.CountItemFormat = "1"
+        Me.Tnql.CountItemFormat = "{0}"
         Me.Tnql.DeleteItem = Nothing
         Me.Tnql.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.Tnql.Enabled = False
