@@ -30,6 +30,7 @@ Partial Public Class OptionSys
 
 
             ' With both fields blank the old image is cleared instead of encoding an empty string.
+            Dim oldImage As Image = QR_Img.Image
             If Trim(qrtext).Length > 0 Then
                 Dim qrGenerator As New QRCoder.QRCodeGenerator()
                 ' Level Q lets a scanner recover about a quarter of damaged codewords, so the code
@@ -43,6 +44,7 @@ Partial Public Class OptionSys
             Else
                 QR_Img.Image = Nothing
             End If
+            If oldImage IsNot Nothing Then oldImage.Dispose()
 
         Catch ex As Exception
             ' This runs on every keystroke, so a failure is shown as a message and the form stays
