@@ -78,7 +78,7 @@ Partial Class PagSetup
         'Label3
         '
         Label3.AutoSize = true
-        Label3.Location = New System.Drawing.Point(87, 221)
+        Label3.Location = New System.Drawing.Point(7, 115)
         Label3.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Label3.Name = "Label3"
         Label3.Size = New System.Drawing.Size(51, 19)
@@ -98,7 +98,7 @@ Partial Class PagSetup
         'Label5
         '
         Label5.AutoSize = true
-        Label5.Location = New System.Drawing.Point(7, 115)
+        Label5.Location = New System.Drawing.Point(179, 114)
         Label5.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Label5.Name = "Label5"
         Label5.Size = New System.Drawing.Size(43, 19)
@@ -108,7 +108,7 @@ Partial Class PagSetup
         'Label6
         '
         Label6.AutoSize = true
-        Label6.Location = New System.Drawing.Point(179, 114)
+        Label6.Location = New System.Drawing.Point(87, 221)
         Label6.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Label6.Name = "Label6"
         Label6.Size = New System.Drawing.Size(45, 19)
