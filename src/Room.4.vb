@@ -123,7 +123,6 @@ Partial Public Class Room
             MalkBindSor.AddNew()
 
             AqarStatCB.Text = "Ø¬Ø¯ÙØ¯â– "
-            Add_New.Text = "Ø¬Ø¯ÙØ¯â– "
 
             ' This is empty for a new unit. BEdt stores the number as it was before editing.
             AqarNoTxOld = ""
@@ -131,6 +130,7 @@ Partial Public Class Room
             AqarNoTx.Focus()
 
             FrmSetng(False, True)
+            Add_New.Text = "Ø¬Ø¯ÙØ¯â– "
 
             MesahTx.Text = CStr(MesahTxtmp)
             EgarPricTx.Text = CStr(EgarPricTxtmp)
