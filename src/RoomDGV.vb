@@ -20,9 +20,10 @@ Public Class RoomDGV
             If e.ColumnIndex = 1 Or e.ColumnIndex = 2 Then
                 Dim newroom As New Room With {.idrom = " AND AqarID=" & CStr(ToInt(CStr(ArodDGV(AqarID.Name, e.RowIndex).Value), 0))}
                 newroom.ShowDialog()
+                newroom.Dispose()
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, vbMsgBoxRight + vbInformation, MainAqar.Text)
         End Try
     End Sub
 
