@@ -100,7 +100,7 @@ Partial Public Class SandK
         SheqPanl.Visible = flage
     End Sub
     Private Sub fun_SearchCustBros()
-        On Error Resume Next
+        Try
         ' Nothing happens unless the browse dialog returned OK.
         If CustBros.DialogResult = Windows.Forms.DialogResult.OK Then
 
@@ -141,6 +141,9 @@ Partial Public Class SandK
 
             End If
         End If
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text)
+        End Try
     End Sub
 
 
