@@ -28,6 +28,8 @@ Partial Public Class SandK
             NamTx.Text = ""
             TypTx.Text = ""
             MoqablTx.Text = ""
+            AqarIdMultiTx.Text = ""
+            DofatIDMultiTx.Text = ""
             EgarNoTaxTx.Text = 0
             qJP1gQyNMZZ = 0
             AXS1g5smVaN = 0
@@ -91,7 +93,7 @@ Partial Public Class SandK
                             End If
                         End If
                     Next
-                    MoqablTx.Text = "اخلاء " & DofatNoTx.Text & " بالايجار الي المستأجر " & AqarNamATX.Text & " بمقابل عقد ايجار رقم " & AkdNoTx.Text
+                    MoqablTx.Text = "اخلاء " & DofatNoTx.Text & " بالايجار الي المستأجر " & AmelNamATX.Text & " بمقابل عقد ايجار رقم " & AkdNoTx.Text
                 End If
             End If
             ' The amount without VAT is the summed MountEgarNoVat minus the summed EgarVat. For
@@ -160,7 +162,6 @@ Partial Public Class SandK
             Dim Rw As String = pPX1g6I9pkk.TxtFn("Select isNUll(Max(Id),0) as SandNo From dbo.TblKabd  Where CmpId= " & WorkYear &
                                      " and typ =4", False)
             BindingSource1.AddNew()
-            Add_New.Text = "اضافة عقد "
 
             rwe1gRvPmZl = ""
             DatDP.Value = Today
@@ -170,6 +171,7 @@ Partial Public Class SandK
 
             PayWayCB.SelectedIndex = 0
             Fun_Enable(False, True)
+            Add_New.Text = "اضافة عقد "
             ' Only the numeric part of the highest Id is incremented. For example, "17" becomes
             ' "18", and 0 from an empty table becomes "1".
             SandNoTx.Text = Replace(Rw, ExtractNumber(Rw), CStr(ToInt(ExtractNumber(Rw), 0) + 1))
