@@ -69,7 +69,7 @@ Partial Public Class SandK
                 ",", DBTbl._DBTbl.Settings_LogEvent_Date, ",", DBTbl._DBTbl.Settings_LogEvent_Tip, ",", DBTbl._DBTbl.Settings_LogEvent_IDNam, ",",
                 DBTbl._DBTbl.Settings_LogEvent_Name, ",", DBTbl._DBTbl.Settings_LogEvent_Moun, ",", DBTbl._DBTbl.Settings_LogEvent_SandNo, ",", DBTbl._DBTbl.Settings_LogEvent_SandDate, "," & DBTbl._DBTbl.Settings_LogEvent_SandInfo & ") VALUES(",
                 CStr(WorkYear), ",", CStr(BranchId), ",", CStr(ToInt(SandIDTx.Text, 0)), ",'", CStr(Now), "','", SqlTx(Text), "','",
-                SqlTx(SandNoTx.Text), "','", SqlTx(DatTx.Text), "','", SqlTx(NamTx.Text), "','", SqlTx(MountTx.Text), "','", SqlTx(AqarNamATX.Text), "','", SqlTx(MoqablTx.Text), "')")
+                SqlTx(AqarNamATX.Text), "','", SqlTx(NamTx.Text), "','", SqlTx(MountTx.Text), "','", SqlTx(SandNoTx.Text), "','", SqlTx(DatTx.Text), "','", SqlTx(MoqablTx.Text), "')")
 
                 ResultI = _Cls.RunDml(Tsql, False)
                 ' The bound row is removed only after the batch reports success, so a failed
