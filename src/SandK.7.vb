@@ -49,7 +49,7 @@ Partial Public Class SandK
                             MalkNoTX.Text = .Item("MalkNo").ToString()
                             MalkNamATX.Text = .Item("MalkNam").ToString()
                             AqarIDTx.Text = .Item("Cus1ID").ToString()
-                            AqarIdMultiTx.Text = .Item("Type").ToString() + .Item("Cus1ID").ToString() + "',"
+                            AqarIdMultiTx.Text = .Item("Type").ToString() + .Item("Cus1ID").ToString() + ","
                             AqarNoTX.Text = .Item("Cus1No").ToString()
                             AqarNamATX.Text = .Item("Cus1Nam").ToString()
                             NamTx.Text = .Item("AmelNam").ToString()
@@ -273,8 +273,7 @@ Partial Public Class SandK
 
     Private Sub MountTx_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles MountTx.TextChanged
         Try
-            ' CDbl throws on empty or non-numeric text, and the empty Catch then leaves the words
-            ' from the last valid amount.
+            ' CDbl throws on empty or non-numeric text, and the Catch then clears the words.
             MontTX.Text = NumToWords(CDbl(MountTx.Text))
             If Not BSav.Enabled Then
                 ' Setting Text here raises this handler again. The second pass formats an already
@@ -284,7 +283,7 @@ Partial Public Class SandK
                 EgarNoTaxTx.Text = FormatNumber(ToDbl(MountTx.Text) - ToDbl(VatTaxTx.Text), 2)
             End If
         Catch oex As Exception
-
+            MontTX.Text = ""
         End Try
     End Sub
 End Class
