@@ -93,6 +93,7 @@ Partial Public Class ServcFil
     Private Sub AmelNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AmelNew.Click
         Dim frm = New Customers
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
     Private Sub Mrakez_Click(sender As Object, e As EventArgs) Handles Mrakez.Click
         Bros(TextStore.GetText(283084), TextStore.GetText(332190), TextStore.GetText(154432))
