@@ -541,7 +541,7 @@ Partial Class ServcFil
         'AmelNoTX
         '
         Me.AmelNoTX.BackColor = System.Drawing.Color.White
-        Me.AmelNoTX.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BindingSource1, "MalkN", True))
+        Me.AmelNoTX.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BindingSource1, "AmelN", True))
         Me.AmelNoTX.Location = New System.Drawing.Point(553, 4)
         Me.AmelNoTX.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.AmelNoTX.Name = "AmelNoTX"
@@ -553,7 +553,7 @@ Partial Class ServcFil
         'AmelNamATX
         '
         Me.AmelNamATX.BackColor = System.Drawing.Color.White
-        Me.AmelNamATX.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BindingSource1, "MalkA", True))
+        Me.AmelNamATX.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BindingSource1, "AmelA", True))
         Me.AmelNamATX.Location = New System.Drawing.Point(71, 4)
         Me.AmelNamATX.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.AmelNamATX.Name = "AmelNamATX"
@@ -564,7 +564,7 @@ Partial Class ServcFil
         'MalkNamATX
         '
         Me.MalkNamATX.BackColor = System.Drawing.Color.White
-        Me.MalkNamATX.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BindingSource1, "AmelA", True))
+        Me.MalkNamATX.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BindingSource1, "MalkA", True))
         Me.MalkNamATX.Location = New System.Drawing.Point(15, 35)
         Me.MalkNamATX.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.MalkNamATX.Name = "MalkNamATX"
@@ -575,7 +575,7 @@ Partial Class ServcFil
         'MalkNoTX
         '
         Me.MalkNoTX.BackColor = System.Drawing.Color.White
-        Me.MalkNoTX.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BindingSource1, "AmelN", True))
+        Me.MalkNoTX.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BindingSource1, "MalkN", True))
         Me.MalkNoTX.Location = New System.Drawing.Point(553, 35)
         Me.MalkNoTX.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.MalkNoTX.Name = "MalkNoTX"
