@@ -20,8 +20,10 @@ Public Class ShaqaqeDGV
             If e.ColumnIndex = 1 Or e.ColumnIndex = 2 Then
                 Dim Edit As New Shaqaqe With {.idshaq = " AND AqarID = " & CStr(ToInt(CStr(ArodDGV("AqarID", e.RowIndex).Value), 0))}
                 Edit.ShowDialog()
+                Edit.Dispose()
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, vbMsgBoxRight + vbInformation, MainAqar.Text)
         End Try
     End Sub
 
