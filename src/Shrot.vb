@@ -55,6 +55,8 @@ Public Class Shrot
     Private Sub BExt_Click(sender As Object, e As EventArgs) Handles BExt.Click
         Try
             If BExt.Text = "اضافة" Then
+                FuwQuery()
+                DelTxt = ""
                 BTFormSts(True, False)
             Else
                 Me.Close()
@@ -138,7 +140,7 @@ Public Class Shrot
             ' Iid was captured from the right-clicked row. Deletion is deferred to save, and a row
             ' with no ID is only dropped from the grid.
             If Iid > 0 Then DelTxt &= " DELETE FROM Shrot WHERE ID=" & Iid
-            FormBS.RemoveCurrent()
+            FormBS.RemoveAt(RowIx)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
@@ -150,9 +152,10 @@ Public Class Shrot
                 ' Column 0 is the hidden ID column.
                 If e.RowIndex >= 0 And e.ColumnIndex > 0 Then
                     RowIx = e.RowIndex
+                    Iid = 0
+                    Iid = ToInt(ShrotDGV.Item("ID", RowIx).Value.ToString, 0)
                     DgvViwMenu.Show(ShrotDGV, e.Location)
                     DgvViwMenu.Show(System.Windows.Forms.Cursor.Position)
-                    Iid = ToInt(ShrotDGV.Item("ID", RowIx).Value.ToString, 0)
                 End If
             End If
         Catch ex As Exception
