@@ -203,6 +203,7 @@ Public NotInheritable Class StartForm
             Me.Controls.Item(i).Dispose()
         Next
         Me.Controls.Clear()
+        Me.Timer1.Dispose()
         InitializeComponent()
         StartForm_Shown(Me, Nothing)
     End Sub
