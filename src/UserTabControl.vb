@@ -110,6 +110,8 @@ Public Class UserTabControl
         Dim penBorder1 As Pen = New Pen(bkBrush1)
         e.Graphics.FillRectangle(bkBrush1, rect.X, rect.Y, rect.Width, rect.Height + 1)
         e.Graphics.DrawString(TabPages(N).Text, Font, Brushes.White, rect.X + 5, rect.Y + 5)
+        penBorder1.Dispose()
+        bkBrush1.Dispose()
     End Sub
     'Pintura de Pestaña Seleccionada
     Private Sub PaintSelectedTab(ByVal e As PaintEventArgs)
@@ -123,6 +125,7 @@ Public Class UserTabControl
         e.Graphics.FillRectangle(bknfill, rect.X + 2, rect.Y, rect.Width, rect.Height)
         'Estableciendo Texto de Pestaña
         e.Graphics.DrawString(TabPages(SelectedIndex).Text, Font, Brushes.Black, rect.X + 5, rect.Y + 5)
+        bknfill.Dispose()
     End Sub
     'Cambiando Color cuando se hace clic en la ficha
     Protected Sub PaintTabHover(ByVal e As PaintEventArgs, ByVal Index As Integer)
@@ -135,6 +138,7 @@ Public Class UserTabControl
         e.Graphics.FillRectangle(bknfill, rect.X + 2, rect.Y, rect.Width, rect.Height)
         'Estableciendo Texto de Pestaña
         e.Graphics.DrawString(TabPages(Index).Text, Font, Brushes.Black, rect.X + 5, rect.Y + 5)
+        bknfill.Dispose()
     End Sub
     'Pintura de Línea en la parte inferior
     Private Sub PaintBottomLine(ByVal e As PaintEventArgs)
@@ -149,12 +153,14 @@ Public Class UserTabControl
         Dim Pointfrom1F1 As Point = New Point(4, Me.Height - 3)
         Dim Pointfrom1V1 As Point = New Point(Me.Width - 4, Me.Height - 3)
         e.Graphics.DrawLine(pen, Pointfrom1F1, Pointfrom1V1)
+        pen.Dispose()
     End Sub
     'Pintura del Control
     Private Sub PaintControlBackground(ByVal e As PaintEventArgs)
         ' Same dark color as unselected tabs, so the gaps between tabs blend in.
         Dim bkBrush1 As Brush = New SolidBrush(DataModule.ControlColorDark)
         e.Graphics.FillRectangle(bkBrush1, New Rectangle(0, 0, Me.Width, Me.Height))
+        bkBrush1.Dispose()
     End Sub
     'establecer iconos
     Private Sub PaintTabIcon(ByVal e As System.Drawing.Graphics, ByVal Index As Integer)
@@ -172,6 +178,7 @@ Public Class UserTabControl
             ' Icon is scaled to a square of tab height minus 2 at Y=3; tab Right=120, Height=20
             ' puts it at (96,3,18,18).
             e.DrawImage(image, CInt(R.Right - R.Height - 4), 3, CInt(R.Height - 2), CInt(R.Height - 2))
+            InUn.Dispose()
         End If
     End Sub
 
@@ -190,7 +197,7 @@ Public Class UserTabControl
             End If
 
         Next
-        MyBase.OnMouseHover(e)
+        MyBase.OnMouseLeave(e)
 
     End Sub
 
@@ -208,7 +215,7 @@ Public Class UserTabControl
     End Sub
     Protected Overrides Sub OnMouseEnter(ByVal e As EventArgs)
         Me.isMouseInControlBounds = True
-        MyBase.OnMouseHover(e)
+        MyBase.OnMouseEnter(e)
     End Sub
     ''' <summary>
     ''' Close area per tab is a square of side Height-2 at Y=3; tab Right=120, Height=20 gives
