@@ -777,7 +777,7 @@ Partial Class Vailge
         Me.Tnql.BackColor = System.Drawing.Color.WhiteSmoke
         Me.Tnql.BindingSource = Me.VailgeBindingSource
         Me.Tnql.CountItem = Me.ToolStripLabel1
-        Me.Tnql.CountItemFormat = "0"
+        Me.Tnql.CountItemFormat = "{0}"
         Me.Tnql.DeleteItem = Nothing
         Me.Tnql.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.Tnql.Enabled = False
@@ -1109,7 +1109,7 @@ Partial Class Vailge
         '
         Me.TakeefCB.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.TakeefCB.AutoSize = True
-        Me.TakeefCB.DataBindings.Add(New System.Windows.Forms.Binding("Enabled", Me.VailgeBindingSource, "TakeeFDawla", True))
+        Me.TakeefCB.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.VailgeBindingSource, "TakeeFDawla", True))
         Me.TakeefCB.ForeColor = System.Drawing.Color.Blue
         Me.TakeefCB.Location = New System.Drawing.Point(211, 7)
         Me.TakeefCB.Name = "TakeefCB"
