@@ -22,9 +22,10 @@ Public Class VailgeDGV
                 Dim iform As New Vailge
                 iform.idvla = " AND AqarID=" & ToInt(ArodDGV.Item("AqarID", e.RowIndex).Value, 0)
                 iform.ShowDialog()
+                iform.Dispose()
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
 
     End Sub
