@@ -379,7 +379,7 @@ Partial Class WizrdEmail
         Me.EmailPass.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.EmailPass.BackColor = System.Drawing.Color.White
         Me.EmailPass.Location = New System.Drawing.Point(53, 230)
-        Me.EmailPass.MaxLength = 15
+        Me.EmailPass.MaxLength = 32767
         Me.EmailPass.Name = "EmailPass"
         Me.EmailPass.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.EmailPass.Size = New System.Drawing.Size(255, 20)
