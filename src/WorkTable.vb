@@ -29,15 +29,14 @@ Public Class WorkTable
     Public Sub InsrtOP(ByVal Nomt As Integer, ByVal Typ As String, ByVal Cption As String, ByVal Bayan As String, ByVal Botun As String)
         Cmd.Parameters.Clear()
         Cmd.Parameters.AddWithValue("?", CStr(DataModule.LoginUser))
-        Cmd.Parameters.AddWithValue("?", CStr(DataModule.LoginUserNo))
         Cmd.Parameters.AddWithValue("?", CStr(DataModule.LookupName(Nomt, 0)))
         Cmd.Parameters.AddWithValue("?", CStr(Now))
-        Cmd.Parameters.AddWithValue("?", CStr(Cption))
         Cmd.Parameters.AddWithValue("?", CStr(Typ))
+        Cmd.Parameters.AddWithValue("?", CStr(Cption))
         Cmd.Parameters.AddWithValue("?", CStr(Bayan))
         Cmd.Parameters.AddWithValue("?", CStr(Botun))
         Try
-            RunDml("INSERT INTO Operetiones (User_Name,No_name , time_op, type_op, caption_op, Bayan_op, Botuns) VALUES (?, ?, ?, ?, ?, ?, ?, ?)", False)
+            RunDml("INSERT INTO Operetiones (User_Name,No_name , time_op, type_op, caption_op, Bayan_op, Botuns) VALUES (?, ?, ?, ?, ?, ?, ?)", False)
         Finally
             Cmd.Parameters.Clear()
         End Try
@@ -89,7 +88,7 @@ Public Class WorkTable
             Connection.Open()
             ' Tbl is reused, so each call returns the same instance the next query refills; a
             ' provider error replaces it with a new empty table.
-            Tbl.Rows.Clear()
+            Tbl.Reset()
             Tbl.Load(Cmd.ExecuteReader)
         Catch delf As OleDb.OleDbException
             Tbl = New DataTable
