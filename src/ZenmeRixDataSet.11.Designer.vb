@@ -14,7 +14,7 @@ Partial Public Class ZenmeRixDataSet
             MyBase.Columns.Add(Me.columnid)
             Me.columnMemberNo = New Global.System.Data.DataColumn("MemberNo", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMemberNo)
-            Me.columnName = New Global.System.Data.DataColumn("Name", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnName = New Global.System.Data.DataColumn("Name", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnName)
             Me.columnPhone = New Global.System.Data.DataColumn("Phone", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPhone)
