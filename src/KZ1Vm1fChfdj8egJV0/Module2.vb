@@ -289,7 +289,11 @@ Module Module2
 
             End If
             ctrl.Dock = DockStyle.Fill
-            If MainAqar.Panel2.Controls.Count >= 1 Then MainAqar.Panel2.Controls.RemoveAt(0)
+            If MainAqar.Panel2.Controls.Count >= 1 Then
+                Dim OldCtl As Control = MainAqar.Panel2.Controls(0)
+                MainAqar.Panel2.Controls.RemoveAt(0)
+                OldCtl.Dispose()
+            End If
             MainAqar.Panel2.Controls.Add(ctrl)
 
         Catch ee As Exception    'operation aborted 
