@@ -269,6 +269,7 @@ Partial Public Class Akod
 
         Dim Cust_New As New Customers
         Cust_New.ShowDialog()
+        Cust_New.Dispose()
     End Sub
 
     Private Sub BMrafqeen_Click(sender As Object, e As EventArgs) Handles MrafqeenAddTx.TextChanged

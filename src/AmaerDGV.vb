@@ -22,6 +22,7 @@ Public Class AmaerDGV
                 Dim f As New Amaer
                 f.idamr = " AND AqarID=" & ToInt(CStr(ArodDGV("AqarID", e.RowIndex).Value), 0)
                 f.ShowDialog()
+                f.Dispose()
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + vbMsgBoxRight, MainAqar.Text)

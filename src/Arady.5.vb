@@ -252,6 +252,7 @@ Partial Public Class Arady
                 frmAkod.PricEgarAkod = ToDbl(EgarPricTx.Text)
             End If
             frmAkod.ShowDialog()
+            frmAkod.Dispose()
             Dim txth As String = QueryHelper.TxtFn(StrTable.GetStr(186858) & WorkYear & StrTable.GetStr(186952) & ToInt(AqarIDTx.Text, 0) & StrTable.GetStr(187014), False)
             If Trim(txth).Length > 0 Then
                 MoagrahCB.Checked = True : SetAqdCaption(True) : AkdNoTx.Text = txth

@@ -116,6 +116,7 @@ Partial Public Class Estrha
                 P1.PricEgarAkod = (ToDbl(EgarPricTx.Text))
             End If
             P1.ShowDialog()
+            P1.Dispose()
             ' Re-read after the dialog closes, so the checkbox and labels follow whatever was
             ' saved or removed there. An empty result means no contract for this property at the
             ' current status.

@@ -267,6 +267,7 @@ Partial Public Class Mahal
             End If
 
             FormAkod.ShowDialog()
+            FormAkod.Dispose()
 
             Dim idAkd As String
 

@@ -274,6 +274,7 @@ Partial Public Class Mard
                 Frm.PricEgarAkod = ToDbl(EgarPricTx.Text)
             End If
             Frm.ShowDialog()
+            Frm.Dispose()
             ' The linked contract number is read back by type code and unit id, so a link made or
             ' removed in the dialog shows up here. For example, type 3 and unit 12 give the key
             ' AkdAqr3_12_Akd.

@@ -91,6 +91,7 @@ Public Class MnAccont
     Private Sub RB_SandKabd1_Click(sender As Object, e As EventArgs) Handles RB_SandKabd1.Click
         Dim frm As New SandK
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub RB_SandSarf1_Click(sender As Object, e As EventArgs) Handles RB_SandSarf1.Click
@@ -100,6 +101,7 @@ Public Class MnAccont
         Else
             Dim frm As New SandS
             frm.ShowDialog()
+            frm.Dispose()
         End If
     End Sub
 

@@ -9,10 +9,12 @@ Public Class MnHom
     Private Sub RB_Malak_Click(sender As Object, e As EventArgs) Handles RB_Malak.Click
         Dim frm As New Malak
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
     Private Sub RB_SandKabd_Click(sender As Object, e As EventArgs) Handles RB_SandKabd.Click
         Dim frm As New SandK
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
     Private Sub RB_SandSarf_Click(sender As Object, e As EventArgs) Handles RB_SandSarf.Click
         ' SandS here is the form's default instance. If that instance is already showing, it is
@@ -23,28 +25,34 @@ Public Class MnHom
         Else
             Dim frm As New SandS
             frm.ShowDialog()
+            frm.Dispose()
         End If
     End Sub
     Private Sub RB_Mstagren_Click(sender As Object, e As EventArgs) Handles RB_Mstagren.Click
         Dim frm As New Customers
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
     Private Sub RB_Eshare_Click(sender As Object, e As EventArgs) Handles RB_Eshare.Click
         Dim frm As New Eshar
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
     Private Sub RB_EgaratOkhra_Click(sender As Object, e As EventArgs) Handles RB_EgaratOkhra.Click
         Dim frm As New Motakhrat
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
     Private Sub RB_GhatSarf_Click(sender As Object, e As EventArgs) Handles RB_GhatSarf.Click
         Dim frm As New Syana
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub RB_KhadmatOkhra_Click(sender As Object, e As EventArgs) Handles RB_KhadmatOkhra.Click
         Dim frm As New ServcFil
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
     Private Sub RB_AqaratRrent_Click(sender As Object, e As EventArgs) Handles RB_AqaratRrent.Click
         ' FormTitle is assigned before the new AqarOfer is created and passed to ShowControl. The
@@ -64,10 +72,12 @@ Public Class MnHom
     Private Sub RB_TsgelTalbat_Click(sender As Object, e As EventArgs) Handles RB_TsgelTalbat.Click
         Dim frm As New ReqAqar
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
     Private Sub RB_Mokhatat_Click(sender As Object, e As EventArgs) Handles RB_Mokhatat.Click
         Dim frm As New Mkhatat
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub MnHom_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -113,11 +123,13 @@ Public Class MnHom
     Private Sub RB_Akd_Click(sender As Object, e As EventArgs) Handles RB_Akd.Click
         Dim frm As New Akod
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim frm As New Mydany
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 
 End Class

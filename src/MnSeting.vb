@@ -7,6 +7,7 @@ Public Class MnSeting
         ' PagDeflt picks the page FileMang opens on; the Backup button passes PagBackub instead.
         Fmg.PagDeflt = Fmg.PagCreat
         Fmg.ShowDialog()
+        Fmg.Dispose()
 
     End Sub
 
@@ -14,6 +15,7 @@ Public Class MnSeting
 
         Dim Fmg As New UsersPro
         Fmg.ShowDialog()
+        Fmg.Dispose()
 
     End Sub
 
@@ -22,6 +24,7 @@ Public Class MnSeting
         Dim Fmg As New FileMang
         Fmg.PagDeflt = Fmg.PagBackub
         Fmg.ShowDialog()
+        Fmg.Dispose()
 
     End Sub
 
@@ -29,6 +32,7 @@ Public Class MnSeting
 
         Dim Fmg As New Branch
         Fmg.ShowDialog()
+        Fmg.Dispose()
 
     End Sub
 
@@ -36,6 +40,7 @@ Public Class MnSeting
 
         Dim Syms As New OptionSys
         Syms.ShowDialog()
+        Syms.Dispose()
     End Sub
 
     Private Sub RB_Sms_Click(sender As Object, e As EventArgs) Handles RB_Sms.Click
@@ -68,6 +73,7 @@ Public Class MnSeting
 
         Dim Syms As New Akod
         Syms.ShowDialog()
+        Syms.Dispose()
 
     End Sub
 

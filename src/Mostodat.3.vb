@@ -203,6 +203,7 @@ Partial Public Class Mostodat
                 Frm.PricEgarAkod = ToDbl(EgarPricTx.Text)
             End If
             Frm.ShowDialog()
+            Frm.Dispose()
             Dim AkdNo As String = QueryCls.TxtFn(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(186858) & BranchId & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(270694) & ToInt(AqarIDTx.Text, 0) & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(187014), False)
             If Trim(AkdNo).Length > 0 Then
                 MoagrahCB.Checked = True

@@ -125,6 +125,7 @@ Partial Public Class Mrakez
     Private Sub ShowCustomers(e As Object, n As EventArgs)
         Dim Cust As New Customers
         Cust.ShowDialog()
+        Cust.Dispose()
     End Sub
 
 

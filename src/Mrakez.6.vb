@@ -37,6 +37,7 @@ Partial Public Class Mrakez
 
             ' The dialog is modal, so the re-read below runs only after it closes.
             AkodFrm.ShowDialog()
+            AkodFrm.Dispose()
 
             Dim RVar As String = ""
             RVar = W3fINAhfywX.TxtFn(lJk1KNiAJ1f(186858) & WorkYear & lJk1KNiAJ1f(255894) & ToInt(AqarIDTx.Text, 0) & lJk1KNiAJ1f(187014), False)

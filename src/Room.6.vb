@@ -28,6 +28,7 @@ Partial Public Class Room
                 ifrm.PricEgarAkod = ToDbl(EgarPricTx.Text)
             End If
             ifrm.ShowDialog()
+            ifrm.Dispose()
             Dim TxtFnVar As String = myonj.TxtFn(
                 "select Akds.id from Akds where Akds.OperationsID=" & CStr(WorkYear) &
                 " And Akds.OwnersID=" & CStr(ToInt(AqarIDTx.Text, 0)) & "", False)

@@ -57,6 +57,7 @@ Partial Public Class SandK
         Try
             Dim Cust As New Customers
             Cust.ShowDialog()
+            Cust.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try

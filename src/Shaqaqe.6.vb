@@ -71,6 +71,7 @@ Partial Public Class Shaqaqe
                 FrmEgar.PricEgarAkod = ToDbl(EgarPricTx.Text)
             End If
             FrmEgar.ShowDialog()
+            FrmEgar.Dispose()
             ' The dialog may have created or removed a contract, so the state is re-read from Tab
             ' and not kept from before it opened.
             Dim Rras As String = Qry.TxtFn("Select AqarIdTab,YearTab from Tab where TypTab=" & CStr(TypTabNo) & " and AqarIdTab=" & CStr(ToInt(AqarIDTx.Text, 0)) & " and KasemTab > 0", False)

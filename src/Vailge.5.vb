@@ -84,6 +84,7 @@ Partial Public Class Vailge
             End If
 
             VailgFrm.ShowDialog()
+            VailgFrm.Dispose()
             ' Re-reads this property's contract number after the editor closes, so the form
             ' reflects whatever was saved or deleted there.
             Dim _akodNo As String = x21ISAvkibI.TxtFn("SELECT AkdNo FROM AkodTbl WHERE TypAkod = " _

@@ -250,6 +250,7 @@ Partial Public Class Warsh
                 AqadFrm.PricEgarAkod = ToDbl(EgarPricTx.Text)
             End If
             AqadFrm.ShowDialog()
+            AqadFrm.Dispose()
             Dim ast As String
             ' The lease state is read again from the database after the dialog closes. Non-blank
             ' text marks the unit as leased and shows the contract number.
