@@ -27,9 +27,10 @@ Public Class MostodatDGV
                 Dim x = New Mostodat() With {.idmost = " AND AqarID=" & ToInt(CStr(ArodDGV("AqarID", e.RowIndex).Value), 0)}
 
                 x.ShowDialog()
+                x.Dispose()
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, vbOKOnly + vbInformation + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
 
 

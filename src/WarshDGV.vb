@@ -20,9 +20,10 @@ Public Class WarshDGV
             If e.ColumnIndex = 1 Or e.ColumnIndex = 2 Then
                 Dim Aqar = New Warsh With {.idwrsh = " AND AqarID=" & CStr(ToInt(CStr(ArodDGV.Item("AqarID", e.RowIndex).Value), 0))}
                 Aqar.ShowDialog()
+                Aqar.Dispose()
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, My.Forms.MainAqar.Text)
         End Try
     End Sub
 
