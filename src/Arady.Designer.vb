@@ -645,7 +645,7 @@ Partial Class Arady
         Me.Tnql.BackColor = System.Drawing.Color.AliceBlue
         Me.Tnql.BindingSource = Me.AradyBindingSource
         Me.Tnql.CountItem = Me.ToolStripLabel1
-        Me.Tnql.CountItemFormat = "من أصل "
+        Me.Tnql.CountItemFormat = "من أصل {0}"
         Me.Tnql.DeleteItem = Nothing
         Me.Tnql.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.Tnql.Enabled = False

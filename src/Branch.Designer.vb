@@ -266,7 +266,7 @@ Partial Class Branch
         Me.Tnql.BackColor = System.Drawing.SystemColors.Control
         Me.Tnql.BindingSource = Me.FormBS
         Me.Tnql.CountItem = Me.ToolStripLabel1
-        Me.Tnql.CountItemFormat = "0"
+        Me.Tnql.CountItemFormat = "{0}"
         Me.Tnql.DeleteItem = Nothing
         Me.Tnql.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.Tnql.Enabled = False

@@ -711,7 +711,7 @@ Partial Class Mrakez
         Me.Tnql.BackColor = System.Drawing.Color.SteelBlue
         Me.Tnql.BindingSource = Me.MrakezBindingSource
         Me.Tnql.CountItem = Me.ToolStripLabel1
-        Me.Tnql.CountItemFormat = "عدد الاجمالي"
+        Me.Tnql.CountItemFormat = "عدد الاجمالي {0}"
         Me.Tnql.DeleteItem = Nothing
         Me.Tnql.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.Tnql.Enabled = False

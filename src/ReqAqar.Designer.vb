@@ -421,7 +421,7 @@ Partial Class ReqAqar
         Me.Tnql.BackColor = NavBCol
         Me.Tnql.BindingSource = Me.ReqAqarInfoBindingSource
         Me.Tnql.CountItem = Me.ToolStripLabel1
-        Me.Tnql.CountItemFormat = "مــن"
+        Me.Tnql.CountItemFormat = "مــن {0}"
         Me.Tnql.DeleteItem = Nothing
         Me.Tnql.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Tnql.Enabled = False

@@ -377,7 +377,7 @@ Partial Class SandS
         Me.Tnql.BackColor = System.Drawing.Color.White
         Me.Tnql.BindingSource = Me.SandsBS
         Me.Tnql.CountItem = Me.ToolStripLabel1
-        Me.Tnql.CountItemFormat = "العدد :"
+        Me.Tnql.CountItemFormat = "العدد : {0}"
         Me.Tnql.DeleteItem = Nothing
         Me.Tnql.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.Tnql.Enabled = False

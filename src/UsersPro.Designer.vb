@@ -491,7 +491,7 @@ Partial Class UsersPro
         Me.Tnql.BackColor = System.Drawing.Color.White
         Me.Tnql.BindingSource = Me.UsersProBindingSource
         Me.Tnql.CountItem = Me.ToolStripLabel1
-        Me.Tnql.CountItemFormat = "من 0"
+        Me.Tnql.CountItemFormat = "من {0}"
         Me.Tnql.DeleteItem = Nothing
         Me.Tnql.Enabled = False
         Me.Tnql.Font = New System.Drawing.Font("Times New Roman", 10.0!, System.Drawing.FontStyle.Bold)
