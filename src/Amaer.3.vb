@@ -120,8 +120,8 @@ Partial Public Class Amaer
             ' The default status is set after AddNew so it lands on the new row, not on the record
             ' shown before.
             AqarStatCB.Text = "تحت التأسيس"
-            DatDP.Checked = False : OldAqarNam = "" : Add_New.Text = "رقم جديد"
-            Aqar = "" : AqarNamATx.Focus() : SetEditMode(False, True)
+            DatDP.Checked = False : OldAqarNam = ""
+            Aqar = "" : AqarNamATx.Focus() : SetEditMode(False, True) : Add_New.Text = "رقم جديد"
             ' Replace swaps every occurrence of the numeric part, e.g. a part "41" in "B41" gives
             ' "B42".
             AqarNoTx.Text = Replace(SqlCd, ExtractNumber(SqlCd), ToInt(ExtractNumber(SqlCd), 0) + 1)

@@ -120,10 +120,10 @@ Partial Public Class Customers
             CustomersBindingSource.AddNew()
             KafilDatDP.Checked = False
             DatDP.Checked = False
-            Add_New.Text = "اضافة"
             PrvAmelNo = ""
             AmelNamATx.Focus()
             Roles(False, True)
+            Add_New.Text = "اضافة"
             AmelNoTx.Text = Replace(x, ExtractNumber(x), CStr(ToInt(ExtractNumber(x), 0) + 1))
         Catch ex As Exception
             AmelNoTx.Text = 1

@@ -129,11 +129,11 @@ Partial Public Class Eshar
             DatDP.Value = Today
             EsharTypCb.Text = "خصم"
 
-            Add_New.Text = "NW"
             H_Rep = ""
             EsharNoTx.Focus()
 
             SetControlsState(False, True)
+            Add_New.Text = "NW"
             EsharNoTx.Text = Replace(sxCust, ExtractNumber(sxCust), ToInt(ExtractNumber(sxCust), 0) + 1, 1, -1, vbBinaryCompare)
 
         Catch ex As Exception

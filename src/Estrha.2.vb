@@ -107,10 +107,10 @@ Partial Public Class Estrha
             AqarStatCB.Text = ("تــم الغــاء")
             DatDP.Checked = False
             oldAqarName = ""
-            Add_New.Text = ("اضافــة")
             oldAqarNo = ""
             AqarNamATx.Focus()
             SetNavigator(False, True)
+            Add_New.Text = ("اضافــة")
             ' Every match of the numeric part of the last Sr_No_1 is replaced with that number
             ' plus 1, searching from position 1. For example, if NumPart gives "12" for "R12", the
             ' new number is "R13".

@@ -94,10 +94,10 @@ Partial Public Class Mahal
             CusNameNo = ""
             MahalBindingSource.AddNew()
             AqarStatCB.Text = "متاح"
-            Add_New.Text = "اضافة جديد"
             CusNo = ""
             AqarNoTx.Focus()
             EnableForm(False, True)
+            Add_New.Text = "اضافة جديد"
             MesahTx.Text = mesah
             EgarPricTx.Text = sompric
             AmaerIDTx.Text = amaerid

@@ -54,10 +54,10 @@ Partial Public Class Malak
             Dim MaxNo As String = dParam.TxtFn("Select Max(Convert(int,MalkNo)) From Malak Where CmpanyID=" & CStr(WorkYear) & "", False)
             MalakBindingSource.AddNew()
             DatDP.Checked = False
-            Add_New.Text = "New"
             OldID = ""
             MalkNamATx.Focus()
             ChangeEnabl(False, True)
+            Add_New.Text = "New"
             ' Count -1 replaces every occurrence of the numeric part with that value plus one. For
             ' example, 41 becomes 42.
             MalkNoTx.Text = Replace(MaxNo, ExtractNumber(MaxNo), CStr(ToInt(ExtractNumber(MaxNo), 0) + 1), 1, -1)

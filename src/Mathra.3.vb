@@ -66,8 +66,8 @@ Partial Public Class Mathra
             Dim NoAqar As String = x.TxtFn("select Mathra_NO from Mathra where Mathra_ID_U=" + DataModule.LoginUserNo.ToString + " order by Mathra_ID desc", False)
 
             AqarElecDataSetBindingSource.AddNew() : AqarStatCB.Text = "0" : DatDP.Checked = False : AqarFr = ""
-            Add_New.Text = "اضافة جديد"
             AqarNoFr = "" : AqarNamATx.Focus() : SetAllowences(False, True)
+            Add_New.Text = "اضافة جديد"
             ' Only the part returned by NonNUM is replaced, by its CodFn value plus one. The rest
             ' of the previous number is kept.
             AqarNoTx.Text = Replace(NoAqar, ExtractNumber(NoAqar), CStr(ToInt(ExtractNumber(NoAqar), 0) + 1))

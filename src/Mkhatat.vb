@@ -81,10 +81,10 @@ Public Class Mkhatat
         Try
             Dim MaxIDWh As String = QR.TxtFn("SELECT MAX(Mkhatat_Kod) FROM Mkhatat WHERE Mkhatat_upuid ='" & DataModule.LoginUserNo & "'", False)
             FormBS.AddNew()
-            Add_New.Text = "جديد"
             Updating = ""
             NamArTx.Focus()
             SetEditMode(False, True)
+            Add_New.Text = "جديد"
             MkhtatNoTx.Text = Replace(MaxIDWh, ExtractNumber(MaxIDWh), ToInt(ExtractNumber(MaxIDWh), 0) + 1)
         Catch
             MkhtatNoTx.Text = 1

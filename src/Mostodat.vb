@@ -164,10 +164,10 @@ Partial Class Mostodat
             AqarStatCB.Text = Oqod
             DatDP.Checked = False
             p1nI9LjwMrh = ""
-            Add_New.Text = AddedNewTbs
             M1vI9Grkli8 = ""
             AqarNamATx.Focus()
             EnableTools(False, True)
+            Add_New.Text = AddedNewTbs
             ' The new number keeps the text of the last stored number and puts its numeric part
             ' plus one in place of every occurrence of that part. For example, if NumPart gives
             ' 41, it becomes 42.

@@ -116,10 +116,10 @@ Partial Public Class Mrakez
             DatDP.Checked = False
             ' Empty backups mark the current row as a new entry.
             BackUpValueNewOrNot = ""
-            Add_New.Text = Language.EOnum(ESwtchTxt.NewList)
             BackUpBindListNewOrNot = ""
             AqarNamATx.Focus()
             GobtnsEgr(False, True)
+            Add_New.Text = Language.EOnum(ESwtchTxt.NewList)
             ' The number part of the highest existing number, after CntrPoNme and plus one,
             ' replaces every match of that part in the text.
             AqarNoTx.Text = Replace(XSaknNum, ExtractNumber(XSaknNum), ToInt(ExtractNumber(XSaknNum), 0) + 1, 1, -1, CompareMethod.Binary)

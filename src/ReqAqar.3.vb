@@ -153,12 +153,12 @@ Partial Public Class ReqAqar
             Dim NewNum As String = Qury.TxtFn("SELECT OrderNo from ReqAqr where Br = " & BranchId & " order by OrderNo " & "DESC", False)
             ReqAqarInfoBindingSource.AddNew()
             DatDP.Checked = False
-            Add_New.Text = "إضافة سجل جديد"
             ' An empty EditOrderNo marks an added record. BEdt_Click stores the number shown
             ' before editing.
             EditOrderNo = ""
             NamArTx.Focus()
             FormOpt(False, True)
+            Add_New.Text = "إضافة سجل جديد"
             ' Only the numeric part is incremented and the surrounding text is kept. For example,
             ' if NumPart yields 41 from A41, the new number is A42.
             OrderNoTx.Text = Replace(NewNum, ExtractNumber(NewNum), CStr(ToInt(ExtractNumber(NewNum), 0) + 1))

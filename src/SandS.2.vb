@@ -118,11 +118,11 @@ Partial Public Class SandS
             Me.SandsBS.AddNew()
             Me.PayWayCB.SelectedIndex = 0
             Me.DatDP.Value = Today()
-            Me.Add_New.Text = "إضافة جديد"
             ' An empty SandNoTmp marks a new voucher, while BEdt stores the current number here.
             SSand = ""
             Me.AmelBros.Focus()
             ThisIsReadOnly(False, True)
+            Me.Add_New.Text = "إضافة جديد"
             ' This replaces the TxtSerial part of the highest number with that part plus one. If
             ' anything fails, numbering starts at 1.
             Me.SandNoTx.Text = Replace(MaxSrf, ExtractNumber(MaxSrf), ToInt(ExtractNumber(MaxSrf), 0) + 1)

@@ -74,9 +74,9 @@ Partial Public Class ServcFil
             Dim kha As String = QryDo.TxtFn(HiddenStrings.Tag(329356) & BranchId & HiddenStrings.Tag(329464), False)
             BindingSource1.AddNew()
             DatDP.Value = Today
-            Add_New.Text = HiddenStrings.Tag(134290)
             LastKhadma = ""
             TrnReplc(False, True)
+            Add_New.Text = HiddenStrings.Tag(134290)
             KhadmaNoTx.Text = Replace(kha, ExtractNumber(kha), ToInt(ExtractNumber(kha), 0) + 1, 1, -1)
 
         Catch ex As Exception

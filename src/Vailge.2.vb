@@ -17,10 +17,10 @@ Partial Public Class Vailge
             DatDP.Checked = False
             ' Blank originals mark an add; BEdt fills them instead.
             xhDISy6pqko = ""
-            Add_New.Text = "اضافى"
             sMxISF3TFbI = ""
             AqarNamATx.Focus()
             Call SetEditMode(False, True)
+            Add_New.Text = "اضافى"
 
             ' Replaces the part that Globals.YnWIJPn8P91 picks out of the last number with that
             ' value plus one, keeping the rest of the text.

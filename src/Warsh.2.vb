@@ -122,10 +122,10 @@ Partial Public Class Warsh
             AqarStatCB.Text = "نشط"
             DatDP.Checked = False
             Nm = ""
-            Add_New.Text = "جديد"
             NameCust = ""
             AqarNamATx.Focus()
             SetEditMode(False, True)
+            Add_New.Text = "جديد"
             ' With a count of 1, only the first occurrence of the extracted part is replaced by
             ' its value plus one.
             AqarNoTx.Text = Replace(T, ExtractNumber(T), ToInt(ExtractNumber(T), 0) + 1, 1)
