@@ -116,7 +116,9 @@ Partial Public Class Album
             Dim ImgU As String = AlbumAll.AlbumFilesLink & tools2.decryp(134396) & row(tools2.decryp(4828)).ToString & row(tools2.decryp(4758)).ToString & tools2.decryp(134402) & row(tools2.decryp(4838)).ToString & tools2.decryp(392302)
             ' The image key is the same column value used as ImageKey below and searched in
             ' ItemSelectionChanged, so all three must use the same column.
-            LstImge.Images.Add(row(tools2.decryp(4726)).ToString, New Bitmap(ImgU))
+            Dim Thumb As New Bitmap(ImgU)
+            LstImge.Images.Add(row(tools2.decryp(4726)).ToString, New Bitmap(Thumb))
+            Thumb.Dispose()
             Dim LstVtm As New ListViewItem With {
                 .Text = row(tools2.decryp(4838)).ToString,
                 .ImageKey = row(tools2.decryp(4726)).ToString
@@ -168,9 +170,9 @@ Partial Public Class Album
                         PicturViw.Image.Dispose()
                         PicturViw.Image = Nothing
                     End If
-                    Dim fs As FileStream = New FileStream(MdPic, FileMode.Open, FileAccess.Read)
-                    PicturViw.Image = Image.FromStream(fs)
-                    fs.Close()
+                    Using fs As FileStream = New FileStream(MdPic, FileMode.Open, FileAccess.Read), StrmImg As Image = Image.FromStream(fs)
+                        PicturViw.Image = New Bitmap(StrmImg)
+                    End Using
                     InitPicTools()
                     InitZoom()
                 End If
@@ -191,9 +193,9 @@ Partial Public Class Album
         If PicturViw.Image IsNot Nothing Then
             PicturViw.Image.Dispose()
             PicturViw.Image = Nothing
-            Dim fs As FileStream = New FileStream(ImgSel, FileMode.Open, FileAccess.Read)
-            PicturViw.Image = Image.FromStream(fs)
-            fs.Close()
+            Using fs As FileStream = New FileStream(ImgSel, FileMode.Open, FileAccess.Read), StrmImg As Image = Image.FromStream(fs)
+                PicturViw.Image = New Bitmap(StrmImg)
+            End Using
             ImagAct = PicturViw.Image
             InitPicTools()
             InitZoom()
