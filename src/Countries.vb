@@ -41,7 +41,7 @@ Public Class Countries
     Private Sub Serch_Tx_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Serch_Tx.TextChanged
         ' Quotes are doubled so the filter expression stays valid, and the % on both sides matches
         ' the text anywhere in Country.
-        Me.FormBS.Filter = "Country like '%" & Serch_Tx.Text.Replace("'", "''") & "%'"
+        Me.FormBS.Filter = "Country like '%" & System.Text.RegularExpressions.Regex.Replace(Serch_Tx.Text.Replace("'", "''"), "[\[\]*%]", "[$0]") & "%'"
         LstBx_Cont.Text = " العدد : " & Me.FormBS.Count
     End Sub
     Private Sub FormUs(ByVal sender As Object, ByVal KeyEventArg1 As KeyEventArgs) Handles MyBase.KeyDown
