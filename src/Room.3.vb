@@ -1174,7 +1174,7 @@ Partial Public Class Room
         Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 35.0!))
         Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 28.0!))
         Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 37.0!))
-        Me.TableLayoutPanel1.Controls.Add(Me.VatTaxTx, 0, 1)
+        Me.TableLayoutPanel1.Controls.Add(Me.VatTaxTx, 1, 1)
         Me.TableLayoutPanel1.Controls.Add(Me.EgarPricTx, 2, 1)
         Me.TableLayoutPanel1.Controls.Add(lbl5, 2, 0)
         Me.TableLayoutPanel1.Controls.Add(Me.TaxEgarLb, 1, 0)
