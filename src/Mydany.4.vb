@@ -97,14 +97,14 @@ Partial Public Class Mydany
             If N_oTx.Text <> MaxID Then strQuery = "SELECT MsofaM From MysQoofa WHERE No=" & Trim(N_oTx.Text) & ";" : If Not ClssQry.IntFn(strQuery, False) < 1 Then ShowMessage("تم استخدام الرقم من قبل !!", False, False, My.Resources.Success, Color.Blue) : Exit Sub
             DatTx.Text = DatDB.Value.ToString(DateFmt)
             Dim Rowid As Integer = 0
-            For Each row As DataGridViewRow In MydanyDDGV.Rows
-                If row.IsNewRow = False Then
-                    If Trim(MydanyDDGV("Byan", Rowid).Value.ToString).Length < 1 Then
-                        MydanyDDGV.Rows.RemoveAt(Rowid)
-                    End If
+            Do While Rowid < MydanyDDGV.RowCount
+                If MydanyDDGV.Rows(Rowid).IsNewRow Then Exit Do
+                If Trim(MydanyDDGV("Byan", Rowid).Value.ToString).Length < 1 Then
+                    MydanyDDGV.Rows.RemoveAt(Rowid)
+                Else
                     Rowid += 1
                 End If
-            Next
+            Loop
             If ToInt(IDTx.Text, 0) < 1 Then
                 SaveRslt = ClssQry.RunDml("SELECT MsofaMs from MysQoofa WHERE No=" & Trim(N_oTx.Text) & ";", False)
                 If SaveRslt = "Record(s) Updated" Then IDTx.Text = ClssQry.IntFn("Select MAX(MsofaMs) as maxID From MysQoofa Where No=" & Trim(N_oTx.Text) & ";", False) Else Exit Sub
