@@ -101,8 +101,8 @@ Public Class WizrdEmail
             myFromAddress = Trim(Me.EMailFrom.Text)
             myPassword = Trim(EmailPass.Text)
             myServer = Trim(ProtocolSTMP.Text)
-            ' CInt throws if ExtractDigits returns text that is not a number. Only
-            ' ThreadStateException is caught below, so that error is not handled in this method.
+            ' CInt throws if ExtractDigits returns text that is not a number. The Catch below
+            ' shows that error.
             myport = CInt(ExtractDigits(SMTPPortTx.Text))
 
             Using frmWait As New WaitForm(AddressOf sendEml)
@@ -127,7 +127,7 @@ Public Class WizrdEmail
                 ShowMessage("قان بحاولة الإرسال برجاء التأكد لم يتم الإرسال بنجاح", False, False, My.Resources.MsgError, Color.Red)
 
             End If
-        Catch ex As System.Threading.ThreadStateException
+        Catch ex As Exception
             MsgBox(ex.Message, vbOKOnly + MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
 
