@@ -156,6 +156,31 @@ Public Class AdminTests
         Assert.Equal(Color.Red, c.ErrTx.BackColor)
         ZenmeRix.My.MyProject.Forms.MainAqar = Nothing
     End Sub
+
+    <Fact>
+    Public Sub AppEmil_Send_WithAPortThatIsNoNumber_IsReportedAsFailed()
+        Dim c = OpenAppEmil(25)
+        AppIni.WriteString("GMailSet", "smtpport", "smtp")
+        c.btnSendSMS.PerformClick()
+        Assert.NotEqual("", c.ErrTx.Text)
+        Assert.Equal(Color.Red, c.ErrTx.BackColor)
+        ZenmeRix.My.MyProject.Forms.MainAqar = Nothing
+    End Sub
+
+    <Fact>
+    Public Sub WizrdEmail_TestSend_WithNoDigitsInThePort_ShowsTheErrorAndStoresNothing()
+        Dim f As New WizrdEmail
+        f.Show()
+        f.EMailFrom.Text = "office@zenmerix.test"
+        f.EmailPass.Text = "secret1"
+        f.ProtocolSTMP.Text = "127.0.0.1"
+        f.SMTPPortTx.Text = "tls"
+        f.ButNext.PerformClick()
+        f.Close()
+        Assert.Single(Answered)
+        Assert.Equal("", AppIni.GetString("GMailSet", "smtp", ""))
+        ZenmeRix.My.MyProject.Forms.MainAqar = Nothing
+    End Sub
     ''' <summary>FileMang as MnSeting's button opens it (shown here without its modal loop), the server that the connection page saved being this machine.</summary>
     Private Function OpenFileMang() As FileMang
         AppIni.WriteString("SqlAuth", "Server", Encrypt(".", ""))

@@ -56,4 +56,12 @@ Public Class ContractTests
         Assert.Equal(0, Query.IntFn("SELECT COUNT(*) FROM Mkhatat", False))
         Assert.StartsWith("1,Plan owner", Query.TxtFn("SELECT Katag FROM userActivity", False))
     End Sub
+
+    ''' <summary>DofatEgr's bill of a final contract (CreateContractBill) numbers the year's first bill 1, and DofatEgr stores that number.</summary>
+    <Fact>
+    Public Sub ContractBillIsNumberedOneWhenTheYearHasNoBill()
+        CreateContractBill(1, "Final")
+        ZenmeRix.My.MyProject.Forms.MainAqar = Nothing
+        Assert.Equal("1", NextDocNo)
+    End Sub
 End Class

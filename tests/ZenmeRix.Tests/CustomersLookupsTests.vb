@@ -115,4 +115,23 @@ Public Class CustomersLookupsTests
         Assert.False(wall.set_backgrond.Checked)
         host.Close()
     End Sub
+
+    <Fact>
+    Public Sub AJpegPictureAddedToTheWallpaperFolderCanBeSetAsTheWallpaper()
+        Dim folder = Path.Combine(Path.GetDirectoryName(GetType(BackGrond).Assembly.Location), "UsersData", "BackGrond")
+        Directory.CreateDirectory(folder)
+        Dim pic = Path.Combine(folder, "w" & Guid.NewGuid().ToString("N") & ".jpeg")
+        Using b As New Bitmap(6, 3)
+            b.Save(pic, Imaging.ImageFormat.Jpeg)
+        End Using
+        Dim host As New Form
+        Dim wall As New BackGrond
+        host.Controls.Add(wall)
+        host.Show()
+        wall.auto_change.PerformClick()
+        wall.set_backgrond.PerformClick()
+        host.Close()
+        File.Delete(pic)
+        Assert.Equal(Path.GetFileName(pic), Path.GetFileName(AppIni.GetString("BackGrond", "imgpath", "").Replace("\", "/")))
+    End Sub
 End Class

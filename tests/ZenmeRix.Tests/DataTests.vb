@@ -40,6 +40,17 @@ Public Class DataTests
     End Sub
 
     <Fact>
+    Public Sub RunQueryOnTheSameHelperReturnsOnlyTheNewQuerysColumns()
+        Dim Query = NewJetQuery()
+        Query.RunDml("create table Product (ID Integer,Name Memo)", False)
+        Query.RunDml("insert into Product(ID,Name) values (7, 'a')", False)
+        Query.RunQuery("select ID from Product", False)
+        Dim t = Query.RunQuery("select Name from Product", False)
+        Assert.Equal({"Name"}, t.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName).ToArray())
+        Assert.Equal("a", t.Rows(0)("Name"))
+    End Sub
+
+    <Fact>
     Public Sub MissingJetFileComesBackAsWorkTablesError()
         DataModule.Connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Path.Combine(Dir, "none.mdb") & ";Jet OLEDB:Database Password=x;"
         Dim Query As New ClssQyery

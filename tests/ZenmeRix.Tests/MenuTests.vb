@@ -63,6 +63,21 @@ Public Class MenuTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub PropertyRegisterReportOpensOnTheJoinedShapeRows()
+        Query.RunDml("INSERT INTO VillInfo (Number, NameArabic) VALUES ('V1', 'a')", False)
+        Query.RunDml("INSERT INTO VillShapeShaqqs (ShapeNum, NumberV) VALUES (1, 'V1')", False)
+        OpenMain()
+        Try
+            CType(Member(Main, "RB_MstagryShaqq"), ToolStripItem).PerformClick()
+            Assert.Empty(Answered)
+            Dim report = Application.OpenForms.Cast(Of Form).Last()
+            Assert.Equal(1, CType(report.Controls.OfType(Of DataGridView)().Single().DataSource, DataTable).Rows.Count)
+        Finally
+            CloseMain()
+        End Try
+    End Sub
+
     ''' <summary>
     ''' Each menu button and what it opens: "Form:" the modal form's name (the first window answered),
     ''' "Control:" the control ShowControl puts in Panel2, "Bind:" the column a binding of the opened form

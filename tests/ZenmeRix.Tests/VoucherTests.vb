@@ -76,6 +76,19 @@ Public Class VoucherTests
     End Sub
 
     <Fact>
+    Public Sub VoucherSearchByTheClientClosesTheBracketItOpens()
+        WhenShown(Of SndSerch)(Sub(f)
+                                   f.NoMenTx.Text = ""
+                                   f.DatCB.Checked = False
+                                   f.AmelIDTx.Text = "3"
+                                   f.OK_Button.PerformClick()
+                               End Sub)
+        BuildSearchFilter("No", "Name", "Snd_Kabd", "Moqabl", "SandNo", True, False, False)
+        ZenmeRix.My.MyProject.Forms.SndSerch.AmelIDTx.Text = ""
+        Assert.Equal(" AND ( Snd_Kabd.AmelId = 3 ) ", SearchFilter)
+    End Sub
+
+    <Fact>
     Public Sub VoucherSearchWithNoCriterionStaysOpen()
         AnswerDialogs(DialogResult.OK)
         Using f As New SndSerch
