@@ -3,7 +3,7 @@
 ' obfuscated names) but no file holds. Like MainAqarStrings.vb it decodes nothing: each name's text
 ' is the name itself, so the names stay distinct and no plain text is put in their place.
 
-' Warsh: captions, SQL pieces and the column name of the unit form (Warsh.4).
+' Warsh: captions, SQL pieces and the column name of the unit form (Warsh.PrintPricesAndContract).
 Friend NotInheritable Class Rnt
     Friend Const AddAqar As String = "AddAqar"
     Friend Const AddAqara As String = "AddAqara"
@@ -37,7 +37,7 @@ Friend NotInheritable Class Rnt
     Friend Const [True] As String = "True"
 End Class
 
-' Warsh: the form's rights tokens and its print-count key (Warsh.2).
+' Warsh: the form's rights tokens and its print-count key (Warsh.LoadAndNew).
 Namespace MyPrmsn13150
     Friend NotInheritable Class MyPrmsn
         Friend Const AddMod As String = "AddMod"
@@ -55,14 +55,14 @@ Namespace My_Sql_Connic13660
     End Class
 End Namespace
 
-' Mrakez: the owner picker's query, table name and title (Mrakez.3).
+' Mrakez: the owner picker's query, table name and title (Mrakez.EditAndExit).
 Friend NotInheritable Class LangObj
     Friend Const E001 As String = "E001"
     Friend Const E002 As String = "E002"
     Friend Const E004 As String = "E004"
 End Class
 
-' Mrakez: texts keyed by enum members (Mrakez.2). EOnum gives the member's name, or the two names
+' Mrakez: texts keyed by enum members (Mrakez.ButtonsAndChecks). EOnum gives the member's name, or the two names
 ' joined, as the rights token of a form's button.
 Partial Friend NotInheritable Class Language
     Friend Shared Function EOnum(member As [Enum]) As String
@@ -125,17 +125,17 @@ Friend Enum EAqarStts
     Mtstj
 End Enum
 
-' Estrha: the table the next number is read from (Estrha.2).
+' Estrha: the table the next number is read from (Estrha.NavigatorAndNew).
 Friend NotInheritable Class LFImexpFrm
     Friend Const TarasTxt As String = "TarasTxt"
 End Class
 
-' Mard: the column the found record is looked up by (Mard.3).
+' Mard: the column the found record is looked up by (Mard.SaveFindDelete).
 Friend NotInheritable Class SaCN
     Friend Const IntlisenseWord As String = "IntlisenseWord"
 End Class
 
-' SandK: messages and captions (SandK.6).
+' SandK: messages and captions (SandK.DeletePrintAndPicker).
 Friend NotInheritable Class FrmLang
     Friend NotInheritable Class _LangStr
         Friend Const _Amr As String = "_Amr"
@@ -177,7 +177,7 @@ Friend NotInheritable Class FrmLang
     End Class
 End Class
 
-' SandK: table, column and ini names (SandK.6).
+' SandK: table, column and ini names (SandK.DeletePrintAndPicker).
 Friend NotInheritable Class DBTbl
     Friend NotInheritable Class _DBTbl
         Friend Const Settings_Acc As String = "Settings_Acc"
@@ -202,7 +202,7 @@ Friend NotInheritable Class DBTbl
     End Class
 End Class
 
-' MnThsel: report SQL and captions (MnThsel.2).
+' MnThsel: report SQL and captions (MnThsel.Startup).
 Friend NotInheritable Class ReportQuery
     Friend Const Aml132 As String = "Aml132"
     Friend Const AndaaData As String = "AndaaData"
@@ -225,7 +225,7 @@ Friend NotInheritable Class Crpmsg
     Friend Const r0338 As String = "r0338"
 End Class
 
-' Mard: the keyed message table and the captions, filters and browse texts (Mard.2, Mard.3, Mard.5).
+' Mard: the keyed message table and the captions, filters and browse texts (Mard.NewAndEdit, Mard.SaveFindDelete, Mard.RowCount).
 Friend Module MardStrings
     Friend Function LangAuto(key As String) As String
         Return key
@@ -248,7 +248,7 @@ Friend Module MardStrings
     Friend Const Txt249258 As String = "Txt249258"
 End Module
 
-' Mathra: captions, messages and the picker's table name and title (Mathra.4).
+' Mathra: captions, messages and the picker's table name and title (Mathra.Save).
 Friend Module MathraStrings
     Friend Const AqarNamtxt As String = "AqarNamtxt"
     Friend Const AqarNoComp As String = "AqarNoComp"
@@ -331,7 +331,7 @@ Friend Module MnAccontStrings
 End Module
 
 ' DofatTahsel: column names, sort expressions, ini sections and keys, SQL pieces, report names and
-' messages of the receipt print, the SMS and the e-mail (DofatTahsel.2, DofatTahsel.3).
+' messages of the receipt print, the SMS and the e-mail (DofatTahsel.LoadAndSending, DofatTahsel.Sending).
 Friend Module DofatTahselStrings
     Friend Const BillTyp As String = "BillTyp"
     Friend Const EmlTit As String = "EmlTit"
@@ -396,7 +396,7 @@ Friend Module DofatTahselStrings
     Friend Const W157 As String = "W157"
 End Module
 
-' Motakhrat: the save, delete, find and print SQL pieces and report names (Motakhrat.4).
+' Motakhrat: the save, delete, find and print SQL pieces and report names (Motakhrat.DeleteFindPrint).
 Friend Module MotakhratStrings
     Friend Const AqarNoFild As String = "AqarNoFild"
     Friend Const BogrFild As String = "BogrFild"
@@ -461,12 +461,12 @@ Friend NotInheritable Class HiddenText
     End Sub
 End Class
 
-' DofatTahsel.3: the receipt's hidden treasury-number text.
+' DofatTahsel.Sending: the receipt's hidden treasury-number text.
 Friend Module DofatTahselTreasury
     Friend Const KhznaNo As String = "KhznaNo"
 End Module
 
-' Mydany.6: the two hidden halves of the owner/tenant browse query.
+' Mydany.Browse: the two hidden halves of the owner/tenant browse query.
 Friend Module MydanyBrowseStrings
     Friend ReadOnly RamariaSheet As New HiddenText("RamariaSheet")
 End Module
