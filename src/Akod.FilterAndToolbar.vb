@@ -154,7 +154,7 @@ Partial Public Class Akod
         Filter("Mrakez")
     End Sub
 
-    Private Sub BEdt_Click(sender As Object, e As EventArgs) Handles BEdtShrot.Click
+    Private Sub BEdtShrot_Click(sender As Object, e As EventArgs) Handles BEdtShrot.Click
         Dim bb As New Shrot
         bb.ShowDialog()
     End Sub

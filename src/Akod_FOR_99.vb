@@ -3,7 +3,7 @@ Partial Public Class Akod
 
     Dim tIRIHaq7OGT As String
 
-    Private Sub JiaIjiTMdEr(ByVal sender As Object, ByVal e As EventArgs) Handles BNew.Click
+    Private Sub BNew_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BNew.Click
         Try
             ' Any exception in this handler stops the remaining steps and leaves the proposed
             ' contract number at 1.
@@ -39,7 +39,7 @@ Partial Public Class Akod
         End Try
     End Sub
 
-    Private Sub SDFIjggkwlq(ByVal sender As Object, ByVal e As EventArgs) Handles BEdt.Click
+    Private Sub BEdt_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BEdt.Click
         ' Edit remembers the current number, while New clears it to an empty string.
         tIRIHaq7OGT = AkdNoTx.Text
         of2IHX49CoM = BEdt.Name
@@ -47,7 +47,7 @@ Partial Public Class Akod
         SetComponents(False, True)
     End Sub
 
-    Private Sub HdbIjDlbNbG(ByVal sender As Object, ByVal e As EventArgs) Handles MonteTx.TextChanged
+    Private Sub MonteTx_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles MonteTx.TextChanged
         Try
             ' When saving is off, the total is only reformatted and net rent is re-derived as
             ' total minus VAT. Reassigning the same formatted text raises no further TextChanged,
@@ -60,12 +60,12 @@ Partial Public Class Akod
         End Try
     End Sub
 
-    Private Sub yGJIj9fcrTB(ByVal sender As Object, ByVal e As EventArgs) Handles MonteTx.Validated
+    Private Sub MonteTx_Validated(ByVal sender As Object, ByVal e As EventArgs) Handles MonteTx.Validated
         On Error Resume Next
         MonteTx.Text = FormatNumber(ToDbl(MonteTx.Text), 2)
     End Sub
 
-    Private Sub YAEIjMJjXZ7(ByVal sender As Object, ByVal e As EventArgs) Handles EgarNoTaxTx.TextChanged
+    Private Sub EgarNoTaxTx_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles EgarNoTaxTx.TextChanged
         Try
             If Not BSav.Enabled Then
                 EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text), 2)
@@ -82,14 +82,14 @@ Partial Public Class Akod
         End Try
     End Sub
 
-    Private Sub qhDIjcpXpkX(ByVal sender As Object, ByVal e As EventArgs) Handles EgarNoTaxTx.Validated
+    Private Sub EgarNoTaxTx_Validated(ByVal sender As Object, ByVal e As EventArgs) Handles EgarNoTaxTx.Validated
         ' A value that cannot be parsed makes the assignment fail, so the field keeps its typed
         ' text.
         On Error Resume Next
         EgarNoTaxTx.Text = FormatNumber(ToDbl(EgarNoTaxTx.Text), 2)
     End Sub
 
-    Private Sub ox5Ijd1nCPL(ByVal sender As Object, ByVal e As EventArgs) Handles VatTaxTx.TextChanged
+    Private Sub VatTaxTx_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles VatTaxTx.TextChanged
         Try
             If Not BSav.Enabled Then
                 VatTaxTx.Text = FormatNumber(ToDbl(VatTaxTx.Text), 2)
@@ -100,12 +100,12 @@ Partial Public Class Akod
         End Try
     End Sub
 
-    Private Sub imQIjV1rPXH(ByVal sender As Object, ByVal e As EventArgs) Handles VatTaxTx.Validated
+    Private Sub VatTaxTx_Validated(ByVal sender As Object, ByVal e As EventArgs) Handles VatTaxTx.Validated
         On Error Resume Next
         VatTaxTx.Text = FormatNumber(ToDbl(VatTaxTx.Text), 2)
     End Sub
 
-    Private Sub KYPIjuMOP3h(ByVal sender As Object, ByVal e As EventArgs) Handles BPirod.Click
+    Private Sub BPirod_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BPirod.Click
         Try
             BPirod.BackColor = SystemColors.ControlDarkDark
             ContextMenuStrip1.Show(BPirod, 28, 24)
@@ -116,15 +116,15 @@ Partial Public Class Akod
     ''' <summary>
     ''' Restores the colour that was darkened when the period menu opened.
     ''' </summary>
-    Private Sub StbIjSOEfKk(ByVal sender As Object, ByVal e As ToolStripDropDownClosedEventArgs) Handles ContextMenuStrip1.Closed
+    Private Sub ContextMenuStrip1_Closed(ByVal sender As Object, ByVal e As ToolStripDropDownClosedEventArgs) Handles ContextMenuStrip1.Closed
         BPirod.BackColor = HeaderColor
     End Sub
 
-    Private Sub LkJIjopcE2f(ByVal sender As Object, ByVal e As ToolStripDropDownClosedEventArgs) Handles ContextMenuStrip2.Closed
+    Private Sub ContextMenuStrip2_Closed(ByVal sender As Object, ByVal e As ToolStripDropDownClosedEventArgs) Handles ContextMenuStrip2.Closed
         AqarBros.BackColor = HeaderColor
     End Sub
 
-    Private Sub JZCIjpER9O3(ByVal sender As Object, ByVal e As EventArgs) Handles AqarBros.Click
+    Private Sub AqarBros_Click(ByVal sender As Object, ByVal e As EventArgs) Handles AqarBros.Click
         Try
             AqarBros.BackColor = SystemColors.ControlDarkDark
             ContextMenuStrip2.Show(AqarBros, 28, 24)
@@ -139,51 +139,51 @@ Partial Public Class Akod
         PirodRqmTx.Value = periodCount : PirodTypCB.SelectedIndex = periodType
     End Sub
 
-    Private Sub BaAIj31nZGD(ByVal sender As Object, ByVal e As EventArgs) Handles DY1.Click
+    Private Sub DY1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DY1.Click
         urLIjUejTd9(0, 1)
     End Sub
 
-    Private Sub BZvIjW6ELKV(ByVal sender As Object, ByVal e As EventArgs) Handles DY2.Click
+    Private Sub DY2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DY2.Click
         urLIjUejTd9(0, 2)
     End Sub
 
-    Private Sub Gf6IjB7OrA8(ByVal sender As Object, ByVal e As EventArgs) Handles DY3.Click
+    Private Sub DY3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DY3.Click
         urLIjUejTd9(0, 3)
     End Sub
 
-    Private Sub kQ3Ij21Nski(ByVal sender As Object, ByVal e As EventArgs) Handles WEK1.Click
+    Private Sub WEK1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles WEK1.Click
         urLIjUejTd9(1, 1)
     End Sub
 
-    Private Sub OWlIjTHOp7N(ByVal sender As Object, ByVal e As EventArgs) Handles WEK2.Click
+    Private Sub WEK2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles WEK2.Click
         urLIjUejTd9(1, 2)
     End Sub
 
-    Private Sub J9EIjJdeSOp(ByVal sender As Object, ByVal e As EventArgs) Handles WEK3.Click
+    Private Sub WEK3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles WEK3.Click
         urLIjUejTd9(1, 3)
     End Sub
 
-    Private Sub eOOIj7Tp9lW(ByVal sender As Object, ByVal e As EventArgs) Handles MO1.Click
+    Private Sub MO1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MO1.Click
         urLIjUejTd9(2, 1)
     End Sub
 
-    Private Sub YTHIj87jhIt(ByVal sender As Object, ByVal e As EventArgs) Handles MO2.Click
+    Private Sub MO2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MO2.Click
         urLIjUejTd9(2, 2)
     End Sub
 
-    Private Sub Va4Ijtqxx6q(ByVal sender As Object, ByVal e As EventArgs) Handles MO3.Click
+    Private Sub MO3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MO3.Click
         urLIjUejTd9(2, 3)
     End Sub
 
-    Private Sub XUaIjm1UhBO(ByVal sender As Object, ByVal e As EventArgs) Handles MO4.Click
+    Private Sub MO4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MO4.Click
         urLIjUejTd9(2, 4)
     End Sub
 
-    Private Sub FXjIjj3oHcv(ByVal sender As Object, ByVal e As EventArgs) Handles MO6.Click
+    Private Sub MO6_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MO6.Click
         urLIjUejTd9(2, 6)
     End Sub
 
-    Private Sub J5eIj62fFqs(ByVal sender As Object, ByVal e As EventArgs) Handles YER1.Click
+    Private Sub YER1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles YER1.Click
         urLIjUejTd9(3, 1)
     End Sub
 End Class

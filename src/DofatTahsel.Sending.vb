@@ -1,7 +1,7 @@
 Partial Public Class DofatTahsel
     Inherits System.Windows.Forms.UserControl
 
-    Private Sub jXyIWuxV24q(sender As Object, e As EventArgs) Handles ErrTxt.TextChanged
+    Private Sub ErrTxt_TextChanged(sender As Object, e As EventArgs) Handles ErrTxt.TextChanged
         Try
             If ErrTxt.Text.Contains(Ri3I) Then
                 ErrTxt.BackColor = Color.Green
@@ -11,14 +11,14 @@ Partial Public Class DofatTahsel
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub wh7IWSD4PRq(sender As Object, e As EventArgs) Handles TDial.Click
+    Private Sub TDial_Click(sender As Object, e As EventArgs) Handles TDial.Click
         Try
             DialNumber.Dial(MobilTx.Text, True, "", "")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
     End Sub
-    Private Sub LGMIWolB65Z(sender As Object, e As EventArgs) Handles SndDGV.Sorted
+    Private Sub SndDGV_Sorted(sender As Object, e As EventArgs) Handles SndDGV.Sorted
         Try
             Dim C As String = ""
             ' A click on either column switches between its two sort orders.
@@ -37,14 +37,14 @@ Partial Public Class DofatTahsel
                     End If
             End Select
             RepSubSql = SndDGV.SortedColumn.DataPropertyName & W36 & Replace(SndDGV.SortOrder.ToString, W34, "")
-            ' If the box was checked, unchecking it runs aHrIWpjgJy0, which unticks every row, so
+            ' If the box was checked, unchecking it runs TypSerch_CheckedChanged, which unticks every row, so
             ' sorting drops the selection.
             TypSerch.Checked = False
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
     End Sub
-    Private Sub aHrIWpjgJy0(sender As Object, e As EventArgs) Handles TypSerch.CheckedChanged
+    Private Sub TypSerch_CheckedChanged(sender As Object, e As EventArgs) Handles TypSerch.CheckedChanged
         Try
             If TypSerch.Checked = True Then
                 For t As Integer = 0 To SndDGV.RowCount - 1
@@ -59,7 +59,7 @@ Partial Public Class DofatTahsel
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try
     End Sub
-    Private Sub DLiIWUb6fej(sender As Object, e As EventArgs) Handles PrntTBtn.Click
+    Private Sub PrntTBtn_Click(sender As Object, e As EventArgs) Handles PrntTBtn.Click
         Try
             Dim kabdtr, sndkhtr, total As Double
             ' Clears receipts left from an earlier print so they are not printed again.

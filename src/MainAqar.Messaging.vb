@@ -94,7 +94,7 @@ Partial Public Class MainAqar
         Catch ex As Exception : Return ""
         End Try
     End Function
-    Private Sub ERH1AXNje7B(ByVal e As Object, ByVal n As System.EventArgs) Handles Timer2.Tick
+    Private Sub Timer2_Tick(ByVal e As Object, ByVal n As System.EventArgs) Handles Timer2.Tick
         Try
             ' The query text is tested in order and the first name found picks the label.
             If cXU1keaIBSg.Contains("Sms1") Then
@@ -126,12 +126,12 @@ Partial Public Class MainAqar
         Catch ex As Exception : Me.Timer2.Enabled = False : Beep()
         End Try
     End Sub
-    Private Sub zwB1AiY2Ked(ByVal e As Object, ByVal n As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles ProgStop.LinkClicked
+    Private Sub ProgStop_LinkClicked(ByVal e As Object, ByVal n As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles ProgStop.LinkClicked
         Try : Me.PnlViwe.Visible = True : Me.PnlSend.Visible = False
         Catch ex As Exception : Beep()
         End Try
     End Sub
-    Private Sub Gv91AgL9bDk(ByVal e As Object, ByVal n As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles SendErrTx.LinkClicked
+    Private Sub SendErrTx_LinkClicked(ByVal e As Object, ByVal n As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles SendErrTx.LinkClicked
         Try
             If cXU1keaIBSg.Contains("Sms1") Then
                 FormTitle = "ببيانات غير صحيحة  " : FormQuery = a7a1AauISIF("") : ShowControl(New DofatTahsel)
@@ -149,7 +149,7 @@ Partial Public Class MainAqar
     ''' Separate Ifs, unlike the failure handler: each name found in the query text opens its own
     ''' list.
     ''' </summary>
-    Private Sub A8j1ADKwQR9(ByVal e As Object, ByVal n As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles SendSucesTx.LinkClicked
+    Private Sub SendSucesTx_LinkClicked(ByVal e As Object, ByVal n As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles SendSucesTx.LinkClicked
         Try
             If cXU1keaIBSg.Contains("Sms1") Then
                 FormTitle = "تم ارسال رسالة الجوال" : FormQuery = a7a1AauISIF("Sms1") : ShowControl(New DofatTahsel)
@@ -166,10 +166,10 @@ Partial Public Class MainAqar
         Catch ex As Exception : Beep()
         End Try
     End Sub
-    Private Sub iGT1A9gX8La(ByVal e As Object, ByVal n As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Clos2.LinkClicked
+    Private Sub Clos2_LinkClicked(ByVal e As Object, ByVal n As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Clos2.LinkClicked
         Me.PnlEsharShow.Visible = False
     End Sub
-    Private Sub iVs1AMl14u0(ByVal e As Object, ByVal n As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles TitlDof.LinkClicked
+    Private Sub TitlDof_LinkClicked(ByVal e As Object, ByVal n As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles TitlDof.LinkClicked
         Try
             Dim My_mes As String = "دفع الإيجار عن شهر "
             ' Shifted by DofatDays days, so the month in the title can differ from the current

@@ -5,7 +5,7 @@ Partial Public Class MnThsel
     Dim RepStType As String
     Dim RepEtType As String
 
-    Private Sub KJE11UBfkqn(e As Object, n As EventArgs) Handles RB_BahsDofat.Click
+    Private Sub RB_BahsDofat_Click(e As Object, n As EventArgs) Handles RB_BahsDofat.Click
         Try
             Dim A As String = ""
             Dim MalkT As String = ""
@@ -54,7 +54,7 @@ Partial Public Class MnThsel
     ''' <summary>
     ''' Both option buttons raise CheckedChanged on a switch, so the list may reload twice.
     ''' </summary>
-    Private Sub yYI113aaD5A(e As Object, n As EventArgs) Handles RB_KH_Malak.CheckedChanged, RB_KH_Mstagren.CheckedChanged
+    Private Sub RB_KH_CheckedChanged(e As Object, n As EventArgs) Handles RB_KH_Malak.CheckedChanged, RB_KH_Mstagren.CheckedChanged
         LoadDofatMaa_tkarer()
     End Sub
 

@@ -65,7 +65,7 @@ Partial Public Class Room
 
     End Sub
 
-    Private Sub d9eIvhqFFRV(sender As Object, e As EventArgs) Handles MalkBindSor.PositionChanged
+    Private Sub MalkBindSor_PositionChanged(sender As Object, e As EventArgs) Handles MalkBindSor.PositionChanged
         On Error Resume Next
 
 
@@ -80,7 +80,7 @@ Partial Public Class Room
         End If
 
     End Sub
-    Private Sub HTSIvlaKl1x(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
+    Private Sub Room_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
         On Error Resume Next
 
 
