@@ -1,5 +1,4 @@
 Imports System.Data.SqlClient
-Imports ZenmeRix.KZ1Vm1fChfdj8egJV0
 Imports System.Drawing.Printing
 Partial Public Class Amaer
     Inherits Form

@@ -1,4 +1,3 @@
-Imports KZ1Vm1fChfdj8egJV0
 Imports Ik9euk1VLTFsdKqwSJ
 
 Partial Public Class Eshar

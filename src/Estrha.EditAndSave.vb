@@ -1,4 +1,3 @@
-Imports ZenmeRix.KZ1Vm1fChfdj8egJV0
 
 Partial Public Class Estrha
     Inherits System.Windows.Forms.Form

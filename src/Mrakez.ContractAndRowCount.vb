@@ -1,4 +1,3 @@
-Imports ZenmeRix.KZ1Vm1fChfdj8egJV0.kXpQyE4nXBfTJJ40aj
 Imports ExcelDataReader
 Imports ZenmeRix.AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ
 Imports System.ComponentModel

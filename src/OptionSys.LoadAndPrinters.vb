@@ -1,7 +1,6 @@
 Option Explicit On
 Option Infer Off
 
-Imports KZ1Vm1fChfdj8egJV0
 
 Partial Public Class OptionSys
     Inherits System.Windows.Forms.Form

@@ -1,4 +1,3 @@
-Imports ZenmeRix.KZ1Vm1fChfdj8egJV0
 Imports Microsoft.Reporting.WinForms
 
 Partial Public Class SandK

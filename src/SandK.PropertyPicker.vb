@@ -1,5 +1,4 @@
 Imports System.Globalization
-Imports KZ1Vm1fChfdj8egJV0
 Partial Public Class SandK
     Inherits System.Windows.Forms.Form
 

@@ -3,7 +3,6 @@ Imports Microsoft.Reporting.WinForms
 Imports System.Security.Cryptography
 Imports QRCoder
 Imports System.Drawing.Printing
-Imports KZ1Vm1fChfdj8egJV0
 
 Partial Public Class Warsh
     Inherits System.Windows.Forms.Form

@@ -17,7 +17,6 @@ Imports System.Net
 Imports System.Net.Mail
 Imports System.Management
 
-Namespace Global.KZ1Vm1fChfdj8egJV0
 Module Module2
     Public SqlLoginMode As Boolean = False '============= SQL login Mode 
 
@@ -1748,4 +1747,3 @@ stored = Decrypt(LocalIni.GetString("DBInfo", "DBPas", "KEY_END_DEFAULT"), "Dt")
     Public DiscountVal, NetVal As Double, MalkIdVal, MlkNoVal, AqarIdVal, AqrNoVal As Integer
 
 End Module
-End Namespace
