@@ -1,6 +1,3 @@
-Imports ZenmeRix.clss
-Imports ZenmeRix.GlblVar
-Imports ZenmeRix.Oprt
 Imports AtiHqc5ImvPlXPnd3X
 Partial Public Class Akod
     Inherits System.Windows.Forms.Form

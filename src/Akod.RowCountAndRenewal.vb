@@ -1,4 +1,3 @@
-Imports ZenmeRix.Module_AKdat
 Imports System.Data.OleDb
 Imports Microsoft.Reporting.WinForms
 Imports System.Drawing.Printing

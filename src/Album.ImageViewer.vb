@@ -1,5 +1,3 @@
-Imports ZenmeRix.Mdl
-Imports ZenmeRix.TextData
 Imports System.IO
 
 

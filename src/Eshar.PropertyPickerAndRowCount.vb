@@ -1,4 +1,3 @@
-Imports Ik9euk1VLTFsdKqwSJ
 
 Partial Public Class Eshar
     Inherits Form

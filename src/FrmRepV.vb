@@ -1,5 +1,4 @@
 Imports Microsoft.Reporting.WinForms
-Imports ZenmeRix.MySharedFunctions
 
 Public Class FrmRepV
     Private ReadOnly ComQyery As New ClssQyery

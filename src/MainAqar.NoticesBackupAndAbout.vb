@@ -1,6 +1,5 @@
 Imports System.Runtime.InteropServices
 Imports System.Text
-Imports Langug
 
 Partial Public Class MainAqar
     Inherits Form

@@ -1,4 +1,3 @@
-Imports ZenmeRix.Functions
 Public Class MnSeting
 
     Private Sub RB_FileMang_Click(sender As Object, e As EventArgs) Handles RB_FileMang.Click

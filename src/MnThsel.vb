@@ -1,4 +1,3 @@
-Imports ZenmeRix.PublicModule
 Imports System.Data.Sql
 Imports System.Data.SqlClient
 

@@ -1,5 +1,3 @@
-Imports ZenmeRix.SharedClass
-Imports ZenmeRix.clsStrings
 Partial Public Class Mostodat
     Inherits Form
 

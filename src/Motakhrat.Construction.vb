@@ -1,9 +1,4 @@
 Imports System.ComponentModel
-Imports ZenmeRix.ClssPublic
-Imports ZenmeRix.ClssVarPublic
-Imports ZenmeRix.MEthods
-Imports ZenmeRix.ClssRepotr
-Imports ZenmeRix.Motakhrat_class
 Imports Microsoft.Reporting.WinForms
 
 

@@ -1,4 +1,3 @@
-Imports AppCommon
 
 Partial Public Class SandK
     Inherits System.Windows.Forms.Form

@@ -1,6 +1,3 @@
-Imports ZenmeRix.General
-Imports ZenmeRix.Icons
-Imports ZenmeRix.NumberWords
 
 Partial Public Class SandK
     Inherits Form

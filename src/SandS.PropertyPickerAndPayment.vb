@@ -1,5 +1,4 @@
 Imports ZenmeRix.AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ
-Imports ZenmeRix.Ik9euk1VLTFsdKqwSJ
 Partial Public Class SandS
     Inherits Form
 

@@ -1,4 +1,3 @@
-Imports ZenmeRix.MainClass
 Partial Public Class SandS
     Inherits System.Windows.Forms.Form
 

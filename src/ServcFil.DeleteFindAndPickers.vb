@@ -1,6 +1,3 @@
-Imports ZenmeRix.Texts
-Imports ZenmeRix.CobmHandler
-Imports ZenmeRix.Messages
 Partial Public Class ServcFil
     Inherits Form
 

@@ -1,5 +1,4 @@
 Imports System.Data.OleDb
-Imports ZenmeRix.Cls
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Public Class ServcFil

@@ -1,4 +1,3 @@
-Imports ZenmeRix.Module1
 Imports System.Data.SqlClient
 Imports Microsoft.Reporting.WinForms
 Imports System.Drawing.Printing
