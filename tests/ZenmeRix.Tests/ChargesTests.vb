@@ -1,5 +1,5 @@
 ''' <summary>
-''' Issue 11's forms as MnHom and SandS open them. Motakhrat, ServcFil, ReqAqar, Mydany and DofatTahsel
+''' The charge and service forms as MnHom and SandS open them. Motakhrat, ServcFil, ReqAqar, Mydany and DofatTahsel
 ''' bind to the typed DataSet's tables by their plain names, which are decode calls at run time, so
 ''' they can't open here (the README's "What can't run here").
 ''' </summary>

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Issue 9's forms (Akod, Eshar, EsharDisc, Mstagreen, Mkhatat) can't open here: their binding sources name typed
+''' The contract forms (Akod, Eshar, EsharDisc, Mstagreen, Mkhatat) can't open here: their binding sources name typed
 ''' tables whose names are decode calls. Mkhatat is built without its window and loaded through its own Load, so its
 ''' save, edit and delete run through their own handlers and SQL (New's AddNew fails on the unresolved table, so the
 ''' number is New's fallback, 1).

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Customers, owners and the lookup dialogs (issues 5 and 6). The data forms of these families bind
+''' Customers, owners and the lookup dialogs. The data forms of these families bind
 ''' to typed tables whose names are decode calls, so they can't open here; these tests drive the
 ''' dialogs and tools that can.
 ''' </summary>

@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' The twelve property registers (issues 7 and 8). None of them can be shown here: each form's main
+''' The twelve property registers. None of them can be shown here: each form's main
 ''' BindingSource names its typed table by its plain name, while the table's name is a decode call, so
 ''' its bindings throw "Cannot bind to property" when the form opens. These tests drive the shared rules
 ''' that run on the form as the menu (MnAqar) creates it, through the form's own handlers.

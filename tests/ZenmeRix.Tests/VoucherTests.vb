@@ -1,5 +1,5 @@
 ''' <summary>
-''' Issue 10's dialogs as MnAccont opens them. SandK, SandS and DofatEgr bind their controls to the
+''' The voucher dialogs as MnAccont opens them. SandK, SandS and DofatEgr bind their controls to the
 ''' typed DataSet's tables by plain name (Snd_Kabd, Snd_Sarf, DofatTble), which are decode calls at run
 ''' time, so under Mono their windows never map and they can't open here (the README's "What can't run here").
 ''' </summary>
