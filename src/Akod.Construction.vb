@@ -6,7 +6,7 @@ Partial Public Class Akod
 
 #Region "Declarations"
     Private SYDI6cplIFQ As System.ComponentModel.IContainer
-    Private ReadOnly x7hIHkibHrH, uemIHyL4pDB, i9vIHfnFtPZ, a00IH4m7Gmj As New ClssQyery
+    Private ReadOnly AkdQry, uemIHyL4pDB, i9vIHfnFtPZ, a00IH4m7Gmj As New ClssQyery
     Public AkodFiltr As String = ""
     Public typidx As Integer = -1
     Public PricEgarAkod As Double = 0, VatTaxAkod As Double = 0

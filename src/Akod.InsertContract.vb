@@ -27,7 +27,7 @@ Partial Public Class Akod
         Try
             NewRunning = False
             AkodVal = AkdTypCB.Text
-            qREIHD04OjC = New DateTimePicker
+            FirstDofatDP = New DateTimePicker
             If ToInt(AqarIDTx.Text, 0) = 0 And ToInt(MultiTx.Text, 0) < 1 Then
                 ShowMessage(Res.GetString(317418), False, False, My.Resources.MsgError, Color.Blue)
                 AqarBros.PerformClick()
@@ -43,7 +43,7 @@ Partial Public Class Akod
                 ShowMessage(Res.GetString(317500), False, False, My.Resources.MsgError, Color.Blue)
                 AkdNoTx.Focus()
                 Exit Sub
-            ElseIf AkdNoTx.Text <> tIRIHaq7OGT Then
+            ElseIf AkdNoTx.Text <> OldAkdNo Then
                 SelectQ = Res.GetString(317542)
                 If ToInt(cls.RunQuery(SelectQ, False).Compute(Res.GetString(281082), Res.GetString(317706) & AkdNoTx.Text & Res.GetString(169704) & WorkYear).ToString, 0) >= 1 Then
                     ShowMessage(Res.GetString(317724), False, False, My.Resources.MsgError, Color.Blue)
@@ -89,7 +89,7 @@ Partial Public Class Akod
                 Next
             End If
             Result = cls.RunDml(SelectQ, False)
-            If of2IHX49CoM = BEdt.Name Or AkdTypCB.SelectedIndex > 0 Then
+            If EditMode = BEdt.Name Or AkdTypCB.SelectedIndex > 0 Then
                 If Result = Res.GetString(130146) Then
                     SetComponents(True, False)
                     AkodTableBindingSource.EndEdit()
@@ -97,29 +97,29 @@ Partial Public Class Akod
                     MsgBox(Result, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
                 End If
                 Exit Sub
-            ElseIf of2IHX49CoM = BNew.Name Then
-                qREIHD04OjC.Value = Start_egarDP.Value
-            ElseIf of2IHX49CoM = BReNew.Name Then
+            ElseIf EditMode = BNew.Name Then
+                FirstDofatDP.Value = Start_egarDP.Value
+            ElseIf EditMode = BReNew.Name Then
                 If Me.EndEgar.Value > End_egarDP.Value Then
                     ShowMessage(Res.GetString(318880), False, False, My.Resources.MsgError, Color.Blue)
                     End_egarDP.Focus()
                     Exit Sub
                 Else
-                    qREIHD04OjC.Value = Me.EndEgar.Value.AddDays(1)
+                    FirstDofatDP.Value = Me.EndEgar.Value.AddDays(1)
                 End If
             End If
             If AkdTypCB.SelectedIndex = 0 Then
                 zsJIHMnHekU = PirodTypCB.Text
-                StartPart = DatePart(Res.GetString(139178), qREIHD04OjC.Value)
+                StartPart = DatePart(Res.GetString(139178), FirstDofatDP.Value)
                 EndPart = DatePart(Res.GetString(139178), End_egarDP.Value)
                 If StartPart > EndPart Then
-                    UR3IHSVj1OA = DateDiff(e, qREIHD04OjC.Value, End_egarDP.Value) \ n
+                    DofatCount = DateDiff(e, FirstDofatDP.Value, End_egarDP.Value) \ n
                 Else
-                    UR3IHSVj1OA = DateDiff(e, qREIHD04OjC.Value, End_egarDP.Value) \ n + 1
+                    DofatCount = DateDiff(e, FirstDofatDP.Value, End_egarDP.Value) \ n + 1
                 End If
-                eP3IHoMGX9S = MonteTx.Text / UR3IHSVj1OA
+                eP3IHoMGX9S = MonteTx.Text / DofatCount
                 SZQIHp7Dq1F = Fix(eP3IHoMGX9S)
-                Mv3IHUfJuGf = VatTaxTx.Text / UR3IHSVj1OA
+                Mv3IHUfJuGf = VatTaxTx.Text / DofatCount
                 lJdIH3BGaIV = Fix(Mv3IHUfJuGf)
                 A0TIH9qf89F = e
                 NVgIHdDp1fI = n

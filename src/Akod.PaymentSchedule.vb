@@ -4,12 +4,12 @@ Partial Public Class Akod
 
     Private QXsIHrW13Zn As String
     Private FlcIHlbNtPv As String
-    Private of2IHX49CoM As String
-    Private qREIHD04OjC As System.Windows.Forms.DateTimePicker
+    Private EditMode As String
+    Private FirstDofatDP As System.Windows.Forms.DateTimePicker
     Private A0TIH9qf89F As String
     Private zsJIHMnHekU As String
     Private NVgIHdDp1fI As Double
-    Private UR3IHSVj1OA As Double
+    Private DofatCount As Double
     Private eP3IHoMGX9S As Double
     Private SZQIHp7Dq1F As Double
     Private Mv3IHUfJuGf As Double
@@ -58,12 +58,12 @@ Partial Public Class Akod
             Me.End_egarDP.Enabled = FuturEnabled
             Me.Start_egarTx.Visible = IsReadOnly
             Me.End_egarTx.Visible = IsReadOnly
-            If Me.of2IHX49CoM = Me.BEdt.Name And FuturEnabled = True Then
+            If Me.EditMode = Me.BEdt.Name And FuturEnabled = True Then
                 Me.AqarBros.Enabled = False
                 Me.AmelBros.Enabled = False
                 Me.AmelNew.Enabled = False
             End If
-            If Me.of2IHX49CoM = Me.BReNew.Name And FuturEnabled = True Then
+            If Me.EditMode = Me.BReNew.Name And FuturEnabled = True Then
                 Me.a5AIHWoiyiQ = ToDbl(Me.MonteTx.Text)
                 Me.jxvIHBnOKTG = ToDbl(Me.VatTaxTx.Text)
                 Me.EgarNoTaxL.Text = iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(316642) + Me.EgarNoTaxTx.Text
@@ -102,13 +102,13 @@ Partial Public Class Akod
         Try
             Me.FlcIHlbNtPv = iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130146)
             Me.QXsIHrW13Zn = ""
-            Dim PayCount As Integer = Me.x7hIHkibHrH.IntFn(iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(316732) & Me.DofatIDTx.Text, False)
-            For i As Double = 0 To Me.UR3IHSVj1OA - 1
+            Dim PayCount As Integer = Me.AkdQry.IntFn(iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(316732) & Me.DofatIDTx.Text, False)
+            For i As Double = 0 To Me.DofatCount - 1
                 Dim pc As String = CStr(i + 1 + ToInt(CStr(PayCount), 0))
-                Dim pDST As Date = DateAdd(Me.A0TIH9qf89F, Me.NVgIHdDp1fI * i, Me.qREIHD04OjC.Value)
+                Dim pDST As Date = DateAdd(Me.A0TIH9qf89F, Me.NVgIHdDp1fI * i, Me.FirstDofatDP.Value)
                 Dim DateStr As String = pDST.ToString(DateFmt)
                 If Me.zsJIHMnHekU = iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(139262) Then
-                    pDST = DateAdd(Me.A0TIH9qf89F, Me.NVgIHdDp1fI * (i + 1), Me.qREIHD04OjC.Value)
+                    pDST = DateAdd(Me.A0TIH9qf89F, Me.NVgIHdDp1fI * (i + 1), Me.FirstDofatDP.Value)
                     pDST = pDST.AddDays(-1)
                     DateEnd = pDST.ToString(DateFmt)
                 End If
@@ -124,15 +124,15 @@ Partial Public Class Akod
                     Me.QXsIHrW13Zn &= iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(317064) & TypTx.Text & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(317086) & AkdNoTx.Text & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(317116) & ToInt(Replace(Aq, TypTx.Text, ""), 0)
                 Next
             End If
-            Me.FlcIHlbNtPv = Me.x7hIHkibHrH.RunDml(Me.QXsIHrW13Zn, False)
+            Me.FlcIHlbNtPv = Me.AkdQry.RunDml(Me.QXsIHrW13Zn, False)
             If Me.FlcIHlbNtPv <> iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130146) Then Exit Sub
-            Dim LastID As Integer = Me.x7hIHkibHrH.IntFn(iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(317174) & Me.DofatIDTx.Text, False)
+            Dim LastID As Integer = Me.AkdQry.IntFn(iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(317174) & Me.DofatIDTx.Text, False)
             Me.QXsIHrW13Zn = iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(317274) _
-                & ToDbl(CStr(((Me.eP3IHoMGX9S - Me.SZQIHp7Dq1F) * Me.UR3IHSVj1OA) + Me.SZQIHp7Dq1F)) & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(317338) _
-                & ToDbl(CStr(((Me.Mv3IHUfJuGf - Me.lJdIH3BGaIV) * Me.UR3IHSVj1OA) + Me.lJdIH3BGaIV)) & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(317364) _
+                & ToDbl(CStr(((Me.eP3IHoMGX9S - Me.SZQIHp7Dq1F) * Me.DofatCount) + Me.SZQIHp7Dq1F)) & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(317338) _
+                & ToDbl(CStr(((Me.Mv3IHUfJuGf - Me.lJdIH3BGaIV) * Me.DofatCount) + Me.lJdIH3BGaIV)) & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(317364) _
                 & FormatDate(DateEnd, iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(142192)) & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(317388) & DateEnd & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(142364) _
                 & CStr(LastID)
-            If Me.x7hIHkibHrH.RunDml(Me.QXsIHrW13Zn, False) <> iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130146) Then Exit Sub
+            If Me.AkdQry.RunDml(Me.QXsIHrW13Zn, False) <> iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130146) Then Exit Sub
 
             NewRunning = True
         Catch ex As Exception

@@ -73,8 +73,8 @@ Partial Public Class Akod
     ''' term runs from the day after EndEgar, n intervals on (n = 0 leaves the end to the user).
     ''' </summary>
     Private Sub Renew(interval As String, n As Integer)
-        tIRIHaq7OGT = AkdNoTx.Text
-        of2IHX49CoM = BReNew.Name
+        OldAkdNo = AkdNoTx.Text
+        EditMode = BReNew.Name
         Add_New.Text = BReNew.Text
         SetComponents(False, True)
         If n > 0 Then End_egarDP.Value = DateAdd(interval, n, EndEgar.Value)
@@ -121,11 +121,11 @@ Partial Public Class Akod
             Next
             Dim answer As String = ""
             For i As Integer = 0 To steps.Count - 1
-                x7hIHkibHrH.Cmd.Parameters.Clear()
-                If i = 0 Then x7hIHkibHrH.Cmd.Parameters.AddWithValue("?", Now.Date) : x7hIHkibHrH.Cmd.Parameters.AddWithValue("?", ToInt(DofatIDTx.Text, 0))
-                If i = 1 Then x7hIHkibHrH.Cmd.Parameters.AddWithValue("?", ToInt(DofatIDTx.Text, 0)) : x7hIHkibHrH.Cmd.Parameters.AddWithValue("?", Now.Date)
-                answer = x7hIHkibHrH.RunDml(steps(i), False)
-                x7hIHkibHrH.Cmd.Parameters.Clear()
+                AkdQry.Cmd.Parameters.Clear()
+                If i = 0 Then AkdQry.Cmd.Parameters.AddWithValue("?", Now.Date) : AkdQry.Cmd.Parameters.AddWithValue("?", ToInt(DofatIDTx.Text, 0))
+                If i = 1 Then AkdQry.Cmd.Parameters.AddWithValue("?", ToInt(DofatIDTx.Text, 0)) : AkdQry.Cmd.Parameters.AddWithValue("?", Now.Date)
+                answer = AkdQry.RunDml(steps(i), False)
+                AkdQry.Cmd.Parameters.Clear()
                 If answer <> "Record(s) Updated" Then Exit For
             Next
             If answer <> "Record(s) Updated" Then MsgBox(answer, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)

@@ -1,18 +1,18 @@
 Partial Public Class Akod
     Inherits Form
 
-    Dim tIRIHaq7OGT As String
+    Dim OldAkdNo As String
 
     Private Sub BNew_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BNew.Click
         Try
             ' Any exception in this handler stops the remaining steps and leaves the proposed
             ' contract number at 1.
-            Dim AkodNo As String = x7hIHkibHrH.TxtFn(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(186858) + CType(WorkYear, String) + AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(326094), False)
+            Dim AkodNo As String = AkdQry.TxtFn(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(186858) + CType(WorkYear, String) + AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(326094), False)
             AkodTableBindingSource.AddNew()
             AkdTypCB.SelectedIndex = 0
-            of2IHX49CoM = BNew.Name
+            EditMode = BNew.Name
             Add_New.Text = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(134290)
-            tIRIHaq7OGT = ""
+            OldAkdNo = ""
             AkdNoTx.Focus()
             SetComponents(False, True)
             ' The proposed number keeps the last number's text and replaces only the part
@@ -41,8 +41,8 @@ Partial Public Class Akod
 
     Private Sub BEdt_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BEdt.Click
         ' Edit remembers the current number, while New clears it to an empty string.
-        tIRIHaq7OGT = AkdNoTx.Text
-        of2IHX49CoM = BEdt.Name
+        OldAkdNo = AkdNoTx.Text
+        EditMode = BEdt.Name
         Add_New.Text = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(134414)
         SetComponents(False, True)
     End Sub
@@ -135,55 +135,55 @@ Partial Public Class Akod
     ''' <summary>
     ''' periodType is the index into PirodTypCB: 0 days, 1 weeks, 2 months, 3 years.
     ''' </summary>
-    Private Sub urLIjUejTd9(ByVal periodType As Integer, ByVal periodCount As Integer)
+    Private Sub SetPeriod(ByVal periodType As Integer, ByVal periodCount As Integer)
         PirodRqmTx.Value = periodCount : PirodTypCB.SelectedIndex = periodType
     End Sub
 
     Private Sub DY1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DY1.Click
-        urLIjUejTd9(0, 1)
+        SetPeriod(0, 1)
     End Sub
 
     Private Sub DY2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DY2.Click
-        urLIjUejTd9(0, 2)
+        SetPeriod(0, 2)
     End Sub
 
     Private Sub DY3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DY3.Click
-        urLIjUejTd9(0, 3)
+        SetPeriod(0, 3)
     End Sub
 
     Private Sub WEK1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles WEK1.Click
-        urLIjUejTd9(1, 1)
+        SetPeriod(1, 1)
     End Sub
 
     Private Sub WEK2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles WEK2.Click
-        urLIjUejTd9(1, 2)
+        SetPeriod(1, 2)
     End Sub
 
     Private Sub WEK3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles WEK3.Click
-        urLIjUejTd9(1, 3)
+        SetPeriod(1, 3)
     End Sub
 
     Private Sub MO1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MO1.Click
-        urLIjUejTd9(2, 1)
+        SetPeriod(2, 1)
     End Sub
 
     Private Sub MO2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MO2.Click
-        urLIjUejTd9(2, 2)
+        SetPeriod(2, 2)
     End Sub
 
     Private Sub MO3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MO3.Click
-        urLIjUejTd9(2, 3)
+        SetPeriod(2, 3)
     End Sub
 
     Private Sub MO4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MO4.Click
-        urLIjUejTd9(2, 4)
+        SetPeriod(2, 4)
     End Sub
 
     Private Sub MO6_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MO6.Click
-        urLIjUejTd9(2, 6)
+        SetPeriod(2, 6)
     End Sub
 
     Private Sub YER1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles YER1.Click
-        urLIjUejTd9(3, 1)
+        SetPeriod(3, 1)
     End Sub
 End Class

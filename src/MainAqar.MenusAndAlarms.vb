@@ -18,8 +18,8 @@ Partial Public Class MainAqar
     Public Sub EsharViow()
         Try
             'Esahar----------------------------------
-            Dim AlarmAkd As Integer = W011A4mCiH5("")
-            Dim AlarmDOF As Integer = W011A4mCiH5("")
+            Dim AlarmAkd As Integer = MessageCount("")
+            Dim AlarmDOF As Integer = MessageCount("")
             ' With both alerts enabled, the contract title shrinks to 129 wide and the payment
             ' date moves to x=142, so both sit side by side. Otherwise the title takes the full
             ' 268 width.
@@ -289,7 +289,7 @@ Partial Public Class MainAqar
     ''' The colour items behave like radio buttons: all are cleared, then only the chosen one is
     ''' checked.
     ''' </summary>
-    Private Sub Pba1NKuXmF0(MenuItem As ToolStripMenuItem)
+    Private Sub CheckColorItem(MenuItem As ToolStripMenuItem)
         Try
             Dim t1 As ToolStripMenuItem
             For Each t1 In Color_.DropDownItems

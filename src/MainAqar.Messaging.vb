@@ -7,17 +7,17 @@ Imports ExcelDataReader
 Partial Public Class MainAqar
     Inherits System.Windows.Forms.Form
 
-    Private VVv1kJplhvm As New ClssQyery
+    Private MlkQry As New ClssQyery
     Private q5o1k8aaNAG As String
     Private BFN1kjP0fQw As String
     Private dhv1kYLfmUG As String
 
     Private JJL1kq7DF1w As Boolean
-    Private cXU1keaIBSg As String
+    Private SendListSql As String
     Private PMU1kLN8rwO As String
 
     Private nJx1kOQLlMY As String
-    Private dFC1kRxFfVc As Integer
+    Private ProcessedCount As Integer
     Private ix01kGCGL8f As Integer
     Private Qjg1kQDD5FI As Integer
 
@@ -28,18 +28,18 @@ Partial Public Class MainAqar
             Dim Kdt11 As New DataTable
             Dim Kad11 As New OleDb.OleDbDataAdapter
 
-            cXU1keaIBSg = a7a1AauISIF(BFN1kjP0fQw)
+            SendListSql = MessageListSql(BFN1kjP0fQw)
             ' Counters restart at zero for every run.
-            ix01kGCGL8f = 0 : Qjg1kQDD5FI = 0 : dFC1kRxFfVc = 0
+            ix01kGCGL8f = 0 : Qjg1kQDD5FI = 0 : ProcessedCount = 0
 
             Dim My_mesg, str2mesg As String
             str2mesg = My.Resources.ResourceManager.GetString("My_mesg") ' My_mesg 
-            Kad11.SelectCommand = New OleDb.OleDbCommand(cXU1keaIBSg, Conn)
+            Kad11.SelectCommand = New OleDb.OleDbCommand(SendListSql, Conn)
             Kad11.Fill(Kdt11)
 
             Dim ID_Love, Love_Fld As String : ID_Love = "" : Love_Fld = ""
             For Each Kar111 As DataRow In Kdt11.Rows
-                dFC1kRxFfVc += 1
+                ProcessedCount += 1
                 ' Each row starts from the raw template, so values filled in for the previous
                 ' tenant never carry over.
                 My_mesg = str2mesg
@@ -66,7 +66,7 @@ Partial Public Class MainAqar
                         ix01kGCGL8f += 1
                         ' Increments the column named by Love_Fld from the value read at query
                         ' time and stamps DatSend with the row's Dat.
-                        q5o1k8aaNAG = VVv1kJplhvm.RunDml("update Mlk set " & Love_Fld & "=" & Kar111(Love_Fld).ToString & "+1,DatSend='" & Kar111("Dat").ToString & "' Where ID=" & Kar111("ID").ToString & "", False)
+                        q5o1k8aaNAG = MlkQry.RunDml("update Mlk set " & Love_Fld & "=" & Kar111(Love_Fld).ToString & "+1,DatSend='" & Kar111("Dat").ToString & "' Where ID=" & Kar111("ID").ToString & "", False)
                     Else
                         Qjg1kQDD5FI += 1
                     End If
@@ -81,13 +81,13 @@ Partial Public Class MainAqar
         Catch ex As Exception : JJL1kq7DF1w = True : nJx1kOQLlMY = ex.Message
         End Try
     End Sub
-    Private Function W011A4mCiH5(ByVal e As String) As Integer
+    Private Function MessageCount(ByVal e As String) As Integer
         ' Any failure returns 0, so a displayed 0 can also mean the query failed.
-        Try : Return VVv1kJplhvm.IntFn("Qury.mlksudan where Point=" & WorkYear & e & DaysRemain("", AkodDays), False)
+        Try : Return MlkQry.IntFn("Qury.mlksudan where Point=" & WorkYear & e & DaysRemain("", AkodDays), False)
         Catch ex As Exception : Return 0
         End Try
     End Function
-    Private Function a7a1AauISIF(ByVal e As String) As String
+    Private Function MessageListSql(ByVal e As String) As String
         ' Only rows with Red=1 and Dat in the server's current year, in ascending ID order; e is
         ' appended right after the Point value.
         Try : Return "declare @Dat as date set @Dat=getdate() Select ID,Ms1,Mo,Alk,Tel,FORMAT (Rit, '0,00') as 'Rit',convert(varchar,Dat,101) as Dat ,Red,DatSend,Sms1,Ms1,Slc From Mlk where Red=1 and year(Dat)=year(@Dat) and Point=" & WorkYear & e & DaysRemain("", AkodDays) & " Order By ID ASC"
@@ -97,27 +97,27 @@ Partial Public Class MainAqar
     Private Sub Timer2_Tick(ByVal e As Object, ByVal n As System.EventArgs) Handles Timer2.Tick
         Try
             ' The query text is tested in order and the first name found picks the label.
-            If cXU1keaIBSg.Contains("Sms1") Then
-                SendReslt.Text = "SMS:" & dFC1kRxFfVc & " Cost: " & W011A4mCiH5("")
-            ElseIf cXU1keaIBSg.Contains("Ms1") Then
-                SendReslt.Text = "MLS:" & dFC1kRxFfVc & " Cost: " & W011A4mCiH5("")
-            ElseIf cXU1keaIBSg.Contains("Alk") Then
-                SendReslt.Text = "TEL:" & dFC1kRxFfVc & " Cost: " & W011A4mCiH5("")
-            ElseIf cXU1keaIBSg.Contains("MasafLk") Then
-                SendReslt.Text = "Msf:" & dFC1kRxFfVc & " Cost: " & W011A4mCiH5("")
+            If SendListSql.Contains("Sms1") Then
+                SendReslt.Text = "SMS:" & ProcessedCount & " Cost: " & MessageCount("")
+            ElseIf SendListSql.Contains("Ms1") Then
+                SendReslt.Text = "MLS:" & ProcessedCount & " Cost: " & MessageCount("")
+            ElseIf SendListSql.Contains("Alk") Then
+                SendReslt.Text = "TEL:" & ProcessedCount & " Cost: " & MessageCount("")
+            ElseIf SendListSql.Contains("MasafLk") Then
+                SendReslt.Text = "Msf:" & ProcessedCount & " Cost: " & MessageCount("")
             End If
             SendSucesTx.Text = ix01kGCGL8f : SendErrTx.Text = Qjg1kQDD5FI : TxtMsg.Text = PMU1kLN8rwO
             ' After the run ends, the success count shown is reread from the table instead of
             ' taken from the in-memory counter, and the timer stops.
             If JJL1kq7DF1w Then
-                If cXU1keaIBSg.Contains("Sms1") Then
-                    SendSucesTx.Text = W011A4mCiH5("Sms1") : SendReslt.Text = "SMS:" & SendSucesTx.Text & " Cost: " & W011A4mCiH5("")
-                ElseIf cXU1keaIBSg.Contains("Ms1") Then
-                    SendSucesTx.Text = W011A4mCiH5("Ms1") : SendReslt.Text = "MLS:" & SendSucesTx.Text & " Cost: " & W011A4mCiH5("")
-                ElseIf cXU1keaIBSg.Contains("Alk") Then
-                    SendSucesTx.Text = W011A4mCiH5("Alk") : SendReslt.Text = "TEL:" & SendSucesTx.Text & " Cost: " & W011A4mCiH5("")
-                ElseIf cXU1keaIBSg.Contains("MasafLk") Then
-                    SendSucesTx.Text = W011A4mCiH5("MasafLk") : SendReslt.Text = "Msf:" & SendSucesTx.Text & " Cost: " & W011A4mCiH5("")
+                If SendListSql.Contains("Sms1") Then
+                    SendSucesTx.Text = MessageCount("Sms1") : SendReslt.Text = "SMS:" & SendSucesTx.Text & " Cost: " & MessageCount("")
+                ElseIf SendListSql.Contains("Ms1") Then
+                    SendSucesTx.Text = MessageCount("Ms1") : SendReslt.Text = "MLS:" & SendSucesTx.Text & " Cost: " & MessageCount("")
+                ElseIf SendListSql.Contains("Alk") Then
+                    SendSucesTx.Text = MessageCount("Alk") : SendReslt.Text = "TEL:" & SendSucesTx.Text & " Cost: " & MessageCount("")
+                ElseIf SendListSql.Contains("MasafLk") Then
+                    SendSucesTx.Text = MessageCount("MasafLk") : SendReslt.Text = "Msf:" & SendSucesTx.Text & " Cost: " & MessageCount("")
                 End If
                 ' Replaces the progress text only when an exception message was recorded.
                 If nJx1kOQLlMY.Length > 2 Then TxtMsg.Text = nJx1kOQLlMY
@@ -133,14 +133,14 @@ Partial Public Class MainAqar
     End Sub
     Private Sub SendErrTx_LinkClicked(ByVal e As Object, ByVal n As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles SendErrTx.LinkClicked
         Try
-            If cXU1keaIBSg.Contains("Sms1") Then
-                FormTitle = "ببيانات غير صحيحة  " : FormQuery = a7a1AauISIF("") : ShowControl(New DofatTahsel)
-            ElseIf cXU1keaIBSg.Contains("Ms1") Then
-                FormTitle = "ببيانات غير صحيحة  " : FormQuery = a7a1AauISIF("") : ShowControl(New DofatTahsel)
-            ElseIf cXU1keaIBSg.Contains("Alk") Then
-                FormTitle = "TEL:ا" : FormQuery = a7a1AauISIF("") : ShowControl(New Mstagreen)
-            ElseIf cXU1keaIBSg.Contains("MasafLk") Then
-                FormTitle = "TEL:ا" : FormQuery = a7a1AauISIF("") : ShowControl(New Mstagreen)
+            If SendListSql.Contains("Sms1") Then
+                FormTitle = "ببيانات غير صحيحة  " : FormQuery = MessageListSql("") : ShowControl(New DofatTahsel)
+            ElseIf SendListSql.Contains("Ms1") Then
+                FormTitle = "ببيانات غير صحيحة  " : FormQuery = MessageListSql("") : ShowControl(New DofatTahsel)
+            ElseIf SendListSql.Contains("Alk") Then
+                FormTitle = "TEL:ا" : FormQuery = MessageListSql("") : ShowControl(New Mstagreen)
+            ElseIf SendListSql.Contains("MasafLk") Then
+                FormTitle = "TEL:ا" : FormQuery = MessageListSql("") : ShowControl(New Mstagreen)
             End If
         Catch ex As Exception : Beep()
         End Try
@@ -151,17 +151,17 @@ Partial Public Class MainAqar
     ''' </summary>
     Private Sub SendSucesTx_LinkClicked(ByVal e As Object, ByVal n As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles SendSucesTx.LinkClicked
         Try
-            If cXU1keaIBSg.Contains("Sms1") Then
-                FormTitle = "تم ارسال رسالة الجوال" : FormQuery = a7a1AauISIF("Sms1") : ShowControl(New DofatTahsel)
+            If SendListSql.Contains("Sms1") Then
+                FormTitle = "تم ارسال رسالة الجوال" : FormQuery = MessageListSql("Sms1") : ShowControl(New DofatTahsel)
             End If
-            If cXU1keaIBSg.Contains("Ms1") Then
-                FormTitle = "تم ارسال رسالة الايميل" : FormQuery = a7a1AauISIF("Ms1") : ShowControl(New DofatTahsel)
+            If SendListSql.Contains("Ms1") Then
+                FormTitle = "تم ارسال رسالة الايميل" : FormQuery = MessageListSql("Ms1") : ShowControl(New DofatTahsel)
             End If
-            If cXU1keaIBSg.Contains("Alk") Then
-                FormTitle = "تم اتصال الجوال" : FormQuery = a7a1AauISIF("Alk") : ShowControl(New Mstagreen)
+            If SendListSql.Contains("Alk") Then
+                FormTitle = "تم اتصال الجوال" : FormQuery = MessageListSql("Alk") : ShowControl(New Mstagreen)
             End If
-            If cXU1keaIBSg.Contains("MasafLk") Then
-                FormTitle = "تم اتصال المطوري" : FormQuery = a7a1AauISIF("MasafLk") : ShowControl(New Mstagreen)
+            If SendListSql.Contains("MasafLk") Then
+                FormTitle = "تم اتصال المطوري" : FormQuery = MessageListSql("MasafLk") : ShowControl(New Mstagreen)
             End If
         Catch ex As Exception : Beep()
         End Try
@@ -175,7 +175,7 @@ Partial Public Class MainAqar
             ' Shifted by DofatDays days, so the month in the title can differ from the current
             ' one.
             Dim str_dat As Date = Now : str_dat = str_dat.AddDays(DofatDays)
-            FormTitle = My_mes & str_dat.ToString(DateFmt) : FormQuery = a7a1AauISIF("") : ShowControl(New DofatTahsel)
+            FormTitle = My_mes & str_dat.ToString(DateFmt) : FormQuery = MessageListSql("") : ShowControl(New DofatTahsel)
         Catch ex As Exception : Beep()
         End Try
     End Sub

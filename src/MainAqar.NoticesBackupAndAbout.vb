@@ -94,7 +94,7 @@ Partial Public Class MainAqar
             Dim Strtg As String = "https://vendor.example/pAqar.aspx?G="
             ' The G parameter is today shifted by BeforDId days in FrmtDt format.
             FormTitle = Strtg & Now.AddDays(AkodDays).ToString(DateFmt)
-            FormQuery = a7a1AauISIF("")
+            FormQuery = MessageListSql("")
             ShowControl(New Mstagreen())
         Catch ex As Exception
             Beep()

@@ -46,103 +46,103 @@ Partial Public Class MainAqar
 
     End Sub
     Private Sub HotTrack__Click(sender As Object, e As EventArgs) Handles HotTrack_.Click
-        Pba1NKuXmF0(HotTrack_)
+        CheckColorItem(HotTrack_)
         SetThemeColors("HotTrack", "DeepSkyBlue", "FloralWhite")
     End Sub
 
     Private Sub DimGray__Click(sender As Object, e As EventArgs) Handles DimGray_.Click
-        Pba1NKuXmF0(DimGray_)
+        CheckColorItem(DimGray_)
         SetThemeColors("DimGray", "DarkSlateGray", "FloralWhite")
     End Sub
 
     Private Sub Brown__Click(sender As Object, e As EventArgs) Handles Brown_.Click
-        Pba1NKuXmF0(Brown_)
+        CheckColorItem(Brown_)
         SetThemeColors("SaddleBrown", "Sienna", "FloralWhite")
     End Sub
 
     Private Sub Black__Click(sender As Object, e As EventArgs) Handles Black_.Click
-        Pba1NKuXmF0(Black_)
+        CheckColorItem(Black_)
         SetThemeColors("Black", "DarkSlateGray", "FloralWhite")
     End Sub
 
     Private Sub DarkOrange__Click(sender As Object, e As EventArgs) Handles DarkOrange_.Click
-        Pba1NKuXmF0(DarkOrange_)
+        CheckColorItem(DarkOrange_)
         SetThemeColors("DarkOrange", "OrangeRed", "FloralWhite")
     End Sub
 
     Private Sub Olive__Click(sender As Object, e As EventArgs) Handles Olive_.Click
-        Pba1NKuXmF0(Olive_)
+        CheckColorItem(Olive_)
         SetThemeColors("Olive", "DarkOliveGreen", "FloralWhite")
     End Sub
 
     Private Sub DarkSeaGreen__Click(sender As Object, e As EventArgs) Handles DarkSeaGreen_.Click
-        Pba1NKuXmF0(DarkSeaGreen_)
+        CheckColorItem(DarkSeaGreen_)
         SetThemeColors("DarkSeaGreen", "DarkOliveGreen", "FloralWhite")
     End Sub
 
     Private Sub DarkOrchid__Click(sender As Object, e As EventArgs) Handles DarkOrchid_.Click
-        Pba1NKuXmF0(DarkOrchid_)
+        CheckColorItem(DarkOrchid_)
         SetThemeColors("DarkOrchid", "DarkViolet", "FloralWhite")
     End Sub
 
     Private Sub Silver__Click(sender As Object, e As EventArgs) Handles Silver_.Click
-        Pba1NKuXmF0(Silver_)
+        CheckColorItem(Silver_)
         SetThemeColors("Silver", "DarkGray", "Black")
 
     End Sub
 
     Private Sub Wheat__Click(sender As Object, e As EventArgs) Handles Wheat_.Click
-        Pba1NKuXmF0(Wheat_)
+        CheckColorItem(Wheat_)
         SetThemeColors("Wheat", "DarkGray", "Black")
     End Sub
 
     Private Sub Thistle__Click(sender As Object, e As EventArgs) Handles Thistle_.Click
-        Pba1NKuXmF0(Thistle_)
+        CheckColorItem(Thistle_)
         SetThemeColors("DarkViolet", "DarkGray", "Black")
     End Sub
 
     Private Sub Tan__Click(sender As Object, e As EventArgs) Handles Tan_.Click
-        Pba1NKuXmF0(Tan_)
+        CheckColorItem(Tan_)
         SetThemeColors("SandyBrown", "DarkGray", "Black")
     End Sub
 
     Private Sub SkyBlue__Click(sender As Object, e As EventArgs) Handles SkyBlue_.Click
-        Pba1NKuXmF0(SkyBlue_)
+        CheckColorItem(SkyBlue_)
         SetThemeColors("DeepSkyBlue", "DarkGray", "Black")
     End Sub
 
     Private Sub Crimson__Click(sender As Object, e As EventArgs) Handles Crimson_.Click
-        Pba1NKuXmF0(Crimson_)
+        CheckColorItem(Crimson_)
         SetThemeColors("DarkRed", "FireBrick", "FloralWhite")
     End Sub
 
     Private Sub ActiveCaption__Click(sender As Object, e As EventArgs) Handles ActiveCaption_.Click
-        Pba1NKuXmF0(ActiveCaption_)
+        CheckColorItem(ActiveCaption_)
         SetThemeColors("CadetBlue", "DarkTurquoise", "Black")
     End Sub
 
     Private Sub DodgerBlue__Click(sender As Object, e As EventArgs) Handles DodgerBlue_.Click
-        Pba1NKuXmF0(DodgerBlue_)
+        CheckColorItem(DodgerBlue_)
         SetThemeColors("MediumSlateBlue", "MediumBlue", "Black")
     End Sub
 
     Private Sub Purple__Click(sender As Object, e As EventArgs) Handles Purple_.Click
-        Pba1NKuXmF0(Purple_)
+        CheckColorItem(Purple_)
         SetThemeColors("Purple", "DarkViolet", "FloralWhite")
     End Sub
 
     Private Sub Khaki__Click(sender As Object, e As EventArgs) Handles Khaki_.Click
-        Pba1NKuXmF0(Khaki_)
+        CheckColorItem(Khaki_)
         SetThemeColors("Khaki", "DarkGray", "Black")
     End Sub
 
     Private Sub DeepPink__Click(sender As Object, e As EventArgs) Handles DeepPink_.Click
-        Pba1NKuXmF0(DeepPink_)
+        CheckColorItem(DeepPink_)
         SetThemeColors("DeepPink", "FireBrick", "Black")
     End Sub
 
     Private Sub DarkSlateGray__Click(sender As Object, e As EventArgs) Handles DarkSlateGray_.Click
-        Pba1NKuXmF0(DarkSlateGray_)
+        CheckColorItem(DarkSlateGray_)
         SetThemeColors("MediumSeaGreen", "ForestGreen", "FloralWhite")
     End Sub
 

@@ -92,7 +92,7 @@ Partial Public Class Mard
             Dim MesahL As Double = ToDbl(MesahTx.Text)
             Dim MrakzID As Integer = ToInt(MrakezIDTx.Text, 0)
 
-            oh8IZJfAqUu = ""
+            OldTitle = ""
             AqarBindingSource.AddNew()
             Me.AqarStatCB.Text = Txt183522
             ' An empty value marks an insert. BEdt keeps the unit number as it was before editing.
@@ -140,7 +140,7 @@ Partial Public Class Mard
     End Sub
     Private Sub BEdt_Click(ByVal e As Object, ByVal n As EventArgs) Handles BEdt.Click
         Try
-            oh8IZJfAqUu = AmarNamTx.Text & Txt249258 & NshatMardCB.Text & Txt130172 & Me.AqarNoTx.Text
+            OldTitle = AmarNamTx.Text & Txt249258 & NshatMardCB.Text & Txt130172 & Me.AqarNoTx.Text
             SQL1168 = AqarNoTx.Text
             ActButtons(False, True)
             Me.Add_New.Text = Txt134414

@@ -1,11 +1,11 @@
 Partial Public Class Mard
     Inherits System.Windows.Forms.Form
 
-    Private ReadOnly WaeIZ3YO1lB As New ClssQyery
+    Private ReadOnly EgazatQry As New ClssQyery
     Private oAwIZWWrwXm As String
-    Private OAPIZBxU9HS As String
-    Private nNuIZ2ckD1y As String
-    Private oh8IZJfAqUu As String
+    Private DmlSql As String
+    Private DmlResult As String
+    Private OldTitle As String
 
     Private Function SqlStr(ByVal s As String) As String
         Return Replace(s, "'", "''")
@@ -13,7 +13,7 @@ Partial Public Class Mard
 
     Private Sub BSav_Click(ByVal e As System.Object, ByVal n As System.EventArgs) Handles BSav.Click
         Try
-            nNuIZ2ckD1y = LangAuto("yes_msg")
+            DmlResult = LangAuto("yes_msg")
 
             If ToInt(MrakezIDTx.Text, 0) = 0 Then
                 ShowMessage(LangAuto("message_MrakezID_Is_0_Cls"), False, False, My.Resources.MsgInfo, Color.Blue)
@@ -29,19 +29,19 @@ Partial Public Class Mard
             End If
 
             If AqarNoTx.Text <> SQL1168 Then
-                If Not WaeIZ3YO1lB.IntFn("select EgarID from EG_Egazat " + "where MrakezID=" + CStr(ToInt(MrakezIDTx.Text, 0)) + "  and  EgarNo='" + SqlStr(AqarNoTx.Text) + "' AND Year=" + CStr(WorkYear), False) < 1 Then
+                If Not EgazatQry.IntFn("select EgarID from EG_Egazat " + "where MrakezID=" + CStr(ToInt(MrakezIDTx.Text, 0)) + "  and  EgarNo='" + SqlStr(AqarNoTx.Text) + "' AND Year=" + CStr(WorkYear), False) < 1 Then
                     ShowMessage(LangAuto("There is a similar case"), False, False, My.Resources.MsgInfo, Color.Blue)
                     Return
                 End If
             End If
 
             If ToInt(AqarIDTx.Text, 0) < 1 Then
-                nNuIZ2ckD1y = WaeIZ3YO1lB.RunDml("insert into EG_Egazat(MrakezID,Year,EgarNo) Values(" + CStr(ToInt(MrakezIDTx.Text, 0)) + "," + CStr(ToInt(CStr(WorkYear), 0)) + ",'" + SqlStr(AqarNoTx.Text) + "')", False)
-                If nNuIZ2ckD1y <> LangAuto("yes_msg") Then Return
-                AqarIDTx.Text = CStr(WaeIZ3YO1lB.IntFn("select EgarID from EG_Egazat " + "where MrakezID=" + CStr(ToInt(MrakezIDTx.Text, 0)) + " AND Year=" + CStr(WorkYear) + "  and  EgarNo='" + SqlStr(AqarNoTx.Text) + "'", False))
+                DmlResult = EgazatQry.RunDml("insert into EG_Egazat(MrakezID,Year,EgarNo) Values(" + CStr(ToInt(MrakezIDTx.Text, 0)) + "," + CStr(ToInt(CStr(WorkYear), 0)) + ",'" + SqlStr(AqarNoTx.Text) + "')", False)
+                If DmlResult <> LangAuto("yes_msg") Then Return
+                AqarIDTx.Text = CStr(EgazatQry.IntFn("select EgarID from EG_Egazat " + "where MrakezID=" + CStr(ToInt(MrakezIDTx.Text, 0)) + " AND Year=" + CStr(WorkYear) + "  and  EgarNo='" + SqlStr(AqarNoTx.Text) + "'", False))
             End If
 
-            OAPIZBxU9HS = "Update EG_Egazat  set " _
+            DmlSql = "Update EG_Egazat  set " _
             + " MrakezID=" + CStr(ToInt(MrakezIDTx.Text, 0)) _
             + " ,Year=" + CStr(ToInt(CStr(WorkYear), 0)) _
             + " ,UserID=" + CStr(ToInt(CStr(DataModule.LoginUserNo), 0)) _
@@ -62,26 +62,26 @@ Partial Public Class Mard
     + "'  where EgarID=" & CStr(CLng(AqarIDTx.Text))
 
 
-            If oh8IZJfAqUu <> AmarNamTx.Text + LangAuto("CaptionTitM1") + NshatMardCB.Text + LangAuto("CaptionTitM2") + AqarNoTx.Text And oh8IZJfAqUu.Length > 2 Then
-                OAPIZBxU9HS += LangAuto("CaptionTitM3") + SqlStr(AmarNamTx.Text) + LangAuto("CaptionTitM1") + SqlStr(NshatMardCB.Text) + LangAuto("CaptionTitM2") + SqlStr(AqarNoTx.Text) + LangAuto("CaptionTitM4") + SqlStr(oh8IZJfAqUu) _
+            If OldTitle <> AmarNamTx.Text + LangAuto("CaptionTitM1") + NshatMardCB.Text + LangAuto("CaptionTitM2") + AqarNoTx.Text And OldTitle.Length > 2 Then
+                DmlSql += LangAuto("CaptionTitM3") + SqlStr(AmarNamTx.Text) + LangAuto("CaptionTitM1") + SqlStr(NshatMardCB.Text) + LangAuto("CaptionTitM2") + SqlStr(AqarNoTx.Text) + LangAuto("CaptionTitM4") + SqlStr(OldTitle) _
             + LangAuto("CaptionTitM5") + _
-            LangAuto("CaptionTitM3") + SqlStr(AmarNamTx.Text) + LangAuto("CaptionTitM1") + SqlStr(NshatMardCB.Text) + LangAuto("CaptionTitM2") + SqlStr(AqarNoTx.Text) + LangAuto("CaptionTitM4") + SqlStr(oh8IZJfAqUu) + _
+            LangAuto("CaptionTitM3") + SqlStr(AmarNamTx.Text) + LangAuto("CaptionTitM1") + SqlStr(NshatMardCB.Text) + LangAuto("CaptionTitM2") + SqlStr(AqarNoTx.Text) + LangAuto("CaptionTitM4") + SqlStr(OldTitle) + _
             LangAuto("CaptionTitM6") + _
-            LangAuto("CaptionTitM3") + SqlStr(AmarNamTx.Text) + LangAuto("CaptionTitM1") + SqlStr(NshatMardCB.Text) + LangAuto("CaptionTitM2") + SqlStr(AqarNoTx.Text) + LangAuto("CaptionTitM4") + SqlStr(oh8IZJfAqUu) + _
+            LangAuto("CaptionTitM3") + SqlStr(AmarNamTx.Text) + LangAuto("CaptionTitM1") + SqlStr(NshatMardCB.Text) + LangAuto("CaptionTitM2") + SqlStr(AqarNoTx.Text) + LangAuto("CaptionTitM4") + SqlStr(OldTitle) + _
             LangAuto("CaptionTitM7") + _
-            LangAuto("CaptionTitM3") + SqlStr(AmarNamTx.Text) + LangAuto("CaptionTitM1") + SqlStr(NshatMardCB.Text) + LangAuto("CaptionTitM2") + SqlStr(AqarNoTx.Text) + LangAuto("CaptionTitM4") + SqlStr(oh8IZJfAqUu) + _
+            LangAuto("CaptionTitM3") + SqlStr(AmarNamTx.Text) + LangAuto("CaptionTitM1") + SqlStr(NshatMardCB.Text) + LangAuto("CaptionTitM2") + SqlStr(AqarNoTx.Text) + LangAuto("CaptionTitM4") + SqlStr(OldTitle) + _
             LangAuto("CaptionTitM8") + _
-            LangAuto("CaptionTitM3") + SqlStr(AmarNamTx.Text) + LangAuto("CaptionTitM1") + SqlStr(NshatMardCB.Text) + LangAuto("CaptionTitM2") + SqlStr(AqarNoTx.Text) + LangAuto("CaptionTitM4") + SqlStr(oh8IZJfAqUu) + _
+            LangAuto("CaptionTitM3") + SqlStr(AmarNamTx.Text) + LangAuto("CaptionTitM1") + SqlStr(NshatMardCB.Text) + LangAuto("CaptionTitM2") + SqlStr(AqarNoTx.Text) + LangAuto("CaptionTitM4") + SqlStr(OldTitle) + _
             LangAuto("CaptionTitM9")
 
             End If
-            nNuIZ2ckD1y = WaeIZ3YO1lB.RunDml(OAPIZBxU9HS, False)
+            DmlResult = EgazatQry.RunDml(DmlSql, False)
 
-            If nNuIZ2ckD1y = LangAuto("yes_msg") Then
+            If DmlResult = LangAuto("yes_msg") Then
                 ActButtons(True, False)
                 AqarBindingSource.EndEdit()
             Else
-                MsgBox(nNuIZ2ckD1y, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
+                MsgBox(DmlResult, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
@@ -127,33 +127,33 @@ Partial Public Class Mard
     End Sub
     Private Sub BDelt_Click(ByVal e As System.Object, ByVal n As System.EventArgs) Handles BDelt.Click
         Try
-            nNuIZ2ckD1y = LangAuto("yes_msg")
+            DmlResult = LangAuto("yes_msg")
             ShowMessage(LangAuto("Mlkeits") + AmarNamTx.Text + LangAuto("CaptionTitM1") + NshatMardCB.Text + LangAuto("CaptionTitM2") + AqarNoTx.Text, False, True, My.Resources.MsgError, Color.Red)
             If DialogMsg.DialogResult = DialogResult.OK Then
-                OAPIZBxU9HS = "Update EG_Egazat  set Takeefe=0" _
+                DmlSql = "Update EG_Egazat  set Takeefe=0" _
                 + " ,Ghimah='0'"
 
 
-                OAPIZBxU9HS += " where EgarID=" + CStr(CLng(AqarIDTx.Text)) + ""
-                OAPIZBxU9HS += " Insert into EG_EgStatus(EgarID,EgtyaziID,kYear" _
+                DmlSql += " where EgarID=" + CStr(CLng(AqarIDTx.Text)) + ""
+                DmlSql += " Insert into EG_EgStatus(EgarID,EgtyaziID,kYear" _
       + " ,sTime,HessaEdafy,Raseed,UpDays,Notes,InputDate) " _
       + "  Values (" + CStr(CLng(AqarIDTx.Text)) + "," + CStr(WorkYear) + "," + CStr(DataModule.LoginUserNo) + "," + CStr(CLng(ToInt(AqarIDTx.Text, 0))) + ",'" + CStr(Now) + "','" + SqlStr(Text) + "','" + SqlStr(AmarNamTx.Text) + LangAuto("CaptionTitM10") + SqlStr(NshatMardCB.Text) + LangAuto("afea_mardD") _
         + "','" + SqlStr(AqarNoTx.Text) + LangAuto("CaptionTitM11") + SqlStr(EgarPricTx.Text) + LangAuto("lm_ard_text") _
     + "')"
 
 
-                nNuIZ2ckD1y = WaeIZ3YO1lB.RunDml(OAPIZBxU9HS, False)
+                DmlResult = EgazatQry.RunDml(DmlSql, False)
             Else
                 Return
             End If
 
-            If nNuIZ2ckD1y = LangAuto("yes_msg") Then
+            If DmlResult = LangAuto("yes_msg") Then
                 AqarBindingSource.RemoveCurrent()
                 If AqarBindingSource.Count = 0 Then
                     BNew.PerformClick()
                 End If
             Else
-                MsgBox(nNuIZ2ckD1y, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
+                MsgBox(DmlResult, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
             End If
 
         Catch ex As Exception

@@ -3,14 +3,14 @@ Partial Public Class Mostodat
 
     Private ReadOnly WftI9KDZD1B As New ClssQyery
     Private p1nI9LjwMrh As String
-    Private DW8I9OXrkbs As String
-    Private zGvI9R1vOpB As String
-    Private M1vI9Grkli8 As String
+    Private DmlSql As String
+    Private DmlResult As String
+    Private OldAqarName As String
 
     Private Sub BEdt_Click(sender As Object, e As EventArgs) Handles BEdt.Click
         Try
             p1nI9LjwMrh = AqarNoTx.Text
-            M1vI9Grkli8 = AqarNamATx.Text
+            OldAqarName = AqarNamATx.Text
             EnableTools(False, True)
             Add_New.Text = My.Resources.menadoob_1
             AqdEgar.Enabled = False
@@ -70,7 +70,7 @@ Partial Public Class Mostodat
 
     Private Sub BSav_Click(sender As Object, e As EventArgs) Handles BSav.Click
         Try
-            zGvI9R1vOpB = My.Resources.okeey
+            DmlResult = My.Resources.okeey
             If DatDP.Checked Then DatTx.Text = DatDP.Value.ToString(DateFmt) Else DatTx.Text = ""
             If Trim(AqarNoTx.Text).Length < 1 Then ShowMessage(My.Resources.MndobBlank, False, False, My.Resources.MsgInfo, Color.Blue) : AqarNoTx.Focus() : Exit Sub
             If ToInt(MalkIDTx.Text) = 0 Then ShowMessage(My.Resources.adkhalAlmalek, False, False, My.Resources.MsgInfo, Color.Blue) : MalkBros.PerformClick() : Exit Sub
@@ -78,22 +78,22 @@ Partial Public Class Mostodat
 
             If AqarNoTx.Text <> p1nI9LjwMrh Then If WftI9KDZD1B.IntFn(My.Resources.menAqardy & AqarNoTx.Text & My.Resources.LBranch & BranchId, False) >= 1 Then ShowMessage(My.Resources.ExistMndobNo, False, False, My.Resources.MsgInfo, Color.Blue) : Exit Sub
             If ToInt(AqarIDTx.Text) < 1 Then
-                zGvI9R1vOpB = WftI9KDZD1B.RunDml(My.Resources.delMostadTrans & ToInt(BranchId) & My.Resources.LMalkID & ToInt(MalkIDTx.Text) & My.Resources.LAqarNO & AqarNoTx.Text & My.Resources.LAqardName, False)
-                If zGvI9R1vOpB <> My.Resources.okeey Then Exit Sub
+                DmlResult = WftI9KDZD1B.RunDml(My.Resources.delMostadTrans & ToInt(BranchId) & My.Resources.LMalkID & ToInt(MalkIDTx.Text) & My.Resources.LAqarNO & AqarNoTx.Text & My.Resources.LAqardName, False)
+                If DmlResult <> My.Resources.okeey Then Exit Sub
                 AqarIDTx.Text = WftI9KDZD1B.IntFn(My.Resources.AddMandob & BranchId & My.Resources.AddMandobNo & AqarNoTx.Text & My.Resources.AddMandobEnd, False)
             End If
-            DW8I9OXrkbs = My.Resources.EdtMostadat & ToInt(MalkIDTx.Text) & My.Resources.lg2 & ToInt(BranchId) & My.Resources.lg3 & ToInt(DataModule.LoginUserNo) & My.Resources.SetAqarNo & AqarNoTx.Text _
+            DmlSql = My.Resources.EdtMostadat & ToInt(MalkIDTx.Text) & My.Resources.lg2 & ToInt(BranchId) & My.Resources.lg3 & ToInt(DataModule.LoginUserNo) & My.Resources.SetAqarNo & AqarNoTx.Text _
                      & My.Resources.SetAqarName & AqarNamATx.Text & My.Resources.setDT & SakNoTx.Text & My.Resources.Sakdate & FormatDate(DatTx.Text, DateFmt) _
                      & My.Resources.comma & DatTx.Text & My.Resources.AqarStat & AqarStatCB.Text & My.Resources.Waghh & WaghhCB.Text & My.Resources.SomPric & ToDbl(SomPricTx.Text) & My.Resources.EgarPrice & ToDbl(EgarPricTx.Text) & My.Resources.VatTax & ToDbl(VatTaxTx.Text) & My.Resources.ShmlTol & ToDbl(ShmalTolTx.Text) & My.Resources.GnoobTol & ToDbl(GnobTolTx.Text) & My.Resources.ShraqTol & ToDbl(ShrqTolTx.Text) & My.Resources.GrbTol & ToDbl(GrbTolTx.Text) & My.Resources.masahh & ToDbl(MesahTx.Text)
-            DW8I9OXrkbs = DW8I9OXrkbs & My.Resources.notes & NotsTx.Text & My.Resources.adress & AdresATx.Text & My.Resources.ResC & ToInt(CountryCb.SelectedValue) & My.Resources.Ahyia & ToInt(CityCb.SelectedValue) _
+            DmlSql = DmlSql & My.Resources.notes & NotsTx.Text & My.Resources.adress & AdresATx.Text & My.Resources.ResC & ToInt(CountryCb.SelectedValue) & My.Resources.Ahyia & ToInt(CityCb.SelectedValue) _
                              & My.Resources.gnsAgara & AqarAgeTx.Text & My.Resources.mqs_no & LoctionTx.Text & My.Resources.tashotyb & TashtebTypCB.Text & My.Resources.TakeefKahrba & BoolToInt(TakeefCB.Checked) _
                              & My.Resources.ramAdad & ToInt(RomAddTx.Text) & My.Resources.ramHmm & ToInt(HamamatAddTx.Text) _
                              & My.Resources.garagetyp & AqarGhrdTX.Text & My.Resources.AqarID & AqarIDTx.Text
 
-            If M1vI9Grkli8 <> AqarNamATx.Text And M1vI9Grkli8.Length > 2 Then DW8I9OXrkbs = DW8I9OXrkbs & My.Resources.childorderTransUpdate & AqarNamATx.Text & My.Resources.FromChildordTransColumnToUpdate & M1vI9Grkli8 & My.Resources.childordTrans2 & AqarNamATx.Text & My.Resources.FromChildordTransColumnToUpdate & M1vI9Grkli8 & My.Resources.childordTrans3 & AqarNamATx.Text & My.Resources.FromChildordTransColumnToUpdate & M1vI9Grkli8 & My.Resources.childordTrans4 & AqarNamATx.Text & My.Resources.FromChildordTransColumnToUpdate & M1vI9Grkli8 & My.Resources.childordTransupdate2 & AqarNamATx.Text & My.Resources.FromChildordTransColumnToUpdate & M1vI9Grkli8 & My.Resources.childordTransupdate3
+            If OldAqarName <> AqarNamATx.Text And OldAqarName.Length > 2 Then DmlSql = DmlSql & My.Resources.childorderTransUpdate & AqarNamATx.Text & My.Resources.FromChildordTransColumnToUpdate & OldAqarName & My.Resources.childordTrans2 & AqarNamATx.Text & My.Resources.FromChildordTransColumnToUpdate & OldAqarName & My.Resources.childordTrans3 & AqarNamATx.Text & My.Resources.FromChildordTransColumnToUpdate & OldAqarName & My.Resources.childordTrans4 & AqarNamATx.Text & My.Resources.FromChildordTransColumnToUpdate & OldAqarName & My.Resources.childordTransupdate2 & AqarNamATx.Text & My.Resources.FromChildordTransColumnToUpdate & OldAqarName & My.Resources.childordTransupdate3
 
-            zGvI9R1vOpB = WftI9KDZD1B.RunDml(DW8I9OXrkbs, False)
-            If zGvI9R1vOpB = My.Resources.okeey Then EnableTools(True, False) : MftyhBindingSource.EndEdit() Else MsgBox(zGvI9R1vOpB, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
+            DmlResult = WftI9KDZD1B.RunDml(DmlSql, False)
+            If DmlResult = My.Resources.okeey Then EnableTools(True, False) : MftyhBindingSource.EndEdit() Else MsgBox(DmlResult, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         End Try

@@ -164,7 +164,7 @@ Partial Class Mostodat
             AqarStatCB.Text = Oqod
             DatDP.Checked = False
             p1nI9LjwMrh = ""
-            M1vI9Grkli8 = ""
+            OldAqarName = ""
             AqarNamATx.Focus()
             EnableTools(False, True)
             Add_New.Text = AddedNewTbs

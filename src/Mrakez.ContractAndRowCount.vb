@@ -7,7 +7,7 @@ Partial Public Class Mrakez
 
     ''' <summary>
     ''' Opens the contract dialog, then re-reads this unit's contract number through
-    ''' W3fINAhfywX.TxtFn so that MoagrahCB, AkdNoTx and KRhIbFqspoP reflect whatever the dialog
+    ''' AqarQry.TxtFn so that MoagrahCB, AkdNoTx and KRhIbFqspoP reflect whatever the dialog
     ''' saved or removed.
     ''' </summary>
     Private Sub AqdEgar_Click(sender As Object, e As EventArgs) Handles AqdEgar.Click
@@ -39,7 +39,7 @@ Partial Public Class Mrakez
             AkodFrm.Dispose()
 
             Dim RVar As String = ""
-            RVar = W3fINAhfywX.TxtFn(lJk1KNiAJ1f(186858) & WorkYear & lJk1KNiAJ1f(255894) & ToInt(AqarIDTx.Text, 0) & lJk1KNiAJ1f(187014), False)
+            RVar = AqarQry.TxtFn(lJk1KNiAJ1f(186858) & WorkYear & lJk1KNiAJ1f(255894) & ToInt(AqarIDTx.Text, 0) & lJk1KNiAJ1f(187014), False)
 
             ' A blank or whitespace-only result counts as no contract. AkdNoTx is then cleared and
             ' MoagrahCB unchecked.

@@ -9,7 +9,7 @@ Imports Microsoft.Reporting.WinForms
 Partial Public Class Mrakez
     Inherits System.Windows.Forms.Form
 
-    Private ReadOnly W3fINAhfywX As New ClssQyery
+    Private ReadOnly AqarQry As New ClssQyery
 
     Private pfjINFuvjGw As String
 
@@ -53,7 +53,7 @@ Partial Public Class Mrakez
 
 
             If AqarNoTx.Text <> pfjINFuvjGw Then
-                If W3fINAhfywX.IntFn(AppStrings.Lookup(253156) & SqlText(AqarNoTx.Text) & AppStrings.Lookup(169704) & BranchId, False) >= 1 Then
+                If AqarQry.IntFn(AppStrings.Lookup(253156) & SqlText(AqarNoTx.Text) & AppStrings.Lookup(169704) & BranchId, False) >= 1 Then
                     ShowMessage(AppStrings.Lookup(184250), False, False, My.Resources.MsgInfo, Color.Blue)
                     Return
                 End If
@@ -63,11 +63,11 @@ Partial Public Class Mrakez
             AqarID = AqarIDTx.Text
 
             If ToInt(AqarIDTx.Text, 0) < 1 Then
-                PurINk7XubB = W3fINAhfywX.RunDml(AppStrings.Lookup(253254) & ToInt(BranchId, 0) & AppStrings.Lookup(130114) & ToInt(MalkIDTx.Text, 0) & AppStrings.Lookup(130120) & SqlText(AqarNoTx.Text) & AppStrings.Lookup(130138), False)
+                PurINk7XubB = AqarQry.RunDml(AppStrings.Lookup(253254) & ToInt(BranchId, 0) & AppStrings.Lookup(130114) & ToInt(MalkIDTx.Text, 0) & AppStrings.Lookup(130120) & SqlText(AqarNoTx.Text) & AppStrings.Lookup(130138), False)
                 If PurINk7XubB <> AppStrings.Lookup(130146) Then
                     Return
                 End If
-                AqarIDTx.Text = W3fINAhfywX.IntFn(AppStrings.Lookup(253368) & BranchId & AppStrings.Lookup(184518) & SqlText(AqarNoTx.Text) & AppStrings.Lookup(133862), False)
+                AqarIDTx.Text = AqarQry.IntFn(AppStrings.Lookup(253368) & BranchId & AppStrings.Lookup(184518) & SqlText(AqarNoTx.Text) & AppStrings.Lookup(133862), False)
             End If
 
 
@@ -91,7 +91,7 @@ Partial Public Class Mrakez
                 End If
             End If
 
-            PurINk7XubB = W3fINAhfywX.RunDml(wtHINvsfUEy, False)
+            PurINk7XubB = AqarQry.RunDml(wtHINvsfUEy, False)
             If PurINk7XubB = AppStrings.Lookup(130146) Then
                 GobtnsEgr(True, False)
                 MrakezBindingSource.EndEdit()

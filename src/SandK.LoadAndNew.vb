@@ -1,9 +1,9 @@
 Partial Public Class SandK
     Inherits System.Windows.Forms.Form
 
-    Private ReadOnly pPX1g6I9pkk As New ClssQyery
+    Private ReadOnly Qry As New ClssQyery
     Private RYh1gq2rcXk As String
-    Private yhJ1geOByUM As Double
+    Private OldAmount As Double
     Private rwe1gRvPmZl As String
     Private qJP1gQyNMZZ As Double
     Private AXS1g5smVaN As Double
@@ -46,14 +46,14 @@ Partial Public Class SandK
                             ' Only records with EgarTyp 3 are filled in. Any other id, including
                             ' one that fails to parse and becomes 0, is counted in rP71gCH6Bbj and
                             ' reported as unpaid.
-                            If Not pPX1g6I9pkk.IntFn("Select count(BrosId) from dbo.TblBros
+                            If Not Qry.IntFn("Select count(BrosId) from dbo.TblBros
                             Where Id = " & ToInt(Replace(Rw, My.Forms.BrosMulti.TypBrosPub, ""), 0) & "
                             and EgarTyp = 3", False) < 1 Then
-                                pPX1g6I9pkk.RunQuery("Select * From dbo.TblBros
+                                Qry.RunQuery("Select * From dbo.TblBros
                                   Where Id = " & ToInt(Replace(Rw, My.Forms.BrosMulti.TypBrosPub, ""), 0) & "", False)
                                 ' Fill Bros Info
                                 Dim BrosRw As DataRow
-                                BrosRw = pPX1g6I9pkk.Tbl.Rows.Item(0)
+                                BrosRw = Qry.Tbl.Rows.Item(0)
 
                                 Dim Cn As String = ""
                                 Dim Cn2 As String = ""
@@ -101,7 +101,7 @@ Partial Public Class SandK
             EgarNoTaxTx.Text = FormatNumber(AXS1g5smVaN - qJP1gQyNMZZ, 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
             VatTaxTx.Text = FormatNumber(qJP1gQyNMZZ, 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
             MountTx.Text = FormatNumber(AXS1g5smVaN, 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
-            yhJ1geOByUM = MountTx.Text
+            OldAmount = MountTx.Text
             ' This message is shown only when at least one record was left out.
             If rP71gCH6Bbj > 0 Then ShowMessage("يوجد عدد " & rP71gCH6Bbj & " متبرع تم استبعادة من المتبرعين لعدم دفع كمبيالة الايجار ", False, False, My.Resources.MsgInfo, Color.Blue)
 
@@ -159,7 +159,7 @@ Partial Public Class SandK
     Private Sub BNew_Click(e As Object, n As EventArgs) Handles BNew.Click
         Try
             ' The maximum is read before AddNew, so the blank row being added cannot affect it.
-            Dim Rw As String = pPX1g6I9pkk.TxtFn("Select isNUll(Max(Id),0) as SandNo From dbo.TblKabd  Where CmpId= " & WorkYear &
+            Dim Rw As String = Qry.TxtFn("Select isNUll(Max(Id),0) as SandNo From dbo.TblKabd  Where CmpId= " & WorkYear &
                                      " and typ =4", False)
             BindingSource1.AddNew()
 
@@ -205,7 +205,7 @@ Partial Public Class SandK
             ' These values are held before the boxes become editable, so the number, amount and
             ' payment ids from before the edit stay available.
             RYh1gq2rcXk = SandNoTx.Text
-            yhJ1geOByUM = MountTx.Text
+            OldAmount = MountTx.Text
             rwe1gRvPmZl = DofatIDMultiTx.Text
             Fun_Enable(False, True)
 
