@@ -117,8 +117,8 @@ Public Class AlbumAll
                 Result = Query.RunDml("Insert Into Album (MalkID,ItemID,SernumTx,SubSernum,NamFile,PicFile,TypID,Piccount) Values (" & ToInt(MalkID, 0) & "," & ToInt(ItemID, 0) & "," & ToInt(SernumTBL, 0) & "," & ToInt(SubSernum, 0) & ",'" & NamFileTx.Text.Replace("'", "''") & "'," & SqlText(AlbumLink) & "," & SqlText(TypID) & "," & ToInt(PiccountTx.Text, 0) & ")", False)
                 If Result <> "Record(s) Updated" Then Exit Sub
             End If
-            ' When neither the picked file nor the stored path changes on edit, no copy is made. A new entry has an empty
-            ' SavePath, so its file is always copied, overwriting any file of the same name.
+            ' When neither the picked file nor the stored path changes on edit, no copy is made. A new entry
+            ' has an empty SavePath, so its file is always copied, overwriting any file of the same name.
             If SavePath <> PicFileTx.Text OrElse PicFileTx.Text <> AlbumLink Then IO.File.Copy(PicFileTx.Text, AlbumLink, True)
         Catch ex As Exception : Result = ex.Message
         End Try
