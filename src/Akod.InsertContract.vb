@@ -79,10 +79,10 @@ Partial Public Class Akod
                     Exit Sub
                 End If
             End If
-            CountT = ToDbl(MonteTx.Text) + a5AIHWoiyiQ
-            Taxt = ToDbl(VatTaxTx.Text) + jxvIHBnOKTG
+            CountT = ToDbl(MonteTx.Text) + PrevMonte
+            Taxt = ToDbl(VatTaxTx.Text) + PrevVat
             SelectQ = Res.GetString(318214) & ToInt(AqarIDTx.Text, 0) & Res.GetString(318270) & ToInt(MalkIDTx.Text, 0) & Res.GetString(318296) & ToInt(AmelIDTx.Text, 0) & Res.GetString(134510) & ToInt(WorkYear, 0) & Res.GetString(134540) & ToInt(DataModule.LoginUserNo, 0) & Res.GetString(318322) & ToDbl(CountT) & Res.GetString(184818) & ToDbl(Taxt) & Res.GetString(318352) & AkdTypCB.Text & Res.GetString(318380) & AkdNoTx.Text & Res.GetString(150494) & AqarNoTx.Text & Res.GetString(150524) & AqarNamATx.Text & Res.GetString(318408) & FormatDate(Start_egarTx.Text, Res.GetString(142192)) & Res.GetString(318442) & Start_egarTx.Text & Res.GetString(318480) & FormatDate(End_egarTx.Text, Res.GetString(142192)) & Res.GetString(318510) & End_egarTx.Text & Res.GetString(318544) & AqarIdMultiTx.Text & Res.GetString(318584) & ToInt(MultiTx.Text, 0) & Res.GetString(318612) & PirodTypCB.Text & Res.GetString(134628) & TypTx.Text & Res.GetString(318644) & ToInt(PirodRqmTx.Value, 0) & Res.GetString(318676) & NotsTx.Text & Res.GetString(150638) & FormatDate(DatTx.Text, Res.GetString(142192)) & Res.GetString(150660) & DatTx.Text & Res.GetString(318702) & PyWyTx.Text & Res.GetString(318728) & aqrTypTx.Text & Res.GetString(318758) & TaminTx.Text & Res.GetString(318786) & KhdmatTx.Text & Res.GetString(318816) & Rqm7Tx.Text & Res.GetString(318842) & DofatIDTx.Text
-            SelectQ = SelectQ & Res.GetString(186156) & WorkYear & Res.GetString(130114) & DataModule.LoginUserNo & Res.GetString(130114) & ToInt(DofatIDTx.Text, 0) & Res.GetString(130120) & Now & Res.GetString(130128) & Me.Text & Res.GetString(130128) & AkdNoTx.Text & Res.GetString(129074) & AmelIDTx.Text & Res.GetString(129074) & AqarNamATx.Text & Res.GetString(129074) & CStr(Taxt) & Res.GetString(129074) & Start_egarTx.Text & Res.GetString(129074) & End_egarTx.Text & Res.GetString(129074) & PirodRqmTx.Value & Res.GetString(129074) & zsJIHMnHekU & Res.GetString(129074) & NotsTx.Text & Res.GetString(130128) & Add_New.Text & Res.GetString(130138)
+            SelectQ = SelectQ & Res.GetString(186156) & WorkYear & Res.GetString(130114) & DataModule.LoginUserNo & Res.GetString(130114) & ToInt(DofatIDTx.Text, 0) & Res.GetString(130120) & Now & Res.GetString(130128) & Me.Text & Res.GetString(130128) & AkdNoTx.Text & Res.GetString(129074) & AmelIDTx.Text & Res.GetString(129074) & AqarNamATx.Text & Res.GetString(129074) & CStr(Taxt) & Res.GetString(129074) & Start_egarTx.Text & Res.GetString(129074) & End_egarTx.Text & Res.GetString(129074) & PirodRqmTx.Value & Res.GetString(129074) & PirodTypText & Res.GetString(129074) & NotsTx.Text & Res.GetString(130128) & Add_New.Text & Res.GetString(130138)
             If AqarIdMultiTx.Text.Length > 1 And AkdTypCB.SelectedIndex > 0 Then
                 For Each p As String In AqarIdMultiTx.Text.Split(",")
                     SelectQ = SelectQ & Res.GetString(317064) & TypTx.Text & Res.GetString(317086) & AkdNoTx.Text & Res.GetString(317116) & ToInt(Replace(p, TypTx.Text, ""), 0)
@@ -109,7 +109,7 @@ Partial Public Class Akod
                 End If
             End If
             If AkdTypCB.SelectedIndex = 0 Then
-                zsJIHMnHekU = PirodTypCB.Text
+                PirodTypText = PirodTypCB.Text
                 StartPart = DatePart(Res.GetString(139178), FirstDofatDP.Value)
                 EndPart = DatePart(Res.GetString(139178), End_egarDP.Value)
                 If StartPart > EndPart Then
@@ -117,12 +117,12 @@ Partial Public Class Akod
                 Else
                     DofatCount = DateDiff(e, FirstDofatDP.Value, End_egarDP.Value) \ n + 1
                 End If
-                eP3IHoMGX9S = MonteTx.Text / DofatCount
-                SZQIHp7Dq1F = Fix(eP3IHoMGX9S)
-                Mv3IHUfJuGf = VatTaxTx.Text / DofatCount
-                lJdIH3BGaIV = Fix(Mv3IHUfJuGf)
-                A0TIH9qf89F = e
-                NVgIHdDp1fI = n
+                DofaMonte = MonteTx.Text / DofatCount
+                DofaMonteFix = Fix(DofaMonte)
+                DofaVat = VatTaxTx.Text / DofatCount
+                DofaVatFix = Fix(DofaVat)
+                PirodInterval = e
+                PirodLength = n
                 Using wf As New WaitForm(AddressOf AddToPayCls)
                     wf.ShowDialog(Me)
                 End Using
@@ -135,7 +135,7 @@ Partial Public Class Akod
                     SetComponents(True, False)
                     AkodTableBindingSource.EndEdit()
                 Else
-                    MsgBox(FlcIHlbNtPv, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
+                    MsgBox(DmlResult, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
                 End If
             End If
         Catch ex As Exception

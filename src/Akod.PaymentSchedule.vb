@@ -2,20 +2,20 @@ Imports AtiHqc5ImvPlXPnd3X
 Partial Public Class Akod
     Inherits System.Windows.Forms.Form
 
-    Private QXsIHrW13Zn As String
-    Private FlcIHlbNtPv As String
+    Private DmlSql As String
+    Private DmlResult As String
     Private EditMode As String
     Private FirstDofatDP As System.Windows.Forms.DateTimePicker
-    Private A0TIH9qf89F As String
-    Private zsJIHMnHekU As String
-    Private NVgIHdDp1fI As Double
+    Private PirodInterval As String
+    Private PirodTypText As String
+    Private PirodLength As Double
     Private DofatCount As Double
-    Private eP3IHoMGX9S As Double
-    Private SZQIHp7Dq1F As Double
-    Private Mv3IHUfJuGf As Double
-    Private lJdIH3BGaIV As Double
-    Private a5AIHWoiyiQ As Double
-    Private jxvIHBnOKTG As Double
+    Private DofaMonte As Double
+    Private DofaMonteFix As Double
+    Private DofaVat As Double
+    Private DofaVatFix As Double
+    Private PrevMonte As Double
+    Private PrevVat As Double
 
     Private Sub SetComponents(ByVal IsReadOnly As Boolean, ByVal FuturEnabled As Boolean)
         Try
@@ -64,11 +64,11 @@ Partial Public Class Akod
                 Me.AmelNew.Enabled = False
             End If
             If Me.EditMode = Me.BReNew.Name And FuturEnabled = True Then
-                Me.a5AIHWoiyiQ = ToDbl(Me.MonteTx.Text)
-                Me.jxvIHBnOKTG = ToDbl(Me.VatTaxTx.Text)
+                Me.PrevMonte = ToDbl(Me.MonteTx.Text)
+                Me.PrevVat = ToDbl(Me.VatTaxTx.Text)
                 Me.EgarNoTaxL.Text = iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(316642) + Me.EgarNoTaxTx.Text
-                Me.VatTaxL.Text = iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(139948) & VatPercent & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(316666) & Me.jxvIHBnOKTG
-                Me.MonteL.Text = iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(316678) & Me.a5AIHWoiyiQ
+                Me.VatTaxL.Text = iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(139948) & VatPercent & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(316666) & Me.PrevVat
+                Me.MonteL.Text = iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(316678) & Me.PrevMonte
                 Me.EgarNoTaxTx.Text = 0
                 Me.VatTaxTx.Text = 0
                 Me.AqarBros.Enabled = False
@@ -76,8 +76,8 @@ Partial Public Class Akod
                 Me.AmelNew.Enabled = False
 
             Else
-                Me.a5AIHWoiyiQ = 0
-                Me.jxvIHBnOKTG = 0
+                Me.PrevMonte = 0
+                Me.PrevVat = 0
                 Me.EgarNoTaxL.Text = iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(314122)
                 Me.VatTaxL.Text = iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(139948) & VatPercent & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(139982)
                 Me.MonteL.Text = iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(136622)
@@ -100,43 +100,43 @@ Partial Public Class Akod
     Private Sub AddToPayCls()
         Dim DateEnd As String = Nothing
         Try
-            Me.FlcIHlbNtPv = iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130146)
-            Me.QXsIHrW13Zn = ""
+            Me.DmlResult = iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130146)
+            Me.DmlSql = ""
             Dim PayCount As Integer = Me.AkdQry.IntFn(iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(316732) & Me.DofatIDTx.Text, False)
             For i As Double = 0 To Me.DofatCount - 1
                 Dim pc As String = CStr(i + 1 + ToInt(CStr(PayCount), 0))
-                Dim pDST As Date = DateAdd(Me.A0TIH9qf89F, Me.NVgIHdDp1fI * i, Me.FirstDofatDP.Value)
+                Dim pDST As Date = DateAdd(Me.PirodInterval, Me.PirodLength * i, Me.FirstDofatDP.Value)
                 Dim DateStr As String = pDST.ToString(DateFmt)
-                If Me.zsJIHMnHekU = iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(139262) Then
-                    pDST = DateAdd(Me.A0TIH9qf89F, Me.NVgIHdDp1fI * (i + 1), Me.FirstDofatDP.Value)
+                If Me.PirodTypText = iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(139262) Then
+                    pDST = DateAdd(Me.PirodInterval, Me.PirodLength * (i + 1), Me.FirstDofatDP.Value)
                     pDST = pDST.AddDays(-1)
                     DateEnd = pDST.ToString(DateFmt)
                 End If
-                Me.QXsIHrW13Zn &= iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(316836) & ToInt(Me.DofatIDTx.Text, 0) & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130114) _
+                Me.DmlSql &= iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(316836) & ToInt(Me.DofatIDTx.Text, 0) & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130114) _
                     & ToInt(pc, 0) & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130114) & FormatDate(DateStr, iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(142192)) & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130114) _
                     & FormatDate(DateEnd, iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(142192)) & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130120) & DateStr & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130128) _
-                    & DateEnd & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(134918) & ToDbl(CStr(Me.SZQIHp7Dq1F)) & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130114) _
-                    & ToDbl(CStr(Me.lJdIH3BGaIV)) & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(317054)
+                    & DateEnd & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(134918) & ToDbl(CStr(Me.DofaMonteFix)) & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130114) _
+                    & ToDbl(CStr(Me.DofaVatFix)) & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(317054)
             Next
-            If Me.zsJIHMnHekU = iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(139262) Then DateEnd = Me.End_egarDP.Value.ToString(DateFmt)
+            If Me.PirodTypText = iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(139262) Then DateEnd = Me.End_egarDP.Value.ToString(DateFmt)
             If Me.AqarIdMultiTx.Text.Length > 1 Then
                 For Each Aq As String In AqarIdMultiTx.Text.Split(","c)
-                    Me.QXsIHrW13Zn &= iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(317064) & TypTx.Text & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(317086) & AkdNoTx.Text & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(317116) & ToInt(Replace(Aq, TypTx.Text, ""), 0)
+                    Me.DmlSql &= iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(317064) & TypTx.Text & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(317086) & AkdNoTx.Text & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(317116) & ToInt(Replace(Aq, TypTx.Text, ""), 0)
                 Next
             End If
-            Me.FlcIHlbNtPv = Me.AkdQry.RunDml(Me.QXsIHrW13Zn, False)
-            If Me.FlcIHlbNtPv <> iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130146) Then Exit Sub
+            Me.DmlResult = Me.AkdQry.RunDml(Me.DmlSql, False)
+            If Me.DmlResult <> iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130146) Then Exit Sub
             Dim LastID As Integer = Me.AkdQry.IntFn(iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(317174) & Me.DofatIDTx.Text, False)
-            Me.QXsIHrW13Zn = iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(317274) _
-                & ToDbl(CStr(((Me.eP3IHoMGX9S - Me.SZQIHp7Dq1F) * Me.DofatCount) + Me.SZQIHp7Dq1F)) & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(317338) _
-                & ToDbl(CStr(((Me.Mv3IHUfJuGf - Me.lJdIH3BGaIV) * Me.DofatCount) + Me.lJdIH3BGaIV)) & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(317364) _
+            Me.DmlSql = iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(317274) _
+                & ToDbl(CStr(((Me.DofaMonte - Me.DofaMonteFix) * Me.DofatCount) + Me.DofaMonteFix)) & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(317338) _
+                & ToDbl(CStr(((Me.DofaVat - Me.DofaVatFix) * Me.DofatCount) + Me.DofaVatFix)) & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(317364) _
                 & FormatDate(DateEnd, iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(142192)) & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(317388) & DateEnd & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(142364) _
                 & CStr(LastID)
-            If Me.AkdQry.RunDml(Me.QXsIHrW13Zn, False) <> iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130146) Then Exit Sub
+            If Me.AkdQry.RunDml(Me.DmlSql, False) <> iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130146) Then Exit Sub
 
             NewRunning = True
         Catch ex As Exception
-            Me.FlcIHlbNtPv = ex.Message
+            Me.DmlResult = ex.Message
         End Try
     End Sub
 

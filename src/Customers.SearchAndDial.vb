@@ -1,12 +1,12 @@
 Partial Public Class Customers
     Inherits Form
 
-    Private ReadOnly ReEIzuPvOna As New ClssQyery
+    Private ReadOnly Qry As New ClssQyery
     ''' <summary>
     ''' Holds the column name used by the search filter. It is Nothing until a field is picked in
     ''' TypFld.
     ''' </summary>
-    Private zLMIzUoxQpo As String
+    Private SerchField As String
 
     Private Sub TypFld_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TypFld.SelectedIndexChanged
         Try
@@ -20,31 +20,31 @@ Partial Public Class Customers
             End If
             ' If the text matches none of these labels, the column name keeps its previous value.
             If TypFld.Text = "الأســــم" Then
-                zLMIzUoxQpo = "CstName"
+                SerchField = "CstName"
             ElseIf TypFld.Text = "الجنسية" Then
-                zLMIzUoxQpo = "NatName"
+                SerchField = "NatName"
             ElseIf TypFld.Text = "رقم الهوية" Then
-                zLMIzUoxQpo = "IDNo"
+                SerchField = "IDNo"
             ElseIf TypFld.Text = "صندوق البريد" Then
-                zLMIzUoxQpo = "Box"
+                SerchField = "Box"
             ElseIf TypFld.Text = "العنوان" Then
-                zLMIzUoxQpo = "Adress"
+                SerchField = "Adress"
             ElseIf TypFld.Text = "G.S.M رقم" Then
-                zLMIzUoxQpo = "Mobil"
+                SerchField = "Mobil"
             ElseIf TypFld.Text = "رقم الفاكس" Then
-                zLMIzUoxQpo = "FaxNo"
+                SerchField = "FaxNo"
             ElseIf TypFld.Text = "المهنة" Then
-                zLMIzUoxQpo = "Dept"
+                SerchField = "Dept"
             ElseIf TypFld.Text = "البريد الإلكترونى" Then
-                zLMIzUoxQpo = "Emil"
+                SerchField = "Emil"
             ElseIf TypFld.Text = "الموقع الإلكترونى" Then
-                zLMIzUoxQpo = "HomeAdress"
+                SerchField = "HomeAdress"
             ElseIf TypFld.Text = "رقم ترخيص وزارة التجارة" Then
-                zLMIzUoxQpo = "ComZ"
+                SerchField = "ComZ"
             ElseIf TypFld.Text = "رقم العميل الجمركى" Then
-                zLMIzUoxQpo = "DoganNo"
+                SerchField = "DoganNo"
             ElseIf TypFld.Text = "رقم الدفتر الضريبى" Then
-                zLMIzUoxQpo = "Masln"
+                SerchField = "Masln"
             End If
             ' Clearing the box raises SerchTx_TextChanged, which re-applies the filter against the
             ' newly chosen column. If the box is already empty, no event fires and the current
@@ -77,14 +77,14 @@ Partial Public Class Customers
             If SerchTx.Text = ("") Then
                 CustomersBindingSource.Filter = ""
             End If
-            If zLMIzUoxQpo = "CstName" Then
+            If SerchField = "CstName" Then
                 CustomersBindingSource.Filter = "NAME_AL_0_1" & "like '" & SerchTx.Text
                 Exit Sub
             End If
             If TypSerch.Checked = True Then
-                CustomersBindingSource.Filter = zLMIzUoxQpo & "= '" & SerchTx.Text & "'"
+                CustomersBindingSource.Filter = SerchField & "= '" & SerchTx.Text & "'"
             Else
-                CustomersBindingSource.Filter = zLMIzUoxQpo & "Like '%" & SerchTx.Text & "'"
+                CustomersBindingSource.Filter = SerchField & "Like '%" & SerchTx.Text & "'"
             End If
             ' The result count is shown only while there is search text.
             If SerchTx.Text = ("") Then
@@ -148,10 +148,10 @@ Partial Public Class Customers
         Try
             ShowBrowse("SELECT CustNo, CustName FROM Customers1 WHERE BranchID = " & BranchId, "CustNo", "CustName")
             If CustBros.DialogResult = DialogResult.OK Then
-                ReEIzuPvOna.RunQuery("SELECT * FROM Customers1 WHERE CustNo= " & SelectedCustId, False)
+                Qry.RunQuery("SELECT * FROM Customers1 WHERE CustNo= " & SelectedCustId, False)
                 ' If the query returns no rows, Rows(0) throws, and the Catch below shows that
                 ' error in a message box.
-                With ReEIzuPvOna.Tbl.Rows(0)
+                With Qry.Tbl.Rows(0)
                     AmelNamATx.Text = .Item("CustName").ToString
                     IqamaNoTx.Text = .Item("IDNo").ToString
                     MasdrhaTx.Text = .Item("IDSource").ToString

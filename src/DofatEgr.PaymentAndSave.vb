@@ -3,7 +3,7 @@ Imports System.Data.SqlClient
 Partial Public Class DofatEgr
     Inherits System.Windows.Forms.Form
 
-    Private ReadOnly LDD9fTKBPQ As New ClssQyery
+    Private ReadOnly Qry As New ClssQyery
     Dim DnI9ldkXV5 As String
 
     Private Sub SadadF_Click(e As Object, n As EventArgs) Handles SadadF.Click
@@ -16,7 +16,7 @@ Partial Public Class DofatEgr
                 If LastResult = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130146) Then
                     DofatTbleBS.Current(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45506)) = NextDocNo
                     DofatTbleBS.Current(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45478)) = 1
-                    DofatTbleBS.Current(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45490)) = LDD9fTKBPQ.IntFn(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(142718) & CStr(WorkYear) & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(142824) & NextDocNo & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(133862), False)
+                    DofatTbleBS.Current(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45490)) = Qry.IntFn(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(142718) & CStr(WorkYear) & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(142824) & NextDocNo & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(133862), False)
 
                     ' EndEdit commits the updated row to the binding source before YipgN06J5f
                     ' runs.

@@ -5,9 +5,9 @@ Imports ExcelDataReader
 Partial Public Class DofatTahsel
     Inherits UserControl
 
-    Private ReadOnly g6wI2vfmFJK As New ClssQyery
-    Private ReadOnly QokI2kk2A9m As New ClssQyery
-    Dim Ry3I2gH4Ew0 As String
+    Private ReadOnly CustQry As New ClssQyery
+    Private ReadOnly BillQry As New ClssQyery
+    Dim SerchField As String
 
     Private Sub PrntBill_Click(ByVal sender As Object, ByVal e As EventArgs) Handles PrntBill.Click
         Try
@@ -69,7 +69,7 @@ Partial Public Class DofatTahsel
             Else
                 LongTxt = BillNoTx.Text
             End If
-            BillRow = QokI2kk2A9m.RunQuery(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(285580) & oqrcode & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(133862), False)
+            BillRow = BillQry.RunQuery(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(285580) & oqrcode & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(133862), False)
             If Not BillRow.Rows.Count < 1 Then
                 fRow = BillRow.Rows(0)
                 PhoneItm = fRow.Item(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(8646)).ToString
@@ -81,7 +81,7 @@ Partial Public Class DofatTahsel
                 Idadd11 = fRow.Item(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(26040)).ToString
                 WrlTx = fRow.Item(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(8236)).ToString
             End If
-            WrlKrd = g6wI2vfmFJK.RunQuery(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(285670) & ToInt(CType(patientId, String), 0), False)
+            WrlKrd = CustQry.RunQuery(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(285670) & ToInt(CType(patientId, String), 0), False)
             If Not WrlKrd.Rows.Count < 1 Then
                 CustRow = WrlKrd.Rows(0)
                 BayanItm = CustRow.Item(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(26002)).ToString
@@ -188,11 +188,11 @@ Partial Public Class DofatTahsel
     Private Sub TypFld_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles TypFld.SelectedIndexChanged
         Try
             If TypFld.SelectedIndex = 0 Then
-                Ry3I2gH4Ew0 = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(8682)
+                SerchField = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(8682)
             ElseIf TypFld.SelectedIndex = 1 Then
-                Ry3I2gH4Ew0 = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(7970)
+                SerchField = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(7970)
             ElseIf TypFld.SelectedIndex = 2 Then
-                Ry3I2gH4Ew0 = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(8646)
+                SerchField = AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(8646)
             End If
             SerchTx.Text = ""
         Catch ex As Exception
@@ -204,7 +204,7 @@ Partial Public Class DofatTahsel
         Try
             If IsDBNull(TypFld.Text) Then Exit Sub
             If SerchTx.Text = "" Then SndDGVBindingSource.Filter = ""
-            SndDGVBindingSource.Filter = Ry3I2gH4Ew0 & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(167264) & SerchTx.Text & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(136018)
+            SndDGVBindingSource.Filter = SerchField & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(167264) & SerchTx.Text & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(136018)
         Catch ex As Exception
             SndDGVBindingSource.Filter = ""
         End Try

@@ -5,9 +5,9 @@ Partial Public Class Eshar
 
 #Region "Property"
 
-    Private ReadOnly DSIIK8Hc2rC As New ClssQyery
-    Private zm3IK6RtM8k As String
-    Private hdaIKEQQemk As String
+    Private ReadOnly Qry As New ClssQyery
+    Private ReportWhere As String
+    Private DmlResult As String
 #End Region
 
 
@@ -41,12 +41,12 @@ Partial Public Class Eshar
         Try
             ' The result is preset to the error text so the comparison below has a value even if
             ' the delete is never run.
-            hdaIKEQQemk = "خطأ فى البيانات"
+            DmlResult = "خطأ فى البيانات"
             ShowMessage("هل تريد مسح " + EsharNoTx.Text + " ؟", False, True, My.Resources.MsgError, Color.Red)
             If DialogMsg.DialogResult = DialogResult.OK Then
                 ' Val turns non-numeric text into 0 and stops at the first non-digit, so an empty
                 ' ID field targets ID=0 and "12abc" targets ID=12.
-                hdaIKEQQemk = DSIIK8Hc2rC.RunDml("Delete from Eshar where ID=" & CLng(Val(EsharIDTx.Text)), False)
+                DmlResult = Qry.RunDml("Delete from Eshar where ID=" & CLng(Val(EsharIDTx.Text)), False)
             Else
                 ' Declining the prompt leaves the binding source and the stored result untouched.
                 Exit Sub
@@ -54,14 +54,14 @@ Partial Public Class Eshar
 
             ' The current row is removed from the binding only when the result still equals the
             ' preset text; any other text is shown to the user instead.
-            If hdaIKEQQemk = "Record(s) Updated" Then
+            If DmlResult = "Record(s) Updated" Then
                 EshaBindingSource.RemoveCurrent()
                 If EshaBindingSource.Count = 0 Then
                     ' Deleting the last row switches the screen to new-record mode.
                     BNew.PerformClick()
                 End If
             Else
-                MsgBox(hdaIKEQQemk, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text)
+                MsgBox(DmlResult, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text)
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text)
@@ -93,8 +93,8 @@ Partial Public Class Eshar
             ' The same format string builds both the DateDay value and the year argument, so the
             ' report covers only today's records.
             FrmRepV.ReportTA.SelectCommand.CommandText = "SELECT Eshare_view.* FROM Eshare_view Where DateDay = '" & Now.ToString(DateFmt) & "' and السنه = " & ToHijri(Now, DateFmt) & "" & WorkYear
-            zm3IK6RtM8k = "Where ID=" & CLng(Val(EsharIDTx.Text))
-            ShowReport(EsharTypCb.Text, EsharNoTx.Text, "Eshar", "Eshar_ID", zm3IK6RtM8k, FrmRepV.AqareDS.Eshar, "Eshare(L)", False, "", Nothing)
+            ReportWhere = "Where ID=" & CLng(Val(EsharIDTx.Text))
+            ShowReport(EsharTypCb.Text, EsharNoTx.Text, "Eshar", "Eshar_ID", ReportWhere, FrmRepV.AqareDS.Eshar, "Eshare(L)", False, "", Nothing)
         Catch ex As Exception
             ShowReportError(ex.Message)
         End Try
@@ -117,14 +117,14 @@ Partial Public Class Eshar
             If CustBros.DialogResult = DialogResult.OK Then
                 ' More than one matching row shows the count and asks a second confirmation; zero
                 ' or one row loads without asking.
-                If DSIIK8Hc2rC.IntFn("select count(ID) from " & SelectedCustId & "" & tableName & " where ID=" & WorkYear, False) > 1 Then
-                    ShowMessage("عدد السجلات = " & DSIIK8Hc2rC.intgr & "    الـبــروز = " & CustBros.BrosNam.Text, False, False, My.Resources.MsgInfo, Color.Blue)
+                If Qry.IntFn("select count(ID) from " & SelectedCustId & "" & tableName & " where ID=" & WorkYear, False) > 1 Then
+                    ShowMessage("عدد السجلات = " & Qry.intgr & "    الـبــروز = " & CustBros.BrosNam.Text, False, False, My.Resources.MsgInfo, Color.Blue)
                     ShowBrowse("select  insert on Database     ID = " & SelectedCustId & "" & tableName & " where ID=" & WorkYear, title, extra)
                     If CustBros.DialogResult = DialogResult.OK Then
                         IsrtDataVal()
                     End If
                 Else
-                    SelectedCustId = DSIIK8Hc2rC.IntFn("select count(ID) from " & SelectedCustId & "" & tableName & " where ID=" & WorkYear, False)
+                    SelectedCustId = Qry.IntFn("select count(ID) from " & SelectedCustId & "" & tableName & " where ID=" & WorkYear, False)
                     IsrtDataVal()
                 End If
             End If

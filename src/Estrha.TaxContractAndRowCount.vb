@@ -1,7 +1,7 @@
 Partial Public Class Estrha
     Inherits Form
 
-    Private ReadOnly n9sIamL4fLH As New ClssQyery
+    Private ReadOnly AkdQry As New ClssQyery
 
     Private Sub EgarNoTaxTx_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles EgarNoTaxTx.TextChanged
         Try
@@ -120,7 +120,7 @@ Partial Public Class Estrha
             ' Re-read after the dialog closes, so the checkbox and labels follow whatever was
             ' saved or removed there. An empty result means no contract for this property at the
             ' current status.
-            Dim AkdNo As String = n9sIamL4fLH.TxtFn("SELECT Max(AkodNoCod) FROM AkodTb INNER JOIN EstrhaTb ON AkodTb.AkodNoCod =EstrhaTb.EstrhaNoCod where EstrhaTb.StatCod=" & CStr(WorkYear) & " and EstrhaTb.AqarIDCod=" & CStr(ToInt(AqarIDTx.Text, 0)) & "", False)
+            Dim AkdNo As String = AkdQry.TxtFn("SELECT Max(AkodNoCod) FROM AkodTb INNER JOIN EstrhaTb ON AkodTb.AkodNoCod =EstrhaTb.EstrhaNoCod where EstrhaTb.StatCod=" & CStr(WorkYear) & " and EstrhaTb.AqarIDCod=" & CStr(ToInt(AqarIDTx.Text, 0)) & "", False)
 
             If Trim(AkdNo).Length > 0 Then
                 MoagrahCB.Checked = True

@@ -8,29 +8,29 @@ Partial Public Class MainAqar
     Inherits System.Windows.Forms.Form
 
     Private MlkQry As New ClssQyery
-    Private q5o1k8aaNAG As String
-    Private BFN1kjP0fQw As String
-    Private dhv1kYLfmUG As String
+    Private MlkResult As String
+    Private SendFilter As String
+    Private SendType As String
 
-    Private JJL1kq7DF1w As Boolean
+    Private SendDone As Boolean
     Private SendListSql As String
-    Private PMU1kLN8rwO As String
+    Private SendProgress As String
 
-    Private nJx1kOQLlMY As String
+    Private SendError As String
     Private ProcessedCount As Integer
-    Private ix01kGCGL8f As Integer
-    Private Qjg1kQDD5FI As Integer
+    Private SentCount As Integer
+    Private FailedCount As Integer
 
-    Private Sub cBf1AlGwCQu()
+    Private Sub SendMessages()
         Try
-            nJx1kOQLlMY = ""
-            JJL1kq7DF1w = False
+            SendError = ""
+            SendDone = False
             Dim Kdt11 As New DataTable
             Dim Kad11 As New OleDb.OleDbDataAdapter
 
-            SendListSql = MessageListSql(BFN1kjP0fQw)
+            SendListSql = MessageListSql(SendFilter)
             ' Counters restart at zero for every run.
-            ix01kGCGL8f = 0 : Qjg1kQDD5FI = 0 : ProcessedCount = 0
+            SentCount = 0 : FailedCount = 0 : ProcessedCount = 0
 
             Dim My_mesg, str2mesg As String
             str2mesg = My.Resources.ResourceManager.GetString("My_mesg") ' My_mesg 
@@ -45,7 +45,7 @@ Partial Public Class MainAqar
                 My_mesg = str2mesg
                 ' Set before the length check, so progress shows the current row even when it is
                 ' skipped.
-                PMU1kLN8rwO = "TO:" & Kar111("Tel").ToString & " ID:" & Kar111("ID").ToString()
+                SendProgress = "TO:" & Kar111("Tel").ToString & " ID:" & Kar111("ID").ToString()
                 ' Numbers of 7 characters or fewer are not sent and count as failures, so sent
                 ' plus failed always equals the row count.
                 If Kar111("Tel").ToString.Length > 7 Then
@@ -55,30 +55,30 @@ Partial Public Class MainAqar
                     My_mesg = Replace(My_mesg, "|Amt|", FormatNumber(Kar111("Rit").ToString, 0))  ' Amt
                     My_mesg = Replace(My_mesg, "|Dat|", Kar111("Dat").ToString)  ' Dat
                     My_mesg = Replace(My_mesg, "|Slc|", Kar111("Slc").ToString)  ' slc
-                    If dhv1kYLfmUG = "sms" Then
+                    If SendType = "sms" Then
                         Love_Fld = "Sms1" : ID_Love = SendSms(Kar111("Tel").ToString, My_mesg)
-                    ElseIf dhv1kYLfmUG = "mailsp" Then
+                    ElseIf SendType = "mailsp" Then
                         Love_Fld = "Ms1" : ID_Love = SendSmsWeb(Kar111("Tel").ToString, My_mesg)
                     End If
                     ' The result is compared to the exact text "Sucess", spelling included; any
                     ' other return value counts as a failure.
                     If ID_Love = "Sms Send Succefuly " Or ID_Love = "1" Then
-                        ix01kGCGL8f += 1
+                        SentCount += 1
                         ' Increments the column named by Love_Fld from the value read at query
                         ' time and stamps DatSend with the row's Dat.
-                        q5o1k8aaNAG = MlkQry.RunDml("update Mlk set " & Love_Fld & "=" & Kar111(Love_Fld).ToString & "+1,DatSend='" & Kar111("Dat").ToString & "' Where ID=" & Kar111("ID").ToString & "", False)
+                        MlkResult = MlkQry.RunDml("update Mlk set " & Love_Fld & "=" & Kar111(Love_Fld).ToString & "+1,DatSend='" & Kar111("Dat").ToString & "' Where ID=" & Kar111("ID").ToString & "", False)
                     Else
-                        Qjg1kQDD5FI += 1
+                        FailedCount += 1
                     End If
                 Else
-                    Qjg1kQDD5FI += 1
+                    FailedCount += 1
                 End If
             Next
             ' Also set in the Catch, so the timer handler always sees the run end, with or without
             ' an error.
-            JJL1kq7DF1w = True
+            SendDone = True
 
-        Catch ex As Exception : JJL1kq7DF1w = True : nJx1kOQLlMY = ex.Message
+        Catch ex As Exception : SendDone = True : SendError = ex.Message
         End Try
     End Sub
     Private Function MessageCount(ByVal e As String) As Integer
@@ -106,10 +106,10 @@ Partial Public Class MainAqar
             ElseIf SendListSql.Contains("MasafLk") Then
                 SendReslt.Text = "Msf:" & ProcessedCount & " Cost: " & MessageCount("")
             End If
-            SendSucesTx.Text = ix01kGCGL8f : SendErrTx.Text = Qjg1kQDD5FI : TxtMsg.Text = PMU1kLN8rwO
+            SendSucesTx.Text = SentCount : SendErrTx.Text = FailedCount : TxtMsg.Text = SendProgress
             ' After the run ends, the success count shown is reread from the table instead of
             ' taken from the in-memory counter, and the timer stops.
-            If JJL1kq7DF1w Then
+            If SendDone Then
                 If SendListSql.Contains("Sms1") Then
                     SendSucesTx.Text = MessageCount("Sms1") : SendReslt.Text = "SMS:" & SendSucesTx.Text & " Cost: " & MessageCount("")
                 ElseIf SendListSql.Contains("Ms1") Then
@@ -120,7 +120,7 @@ Partial Public Class MainAqar
                     SendSucesTx.Text = MessageCount("MasafLk") : SendReslt.Text = "Msf:" & SendSucesTx.Text & " Cost: " & MessageCount("")
                 End If
                 ' Replaces the progress text only when an exception message was recorded.
-                If nJx1kOQLlMY.Length > 2 Then TxtMsg.Text = nJx1kOQLlMY
+                If SendError.Length > 2 Then TxtMsg.Text = SendError
                 WaitSend.Visible = False : Me.Timer2.Enabled = False
             End If
         Catch ex As Exception : Me.Timer2.Enabled = False : Beep()

@@ -125,13 +125,13 @@ Partial Public Class MainAqar
     End Sub
 
     ''' <summary>
-    ''' Starts the payment notices: by SMS or e-mail as TypeMsg says, sent by cBf1AlGwCQu on its own
+    ''' Starts the payment notices: by SMS or e-mail as TypeMsg says, sent by SendMessages on its own
     ''' thread while Timer2 shows its progress.
     ''' </summary>
     Private Sub GetAccAct()
-        dhv1kYLfmUG = If(TypeMsg = "DofSms", "sms", "mailsp")
-        BFN1kjP0fQw = ""
-        Dim sender As New Threading.Thread(AddressOf cBf1AlGwCQu)
+        SendType = If(TypeMsg = "DofSms", "sms", "mailsp")
+        SendFilter = ""
+        Dim sender As New Threading.Thread(AddressOf SendMessages)
         sender.Start()
     End Sub
 

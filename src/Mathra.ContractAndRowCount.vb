@@ -1,7 +1,7 @@
 Partial Public Class Mathra
     Inherits System.Windows.Forms.Form
 
-    Private ReadOnly pPUIgiuxGTN As New ClssQyery
+    Private ReadOnly AkdQry As New ClssQyery
 
     ''' <summary>
     ''' Chooses the action and checkbox labels from the legal status; e picks which of each pair to
@@ -77,7 +77,7 @@ Partial Public Class Mathra
             FrmPopAkod.Dispose()
             ' The record is read again after the dialog closes, because the dialog may have added
             ' or removed the contract.
-            Dim TmpStr = pPUIgiuxGTN.TxtFn("SELECT  [DocNo] FROM [ZenmeRix_TfkytEgar] where typidx=" & WorkYear & " and AqarIdAkod=" & ToInt(AqarIDTx.Text, 0) & " order by [date]", False)
+            Dim TmpStr = AkdQry.TxtFn("SELECT  [DocNo] FROM [ZenmeRix_TfkytEgar] where typidx=" & WorkYear & " and AqarIdAkod=" & ToInt(AqarIDTx.Text, 0) & " order by [date]", False)
             ' A DocNo found means a contract is linked. The checkbox, labels and AkdNoTx all
             ' switch together.
             If Trim(TmpStr).Length > 0 Then

@@ -5,8 +5,8 @@ Partial Public Class MnThsel
     Inherits System.Windows.Forms.UserControl
 
     Private Fgm1Z2L0eb8 As String
-    Private F5m1ZTHhE1Z As String
-    Private MHq1ZJDCT6g As String
+    Private FromDateText As String
+    Private ToDateText As String
     Private BalacWhereCls, ClintKodmncsbtarpms, RprtNmHnKYu, SanadId, Ftext, BackUpSubName As String
     Private Qur, fhtr, C11, ControlNam, StrDtTy, grid_Other, Head_Statment As String
     Private AqarBooked As Boolean
@@ -106,8 +106,8 @@ Partial Public Class MnThsel
 
             Fgm1Z2L0eb8 = "MinValu1="
 
-            F5m1ZTHhE1Z = DfatMn.Value.ToString(DateFmt)
-            MHq1ZJDCT6g = DfatTo.Value.ToString(DateFmt)
+            FromDateText = DfatMn.Value.ToString(DateFmt)
+            ToDateText = DfatTo.Value.ToString(DateFmt)
 
             ClintKodmncsbtarpms = ""
 

@@ -1,15 +1,15 @@
 Partial Public Class Mostodat
     Inherits Form
 
-    Private ReadOnly WftI9KDZD1B As New ClssQyery
-    Private p1nI9LjwMrh As String
+    Private ReadOnly Qry As New ClssQyery
+    Private OldAqarNo As String
     Private DmlSql As String
     Private DmlResult As String
     Private OldAqarName As String
 
     Private Sub BEdt_Click(sender As Object, e As EventArgs) Handles BEdt.Click
         Try
-            p1nI9LjwMrh = AqarNoTx.Text
+            OldAqarNo = AqarNoTx.Text
             OldAqarName = AqarNamATx.Text
             EnableTools(False, True)
             Add_New.Text = My.Resources.menadoob_1
@@ -76,11 +76,11 @@ Partial Public Class Mostodat
             If ToInt(MalkIDTx.Text) = 0 Then ShowMessage(My.Resources.adkhalAlmalek, False, False, My.Resources.MsgInfo, Color.Blue) : MalkBros.PerformClick() : Exit Sub
             If AqarNamATx.Text.Length < 4 Then ShowMessage(My.Resources.AqarNameE, False, False, My.Resources.MsgInfo, Color.Blue) : AqarNamATx.Focus() : Exit Sub
 
-            If AqarNoTx.Text <> p1nI9LjwMrh Then If WftI9KDZD1B.IntFn(My.Resources.menAqardy & AqarNoTx.Text & My.Resources.LBranch & BranchId, False) >= 1 Then ShowMessage(My.Resources.ExistMndobNo, False, False, My.Resources.MsgInfo, Color.Blue) : Exit Sub
+            If AqarNoTx.Text <> OldAqarNo Then If Qry.IntFn(My.Resources.menAqardy & AqarNoTx.Text & My.Resources.LBranch & BranchId, False) >= 1 Then ShowMessage(My.Resources.ExistMndobNo, False, False, My.Resources.MsgInfo, Color.Blue) : Exit Sub
             If ToInt(AqarIDTx.Text) < 1 Then
-                DmlResult = WftI9KDZD1B.RunDml(My.Resources.delMostadTrans & ToInt(BranchId) & My.Resources.LMalkID & ToInt(MalkIDTx.Text) & My.Resources.LAqarNO & AqarNoTx.Text & My.Resources.LAqardName, False)
+                DmlResult = Qry.RunDml(My.Resources.delMostadTrans & ToInt(BranchId) & My.Resources.LMalkID & ToInt(MalkIDTx.Text) & My.Resources.LAqarNO & AqarNoTx.Text & My.Resources.LAqardName, False)
                 If DmlResult <> My.Resources.okeey Then Exit Sub
-                AqarIDTx.Text = WftI9KDZD1B.IntFn(My.Resources.AddMandob & BranchId & My.Resources.AddMandobNo & AqarNoTx.Text & My.Resources.AddMandobEnd, False)
+                AqarIDTx.Text = Qry.IntFn(My.Resources.AddMandob & BranchId & My.Resources.AddMandobNo & AqarNoTx.Text & My.Resources.AddMandobEnd, False)
             End If
             DmlSql = My.Resources.EdtMostadat & ToInt(MalkIDTx.Text) & My.Resources.lg2 & ToInt(BranchId) & My.Resources.lg3 & ToInt(DataModule.LoginUserNo) & My.Resources.SetAqarNo & AqarNoTx.Text _
                      & My.Resources.SetAqarName & AqarNamATx.Text & My.Resources.setDT & SakNoTx.Text & My.Resources.Sakdate & FormatDate(DatTx.Text, DateFmt) _
@@ -92,7 +92,7 @@ Partial Public Class Mostodat
 
             If OldAqarName <> AqarNamATx.Text And OldAqarName.Length > 2 Then DmlSql = DmlSql & My.Resources.childorderTransUpdate & AqarNamATx.Text & My.Resources.FromChildordTransColumnToUpdate & OldAqarName & My.Resources.childordTrans2 & AqarNamATx.Text & My.Resources.FromChildordTransColumnToUpdate & OldAqarName & My.Resources.childordTrans3 & AqarNamATx.Text & My.Resources.FromChildordTransColumnToUpdate & OldAqarName & My.Resources.childordTrans4 & AqarNamATx.Text & My.Resources.FromChildordTransColumnToUpdate & OldAqarName & My.Resources.childordTransupdate2 & AqarNamATx.Text & My.Resources.FromChildordTransColumnToUpdate & OldAqarName & My.Resources.childordTransupdate3
 
-            DmlResult = WftI9KDZD1B.RunDml(DmlSql, False)
+            DmlResult = Qry.RunDml(DmlSql, False)
             If DmlResult = My.Resources.okeey Then EnableTools(True, False) : MftyhBindingSource.EndEdit() Else MsgBox(DmlResult, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, MainAqar.Text)

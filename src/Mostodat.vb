@@ -163,7 +163,7 @@ Partial Class Mostodat
             MftyhBindingSource.AddNew()
             AqarStatCB.Text = Oqod
             DatDP.Checked = False
-            p1nI9LjwMrh = ""
+            OldAqarNo = ""
             OldAqarName = ""
             AqarNamATx.Focus()
             EnableTools(False, True)

@@ -13,8 +13,8 @@ Partial Public Class Mrakez
 
     Private pfjINFuvjGw As String
 
-    Private wtHINvsfUEy As String
-    Private PurINk7XubB As String
+    Private DmlSql As String
+    Private DmlResult As String
     Private FOkINyIFZ7s As String
 
     Private Shared Function SqlText(value As String) As String
@@ -27,7 +27,7 @@ Partial Public Class Mrakez
 
         Try
 
-            PurINk7XubB = AppStrings.Lookup(130146)
+            DmlResult = AppStrings.Lookup(130146)
             If DatDP.Checked = True Then
                 DatTx.Text = DatDP.Value.ToString(DateFmt)
             Else
@@ -63,16 +63,16 @@ Partial Public Class Mrakez
             AqarID = AqarIDTx.Text
 
             If ToInt(AqarIDTx.Text, 0) < 1 Then
-                PurINk7XubB = AqarQry.RunDml(AppStrings.Lookup(253254) & ToInt(BranchId, 0) & AppStrings.Lookup(130114) & ToInt(MalkIDTx.Text, 0) & AppStrings.Lookup(130120) & SqlText(AqarNoTx.Text) & AppStrings.Lookup(130138), False)
-                If PurINk7XubB <> AppStrings.Lookup(130146) Then
+                DmlResult = AqarQry.RunDml(AppStrings.Lookup(253254) & ToInt(BranchId, 0) & AppStrings.Lookup(130114) & ToInt(MalkIDTx.Text, 0) & AppStrings.Lookup(130120) & SqlText(AqarNoTx.Text) & AppStrings.Lookup(130138), False)
+                If DmlResult <> AppStrings.Lookup(130146) Then
                     Return
                 End If
                 AqarIDTx.Text = AqarQry.IntFn(AppStrings.Lookup(253368) & BranchId & AppStrings.Lookup(184518) & SqlText(AqarNoTx.Text) & AppStrings.Lookup(133862), False)
             End If
 
 
-            wtHINvsfUEy = AppStrings.Lookup(253466) & ToInt(MalkIDTx.Text, 0) & AppStrings.Lookup(134510) & ToInt(BranchId, 0) & AppStrings.Lookup(134540) & ToInt(DataModule.LoginUserNo, 0) & AppStrings.Lookup(184604) & SqlText(AqarNoTx.Text) & AppStrings.Lookup(150524) & SqlText(AqarNamATx.Text) & AppStrings.Lookup(184632) & SqlText(SakNoTx.Text) & AppStrings.Lookup(150638) & FormatDate(DatTx.Text, AppStrings.Lookup(142192)) & AppStrings.Lookup(150660) & SqlText(DatTx.Text) & AppStrings.Lookup(184660) & SqlText(AqarStatCB.Text) & AppStrings.Lookup(184728) & SqlText(WaghhCB.Text) & AppStrings.Lookup(184756) & ToDbl(SomPricTx.Text) & AppStrings.Lookup(184786) & ToDbl(EgarPricTx.Text) & AppStrings.Lookup(184818) & ToDbl(VatTaxTx.Text) & AppStrings.Lookup(184842) & ToDbl(ShmalTolTx.Text) & AppStrings.Lookup(180010) & ToDbl(GnobTolTx.Text) & AppStrings.Lookup(180038) & ToDbl(ShrqTolTx.Text) & AppStrings.Lookup(180066) & ToDbl(GrbTolTx.Text) & AppStrings.Lookup(180092) & ToDbl(MesahTx.Text) & AppStrings.Lookup(253524) & SqlText(NotsTx.Text) & AppStrings.Lookup(170364) & SqlText(AdresATx.Text) & AppStrings.Lookup(180154) & ToInt(CountryCb.SelectedValue, 0) & AppStrings.Lookup(180188) & ToInt(CityCb.SelectedValue, 0) & AppStrings.Lookup(253548) & SqlText(AqarAgeTx.Text) & AppStrings.Lookup(253578) & SqlText(LoctionTx.Text) & AppStrings.Lookup(253618) & SqlText(CarStopCB.Text) & AppStrings.Lookup(249780) & SqlText(TashtebTypCB.Text) & AppStrings.Lookup(253650) & BoolToInt(MasadCB.Checked) & AppStrings.Lookup(253676) & BoolToInt(TakeefCB.Checked) & AppStrings.Lookup(253702) & ToInt(MardAddTx.Text, 0) & AppStrings.Lookup(253730) & ToInt(MoolAddTx.Text, 0) & AppStrings.Lookup(253758) & ToInt(TawbkAddTx.Text, 0) & AppStrings.Lookup(253788) & SqlText(AqarGhrdTX.Text) & AppStrings.Lookup(250002) & SqlText(AqarIDTx.Text)
-            If FOkINyIFZ7s <> AqarNamATx.Text And FOkINyIFZ7s.Length > 2 Then wtHINvsfUEy &= AppStrings.Lookup(253820) & SqlText(FOkINyIFZ7s) & AppStrings.Lookup(146728) & SqlText(AqarNamATx.Text) & AppStrings.Lookup(253924) & SqlText(FOkINyIFZ7s) & AppStrings.Lookup(146728) & SqlText(AqarNamATx.Text) & AppStrings.Lookup(254040) & SqlText(FOkINyIFZ7s) & AppStrings.Lookup(146728) & SqlText(AqarNamATx.Text) & AppStrings.Lookup(254156) & SqlText(FOkINyIFZ7s) & AppStrings.Lookup(146728) & SqlText(AqarNamATx.Text) & AppStrings.Lookup(254280) & SqlText(FOkINyIFZ7s) & AppStrings.Lookup(146728) & SqlText(AqarNamATx.Text) & AppStrings.Lookup(254398)
+            DmlSql = AppStrings.Lookup(253466) & ToInt(MalkIDTx.Text, 0) & AppStrings.Lookup(134510) & ToInt(BranchId, 0) & AppStrings.Lookup(134540) & ToInt(DataModule.LoginUserNo, 0) & AppStrings.Lookup(184604) & SqlText(AqarNoTx.Text) & AppStrings.Lookup(150524) & SqlText(AqarNamATx.Text) & AppStrings.Lookup(184632) & SqlText(SakNoTx.Text) & AppStrings.Lookup(150638) & FormatDate(DatTx.Text, AppStrings.Lookup(142192)) & AppStrings.Lookup(150660) & SqlText(DatTx.Text) & AppStrings.Lookup(184660) & SqlText(AqarStatCB.Text) & AppStrings.Lookup(184728) & SqlText(WaghhCB.Text) & AppStrings.Lookup(184756) & ToDbl(SomPricTx.Text) & AppStrings.Lookup(184786) & ToDbl(EgarPricTx.Text) & AppStrings.Lookup(184818) & ToDbl(VatTaxTx.Text) & AppStrings.Lookup(184842) & ToDbl(ShmalTolTx.Text) & AppStrings.Lookup(180010) & ToDbl(GnobTolTx.Text) & AppStrings.Lookup(180038) & ToDbl(ShrqTolTx.Text) & AppStrings.Lookup(180066) & ToDbl(GrbTolTx.Text) & AppStrings.Lookup(180092) & ToDbl(MesahTx.Text) & AppStrings.Lookup(253524) & SqlText(NotsTx.Text) & AppStrings.Lookup(170364) & SqlText(AdresATx.Text) & AppStrings.Lookup(180154) & ToInt(CountryCb.SelectedValue, 0) & AppStrings.Lookup(180188) & ToInt(CityCb.SelectedValue, 0) & AppStrings.Lookup(253548) & SqlText(AqarAgeTx.Text) & AppStrings.Lookup(253578) & SqlText(LoctionTx.Text) & AppStrings.Lookup(253618) & SqlText(CarStopCB.Text) & AppStrings.Lookup(249780) & SqlText(TashtebTypCB.Text) & AppStrings.Lookup(253650) & BoolToInt(MasadCB.Checked) & AppStrings.Lookup(253676) & BoolToInt(TakeefCB.Checked) & AppStrings.Lookup(253702) & ToInt(MardAddTx.Text, 0) & AppStrings.Lookup(253730) & ToInt(MoolAddTx.Text, 0) & AppStrings.Lookup(253758) & ToInt(TawbkAddTx.Text, 0) & AppStrings.Lookup(253788) & SqlText(AqarGhrdTX.Text) & AppStrings.Lookup(250002) & SqlText(AqarIDTx.Text)
+            If FOkINyIFZ7s <> AqarNamATx.Text And FOkINyIFZ7s.Length > 2 Then DmlSql &= AppStrings.Lookup(253820) & SqlText(FOkINyIFZ7s) & AppStrings.Lookup(146728) & SqlText(AqarNamATx.Text) & AppStrings.Lookup(253924) & SqlText(FOkINyIFZ7s) & AppStrings.Lookup(146728) & SqlText(AqarNamATx.Text) & AppStrings.Lookup(254040) & SqlText(FOkINyIFZ7s) & AppStrings.Lookup(146728) & SqlText(AqarNamATx.Text) & AppStrings.Lookup(254156) & SqlText(FOkINyIFZ7s) & AppStrings.Lookup(146728) & SqlText(AqarNamATx.Text) & AppStrings.Lookup(254280) & SqlText(FOkINyIFZ7s) & AppStrings.Lookup(146728) & SqlText(AqarNamATx.Text) & AppStrings.Lookup(254398)
             If ToInt(AqarID, 0) < 1 And (ToInt(MardAddTx.Value, 0) > 0 Or ToInt(MoolAddTx.Value, 0) > 0) Then
                 AqarID = AppStrings.Lookup(254408)
                 If ToInt(MardAddTx.Value, 0) > 0 Then AqarID &= AppStrings.Lookup(254540) & ToInt(MardAddTx.Value, 0) & AppStrings.Lookup(254558)
@@ -86,18 +86,18 @@ Partial Public Class Mrakez
                         Else
                             TashtebNo = AppStrings.Lookup(254602)
                         End If
-                        wtHINvsfUEy &= AppStrings.Lookup(254614) & ToInt(AqarIDTx.Text, 0) & AppStrings.Lookup(146710) & ToInt(BranchId, 0) & AppStrings.Lookup(146710) & ToInt(DataModule.LoginUserNo, 0) & AppStrings.Lookup(146718) & i & AppStrings.Lookup(146728) & TashtebNo & AppStrings.Lookup(146728) & SqlText(AqarStatCB.Text) & AppStrings.Lookup(146728) & SqlText(WaghhCB.Text) & AppStrings.Lookup(146728) & SqlText(TashtebTypCB.Text) & AppStrings.Lookup(146740) & BoolToInt(TakeefCB.Checked) & AppStrings.Lookup(254996)
+                        DmlSql &= AppStrings.Lookup(254614) & ToInt(AqarIDTx.Text, 0) & AppStrings.Lookup(146710) & ToInt(BranchId, 0) & AppStrings.Lookup(146710) & ToInt(DataModule.LoginUserNo, 0) & AppStrings.Lookup(146718) & i & AppStrings.Lookup(146728) & TashtebNo & AppStrings.Lookup(146728) & SqlText(AqarStatCB.Text) & AppStrings.Lookup(146728) & SqlText(WaghhCB.Text) & AppStrings.Lookup(146728) & SqlText(TashtebTypCB.Text) & AppStrings.Lookup(146740) & BoolToInt(TakeefCB.Checked) & AppStrings.Lookup(254996)
                     Next
                 End If
             End If
 
-            PurINk7XubB = AqarQry.RunDml(wtHINvsfUEy, False)
-            If PurINk7XubB = AppStrings.Lookup(130146) Then
+            DmlResult = AqarQry.RunDml(DmlSql, False)
+            If DmlResult = AppStrings.Lookup(130146) Then
                 GobtnsEgr(True, False)
                 MrakezBindingSource.EndEdit()
 
             Else
-                MsgBox(PurINk7XubB, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, My.Forms.MainAqar.Text)
+                MsgBox(DmlResult, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, My.Forms.MainAqar.Text)
 
             End If
         Catch ex As Exception

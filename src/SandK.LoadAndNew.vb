@@ -2,12 +2,12 @@ Partial Public Class SandK
     Inherits System.Windows.Forms.Form
 
     Private ReadOnly Qry As New ClssQyery
-    Private RYh1gq2rcXk As String
+    Private OldSandNo As String
     Private OldAmount As Double
-    Private rwe1gRvPmZl As String
-    Private qJP1gQyNMZZ As Double
-    Private AXS1g5smVaN As Double
-    Private rP71gCH6Bbj As Integer
+    Private OldDofatIDMulti As String
+    Private VatSum As Double
+    Private MountSum As Double
+    Private SkippedCount As Integer
     Private Sub FillBrosMulti()
         Try
             ' Every field and total is reset even when the dialog is cancelled, so a cancel leaves
@@ -31,9 +31,9 @@ Partial Public Class SandK
             AqarIdMultiTx.Text = ""
             DofatIDMultiTx.Text = ""
             EgarNoTaxTx.Text = 0
-            qJP1gQyNMZZ = 0
-            AXS1g5smVaN = 0
-            rP71gCH6Bbj = 0
+            VatSum = 0
+            MountSum = 0
+            SkippedCount = 0
             If My.Forms.BrosMulti.DialogResult = System.Windows.Forms.DialogResult.OK Then
                 ' A selection string of one character or less is treated as nothing chosen.
                 If My.Forms.BrosMulti.BrosIdMultiPub.Length > 1 Then
@@ -44,7 +44,7 @@ Partial Public Class SandK
                         ' Empty entries from trailing or doubled commas are skipped.
                         If Rw.Length > 0 Then
                             ' Only records with EgarTyp 3 are filled in. Any other id, including
-                            ' one that fails to parse and becomes 0, is counted in rP71gCH6Bbj and
+                            ' one that fails to parse and becomes 0, is counted in SkippedCount and
                             ' reported as unpaid.
                             If Not Qry.IntFn("Select count(BrosId) from dbo.TblBros
                             Where Id = " & ToInt(Replace(Rw, My.Forms.BrosMulti.TypBrosPub, ""), 0) & "
@@ -85,11 +85,11 @@ Partial Public Class SandK
                                 DofatIDMultiTx.Text &= "/" & BrosRw("EgarId").ToString & "_"
                                 DofatNoTx.Text &= Cn & BrosRw("EgarNo").ToString
 
-                                qJP1gQyNMZZ += ToDbl(BrosRw("EgarVat").ToString)
-                                AXS1g5smVaN += ToDbl(BrosRw("MountEgarNoVat").ToString)
+                                VatSum += ToDbl(BrosRw("EgarVat").ToString)
+                                MountSum += ToDbl(BrosRw("MountEgarNoVat").ToString)
                                 cntr += 1
                             Else
-                                rP71gCH6Bbj += 1
+                                SkippedCount += 1
                             End If
                         End If
                     Next
@@ -98,12 +98,12 @@ Partial Public Class SandK
             End If
             ' The amount without VAT is the summed MountEgarNoVat minus the summed EgarVat. For
             ' example, 1150 and 150 give 1000 before formatting to two decimals.
-            EgarNoTaxTx.Text = FormatNumber(AXS1g5smVaN - qJP1gQyNMZZ, 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
-            VatTaxTx.Text = FormatNumber(qJP1gQyNMZZ, 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
-            MountTx.Text = FormatNumber(AXS1g5smVaN, 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
+            EgarNoTaxTx.Text = FormatNumber(MountSum - VatSum, 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
+            VatTaxTx.Text = FormatNumber(VatSum, 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
+            MountTx.Text = FormatNumber(MountSum, 2, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
             OldAmount = MountTx.Text
             ' This message is shown only when at least one record was left out.
-            If rP71gCH6Bbj > 0 Then ShowMessage("يوجد عدد " & rP71gCH6Bbj & " متبرع تم استبعادة من المتبرعين لعدم دفع كمبيالة الايجار ", False, False, My.Resources.MsgInfo, Color.Blue)
+            If SkippedCount > 0 Then ShowMessage("يوجد عدد " & SkippedCount & " متبرع تم استبعادة من المتبرعين لعدم دفع كمبيالة الايجار ", False, False, My.Resources.MsgInfo, Color.Blue)
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight, My.Forms.MainAqar.Text)
@@ -163,9 +163,9 @@ Partial Public Class SandK
                                      " and typ =4", False)
             BindingSource1.AddNew()
 
-            rwe1gRvPmZl = ""
+            OldDofatIDMulti = ""
             DatDP.Value = Today
-            RYh1gq2rcXk = ""
+            OldSandNo = ""
 
             AkdNoTx.Focus()
 
@@ -204,9 +204,9 @@ Partial Public Class SandK
         Try
             ' These values are held before the boxes become editable, so the number, amount and
             ' payment ids from before the edit stay available.
-            RYh1gq2rcXk = SandNoTx.Text
+            OldSandNo = SandNoTx.Text
             OldAmount = MountTx.Text
-            rwe1gRvPmZl = DofatIDMultiTx.Text
+            OldDofatIDMulti = DofatIDMultiTx.Text
             Fun_Enable(False, True)
 
             Add_New.Text = " تعديل عقد "

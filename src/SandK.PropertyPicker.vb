@@ -2,8 +2,8 @@ Imports System.Globalization
 Partial Public Class SandK
     Inherits System.Windows.Forms.Form
 
-    Private ReadOnly NZW1gYZosaL As New ClssQyery
-    Private ReadOnly XFZ1gH0QWDS As New ClssQyery
+    Private ReadOnly AmelQry As New ClssQyery
+    Private ReadOnly MalkQry As New ClssQyery
     Private Sub Amar2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Amar2.Click
         ShowConfirmMsg(2516, 154164)
     End Sub
@@ -115,7 +115,7 @@ Partial Public Class SandK
 
 
                 QrDateTime = DatDP.Value.Add(Now.TimeOfDay).ToString("yyyy-M-d HH:mm:ss.ff", Globalization.CultureInfo.InvariantCulture)
-                DtL2 = XFZ1gH0QWDS.RunQuery(402406 & ToInt(MalkIDTx.Text, 0), False)
+                DtL2 = MalkQry.RunQuery(402406 & ToInt(MalkIDTx.Text, 0), False)
                 If DtL2.Rows.Count > 0 Then
                     DtLR = DtL2.Rows(0)
                     MalkPhone = DtLR(8646).ToString()
@@ -143,7 +143,7 @@ Partial Public Class SandK
 
                 End If
 
-                DtL22 = NZW1gYZosaL.RunQuery(305776 & ToInt(AmelIDTx.Text, 0), False)
+                DtL22 = AmelQry.RunQuery(305776 & ToInt(AmelIDTx.Text, 0), False)
                 If DtL22.Rows.Count > 0 Then
                     DtLR2 = DtL22.Rows(0)
                     AmelPhone = DtLR2(25940).ToString()

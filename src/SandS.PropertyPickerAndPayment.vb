@@ -2,7 +2,7 @@ Imports ZenmeRix.AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ
 Partial Public Class SandS
     Inherits Form
 
-    Private ReadOnly nM8IQKsYO6f As New ClssQyery
+    Private ReadOnly Qry As New ClssQyery
 
     Private Sub AmelBros_Click(sender As Object, e As EventArgs) Handles AmelBros.Click
         Try
@@ -28,8 +28,8 @@ Partial Public Class SandS
                 TypTx.Text = aqarTbl.Replace(lJk1KNiAJ1f(133862), "")
                 ShowMessage(lJk1KNiAJ1f(343848) & CustBros.BrosNam.Text, False, True, My.Resources.MsgInfo, Color.Blue)
                 If DialogMsg.DialogResult = Windows.Forms.DialogResult.OK Then
-                    MalkIDTx.Text = nM8IQKsYO6f.TxtFn(lJk1KNiAJ1f(343922) & aqarTbl & lJk1KNiAJ1f(344014) & SelectedCustId, False)
-                    With nM8IQKsYO6f.RunQuery(lJk1KNiAJ1f(319448) & MalkIDTx.Text, False).Rows(0)
+                    MalkIDTx.Text = Qry.TxtFn(lJk1KNiAJ1f(343922) & aqarTbl & lJk1KNiAJ1f(344014) & SelectedCustId, False)
+                    With Qry.RunQuery(lJk1KNiAJ1f(319448) & MalkIDTx.Text, False).Rows(0)
                         MalkNoTX.Text = .Item(lJk1KNiAJ1f(8630)).ToString
                         MalkNamATX.Text = .Item(lJk1KNiAJ1f(8646)).ToString
                         PayWayCB.Text = .Item(lJk1KNiAJ1f(26516)).ToString
@@ -186,8 +186,8 @@ Partial Public Class SandS
                 AqarNamATX.Text = ""
                 TypTx.Text = ""
                 NamTx.Text = CustBros.BrosNam.Text
-                nM8IQKsYO6f.RunQuery(lJk1KNiAJ1f(319448) & MalkIDTx.Text, False)
-                With nM8IQKsYO6f.Tbl.Rows(0)
+                Qry.RunQuery(lJk1KNiAJ1f(319448) & MalkIDTx.Text, False)
+                With Qry.Tbl.Rows(0)
                     PayWayCB.Text = .Item(lJk1KNiAJ1f(26516)).ToString
                     BankTx.Text = .Item(lJk1KNiAJ1f(26476)).ToString
                 End With

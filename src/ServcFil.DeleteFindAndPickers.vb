@@ -1,8 +1,8 @@
 Partial Public Class ServcFil
     Inherits Form
 
-    Private ReadOnly d5eIq7jCTfv As New ClssQyery
-    Private tvWIqm6vh9t As String
+    Private ReadOnly Qry As New ClssQyery
+    Private DmlResult As String
 
     Private Sub BExt_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BExt.Click
         Try
@@ -19,11 +19,11 @@ Partial Public Class ServcFil
     End Sub
     Private Sub BDelt_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BDelt.Click
         Try
-            tvWIqm6vh9t = TextStore.GetText(130146)
+            DmlResult = TextStore.GetText(130146)
             ShowMessage(TextStore.GetText(330396), False, True, My.Resources.MsgError, Color.Red)
             If DialogMsg.DialogResult = System.Windows.Forms.DialogResult.OK Then
-                tvWIqm6vh9t = d5eIq7jCTfv.RunDml(TextStore.GetText(330448) & KhadmaIDTx.Text, False)
-                If tvWIqm6vh9t = TextStore.GetText(130146) Then
+                DmlResult = Qry.RunDml(TextStore.GetText(330448) & KhadmaIDTx.Text, False)
+                If DmlResult = TextStore.GetText(130146) Then
                     BindingSource1.RemoveCurrent()
                     Dim TypText As String = KhadmaTypCb.Text
                     ZenmeRixDataSet.Servc_Fil.Rows.Clear()
@@ -31,7 +31,7 @@ Partial Public Class ServcFil
                     KhadmaTypCb.Text = TypText
                     If BindingSource1.Count = 0 Then BNew.PerformClick()
                 Else
-                    MsgBox(tvWIqm6vh9t, MsgBoxStyle.Information Or MsgBoxStyle.MsgBoxRight, MainAqar.Text)
+                    MsgBox(DmlResult, MsgBoxStyle.Information Or MsgBoxStyle.MsgBoxRight, MainAqar.Text)
                 End If
             End If
         Catch ex As Exception
@@ -124,9 +124,9 @@ Partial Public Class ServcFil
             ShowBrowse(TextStore.GetText(331306) & ProcNam & TextStore.GetText(331484) &
                         BranchId, Tit, Tb_Bt)
             If CustBros.DialogResult = System.Windows.Forms.DialogResult.OK Then
-                d5eIq7jCTfv.RunQuery(TextStore.GetText(331516) & ProcNam & TextStore.GetText(331940) & SelectedCustId, False)
-                If d5eIq7jCTfv.Tbl.Rows.Count = 1 Then
-                    With d5eIq7jCTfv.Tbl.Rows(0)
+                Qry.RunQuery(TextStore.GetText(331516) & ProcNam & TextStore.GetText(331940) & SelectedCustId, False)
+                If Qry.Tbl.Rows.Count = 1 Then
+                    With Qry.Tbl.Rows(0)
                         MalkIDTx.Text = .Item(TextStore.GetText(4742)).ToString : MalkNoTX.Text = .Item(TextStore.GetText(8630)).ToString : MalkNamATX.Text = .Item(TextStore.GetText(8646)).ToString
                         AqarIDTx.Text = .Item(TextStore.GetText(4758)).ToString : AqarNoTX.Text = .Item(TextStore.GetText(7954)).ToString : AqarNamATX.Text = .Item(TextStore.GetText(7970)).ToString
                         TypTx.Text = .Item(TextStore.GetText(4828)).ToString

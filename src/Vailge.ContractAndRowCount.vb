@@ -87,7 +87,7 @@ Partial Public Class Vailge
             VailgFrm.Dispose()
             ' Re-reads this property's contract number after the editor closes, so the form
             ' reflects whatever was saved or deleted there.
-            Dim _akodNo As String = x21ISAvkibI.TxtFn("SELECT AkdNo FROM AkodTbl WHERE TypAkod = " _
+            Dim _akodNo As String = Qry.TxtFn("SELECT AkdNo FROM AkodTbl WHERE TypAkod = " _
 + CStr(TypAkodNo) _
 + " AND ID = " + CStr(ToInt(AqarIDTx.Text, 0)) _
 + " ORDER BY ID DESC", False)

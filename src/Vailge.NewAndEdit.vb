@@ -1,23 +1,23 @@
 Partial Public Class Vailge
     Inherits System.Windows.Forms.Form
 
-    Private ReadOnly x21ISAvkibI As New ClssQyery
-    Private sMxISF3TFbI As String
-    Private xhDISy6pqko As String
+    Private ReadOnly Qry As New ClssQyery
+    Private OldAqarNo As String
+    Private OldAqarName As String
 
     Private Sub BNew_Click(e As Object, n As EventArgs) Handles BNew.Click
         Try
             ' The highest existing number is read only for the current ByEIJ2G4YE5 and before
             ' AddNew, so the blank new row cannot affect it. Single quotes are doubled to keep the
             ' filter literal intact.
-            Dim lastid = x21ISAvkibI.TxtFn("SELECT CAST(MAX(AqrNo) as int) FROM qrAqar WHERE ByEIJ2G4YE5='" & Replace(CStr(WorkYear), "'", "''") & "'", False)
+            Dim lastid = Qry.TxtFn("SELECT CAST(MAX(AqrNo) as int) FROM qrAqar WHERE ByEIJ2G4YE5='" & Replace(CStr(WorkYear), "'", "''") & "'", False)
 
             VailgeBindingSource.AddNew()
             AqarStatCB.Text = "ايجار"
             DatDP.Checked = False
             ' Blank originals mark an add; BEdt fills them instead.
-            xhDISy6pqko = ""
-            sMxISF3TFbI = ""
+            OldAqarName = ""
+            OldAqarNo = ""
             AqarNamATx.Focus()
             Call SetEditMode(False, True)
             Add_New.Text = "اضافى"
@@ -66,8 +66,8 @@ Partial Public Class Vailge
     Private Sub BEdt_Click(e As Object, n As EventArgs) Handles BEdt.Click
         Try
             ' Keeps the number and name as they were before editing.
-            sMxISF3TFbI = AqarNoTx.Text
-            xhDISy6pqko = AqarNamATx.Text
+            OldAqarNo = AqarNoTx.Text
+            OldAqarName = AqarNamATx.Text
             Call SetEditMode(False, True)
 
             Add_New.Text = "تعديل"
