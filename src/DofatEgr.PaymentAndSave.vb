@@ -18,7 +18,7 @@ Partial Public Class DofatEgr
                     DofatTbleBS.Current(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45478)) = 1
                     DofatTbleBS.Current(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(45490)) = Qry.IntFn(AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(142718) & CStr(WorkYear) & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(142824) & NextDocNo & AtiHqc5ImvPlXPnd3X.iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(133862), False)
 
-                    ' EndEdit commits the updated row to the binding source before YipgN06J5f
+                    ' EndEdit commits the updated row to the binding source before CalcDofatSums
                     ' runs.
                     DofatTbleBS.EndEdit()
 
@@ -105,7 +105,7 @@ Partial Public Class DofatEgr
                     Exit Sub
                 End If
             End If
-            ' The dialog stays open while iHeghHeq32 runs. The result is left in DnI9ldkXV5 for
+            ' The dialog stays open while SaveDofat runs. The result is left in Mysql for
             ' the check below.
             Using Wait As New WaitForm(AddressOf SaveDofat)
 

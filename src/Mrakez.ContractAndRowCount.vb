@@ -7,7 +7,7 @@ Partial Public Class Mrakez
 
     ''' <summary>
     ''' Opens the contract dialog, then re-reads this unit's contract number through
-    ''' AqarQry.TxtFn so that MoagrahCB, AkdNoTx and KRhIbFqspoP reflect whatever the dialog
+    ''' AqarQry.TxtFn so that MoagrahCB, AkdNoTx and SetAqdStat reflect whatever the dialog
     ''' saved or removed.
     ''' </summary>
     Private Sub AqdEgar_Click(sender As Object, e As EventArgs) Handles AqdEgar.Click
@@ -67,7 +67,7 @@ Partial Public Class Mrakez
 
     Private Sub SetViewLimit(s As Integer)
         Try
-            ' The limit is stored before the wait form runs YewIZtsDk0f. The label and the move to
+            ' The limit is stored before the wait form runs SrcMrakez. The label and the move to
             ' the last row follow that run.
             AppIni.WriteString(lJk1KNiAJ1f(171472), lJk1KNiAJ1f(2830), CStr(ToInt(CStr(s), 0)))
             Using waitDlg As New WaitForm(AddressOf SrcMrakez)
@@ -124,7 +124,7 @@ Partial Public Class Mrakez
     Private Sub RB_Mosafat_Click(sender As Object, e As EventArgs) Handles RB_Mosafat.Click
         Try
             ' The adapter's SELECT text is replaced before printing, with the current time
-            ' formatted by UnHIJ0oCD5G.
+            ' formatted by DateFmt.
             FrmRepV.ReportTA.SelectCommand.CommandText = lJk1KNiAJ1f(140308) & Now.ToString(DateFmt) & lJk1KNiAJ1f(140366) & ToHijri(Now, DateFmt) & lJk1KNiAJ1f(255958) & WorkYear
             Dim RepWhere As String = lJk1KNiAJ1f(256096) & WorkYear
             ShowReport(lJk1KNiAJ1f(257814), CStr(0), lJk1KNiAJ1f(2830), lJk1KNiAJ1f(257846), RepWhere, FrmRepV.AqareDS.Mrakez, lJk1KNiAJ1f(141010), True, "", Nothing)

@@ -59,7 +59,7 @@ Partial Public Class OptionSys
             CurCbox.SelectedIndex = AppIni.GetInteger("ElecSys", "CurCbox", 0)
 
             ' The handler is attached only after the saved index is set, so loading the form does
-            ' not run pyFYCu0ccA.
+            ' not run CmbClick.
             AddHandler CurCbox.SelectedIndexChanged, AddressOf CmbClick
 
             Dim source As Object = CreateObject("Scripting.FileSystemObject")
@@ -87,7 +87,7 @@ Partial Public Class OptionSys
             Dim s2 As String = AppIni.GetString("Mng_Add", "Name", "")
             Dim s3 As String = AppIni.GetString("Path", "Name", "")
             ' An empty saved name leaves the combo blank, and ButPrinterAkod then uses
-            ' mYWITHuJWw6() instead.
+            ' DefaultPrinterName() instead.
             If s1 = "" Then
                 PrintAkodCB.Text = ""
             Else

@@ -22,7 +22,7 @@ Partial Public Class Vailge
             Call SetEditMode(False, True)
             Add_New.Text = "اضافى"
 
-            ' Replaces the part that Globals.YnWIJPn8P91 picks out of the last number with that
+            ' Replaces the part that ExtractNumber picks out of the last number with that
             ' value plus one, keeping the rest of the text.
             AqarNoTx.Text = Replace(lastid, ExtractNumber(lastid), CStr(ToInt(ExtractNumber(lastid), 0) + 1))
         Catch ex As Exception
