@@ -155,15 +155,7 @@ Partial Public Class Album
                 ' Image.FromFile keeps its file locked while the image lives, so the old image is
                 ' disposed first.
                 If Not PicturViw.Image Is Nothing Then PicturViw.Image.Dispose() : PicturViw.Image = Nothing
-                Dim fs As System.IO.FileStream
-                fs = New System.IO.FileStream(PicPatch, IO.FileMode.Open, IO.FileAccess.Read)
-                Try
-                    Using StrmImg As Image = System.Drawing.Image.FromStream(fs)
-                        PicturViw.Image = New System.Drawing.Bitmap(StrmImg)
-                    End Using
-                Finally
-                    fs.Close()
-                End Try
+                ShowPictureCopy(PicPatch)
             End If
             ControlAtBtn(False, True)
         Catch ex As Exception

@@ -56,11 +56,7 @@ Partial Public Class Album
                             PicturViw.Image.Dispose()
                             PicturViw.Image = Nothing
                         End If
-                        Using pictureStream As New FileStream(DeletedPath, FileMode.Open, FileAccess.Read)
-                            Using loadedImage As System.Drawing.Image = System.Drawing.Image.FromStream(pictureStream)
-                                PicturViw.Image = New System.Drawing.Bitmap(loadedImage)
-                            End Using
-                        End Using
+                        ShowPictureCopy(DeletedPath)
                     End If
                     ImageBS.RemoveCurrent()
                     Relatv()

@@ -170,9 +170,7 @@ Partial Public Class Album
                         PicturViw.Image.Dispose()
                         PicturViw.Image = Nothing
                     End If
-                    Using fs As FileStream = New FileStream(MdPic, FileMode.Open, FileAccess.Read), StrmImg As Image = Image.FromStream(fs)
-                        PicturViw.Image = New Bitmap(StrmImg)
-                    End Using
+                    ShowPictureCopy(MdPic)
                     InitPicTools()
                     InitZoom()
                 End If
@@ -185,6 +183,16 @@ Partial Public Class Album
     End Sub
 
 
+    ''' <summary>
+    ''' Shows a copy of the picture file, so no stream stays open under the shown image and the
+    ''' file stays free to be replaced or deleted.
+    ''' </summary>
+    Private Sub ShowPictureCopy(path As String)
+        Using fs As New FileStream(path, FileMode.Open, FileAccess.Read), StrmImg As Image = Image.FromStream(fs)
+            PicturViw.Image = New Bitmap(StrmImg)
+        End Using
+    End Sub
+
     Private Sub ResetPic_Click(sender As Object, e As EventArgs) Handles ResetPic.Click
         PanPic.Checked = False
         SelectPic.Checked = False
@@ -193,9 +201,7 @@ Partial Public Class Album
         If PicturViw.Image IsNot Nothing Then
             PicturViw.Image.Dispose()
             PicturViw.Image = Nothing
-            Using fs As FileStream = New FileStream(ImgSel, FileMode.Open, FileAccess.Read), StrmImg As Image = Image.FromStream(fs)
-                PicturViw.Image = New Bitmap(StrmImg)
-            End Using
+            ShowPictureCopy(ImgSel)
             ImagAct = PicturViw.Image
             InitPicTools()
             InitZoom()
