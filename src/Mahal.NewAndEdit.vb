@@ -124,7 +124,7 @@ Partial Public Class Mahal
     End Sub
     Private Sub MalkBros_Click(ByVal e As Object, ByVal n As EventArgs) Handles MalkBros.Click
         Try
-            ShowBrowse("CustOrigin=1 and Domain='" & WorkYear, "Cust_ID", "FullName")
+            ShowBrowse("CustOrigin=1 and Domain='" & WorkYear & "'", "Cust_ID", "FullName")
             ' SelID is taken only when the picker was confirmed.
             If CustBros.DialogResult = DialogResult.OK Then AmaerIDTx.Text = SelectedCustId
         Catch ex As Exception

@@ -77,7 +77,7 @@ Partial Public Class Mahal
         Try
             If BFind.Text = "بحث" Then
 
-                ShowBrowse("select * from elec_conn where id=" & WorkYear, "", "SearchAqar")
+                ShowBrowse("select * from elec_conn where sec_no=" & WorkYear, "", "SearchAqar")
                 If CustBros.DialogResult = System.Windows.Forms.DialogResult.OK Then
 
                     Dim position As Integer = MahalBindingSource.Find("id", SelectedCustId)

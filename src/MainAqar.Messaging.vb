@@ -96,10 +96,10 @@ Partial Public Class MainAqar
     End Function
     Private Sub Timer2_Tick(ByVal e As Object, ByVal n As System.EventArgs) Handles Timer2.Tick
         Try
-            ' The query text is tested in order and the first name found picks the label.
-            If SendListSql.Contains("Sms1") Then
+            ' The run's kind (SendType) picks the label: the query text lists every channel's column.
+            If SendType = "sms" Then
                 SendReslt.Text = "SMS:" & ProcessedCount & " Cost: " & MessageCount("")
-            ElseIf SendListSql.Contains("Ms1") Then
+            ElseIf SendType = "mailsp" Then
                 SendReslt.Text = "MLS:" & ProcessedCount & " Cost: " & MessageCount("")
             ElseIf SendListSql.Contains("Alk") Then
                 SendReslt.Text = "TEL:" & ProcessedCount & " Cost: " & MessageCount("")
@@ -110,9 +110,9 @@ Partial Public Class MainAqar
             ' After the run ends, the success count shown is reread from the table instead of
             ' taken from the in-memory counter, and the timer stops.
             If SendDone Then
-                If SendListSql.Contains("Sms1") Then
+                If SendType = "sms" Then
                     SendSucesTx.Text = MessageCount("Sms1") : SendReslt.Text = "SMS:" & SendSucesTx.Text & " Cost: " & MessageCount("")
-                ElseIf SendListSql.Contains("Ms1") Then
+                ElseIf SendType = "mailsp" Then
                     SendSucesTx.Text = MessageCount("Ms1") : SendReslt.Text = "MLS:" & SendSucesTx.Text & " Cost: " & MessageCount("")
                 ElseIf SendListSql.Contains("Alk") Then
                     SendSucesTx.Text = MessageCount("Alk") : SendReslt.Text = "TEL:" & SendSucesTx.Text & " Cost: " & MessageCount("")
@@ -146,21 +146,17 @@ Partial Public Class MainAqar
         End Try
     End Sub
     ''' <summary>
-    ''' Separate Ifs, unlike the failure handler: each name found in the query text opens its own
-    ''' list.
+    ''' Opens the list of those the run sent to: the run's kind (SendType) picks it, as in the timer.
     ''' </summary>
     Private Sub SendSucesTx_LinkClicked(ByVal e As Object, ByVal n As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles SendSucesTx.LinkClicked
         Try
-            If SendListSql.Contains("Sms1") Then
+            If SendType = "sms" Then
                 FormTitle = "تم ارسال رسالة الجوال" : FormQuery = MessageListSql("Sms1") : ShowControl(New DofatTahsel)
-            End If
-            If SendListSql.Contains("Ms1") Then
+            ElseIf SendType = "mailsp" Then
                 FormTitle = "تم ارسال رسالة الايميل" : FormQuery = MessageListSql("Ms1") : ShowControl(New DofatTahsel)
-            End If
-            If SendListSql.Contains("Alk") Then
+            ElseIf SendListSql.Contains("Alk") Then
                 FormTitle = "تم اتصال الجوال" : FormQuery = MessageListSql("Alk") : ShowControl(New Mstagreen)
-            End If
-            If SendListSql.Contains("MasafLk") Then
+            ElseIf SendListSql.Contains("MasafLk") Then
                 FormTitle = "تم اتصال المطوري" : FormQuery = MessageListSql("MasafLk") : ShowControl(New Mstagreen)
             End If
         Catch ex As Exception : Beep()

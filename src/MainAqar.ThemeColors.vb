@@ -170,7 +170,7 @@ Partial Public Class MainAqar
 
     Private Function BeforFindWthrAdd(ByVal Cod As String) As String
         Try
-            Return "FSELECT Max(Fesh)FROM " &
+            Return "SELECT Max(Fesh)FROM " &
                                   UserLev & "Fesh WHERE FValue>=0 AND Drop Is Null AND Pak<>'*' AND " &
                                   Cod & DaysRemain("FDate", AkodDays) & ")"
 

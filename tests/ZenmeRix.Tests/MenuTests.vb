@@ -173,4 +173,23 @@ Public Class MenuTests
             CloseMain()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub AnEmailRunOfPaymentNoticesIsCountedAsEmail()
+        OpenMain()
+        Try
+            ' Shown by EsharViow when payments fall due (its count query does not run here).
+            Main.PnlEsharShow.Visible = True
+            CType(Member(Main, "DofEmil"), Button).PerformClick()
+            Dim until = Now.AddSeconds(20)
+            While Main.Timer2.Enabled AndAlso Now < until
+                Application.DoEvents()
+                Threading.Thread.Sleep(20)
+            End While
+            Assert.False(Main.Timer2.Enabled)
+            Assert.StartsWith("MLS:", Main.SendReslt.Text)
+        Finally
+            CloseMain()
+        End Try
+    End Sub
 End Class
