@@ -227,10 +227,12 @@ Namespace StandIn.Data
                 c.CommandText = Translate(CStr(proc.Rows(0)(1)))
             Else
                 c.CommandText = Translate(sql, positional AndAlso args IsNot Nothing AndAlso args.Count > 0)
+                If positional AndAlso args IsNot Nothing AndAlso args.Count > 0 Then c.CommandText = Numbered(c.CommandText)
+                Dim k = 0
                 For Each a In If(args, New List(Of DbParameter))
                     Dim v = If(a.Value, DBNull.Value)
                     If positional Then
-                        c.Parameters.Add(New SqliteParameter With {.Value = v})
+                        c.Parameters.Add(New SqliteParameter("@p" & k, v)) : k += 1
                     Else
                         Dim name = a.ParameterName
                         If Not name.StartsWith("@") AndAlso Not name.StartsWith(":") Then name = "@" & name
@@ -258,6 +260,28 @@ Namespace StandIn.Data
                 End Using
             End Using
         End Sub
+
+        ''' <summary>
+        ''' Positional "?" placeholders outside quotes and brackets become @p0, @p1, … in order, bound by name:
+        ''' Mono.Data.Sqlite numbers a batch's unnamed parameters afresh from its third statement on.
+        ''' </summary>
+        Private Shared Function Numbered(sql As String) As String
+            Dim sb As New Text.StringBuilder, quote As Char = Nothing, k = 0
+            For Each ch In sql
+                If quote <> Nothing Then
+                    If ch = quote Then quote = Nothing
+                ElseIf ch = "'"c OrElse ch = """"c Then
+                    quote = ch
+                ElseIf ch = "["c Then
+                    quote = "]"c
+                ElseIf ch = "?"c Then
+                    sb.Append("@p" & k) : k += 1
+                    Continue For
+                End If
+                sb.Append(ch)
+            Next
+            Return sb.ToString()
+        End Function
 
         Private Shared Function Unique(t As DataTable, name As String) As String
             Dim n = If(name = "", "Column", name), k = 1
