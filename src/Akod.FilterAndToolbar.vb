@@ -95,7 +95,7 @@ Partial Public Class Akod
 
     Private Sub Filter2(sender As Object, e As EventArgs) Handles BDofat.Click
         Dim CustBros_new As New DofatEgr
-        CustBros_new.dofat_feltr = "  where rent_id = " + AkdNoTx.Text + " "
+        CustBros_new.dofat_feltr = "  where rent_id = " & ToInt(AkdNoTx.Text, 0) & " "
         CustBros_new.ShowDialog()
     End Sub
     'TEXT CHANGED

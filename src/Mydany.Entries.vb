@@ -63,20 +63,23 @@ Partial Public Class Mydany
             SaveRslt = "Record(s) Updated"
             strQuery = "UPDATE MysQoofa V SET vType=" & vType & ",sanaA=" & WorkYear & ",No=" & Trim(N_oTx.Text) & ",Moza= " & Trim(MozfTx.Text) & ",MalkA=" & Trim(MalkTx.Text) & ",AmelAqr=" & Trim(AmelTx.Text) & ",AqarNo=" & Trim(AqarNoTx.Text) & ",AqarNamA=" & Trim(AqarNamATx.Text) & ",Address=" & Trim(AdrssTx.Text) & ",Mob1=" & Trim(Mob1Tx.Text) & ",Mob2=" & Trim(Mob2Tx.Text) & ",DateN=" & FormatDate(DatTx.Text) & ",DateB=" & DatTx.Text & ",Moeney=" & ToDbl(MountTx.Text) & ",DmjByn=" & ToInt(IDTx.Text, 0)
             strQuery &= DetalTodel
+            ClssQry.Cmd.Parameters.Clear()
             Dim RowNo As Integer = 0
             For Each row As DataGridViewRow In MydanyDDGV.Rows
                 If row.IsNewRow = False Then
                     Dim MoaBn As String = MydanyDDGV("Byan", RowNo).Value.ToString
                     Dim DmjID As Integer = ToInt(MydanyDDGV("ID2", RowNo).Value.ToString, 0)
+                    ClssQry.Cmd.Parameters.AddWithValue("?", MoaBn)
                     If DmjID > 0 Then
-                        strQuery &= "UPDATE queofa SET Byan=" & MoaBn & " WHERE MsID=" & DmjID
+                        strQuery &= "UPDATE queofa SET Byan=? WHERE MsID=" & DmjID
                     Else
-                        strQuery &= "INSERT INTO queofa(MsofaMs,Byan) VALUES(" & ToInt(IDTx.Text, 0) & "," & MoaBn & ")"
+                        strQuery &= "INSERT INTO queofa(MsofaMs,Byan) VALUES(" & ToInt(IDTx.Text, 0) & ",?)"
                     End If
                     RowNo += 1
                 End If
             Next
             SaveRslt = ClssQry.RunDml(strQuery, False)
+            ClssQry.Cmd.Parameters.Clear()
         Catch ex As Exception
             SaveRslt = ex.Message
         End Try
