@@ -17,6 +17,8 @@ Partial Public Class DofatEgr
                 ' The edit panel opens only for unpaid rows while saving is enabled.
                 If DofatTbleDGV.Item("Msdd", e.RowIndex).Value = False Then
                     PanelEdt.Visible = True
+                    ' .NET raises CellMouseClick before MouseClick, so the clicked row's index is taken here.
+                    IndxSlctdRo = (DofatTbleDGV.GetRowDisplayRectangle(e.RowIndex, False).Y + e.Y) \ 28
                     ' Assumes 28-pixel rows starting at y 142, so a selected index of 3 puts the
                     ' panel at y 226. The panel is moved only while it stays at least one row
                     ' above the grid's bottom.

@@ -10,7 +10,7 @@ Partial Public Class DofatTahsel
             FrmRepV.Text = title
             FrmRepV.ReportBS.DataMember = dataMember
             FrmRepV.ReportBS.Sort = sortExpr
-            FrmRepV.AqareDS.Snd_Kabd.Rows.Clear()
+            FrmRepV.AqareDS.Tables(dataMember).Rows.Clear()
             FrmRepV.AqareDS.Tables(dataMember).Merge(data)
             FrmRepV.ReportV.ProcessingMode = ProcessingMode.Local
             FrmRepV.ReportV.LocalReport.ReportPath = My.Application.Info.DirectoryPath & "" & reportPath

@@ -150,7 +150,7 @@ Partial Public Class Estrha
                 End If
             End If
             If ToInt(AqarIDTx.Text, 0) < 1 Then
-                saveResult = query.RunDml("Insert into  Estrha( Type_Id,Estrha_Id, Malk,Malk_No  , Aqar,Aqar_No )  Values (" & ToInt(WorkYear, 0) & _
+                saveResult = query.RunDml("Insert into  Estrha( Type_Id, Malk, Aqar_No )  Values (" & ToInt(WorkYear, 0) & _
                 "," & ToInt(MalkIDTx.Text, 0) & ",'" & SqlText(AqarNoTx.Text) & "')", False)
                 If saveResult <> "Record(s) Updated" Then Exit Sub
 
