@@ -78,13 +78,13 @@ Partial Public Class Customers
                 CustomersBindingSource.Filter = ""
             End If
             If SerchField = "CstName" Then
-                CustomersBindingSource.Filter = "NAME_AL_0_1" & "like '" & SerchTx.Text
+                CustomersBindingSource.Filter = "Customers_Name_A" & " like '" & SerchTx.Text & "'"
                 Exit Sub
             End If
             If TypSerch.Checked = True Then
                 CustomersBindingSource.Filter = SerchField & "= '" & SerchTx.Text & "'"
             Else
-                CustomersBindingSource.Filter = SerchField & "Like '%" & SerchTx.Text & "'"
+                CustomersBindingSource.Filter = SerchField & " Like '%" & SerchTx.Text & "'"
             End If
             ' The result count is shown only while there is search text.
             If SerchTx.Text = ("") Then

@@ -45,7 +45,7 @@ Partial Public Class UsersPro
         Exit Sub
       End If
       If ToInt(UserCodTX.Text, 0) <> UsrCodOld Then
-        If dbMNgr.IntFn("SELECT 1 FROM Usrs Where UserID = " & ToInt(UserCodTX.Text, 0), False) >= 1 Then
+        If dbMNgr.IntFn("SELECT 1 FROM Usrs Where UserCod = " & ToInt(UserCodTX.Text, 0), False) >= 1 Then
           '  "كود المستخدم موجود مسبقا")
           ShowMessage(GetResString.GetResStr(20457), False, False, My.Resources.Msg_Info, Color.Blue)
           UserCodTX.Text = CStr(dbMNgr.IntFn("SELECT MAX(UserCod) FROM Usrs", False) + 1)
@@ -73,7 +73,7 @@ Partial Public Class UsersPro
       GetFolders(PermissionTx, TreViwSalhiat.Nodes, "") 'تكوين قيمة الصلاحيات
       GetFolders(PermissionTx, TreViwBrnch.Nodes, "Br") 'تكوين قيمة الفروع
       If Act_User Then
-        BrNchCode = PassWrdTX.Text
+        BrNchCode = CStr(BranchId)
         Dim TxTyer As String = Replace(PermissionTx.Text, " , ", "")
         TxTyer = Replace(TxTyer, " ,", "") : TxTyer = Replace(TxTyer, "， ", "")
         TxTyer = Replace(TxTyer, " ", "") : TxTyer = Replace(TxTyer, "", "")
