@@ -227,7 +227,6 @@ Namespace StandIn.Data
                 c.CommandText = Translate(CStr(proc.Rows(0)(1)))
             Else
                 c.CommandText = Translate(sql, positional AndAlso args IsNot Nothing AndAlso args.Count > 0)
-                If positional AndAlso args IsNot Nothing AndAlso args.Count > 0 Then c.CommandText = Numbered(c.CommandText)
                 Dim k = 0
                 For Each a In If(args, New List(Of DbParameter))
                     Dim v = If(a.Value, DBNull.Value)
@@ -260,28 +259,6 @@ Namespace StandIn.Data
                 End Using
             End Using
         End Sub
-
-        ''' <summary>
-        ''' Positional "?" placeholders outside quotes and brackets become @p0, @p1, … in order, bound by name:
-        ''' Mono.Data.Sqlite numbers a batch's unnamed parameters afresh from its third statement on.
-        ''' </summary>
-        Private Shared Function Numbered(sql As String) As String
-            Dim sb As New Text.StringBuilder, quote As Char = Nothing, k = 0
-            For Each ch In sql
-                If quote <> Nothing Then
-                    If ch = quote Then quote = Nothing
-                ElseIf ch = "'"c OrElse ch = """"c Then
-                    quote = ch
-                ElseIf ch = "["c Then
-                    quote = "]"c
-                ElseIf ch = "?"c Then
-                    sb.Append("@p" & k) : k += 1
-                    Continue For
-                End If
-                sb.Append(ch)
-            Next
-            Return sb.ToString()
-        End Function
 
         Private Shared Function Unique(t As DataTable, name As String) As String
             Dim n = If(name = "", "Column", name), k = 1
@@ -323,14 +300,21 @@ Namespace StandIn.Data
                 If value <> "" Then sql = sql.Substring(0, v.Index) & Regex.Replace(sql.Substring(v.Index), "(?<![\w@])" & name & "\b", "(" & value & ")")
                 v = DeclareRx.Match(sql)
             End While
-            Dim parts = StringRx.Split(Batch(sql))
+            Dim parts = StringRx.Split(Batch(sql)), numbered = 0
             For i = 0 To parts.Length - 1 Step 2
                 Dim s = parts(i)
                 s = Regex.Replace(s, "#([0-9/\-.: ]+(?:[AP]M)?)#", AddressOf JetDate, RegexOptions.IgnoreCase)
                 s = Regex.Replace(s, "\[(\w+)\.(\w+)\]", "[$1].[$2]")
                 s = Regex.Replace(s, "\bCONVERT\s*\(\s*(\w+)(?:\s*\(\s*\w+\s*\))?\s*,", "CONVERT('$1',", RegexOptions.IgnoreCase)
                 s = Regex.Replace(s, "@@IDENTITY|SCOPE_IDENTITY\s*\(\s*\)", "last_insert_rowid()", RegexOptions.IgnoreCase)
-                If positional Then s = Regex.Replace(s, "(?<![\w@])@\w+", "?")
+                ' Positional placeholders are numbered @p0, @p1, … and bound by name: Mono.Data.Sqlite numbers a
+                ' batch's unnamed parameters afresh from its third statement on.
+                If positional Then
+                    s = Regex.Replace(Regex.Replace(s, "(?<![\w@])@\w+", "?"), "\?", Function(q)
+                                                                                    numbered += 1
+                                                                                    Return "@p" & (numbered - 1)
+                                                                                End Function)
+                End If
                 If i + 1 < parts.Length Then s = Regex.Replace(s, "(?<![\w.])N$", "")
                 parts(i) = s
             Next
