@@ -132,7 +132,7 @@ Public Class Branch
                 errTxt = FormDo.RunDml(SavSQL, False)
                 If errTxt <> "Record(s) Updated" Then Exit Sub
                 IDTx.Text = FormDo.IntFn("Select Max(Branch_ID) as Total from Branch Where Brnch_No=" & ToInt(BrnchNoTx.Text, 0), False)
-                HisSQL = FormDo.TxtFn("Select * from Branch Where Merg=1", False)
+                HisSQL = FormDo.TxtFn("Select HopDo from Hop_Rd Where HopTabl='Branch'", False)
 
                 HisSQL = HisSQL + "'" & IDTx.Text & ","
                 errTxt = FormDo.RunDml("Update Hop_Rd set HopDo='" & SqlTxt(HisSQL) & "' Where HopTabl='Branch'", False)
@@ -172,7 +172,7 @@ Public Class Branch
 
             ShowMessage("هل تريد حذف هذا المستند " & Chr(13) & "برجاء التأكد لأنه سيتم فقد جميع البيانات المرتبطة به", False, True, My.Resources.Resources.iconAskDelete, Color.Red)
             If DialogMsg.DialogResult = Windows.Forms.DialogResult.OK Then
-                HisSQL = FormDo.TxtFn("Select * from Branch Where Merg=1", False)
+                HisSQL = FormDo.TxtFn("Select HopDo from Hop_Rd Where HopTabl='Branch'", False)
                 Dim HisSQL_New As String = Replace(HisSQL, "'" & IDTx.Text & ",", "", 1, -1, CompareMethod.Binary)
                 errTxt = FormDo.RunDml("Update Hop_Rd set HopDo='" & SqlTxt(HisSQL_New) & "' Where HopTabl='Branch'", False)
 

@@ -160,9 +160,9 @@ Partial Public Class Estrha
             End If
             ' Every field is written here, for new and existing rows alike; the insert above only
             ' creates the row.
-            sqlCmd = "update Estrha set Type_Id=" & ToInt(MalkIDTx.Text, 0) & ",Estrha_Id=" & ToInt(WorkYear, 0) & ", " & _
-            "Malk=" & ToInt(BranchId, 0) & ", " & _
-            "Malk_No='" & SqlText(AqarNoTx.Text) & "', Aqar='" & SqlText(AqarNamATx.Text) & "', Sakn='" & SqlText(SakNoTx.Text) & "', Estrha_Dat=" & FormatDate(DatTx.Text, "yyyy/MM/dd") & ",Dat_txt='" & SqlText(DatTx.Text) & "'," & _
+            sqlCmd = "update Estrha set Type_Id=" & ToInt(WorkYear, 0) & ",Malk=" & ToInt(MalkIDTx.Text, 0) & ", " & _
+            "BranchID=" & ToInt(BranchId, 0) & ", " & _
+            "Aqar_No='" & SqlText(AqarNoTx.Text) & "', Aqar='" & SqlText(AqarNamATx.Text) & "', Sakn='" & SqlText(SakNoTx.Text) & "', Estrha_Dat=" & FormatDate(DatTx.Text, "yyyy/MM/dd") & ",Dat_txt='" & SqlText(DatTx.Text) & "'," & _
             "Aqar_Stat='" & SqlText(AqarStatCB.Text) & "',Waghh='" & SqlText(WaghhCB.Text) & "',Tashteb_Typ='" & SqlText(TashtebTypCB.Text) & "',Aqar_Age='" & SqlText(AqarAgeTx.Text) & "'," & _
             "Som_Pric='" & ToDbl(SomPricTx.Text) & "',Egar_Pric='" & ToDbl(EgarPricTx.Text) & "',Vat_Tax='" & ToDbl(VatTaxTx.Text) & "',Shmal_Tol='" & ToDbl(ShmalTolTx.Text) & "'," & _
             "Gnob_Tol='" & ToDbl(GnobTolTx.Text) & "',Shrq_Tol='" & ToDbl(ShrqTolTx.Text) & "',Grb_Tol='" & ToDbl(GrbTolTx.Text) & "',Mesah='" & ToDbl(MesahTx.Text) & "'," & _

@@ -40,7 +40,7 @@ Partial Public Class Mydany
         Try
             Dim Moa50 As Integer = ToInt(MydanyDBindingSource.Current("ID").ToString, 0)
             If Moa50 > 0 Then
-                DetalTodel &= "," & Moa50
+                DelQry &= "," & Moa50
             End If
             MydanyDBindingSource.RemoveCurrent()
         Catch ex As Exception
@@ -62,7 +62,7 @@ Partial Public Class Mydany
         Try
             SaveRslt = "Record(s) Updated"
             strQuery = "UPDATE MysQoofa V SET vType=" & vType & ",sanaA=" & WorkYear & ",No=" & Trim(N_oTx.Text) & ",Moza= " & Trim(MozfTx.Text) & ",MalkA=" & Trim(MalkTx.Text) & ",AmelAqr=" & Trim(AmelTx.Text) & ",AqarNo=" & Trim(AqarNoTx.Text) & ",AqarNamA=" & Trim(AqarNamATx.Text) & ",Address=" & Trim(AdrssTx.Text) & ",Mob1=" & Trim(Mob1Tx.Text) & ",Mob2=" & Trim(Mob2Tx.Text) & ",DateN=" & FormatDate(DatTx.Text) & ",DateB=" & DatTx.Text & ",Moeney=" & ToDbl(MountTx.Text) & ",DmjByn=" & ToInt(IDTx.Text, 0)
-            strQuery &= DetalTodel
+            strQuery &= " DELETE FROM queofa WHERE MsID IN (0" & DelQry & ") "
             ClssQry.Cmd.Parameters.Clear()
             Dim RowNo As Integer = 0
             For Each row As DataGridViewRow In MydanyDDGV.Rows
