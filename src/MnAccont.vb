@@ -40,12 +40,13 @@ Public Class MnAccont
     Private Sub RB_BahsSandKabd_Click(sender As Object, e As EventArgs) Handles RB_BahsSandKabd.Click
         Try
             BuildSearchFilter(qyfrm, r0008, sdatb, " Union all select num,[from]-[too] ,frmnam,crddat ,banknom,bankname from sndepayrec", sdatOrd, True, False, False)
+            If SndSerch.DialogResult <> DialogResult.OK Then Exit Sub
             RepTitle = Crpmsg.r0338 + String.Format(r0005 + DateFmt + r0006 + DateFmt + r0007, SndSerch.DatMen.Value, SndSerch.DatTo.Value)
             repname = repSandKabd : sdatMen = SndSerch.DatMen.Value.ToString(DateFmt) : sdatTo = SndSerch.DatTo.Value.ToString(DateFmt)
             RepSql = cofirname + airway + CStr(WorkYear) + SearchFilter
             MainAqar.TextBox1.Text = RepSql
-            ' The title, dates and condition above are read from SndSerch whatever the dialog
-            ' result. The report opens and FixVbl changes only on OK.
+            ' A cancelled search leaves the title, dates, condition and FixVbl of the last report
+            ' shown, so its print button still prints that report.
             If (SndSerch.DialogResult = DialogResult.OK) Then
                 RepSubSql = "" : RepReady = True : ShowControl(New SndRep()) : FixVbl = "SandKabd"
             End If
@@ -76,6 +77,7 @@ Public Class MnAccont
     Private Sub RB_BahsSandS_Click(sender As Object, e As EventArgs) Handles RB_BahsSandS.Click
         Try
             BuildSearchFilter(qyfrm, r0008, sdatb, " Union all select num,[from]-[too] ,frmnam,crddat ,banknom,bankname from sndepayrec", sdatOrd, True, False, False)
+            If SndSerch.DialogResult <> DialogResult.OK Then Exit Sub
             RepTitle = _SandSTitl + String.Format(r0005 + DateFmt + r0006 + DateFmt + r0007, SndSerch.DatMen.Value, SndSerch.DatTo.Value)
             repname = repSandSarf : sdatMen = SndSerch.DatMen.Value.ToString(DateFmt)
             sdatTo = SndSerch.DatTo.Value.ToString(DateFmt) : RepSql = cosarfname + airway + CStr(WorkYear) + SearchFilter

@@ -122,11 +122,11 @@ Public Class MnSerch
             If AqarStatCB.Text = "الكل" Then
                 spAqarStat = ""
             ElseIf AqarStatCB.Text = "اجار" Then
-                spAqarStat = " AND Mta.ls=" & spMnSerch & " AND Mta.Waghah='" & spMnSerch & "'"
+                spAqarStat = " AND Mta.ls=" & spMnSerch & " AND Mta.Waghah='" & AqarStatCB.Text & "'"
             ElseIf AqarStatCB.Text = "محجوز" Then
-                spAqarStat = " AND Mta.ls=" & spMnSerch & " AND Mta.Waghah='" & spMnSerch & "'"
+                spAqarStat = " AND Mta.ls=" & spMnSerch & " AND Mta.Waghah='" & AqarStatCB.Text & "'"
             ElseIf AqarStatCB.Text = "مباع" Then
-                spAqarStat = " AND Mta.ls=" & spMnSerch & " AND Mta.Waghah='" & spMnSerch & "'"
+                spAqarStat = " AND Mta.ls=" & spMnSerch & " AND Mta.Waghah='" & AqarStatCB.Text & "'"
             End If
 
             ' A SelectedValue of -1 is treated as no owner chosen.
@@ -136,8 +136,8 @@ Public Class MnSerch
                 spMalak = " AND Mta.ls=" & spMnSerch & " AND Malak=" & MalkCB.SelectedValue
             End If
 
-            If WaghahCB.Text <> "" Then
-                spWaghah = " AND Mta.ls=" & spMnSerch & " AND Mta.Waghah='" & WaghahCB.Text & "."
+            If WaghahCB.Text <> "" And WaghahCB.Text <> "الكل" Then
+                spWaghah = " AND Mta.ls=" & spMnSerch & " AND Mta.Waghah='" & WaghahCB.Text & "'"
             End If
 
             ' Only positive codes add a country or city clause, so an empty or zero selection

@@ -174,6 +174,26 @@ Public Class MenuTests
         End Try
     End Sub
 
+    ''' <summary>MnAccont: a cash search cancelled in SndSerch leaves the report shown last to its print button.</summary>
+    <Theory>
+    <InlineData("RB_ArdSandS", "RB_BahsSandKabd", "RB_PrentSandS", MnAccontStrings.repSandSarf)>
+    <InlineData("RB_ArdSandKabd", "RB_BahsSandS", "RB_PrentSandKabd", MnAccontStrings.repSandKabd)>
+    Public Sub ACancelledCashSearchLeavesTheShownReportToItsPrint(view As String, search As String, print As String, report As String)
+        OpenMain()
+        Try
+            Dim menu = Section("MSand")
+            CType(Member(menu, view), Button).PerformClick()
+            Dim shown = RepSql
+            AnswerDialogs(DialogResult.Cancel)
+            CType(Member(menu, search), Button).PerformClick()
+            CType(Member(menu, print), Button).PerformClick()
+            Assert.Equal(shown, RepSql)
+            Assert.Contains(report, ZenmeRix.My.MyProject.Forms.FrmRepV.ComTA.SelectCommand.CommandText)
+        Finally
+            CloseMain()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub AnEmailRunOfPaymentNoticesIsCountedAsEmail()
         OpenMain()
