@@ -76,8 +76,8 @@ Partial Public Class Shaqaqe
             CityCb.SelectedValue = m
             ' The AsasCB text is saved before the table is refilled and restored afterwards.
             AsasTxt = AsasCB.Text
-            ZenmeRixDataSet.Shaqaqe.Rows.Clear()
-            OleDbDataAdapter2.Fill(ZenmeRixDataSet.Shaqaqe)
+            ZenmeRixDataSet1.Shaqaqe.Rows.Clear()
+            OleDbDataAdapter2.Fill(ZenmeRixDataSet1.Shaqaqe)
 
             AsasCB.Text = AsasTxt
         Catch ex As Exception
@@ -96,14 +96,14 @@ Partial Public Class Shaqaqe
             Dim C As Double = ToDbl(MesahTx.Text)   'متر
             Dim D As Integer = ToInt(AmaerIDTx.Text, 0)   'كود المالك
             '=================
-            CodTxt = ""
+            SqlUNo = ""
             TasgelAqarBindingSource.AddNew()
 
             '========================================
             AqarStatCB.Text = "ايجار" 'ايجار فعلي
 
             Add_New.Text = ""
-            NewFlg = ""
+            OldAqarNo = ""
             AqarNoTx.Focus()
             ' Switches to edit mode: view-only controls off, input controls on.
             LockForm(False, True)

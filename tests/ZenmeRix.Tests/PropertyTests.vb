@@ -127,6 +127,22 @@ Public Class PropertyTests
     End Sub
 
     <Fact>
+    Public Sub SwitchingAnApartmentToEditingKeepsTheRowBeingAdded()
+        Query.RunDml("INSERT INTO Shaqaqe (Shaqa_ID, Company_ID, AqarNo) VALUES (5, " & BranchId & ", 'S5')", False)
+        Using f As New Shaqaqe
+            f.OleDbDataAdapter2.SelectCommand.Connection = Conn
+            f.OleDbDataAdapter2.SelectCommand.CommandText = "SELECT * FROM Shaqaqe"
+            ' The unsaved row that New's AddNew adds (AddNew itself fails here on the table's decoded name).
+            Dim added = f.ZenmeRixDataSet.Shaqaqe.NewRow()
+            f.ZenmeRixDataSet.Shaqaqe.Rows.Add(added)
+            f.BEdt.Enabled = True
+            f.BEdt.PerformClick()
+            Assert.Equal(DataRowState.Added, added.RowState)
+            Assert.Equal(1, f.ZenmeRixDataSet1.Shaqaqe.Rows.Count)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub RenamingALandIsPassedOnToTheTablesThatCarryItsName()
         Query.RunDml("INSERT INTO Aqar (Aqar_ID, Aqar_Serial, Natlyat_ID, Aqar_Name) VALUES (3, 7, " & WorkYear & ", 'Old Land')", False)
         For Each t In {"SbkaDtil", "Tard", "Tmdu", "InvVaues", "FaradyatLog"}
