@@ -116,7 +116,7 @@ Partial Public Class Customers
 
     Private Sub BNew_Click(sender As Object, e As EventArgs) Handles BNew.Click
         Try
-            Dim x As String = ReuN.TxtFn("select Max(AmelNo * 1) from Customers where CusLangu = " & BranchId & " order by AmelNo", False)
+            Dim x As String = ReuN.TxtFn("select Max(AmelNo * 1) from Customers where CusLangu = " & BranchId, False)
             CustomersBindingSource.AddNew()
             KafilDatDP.Checked = False
             DatDP.Checked = False

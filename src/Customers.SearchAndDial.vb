@@ -84,7 +84,7 @@ Partial Public Class Customers
             If TypSerch.Checked = True Then
                 CustomersBindingSource.Filter = SerchField & "= '" & SerchTx.Text & "'"
             Else
-                CustomersBindingSource.Filter = SerchField & " Like '%" & SerchTx.Text & "'"
+                CustomersBindingSource.Filter = SerchField & " Like '%" & SerchTx.Text & "%'"
             End If
             ' The result count is shown only while there is search text.
             If SerchTx.Text = ("") Then
