@@ -97,7 +97,7 @@ Public Class Mrafqeen
             Dim FileNameStr As String = MrafqeenTypTx.Text
 
             If Len(FileNameStr) > 3 And FileNameStr.Contains(",") Then
-                TxMrafqTyp = FileNameStr.Split(",")
+                TxMrafqTyp = FileNameStr.Split(New Char() {","c}, StringSplitOptions.RemoveEmptyEntries)
                 For Each TxMrafqTyp_LoopVar As String In TxMrafqTyp
 
                     ' Saved types are put back by row position, not by ID, so the grid's row order

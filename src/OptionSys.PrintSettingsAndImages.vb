@@ -172,9 +172,10 @@ Partial Public Class OptionSys
             ' Success text is returned only when exactly one row is affected. Zero or several rows
             ' return an empty string, and an exception returns its message.
             If (UDEKAjLBUP.ExecuteNonQuery = 1) Then done = LangStrShwDtls(990047)
-            Conn.Close()
         Catch ex As Exception
             done = ex.Message
+        Finally
+            Conn.Close()
         End Try
         Return done
     End Function

@@ -5,9 +5,9 @@ Partial Public Class ReqAqar
 
     Private Sub DropDownList1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TypFld.SelectedIndexChanged
         Try
-            ' Searching by code turns off the match-mode toggle, because code filtering ignores it
-            ' and always matches exactly.
-            If TypFld.Text = "لكود" Then
+            ' Searching by order number turns off the match-mode toggle, because order-number
+            ' filtering ignores it and always matches exactly.
+            If TypFld.Text = "رقم الطلب" Then
                 TypSerch.Checked = False
                 TypSerch.Enabled = False
                 TypSerch.Text = "بحث بالكود"
@@ -16,17 +16,17 @@ Partial Public Class ReqAqar
                 TypSerch.Enabled = True
             End If
             ' Field text that matches none of these keeps the previously chosen column.
-            If TypFld.Text = "لكود" Then
-                mCurrent_Type = "CustCode"
-            ElseIf TypFld.Text = "لاسم" Then
-                mCurrent_Type = "CustName"
-            ElseIf TypFld.Text = "لعنوان" Then
-                mCurrent_Type = "Addres"
+            If TypFld.Text = "رقم الطلب" Then
+                mCurrent_Type = "OrderNo"
+            ElseIf TypFld.Text = "اسم مقدم الطلب" Then
+                mCurrent_Type = "CusName"
+            ElseIf TypFld.Text = "قيمة الايجار" Then
+                mCurrent_Type = "Convert(Egarpric, 'System.String')"
 
-            ElseIf TypFld.Text = "لموبيل" Then
-                mCurrent_Type = "Phon"
-            ElseIf TypFld.Text = "لبريد" Then
-                mCurrent_Type = "E_Mail"
+            ElseIf TypFld.Text = "نوع المحرر" Then
+                mCurrent_Type = "docement_type"
+            ElseIf TypFld.Text = "الوجهة" Then
+                mCurrent_Type = "Wagh"
             ElseIf TypFld.Text = "للفاكس" Then
                 mCurrent_Type = "Fax"
             End If
@@ -55,11 +55,11 @@ Partial Public Class ReqAqar
             End If
             ' Until a field has been picked, mCurrent_Type is Nothing. The filter starts with "
             ' Like", which is invalid, so the Catch clears the filter.
-            If mCurrent_Type = "CustCode" Then
-                ' Code search is always an exact match. Apostrophes are doubled so a quote in the
+            If mCurrent_Type = "OrderNo" Then
+                ' Order-number search is always an exact match. Apostrophes are doubled so a quote in the
                 ' input cannot end the filter's string literal. Exit Sub skips the record-count
                 ' label.
-                ReqAqarInfoBindingSource.Filter = "CustCode = '" & SerchTx.Text.Replace("'", "''") & "'"
+                ReqAqarInfoBindingSource.Filter = "OrderNo = '" & SerchTx.Text.Replace("'", "''") & "'"
                 Exit Sub
             Else
                 If TypSerch.Checked = True Then
