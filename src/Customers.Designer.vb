@@ -984,7 +984,7 @@ Partial Class Customers
         'MasdrhaTx
         '
         Me.MasdrhaTx.BackColor = System.Drawing.Color.White
-        Me.MasdrhaTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CustomersBindingSource, "Customers_Name_A", True))
+        Me.MasdrhaTx.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.CustomersBindingSource, Me.ZenmeRixDataSet.Customers.MasdrhaColumn.ColumnName, True))
         Me.MasdrhaTx.Font = New System.Drawing.Font("Tahoma", 10.0!)
         Me.MasdrhaTx.ForeColor = System.Drawing.Color.Black
         Me.MasdrhaTx.Location = New System.Drawing.Point(49, 111)
@@ -1165,7 +1165,7 @@ Partial Class Customers
         'CountryCb
         '
         Me.CountryCb.BackColor = System.Drawing.Color.SkyBlue
-        Me.CountryCb.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.CustomersBindingSource, "Customers_Nationality_ID", True))
+        Me.CountryCb.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.CustomersBindingSource, Me.ZenmeRixDataSet.Customers.CountryIDColumn.ColumnName, True))
         Me.CountryCb.DataSource = Me.TabArab_Countris_ByCodeksBindingSource
         Me.CountryCb.DisplayMember = "Money_Name"
         Me.CountryCb.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList

@@ -1473,7 +1473,7 @@ Partial Class Mostodat
         '
         Me.MoagrahCB.BackColor = System.Drawing.Color.LightCoral
         Me.MoagrahCB.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.MoagrahCB.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MftyhBindingSource, "t", True))
+        Me.MoagrahCB.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.MftyhBindingSource, Me.ZenmeRixDataSet.Mostodat.MoagrahColumn.ColumnName, True))
         Me.MoagrahCB.Dock = System.Windows.Forms.DockStyle.Fill
         Me.MoagrahCB.Enabled = False
         Me.MoagrahCB.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Bold)

@@ -980,7 +980,7 @@ Partial Class Vailge
         '
         Me.CarKrageCB.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.CarKrageCB.AutoSize = True
-        Me.CarKrageCB.DataBindings.Add(New System.Windows.Forms.Binding("Enabled", Me.VailgeBindingSource, "KhadmRoom", True))
+        Me.CarKrageCB.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.VailgeBindingSource, Me.ZenmeRixDataSet.Vailge.CarKrageColumn.ColumnName, True))
         Me.CarKrageCB.ForeColor = System.Drawing.Color.Blue
         Me.CarKrageCB.Location = New System.Drawing.Point(211, 132)
         Me.CarKrageCB.Name = "CarKrageCB"
@@ -1386,7 +1386,7 @@ Partial Class Vailge
         'CityCb
         '
         Me.CityCb.BackColor = System.Drawing.Color.WhiteSmoke
-        Me.CityCb.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.VailgeBindingSource, "Loction", True))
+        Me.CityCb.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.VailgeBindingSource, Me.ZenmeRixDataSet.Vailge.CityIDColumn.ColumnName, True))
         Me.CityCb.DataSource = Me.ImgFnBindingSource
         Me.CityCb.DisplayMember = "الاسم"
         Me.CityCb.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
@@ -1402,7 +1402,7 @@ Partial Class Vailge
         'CountryCb
         '
         Me.CountryCb.BackColor = System.Drawing.Color.WhiteSmoke
-        Me.CountryCb.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.VailgeBindingSource, "Loction", True))
+        Me.CountryCb.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.VailgeBindingSource, Me.ZenmeRixDataSet.Vailge.CountryIDColumn.ColumnName, True))
         Me.CountryCb.DataSource = Me.bindingSource1
         Me.CountryCb.DisplayMember = "الاسم"
         Me.CountryCb.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList

@@ -229,6 +229,12 @@ Partial Public Class ZenmeRixDataSet
             End Get
         End Property
 
+        Public ReadOnly Property CarKrageColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.fA01EZ6nCnT
+            End Get
+        End Property
+
         Public ReadOnly Property LinkLoctionColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.PfU1Es9BEU6
