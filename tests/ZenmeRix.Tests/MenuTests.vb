@@ -190,6 +190,7 @@ Public Class MenuTests
             Assert.Equal(shown, RepSql)
             Assert.Contains(report, ZenmeRix.My.MyProject.Forms.FrmRepV.ComTA.SelectCommand.CommandText)
         Finally
+            ZenmeRix.My.MyProject.Forms.FrmRepV = Nothing
             CloseMain()
         End Try
     End Sub
