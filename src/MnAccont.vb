@@ -40,16 +40,14 @@ Public Class MnAccont
     Private Sub RB_BahsSandKabd_Click(sender As Object, e As EventArgs) Handles RB_BahsSandKabd.Click
         Try
             BuildSearchFilter(qyfrm, r0008, sdatb, " Union all select num,[from]-[too] ,frmnam,crddat ,banknom,bankname from sndepayrec", sdatOrd, True, False, False)
+            ' A cancelled search leaves the title, dates, condition and FixVbl of the last report
+            ' shown, so its print button still prints that report.
             If SndSerch.DialogResult <> DialogResult.OK Then Exit Sub
             RepTitle = Crpmsg.r0338 + String.Format(r0005 + DateFmt + r0006 + DateFmt + r0007, SndSerch.DatMen.Value, SndSerch.DatTo.Value)
             repname = repSandKabd : sdatMen = SndSerch.DatMen.Value.ToString(DateFmt) : sdatTo = SndSerch.DatTo.Value.ToString(DateFmt)
             RepSql = cofirname + airway + CStr(WorkYear) + SearchFilter
             MainAqar.TextBox1.Text = RepSql
-            ' A cancelled search leaves the title, dates, condition and FixVbl of the last report
-            ' shown, so its print button still prints that report.
-            If (SndSerch.DialogResult = DialogResult.OK) Then
-                RepSubSql = "" : RepReady = True : ShowControl(New SndRep()) : FixVbl = "SandKabd"
-            End If
+            RepSubSql = "" : RepReady = True : ShowControl(New SndRep()) : FixVbl = "SandKabd"
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text)
         End Try
@@ -82,9 +80,7 @@ Public Class MnAccont
             repname = repSandSarf : sdatMen = SndSerch.DatMen.Value.ToString(DateFmt)
             sdatTo = SndSerch.DatTo.Value.ToString(DateFmt) : RepSql = cosarfname + airway + CStr(WorkYear) + SearchFilter
             MainAqar.TextBox1.Text = RepSql
-            If (SndSerch.DialogResult = DialogResult.OK) Then
-                RepSubSql = "" : RepReady = True : ShowControl(New SndRep()) : FixVbl = "SandrSarf"
-            End If
+            RepSubSql = "" : RepReady = True : ShowControl(New SndRep()) : FixVbl = "SandrSarf"
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Information, MainAqar.Text)
         End Try

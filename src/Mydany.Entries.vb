@@ -2,7 +2,7 @@ Partial Public Class Mydany
     Inherits Form
 
     Private ReadOnly ClssQry As New ClssQyery
-    Private SaveRslt, strQuery, DetalTodel, MaxID As String
+    Private SaveRslt, strQuery, MaxID As String
     Private vType As String
     Private Const String1 As String = "'"
     Private Sub Add_New_Click(sender As Object, e As EventArgs) Handles BNew.Click

@@ -7,9 +7,7 @@ Partial Public Class Shaqaqe
 
     '-------------------------------------------------
     Private ReadOnly Qr As New ClssQyery
-    Dim NewFlg As String
     Dim AsasTxt As String
-    Dim CodTxt As String
     ''-------------------------------------------------
     Private Sub LockForm(ByVal Vew As Boolean, ByVal Edt As Boolean)
         Try
