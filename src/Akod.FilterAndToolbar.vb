@@ -206,7 +206,7 @@ Partial Public Class Akod
         Dim Wrd As String
         For Each Wrd In tb.Split(",")
             If Len(Trim(Wrd)) > 3 Then
-                Lst = Lst + Col + " = '" + Str & Replace(Wrd, VEXTexts, "")
+                Lst = Lst + " OR " + Col + " = '" + Str & Replace(Wrd, VEXTexts, "") & "'"
             End If
         Next
         If Len(MrafqeenTx.Text) > 3 Then
@@ -241,7 +241,7 @@ Partial Public Class Akod
             Error_Text = "Record(s) Updated"
             Dim aa As String
             If FaqraList("vw_dofat.AkrarIradaSup", "") = "" Then
-                aa = " where AkrarIradaSup = '"
+                aa = " where AkrarIradaSup = ''"
             Else
                 aa = FaqraList("vw_dofat.AkrarIradaSup", "")
             End If

@@ -132,7 +132,8 @@ Partial Public Class Akod
                 & ToDbl(CStr(((Me.DofaVat - Me.DofaVatFix) * Me.DofatCount) + Me.DofaVatFix)) & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(317364) _
                 & FormatDate(DateEnd, iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(142192)) & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(317388) & DateEnd & iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(142364) _
                 & CStr(LastID)
-            If Me.AkdQry.RunDml(Me.DmlSql, False) <> iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130146) Then Exit Sub
+            Me.DmlResult = Me.AkdQry.RunDml(Me.DmlSql, False)
+            If Me.DmlResult <> iXRtWpt9SquZynyosQ.lJk1KNiAJ1f(130146) Then Exit Sub
 
             NewRunning = True
         Catch ex As Exception

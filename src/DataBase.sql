@@ -1816,6 +1816,7 @@ CREATE TABLE [AkodTb] (
 CREATE TABLE [AkodTbl] (
     [AkdNo] TEXT,
     [TypAkod] INT,
+    [AqarID] INT,
     [ID] INTEGER PRIMARY KEY AUTOINCREMENT
 );
 CREATE TABLE [AmaerVw] (

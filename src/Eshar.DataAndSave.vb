@@ -71,7 +71,7 @@ Partial Public Class Eshar
 
 
                 If EsharTypCb.Text = "خصم" Then
-                    ModoaTx.Text = "خصم شهري لعقار رقم " & myPrice & " بمبلغ " & FormatNumber(EsharVal, 2) & " " & NumToWords(ToInt(EsharVal, 0)) & " قيمة مقابل شقة رقم " & AqarNamATX.Text & " وعقد ايجار رقم " & SqlStr.Tbl.Rows(0).Item("Ekd_Ref").ToString & " عن " & SqlStr.Tbl.Rows(0).Item("Ekd_period").ToString & " " & " فاتورة رقم (" & AkdNoTx.Text & ")"
+                    ModoaTx.Text = "خصم شهري لعقار رقم " & AqarNoTX.Text & " بمبلغ " & FormatNumber(EsharVal, 2) & " " & NumToWords(ToInt(EsharVal, 0)) & " قيمة مقابل شقة رقم " & AqarNamATX.Text & " وعقد ايجار رقم " & SqlStr.Tbl.Rows(0).Item("Ekd_Ref").ToString & " عن " & SqlStr.Tbl.Rows(0).Item("Ekd_period").ToString & " " & " فاتورة رقم (" & AkdNoTx.Text & ")"
                 ElseIf EsharTypCb.Text = "زيادة" Then
                     ModoaTx.Text = "زيادة ..............."
                 ElseIf EsharTypCb.Text = "تغير تكاليف" Then

@@ -62,8 +62,7 @@ Partial Public Class OptionSys
             ' not run CmbClick.
             AddHandler CurCbox.SelectedIndexChanged, AddressOf CmbClick
 
-            Dim source As Object = CreateObject("Scripting.FileSystemObject")
-            Dim list As Object = source.drives("Drives", 1)
+            Dim list As Object = System.Drawing.Printing.PrinterSettings.InstalledPrinters
 
             PrintAkodCB.Items.Clear()
             PrintSandCB.Items.Clear()
@@ -76,12 +75,11 @@ Partial Public Class OptionSys
 
             Dim item As Object
             For Each item In list
-                PrintAkodCB.Items.Add(item.Name)
-                PrintSandCB.Items.Add(item.Name)
-                PrintReportCB.Items.Add(item.Name)
+                PrintAkodCB.Items.Add(item)
+                PrintSandCB.Items.Add(item)
+                PrintReportCB.Items.Add(item)
             Next
             list = Nothing
-            source = Nothing
 
             Dim s1 As String = AppIni.GetString("Opt", "Name", "")
             Dim s2 As String = AppIni.GetString("Mng_Add", "Name", "")

@@ -207,9 +207,9 @@ Partial Public Class UsersPro
             TreViwBrnch.Nodes.Item(0).Expand()
 
             If BSav.Enabled Then
-                BExt.Text = "Exit"
+                BExt.Text = GetResString.GetResStr(14655)
             Else
-                BExt.Text = "Canceller"
+                BExt.Text = "Exit"
             End If
 
         Catch ex As Exception

@@ -89,7 +89,7 @@ Partial Public Class Vailge
             ' reflects whatever was saved or deleted there.
             Dim _akodNo As String = Qry.TxtFn("SELECT AkdNo FROM AkodTbl WHERE TypAkod = " _
 + CStr(TypAkodNo) _
-+ " AND ID = " + CStr(ToInt(AqarIDTx.Text, 0)) _
++ " AND AqarID = " + CStr(ToInt(AqarIDTx.Text, 0)) _
 + " ORDER BY ID DESC", False)
             ' Trim makes a whitespace-only result count as no contract, which unchecks the box and
             ' clears the number.

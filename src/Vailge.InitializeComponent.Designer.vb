@@ -1084,7 +1084,7 @@ Partial Class Vailge
         '
         'NomAddTx
         '
-        Me.NomAddTx.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.VailgeBindingSource, "MbanyMsnaa", True))
+        Me.NomAddTx.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.VailgeBindingSource, Me.ZenmeRixDataSet.Vailge.NomAddColumn.ColumnName, True))
         Me.NomAddTx.Location = New System.Drawing.Point(476, 191)
         Me.NomAddTx.Name = "NomAddTx"
         Me.NomAddTx.Size = New System.Drawing.Size(45, 24)
