@@ -142,8 +142,10 @@ Public Class PropertyTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub RenamingALandIsPassedOnToTheTablesThatCarryItsName()
+    <Theory>
+    <InlineData("New Land", False)>
+    <InlineData("O'Neil Land", True)>
+    Public Sub RenamingALandIsPassedOnToTheTablesThatCarryItsName(newName As String, dated As Boolean)
         Query.RunDml("INSERT INTO Aqar (Aqar_ID, Aqar_Serial, Natlyat_ID, Aqar_Name) VALUES (3, 7, " & WorkYear & ", 'Old Land')", False)
         For Each t In {"SbkaDtil", "Tard", "Tmdu", "InvVaues", "FaradyatLog"}
             Query.RunDml("INSERT INTO " & t & " (Aqar_Name) VALUES ('Old Land')", False)
@@ -156,39 +158,17 @@ Public Class PropertyTests
             f.AqarNamATx.Text = "Old Land"
             f.BEdt.Enabled = True
             f.BEdt.PerformClick()
-            f.AqarNamATx.Text = "New Land"
-            f.BSav.PerformClick()
-            Assert.Equal("New Land", Query.TxtFn("SELECT Aqar_Name FROM Aqar WHERE Aqar_ID = 3", False))
-            For Each t In {"SbkaDtil", "Tard", "Tmdu", "InvVaues", "FaradyatLog"}
-                Assert.Equal("New Land", Query.TxtFn("SELECT Aqar_Name FROM " & t, False))
-            Next
-            Assert.Empty(Answered)
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub ALandNamedWithAnApostropheAndDatedIsSavedAndItsNamePassedOn()
-        Query.RunDml("INSERT INTO Aqar (Aqar_ID, Aqar_Serial, Natlyat_ID, Aqar_Name) VALUES (3, 7, " & WorkYear & ", 'Old Land')", False)
-        For Each t In {"SbkaDtil", "Tard", "Tmdu", "InvVaues", "FaradyatLog"}
-            Query.RunDml("INSERT INTO " & t & " (Aqar_Name) VALUES ('Old Land')", False)
-        Next
-        AnswerDialogs(DialogResult.OK)
-        Using f As New Arady
-            f.AqarIDTx.Text = "3"
-            f.AqarNoTx.Text = "7"
-            f.MalkIDTx.Text = "2"
-            f.AqarNamATx.Text = "Old Land"
-            f.BEdt.Enabled = True
-            f.BEdt.PerformClick()
-            f.AqarNamATx.Text = "O'Neil Land"
-            f.DatDP.Value = New Date(2024, 3, 25)
-            f.DatDP.Checked = True
+            f.AqarNamATx.Text = newName
+            If dated Then
+                f.DatDP.Value = New Date(2024, 3, 25)
+                f.DatDP.Checked = True
+            End If
             f.BSav.PerformClick()
             Assert.Empty(Answered)
-            Assert.Equal("O'Neil Land", Query.TxtFn("SELECT Aqar_Name FROM Aqar WHERE Aqar_ID = 3", False))
-            Assert.Equal(1, Query.IntFn("SELECT COUNT(*) FROM Aqar WHERE Aqar_ID = 3 AND EgarDateH = '2024/03/25'", False))
+            Assert.Equal(newName, Query.TxtFn("SELECT Aqar_Name FROM Aqar WHERE Aqar_ID = 3", False))
+            If dated Then Assert.Equal(1, Query.IntFn("SELECT COUNT(*) FROM Aqar WHERE Aqar_ID = 3 AND EgarDateH = '2024/03/25'", False))
             For Each t In {"SbkaDtil", "Tard", "Tmdu", "InvVaues", "FaradyatLog"}
-                Assert.Equal("O'Neil Land", Query.TxtFn("SELECT Aqar_Name FROM " & t, False))
+                Assert.Equal(newName, Query.TxtFn("SELECT Aqar_Name FROM " & t, False))
             Next
         End Using
     End Sub
